@@ -1,0 +1,95 @@
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraSplashScreen
+Imports System.Drawing.Drawing2D
+Imports System.Windows
+Imports Newtonsoft.Json
+
+Public Class FrmLogingFruitVeg
+    Public Function CompanyDataTable() As DataTable
+        Dim result As New DataTable()
+        result.Columns.Add("CompanyId", GetType(String))
+        result.Columns.Add("CompanyName", GetType(String))
+        Return result
+    End Function
+    Private Sub FrmLogingFruitVeg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        txtUserName.Focus()
+        Try
+            txtUserName.Text = getreg(_ProductName, "regFruitUsername")
+            txtPassword.Text = getreg(_ProductName, "regFruitPasswd")
+            txturl.Text = getreg(_ProductName, "regFruitUrl")
+            ChkInventory.Checked = getreg(_ProductName, "regFruitUploadInventory")
+            CkhUploadInvoice.Checked = getreg(_ProductName, "regFruitUploadInvoice")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+  
+    Private Sub BtnLogin_Click(sender As Object, e As EventArgs) Handles BtnLogin.Click
+        Try
+
+            Dim lapi As New AplUpdate
+            Dim outputka As String = ""
+
+            outputka = lapi.GetApi(txturl.Text & "/counterlogin?email=" & txtUserName.Text & "&password=" & txtPassword.Text)
+            Dim vv As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(outputka)
+            For Each dd As LoginCounter In vv
+                If CBool(dd.Login) Then
+                    setreg(_ProductName, "regFruitUsername", txtUserName.Text)
+                    setreg(_ProductName, "regFruitPasswd", txtPassword.Text)
+                    setreg(_ProductName, "regFruitCounterid", dd.counter_id)
+                    setreg(_ProductName, "regFruitCompanyID", dd.company_id)
+                    setreg(_ProductName, "regFruitCompanyName", dd.companyname)
+                    setreg(_ProductName, "regFruitUploadInvoice", CkhUploadInvoice.Checked)
+                    setreg(_ProductName, "regFruitUploadInventory", ChkInventory.Checked)
+                    setreg(_ProductName, "regFruitUrl", txturl.Text)
+                    XtraMessageBox.Show("SuccessFully login", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    setreg(_ProductName, "regFruitUsername", txtUserName.Text)
+                    setreg(_ProductName, "regFruitPasswd", txtPassword.Text)
+                    setreg(_ProductName, "regFruitCounterid", "")
+                    setreg(_ProductName, "regFruitCompanyID", 0)
+                    setreg(_ProductName, "regFruitCompanyName", "")
+                    setreg(_ProductName, "regFruitUploadInvoice", False)
+                    setreg(_ProductName, "regFruitUploadInventory", False)
+                    setreg(_ProductName, "regFruitUrl", txturl.Text)
+                    XtraMessageBox.Show("Fail login", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
+            Next
+
+
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Try
+            Me.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        Try
+            setreg(_ProductName, "regFruitUsername", "")
+            setreg(_ProductName, "regFruitPasswd", "")
+            setreg(_ProductName, "regFruitCounterid", "")
+            setreg(_ProductName, "regFruitCompanyID", 0)
+            setreg(_ProductName, "regFruitCompanyName", "")
+            setreg(_ProductName, "regFruitUploadInvoice", False)
+            setreg(_ProductName, "regFruitUploadInventory", False)
+            setreg(_ProductName, "regFruitUrl", txturl.Text)
+            txtUserName.Text = ""
+            txtPassword.Text = ""
+            txturl.Text = ""
+            ChkInventory.Checked = False
+            CkhUploadInvoice.Checked = False
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,754 @@
+Imports System.IO
+Imports System.Data.SqlClient
+
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraEditors.Repository
+Imports System.ComponentModel
+Imports System.Text.RegularExpressions
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Ribbon
+Imports DevExpress.XtraGrid
+
+Partial Public Class FrmQuotation
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+
+    ''' <summary>
+    ''' Assigns the focused row's id to EditRecordID before creating the child form, then re-queries
+    ''' the list once Child returns.
+    ''' </summary>
+    Function EditRecord(ByVal action As Mode)
+
+        If CheckRow(GridView1) Then
+
+            EditRecordID = GetRowValue(GridView1, colid)
+
+            Child(New Frm_Quotation(action), False)
+
+            refresh()
+        End If
+
+
+    End Function
+    ''' <summary>
+    ''' Same flow as EditRecord, but the child is the sale invoice form, opened with the given mode.
+    ''' </summary>
+    Function InvoiceRecord(ByVal action As Mode)
+
+        If CheckRow(GridView1) Then
+
+            EditRecordID = GetRowValue(GridView1, colid)
+
+            Child(New New_Sale_Invoice1(action), False)
+
+            refresh()
+        End If
+
+
+    End Function
+    Function NewRecord()
+        Dim rowHandle As Integer = GridView1.FocusedRowHandle
+        Child(New Frm_Quotation(Mode.NewRow), False)
+
+        refresh()
+
+    End Function
+    ''' <summary>
+    ''' Builds the contextual ribbon page for this screen. Both array arguments hold the caption at
+    ''' index 0 and the Name at index 1.
+    ''' </summary>
+    Sub CreateOwnPage(CategoryCaptionAndName() As String, CategoryColor As Color, PageCaptionAndName() As String)
+
+        HideAllHeader()
+
+        Dim category As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
+             .AutoStretchPageHeaders = True,
+             .Name = CategoryCaptionAndName(1)
+             }
+
+        Dim page As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
+
+        For Each CurrentPageCategory As RibbonPageCategory In startup.RibbonControl1.TotalPageCategory
+            If CurrentPageCategory.Name Is category.Name Then
+                startup.RibbonControl1.PageCategories.Remove(category)
+                startup.RibbonControl1.Pages.Remove(page)
+            End If
+        Next
+
+        startup.RibbonControl1.SelectedPage = page
+        category.Pages.Add(page)
+
+
+        ' Each ribbon item takes its Id from the ribbon manager so ids stay unique. The relative
+        ' Images path is resolved against the current working directory, and a missing file makes
+        ' the Bitmap constructor throw.
+        Dim btnMacro As New DevExpress.XtraBars.BarButtonItem With {
+            .Id = startup.RibbonControl1.Manager.GetNewItemId,
+            .Caption = "New",
+            .LargeGlyph = New Bitmap("Images\Version_32x32.png")
+        }
+
+        AddHandler btnMacro.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+                                           NewRecord()
+
+                                       End Sub
+
+        Dim pgg5 As New RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        pgg5.ItemLinks.AddRange(New BarItem() {btnMacro})
+
+
+
+
+        Dim btnMacr3 As New DevExpress.XtraBars.BarButtonItem With {
+            .Id = startup.RibbonControl1.Manager.GetNewItemId,
+            .Caption = "Remove",
+            .LargeGlyph = New Bitmap("Images\Delete_32x32.png")
+       }
+
+        AddHandler btnMacr3.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+                                           RemoveRecord()
+                                       End Sub
+        Dim pgg As New RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        pgg.ItemLinks.AddRange(New BarItem() {btnMacr3})
+
+
+        Dim btnMacr4 As New DevExpress.XtraBars.BarButtonItem With {
+            .Id = startup.RibbonControl1.Manager.GetNewItemId,
+            .Caption = "Edit",
+            .LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+        }
+
+        AddHandler btnMacr4.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+
+                                           Edit()
+
+                                       End Sub
+
+
+        Dim btnMacr4n1 As New DevExpress.XtraBars.BarButtonItem With {
+            .Id = startup.RibbonControl1.Manager.GetNewItemId,
+            .Caption = "Quotation To Invoice",
+            .LargeGlyph = New Bitmap("Images\invoice.png")
+        }
+
+        AddHandler btnMacr4n1.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+
+                                             Change_Attenstion()
+
+                                         End Sub
+
+        Dim btnMacca As New DevExpress.XtraBars.BarButtonItem With {
+              .Caption = "Invoice"}
+        btnMacca.Id = startup.RibbonControl1.Manager.GetNewItemId
+        btnMacca.LargeGlyph = ImageCollection2.Images("FileInternetFax.png")
+        ' With ActAsDropDown False, a click on the button itself raises ItemClick and opens the
+        ' preview, while the arrow opens popupMenu3.
+        btnMacca.ButtonStyle = BarButtonStyle.DropDown
+        btnMacca.ActAsDropDown = False
+        btnMacca.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        AddHandler btnMacca.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                           Change_Invoice_Group()
+                                       End Sub
+
+        Dim popupMenu3 As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(startup.RibbonControl1.Manager)
+
+
+        Dim btnMa3 As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
+        btnMa3.Id = startup.RibbonControl1.Manager.GetNewItemId
+        btnMa3.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        AddHandler btnMa3.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                         QuickPrint()
+                                     End Sub
+
+        Dim btnMacrT As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
+        btnMacrT.Glyph = New Bitmap("Images\SaveHollow.png")
+
+        Dim btnMacrQ As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "PDF") With {
+            .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
+            .Id = startup.RibbonControl1.Manager.GetNewItemId
+        }
+        AddHandler btnMacrQ.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                           ExportPDF()
+                                       End Sub
+
+        Dim btnMacr4X As New DevExpress.XtraBars.BarButtonItem With {
+            .Caption = "Report"}
+        btnMacr4X.Id = startup.RibbonControl1.Manager.GetNewItemId
+        btnMacr4X.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+        ' As with the Invoice button, the main part prints a preview of the grid and the arrow
+        ' opens popupMenu4.
+        btnMacr4X.ButtonStyle = BarButtonStyle.DropDown
+        btnMacr4X.ActAsDropDown = False
+        AddHandler btnMacr4X.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+                                            ReportXX()
+
+                                        End Sub
+        Dim popupMenu4 As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(startup.RibbonControl1.Manager)
+        Dim btnMacr5Q As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
+
+        btnMacr5Q.Id = startup.RibbonControl1.Manager.GetNewItemId
+        btnMacr5Q.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        AddHandler btnMacr5Q.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                            QuickPrintx()
+                                        End Sub
+
+        Dim btnMacr4Y As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
+        btnMacr4Y.Glyph = New Bitmap("Images\SaveHollow.png")
+
+        Dim btnMacr5n As New DevExpress.XtraBars.BarButtonItem With {
+            .Caption = "PDF"}
+        btnMacr5n.Id = startup.RibbonControl1.Manager.GetNewItemId
+        btnMacr5n.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        btnMacr4Y.AddItems({btnMacr5n})
+
+        popupMenu4.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnMacr5Q})
+
+        btnMacrT.AddItems({btnMacrQ})
+
+        popupMenu3.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnMa3, btnMacrT})
+
+        btnMacr4X.DropDownControl = popupMenu4
+        btnMacca.DropDownControl = popupMenu3
+
+        Dim pgg3 As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+
+        pgg3.ItemLinks.AddRange(New BarItem() {btnMacr4, btnMacr4n1, btnMacca, btnMacr4X})
+
+
+
+
+        Dim btnMacr5 As New DevExpress.XtraBars.BarButtonItem With {
+ .Id = startup.RibbonControl1.Manager.GetNewItemId,
+ .Caption = "Refresh",
+ .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+}
+
+        Dim pgg4 As New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        pgg4.ItemLinks.AddRange(New BarItem() {btnMacr5})
+
+        AddHandler btnMacr5.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+                                           RefreshRecord()
+
+
+                                       End Sub
+        Dim btnMacrsort As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Sort")
+        btnMacrsort.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
+        btnMacrsort.Id = startup.RibbonControl1.Manager.GetNewItemId
+
+        AddHandler btnMacrsort.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+
+                                              ClearSort()
+
+                                          End Sub
+
+        Dim btnMacrGroup As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Group")
+        btnMacrGroup.Glyph = ImageCollection1.Images("GroupItems.png")
+        btnMacrGroup.Id = startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler btnMacrGroup.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+
+                                               ClearGroup()
+
+                                           End Sub
+        Dim btnMacrFilter As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Filter")
+        btnMacrFilter.Glyph = ImageCollection1.Images("FilterClear.png")
+        btnMacrFilter.Id = startup.RibbonControl1.Manager.GetNewItemId
+
+        AddHandler btnMacrFilter.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                                ClearFilter()
+                                            End Sub
+
+
+        Dim pgg9 As New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        pgg9.ItemLinks.AddRange(New BarItem() {btnMacrGroup, btnMacrsort, btnMacrFilter})
+
+        Dim barEditItem3 As BarEditItem = New BarEditItem With {
+                       .EditValue = True,
+                       .EditWidth = 110,
+                       .Id = startup.RibbonControl1.Manager.GetNewItemId
+                   }
+
+
+        barEditItem3.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+    .AllowFocused = False,
+    .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
+    .Caption = "Fixed Group Top"
+    }
+        barEditItem3.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler barEditItem3.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+                                                           ' The option is set to the opposite of
+                                                           ' barEditItem3.EditValue as read inside this
+                                                           ' handler. The same pattern is used for the footer
+                                                           ' and smooth scrolling toggles below.
+                                                           If barEditItem3.EditValue = False Then
+                                                               GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
+                                                           Else
+                                                               GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
+                                                           End If
+                                                       End Sub
+
+
+        Dim barEditItem As BarEditItem = New BarEditItem With {
+                        .Id = startup.RibbonControl1.Manager.GetNewItemId,
+                        .EditValue = False,
+                        .EditWidth = 110
+                    }
+
+
+        ' Assigns a Check Edit Repository Item to the Bar Edit Item's Edit property.
+        barEditItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+               .AllowFocused = False,
+               .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
+               .Caption = "Show Footer"}
+        barEditItem.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler barEditItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+                                                          If barEditItem.EditValue = False Then
+                                                              GridView1.OptionsView.ShowFooter = True
+                                                          Else
+                                                              GridView1.OptionsView.ShowFooter = False
+                                                          End If
+                                                      End Sub
+
+        Dim barEditItem55 As BarEditItem = New BarEditItem With {
+                    .Id = startup.RibbonControl1.Manager.GetNewItemId,
+                    .EditValue = True,
+                    .EditWidth = 110
+                }
+
+
+        barEditItem55.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+        .AllowFocused = False,
+        .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
+        .Caption = "Smooth Scrolling"}
+
+        barEditItem55.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler barEditItem55.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+                                                            If barEditItem55.EditValue = False Then
+                                                                GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
+                                                            Else
+                                                                GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
+                                                            End If
+                                                        End Sub
+
+        Dim pgg8 As New RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+
+        pgg8.ItemLinks.AddRange(New BarItem() {barEditItem, barEditItem3, barEditItem55})
+
+
+        Dim btnMacr8 As New DevExpress.XtraBars.BarButtonItem With {
+               .Id = startup.RibbonControl1.Manager.GetNewItemId,
+               .Caption = "Send" & vbNewLine & "Message",
+               .LargeGlyph = New Bitmap("Images\custom mail 2.png")
+           }
+        AddHandler btnMacr8.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                           SMS_Sending()
+
+                                       End Sub
+        Dim BarSubItem2 As New BarSubItem With {.Id = startup.RibbonControl1.Manager.GetNewItemId}
+        BarSubItem2.Caption = "Mail"
+        BarSubItem2.LargeGlyph = New Bitmap("Images\CheckNames.png")
+        Dim subSubItem2a As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "<size=13>Only Receipt</size><br><color=gray>Send only report/receipt to business")
+
+        subSubItem2a.AllowHtmlText = False
+        subSubItem2a.Glyph = New Bitmap("Images\MailMergeStartEnvelopes.png")
+        AddHandler subSubItem2a.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                               MAIL_SENDING()
+
+                                           End Sub
+
+        Dim subSubItem2b As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "<size=13>Receipt With Message</size><br><color=gray>Send receipt and mail merge message")
+        subSubItem2b.AllowHtmlText = False
+        subSubItem2b.Glyph = New Bitmap("Images\MailMergeStartLabels.png")
+        AddHandler subSubItem2b.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+                                               Mail_Sending_with_Message()
+                                           End Sub
+
+
+        subSubItem2a.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        subSubItem2b.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Dim pgg1 As New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        AddHandler pgg1.CaptionButtonClick, Sub(ByVal sender As Object, ByVal e As RibbonPageGroupEventArgs)
+
+                                                ' The menu and its two items are created anew on
+                                                ' every caption button click and shown at the mouse
+                                                ' position.
+                                                Dim popupMenu As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(startup.RibbonControl1.Manager)
+                                                Dim popupMenuItem2 As New DevExpress.XtraBars.BarButtonItem
+
+                                                popupMenuItem2.AllowStubGlyph = False
+                                                popupMenuItem2.Caption = "Mail Setting"
+                                                Dim bbi As BarButtonItem = popupMenuItem2
+
+
+                                                Dim popupMenuItem3 As New DevExpress.XtraBars.BarButtonItem
+
+                                                popupMenuItem3.AllowStubGlyph = False
+                                                popupMenuItem3.Caption = "SMS Setting"
+
+                                                Dim bbi2 As BarButtonItem = popupMenuItem3
+                                                AddHandler bbi2.ItemClick, Sub(ByVal ch As Object, ByVal [do] As ItemClickEventArgs)
+                                                                               RibbonClass.SMSMMANAGER()
+                                                                           End Sub
+
+                                                AddHandler bbi.ItemClick, Sub(ByVal ch As Object, ByVal [do] As ItemClickEventArgs)
+                                                                              Child(Email_Manager, False)
+                                                                          End Sub
+                                                popupMenu.AddItem(bbi)
+                                                popupMenu.AddItem(bbi2)
+
+                                                popupMenu.ShowPopup(MousePosition)
+                                            End Sub
+
+        BarSubItem2.AddItems({subSubItem2a, subSubItem2b})
+        pgg1.ItemLinks.AddRange(New BarItem() {btnMacr8, BarSubItem2})
+
+        page.Groups.AddRange(New RibbonPageGroup() {pgg5, pgg, pgg3, pgg4, pgg8, pgg9, pgg1})
+
+        ' The category is attached to the ribbon only after every group has been built and added
+        ' to the page.
+        startup.RibbonControl1.PageCategories.Add(category)
+    End Sub
+    Public Sub refresh()
+        ' The XpoProvider prefix tells the DevExpress data layer which provider to use. It is
+        ' prepended to the stored setting on every refresh.
+        SqlDataSource2.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
+        ' Only the first parameter of the first query is set. The designer gives this query a
+        ' single Integer parameter whose default is 0.
+        SqlDataSource2.Queries(0).Parameters(0).Value = _CompanyCode
+        ' Fill re-runs the query and rebinds the list. Every action that changes data calls
+        ' refresh so the grid shows database state.
+        SqlDataSource2.Fill()
+
+    End Sub
+    Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ' The work is queued off the Load event and then marshalled straight back with Invoke, so
+        ' all of it still runs on the UI thread, after Load has returned.
+        Task.Run(Sub()
+                     Invoke(New MethodInvoker(Sub()
+                                                  GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
+                                                  GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
+                                                  GridView2.OptionsView.ShowColumnHeaders = False
+                                                  GridView2.OptionsFind.AlwaysVisible = False
+                                                  GridView2.OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False
+                                                  ' Each array holds the caption at index 0 and the
+                                                  ' Name at index 1, as CreateOwnPage reads them.
+                                                  CreateOwnPage({"Quotation", "ctrQuotationChallan"}, Color.FromArgb(146, 200, 152), {"Quotation", "pagesforQuotationChallan"})
+                                                  ApplyingNavBars()
+
+                                                  refresh()
+
+                                                  ' Runs after the first Fill has been issued.
+                                                  StopAnimation()
+
+                                              End Sub))
+                 End Sub)
+
+    End Sub
+    ''' <summary>
+    ''' Runs one output action for the focused quotation, picked by Mode. Without a focused row, the
+    ''' user only gets the message.
+    ''' </summary>
+    Function Reporting(ByVal Mode As JalteNix.Reporting)
+        Dim report As DevExpress.XtraReports.UI.XtraReport = Nothing
+        Try
+            Dim DG As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.MainView
+            Dim ID As Integer = 0
+            ' With no data row focused, the value converts to 0 and the call falls through to the
+            ' message branch. Only a positive id loads a report.
+            ID = DG.GetFocusedRowCellValue("id")
+            If ID > 0 Then
+                WaitStart()
+
+                ' In SMS mode no report file is loaded and report stays Nothing. Only the SMS case
+                ' below runs without using it.
+                If Mode <> JalteNix.Reporting.SMS Then
+                    report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Quotation_Report.repx", True)
+                    ' Limits the report to the focused quotation. For example, ID 42 gives the
+                    ' filter "id=42".
+                    report.FilterString = "id=" & ID.ToString
+                End If
+                Select Case Mode
+                    Case JalteNix.Reporting.QUICKPRINT
+
+                        Dim quickPrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+
+
+                        ' Send the report to the printer without showing the Print Preview document.
+
+                        WaitStop()
+
+
+                        quickPrintTool.Print()
+                    Case JalteNix.Reporting.PRINTSHOW
+
+                        Dim printtool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
+
+                        WaitStop()
+
+                        printtool.ShowPreviewDialog()
+                    Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+
+                        Dim memoryStream As New MemoryStream()
+                        report.ExportToPdf(memoryStream)
+                        ' Rewind to byte 0 so whoever reads the stream next gets the whole PDF.
+                        ' Left at the end, a reader would see no data.
+                        memoryStream.Seek(0, SeekOrigin.Begin)
+
+                        ' The stream is handed over open and is not disposed here; the notify form
+                        ' receives it as is.
+                        Child(New frmsaleinvoicenotify(ID, NotifyMode.Email, memoryStream), False)
+                    Case JalteNix.Reporting.SMS
+
+                        Child(New frmsaleinvoicenotify(ID, NotifyMode.SMS, Nothing), False)
+                    Case JalteNix.Reporting.CSV
+                        Dim SAVEFILELOC As Object = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
+                        report.ExportToCsv(SAVEFILELOC)
+                        alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                            Process.Start(Path.GetDirectoryName(SAVEFILELOC), Path.GetFileName(SAVEFILELOC))
+                        End If
+                    Case JalteNix.Reporting.IMAGE
+                        Dim SAVEFILELOC As Object = SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
+                        report.ExportToImage(SAVEFILELOC)
+                        alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                            Process.Start(Path.GetDirectoryName(SAVEFILELOC), Path.GetFileName(SAVEFILELOC))
+                        End If
+                    Case JalteNix.Reporting.PDF
+
+                        Dim SAVEFILELOC As Object = SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
+                        report.ExportToPdf(SAVEFILELOC)
+                        alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                            Process.Start(Path.GetDirectoryName(SAVEFILELOC), Path.GetFileName(SAVEFILELOC))
+                        End If
+                    Case JalteNix.Reporting.WEBPAGE
+                        Dim SAVEFILELOC As Object = SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
+                        report.ExportToHtml(SAVEFILELOC)
+                        alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                        If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                            Process.Start(Path.GetDirectoryName(SAVEFILELOC), Path.GetFileName(SAVEFILELOC))
+                        End If
+                End Select
+            Else
+                Msg("Please select one row after do action")
+            End If
+
+        Catch ex As Exception
+            ' Exceptions are logged to Setting\log.txt under the startup folder and go no further,
+            ' so the user sees no error.
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Quotation Reporting" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+
+    End Function
+
+    Private Sub GridView1_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
+        Try
+
+
+            SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
+            ' The line-item grid is re-queried with the id of the newly focused quotation, which
+            ' costs one database round trip per focus change.
+            SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colid)
+            SqlDataSource1.Fill()
+        Catch ex As Exception
+            ' As in Reporting, failures here are only written to the log file.
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Quotation GridView1.FocusedRowChanged" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+    Private Sub ApplyingNavBars()
+
+
+        ' Groups.Add() already places each group on the control.
+        Dim navg As DevExpress.XtraNavBar.NavBarGroup = NavBarControl1.Groups.Add()
+        navg.Caption = "Group"
+        navg.LargeImage = ImageCollection1.Images("GroupLevel.png")
+
+
+        Dim navgsortup As DevExpress.XtraNavBar.NavBarGroup = NavBarControl1.Groups.Add()
+        navgsortup.Caption = "Sort (A-Z)"
+        navgsortup.LargeImage = ImageCollection1.Images("SortUp.png")
+
+        Dim navgsortdown As DevExpress.XtraNavBar.NavBarGroup = NavBarControl1.Groups.Add()
+        navgsortdown.Caption = "Sort (Z-A)"
+        navgsortdown.LargeImage = ImageCollection1.Images("SortDown.png")
+        For Each column As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+
+            Dim nav As DevExpress.XtraNavBar.NavBarItem = NavBarControl1.Items.Add()
+            ' The caption is the field name because LinkClicked uses it to look up the column.
+            nav.Caption = column.FieldName
+
+            ' The clock icon marks date columns, based on the bound column type.
+            If column.ColumnType.ToString = "System.DateTime" Then
+
+
+                nav.SmallImage = ImageCollection1.Images("Time_16x16")
+            End If
+
+            Select Case column.FieldName.ToLower()
+                ' The id column gets no links, so it cannot be grouped or sorted from the nav bar.
+                Case "id", "Company Code"
+                Case Else
+
+                    ' One NavBarItem is linked into all three groups. A click is told apart only
+                    ' by which group is active.
+                    navgsortup.ItemLinks.Add(nav)
+                    navgsortdown.ItemLinks.Add(nav)
+                    navg.ItemLinks.Add(nav)
+            End Select
+        Next
+
+        NavBarControl1.Groups.Add(navg)
+        NavBarControl1.Groups.Add(navgsortup)
+        NavBarControl1.Groups.Add(navgsortdown)
+
+
+    End Sub
+    Private Sub NavBarControl1_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBarControl1.LinkClicked
+        If NavBarControl1.ActiveGroup.Caption = "Group" Then
+
+            ' Columns.Item with a string finds the column by FieldName, so the link caption must
+            ' stay equal to the field name. Group index 0 makes this column the outermost group
+            ' level.
+            GridView1.Columns.Item(e.Link.Caption).GroupIndex = 0
+        ElseIf NavBarControl1.ActiveGroup.Caption = "Sort (A-Z)" Then
+            ' Sets this column's sort direction; the other columns' sort settings are not cleared
+            ' here.
+            GridView1.Columns.Item(e.Link.Caption).SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+
+        ElseIf NavBarControl1.ActiveGroup.Caption = "Sort (Z-A)" Then
+
+            GridView1.Columns.Item(e.Link.Caption).SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+        End If
+
+    End Sub
+
+
+    Private Sub RemoveRecord()
+
+        If CheckRow(GridView1) Then
+            Dim DATA As New DataClasses1DataContext
+
+            ' Nothing is deleted unless the user confirms.
+            If Question("Are you sure to delete this Quotation?Series does not maintain.") = True Then
+                Dim SERIESNO As String = GetRowValue(GridView1, colQuotationID)
+
+                Dim db As New DataClasses1DataContext
+
+                Dim ID As Integer = Val(GetRowValue(GridView1, colid))
+
+                Dim reason = (From i In db.Quotations Where i.id = ID Select i).FirstOrDefault()
+                ' The header row is committed before any line is touched. Each line then commits
+                ' on its own, so an exception part-way keeps every deletion already submitted.
+                db.Quotations.DeleteOnSubmit(reason)
+                db.SubmitChanges()
+                ' AsEnumerable switches this query to LINQ to Objects, so the whole
+                ' Quotation_Lists table is read from the database and only then filtered by
+                ' Quotation_ID in memory.
+                Dim qry = From i In db.Quotation_Lists.AsEnumerable() Where i.Quotation_ID = ID Select i
+                ' A query expression is never Nothing, so the success message and refresh follow
+                ' even when the quotation had no line items.
+                If qry IsNot Nothing Then
+                    For Each i In qry
+                        db.Quotation_Lists.DeleteOnSubmit(i)
+                        db.SubmitChanges()
+                    Next
+                    MessageBox.Show("Delete Record Successfull.....")
+                    refresh()
+                End If
+            End If
+
+        End If
+
+    End Sub
+    Private Sub Edit()
+
+        If CheckRow(GridView1) Then
+
+            EditRecordID = GetRowValue(GridView1, colid)
+
+            ' EditRecord repeats the row check and the id assignment.
+            EditRecord(Mode.EditRow)
+
+
+        End If
+
+    End Sub
+
+    Private Sub Change_Attenstion()
+
+        If CheckRow(GridView1) Then
+
+            EditRecordID = GetRowValue(GridView1, colid)
+
+            ' InvoiceRecord checks the row and sets EditRecordID again before opening the invoice
+            ' form.
+            InvoiceRecord(Mode.ChangeAttenstion)
+
+
+        End If
+
+    End Sub
+
+    Private Sub Change_Invoice_Group()
+        ' Opens the print preview of the focused quotation's report.
+        Reporting(JalteNix.Reporting.PRINTSHOW)
+
+
+    End Sub
+    Private Sub QuickPrint()
+        Reporting(JalteNix.Reporting.QUICKPRINT)
+    End Sub
+    Private Sub ExportPDF()
+
+        Reporting(JalteNix.Reporting.PDF)
+    End Sub
+    Private Sub ReportXX()
+        ' Previews the grid itself as currently filtered, sorted and grouped, not the quotation
+        ' report file.
+        GridView1.ShowPrintPreview()
+    End Sub
+    Private Sub QuickPrintx()
+        ' Prints the grid view directly, also with its current layout.
+        GridView1.Print()
+    End Sub
+    Private Sub RefreshRecord()
+        refresh()
+    End Sub
+    Private Sub ClearSort()
+        ' refresh re-queries the database after the layout change, so the rows are reloaded as
+        ' well.
+        GridView1.ClearSorting()
+        refresh()
+    End Sub
+    Private Sub ClearGroup()
+        GridView1.ClearGrouping()
+        refresh()
+    End Sub
+    Private Sub ClearFilter()
+
+        ' The find panel keeps its own text apart from ActiveFilterString, so a search typed there
+        ' is not cleared by this.
+        GridView1.ActiveFilterString = ""
+        refresh()
+
+    End Sub
+    Private Sub SMS_Sending()
+        Reporting(JalteNix.Reporting.SMS)
+    End Sub
+    Private Sub MAIL_SENDING()
+        Reporting(JalteNix.Reporting.MAIL_RECEIPT)
+    End Sub
+    Private Sub Mail_Sending_with_Message()
+        Reporting(JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+    End Sub
+End Class

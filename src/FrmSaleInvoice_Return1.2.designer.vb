@@ -1,0 +1,63 @@
+Partial Class FrmSaleInvoice_Return1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents DataLayoutControl1 As DevExpress.XtraDataLayout.DataLayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents DrateNex_OfficeDataSet As JalteNix.DrateNex_OfficeDataSet
+    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ReferenceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DateEdit2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TextEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReference As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForAdvance As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AdvanceTextEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TextEdit4 As DevExpress.XtraEditors.MemoExEdit
+    Friend WithEvents TextEdit3 As DevExpress.XtraEditors.MemoExEdit
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BusinessBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BusinessTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.BusinessTableAdapter
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Sale_Invoice_ReturnListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents ItemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ItemTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.ItemTableAdapter
+    Friend WithEvents RepositoryItemMemoExEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colItem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colhsn_sac As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQuantity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col1rate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col1discount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalDiscount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTaxableValues As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInvoiceCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCESS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCESSAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

@@ -1,0 +1,212 @@
+Partial Public Class FrmSaleInvoice_Return1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Sub Linq_Management_ForNew()
+        Dim db As New DataClasses1DataContext
+        ' A ledger row is written only when the grid total differs from OldValue, and only if this
+        ' customer already has a ledger row in this company.
+        If GetTotal(Me.colTotalAmt_) <> OldValue Then
+            ' The newest row by id is taken as the customer's current balance.
+            Dim lastdata = (From i In db.Business_Balance_Ledgers Where (i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode) Order By i.id Descending Select i).FirstOrDefault
+            If Not lastdata Is Nothing Then
+
+
+                Dim iadd2 = New Business_Balance_Ledger
+
+                With iadd2
+
+                    .Date = Me.DateEdit1.DateTime
+                    .Type = "Sale Item Return"
+                    .Note = GetTotal(Me.colTotalAmt_).ToString & " Ruppes Credit added"
+                    If Me.globamode = Mode.EditMode Then
+                        .Type = "Sale Item Return Adjust"
+                        ' In edit mode only the change in total is posted. Example: OldValue 500,
+                        ' new total 420 gives Debit 80 and a closing balance 80 below the
+                        ' customer's last one. A rise posts Credit instead.
+                        If OldValue > GetTotal(Me.colTotalAmt_) Then
+                            Dim amt = (OldValue - GetTotal(Me.colTotalAmt_))
+                            .Note = amt.ToString & " Ruppes cleared from sale Return"
+                            .Debit = amt
+                        ElseIf OldValue < GetTotal(Me.colTotalAmt_) Then
+                            Dim amt = (GetTotal(Me.colTotalAmt_) - OldValue)
+                            .Note = amt.ToString & " Ruppes added from sale Return"
+                            .Credit = amt
+                        End If
+                    End If
+                    .Doc_No = Me.TextEdit10.Text
+                    .Company_Code = _CompanyCode
+                    .Identy = Val(TextEdit2.EditValue)
+                    If globamode = Mode.EditMode Then
+                        If OldValue > GetTotal(Me.colTotalAmt_) Then
+                            Dim amt = (OldValue - GetTotal(Me.colTotalAmt_))
+                            .Closing_Balance = lastdata.Closing_Balance - amt
+                        ElseIf OldValue < GetTotal(Me.colTotalAmt_) Then
+                            Dim amt = (GetTotal(Me.colTotalAmt_) - OldValue)
+                            .Closing_Balance = lastdata.Closing_Balance + amt
+                        End If
+                    End If
+                End With
+                db.Business_Balance_Ledgers.InsertOnSubmit(iadd2)
+                db.SubmitChanges()
+            End If
+
+        End If
+    End Sub
+    Sub Saveinventoryfor_edit_time()
+        Dim DB1 As New NewsDBMLDataContext
+        ' Each entry's quantity is taken off the item's latest available balance. Items with no
+        ' ledger row are skipped.
+        For Each obj In iDeletedDictionary
+            Dim itemId = obj.ItemID
+            Dim itemQuantity = obj.ItemQuantity
+            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(itemId)) Order By i.id Descending Select i).FirstOrDefault
+            If Not item Is Nothing Then
+                Dim available As Double? = item.Available
+                With DB1.tblinventoryledgers
+                    Dim iitem = New tblinventoryledger
+                    iitem.Date = Now
+                    iitem.Doc_No = TextEdit10.Text
+                    iitem.Item = Val(itemId)
+                    ' A null Available converts to 0, so the new balance starts from zero.
+                    iitem.Available = Convert.ToDouble(available) - itemQuantity
+                    iitem.Type = "Sale Item Return Delete"
+
+
+                    iitem.Note = "<color=red>" & itemQuantity.ToString & " Item Returned Delete"
+                    iitem.Counter_Name = GblCounterName
+
+                    iitem.User_ID = _UserName
+                    .InsertOnSubmit(iitem)
+                    DB1.SubmitChanges()
+                End With
+            End If
+
+        Next
+        For rowIndex = 0 To GridView1.DataRowCount - 1
+            Dim iName As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
+            Dim iquadntydata As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(iName)) Order By i.id Descending Select i).FirstOrDefault
+            ' Only rows whose quantity differs from the last saved quantity get a ledger entry. A
+            ' DBNull last quantity is compared as -1, so a row added during this edit is always
+            ' posted unless its quantity is -1.
+            If Not item Is Nothing And GridView1.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
+                Dim available As Double?
+                available = item.Available
+                Dim iitem = New tblinventoryledger
+                ' A DBNull last quantity marks a row added during this edit, so its whole quantity
+                ' is added to stock. The second Type assignment below is the value that is stored.
+                If IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
+                    'item adding from edting time
+                    iitem.Date = Now
+                    iitem.Doc_No = TextEdit10.Text
+                    iitem.Item = Val(iName)
+                    iitem.Type = "Sale Item Return Again"
+                    iitem.Available = Convert.ToDouble(available) + Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
+                    iitem.Type = "Sale Item "
+                    iitem.Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
+                    iitem.Note = "<color=gray>" & GridView1.GetRowCellValue(rowIndex, colQuantity).ToString & " Item Sale Return From Edit Invoice"
+                    iitem.Counter_Name = GblCounterName
+                    iitem.User_ID = _UserName
+                Else
+                    With iitem
+                        .Date = Now
+                        .Doc_No = TextEdit10.Text
+                        .Item = Val(iName)
+                        If GridView1.GetRowCellValue(rowIndex, colQuantity) < GridView1.GetRowCellValue(rowIndex, colLastQuantity) Then
+                            .Type = "Sale Item Returned Edit"
+                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)))).ToString & "Item Returned From Edit"
+                            ' Both values are converted to Int32 here, so fractional quantities
+                            ' and balances are rounded to whole numbers, unlike the Double maths
+                            ' used elsewhere. Example: last 5, now 3, available 40 gives 38.
+                            .Available = Convert.ToInt32(available) - Convert.ToInt32(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
+                        Else
+                            .Type = "Sale Item Returned Edit"
+                            ' The quantity went up, so the increase is recorded as Sold and added
+                            ' to available. Example: last 3, now 5, available 40 gives Sold 2 and
+                            ' available 42.
+                            .Sold = Convert.ToInt32(Convert.ToDouble((GridView1.GetRowCellValue(rowIndex, colQuantity))) - Convert.ToInt32(GridView1.GetRowCellValue(rowIndex, colLastQuantity)))
+                            .Note = "<color=gray>" & iitem.Sold.ToString & " Item sale Returned from Edit"
+                            .Available = Convert.ToInt32(available) + Convert.ToInt32(iitem.Sold)
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
+
+                        End If
+                    End With
+                End If
+
+                With DB1.tblinventoryledgers
+                    .InsertOnSubmit(iitem)
+                    ' Each row is committed on its own, so rows already posted stay saved if a
+                    ' later row fails. The next row's latest-ledger query also sees this entry, so
+                    ' an item on two rows builds on its own new balance.
+                    DB1.SubmitChanges()
+                End With
+            End If
+
+        Next
+    End Sub
+    ''' <summary>
+    ''' For a new return, each row's quantity is added back to the item's latest available stock.
+    ''' Items never entered in the ledger get no entry.
+    ''' </summary>
+    Sub saveinventory()
+        Dim DB1 As New NewsDBMLDataContext
+
+
+        For rowIndex = 0 To GridView1.DataRowCount - 1
+            Dim iName As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
+            Dim iquadntydata As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(iName)) Order By i.id Descending Select i).FirstOrDefault
+            If Not item Is Nothing Then
+                Dim available As Double? = item.Available
+                Dim iitem = New tblinventoryledger
+                iitem.Sold = iquadntydata
+                iitem.Available = Convert.ToDouble(available) + Convert.ToDouble(iquadntydata)
+                iitem.Date = Now
+                iitem.Note = "<color=gray>" & iquadntydata.ToString & " Item Sold"
+                iitem.Type = "Sale Return"
+                iitem.Doc_No = TextEdit10.Text
+                iitem.Item = Val(iName)
+                iitem.Counter_Name = GblCounterName
+                iitem.User_ID = _UserName
+                With DB1.tblinventoryledgers
+                    .InsertOnSubmit(iitem)
+                    DB1.SubmitChanges()
+                End With
+            End If
+
+
+        Next
+    End Sub
+    Sub LeaveOrEditvalueEvent()
+        ' The order matters: total discount must be set before the taxable value reads it back,
+        ' and the taxable value before any tax amount.
+        SetRowValue(GridView1, colTotalDiscount, GetRowValue(GridView1, col1discount) * GetRowValue(GridView1, colQuantity))
+        ' Example: rate 100, quantity 3, discount 5 per unit gives total discount 15 and taxable
+        ' value 285.
+        SetRowValue(GridView1, colTaxableValues, GetRowValue(GridView1, col1rate) * GetRowValue(GridView1, colQuantity) - GetRowValue(GridView1, colTotalDiscount))
+        SetRowValue(GridView1, colcompanycode, _CompanyCode)
+        ' A caption matching the company state means CGST plus SGST with IGST zeroed; otherwise
+        ' only IGST applies. Example: 9% CGST and 9% SGST on 285 give 25.65 each.
+        If Me.RibbonControl1.ApplicationDocumentCaption = _CompanyState Then
+            SetRowValue(GridView1, colSGSTAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, (colSGST))) / 100)
+            SetRowValue(GridView1, colCGSTAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, (colCGST))) / 100)
+            SetRowValue(GridView1, colIGSTAmt_, 0)
+
+        Else
+            SetRowValue(GridView1, colIGSTAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, (colIGST))) / 100)
+            SetRowValue(GridView1, colSGSTAmt_, 0)
+            SetRowValue(GridView1, colCGSTAmt_, 0)
+        End If
+        ' Cess is charged in both cases on the same taxable value.
+        SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, (colCESS))) / 100)
+        Dim tottaxablevalue = Val(GetRowValue(GridView1, colTaxableValues))
+        Dim totdiscount As Double = Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim totgst As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        ' The discount has already been taken out of the taxable value, so it is not subtracted
+        ' again here.
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + totgst)
+    End Sub
+End Class

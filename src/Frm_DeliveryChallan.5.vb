@@ -1,0 +1,243 @@
+Imports System.IO
+Partial Public Class Frm_DeliveryChallan
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' Applies a tax-inclusive bill amount and a rate to the focused line. It derives the taxable
+    ''' value, discount, each tax amount and the line total, then clears the three entry boxes.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
+        Try
+            If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim <> "" Then
+                ' A zero quantity skips the recalculation, but the entry boxes are still cleared
+                ' afterwards.
+                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                    ' Quantity is forced to 1 so the bill amount, rate and discount all describe
+                    ' the whole line. That is why the same discount can go into both the per-unit
+                    ' and total discount columns below.
+                    SetRowValue(GridView1, colQuantity, "1")
+                    ' This total is provisional and is replaced further down by the rounded sum of
+                    ' taxable value and tax amounts. That sum can differ from the entered bill
+                    ' amount by rounding.
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
+                    Dim ssd_Basic As Double = 0
+                    ' The bill amount includes tax, so dividing by dratenex the summed CESS, IGST,
+                    ' SGST and CGST rates gives the taxable value. For example, 1180 with CGST 9
+                    ' and SGST 9 gives 1180 / 1.18 = 1000.
+                    ssd_Basic = Convert.ToDouble(txtBillAmt.Text.ToString()) / ((1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(ssd_Basic).ToString("F"))
+
+                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
+
+                    ' Discount is the entered rate minus the back-calculated taxable value. For
+                    ' example, rate 1200 and taxable value 1000 give a discount of 200.
+                    Dim ss_per As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, ss_per)
+                    SetRowValue(GridView1, colTotalDiscount, ss_per)
+
+                    ' Each tax is computed in its own Try, so a failure on one tax clears the
+                    ' entry boxes without stopping the remaining taxes or the total.
+                    Try
+                        If CDbl(Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)) <> 0 Then
+                            Dim ss_IGSTAmt_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2)
+                            SetRowValue(GridView1, colIGSTAmt_, ss_IGSTAmt_)
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+
+                    Try
+                        If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) <> 0 Then
+                            Dim ss_CGSTAmt_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100, 2)
+                            SetRowValue(GridView1, colCGSTAmt_, ss_CGSTAmt_)
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+
+                    Try
+                        If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
+                            Dim ss_SGSTAmt_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100, 2)
+                            SetRowValue(GridView1, colSGSTAmt_, ss_SGSTAmt_)
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+
+                    Try
+                        If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) <> 0 Then
+                            Dim ss_CESSAmt_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100, 2)
+                            SetRowValue(GridView1, colCESSAmt_, ss_CESSAmt_)
+                        End If
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+
+                    Try
+                        Dim ss_TotalAmt_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, ss_TotalAmt_)
+                    Catch ex As Exception
+                        txtBillAmt.Text = ""
+                        txtRate.Text = ""
+                        txtDis.Text = ""
+                    End Try
+
+                    ' Commits the edited cells of the focused row before the boxes are cleared.
+                    GridView1.UpdateCurrentRow()
+                    txtBillAmt.Text = ""
+                    txtRate.Text = ""
+                    txtDis.Text = ""
+                End If
+                txtBillAmt.Text = ""
+                txtRate.Text = ""
+                txtDis.Text = ""
+            Else
+                MessageBox.Show("Please Enter some value.")
+            End If
+        Catch ex As Exception
+            ' Errors are appended to a log file under the application folder rather than shown to
+            ' the user.
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Delivery Challan WindowsUIButtonPanel2.Click" & Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Keeps rate = bill amount + discount. With a bill amount, the discount is rate minus bill, so
+    ''' rate 1200 and bill 1000 give 200. Without one, a discount already entered gives bill = rate
+    ''' - discount.
+    ''' </summary>
+    Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
+        If txtBillAmt.Text.ToString.Trim <> "" Then
+            If txtRate.Text.ToString.Trim() <> "" Then
+                Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)
+                txtDis.Text = ss_b.ToString("F")
+            End If
+        Else
+            If txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim() <> "" Then
+                    Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                    txtBillAmt.Text = ss_b.ToString("F")
+                End If
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same relation as the rate box. With a bill amount, rate = bill + discount. Otherwise bill =
+    ''' rate - discount, provided both rate and discount are present.
+    ''' </summary>
+    Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
+        If txtBillAmt.Text.ToString.Trim <> "" Then
+            If txtDis.Text.ToString.Trim() <> "" Then
+                Dim ss_b As Double = Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)
+                txtRate.Text = ss_b.ToString("F")
+            End If
+        Else
+            If txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim() <> "" Then
+                    Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                    txtBillAmt.Text = ss_b.ToString("F")
+                End If
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' Applies the percentage in TextEdit13 to whichever discount column is focused, then
+    ''' recomputes taxes and total. Tax recalculation runs even when neither discount column is
+    ''' focused, using the taxable value already in the row.
+    ''' </summary>
+    Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
+        If TextEdit13.Text.ToString.Trim() <> "" Then
+            If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+
+                ' Quantity is rounded to a whole number first, so any value from -0.5 to 0.5
+                ' counts as zero and skips the discount update.
+                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                    Dim ss_per1 As Double = 0
+                    ' Per-unit discount is the percentage of the unit rate. Taxable value is then
+                    ' quantity × (rate - discount). For example, rate 500 at 10% gives 50 per
+                    ' unit, and quantity 3 gives taxable 1350 and total discount 150.
+                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, col1discount, ss_per1.ToString)
+                    Dim ss_Tax As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1rate))) - (ss_per1 * Convert.ToDouble((GetRowValue(GridView1, colQuantity)))), 2)
+                    SetRowValue(GridView1, colTaxableValues, ss_Tax)
+
+                    Dim ss_Dis_price_per As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1discount))), 2)
+                    SetRowValue(GridView1, colTotalDiscount, ss_Dis_price_per)
+                End If
+
+            ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    Dim ss_per1 As Double = 0
+                    ' Here the percentage is taken of one unit's rate and used as the whole line's
+                    ' discount. For example, rate 500, quantity 4 and 10% give total discount 50,
+                    ' taxable value 1950 and per-unit discount 12.5.
+                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, ss_per1.ToString)
+                    Dim ss_Tax As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) - ss_per1, 2)
+                    SetRowValue(GridView1, colTaxableValues, ss_Tax)
+
+                    ' Division by quantity is reached only after the non-zero check above.
+                    Dim ss_Dis_price_per As Double = Math.Round(ss_per1 / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, ss_Dis_price_per)
+                End If
+            End If
+
+            ' As in the bill-amount handler, each tax has its own Try. A failure clears the
+            ' percentage box but lets the other taxes and the total still be computed.
+            Try
+                If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> 0 Then
+                    Dim ss_IGSTAmt_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, ss_IGSTAmt_)
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+
+            Try
+                If Convert.ToDouble(GetRowValue(GridView1, colCGST)) <> 0 Then
+                    Dim ss_CGSTAmt_ As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) * (Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, ss_CGSTAmt_)
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+
+            Try
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
+                    Dim ss_SGSTAmt_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, ss_SGSTAmt_)
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+
+            Try
+                If Convert.ToDouble(GetRowValue(GridView1, colCESS)) <> 0 Then
+                    Dim ss_CESSAmt_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, ss_CESSAmt_)
+                End If
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+
+            Try
+                Dim ss_TotalAmt_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, ss_TotalAmt_)
+            Catch ex As Exception
+                TextEdit13.Text = ""
+            End Try
+            ' The percentage box is cleared after every attempt, whether or not a discount column
+            ' was focused.
+            TextEdit13.Text = ""
+        Else
+            MessageBox.Show("Please Enter some value.")
+        End If
+    End Sub
+End Class

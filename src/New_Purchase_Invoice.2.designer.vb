@@ -1,0 +1,63 @@
+Partial Class New_Purchase_Invoice
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DataLayoutControl1 As DevExpress.XtraDataLayout.DataLayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PurchaseInvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DrateNex_OfficeDataSet As JalteNix.DrateNex_OfficeDataSet
+    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ReferenceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DateEdit2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReference As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForAdvance As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents Purchase_InvoiceTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.Purchase_InvoiceTableAdapter
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BusinessBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BusinessTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.BusinessTableAdapter
+    Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CompanyTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.CompanyTableAdapter
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PurchaseInvoiceItemListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colItem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colhsn_sac As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQuantity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col1rate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents col1discount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalDiscount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTaxableValues As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIGSTAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCESS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCESSAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalAmt_ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Purchase_Invoice_Item_ListTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.Purchase_Invoice_Item_ListTableAdapter
+    Friend WithEvents RepositoryItemSearchLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents ItemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RepositoryItemSearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ItemTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.ItemTableAdapter
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colInvoiceCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCompanyCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents WindowsUIButtonPanel1 As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel
+    Private WithEvents buttonImages As System.Windows.Forms.ImageList
+
+End Class

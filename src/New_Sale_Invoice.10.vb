@@ -1,0 +1,161 @@
+Imports DevExpress.XtraEditors
+Imports System.Linq
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraEditors.DXErrorProvider
+Imports DevExpress.Utils
+
+Partial Public Class New_Sale_Invoice
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' Enter in the barcode box adds one grid row filled from the matching item.
+    ''' </summary>
+    Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
+        Try
+            ' Nothing is added unless the form's validation passes.
+            If (DxValidationProvider1.Validate) Then
+                If (e.KeyCode = System.Windows.Forms.Keys.Enter) Then
+                    ' Only the first item with this barcode in the current company is used. No
+                    ' match shows "BarCode Not Found".
+                    Dim obj As Itemslinqtable = (From i In (New NewsDBMLDataContext()).Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
+                    If (obj IsNot Nothing) Then
+                        GridView1.AddNewRow()
+                        SetRowValue(GridView1, colItem, obj.id)
+                        SetRowValue(GridView1, colType, obj.Type)
+                        Try
+                            ' A missing expiry date throws on .Value and is swallowed below, so
+                            ' such items get no warning. DateTime.MinValue also means no date.
+                            If (obj.ExpireDate.Value <> DateTime.MinValue) Then
+                                If Now >= Convert.ToDateTime(obj.ExpireDate) Then
+                                    Msg("W:Keep in mind that item date has been expired!")
+                                End If
+                            End If
+
+                        Catch ex As Exception
+
+                        End Try
+
+                        SetRowValue(GridView1, colhsn_sac, obj.HSN_SAC)
+                        SetRowValue(GridView1, colQuantity, 1)
+                        ' A null discount converts to an empty string and is stored as zero.
+                        If Convert.ToString(obj.Discount) = "" Then
+                            SetRowValue(GridView1, col1discount, 0.00)
+                        Else
+                            SetRowValue(GridView1, col1discount, obj.Discount)
+                        End If
+
+                        ' Any failure while working out the tax-inclusive rate falls back to the
+                        ' plain selling price.
+                        Try
+                            ' Relies on discount and quantity already being in the row, so those
+                            ' must be set before this block.
+                            If obj.Sell_Include_Tax = True Then
+                                Dim aa1 As Double = 0
+                                Dim II As Double = 0
+
+
+                                ' Tax-inclusive price is reduced to its pre-tax value using the
+                                ' IGST rate. Example: price 118, discount 0, IGST 18 gives 118 /
+                                ' 1.18 = 100.
+                                II = Convert.ToDouble(obj.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(obj.IGST) / 100)
+                                ' Adds discount times quantity back onto the pre-tax value.
+                                ' Quantity is always 1 here, so with price 118, discount 10 and
+                                ' IGST 18 the rate is 10 + 91.525 = 101.53.
+                                aa1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + II), 2)
+
+
+                                SetRowValue(GridView1, col1rate, aa1)
+                                Dim ItemRate As String = aa1.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & obj.Selling_Price.ToString & ". But now it is " & ItemRate)
+                            Else
+                                SetRowValue(GridView1, col1rate, obj.Selling_Price)
+                            End If
+                        Catch ex As Exception
+                            SetRowValue(GridView1, col1rate, obj.Selling_Price)
+                        End Try
+
+
+                        SetRowValue(GridView1, colDescription, obj.Description)
+                        ' With IGST shown, only IGST is filled and CGST/SGST are zeroed. Otherwise
+                        ' IGST is zeroed and CGST/SGST are filled.
+                        If (colIGST.Visible = True) Then
+                            If (Convert.ToDouble(obj.IGST) = "0.00") Then
+                                SetRowValue(GridView1, colIGST, 0.00)
+                            Else
+                                SetRowValue(GridView1, colIGST, obj.IGST)
+                            End If
+
+                            SetRowValue(GridView1, colCGST, 0)
+                            SetRowValue(GridView1, colSGST, 0)
+                        Else
+                            SetRowValue(GridView1, colIGST, 0)
+                            If (Convert.ToDouble(obj.CGST) = "0.00") Then
+                                SetRowValue(GridView1, colCGST, 0.00)
+                            Else
+                                SetRowValue(GridView1, colCGST, obj.CGST)
+                            End If
+                            If (Convert.ToDouble(obj.SGST) = "0.00") Then
+                                SetRowValue(GridView1, colSGST, 0)
+                            Else
+                                SetRowValue(GridView1, colSGST, obj.SGST)
+                            End If
+                        End If
+
+                        ' Cess is filled whichever tax columns are in use.
+                        If (Convert.ToDouble(obj.CESS) = "0.00") Then
+                            SetRowValue(GridView1, colCESS, 0)
+                        Else
+                            SetRowValue(GridView1, colCESS, obj.CESS)
+                        End If
+
+                        ' Moving the editor to visible column 2 and then column 0 leaves the new
+                        ' row open for editing in its first visible column.
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(2)
+                        GridView1.ShowEditor()
+
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+                        GridView1.ShowEditor()
+
+                        ' Commits the new row so the next scan starts a fresh one.
+                        GridView1.UpdateCurrentRow()
+                        ' Clears and refocuses the box, ready for the next scan.
+                        TxtBarcode.Text = ""
+                        TxtBarcode.Focus()
+                    Else
+                        Msg("BarCode Not Found")
+                    End If
+                End If
+            Else
+                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                Msg("Business Name not available")
+            End If
+        Catch ex As Exception
+            System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Sale Invoice BarCode" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+    Private Sub New_Sale_Invoice_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+        Try
+            If e.Control AndAlso e.KeyCode = Keys.S Then
+                BarButtonItem1_ItemClick(Nothing, Nothing)
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+                Me.Close()
+            ElseIf e.Control AndAlso e.KeyCode = Keys.B Then
+                BarButtonItem5_ItemClick(Nothing, Nothing)
+            ElseIf e.Control AndAlso e.KeyCode = Keys.I Then
+                BarButtonItem6_ItemClick(Nothing, Nothing)
+            End If
+        Catch ex As Exception
+
+            System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Sale Invoice MyBase.KeyDown " & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+
+    Public Class DeletedList
+        Public Property ItemID As Integer
+        Public Property ItemQuantity As Integer
+        Public Property InvoicrID As Integer
+    End Class
+
+End Class

@@ -1,0 +1,184 @@
+Imports System.Data.SqlClient
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraReports.UI
+Imports DevExpress.XtraEditors
+Imports System.Drawing.Printing
+Imports System.IO
+
+Partial Public Class New_Sale_Invoice
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' Writes stock ledger entries for the recipe components of each invoice row whose quantity
+    ''' differs from its last saved quantity. Rows with an unchanged quantity write nothing.
+    ''' </summary>
+    Private Sub Edit_Production()
+        Try
+            Dim NewsDB As New NewsDBMLDataContext
+            For i2 = 0 To GridView1.DataRowCount - 1
+                Dim item_id = CType(GridView1.GetRowCellValue(i2, colItem), Integer)
+                Dim _Quantity = CType(GridView1.GetRowCellValue(i2, colQuantity), Double)
+                Dim DB As New DataClasses1DataContext
+                ' The recipe used is the one with the highest ID for this item in the current
+                ' company. Items with no recipe are skipped.
+                Dim RowMasterD = DB.Production_Masters.Where(Function(i) i.P_ItemID = Val(item_id) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+                If RowMasterD IsNot Nothing Then
+                    Dim RowD = From p In DB.Production_Row_Details Where p.P_Master_ID = RowMasterD.ID Select p
+                    If RowD IsNot Nothing Then
+                        For Each non In RowD
+                            ' Current stock is the Available value on the component's newest
+                            ' ledger entry. A component with no entry yet gets no new entry.
+                            Dim Led = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(non.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                            ' A null last quantity is compared as -1, so a newly added row counts
+                            ' as changed unless its quantity is -1.
+                            If Led IsNot Nothing AndAlso GridView1.GetRowCellValue(i2, colQuantity) <> If(IsDBNull(GridView1.GetRowCellValue(i2, colLastQuantity)), -1, GridView1.GetRowCellValue(i2, colLastQuantity)) Then
+                                Dim Av = Led.Available
+
+                                Dim t As New tblinventoryledger
+                                If IsDBNull(GridView1.GetRowCellValue(i2, colLastQuantity)) Then
+
+                                    t.Sold = -(Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit))
+                                    t.Available = Convert.ToDouble(Av) + Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
+
+                                    t.Date = Now
+                                    t.Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)).ToString & " Item Sold"
+                                    t.Type = "Sale"
+                                    t.Doc_No = TextEdit1.Text
+                                    t.Item = Val(non.P_Row_ID)
+
+                                Else
+
+                                    With t
+                                        .Item = Val(non.P_Row_ID)
+                                        .Date = Now
+                                        .Doc_No = TextEdit1.Text
+                                        ' When the quantity went down, the difference times Unit
+                                        ' goes back to stock. For example, last 5, now 3 and Unit
+                                        ' 2 gives Sold -4 and Available +4.
+                                        If GridView1.GetRowCellValue(i2, colQuantity) < GridView1.GetRowCellValue(i2, colLastQuantity) Then
+                                            .Type = "Sale Item Edit "
+                                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(i2, colQuantity)) * Convert.ToDouble(non.Unit))).ToString & "Sale Item From Edit"
+                                            .Available = Convert.ToDouble(Av) + Convert.ToDouble((GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (GridView1.GetRowCellValue(i2, colQuantity) * Convert.ToDouble(non.Unit)))
+                                            .Counter_Name = GblCounterName
+                                            .User_ID = _UserName
+                                            .Sold = -Convert.ToDouble(((GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (GridView1.GetRowCellValue(i2, colQuantity) * Convert.ToDouble(non.Unit))))
+
+
+                                        Else
+
+                                            ' When the quantity went up, the extra times Unit is
+                                            ' taken from stock. For example, last 3, now 5 and
+                                            ' Unit 2 gives Sold 4 and Available -4.
+                                            .Type = "Sale Item  Edit"
+                                            .Sold = (Convert.ToDouble(GridView1.GetRowCellValue(i2, colQuantity)) * Convert.ToDouble(non.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)))
+                                            ' Note and Available both read t.Sold, so Sold must be
+                                            ' assigned first.
+                                            .Note = "<color=gray>" & t.Sold.ToString & " Item Sale From Edit"
+                                            .Available = Convert.ToDouble(Av) - Convert.ToDouble(t.Sold)
+                                            .Counter_Name = GblCounterName
+                                            .User_ID = _UserName
+
+                                        End If
+
+                                    End With
+
+                                End If
+
+                                NewsDB.tblinventoryledgers.InsertOnSubmit(t)
+                                ' Each entry is submitted on its own, so a later row sharing this
+                                ' component reads this entry's Available as its starting stock.
+                                NewsDB.SubmitChanges()
+                            End If
+                        Next
+
+                    End If
+
+                End If
+            Next
+        Catch ex As Exception
+            ' All errors are logged and swallowed. Entries already submitted stay in the ledger.
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", System.Environment.NewLine & "Sale Invoice Edit_Production " & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Writes a Sale entry for each invoice row and one for each component of the item's latest
+    ''' recipe. It has no error handling, so exceptions reach the caller, and entries submitted
+    ''' before a failure remain.
+    ''' </summary>
+    Sub saveinventory()
+        Dim NewsDB As New NewsDBMLDataContext
+        For i2 = 0 To GridView1.DataRowCount - 1
+            Dim item_id = CType(GridView1.GetRowCellValue(i2, colItem), Integer)
+            Dim _Quantity = CType(GridView1.GetRowCellValue(i2, colQuantity), Double)
+            ' An item with no previous ledger entry gets no item entry, but its recipe components
+            ' are still processed.
+            Dim inventory1 = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(item_id)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If inventory1 IsNot Nothing Then
+                Dim Available = inventory1.Available
+
+                Dim p As New tblinventoryledger
+                With p
+                    .Sold = Convert.ToDouble(_Quantity)
+                    .Available = Convert.ToDouble(Available) - Convert.ToDouble(_Quantity)
+                    .Date = Now
+                    .Note = "<color=gray>" & Convert.ToDouble(_Quantity).ToString & " Item Sold"
+                    .Type = "Sale"
+                    If Invoice_ID.ToString = "" Then
+                        .Doc_No = TextEdit1.Text
+                    Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
+                    End If
+
+                    .Item = Val(item_id)
+                    .Counter_Name = GblCounterName
+                    .User_ID = _UserName
+
+                End With
+                NewsDB.tblinventoryledgers.InsertOnSubmit(p)
+                ' Submitted immediately so later lookups of the newest entry for this item see it.
+                NewsDB.SubmitChanges()
+
+            End If
+
+            Dim DB1 As New DataClasses1DataContext
+            Dim RowMasterD1 = DB1.Production_Masters.Where(Function(i) i.P_ItemID = Val(item_id) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            If RowMasterD1 IsNot Nothing Then
+                Dim RowD1 = From p In DB1.Production_Row_Details Where p.P_Master_ID = RowMasterD1.ID Select p
+                If RowD1 IsNot Nothing Then
+                    For Each _non In RowD1
+                        Dim inventory = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(_non.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                        If inventory IsNot Nothing Then
+                            Dim Available = inventory.Available
+
+                            Dim p As New tblinventoryledger
+                            With p
+                                ' Component usage is the sold quantity times the recipe Unit. For
+                                ' example, 3 sold with Unit 0.5 gives 1.5.
+                                .Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)
+                                .Available = Convert.ToDouble(Available) - Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)
+                                .Date = Now
+                                .Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)).ToString & " Item Sold"
+                                .Type = "Sale"
+                                If Invoice_ID.ToString = "" Then
+                                    .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
+
+                                Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
+                                End If
+                                .Item = Val(_non.P_Row_ID)
+
+                            End With
+                            NewsDB.tblinventoryledgers.InsertOnSubmit(p)
+                            NewsDB.SubmitChanges()
+                        End If
+                    Next
+                End If
+
+
+            End If
+
+        Next
+
+    End Sub
+
+
+End Class

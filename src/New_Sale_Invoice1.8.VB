@@ -1,0 +1,276 @@
+Imports System.ComponentModel
+Imports System.Data.SqlClient
+Imports JalteNix.ClsConnectionExecuteScalar
+Imports DevExpress.XtraEditors
+
+Partial Public Class New_Sale_Invoice1
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''''''''''''''''''''''barcode discount click event
+
+#Region "1/Discount Apply button click"
+    Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
+        If TextEdit14.Text.ToString.Trim = "" Then
+            MessageBox.Show("Please Enter some value.")
+            Exit Sub
+        End If
+
+        If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                Dim TxblValu As Double = 0
+                TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+
+                Dim TtlDscnt As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                SetRowValue(GridView1, colTotalDiscount, TtlDscnt)
+
+                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, Prc)
+            End If
+
+        ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                Dim TxblValu As Double = 0
+                TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu).ToString())
+                Dim Disct As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1discount, Disct)
+                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, Prc)
+            End If
+
+        End If
+        Try
+            If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> 0 Then
+                SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit14.Text = ""
+        End Try
+        Try
+            If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2) <> 0 Then
+                SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit14.Text = ""
+        End Try
+        Try
+            If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2) <> 0 Then
+                SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit14.Text = ""
+        End Try
+        Try
+            If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2) <> 0 Then
+                SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit14.Text = ""
+        End Try
+        Try
+
+            SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
+        Catch ex As Exception
+            TextEdit14.Text = ""
+        End Try
+        TextEdit14.Text = ""
+    End Sub
+
+#End Region
+
+#Region "2/Discount Apply button click"
+    Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
+        If TextEdit15.Text.ToString.Trim = "" Then
+            MessageBox.Show("Please Enter some value.")
+            Exit Sub
+        End If
+        If GridView1.FocusedColumn.FieldName = "1/Discount" Then
+            If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString())
+                Dim Rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString()
+                SetRowValue(GridView1, col1rate, Rate)
+                Dim TtlDis As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                SetRowValue(GridView1, colTotalDiscount, TtlDis)
+            End If
+
+        ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
+            If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString())
+                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, Prc)
+                Dim Disct As Double = Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))
+                SetRowValue(GridView1, col1discount, Math.Round(Disct, 2))
+            End If
+        End If
+        Try
+            If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> 0 Then
+                SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit15.Text = ""
+        End Try
+        Try
+            If Convert.ToDouble(GetRowValue(GridView1, colCGST)) <> 0 Then
+                SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit15.Text = ""
+        End Try
+        Try
+            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
+                SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit15.Text = ""
+        End Try
+        Try
+            If Convert.ToDouble(GetRowValue(GridView1, colCESS)) <> 0 Then
+                SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
+            End If
+        Catch ex As Exception
+            TextEdit15.Text = ""
+        End Try
+        Try
+
+            SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
+        Catch ex As Exception
+            TextEdit15.Text = ""
+        End Try
+        TextEdit15.Text = ""
+    End Sub
+#End Region
+
+#Region "Barcode Discount DoubleClick event"
+    Private Sub RebtnDiscount_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RebtnDiscount.DoubleClick
+        FlyoutPanel3.ShowBeakForm(Cursor.Position, False)
+    End Sub
+#End Region
+
+#Region "BarCde Event"
+    Private Sub TxtBarcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBarcode.KeyDown
+        Try
+
+            If DxValidationProvider1.Validate = True Then
+
+                If e.KeyCode = Keys.Enter Then
+                    Dim db As New NewsDBMLDataContext
+
+                    Dim check = (From i In db.Itemslinqtables
+                                 Where (i.SKU_Barcode = TxtBarcode.Text) And
+                                    (i.Company_Code = _CompanyCode)
+                                 Select i).FirstOrDefault
+                    If check IsNot Nothing Then
+
+                        GridView1.AddNewRow()
+                        SetRowValue(GridView1, colItem, check.id)
+                        SetRowValue(GridView1, colType, check.Type)
+
+
+                        Try
+                            'Message show if item is expired
+                            If Not check.ExpireDate.Value = Nothing Then
+                                If Now >= Convert.ToDateTime(check.ExpireDate) Then
+                                    GlobalModule.Msg("W:Keep in mind that item date has been expired!")
+                                End If
+                            End If
+                            'Bar Code Expired Date
+                        Catch ex As Exception
+
+                        End Try
+
+                        SetRowValue(GridView1, colhsn_sac, check.HSN_SAC)
+                        SetRowValue(GridView1, colQuantity, 1)
+                        If Convert.ToString(check.Discount) = "" Then
+                            SetRowValue(GridView1, col1discount, 0.0)
+                        Else
+                            SetRowValue(GridView1, col1discount, check.Discount)
+                        End If
+
+
+                        Try
+
+                            If check.Sell_Include_Tax = True Then
+                                Dim Sale As Double = 0
+                                Dim Percent As Double = 0
+
+                                Percent = Convert.ToDouble(check.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(check.IGST) / 100)
+
+
+                                Sale = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Percent), 2)
+                                SetRowValue(GridView1, col1rate, Sale)
+                                Dim ST As String
+                                ST = Sale.ToString
+
+                                alert(Me, "Sale value included", "This item current prise is" + check.Selling_Price.ToString + ". " + "But now it is" + " " + ST)
+                            Else
+                                SetRowValue(GridView1, col1rate, check.Selling_Price)
+
+                            End If
+                        Catch ex1 As Exception
+                            SetRowValue(GridView1, col1rate, check.Selling_Price)
+                        End Try
+
+                        SetRowValue(GridView1, colDescription, check.Description)
+
+                        If colIGST.Visible = True Then
+                            If Convert.ToDouble(check.IGST) = "0.00" Then
+                                SetRowValue(GridView1, colIGST, 0.0)
+                            Else
+                                SetRowValue(GridView1, colIGST, check.IGST)
+                            End If
+
+                            SetRowValue(GridView1, colCGST, 0)
+                            SetRowValue(GridView1, colSGST, 0)
+
+                        Else
+
+                            SetRowValue(GridView1, colIGST, 0)
+                            If Convert.ToDouble(check.CGST) = "0.00" Then
+                                SetRowValue(GridView1, colCGST, 0.0)
+                            Else
+                                SetRowValue(GridView1, colCGST, check.CGST)
+                            End If
+                            If Convert.ToDouble(check.SGST) = "0.00" Then
+                                SetRowValue(GridView1, colSGST, 0)
+                            Else
+                                SetRowValue(GridView1, colSGST, check.SGST)
+                            End If
+                        End If
+
+
+                        If Convert.ToDouble(check.CESS) = "0.00" Then
+                            SetRowValue(GridView1, colCESS, 0)
+                        Else
+                            SetRowValue(GridView1, colCESS, check.CESS)
+                        End If
+
+                        'Grid Item Goes to edit open
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(2)
+                        GridView1.ShowEditor()
+                        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+                        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+                        GridView1.ShowEditor()
+                        GridView1.UpdateCurrentRow()
+                        TxtBarcode.Text = ""
+                        TxtBarcode.Focus()
+
+                        'Grid Item Goes to edit open
+
+                    Else
+                        GlobalModule.Msg("BarCode Not Found")
+                    End If
+                End If
+            Else
+                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                Msg("Business Name not available")
+            End If
+
+        Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Sale Invoice1 BarCode" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
+    End Sub
+#End Region
+
+End Class

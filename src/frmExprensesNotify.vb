@@ -1,0 +1,126 @@
+Imports System.Net.Mail
+Imports System.IO
+Imports System.Net
+
+Public Class frmExprensesNotify
+    Dim richcontrol
+    Sub Replace(ByVal tag As String, ByVal value As String)
+        ' Template tags are written in square brackets, e.g. "[Amount]", matched as whole words.
+        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+    End Sub
+    Sub Senditnow(ByVal Mode As NotifyMode)
+        If Mode = NotifyMode.Email Then
+            richcontrol.LoadDocument("EMAIL\EMAIL Expenses.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+        Else
+            richcontrol.LoadDocument("SMS\SMS Expenses.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf)
+        End If
+
+        Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
+        Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
+        Replace("Next Day", Date.Now.AddDays(1).ToString("dd MMM yyyy"))
+        Replace("Company Name", _CompayName)
+        Replace("Company State", _CompanyState)
+        Replace("Company Address", _CompanyAddress)
+        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+            ' A display text of "0" counts as missing, so that tag becomes "[Field Name Empty]"
+            ' instead of showing a zero.
+            Replace(c.FieldName, IIf(GetRowDisplayText(GridView1, c).ToString <> "0", GetRowDisplayText(GridView1, c), "[" & c.FieldName.ToString & " Empty]"))
+        Next
+
+        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+        Replace("Purchase Invoice ID", GetRowDisplayText(GridView1, colInvoiceID))
+        Replace("Client Bank", GetRowDisplayText(GridView1, colBankName))
+
+        If Mode = NotifyMode.SMS Then
+            FinalSMSSend()
+        Else
+            FinalEMAILSend(PublicMEM)
+        End If
+
+        Me.Close()
+    End Sub
+
+    Dim publicmode As NotifyMode
+    Dim PublicMEM As MemoryStream = Nothing
+    ''' <summary>
+    ''' id selects the single tblExpenses row through Parameter1; the grid is filled before the form
+    ''' shows. MEM is attached only in e-mail mode.
+    ''' </summary>
+    Public Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As MemoryStream)
+        InitializeComponent()
+        SQLExpenses.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
+        SQLExpenses.Queries(0).Parameters(0).Value = id
+        SQLExpenses.Fill()
+        publicmode = mode
+        PublicMEM = MEM
+    End Sub
+
+    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' The send runs off the UI thread so the marquee bar keeps moving; Senditnow closes the
+        ' form when it finishes.
+        Task.Run(Sub()
+                     Senditnow(publicmode)
+                 End Sub)
+    End Sub
+
+    Public Sub FinalMAILSend()
+    End Sub
+
+    Private Sub FinalSMSSend()
+        If My.Computer.Network.IsAvailable = False Then Msg("Internet not connected, Try after connect internet") : Exit Sub
+        ' A mobile value of "0" means no number is stored.
+        If GetRowValue(GridView1, colMobile).ToString = "0" Then Msg("Mobile Number not available") : Exit Sub
+        Try
+            ' <MOBNO> and <MSG> in the SMS API string are replaced with the number, stripped of
+            ' brackets and dashes, and the filled template text.
+            Dim client As HttpWebRequest = HttpWebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text))
+            Dim response As HttpWebResponse = client.GetResponse
+        Catch ex As Exception
+            Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
+            ErrorMessage(ex)
+        End Try
+    End Sub
+
+    Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
+        If My.Computer.Network.IsAvailable = False Then Msg("Internet not connected, Try after connect internet") : Exit Sub
+        If GetRowValue(GridView1, colEmailID) = "" Then Msg("Business Email address not available.") : Exit Sub
+        Try
+            Dim sendfrom As New MailAddress(_From, _EmailDisplayName)
+            Dim sendto As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+            Dim mail As New MailMessage(sendfrom, sendto)
+            If _SendInvoiceCopyToMe = True Then
+                mail.To.Add("sales.copy@vendor.example")
+            End If
+            mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
+            Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
+            mail.Attachments.Add(att)
+
+            Dim exporter = New RichEditMailMessageExporter(richcontrol, mail)
+            exporter.Export()
+
+            Dim SmtpServer As New SmtpClient(_EmailHost)
+            SmtpServer.Port = 587
+            Dim pass As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_EMAIL_PASSWORD", _EmailPassword)
+            SmtpServer.Credentials = New System.Net.NetworkCredential(_From, pass)
+            SmtpServer.EnableSsl = True
+            SmtpServer.Send(mail)
+
+            ' OK is set only after Send returns; any exception sets No.
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            Me.DialogResult = System.Windows.Forms.DialogResult.No
+            ErrorMessage(ex)
+        End Try
+
+    End Sub
+
+    Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Created here because Load runs before Shown, so the editor exists when the send starts.
+        richcontrol = New DevExpress.XtraRichEdit.RichEditControl
+        Control.CheckForIllegalCrossThreadCalls = False
+    End Sub
+
+   
+End Class

@@ -1,0 +1,183 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmItemGroup
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.ItemGroupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DrateNex_OfficeDataSet = New JalteNix.DrateNex_OfficeDataSet()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colid = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colGroupName = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCompanyCode = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.Item_GroupTableAdapter = New JalteNix.DrateNex_OfficeDataSetTableAdapters.Item_GroupTableAdapter()
+        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SeparatorControl1 = New DevExpress.XtraEditors.SeparatorControl()
+        Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ItemGroupBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DrateNex_OfficeDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SeparatorControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.ItemGroupBindingSource
+        Me.GridControl1.Location = New System.Drawing.Point(11, 12)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(149, 175)
+        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'ItemGroupBindingSource
+        '
+        Me.ItemGroupBindingSource.DataMember = "Item Group"
+        Me.ItemGroupBindingSource.DataSource = Me.DrateNex_OfficeDataSet
+        '
+        'DrateNex_OfficeDataSet
+        '
+        Me.DrateNex_OfficeDataSet.DataSetName = "DrateNex_OfficeDataSet"
+        Me.DrateNex_OfficeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView1.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.GridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView1.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 14.25!)
+        Me.GridView1.Appearance.Row.Options.UseFont = True
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid, Me.colGroupName, Me.colCompanyCode})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        '
+        'colid
+        '
+        Me.colid.FieldName = "id"
+        Me.colid.Name = "colid"
+        '
+        'colGroupName
+        '
+        Me.colGroupName.FieldName = "Group Name"
+        Me.colGroupName.Name = "colGroupName"
+        Me.colGroupName.Visible = True
+        Me.colGroupName.VisibleIndex = 0
+        '
+        'colCompanyCode
+        '
+        Me.colCompanyCode.FieldName = "Company Code"
+        Me.colCompanyCode.Name = "colCompanyCode"
+        '
+        'Item_GroupTableAdapter
+        '
+        Me.Item_GroupTableAdapter.ClearBeforeFill = True
+        '
+        'SimpleButton1
+        '
+        Me.SimpleButton1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton1.Appearance.Options.UseFont = True
+        Me.SimpleButton1.Image = Global.JalteNix.My.Resources.Resources.add1
+        Me.SimpleButton1.Location = New System.Drawing.Point(166, 12)
+        Me.SimpleButton1.Name = "SimpleButton1"
+        Me.SimpleButton1.Size = New System.Drawing.Size(75, 26)
+        Me.SimpleButton1.TabIndex = 1
+        Me.SimpleButton1.Text = "Add"
+        '
+        'SimpleButton2
+        '
+        Me.SimpleButton2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton2.Appearance.Options.UseFont = True
+        Me.SimpleButton2.Image = Global.JalteNix.My.Resources.Resources.Delete
+        Me.SimpleButton2.Location = New System.Drawing.Point(166, 72)
+        Me.SimpleButton2.Name = "SimpleButton2"
+        Me.SimpleButton2.Size = New System.Drawing.Size(75, 26)
+        Me.SimpleButton2.TabIndex = 2
+        Me.SimpleButton2.Text = "Delete"
+        '
+        'SimpleButton3
+        '
+        Me.SimpleButton3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton3.Appearance.Options.UseFont = True
+        Me.SimpleButton3.Image = Global.JalteNix.My.Resources.Resources.edit__1_
+        Me.SimpleButton3.Location = New System.Drawing.Point(166, 42)
+        Me.SimpleButton3.Name = "SimpleButton3"
+        Me.SimpleButton3.Size = New System.Drawing.Size(75, 26)
+        Me.SimpleButton3.TabIndex = 3
+        Me.SimpleButton3.Text = "Edit"
+        '
+        'SeparatorControl1
+        '
+        Me.SeparatorControl1.Location = New System.Drawing.Point(-12, 188)
+        Me.SeparatorControl1.Name = "SeparatorControl1"
+        Me.SeparatorControl1.Size = New System.Drawing.Size(282, 23)
+        Me.SeparatorControl1.TabIndex = 4
+        '
+        'SimpleButton4
+        '
+        Me.SimpleButton4.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.SimpleButton4.Appearance.Options.UseFont = True
+        Me.SimpleButton4.Image = Global.JalteNix.My.Resources.Resources.save__1_
+        Me.SimpleButton4.Location = New System.Drawing.Point(166, 208)
+        Me.SimpleButton4.Name = "SimpleButton4"
+        Me.SimpleButton4.Size = New System.Drawing.Size(75, 25)
+        Me.SimpleButton4.TabIndex = 5
+        Me.SimpleButton4.Text = "Save"
+        '
+        'frmItemGroup
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(250, 240)
+        Me.Controls.Add(Me.SimpleButton4)
+        Me.Controls.Add(Me.SeparatorControl1)
+        Me.Controls.Add(Me.SimpleButton3)
+        Me.Controls.Add(Me.SimpleButton2)
+        Me.Controls.Add(Me.SimpleButton1)
+        Me.Controls.Add(Me.GridControl1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
+        Me.KeyPreview = True
+        Me.Name = "frmItemGroup"
+        Me.Text = " Item Group"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ItemGroupBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DrateNex_OfficeDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SeparatorControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ItemGroupBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DrateNex_OfficeDataSet As JalteNix.DrateNex_OfficeDataSet
+    Friend WithEvents colid As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGroupName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCompanyCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Item_GroupTableAdapter As JalteNix.DrateNex_OfficeDataSetTableAdapters.Item_GroupTableAdapter
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeparatorControl1 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+End Class

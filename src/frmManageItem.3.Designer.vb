@@ -1,0 +1,4 @@
+Partial Class frmManageItem
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmPOSMain
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PopupControlContainer1 As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents SeparatorControl10 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit4 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SeparatorControl9 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents GridLookUpEdit1 As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colItemName1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SeparatorControl8 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents SeparatorControl2 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SeparatorControl1 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TileView1 As DevExpress.XtraGrid.Views.Tile.TileView
+    Friend WithEvents colid1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colItemName As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colType1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colIGST1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colSGST1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCGST1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCESS1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCost As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colLowStockAlert As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colGetOrderOnAlert As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colSellingPrice As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colPurchasePrice As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colMeasure As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colDiscount As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colDescription1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCompanyCode1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colExpireDate As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colGroup As DevExpress.XtraGrid.Columns.TileViewColumn
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmPOSMain
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents colSendSMSOnLowStock As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colSellIncludeTax As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colPurchaseIncludeTax As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colStatus As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colProductType As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colBrand As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colTag As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colVariantType As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colVariantName As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colFindKey As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colImage As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colHilightTag As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colRateEditable As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colAskWeight As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colWeight As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents RepositoryItemButtonEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents RepositoryItemButtonEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents GridLookUpEdit3 As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colid2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridLookUpEdit2 As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit2View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colName1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colid3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridLookUpEdit4 As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colName2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PictureEdit3 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUnparkandDel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUnpark As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInvoiceID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBusinessName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalInvoice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalTaxable As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalTax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalIGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalSGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalCGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalCESS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGrandTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

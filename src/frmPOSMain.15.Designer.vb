@@ -1,0 +1,61 @@
+Partial Class frmPOSMain
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+
+    Friend WithEvents SimpleButton19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPlus As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnMinus As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents GridControl8 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TileView5 As DevExpress.XtraGrid.Views.Tile.TileView
+    Friend WithEvents TileViewColumn73 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn74 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn75 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn76 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn77 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn78 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn79 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn80 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn81 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn82 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn83 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn84 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn85 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn86 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn87 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn88 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn89 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn90 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn91 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn92 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn93 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn94 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn95 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn96 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn97 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn98 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn99 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn100 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn101 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn102 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn103 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn104 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn105 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn106 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn107 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn108 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents DropDownButton3 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnCurrentSms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClosingSms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCurrentEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClosingEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu2 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents SimpleButton20 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnShortCut As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmPOSMain
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn24 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn25 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn26 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ChkQuickCust As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ChkDuplicatePrint As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblQty As System.Windows.Forms.Label
+    Friend WithEvents LabelControl47 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LabelControl49 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PnlDueAmount As System.Windows.Forms.Panel
+    Friend WithEvents LabelControl50 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton26 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton22 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTAmout As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashAmount1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtChangeAmount1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ChkDueAmount As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btn_GiftCard As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblGiftPoint As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbl_GiftValue As System.Windows.Forms.Label
+    Friend WithEvents ColGujaratiName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GujaratiName As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GujaratiName5 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GujaratiName4 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents GujaratiName3 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents ColSell_Include_Tax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Pnlwebcam As System.Windows.Forms.Panel
+    Friend WithEvents SimpleButton23 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ComboBoxEdit3 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CheckEdit2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SimpleButton25 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton24 As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents pictureBox1 As PictureBox
+    Friend WithEvents SimpleButton27 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton28 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton29 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pnlImageDetected As System.Windows.Forms.Panel
+    Friend WithEvents SimpleButton32 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton33 As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+End Class

@@ -1,0 +1,147 @@
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraRichEdit.API.Native
+Imports System.Net.Mail
+Imports System.Security.Cryptography.X509Certificates
+Imports System.Net.Security
+
+Public Class frmReceiptNotify
+    Private richcontrol
+    Private publicmode As NotifyMode
+    Private PublicMEM As IO.MemoryStream = Nothing
+
+    Public Sub Replace(ByVal tag As String, ByVal value As String)
+        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+    End Sub
+    Public Sub Senditnow(ByVal Mode As NotifyMode)
+        If Mode = NotifyMode.Email Then
+            richcontrol.LoadDocument("EMAIL\EMAIL Receipt.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)
+        Else
+            richcontrol.LoadDocument("SMS\SMS Receipt.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)
+        End If
+
+        Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
+        Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
+        Replace("Next Day", Date.Now.AddDays(+1).ToString("dd MMM yyyy"))
+        Replace("Company Name", _CompayName)
+        Replace("Company State", _CompanyState)
+        Replace("Company Address", _CompanyAddress)
+
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+            ' Grid field names double as template tags. A display text of "0" becomes a visible
+            ' "[Field Empty]" placeholder instead of a zero.
+            Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" & col.FieldName.ToString & " Empty]"))
+        Next
+
+        ' [Customer Name] takes the same value as [User Name].
+        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+
+        If Mode = NotifyMode.SMS Then
+            FinalSMSSend()
+        Else
+            FinalEMAILSend(PublicMEM)
+        End If
+
+        ' The form closes whether sending worked or not.
+        Me.Close()
+    End Sub
+    Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As IO.MemoryStream)
+        InitializeComponent()
+
+        ' The provider prefix is added because the saved connection string is a plain SQL Server
+        ' one.
+        SQLReceipt.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
+        ' The id feeds the "[Receipt.id] = ?Parameter1" filter. Fill runs before the form is
+        ' shown, so the grid row is ready when the template is filled.
+        SQLReceipt.Queries(0).Parameters(0).Value = id
+        SQLReceipt.Fill()
+
+        publicmode = mode
+        PublicMEM = MEM
+    End Sub
+    Private Sub frmExprensesNotify_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Sending runs off the UI thread so the marquee keeps moving while the network call
+        ' blocks.
+        Task.Run(Sub()
+                     Senditnow(publicmode)
+                 End Sub)
+    End Sub
+
+    Sub FinalMAILSend()
+    End Sub
+    Private Sub FinalSMSSend()
+        If Not My.Computer.Network.IsAvailable Then
+            Msg("Internet not connected, Try after connect internet")
+            Exit Sub
+        End If
+
+        If GetRowValue(GridView1, colMobile).ToString = "0" Then
+            Msg("Mobile Number not available")
+            Exit Sub
+        End If
+
+        Try
+            ' Only parentheses and dashes are removed, so "(022) 555-1234" becomes "0225551234".
+            ' Spaces stay.
+            Dim s_MobileNo As String = GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")
+            ' The SMS URL template must contain <MOBNO> and <MSG>. The message text goes in
+            ' without escaping.
+            Dim url As String = _SMSAPI.Replace("<MOBNO>", s_MobileNo)
+            url = url.Replace("<MSG>", richcontrol.Document.Text)
+            Dim res As Net.HttpWebResponse = System.Net.HttpWebRequest.Create(url).GetResponse()
+        Catch ex As Exception
+            Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
+            ErrorMessage(ex)
+        End Try
+
+    End Sub
+    Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)
+        If Not My.Computer.Network.IsAvailable Then
+            Msg("Internet not connected, Try after connect internet")
+            Exit Sub
+        End If
+
+        If GetRowValue(GridView1, colEmailID) = "" Then
+            Msg("Business Email address not available.")
+            Exit Sub
+        End If
+
+        Try
+            Dim FromAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
+            Dim _To As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+            Dim _Msg As New MailMessage(FromAddress, _To)
+
+            If _SendInvoiceCopyToMe Then _Msg.To.Add("sales@shop.example")
+            _Msg.Subject = "Receipt: " + GetRowValue(GridView1, colBusinessName)
+
+            Dim Attachments As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)
+            _Msg.Attachments.Add(Attachments)
+
+            Dim html = New RichEditMailMessageExporter(richcontrol, _Msg)
+            html.Export()
+
+            Dim smtp As New SmtpClient(_EmailHost)
+            smtp.Port = 587
+            Dim Pass As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
+            smtp.Credentials = New System.Net.NetworkCredential(_From, Pass)
+            smtp.EnableSsl = True
+
+            smtp.Send(_Msg)
+            ' The result is OK only after Send returns and No on any exception. The SMS path never
+            ' sets it.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            Me.DialogResult = Windows.Forms.DialogResult.No
+            ErrorMessage(ex)
+        End Try
+
+
+    End Sub
+    Private Sub frmExprensesNotify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The editor is created in Load, which runs before Shown, so it exists when the send
+        ' starts.
+        richcontrol = New DevExpress.XtraRichEdit.RichEditControl
+        CheckForIllegalCrossThreadCalls = False
+    End Sub
+End Class

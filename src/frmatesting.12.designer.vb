@@ -1,0 +1,4 @@
+Partial Class frmatesting
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,166 @@
+Imports System.Threading
+Imports System.Net.Mail
+Imports System.IO
+Imports DevExpress.XtraRichEdit.API.Native
+
+Public Class frmsaleinvoicenotify
+    Dim richcontrol As Object
+    Dim publicmode As NotifyMode
+    Dim PublicMEM As MemoryStream = Nothing
+
+    Sub Replace(ByVal tag As String, ByVal value As String)
+        ' Template tags are written in square brackets, such as [Company Name].
+        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+    End Sub
+
+    Sub Senditnow(ByVal Mode As NotifyMode)
+        Try
+            If Mode = NotifyMode.Email Then
+                richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
+                richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)
+
+            Else
+                threading.Thread.Sleep(500)
+                richcontrol.LoadDocument("SMS\SMS Sale Invoice.rtf")
+                richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf)
+
+
+            End If
+
+            Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
+            Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
+            Replace("Next Day", Date.Now.AddDays(1).ToString("dd MMM yyyy"))
+
+
+            Replace("Company Name", _CompayName)
+            Replace("Company State", _CompanyState)
+            Replace("Company Address", _CompanyAddress)
+
+            For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+                ' A display text of "0" counts as empty, so the tag becomes "[Advance Empty]"
+                ' instead of "0".
+                Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" + col.FieldName.ToString + " Empty]"))
+            Next
+
+            Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+
+            If Mode = NotifyMode.SMS Then
+                FinalSMSSend()
+            Else
+                FinalEMAILSend(PublicMEM)
+            End If
+            ' The form closes even when a send method exits early.
+            Me.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream)
+        ' This call is required by the designer.
+        InitializeComponent()
+        ' Add any initialization after the InitializeComponent() call.
+        SQLExpenses.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.Settings.DrateNex_OfficeConnectionString
+        ' Parameter 0 is the invoice id filter, and Fill must run here so the grid row exists
+        ' before Shown.
+        SQLExpenses.Queries(0).Parameters(0).Value = id
+        SQLExpenses.Fill()
+        publicmode = mode
+        PublicMEM = MEM
+    End Sub
+
+
+    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' The send runs off the UI thread so the marquee keeps moving while the template is filled
+        ' and the gateway or SMTP server is called.
+        Task.Run(
+            Sub()
+                Senditnow(publicmode)
+            End Sub)
+    End Sub
+
+    Private Sub FinalSMSSend()
+        If (My.Computer.Network.IsAvailable = False) Then
+            Msg("Internet not connected, Try after connect internet")
+            Exit Sub
+        End If
+
+        ' A value of "0" means the business has no mobile number.
+        If GetRowValue(GridView1, colMobile).ToString = "0" Then
+            Msg("Mobile Number not available")
+            Exit Sub
+        End If
+
+        Try
+            Dim mySourceString As String
+            ' Parentheses and dashes are removed from the number before it goes into <MOBNO>, and
+            ' the plain document text replaces <MSG>.
+            mySourceString = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            Dim request As System.Net.HttpWebRequest
+
+            request = System.Net.WebRequest.Create(mySourceString)
+
+            request.Timeout = 60000
+            request.AllowAutoRedirect = True
+            request.PreAuthenticate = True
+            request.KeepAlive = False
+            Dim GetResponse As System.Net.HttpWebResponse = request.GetResponse()
+        Catch ex As Exception
+            Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
+            ErrorMessage(ex)
+        End Try
+
+    End Sub
+
+    Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
+        If (My.Computer.Network.IsAvailable = False) Then
+            Msg("Internet not connected, Try after connect internet")
+            Exit Sub
+        End If
+
+        If GetRowValue(GridView1, colEmailID).ToString = "0" Then
+            Msg("Business Email address not available.")
+            Exit Sub
+        End If
+
+        Try
+            Dim mailMsg As MailMessage
+            Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
+            Dim toAddress As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+
+            mailMsg = New MailMessage(fromAddress, toAddress)
+
+            If _SendInvoiceCopyToMe = True Then
+                mailMsg.[To].Add("sales@vendor.example")
+            End If
+
+            mailMsg.Subject = "Sales Invoice: " & _CompayName
+            ' The PDF is named from today's date in "dd MMM yy" form.
+            Dim newAttachment As Attachment = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
+            mailMsg.Attachments.Add(newAttachment)
+
+            Dim sr As New RichEditMailMessageExporter(richcontrol, mailMsg)
+            sr.Export()
+
+            Dim mailSender As SmtpClient
+
+            mailSender = New SmtpClient(_EmailHost)
+            mailSender.Port = 587
+            Dim pwd As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
+            mailSender.Credentials = New System.Net.NetworkCredential(_From, pwd)
+            mailSender.EnableSsl = True
+            mailSender.Send(mailMsg)
+            ' OK is set only after a successful email, and the SMS path never sets a result.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            Me.DialogResult = Windows.Forms.DialogResult.No
+            ErrorMessage(ex)
+        End Try
+    End Sub
+
+    Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
+        richcontrol = New DevExpress.XtraRichEdit.RichEditControl
+        ' Senditnow runs on a worker thread and touches the rich edit control and the form, so the
+        ' cross-thread check is switched off.
+        CheckForIllegalCrossThreadCalls = False
+    End Sub
+End Class
