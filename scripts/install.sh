@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Installs what the build, the tests and the start need (Debian): Mono with WinForms, libgdiplus, Xvfb.
+set -euo pipefail
+need=()
+for p in mono-complete libgdiplus xvfb xauth; do
+  dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
+done
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+command -v dotnet >/dev/null || { echo "the .NET SDK (dotnet) is needed" >&2; exit 1; }
