@@ -129,7 +129,7 @@ Partial Public Class FrmNewPurchase_Order
     End Sub
 
 
-    Private Sub TextEdit3_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles TextEdit3.Properties.ButtonClick
+    Private Sub TextEdit3_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles TextEdit3.ButtonClick
         If e.Button.Kind = ButtonPredefines.Glyph Then
             Me.TextEdit3.Text = Me.TextEdit4.Text
             alert(Me, "Copyied", "Shipping Address copied to billing address.")

@@ -154,7 +154,7 @@ Partial Public Class FrmNewPurchase_Order1
     ''' <summary>
     ''' Only a Glyph-kind button copies TextEdit4's text into TextEdit3.
     ''' </summary>
-    Private Sub TextEdit3_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles TextEdit3.Properties.ButtonClick
+    Private Sub TextEdit3_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles TextEdit3.ButtonClick
         If e.Button.Kind = ButtonPredefines.Glyph Then
             TextEdit3.Text = TextEdit4.Text
             GlobalModule.alert(Me, "Copyied", "Shipping Address copied to billing address.")

@@ -43,7 +43,7 @@ Partial Public Class POS_Sale_Report
         ' parameter must stay first.
         SqlDataSource1.Queries(0).Parameters(0).Value = id
     End Sub
-    Private Sub XrLabel55_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles XrLabel55.PrintOnPage
+    Private Sub XrLabel55_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
 
     End Sub
     ''' <summary>

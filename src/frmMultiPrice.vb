@@ -30,7 +30,7 @@ Public Class frmMultiPrice
         End Try
     End Sub
 
-    Private Sub LookUpEdit1_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles LookUpEdit1.Properties.ButtonClick
+    Private Sub LookUpEdit1_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles LookUpEdit1.ButtonClick
         ' Only the Left button opens the add form; the Combo button keeps its drop-down behaviour.
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Left Then
             Child(New FrmADD_Category(), False)

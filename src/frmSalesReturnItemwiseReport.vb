@@ -175,7 +175,7 @@ Public Class frmSalesReturnItemwiseReport
             attachment = New System.Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
             Msg.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(DirectCast(richcontrol, DevExpress.XtraRichEdit.RichEditControl), Msg)
-            Dim ok As Boolean = exporter.Export()
+            exporter.Export()
             Dim SMTP As New System.Net.Mail.SmtpClient(_EmailHost)
             SMTP.Port = 587
             Dim strPWD As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)

@@ -67,6 +67,14 @@ Partial Friend NotInheritable Class Settings
             Me("rea") = value
         End Set
     End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+     Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/CloudStudio.asmx")>
+    Public ReadOnly Property CloudStudioSoapUrl() As String
+        Get
+            Return CType(Me("CloudStudioSoapUrl"), String)
+        End Get
+    End Property
 End Class
 
 Namespace My

@@ -69,11 +69,11 @@ Namespace ServiceReference1
         Implements JalteNix.ServiceReference1.CloudStudioSoap
         
         ''' <summary>
-        ''' Called without a name, the client uses the single endpoint configured for
-        ''' CloudStudioSoap. It fails when zero or several such endpoints are configured.
+        ''' Called without a name, the client talks SOAP over HTTP to the address in the setting
+        ''' CloudStudioSoapUrl.
         ''' </summary>
         Public Sub New()
-            MyBase.New
+            MyBase.New(New System.ServiceModel.BasicHttpBinding(), New System.ServiceModel.EndpointAddress(CStr(My.Settings("CloudStudioSoapUrl"))))
         End Sub
         
         Public Sub New(ByVal endpointConfigurationName As String)

@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# The program names its files with Windows paths ("Images\splash.png", StartupPath & "\SetConnetionString.txt"),
+# which Mono on Linux takes as plain file names. For each file shipped in the output folder this makes the
+# names the program asks for: "<dir>\<file>" beside it (relative to the working folder) and
+# "<folder>\<dir>\<file>" in the folder above (relative to Application.StartupPath).
+set -euo pipefail
+out=$(cd "$1" && pwd)
+base=$(basename "$out")
+cd "$out"
+find Images -type f 2>/dev/null | while read -r f; do
+  win=${f//\//\\}
+  ln -sfn "$out/$f" "$win"
+  ln -sfn "$out/$f" "images${win#Images}"
+  ln -sfn "$out/$f" "../$base\\$win"
+done
+for f in SetConnetionString.txt; do
+  [ -e "$f" ] && ln -sfn "$out/$f" "../$base\\$f"
+done
+exit 0
