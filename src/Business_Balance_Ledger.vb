@@ -38,6 +38,8 @@ Public Class Business_Balance_Ledger
 	
 	Private _Identy As System.Nullable(Of Integer)
 	
+	Private _freezed As Boolean
+	
 	Private _Closing_Balance As System.Nullable(Of Double)
 	
 	Private _Note As String
@@ -234,6 +236,20 @@ Public Class Business_Balance_Ledger
 				Me.SendPropertyChanging
 				Me._Note = value
 				Me.SendPropertyChanged("Note")
+			End If
+		End Set
+	End Property
+	
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_freezed", DbType:="Bit NOT NULL")>  _
+	Public Property freezed() As Boolean
+		Get
+			Return Me._freezed
+		End Get
+		Set
+			If ((Me._freezed = value) = false) Then
+				Me.SendPropertyChanging
+				Me._freezed = value
+				Me.SendPropertyChanged("freezed")
 			End If
 		End Set
 	End Property

@@ -311,6 +311,7 @@ Partial Public Class Itemslinqtable
     Private _Sell_Include_Tax As Nullable(Of Boolean)
     Private _Purchase_Include_Tax As Nullable(Of Boolean)
     Private _GujaratiName As String
+    Private _Is_Deleted As Integer
     Private _Image As System.Data.Linq.Binary
 #End Region
 
@@ -692,6 +693,23 @@ Partial Public Class Itemslinqtable
                 Me.SendPropertyChanging()
                 Me._Image = value
                 Me.SendPropertyChanged("Image")
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' 0 for a live item. Rows written without it get the column default 0.
+    ''' </summary>
+    <Column(Storage:="_Is_Deleted", DbType:="Int NOT NULL")>
+    Public Property Is_Deleted() As Integer
+        Get
+            Return Me._Is_Deleted
+        End Get
+        Set(ByVal value As Integer)
+            If (Me._Is_Deleted <> value) Then
+                Me.SendPropertyChanging()
+                Me._Is_Deleted = value
+                Me.SendPropertyChanged("Is_Deleted")
             End If
         End Set
     End Property

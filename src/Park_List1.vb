@@ -446,6 +446,21 @@ Public Class Park_List1
         End Set
     End Property
 
+    ''' <summary>
+    ''' [Invoice Code] holds the id of the Park row the line belongs to; these names read it.
+    ''' </summary>
+    Public ReadOnly Property Invoice_ID() As System.Nullable(Of Integer)
+        Get
+            Return Me._Invoice_Code
+        End Get
+    End Property
+
+    Public ReadOnly Property InSales() As System.Nullable(Of Integer)
+        Get
+            Return Me._Invoice_Code
+        End Get
+    End Property
+
     Public Event PropertyChanging As PropertyChangingEventHandler Implements INotifyPropertyChanging.PropertyChanging
 
     Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged

@@ -114,6 +114,40 @@ Public Class Production_Row_Detail
         End Set
     End Property
 
+    ''' <summary>
+    ''' P_ItemID holds the ID of the Producttion_Master row the line belongs to; these names read it.
+    ''' </summary>
+    <Column(Name:="P_ItemID", Storage:="_P_ItemID", DbType:="int", UpdateCheck:=UpdateCheck.Never)>
+    Public ReadOnly Property P_Master_ID() As Nullable(Of Integer)
+        Get
+            Return Me._P_ItemID
+        End Get
+    End Property
+
+    Public ReadOnly Property P_ID() As Nullable(Of Integer)
+        Get
+            Return Me._P_ItemID
+        End Get
+    End Property
+
+    Public ReadOnly Property P_Main_ID() As Nullable(Of Integer)
+        Get
+            Return Me._P_ItemID
+        End Get
+    End Property
+
+    Public ReadOnly Property Row_ID() As Nullable(Of Integer)
+        Get
+            Return Me._P_ItemID
+        End Get
+    End Property
+
+    Public ReadOnly Property P_Item() As Nullable(Of Integer)
+        Get
+            Return Me._P_ItemID
+        End Get
+    End Property
+
     Public Event PropertyChanging As PropertyChangingEventHandler Implements INotifyPropertyChanging.PropertyChanging
 
     Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged

@@ -7,7 +7,7 @@ Imports System.Data.Linq.Mapping
 ''' stored as NULL. When a DataContext loads a row, LINQ to SQL writes the Storage fields directly,
 ''' so loading raises none of the change events below.
 ''' </summary>
-<Table(Name:="dbo.[Sale_Invoice_ReturnList]")>
+<Table(Name:="dbo.[Sale_Invoice_Return]")>
 Public Class Sale_Invoice_Return
     Implements INotifyPropertyChanging, INotifyPropertyChanged
 

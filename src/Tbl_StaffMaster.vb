@@ -45,6 +45,8 @@ Public Class Tbl_StaffMaster
 
     Private _Sift_No As System.Nullable(Of Integer)
 
+    Private _Yearly_Update As Boolean
+
     Public Sub New()
         MyBase.New
     End Sub
@@ -265,6 +267,20 @@ Public Class Tbl_StaffMaster
                 Me.SendPropertyChanging()
                 Me._Sift_No = value
                 Me.SendPropertyChanged("Sift_No")
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_Yearly_Update", DbType:="Bit NOT NULL")>
+    Public Property Yearly_Update() As Boolean
+        Get
+            Return Me._Yearly_Update
+        End Get
+        Set(ByVal value As Boolean)
+            If (Me._Yearly_Update <> value) Then
+                Me.SendPropertyChanging()
+                Me._Yearly_Update = value
+                Me.SendPropertyChanged("Yearly_Update")
             End If
         End Set
     End Property

@@ -58,6 +58,8 @@ Public Class Sale_Invoice_Item_List
 	
 	Private _Invoice_Code As System.Nullable(Of Integer)
 	
+	Private _Sale_Invoice As EntityRef(Of Sale_Invoice)
+	
 	Private _Company_Code As System.Nullable(Of Integer)
 	
 	Private _Last_Quantity As System.Nullable(Of Double)
@@ -91,6 +93,7 @@ Public Class Sale_Invoice_Item_List
 	''' </summary>
 	Public Sub New()
 		MyBase.New
+		Me._Sale_Invoice = CType(Nothing, EntityRef(Of Sale_Invoice))
 	End Sub
 	
 	''' <summary>
@@ -616,6 +619,16 @@ Public Class Sale_Invoice_Item_List
 				Me.SendPropertyChanged("Sell_IncludeTax")
 			End If
 		End Set
+	End Property
+	
+	''' <summary>
+	''' The invoice header whose id is this line's Invoice Code.
+	''' </summary>
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="Sale_Invoice_Sale_Invoice_Item_List", Storage:="_Sale_Invoice", ThisKey:="Invoice_Code", OtherKey:="id", IsForeignKey:=true)>  _
+	Public ReadOnly Property Sale_Invoice() As Sale_Invoice
+		Get
+			Return Me._Sale_Invoice.Entity
+		End Get
 	End Property
 	
 	''' <summary>
