@@ -70,19 +70,10 @@ Partial Public Class FrmSaleInvoice_Return
 #Region "Delete List"
     ''' <summary>
     ''' The list is Nothing until something assigns it, so adding a DeletedList before then throws a
-    ''' NullReferenceException. As an IList it keeps insertion order and accepts the same MainID and
-    ''' ChildrenID pair more than once.
+    ''' NullReferenceException. As an IList it keeps insertion order and accepts the same line more
+    ''' than once.
     ''' </summary>
     Private iDeletedDictionary As IList(Of DeletedList)
-
-    ''' <summary>
-    ''' One entry holds a pair of string keys, MainID and ChildrenID. Both properties start as
-    ''' Nothing, so code reading an entry must handle either key being unset.
-    ''' </summary>
-    Class DeletedList
-        Property MainID As String
-        Property ChildrenID As String
-    End Class
 #End Region
 
 End Class

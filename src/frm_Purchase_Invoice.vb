@@ -89,7 +89,7 @@ Public Class frm_Purchase_Invoice
     ''' and the name at index 1, so both arrays need at least two elements. The body runs on a pool
     ''' thread and goes to the UI thread only through Invoke.
     ''' </summary>
-    Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Drawing.Color, ByVal PageCaptionAndName() As String)
+    Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As System.Drawing.Color, ByVal PageCaptionAndName() As String)
 
         HideAllHeader()
         Task.Run(Sub()

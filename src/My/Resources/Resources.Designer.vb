@@ -607,13 +607,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property Delete() As System.Drawing.Bitmap
-            Get
-                Dim obj As Object = ResourceManager.GetObject("Delete", resourceCulture)
-                Return CType(obj, System.Drawing.Bitmap)
-            End Get
-        End Property
-
         Friend ReadOnly Property logo() As System.Drawing.Icon
             Get
                 Dim obj As Object = ResourceManager.GetObject("logo", resourceCulture)

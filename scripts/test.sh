@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Builds everything and runs the tests under Mono, against the database stand-in started (and stopped) here.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+root=$(pwd)
+art="$root/artifacts"
+dotnet build tests/JalteNix.Tests/JalteNix.Tests.vbproj --artifacts-path "$art" -nologo -clp:ErrorsOnly
+out="$art/bin/JalteNix.Tests/debug"
+bash scripts/winpaths.sh "$out"
+data=$(mktemp -d)
+bash stubs/SqlServer/start.sh 14331 "$data"
+trap 'bash stubs/SqlServer/stop.sh "$data"' EXIT
+runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+cd "$out"
+set +e
+xvfb-run -a mono "$runner" JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
+rc=${PIPESTATUS[0]}
+set -e
+# The plain closing line: N passed, N failed.
+awk -F'[:,]' '/ Total:/ && !/GRAND/ {t+=$2; e+=$4; f+=$6; s+=$8} END {printf "%d passed, %d failed, %d skipped\n", t-f-e-s, f+e, s}' "$data/xunit.log"
+exit "$rc"
