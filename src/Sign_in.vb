@@ -83,7 +83,7 @@ Public Class Sign_in
                              dlg = (From i In db.Logintables Where i.UserName = TextEdit1.Text And i.UserPassword = TextEdit2.Text And i.UserName.ToUpper = "ADMIN").FirstOrDefault
                              Dim BillingCounter As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
                              If Not System.IO.File.Exists(BillingCounter) Then
-                                 Child(New Frm_BillingCounter("Add"), False)
+                                 Invoke(Sub() Child(New Frm_BillingCounter("Add"), False))
                              End If
                          End If
                      Catch ex As Exception

@@ -9,10 +9,10 @@ Partial Public Class Startup
     Private Sub Startup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
-            ' The menu-building body runs on a pool thread, so exceptions raised inside it never
-            ' reach the Catch below. The skin and sync steps that follow start without waiting for
-            ' it.
-            Task.Run(Sub()
+            ' The menu-building body is queued to the form's UI thread and runs after Load returns,
+            ' so exceptions raised inside it never reach the Catch below. The skin and sync steps
+            ' that follow start without waiting for it.
+            BeginInvoke(New Action(Sub()
 
                          Dim Bw As New PopupMenu(RibbonControl1.Manager)
                          Dim B1 As New BarButtonItem(RibbonControl1.Manager, "New Invoice")
@@ -85,7 +85,7 @@ Partial Public Class Startup
                          Invoke(New Action(Sub()
                                                Me.PanelControl1.Controls.Add(New frmtile() With {.Dock = DockStyle.Fill})
                                            End Sub))
-                     End Sub)
+                     End Sub))
 
             ' Bonus skins must be registered before SetSkinStyle, because "Money Twins" is one of
             ' them.
@@ -94,11 +94,11 @@ Partial Public Class Startup
             DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle("Money Twins")
 
             th = Nothing
-            ' th is a foreground thread by default, so the process stays alive until
-            ' SavingData_Api returns.
+            ' A background thread, so the endless SavingData_Api loop does not keep the process
+            ' alive once the main window closes.
             th = New Thread(New ThreadStart(Sub()
                                                 SavingData_Api()
-                                            End Sub))
+                                            End Sub)) With {.IsBackground = True}
             th.Start()
 
         Catch ex As Exception

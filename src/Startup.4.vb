@@ -163,6 +163,8 @@ Partial Public Class Startup
             ManagementState = "M"
             Dim selectModeForm As New SelectMode
             Child(selectModeForm, False)
+            ' SelectMode calls Application.Exit when no one signs in, and that returns here.
+            If _UserName = 0 Then Exit Sub
             If ManagementState = "P" Then
                 Me.Visible = False
                 Dim handlerForm As New frmHandler
@@ -245,6 +247,10 @@ Partial Public Class Startup
             ' view.
             If ManagementState = "A" Then
                 lblCounter.Text = GblCounterName
+                ' Admin has no company: the application button opens the backstage instead of the
+                ' home tiles.
+                PanelControl1.Controls.Clear()
+                RibbonControl1.ShowApplicationButton = DevExpress.Utils.DefaultBoolean.True
                 RibbonControl1.ApplicationButtonDropDownControl = BackStage_View.BackstageViewControl1
                 BackStage_View.BackstageViewControl1.SelectedTab = BackStage_View.BackstageViewTabItem1
                 BackStage_View.BackstageViewClientControl1.Controls.Add(New Info With {.Top = 0, .Left = 0})
@@ -335,7 +341,7 @@ Partial Public Class Startup
             Task.Run(Sub()
 
                          If getreg(_ProductName, "posatmenuright") = "True" Then
-                             BarButtonItem177.Visibility = BarItemVisibility.Always
+                             Me.Invoke(Sub() BarButtonItem177.Visibility = BarItemVisibility.Always)
                          End If
                          Dim rrrrr As New Shiva_ArchiveExpress.Zip
                          Try

@@ -39,4 +39,31 @@ Partial Public Class Startup
 
     End Sub
 
+    ''' <summary>
+    ''' Same protocol as frmMain's handler: PONG updates the pong time; a LOGIN_RESPONSE is answered with a
+    ''' RECHARGE_RESPONSE. The user name and key are already in the registry, so nothing is stored here.
+    ''' </summary>
+    Private Sub RgOffline_MessageReceived(ByVal sender As Object, ByVal msg As WebSocket4Net.MessageReceivedEventArgs)
+        If msg.Message = "PONG" Then
+            PongTime = Date.Now
+            RgOffline_Log = RgOffline_Log.Insert(0, " PONG-->" & Date.Now & vbCrLf)
+            Exit Sub
+        End If
+        Dim rowOBJ = JsonConvert.DeserializeObject(msg.Message)
+        Dim SenderID As String = rowOBJ("to").ToString
+        Dim ReceiverID As String = rowOBJ("from").ToString
+        Dim ReqID As String = rowOBJ("reqid").ToString
+        Try
+            If rowOBJ("type").ToString = "LOGIN_RESPONSE" Then
+                Dim newObj As New ArrayList()
+                newObj.Add(New With {.[to] = SenderID, .[from] = ReceiverID, .errormsg = "", .status = "", .message = rowOBJ, .reqid = ReqID, .type = "RECHARGE_RESPONSE"})
+                Rg_Offline_WebSoc.Send(JsonConvert.SerializeObject(newObj))
+            End If
+        Catch ex As Exception
+            Dim newObj1 As New ArrayList()
+            newObj1.Add(New With {.[to] = SenderID, .[from] = ReceiverID, .errormsg = "", .status = "", .message = ex.ToString, .reqid = ReqID, .type = "RECHARGE_RESPONSE"})
+            Rg_Offline_WebSoc.Send(JsonConvert.SerializeObject(newObj1))
+        End Try
+    End Sub
+
 End Class

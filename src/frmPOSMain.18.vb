@@ -371,4 +371,9 @@ Partial Public Class frmPOSMain
 
     End Sub
 
+    ' Commits the focused tile's row when focus leaves the item grid.
+    Private Sub adl()
+        TileView1.UpdateCurrentRow()
+    End Sub
+
 End Class

@@ -153,7 +153,7 @@ Partial Public Class frmPOSMain
             If e.KeyCode = Keys.Enter Then
                 ' Focus returns to the lookup afterwards so the next entry can be typed straight
                 ' away.
-                jigar()
+                belvivex()
                 GridLookUpEdit1.Focus()
             End If
         Catch ex As Exception

@@ -28,6 +28,7 @@ Partial Public Class frmPOSMain
 
 
     Dim characters As New StringBuilder()
+    Dim strInvoiceIDD As New StringBuilder()
     Dim numbers As New StringBuilder()
     Dim s As New StringBuilder()
     Dim Invoice_ID As Int64 = 0

@@ -15,8 +15,6 @@ Partial Public Class frmPOSMain1
     Dim numbers As New StringBuilder
     Dim s As New StringBuilder
 
-    Public Property [Invoice_ID]() As Integer = 0
-
     Private consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 
     Private con As String = GblConectionString

@@ -380,4 +380,9 @@ Partial Public Class frmPOSMain1
         Next
     End Sub
 
+    ' Commits the focused tile's row when focus leaves the item grid.
+    Private Sub adh()
+        TileView1.UpdateCurrentRow()
+    End Sub
+
 End Class

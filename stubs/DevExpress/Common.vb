@@ -91,10 +91,14 @@ Namespace DevExpress.Utils
     ' Looks of an element: plain properties that keep their value.
     Public Class AppearanceObject
         Private _font As Font
-        Public Shared ReadOnly Property DefaultFont As Font
+        Private Shared _defaultFont As Font
+        Public Shared Property DefaultFont As Font
             Get
-                Return Control.DefaultFont
+                Return If(_defaultFont, Control.DefaultFont)
             End Get
+            Set(value As Font)
+                _defaultFont = value
+            End Set
         End Property
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
@@ -114,6 +118,14 @@ Namespace DevExpress.Utils
         Public Property GradientMode As Drawing2D.LinearGradientMode
         Public Property FontStyleDelta As FontStyle
         Public Property FontSizeDelta As Integer
+
+        Public Sub FillRectangle(cache As Object, bounds As Rectangle)
+            Dim g As Graphics = TryCast(If(TypeOf cache Is Drawing.GraphicsCache, DirectCast(cache, Drawing.GraphicsCache).Graphics, cache), Graphics)
+            If g Is Nothing OrElse BackColor.IsEmpty Then Return
+            Using b As New SolidBrush(BackColor)
+                g.FillRectangle(b, bounds)
+            End Using
+        End Sub
 
         Public Sub DrawString(cache As Object, text As String, bounds As Rectangle)
             Dim g As Graphics = TryCast(If(TypeOf cache Is Drawing.GraphicsCache, DirectCast(cache, Drawing.GraphicsCache).Graphics, cache), Graphics)
