@@ -226,7 +226,7 @@ Partial Public Class frmPOSMain
                                                 ' 15000 ms, so a silent service holds this loop for
                                                 ' up to 15 s.
                                                 client.Timeout = 15000
-                                                Dim request As New RestRequest(Method.POST)
+                                                Dim request As New RestRequest(RestSharp.Method.POST)
                                                 request.AddHeader("Content-Type", ("multipart/form-data" & "boundary = " & boundary) & "")
 
                                                 request.AddFile("file", ImageAutoName)

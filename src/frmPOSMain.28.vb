@@ -31,7 +31,7 @@ Partial Public Class frmPOSMain
             ' Clearing the item table first makes the restored lines replace the current bill
             ' instead of being added to it.
             DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each i In res
+            For Each i As Park_List1 In res
                 GridView5.AddNewRow()
                 SetRowValue(GridView5, colItem, i.Item)
                 SetRowValue(GridView5, colType, i.Type)
@@ -77,7 +77,7 @@ Partial Public Class frmPOSMain
             db.SubmitChanges()
 
             ' Second run of the deferred query; it deletes the same lines that were copied above.
-            For Each i In res
+            For Each i As Park_List1 In res
                 db.Park_List1s.DeleteOnSubmit(i)
                 db.SubmitChanges()
             Next
@@ -118,7 +118,7 @@ Partial Public Class frmPOSMain
                 Return
             End If
 
-            For Each i In res
+            For Each i As Park_List1 In res
                 db.Park_List1s.DeleteOnSubmit(i)
                 db.SubmitChanges()
             Next
