@@ -37,11 +37,11 @@ Public Class SpecificItemPurchaseMatrixcs
         ' Every item gets its id from the ribbon manager, so ids stay unique across all pages
         ' built at runtime.
         btnQuickPrint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        btnQuickPrint.Glyph = New Drawing.Bitmap("Images\PrintListRange (2).png")
+        btnQuickPrint.Glyph = New Bitmap("Images\PrintListRange (2).png")
         AddHandler btnQuickPrint.ItemClick, AddressOf BtnQuickPrint_ItemClick
 
         Dim BtnPrint As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        BtnPrint.Glyph = New Drawing.Bitmap("Images\SaveHollow.png")
+        BtnPrint.Glyph = New Bitmap("Images\SaveHollow.png")
 
         Dim btnPrintShow As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         btnPrintShow.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
@@ -50,7 +50,7 @@ Public Class SpecificItemPurchaseMatrixcs
 
         Dim btnReport As New DevExpress.XtraBars.BarButtonItem With {.Caption = "Report"}
         btnReport.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        btnReport.LargeGlyph = New Drawing.Bitmap("Images\CreateReportInDesignView.png")
+        btnReport.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
         ' With ActAsDropDown False, a click on the button face raises ItemClick, which opens the
         ' print preview, rather than opening a menu.
         btnReport.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
@@ -60,10 +60,10 @@ Public Class SpecificItemPurchaseMatrixcs
         Dim marsPopupMenu = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
         Dim btnQuickPrint1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         btnQuickPrint1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        btnQuickPrint1.Glyph = New Drawing.Bitmap("Images\PrintListRange (2).png")
+        btnQuickPrint1.Glyph = New Bitmap("Images\PrintListRange (2).png")
         AddHandler btnQuickPrint1.ItemClick, AddressOf BtnQuickPrintPopup_ItemClick
         Dim btnExportExcel1 As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        btnExportExcel1.Glyph = New Drawing.Bitmap("Images\SaveHollow.png")
+        btnExportExcel1.Glyph = New Bitmap("Images\SaveHollow.png")
 
 
         Dim btnPrintShow2 As New DevExpress.XtraBars.BarButtonItem With {.Caption = "PDF"}
@@ -78,7 +78,7 @@ Public Class SpecificItemPurchaseMatrixcs
         Dim GroupAction As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupAction.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnReport})
 
-        Dim btnRefresh As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Refresh", .LargeGlyph = New Drawing.Bitmap("Images\RefreshMeetingDetails.png")}
+        Dim btnRefresh As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Refresh", .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")}
 
         Dim GroupRefresh As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupRefresh.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnRefresh})
@@ -86,7 +86,7 @@ Public Class SpecificItemPurchaseMatrixcs
 
         Dim GroupExport As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel") With {.ShowCaptionButton = False, .AllowTextClipping = False}
 
-        Dim btnExportExcel As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Export To Excel", .LargeGlyph = New Drawing.Bitmap("Images\ExportExcel.png")}
+        Dim btnExportExcel As New DevExpress.XtraBars.BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Caption = "Export To Excel", .LargeGlyph = New Bitmap("Images\ExportExcel.png")}
         AddHandler btnExportExcel.ItemClick, AddressOf BtnExportExcel_ItemClick
 
         GroupExport.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnExportExcel})

@@ -200,8 +200,23 @@ Namespace DevExpress.Utils
 
     ' Holds an image collection's images as the designer stores them.
     <Serializable>
+    <TypeConverter(GetType(ImageCollectionStreamerConverter))>
     Public Class ImageCollectionStreamer
         Public Images As New List(Of Image)
+    End Class
+
+    ''' <summary>Designer resources keep an image collection as bytes; the resource reader turns them back here.</summary>
+    Public Class ImageCollectionStreamerConverter
+        Inherits TypeConverter
+
+        Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(Byte()) OrElse MyBase.CanConvertFrom(context, sourceType)
+        End Function
+
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+            If TypeOf value Is Byte() Then Return New ImageCollectionStreamer()
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
     End Class
 
     Public Class ImageCollectionImages
