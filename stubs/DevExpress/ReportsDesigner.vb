@@ -162,6 +162,11 @@ Namespace DevExpress.XtraReports.UserDesigner
 
     Public Class XRDesignRibbonController
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Sub New()
         End Sub
         Public Sub New(container As IContainer)

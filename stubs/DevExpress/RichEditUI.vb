@@ -14,12 +14,12 @@ Namespace DevExpress.XtraRichEdit.UI
     Public Class ChangeFloatingObjectOutlineWeightItem : Inherits DevExpress.XtraBars.BarEditItem : End Class
     Public Class ChangeFloatingObjectTextWrapTypeItem : Inherits DevExpress.XtraBars.BarSubItem : End Class
     Public Class ChangeFontColorItem : Inherits DevExpress.XtraBars.BarButtonItem : End Class
-    Public Class ChangeFontHighlightColorItem : Inherits DevExpress.XtraBars.BarButtonItem : End Class
+    Public Class ChangeFontHighlightColorItem : Inherits DevExpress.XtraBars.Commands.CommandBasedBarButtonItem : End Class
     Public Class ChangeFontNameItem : Inherits DevExpress.XtraBars.BarEditItem : End Class
     Public Class ChangeFontSizeItem : Inherits DevExpress.XtraBars.BarEditItem : End Class
     Public Class ChangeLanguageItem : Inherits DevExpress.XtraBars.BarButtonItem : End Class
     Public Class ChangePageColorItem : Inherits DevExpress.XtraBars.BarButtonItem : End Class
-    Public Class ChangeParagraphBackColorItem : Inherits DevExpress.XtraBars.BarButtonItem : End Class
+    Public Class ChangeParagraphBackColorItem : Inherits DevExpress.XtraBars.Commands.CommandBasedBarButtonItem : End Class
     Public Class ChangeParagraphLineSpacingItem : Inherits DevExpress.XtraBars.BarSubItem : End Class
     Public Class ChangeSectionPageMarginsItem : Inherits DevExpress.XtraBars.BarSubItem : End Class
     Public Class ChangeSectionPageOrientationItem : Inherits DevExpress.XtraBars.BarSubItem : End Class
@@ -266,6 +266,11 @@ Namespace DevExpress.XtraRichEdit.UI
     ''' <summary>Joins the items to an editor and runs the plain editing commands.</summary>
     Public Class RichEditBarController
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public ReadOnly Property BarItems As New BarItemCollection With {.Owner = Me}
         Public Property Control As DevExpress.XtraRichEdit.RichEditControl
         Public Sub New()
