@@ -154,6 +154,9 @@ Partial Public Class Add_New_Item
         Catch ex As Exception
             ErrorMessage(ex)
         End Try
+        ' The stock record and its opening entry are made once, for a new item; frminventory
+        ' adjusts them afterwards.
+        If globalmode <> Mode.NewRow Then Exit Sub
         Try
             Dim db As NewsDBMLDataContext = New NewsDBMLDataContext()
             ' The inventory and ledger rows are tied to this company's item with the highest id,

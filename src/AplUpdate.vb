@@ -208,7 +208,7 @@ Public Class AplUpdate
                                 Dim GetHSN = (From i In (New DataClasses1DataContext).tblHSNs Where i.HSN_Code = Convert.ToString(itm.hsh_sac) Select i)
                                 If GetHSN.FirstOrDefault Is Nothing Then
                                     Dim db1 As New DataClasses1DataContext
-                                    db1.tblHSNs.InsertOnSubmit(New Workstation.tblHSN With {.HSN_Code = Convert.ToString(itm.hsh_sac), .Description = Convert.ToString(itm.hsh_sac_detail), _
+                                    db1.tblHSNs.InsertOnSubmit(New tblHSN With {.HSN_Code = Convert.ToString(itm.hsh_sac), .Description = Convert.ToString(itm.hsh_sac_detail), _
                                                                                             .IGST = CDbl(Convert.ToDouble(itm.igst).ToString), .SGST = CDbl(Convert.ToDouble(itm.igst).ToString) / 2, .CGST = CDbl(Convert.ToDouble(itm.igst).ToString) / 2, .CESS = CDbl(Convert.ToDouble(itm.cess).ToString)})
                                     db1.SubmitChanges()
                                 End If
@@ -397,7 +397,7 @@ Public Class AplUpdate
                                     Dim GetHSN = (From i In (New DataClasses1DataContext).tblHSNs Where i.HSN_Code = Convert.ToString(itm.hsh_sac) Select i)
                                     If GetHSN.FirstOrDefault Is Nothing Then
                                         Dim db1 As New DataClasses1DataContext
-                                        db1.tblHSNs.InsertOnSubmit(New Workstation.tblHSN With {.HSN_Code = Convert.ToString(itm.hsh_sac), .Description = Convert.ToString(itm.hsh_sac_detail), _
+                                        db1.tblHSNs.InsertOnSubmit(New tblHSN With {.HSN_Code = Convert.ToString(itm.hsh_sac), .Description = Convert.ToString(itm.hsh_sac_detail), _
                                                                                                 .IGST = CDbl(Convert.ToDouble(itm.igst).ToString), .SGST = CDbl(Convert.ToDouble(itm.igst).ToString) / 2, .CGST = CDbl(Convert.ToDouble(itm.igst).ToString) / 2, .CESS = CDbl(Convert.ToDouble(itm.cess).ToString)})
                                         db1.SubmitChanges()
                                     End If

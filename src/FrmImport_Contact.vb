@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
-''' The sheet is read twice. dts, through OLE DB, feeds Verify and Save, and ExcelDataSource1 only
+''' The sheet is read twice. dts, read with ClosedXML, feeds Verify and Save, and ExcelDataSource1 only
 ''' feeds the grid.
 ''' </summary>
 Public Class FrmImport_Contact
@@ -38,12 +38,13 @@ Public Class FrmImport_Contact
                     Dim sPath As String = file.FileName
                     TextBox1.Text = file.FileName
                     excel = fi.FullName
-                    connn = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + excel + ";" & "Extended Properties=Excel 12.0;")
                     ' The worksheet must be named Sheet1, and columns are read by header text such
-                    ' as "Business Name" and "Contact Persone Name".
-                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", connn)
+                    ' as "Business Name" and "Contact Persone Name". The workbook (.xlsx) is read
+                    ' with ClosedXML, as the Windows-only ACE OLE DB provider can't be had.
                     dts = New DataSet()
-                    dta.Fill(dts, "[Sheet1$]")
+                    Using wb As New ClosedXML.Excel.XLWorkbook(excel)
+                        dts.Tables.Add(wb.Worksheet("Sheet1").RangeUsed().AsTable().AsNativeDataTable())
+                    End Using
                     ExcelDataSource1.FileName = file.FileName
                     ExcelDataSource1.Fill()
                     GridControl1.DataSource = ExcelDataSource1

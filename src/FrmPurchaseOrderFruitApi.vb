@@ -261,17 +261,17 @@ Public Class FrmPurchaseOrderFruitApi
                 ' from this database.
                 PObj.counter_id = getreg(_ProductName, "regFruitCounterid")
                 PObj.company_id = getreg(_ProductName, "regFruitCompanyID")
-                PObj.supplier_id = Dttbl(0)("SupplierID")
-                PObj.purchasedate = Dttbl(0)("PurchaseDate")
-                PObj.totalinvoice = Dttbl(0)("TotalInvoice")
-                PObj.order_id = Dttbl(0)("OrderId")
+                PObj.supplier_id = Dttbl.Rows(0)("SupplierID")
+                PObj.purchasedate = Dttbl.Rows(0)("PurchaseDate")
+                PObj.totalinvoice = Dttbl.Rows(0)("TotalInvoice")
+                PObj.order_id = Dttbl.Rows(0)("OrderId")
 
                 Dim Dttbl2 As New System.Data.DataTable
                 ' The ordered quantity is sent as text under itemcurrentstock, together with the
                 ' item's SKU/Barcode and Measure.
                 Dim SqlCmd1 As New System.Data.SqlClient.SqlCommand("SELECT [Item].[SKU/Barcode] as itemcode,convert(varchar(Max),[Quantity]) as itemcurrentstock,[Item].Measure as itemunit FROM [dbo].[Purchase_Invoice_Order_List] left join [dbo].[Item] on [Purchase_Invoice_Order_List].Item=[dbo].[Item].id where [Purchase_Invoice_Order_List].[Company Code]=@CompanyCode And Order_Id=@OrderId", sqlconn)
                 SqlCmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-                SqlCmd1.Parameters.AddWithValue("@OrderId", Dttbl(0)("id"))
+                SqlCmd1.Parameters.AddWithValue("@OrderId", Dttbl.Rows(0)("id"))
                 Using da As New System.Data.SqlClient.SqlDataAdapter(SqlCmd1)
                     da.Fill(Dttbl2)
                 End Using

@@ -4,9 +4,10 @@ Public Class New_Bank_Ledger
         Dim db As New DataClasses1DataContext
         With db.Bank_Balance_Ledgers
             ' Takes the newest ledger row (highest id) for this bank and company as the base
-            ' balance, so at least one earlier row is expected to exist.
+            ' balance; a bank with no row yet starts from 0.
             Dim balance As Bank_Balance_Ledger =
 .OrderByDescending(Function(i) i.id).Where(Function(i) i.identy = Val(BankNameTextEdit.EditValue) And i.Company_Code = _CompanyCode).Select(Function(i) i).FirstOrDefault
+            Dim last As Double = If(balance Is Nothing, 0, Val(balance.Closing_Balance))
             Dim bank As New Bank_Balance_Ledger
             With bank
                 .Date = Now
@@ -16,12 +17,12 @@ Public Class New_Bank_Ledger
                 .identy = Val(BankNameTextEdit.EditValue)
                 If ComboBoxEdit1.Text = "CR" Then
                     .Credit = Val(SpinEdit1.Text)
-                    .Closing_Balance = Val(balance.Closing_Balance) + Val(SpinEdit1.Text)
+                    .Closing_Balance = last + Val(SpinEdit1.Text)
                 Else
                     .Debit = Val(SpinEdit1.Text)
                     ' A debit lowers the running balance: a prior closing of 500 with DR 200 gives
                     ' 300.
-                    .Closing_Balance = Val(balance.Closing_Balance) + Val(-SpinEdit1.Text)
+                    .Closing_Balance = last + Val(-SpinEdit1.Text)
                 End If
             End With
             db.Bank_Balance_Ledgers.InsertOnSubmit(bank)

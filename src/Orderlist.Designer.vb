@@ -539,7 +539,7 @@ Partial Class Orderlist
         SelectQuery2.Columns.Add(Column17)
         SelectQuery2.Columns.Add(Column18)
         SelectQuery2.Columns.Add(Column19)
-        SelectQuery2.FilterString = "StartsWith([Sale Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery2.FilterString = "[Sale Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery2.GroupFilterString = ""
         SelectQuery2.MetaSerializable = "20|20|100|103"
         SelectQuery2.Name = "Sale Invoice Item List"

@@ -218,7 +218,7 @@ Public Class Orderlist
                         .Total_SGST = Convert.ToDouble(dtSaleMan.Compute("SUM(SGST_Amt_)", String.Empty)),
                         .Grand_Total = Convert.ToDouble(dtSaleMan.Compute("SUM(Total_Amt_)", String.Empty)),
                         .Salesman_ID = CInt(0),
-                        .Company_Code = dtSaleMan(0)("Company_Code"),
+                        .Company_Code = dtSaleMan.Rows(0)("Company_Code"),
                         .Month = New String() {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}(DateTime.Now.Month - 1),
                         .Year = DateTime.Now.Year,
                         .User_ID = CInt(_UserName),
@@ -571,7 +571,7 @@ Select i.id).FirstOrDefault
         BarButtonItemEditDiamond.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
 
         AddHandler BarButtonItemEditDiamond.ItemClick, Sub(sender, e)
-                                                           If GridView1.GetFocusedRowCellValue(GridView1.Columns("Colorder_id")) >= 0 Then
+                                                           If CheckRow(GridView1) Then
                                                                Child(New FrmOrderStatusEdit(CInt(GetRowValue(GridView1, Colorder_id))), False)
                                                                refresh()
                                                            End If

@@ -470,8 +470,6 @@ Public Class frmBank
     Sub deleterec()
         If CheckRow(AdvBandedGridView2) Then
             Try
-                AdvBandedGridView2.DeleteSelectedRows()
-
                 Dim Context As New DataClasses1DataContext
                 Dim data = (From i In Context.Bank_Balance_Ledgers.AsEnumerable Where i.identy = Val(GetRowValue(AdvBandedGridView2, colid2))).Select(Function(i) i)
 
@@ -487,6 +485,7 @@ Public Class frmBank
                 ' then throws, and ErrorMessage reports it.
                 Context.Bank_Balances.DeleteOnSubmit(data1)
                 Context.SubmitChanges()
+                AdvBandedGridView2.DeleteSelectedRows()
             Catch ex As Exception
                 ErrorMessage(ex)
 

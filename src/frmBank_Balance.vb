@@ -16,7 +16,7 @@ Public Class frmBank_Balance
         If CheckRow(TileView1) Then
             ' The report's first query parameter is set to the focused tile's id before printing,
             ' so the report covers only that bank.
-            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colid)
+            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colbank)
             Using ReportPrintTool As New ReportPrintTool(Report)
                 WaitStop()
                 ReportPrintTool.Print()
@@ -40,7 +40,7 @@ Public Class frmBank_Balance
             ' Upper-casing lets ".pdf" match ".PDF"; the format is expected to include its leading
             ' dot.
             format = format.ToUpper
-            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colid)
+            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colbank)
             Dim FileName As Object = SaveFile(format, GetRowValue(TileView1, colid))
             ' An empty file name skips the export entirely.
             If FileName <> "" Then

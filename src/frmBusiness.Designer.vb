@@ -485,7 +485,7 @@ Partial Class frmBusiness
         Column11.Expression = ColumnExpression11
         SelectQuery2.Columns.Add(Column10)
         SelectQuery2.Columns.Add(Column11)
-        SelectQuery2.FilterString = "StartsWith([Sale Invoice.Business Name], ?Parameter1)"
+        SelectQuery2.FilterString = "[Sale Invoice.Business Name] = ?Parameter1"
         SelectQuery2.GroupFilterString = ""
         SelectQuery2.Name = "Sale Invoice"
         QueryParameter4.Name = "Parameter1"
@@ -559,7 +559,7 @@ Partial Class frmBusiness
         Column13.Expression = CustomExpression2
         SelectQuery3.Columns.Add(Column12)
         SelectQuery3.Columns.Add(Column13)
-        SelectQuery3.FilterString = "StartsWith([Purchase Invoice.Vendor Name], ?Parameter1)"
+        SelectQuery3.FilterString = "[Purchase Invoice.Vendor Name] = ?Parameter1"
         SelectQuery3.GroupFilterString = ""
         SelectQuery3.Name = "Purchase Invoice"
         QueryParameter5.Name = "Parameter1"

@@ -118,7 +118,6 @@ Public Class frmBusiness
                                                               ' Nothing happens unless a row is focused and the
                                                               ' user confirms.
                                                               If CheckRow(GridView1) AndAlso Question("Are you sure to delete this record?") Then
-                                                                  GridView1.DeleteSelectedRows()
                                                                   Using db As New DataClasses1DataContext
                                                                       ' The database record is found by the id in the
                                                                       ' focused grid row. Val gives 0 for text that is not
@@ -127,6 +126,7 @@ Public Class frmBusiness
                                                                       db.linqBusinesses.DeleteOnSubmit(row)
                                                                       db.SubmitChanges()
                                                                   End Using
+                                                                  GridView1.DeleteSelectedRows()
                                                                   alert(FindForm(), "Row Deleted", "We have succesfully deleted the row just you clicked")
                                                                   ' The reload brings the grid back in line with the
                                                                   ' database after the delete.

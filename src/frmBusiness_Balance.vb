@@ -304,9 +304,7 @@ Public Class frmBusiness_Balance
     Public Sub deleterec()
         If CheckRow(AdvBandedGridView2) Then
             Try
-                ' The grid row goes first, then the database rows. The lookups below read the
-                ' view's focused row after this call.
-                AdvBandedGridView2.DeleteSelectedRows()
+                ' The database rows go first, read from the focused row; the grid row goes last.
                 Dim db As New DataClasses1DataContext
                 ' AsEnumerable makes the Identy filter run in memory, so every ledger row is read
                 ' from the database before matching. Each delete is submitted on its own. If a
@@ -321,6 +319,7 @@ Public Class frmBusiness_Balance
                 Dim Obj = (From i In db.Business_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id)) Select i).FirstOrDefault
                 db.Business_Balances.DeleteOnSubmit(Obj)
                 db.SubmitChanges()
+                AdvBandedGridView2.DeleteSelectedRows()
             Catch ex As Exception
                 ErrorMessage(ex)
             End Try

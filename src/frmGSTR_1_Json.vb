@@ -247,6 +247,7 @@ Public Class frmGSTR_1_Json
                      Me.Invoke(New MethodInvoker(Sub() ProgressBarControl1.EditValue = 70))
                      Me.Invoke(New MethodInvoker(Sub() ProgressBarControl1.EditValue = 95))
                      Me.Invoke(New MethodInvoker(Sub()
+                                                     If Not WriteReturn() Then Exit Sub
                                                      PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
                                                      ProgressBarControl1.EditValue = 100
                                                      ' The OK button stays disabled from the designer
@@ -300,6 +301,7 @@ Public Class frmGSTR_1_Json
                      Me.Invoke(New MethodInvoker(Sub() ProgressBarControl1.EditValue = 95))
                      Me.Invoke(New MethodInvoker(Sub() ProgressBarControl1.EditValue = 98))
                      Me.Invoke(New MethodInvoker(Sub()
+                                                     If Not WriteReturn() Then Exit Sub
                                                      PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
                                                      ProgressBarControl1.EditValue = 100
                                                      SimpleButton1.Enabled = True
@@ -402,7 +404,8 @@ Public Class frmGSTR_1_Json
         For Each Item In GroupTinCodeName
             Dim query = From i In DataClass.Sale_Invoices
                         Join o In DataClass.linqBusinesses On i.Business_Name Equals o.id
-                        Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000
+                        Join S In DataClass.Stbltates On o.State Equals S.State
+                        Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000 And S.Tin = Item.GroupState
                         Select linqBusinesses = o, Sale_Invoices = i
 
 
@@ -443,6 +446,116 @@ Public Class frmGSTR_1_Json
         Return B2cl
     End Function
 
+
+    Private Function R2(ByVal v As Object) As Double
+        Return Math.Round(Val(If(v, 0).ToString), 2)
+    End Function
+
+    ''' <summary>
+    ''' Writes the file chosen in Saving: the GSTR-1 JSON, or the b2b, b2cl, b2cs and hsn tables
+    ''' as a workbook (Excel) or as one CSV file each in a zip (EditRecordInvoiceID "csv"). B2B
+    ''' holds the invoices to buyers with a GSTIN, with their lines summed by rate.
+    ''' </summary>
+    Private Function WriteReturn() As Boolean
+        Try
+            Dim monthNo As Integer = Array.FindIndex(Globalization.DateTimeFormatInfo.InvariantInfo.MonthNames, Function(m) String.Equals(m, XMonth, StringComparison.OrdinalIgnoreCase)) + 1
+            Dim b2b As New List(Of B2b)
+            Dim sales = (From i In DataClass.Sale_Invoices
+                         Join o In DataClass.linqBusinesses On i.Business_Name Equals o.id
+                         Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And o.GST_Tin <> ""
+                         Select i, o).ToList
+            For Each buyer In sales.GroupBy(Function(x) x.o.GST_Tin)
+                Dim invs As New List(Of Inv)
+                For Each x In buyer
+                    Dim invId = x.i.id
+                    Dim buyerState = x.o.State
+                    Dim pos = (From t In DataClass.Stbltates Where t.State = buyerState Select t.Tin).FirstOrDefault
+                    Dim lines = (From l In DataClass.Sale_Invoice_Item_Lists Where l.Invoice_Code = invId).ToList
+                    Dim itms As New List(Of Itm)
+                    For Each grp In lines.GroupBy(Function(l) If(l.IGST_Amt_.GetValueOrDefault <> 0, l.IGST.GetValueOrDefault, l.CGST.GetValueOrDefault + l.SGST.GetValueOrDefault))
+                        itms.Add(New Itm With {.num = itms.Count + 1, .itm_det = New ItmDet With {.rt = grp.Key,
+                                 .txval = R2(grp.Sum(Function(l) l.Taxable_Values.GetValueOrDefault)), .iamt = R2(grp.Sum(Function(l) l.IGST_Amt_.GetValueOrDefault)),
+                                 .camt = R2(grp.Sum(Function(l) l.CGST_Amt_.GetValueOrDefault)), .samt = R2(grp.Sum(Function(l) l.SGST_Amt_.GetValueOrDefault)),
+                                 .csamt = R2(grp.Sum(Function(l) l.CESS_Amt_.GetValueOrDefault))}})
+                    Next
+                    invs.Add(New Inv With {.inum = x.i.Invoice_ID, .idt = x.i.Invoice_Date.GetValueOrDefault.ToString("dd-MM-yyyy"), .val = R2(x.i.Grand_Total),
+                             .pos = pos, .rchrg = "N", .inv_typ = "R", .itms = itms})
+                Next
+                b2b.Add(New B2b With {.ctin = buyer.Key, .inv = invs})
+            Next
+            Dim b2cl As List(Of B2cl) = CType(function_b2cl(), List(Of B2cl)).Where(Function(b) b.Inv.Count > 0).ToList
+            Dim b2cs As New List(Of B2cs)
+            For r = 0 To GridView2.RowCount - 1
+                b2cs.Add(New B2cs With {.sply_ty = Gs1("sply_ty", r), .pos = Gs1("pos", r), .typ = "OE", .rt = R2(Gs1("rt", r)), .txval = R2(Gs1("txval", r)),
+                         .iamt = R2(Gs1("iamt", r)), .camt = R2(Gs1("camt", r)), .samt = R2(Gs1("samt", r)), .csamt = R2(Gs1("csamt", r))})
+            Next
+            Dim hsn As New Hsn With {.data = New List(Of Datum)}
+            For r = 0 To GridView1.RowCount - 1
+                hsn.data.Add(New Datum With {.num = r + 1, .hsn_sc = Gs("HSN/SAC", r), .desc = Gs("Description", r), .uqc = "OTH", .qty = R2(Gs("Sum_Quantity", r)),
+                             .val = R2(Gs("Sum_Total Amt.", r)), .txval = R2(Gs("Sum_Taxable Values", r)), .iamt = R2(Gs("Sum_IGST Amt.", r)),
+                             .camt = R2(Gs("Sum_CGST Amt.", r)), .samt = R2(Gs("Sum_SGST Amt.", r)), .csamt = R2(Gs("Sum_CESS Amt.", r))})
+            Next
+            If Xmode <> "Excel" Then
+                Dim info As New CompanyInfo With {.gstin = _CompanyGSTTin, .fp = monthNo.ToString("00") & XYear, .gt = _CompanyAnualTurnOver,
+                    .cur_gt = _companyQuartlyTurnOver, .version = "GST2.2.9", .hash = "hash", .b2b = b2b, .b2cl = b2cl, .b2cs = b2cs, .hsn = hsn}
+                File.WriteAllText(Saving, Newtonsoft.Json.JsonConvert.SerializeObject(info, Newtonsoft.Json.Formatting.Indented))
+                Return True
+            End If
+            Dim tables As New List(Of KeyValuePair(Of String, List(Of Object())))
+            Dim rows As New List(Of Object()) From {New Object() {"GSTIN/UIN of Recipient", "Invoice Number", "Invoice date", "Invoice Value", "Place Of Supply", "Reverse Charge", "Invoice Type", "Rate", "Taxable Value", "Integrated Tax", "Central Tax", "State/UT Tax", "Cess Amount"}}
+            For Each b In b2b
+                For Each v In b.inv
+                    For Each t In v.itms
+                        rows.Add(New Object() {b.ctin, v.inum, v.idt, v.val, v.pos, v.rchrg, "Regular", t.itm_det.rt, t.itm_det.txval, t.itm_det.iamt, t.itm_det.camt, t.itm_det.samt, t.itm_det.csamt})
+                    Next
+                Next
+            Next
+            tables.Add(New KeyValuePair(Of String, List(Of Object()))("b2b", rows))
+            rows = New List(Of Object()) From {New Object() {"Invoice Number", "Invoice date", "Invoice Value", "Place Of Supply", "Rate", "Taxable Value", "Cess Amount"}}
+            For Each b In b2cl
+                For Each v In b.Inv
+                    For Each t In v.itms
+                        rows.Add(New Object() {v.inum, v.idt, v.val, b.pos, t.itm_det.rt, t.itm_det.txval, t.itm_det.csamt})
+                    Next
+                Next
+            Next
+            tables.Add(New KeyValuePair(Of String, List(Of Object()))("b2cl", rows))
+            rows = New List(Of Object()) From {New Object() {"Type", "Place Of Supply", "Supply Type", "Rate", "Taxable Value", "Integrated Tax", "Central Tax", "State/UT Tax", "Cess Amount"}}
+            rows.AddRange(b2cs.Select(Function(b) New Object() {b.typ, b.pos, b.sply_ty, b.rt, b.txval, b.iamt, b.camt, b.samt, b.csamt}))
+            tables.Add(New KeyValuePair(Of String, List(Of Object()))("b2cs", rows))
+            rows = New List(Of Object()) From {New Object() {"HSN", "Description", "UQC", "Total Quantity", "Total Value", "Taxable Value", "Integrated Tax Amount", "Central Tax Amount", "State/UT Tax Amount", "Cess Amount"}}
+            rows.AddRange(hsn.data.Select(Function(d) New Object() {d.hsn_sc, d.desc, d.uqc, d.qty, d.val, d.txval, d.iamt, d.camt, d.samt, d.csamt}))
+            tables.Add(New KeyValuePair(Of String, List(Of Object()))("hsn", rows))
+            If EditRecordInvoiceID = "csv" Then
+                If File.Exists(Saving) Then File.Delete(Saving)
+                Using zip = IO.Compression.ZipFile.Open(Saving, IO.Compression.ZipArchiveMode.Create)
+                    For Each t In tables
+                        Using w As New StreamWriter(zip.CreateEntry(t.Key & ".csv").Open())
+                            For Each row In t.Value
+                                w.WriteLine(String.Join(",", row.Select(Function(c) """" & Convert.ToString(c, Globalization.CultureInfo.InvariantCulture).Replace("""", """""") & """")))
+                            Next
+                        End Using
+                    Next
+                End Using
+            Else
+                workbook.Worksheets(0).Name = tables(0).Key
+                For n = 0 To tables.Count - 1
+                    Dim sheet = If(n = 0, workbook.Worksheets(0), workbook.Worksheets.Add(tables(n).Key))
+                    For r = 0 To tables(n).Value.Count - 1
+                        For c = 0 To tables(n).Value(r).Length - 1
+                            sheet.Cells(r + 1, c + 1).Value = tables(n).Value(r)(c)
+                        Next
+                    Next
+                Next
+                workbook.SaveDocument(Saving)
+            End If
+            Return True
+        Catch ex As Exception
+            ErrorMessage(ex)
+            Close()
+            Return False
+        End Try
+    End Function
 
     ''' <summary>
     ''' This version looks the column up by field name. A missing column or summary gives 0 instead

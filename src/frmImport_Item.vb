@@ -34,14 +34,13 @@ Public Class FrmImport_Item
                     Dim b As String = ofdmain.FileName
                     TextBox1.Text = ofdmain.FileName
                     excel = fielinfo.FullName  ' full address of the excel file
-                    ' The ACE OLE DB provider is used for both .xls and .xlsx files. The sheet
-                    ' must be named Sheet1; otherwise Fill throws and the error is logged.
-                    connn = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + excel + ";Extended Properties=Excel 12.0;")
-                    'open excel connection
-                    dta = New OleDbDataAdapter("Select * from [Sheet1$]", connn)
-
+                    ' The workbook (.xlsx) is read with ClosedXML, as the Windows-only ACE OLE DB
+                    ' provider can't be had. The sheet must be named Sheet1; otherwise this throws
+                    ' and the error is logged.
                     dts = New DataSet
-                    dta.Fill(dts, "[Sheet1$]")
+                    Using wb As New ClosedXML.Excel.XLWorkbook(excel)
+                        dts.Tables.Add(wb.Worksheet("Sheet1").RangeUsed().AsTable().AsNativeDataTable())
+                    End Using
                     ' The grid is filled separately from the same file. The checks in Verify and
                     ' Save use dts, not this source.
                     ExcelDataSource1.FileName = ofdmain.FileName

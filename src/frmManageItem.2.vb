@@ -44,7 +44,7 @@ Partial Public Class frmManageItem
         ' Relative image paths resolve against the current working directory; a missing file makes
         ' the Bitmap constructor throw and the rest of the page is not built.
         newentry.LargeGlyph = New Bitmap("Images\Version_32x32.png")
-        AddHandler newentry.ItemClick, AddressOf btnNew
+        AddHandler newentry.ItemClick, AddressOf AddNewItem
         ' ShowCaptionButton False hides the group's caption button; AllowTextClipping False keeps
         ' captions from being cut short.
         Dim newgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -53,7 +53,7 @@ Partial Public Class frmManageItem
         deleteentry.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         deleteentry.Caption = "Remove"
         deleteentry.LargeGlyph = New Bitmap("Images\Delete_32x32.png")
-        AddHandler deleteentry.ItemClick, AddressOf btnDelete
+        AddHandler deleteentry.ItemClick, AddressOf DeleteItem
         Dim deletegroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         deletegroup.ItemLinks.AddRange(New BarItem() {deleteentry})
 
@@ -61,7 +61,7 @@ Partial Public Class frmManageItem
         Editentry.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Editentry.Caption = "EditPrice"
         Editentry.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
-        AddHandler Editentry.ItemClick, AddressOf btnEdit
+        AddHandler Editentry.ItemClick, AddressOf EditItemPrice
         Dim Editgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("EditPrice") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         Editgroup.ItemLinks.AddRange(New BarItem() {Editentry})
 
@@ -69,7 +69,7 @@ Partial Public Class frmManageItem
         Export.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Export.Caption = "Export To Excel"
         Export.LargeGlyph = New Bitmap("Images\ExportExcel.png")
-        AddHandler Export.ItemClick, AddressOf btnExportToExcel
+        AddHandler Export.ItemClick, AddressOf ExportItems
         Dim exportgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         exportgroup.ItemLinks.AddRange(New BarItem() {Export})
 
@@ -77,7 +77,7 @@ Partial Public Class frmManageItem
         refresh.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         refresh.Caption = "Refresh"
         refresh.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
-        AddHandler refresh.ItemClick, AddressOf btnRefresh
+        AddHandler refresh.ItemClick, AddressOf RefreshItems
         Dim refreashgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         refreashgroup.ItemLinks.AddRange(New BarItem() {refresh})
 
@@ -87,7 +87,7 @@ Partial Public Class frmManageItem
         BarcodeSheet.Caption = "BarCode" & vbNewLine & "Sheet"
         ' Taken from ImageCollection1 by key rather than loaded from disk.
         BarcodeSheet.LargeGlyph = ImageCollection1.Images("barcode_32x32.png")
-        AddHandler BarcodeSheet.ItemClick, AddressOf btnBarCode
+        AddHandler BarcodeSheet.ItemClick, AddressOf GenerateBarcode
         Dim Producitongroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Prodution") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         Producitongroup.ItemLinks.AddRange(New BarItem() {BarcodeSheet})
 
@@ -97,16 +97,16 @@ Partial Public Class frmManageItem
         editamoutn.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         editamoutn.Caption = "Edit"
         editamoutn.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
-        AddHandler editamoutn.ItemClick, AddressOf btnEditAmount
+        AddHandler editamoutn.ItemClick, AddressOf EditItem
         ' A button, not a group: with DropDown style and ActAsDropDown False, clicking the main
-        ' part raises btnReport while the arrow opens the popup menu.
+        ' part raises PrintPreviewItems while the arrow opens the popup menu.
         Dim printgroup As New DevExpress.XtraBars.BarButtonItem With {.Caption = "Report"}
         printgroup.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         printgroup.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
         printgroup.ButtonStyle = BarButtonStyle.DropDown
         printgroup.ActAsDropDown = False
 
-        AddHandler printgroup.ItemClick, AddressOf btnReport
+        AddHandler printgroup.ItemClick, AddressOf PrintPreviewItems
 
 
         Dim pm As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
@@ -114,7 +114,7 @@ Partial Public Class frmManageItem
         Dim qprint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         qprint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         qprint.Glyph = New Bitmap("Images\PrintListRange (2).png")
-        AddHandler qprint.ItemClick, AddressOf btnQuickPrint
+        AddHandler qprint.ItemClick, AddressOf PrintItems
 
 
         Dim subItem As New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
@@ -134,18 +134,19 @@ Partial Public Class frmManageItem
 
         Dim clrrowcol As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {.Glyph = New Bitmap("Images\SlicerClearFilter.png")}
         clrrowcol.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        AddHandler clrrowcol.ItemClick, AddressOf btnClearSort
+        AddHandler clrrowcol.ItemClick, AddressOf ClearItemSorting
         Dim clrgrp As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group") With {.Glyph = New Bitmap("Images\FilterReapply.png")}
         clrgrp.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        AddHandler clrgrp.ItemClick, AddressOf btnClearGroup
+        AddHandler clrgrp.ItemClick, AddressOf ClearItemGrouping
 
         Dim clrfil As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter") With {.Glyph = New Bitmap("Images\AdvancedFilterDialog.png")}
         clrfil.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        AddHandler clrfil.ItemClick, AddressOf btnClearFilter
+        AddHandler clrfil.ItemClick, AddressOf ClearItemFilter
         Dim additionalgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         additionalgroup.ItemLinks.AddRange(New BarItem() {clrgrp, clrrowcol, clrfil})
 
         '__________________________________view
+        Dim opt As New PopupOptions(Nothing) With {.db = Me}
         Dim fgt As New DevExpress.XtraBars.BarEditItem
         fgt.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         fgt.EditValue = True
@@ -158,7 +159,7 @@ Partial Public Class frmManageItem
 
         ' The view toggles subscribe to the repository editor, so their handlers get the in-place
         ' check editor as sender; the tax toggles below subscribe to the bar item instead.
-        AddHandler fgt.Edit.EditValueChanged, AddressOf CollapsItems
+        AddHandler fgt.Edit.EditValueChanged, AddressOf opt.WeightByDefault_EditValueChanged
 
 
         ' Transparent so the check editor shows the ribbon's own background.
@@ -175,7 +176,7 @@ Partial Public Class frmManageItem
         repaljoint.AllowFocused = False
         joint.Edit = repaljoint
 
-        AddHandler joint.Edit.EditValueChanged, AddressOf showfooter
+        AddHandler joint.Edit.EditValueChanged, AddressOf opt.ShowFooter_EditValueChanged
 
         joint.Edit.Appearance.BackColor = Color.Transparent
 
@@ -190,7 +191,7 @@ Partial Public Class frmManageItem
         repalipalSco.AllowFocused = False
         sco.Edit = repalipalSco
 
-        AddHandler sco.Edit.EditValueChanged, AddressOf SmoothScrolling
+        AddHandler sco.Edit.EditValueChanged, AddressOf opt.DDetailsByPixel_EditValueChanged
 
         sco.Edit.Appearance.BackColor = Color.Transparent
 
@@ -214,7 +215,7 @@ Partial Public Class frmManageItem
 
         ' Raised by the bar item when its EditValue changes, so the handler receives the
         ' BarEditItem as sender.
-        AddHandler ict.EditValueChanged, AddressOf isCateAutoWeight
+        AddHandler ict.EditValueChanged, AddressOf opt.AllAskWeight_EditValueChanged
 
 
         ict.Edit.Appearance.BackColor = Color.Transparent
@@ -230,7 +231,7 @@ Partial Public Class frmManageItem
         repalico.AllowFocused = False
         ico.Edit = repalico
 
-        AddHandler ico.EditValueChanged, AddressOf CateSellIncludeTax
+        AddHandler ico.EditValueChanged, AddressOf opt.AllSellIncludeTax_EditValueChanged
 
         ico.Edit.Appearance.BackColor = Color.Transparent
 
@@ -245,7 +246,7 @@ Partial Public Class frmManageItem
         repalictp.AllowFocused = False
         ictp.Edit = repalictp
 
-        AddHandler ictp.EditValueChanged, AddressOf CatPurchaseIncludeTax
+        MenuCheckBy = ictp
 
         ictp.Edit.Appearance.BackColor = Color.Transparent
 
@@ -260,7 +261,7 @@ Partial Public Class frmManageItem
         repalct.AllowFocused = False
         ct.Edit = repalct
 
-        AddHandler ct.EditValueChanged, AddressOf isAutoWeight
+        MenuUnCheckAll = ct
 
 
         ct.Edit.Appearance.BackColor = Color.Transparent
@@ -276,7 +277,7 @@ Partial Public Class frmManageItem
         repalict1.AllowFocused = False
         cit.Edit = repalict1
 
-        AddHandler cit.EditValueChanged, AddressOf IsSellIncludeTax
+        MenuCheckBySaleTax = cit
 
 
         cit.Edit.Appearance.BackColor = Color.Transparent
@@ -292,11 +293,12 @@ Partial Public Class frmManageItem
         repalict2.AllowFocused = False
         cip.Edit = repalict2
 
-        AddHandler cip.EditValueChanged, AddressOf IsPurchaseIncludeTax
+        MenuCheckByPurchaseTax = cip
 
 
         cip.Edit.Appearance.BackColor = Color.Transparent
 
+        opt.WeightByDefault = fgt : opt.ShowFooter = joint : opt.DDetailsByPixel = sco : opt.AllAskWeight = ict : opt.AllSellIncludeTax = ico
         Dim includeTaxgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Include Tax") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         ' Is Auto Weight sits with the item-level tax options, while the category-level toggles go
         ' in the group below.

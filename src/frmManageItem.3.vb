@@ -65,12 +65,12 @@ Partial Public Class frmManageItem
 
     Private Sub DeleteItem()
         If CheckRow(GridView1) AndAlso Question("Are you sure to delete this record?") Then
-            GridView1.DeleteSelectedRows()
             Using db As New NewsDBMLDataContext
                 Dim item = (From i In db.Itemslinqtable1s Where i.id = Val(GetRowValue(GridView1, colid)) Select i).FirstOrDefault()
                 db.Itemslinqtable1s.DeleteOnSubmit(item)
                 db.SubmitChanges()
             End Using
+            GridView1.DeleteSelectedRows()
             alert(FindForm(), "Row Deleted", "We have succesfully deleted the row just you clicked")
             refresh()
         End If

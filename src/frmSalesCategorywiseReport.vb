@@ -189,7 +189,7 @@ Public Class frmSalesCategorywiseReport
             ' Port 587 with EnableSsl makes SmtpClient use STARTTLS.
             Dim smtp As New SmtpClient(_EmailHost) With {.Port = 587}
 
-            smtp.Credentials = New Net.NetworkCredential(_From, IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword))
+            smtp.Credentials = New Net.NetworkCredential(_From, CStr(IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)))
 
             smtp.EnableSsl = True
             smtp.Send(message)

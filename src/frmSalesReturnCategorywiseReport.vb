@@ -193,7 +193,7 @@ Public Class frmSalesReturnCategorywiseReport
             xx.Export()
 
             Dim smtpClient As New SmtpClient(_EmailHost) With {.Port = 587}
-            Dim s = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
+            Dim s As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
             smtpClient.Credentials = New System.Net.NetworkCredential(_From, s)
             ' With port 587, EnableSsl makes SmtpClient use STARTTLS.
             smtpClient.EnableSsl = True

@@ -71,6 +71,11 @@ Namespace DevExpress.DataAccess.Sql
     Public Class Column
         Public Property Expression As CriteriaOperatorBase
         Public Property [Alias] As String
+        Public Sub New()
+        End Sub
+        Public Sub New(expression As CriteriaOperatorBase)
+            Me.Expression = expression
+        End Sub
     End Class
 
     Public Class AllColumns

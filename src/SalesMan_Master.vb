@@ -1,0 +1,48 @@
+Public Class SalesMan_Master
+    Private Sub SalesMan_Master_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        GridMajorProperty(GridView1, True, GridDesign.Simple, False)
+        SalesMan_MasterTableAdapter.Fill(DrateNex_OfficeDataSet.SalesMan_Master, _CompanyCode)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        AddNewRow(GridView1, 300)
+    End Sub
+
+    Private Sub GridView1_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView1.InitNewRow
+        ' This table keeps the company in Company_ID, which AddNewRow does not fill.
+        GridView1.SetRowCellValue(e.RowHandle, "Company_ID", _CompanyCode)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+        EditRow(GridView1, 300)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+        GridView1.DeleteSelectedRows()
+    End Sub
+
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
+        Try
+            Validate()
+            SalesMan_MasterBindingSource.EndEdit()
+            SalesMan_MasterTableAdapter.Update(DrateNex_OfficeDataSet.SalesMan_Master)
+            Close()
+        Catch ex As Exception
+            Msg(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub SalesMan_Master_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+        If e.Control AndAlso e.KeyCode = Keys.S Then
+            SimpleButton4_Click(Nothing, Nothing)
+        ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            Close()
+        ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
+            SimpleButton1_Click(Nothing, Nothing)
+        ElseIf e.Control AndAlso e.KeyCode = Keys.E Then
+            SimpleButton3_Click(Nothing, Nothing)
+        ElseIf e.Control AndAlso e.KeyCode = Keys.D Then
+            SimpleButton2_Click(Nothing, Nothing)
+        End If
+    End Sub
+End Class
