@@ -74,7 +74,7 @@ Public Class FrmQuickBusinessSave
     End Sub
 
     Private Sub MobileTextEdit_EditValueChanged(sender As Object, e As EventArgs) Handles MobileTextEdit.EditValueChanged
-        If Mask(MobileTextEdit, 1) = False Then Exit Sub
+        Mask(MobileTextEdit, 1)
         Try
             Dim dDataContext As New DataClasses1DataContext
             Dim linqBusiness As linqBusiness
