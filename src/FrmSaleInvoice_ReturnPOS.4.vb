@@ -219,4 +219,11 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
     End Sub
 
+    ' Leaving the grid commits the line being edited, as the sibling return forms do, so the totals
+    ' follow it.
+    Private Sub calculateRoundof()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class
