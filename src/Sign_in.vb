@@ -40,7 +40,7 @@ Public Class Sign_in
                              dlg = (From i In db.Logintables Where i.UserName = TextEdit1.Text And i.UserPassword = TextEdit2.Text And i.IsPOS = True).FirstOrDefault
                              Dim BillingCounter As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
                              If Not System.IO.File.Exists(BillingCounter) Then
-                                 MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                 Invoke(Sub() NoCounter())
                                  Exit Sub
                              End If
 
@@ -48,35 +48,35 @@ Public Class Sign_in
                                  Using reader As System.IO.TextReader = New System.IO.StreamReader(BillingCounter)
                                      Dim line1 = reader.ReadLine()
                                      If line1 = "" Then
-                                         MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                         Invoke(Sub() NoCounter())
                                          Exit Sub
                                      Else
                                          GblCounterName = line1
                                      End If
                                  End Using
                              Else
-                                 MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                 Invoke(Sub() NoCounter())
                                  Exit Sub
                              End If
                          ElseIf ManagementState = "M" Then
                              dlg = (From i In db.Logintables Where i.UserName = TextEdit1.Text And i.UserPassword = TextEdit2.Text And i.ISManager = True).FirstOrDefault
                              Dim BillingCounter As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
                              If Not System.IO.File.Exists(BillingCounter) Then
-                                 MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                 Invoke(Sub() NoCounter())
                                  Exit Sub
                              End If
                              If System.IO.File.Exists(BillingCounter) Then
                                  Using reader As System.IO.TextReader = New System.IO.StreamReader(BillingCounter)
                                      Dim line1 = reader.ReadLine()
                                      If line1 = "" Then
-                                         MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                         Invoke(Sub() NoCounter())
                                          Exit Sub
                                      Else
                                          GblCounterName = line1
                                      End If
                                  End Using
                              Else
-                                 MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+                                 Invoke(Sub() NoCounter())
                                  Exit Sub
                              End If
                          ElseIf ManagementState = "A" Then
@@ -137,6 +137,16 @@ Public Class Sign_in
                          End Try
                      End If
                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Without a counter name (BillingCounter.txt) a POS or management sign-in cannot go on: say so and
+    ''' let the user try again.
+    ''' </summary>
+    Private Sub NoCounter()
+        MessageBox.Show("Please concact to Admin and Not Found Counter Name...!!!")
+        SimpleButton2.Enabled = True
+        ProgressPanel1.Visible = False
     End Sub
 
     Private Sub TextEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit1.EditValueChanged

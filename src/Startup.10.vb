@@ -256,6 +256,14 @@ Partial Public Class Startup
             If th IsNot Nothing Then
                 th.Abort()
             End If
+            ' Under Mono the quit message that Application.Exit posts after disposing this window is
+            ' dropped and the process stays in its message loop, so the program ends once its main
+            ' window has closed: from a timer tick, outside the lock Application.Exit holds here.
+            If My.Application.ApplicationContext.MainForm Is Me Then
+                Dim quit As New System.Windows.Forms.Timer With {.Interval = 1}
+                AddHandler quit.Tick, Sub() Environment.Exit(0)
+                quit.Start()
+            End If
         Catch ex1 As System.Threading.ThreadAbortException
 
         Catch ex As Exception
