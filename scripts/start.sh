@@ -9,7 +9,7 @@ dotnet build src/JalteNix.vbproj --artifacts-path "$art" -nologo -clp:ErrorsOnly
 out="$art/bin/JalteNix/debug"
 bash scripts/winpaths.sh "$out"
 bash stubs/SqlServer/start.sh 14330 "$art/data"
-trap 'bash stubs/SqlServer/stop.sh "$art/data"' EXIT
+trap 'bash "$root/stubs/SqlServer/stop.sh" "$art/data"' EXIT
 cd "$out"
 if [ -n "${DISPLAY:-}" ]; then
   mono JalteNix.exe

@@ -9,7 +9,7 @@ out="$art/bin/JalteNix.Tests/debug"
 bash scripts/winpaths.sh "$out"
 data=$(mktemp -d)
 bash stubs/SqlServer/start.sh 14331 "$data"
-trap 'bash stubs/SqlServer/stop.sh "$data"' EXIT
+trap 'bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 cd "$out"
 set +e
