@@ -505,10 +505,10 @@ Public Class DeliveryChallan
                         ' The stream is rewound so the notify form reads the PDF from its first
                         ' byte. Without this its position would be at the end of the written data.
                         x1.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, x1), False)
+                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, x1, "Delivery_Challan"), False)
 
                     Case JalteNix.Reporting.SMS
-                        Child(New frmsaleinvoicenotify(id, NotifyMode.SMS, Nothing), False)
+                        Child(New frmsaleinvoicenotify(id, NotifyMode.SMS, Nothing, "Delivery_Challan"), False)
 
                     Case JalteNix.Reporting.CSV
                         ' The suggested file name is the short date in the current culture

@@ -69,7 +69,7 @@ Partial Public Class FrmNewPurchase_Order
         ' Saving happens only after the duplicate check and the validation provider both pass.
         If DxValidationProvider1.Validate = True Then
             WaitStart()
-            save()
+            save("")
             WaitStop()
         End If
     End Sub
@@ -174,4 +174,10 @@ Partial Public Class FrmNewPurchase_Order
 #End Region
 
 
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub ur()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class

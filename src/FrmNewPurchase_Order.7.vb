@@ -149,7 +149,6 @@ Partial Public Class FrmNewPurchase_Order
                         ' Every scan adds a new row, so scanning the same item twice gives two
                         ' lines rather than a higher quantity.
                         GridView1.AddNewRow()
-                        changerowvalues = 0
                         SetRowValue(GridView1, colItem, _itemPrice.id)
                         SetRowValue(GridView1, colType, _itemPrice.Type)
                         Try

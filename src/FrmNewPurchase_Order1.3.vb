@@ -176,4 +176,10 @@ Partial Public Class FrmNewPurchase_Order1
 
     End Sub
 
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub up()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class

@@ -505,10 +505,10 @@ Partial Public Class FrmQuotation
 
                         ' The stream is handed over open and is not disposed here; the notify form
                         ' receives it as is.
-                        Child(New frmsaleinvoicenotify(ID, NotifyMode.Email, memoryStream), False)
+                        Child(New frmsaleinvoicenotify(ID, NotifyMode.Email, memoryStream, "Quotation"), False)
                     Case JalteNix.Reporting.SMS
 
-                        Child(New frmsaleinvoicenotify(ID, NotifyMode.SMS, Nothing), False)
+                        Child(New frmsaleinvoicenotify(ID, NotifyMode.SMS, Nothing, "Quotation"), False)
                     Case JalteNix.Reporting.CSV
                         Dim SAVEFILELOC As Object = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
                         report.ExportToCsv(SAVEFILELOC)

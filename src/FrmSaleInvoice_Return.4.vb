@@ -247,4 +247,10 @@ Partial Public Class FrmSaleInvoice_Return
             LayoutControlItem7.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
         End If
     End Sub
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub yu()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class FrmSaleInvoice_Return
 
     Public Class DeletedList
         Public Property ItemID As Integer
-        Public Property ItemQuantity As Integer
+        Public Property ItemQuantity As Double
         Public Property InvoicrID As Integer
     End Class
 

@@ -115,10 +115,8 @@ Partial Public Class FrmSaleInvoice_Return1
                         If GridView1.GetRowCellValue(rowIndex, colQuantity) < GridView1.GetRowCellValue(rowIndex, colLastQuantity) Then
                             .Type = "Sale Item Returned Edit"
                             .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)))).ToString & "Item Returned From Edit"
-                            ' Both values are converted to Int32 here, so fractional quantities
-                            ' and balances are rounded to whole numbers, unlike the Double maths
-                            ' used elsewhere. Example: last 5, now 3, available 40 gives 38.
-                            .Available = Convert.ToInt32(available) - Convert.ToInt32(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
+                            ' Example: last 5, now 3, available 40 gives 38.
+                            .Available = Convert.ToDouble(available) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         Else
@@ -126,9 +124,9 @@ Partial Public Class FrmSaleInvoice_Return1
                             ' The quantity went up, so the increase is recorded as Sold and added
                             ' to available. Example: last 3, now 5, available 40 gives Sold 2 and
                             ' available 42.
-                            .Sold = Convert.ToInt32(Convert.ToDouble((GridView1.GetRowCellValue(rowIndex, colQuantity))) - Convert.ToInt32(GridView1.GetRowCellValue(rowIndex, colLastQuantity)))
+                            .Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity))
                             .Note = "<color=gray>" & iitem.Sold.ToString & " Item sale Returned from Edit"
-                            .Available = Convert.ToInt32(available) + Convert.ToInt32(iitem.Sold)
+                            .Available = Convert.ToDouble(available) + iitem.Sold
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
 

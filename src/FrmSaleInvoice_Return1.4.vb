@@ -227,7 +227,7 @@ Partial Public Class FrmSaleInvoice_Return1
         End If
 
 
-        Dim iDeleted As New DeletedList With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = InvoiceCode}
+        Dim iDeleted As New DeletedList With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .InvoicrID = InvoiceCode}
         If Not iDeleted.InvoicrID = 0 Then
             iDeletedDictionary.Add(iDeleted)
         End If
@@ -251,4 +251,10 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
         Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub yk()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class

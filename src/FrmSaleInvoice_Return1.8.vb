@@ -7,7 +7,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
     Class DeletedList
         Public Property ItemID As Integer
-        Public Property ItemQuantity As Integer
+        Public Property ItemQuantity As Double
         Public Property InvoicrID As Integer
     End Class
 

@@ -288,4 +288,10 @@ Partial Public Class Frm_DeliveryChallan1
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
         Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub ym()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
+    End Sub
 End Class

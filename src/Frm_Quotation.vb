@@ -53,11 +53,7 @@ Partial Public Class Frm_Quotation
     ''' Until it is assigned, this field holds the Mode member whose underlying value is 0.
     ''' </summary>
     Dim globamode As Mode
-    ''' <summary>
-    ''' Only the interface type is declared here, so the list is Nothing until a concrete instance
-    ''' is assigned. Calling Add or Count before that throws NullReferenceException.
-    ''' </summary>
-    Dim iDeletedDictionary As IList(Of DeletedList)
+    Dim iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)
 
 #End Region
 

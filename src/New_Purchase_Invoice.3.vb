@@ -73,7 +73,7 @@ Partial Public Class New_Purchase_Invoice
             Dim qty As Double = iDeletedRow.ItemQuantity
             ' Items with no stock ledger row are skipped, since there is no Available value to
             ' build on.
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(box) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(box) Order By i.id Descending Select i).FirstOrDefault
             If Not vtblinventoryledger Is Nothing Then
                 Dim Available As Double = vtblinventoryledger.Available
                 Dim newtblinventoryledger As tblinventoryledger = New tblinventoryledger()
@@ -97,7 +97,7 @@ Partial Public Class New_Purchase_Invoice
         For intRow As Integer = 0 To GridView1.DataRowCount - 1 Step 1
             Dim boy As Integer = GridView1.GetRowCellValue(intRow, colItem)
             Dim qty As Double = GridView1.GetRowCellValue(intRow, colQuantity)
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boy) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boy) Order By i.id Descending Select i).FirstOrDefault
             ' A DBNull LastQuantity is compared as -1, so rows added during editing always post.
             ' Rows whose quantity is unchanged post nothing.
             If Not vtblinventoryledger Is Nothing And GridView1.GetRowCellValue(intRow, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(intRow, colLastQuantity)), -1, GridView1.GetRowCellValue(intRow, colLastQuantity)) Then
@@ -156,7 +156,7 @@ Partial Public Class New_Purchase_Invoice
         For intRow As Integer = 0 To GridView1.DataRowCount - 1 Step 1
             Dim boz As Integer = GridView1.GetRowCellValue(intRow, colItem)
             Dim qty As Double = GridView1.GetRowCellValue(intRow, colQuantity)
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boz) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boz) Order By i.id Descending Select i).FirstOrDefault
             If Not vtblinventoryledger Is Nothing Then
                 Dim Available As Double = vtblinventoryledger.Available
                 Dim newtblinventoryledger As tblinventoryledger = New tblinventoryledger()
@@ -222,5 +222,11 @@ Partial Public Class New_Purchase_Invoice
     End Sub
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Msg(BarButtonItem4.Tag)
+    End Sub
+    ' Commits the line being edited when focus leaves the item grid (as Frm_DeliveryChallan.ys).
+    Private Sub we()
+        GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+        GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        GridView1.UpdateCurrentRow()
     End Sub
 End Class

@@ -46,7 +46,7 @@ Partial Public Class New_Purchase_Invoice1
             WaitStart()
             saveinventory()
             Linq_Management_ForNew()
-            save()
+            save("")
             WaitStop()
         End If
     End Sub

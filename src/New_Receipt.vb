@@ -36,9 +36,10 @@ Public Class New_Receipt
                 ' The stored amount is kept so edit mode can post only the difference, and delete
                 ' mode can reverse it.
                 OldValue = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Amount")
-                ' Delete mode saves from inside the constructor, so the receipt is removed and
-                ' reversed without the user touching the form.
-                SimpleButton1_Click(Nothing, Nothing)
+                ' Delete mode saves as soon as the form is shown (closing it inside the constructor
+                ' would dispose it before Child shows it), so the receipt is removed and reversed
+                ' without the user touching the form.
+                AddHandler Me.Shown, Sub() SimpleButton1_Click(Nothing, Nothing)
             Case Mode.EditRow
                 ' Business, bank and the bank checkbox are locked so an edit adjusts the same
                 ' accounts the receipt was first posted to.

@@ -154,7 +154,7 @@ Partial Public Class New_Sale_Invoice
 
     Public Class DeletedList
         Public Property ItemID As Integer
-        Public Property ItemQuantity As Integer
+        Public Property ItemQuantity As Double
         Public Property InvoicrID As Integer
     End Class
 

@@ -70,7 +70,7 @@ Partial Public Class New_Sale_Invoice
 
             Linq_Management_ForNew()
 
-            save()
+            save("")
 
             WaitStop()
 

@@ -42,7 +42,7 @@ Partial Public Class New_Sale_Invoice1
     End Sub
     Public Class DeletedList
         Public Property ItemID As Integer
-        Public Property ItemQuantity As Integer
+        Public Property ItemQuantity As Double
         Public Property InvoicrID As Integer
     End Class
 End Class

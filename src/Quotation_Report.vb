@@ -57,6 +57,7 @@ Partial Public Class Quotation_Report
 
     Public Sub New(ByVal id As Integer)
         InitializeComponent()
+        SqlDataSource1.Queries(0).Parameters(0).Value = id
     End Sub
 
     Private Sub XrLabel55_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles XrLabel55.PrintOnPage
@@ -122,7 +123,7 @@ Partial Public Class Quotation_Report
         Try
             ' Only ItemRate is rounded to a whole number before charting; Convert.ToInt32 rounds
             ' halves to even, so 2.5 becomes 2 and 3.5 becomes 4.
-            XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("ItemRate", {Convert.ToInt32(ItemRate)}))
+            XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("ItemRate", New Double() {Convert.ToInt32(ItemRate)}))
             XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("Taxable", {Taxable}))
             XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("Discount", {Discount}))
             XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("CGST", {CGST}))

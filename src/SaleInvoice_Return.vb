@@ -353,9 +353,9 @@ Public Class SaleInvoice_Return
                         ' ExportToPdf leaves the stream positioned at its end. Rewinding lets the
                         ' notify form read the PDF from the first byte.
                         memoryStream.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.Email, memoryStream), False)
+                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.Email, memoryStream, "Sale_Invoice_Return"), False)
                     Case JalteNix.Reporting.SMS
-                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.SMS, Nothing), False)
+                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.SMS, Nothing, "Sale_Invoice_Return"), False)
 
                     Case JalteNix.Reporting.CSV
                         Dim exportFile = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString + JalteNix.Reporting.CSV.ToString)

@@ -255,7 +255,6 @@ Partial Public Class Sale_Report
 
 
     Private Sub XrLabel31_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles XrLabel31.PrintOnPage
-        GlobalModule.Msg(XrLabel3.Text)
         ' Only an exact, case-sensitive "Business" gives B2B. Any other text, including empty,
         ' gives B2C.
         If XrLabel3.Text = "Business" Then

@@ -602,7 +602,13 @@ Public Class frmExpanses
     ''' </summary>
     Private Sub EditExpense()
         If checkrowreductionandgeteditrecordid() <> False Then
-            Child(New New_Purchase_Invoice(Mode.EditRow), True)
+            ' A purchase payment is edited through the purchase invoice it pays (tblExpenses.InvoiceID).
+            Using cn As New SqlClient.SqlConnection(My.Settings.DrateNex_OfficeConnectionString), cmd As New SqlClient.SqlCommand("SELECT [InvoiceID] FROM [tblExpenses] WHERE [id] = @id", cn)
+                cmd.Parameters.AddWithValue("@id", EditRecordID)
+                cn.Open()
+                EditRecordID = Val(Convert.ToString(cmd.ExecuteScalar()))
+            End Using
+            If EditRecordID > 0 Then Child(New New_Purchase_Invoice(Mode.EditRow), True) Else Msg("W:Only a payment against a purchase invoice can be edited.")
         End If
 
     End Sub

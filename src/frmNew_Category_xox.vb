@@ -47,10 +47,12 @@ Public Class frmNew_Category_xox
                 TblExpensesCategoryxoxoTableAdapter.FillBy(DatasetExtra.tblExpensesCategoryxoxo, EditRecordInvoiceID, _CompanyCode)
             Case Mode.DeleteRow
                 TblExpensesCategoryxoxoTableAdapter.FillBy(DatasetExtra.tblExpensesCategoryxoxo, EditRecordInvoiceID, _CompanyCode)
-                For i = 0 To GridView1.DataRowCount - 1
-                    GridView1.DeleteRow(i)
-                    SimpleButton1.PerformClick()
+                ' Every row of the category is deleted and saved at once; the form closes as it shows.
+                For Each row As DataRow In DatasetExtra.tblExpensesCategoryxoxo.Select()
+                    row.Delete()
                 Next
+                TblExpensesCategoryxoxoTableAdapter.Update(DatasetExtra.tblExpensesCategoryxoxo)
+                AddHandler Me.Shown, Sub() Me.Close()
         End Select
     End Sub
 

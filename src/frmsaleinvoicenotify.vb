@@ -55,9 +55,22 @@ Public Class frmsaleinvoicenotify
         End Try
     End Sub
 
-    Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream)
+    Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream, Optional document As String = "Sale Invoice")
         ' This call is required by the designer.
         InitializeComponent()
+        ' A quotation, challan or return is read from its own table under the invoice's name, its
+        ' number and date standing in the invoice's columns, so the template's tags still match.
+        Dim doc As DevExpress.DataAccess.Sql.SelectQuery = SQLExpenses.Queries(0)
+        doc.Tables(0).Alias = doc.Tables(0).Name
+        doc.Tables(0).Name = document
+        Dim prefix As String = If(document = "Quotation", "Quotation", If(document = "Delivery_Challan", "Challan", "Invoice"))
+        For Each c In doc.Columns
+            Dim col = TryCast(c.Expression, DevExpress.DataAccess.Sql.ColumnExpression)
+            If col IsNot Nothing AndAlso col.Table Is doc.Tables(0) AndAlso col.ColumnName.StartsWith("Invoice ") Then
+                c.Alias = col.ColumnName
+                col.ColumnName = col.ColumnName.Replace("Invoice", prefix)
+            End If
+        Next
         ' Add any initialization after the InitializeComponent() call.
         SQLExpenses.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.Settings.DrateNex_OfficeConnectionString
         ' Parameter 0 is the invoice id filter, and Fill must run here so the grid row exists
