@@ -1,14 +1,16 @@
 #!/usr/bin/env bash
 # Builds everything and runs the tests under Mono, against the database stand-in started (and stopped) here.
+# ARTIFACTS (build folder) and TEST_DB_PORT (default 14331) may be set to run beside another build.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 root=$(pwd)
-art="$root/artifacts"
+art="${ARTIFACTS:-$root/artifacts}"
+export TEST_DB_PORT="${TEST_DB_PORT:-14331}"
 dotnet build tests/JalteNix.Tests/JalteNix.Tests.vbproj --artifacts-path "$art" -nologo -clp:ErrorsOnly
 out="$art/bin/JalteNix.Tests/debug"
 bash scripts/winpaths.sh "$out"
 data=$(mktemp -d)
-bash stubs/SqlServer/start.sh 14331 "$data"
+bash stubs/SqlServer/start.sh "$TEST_DB_PORT" "$data"
 trap 'bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 cd "$out"
