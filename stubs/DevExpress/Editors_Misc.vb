@@ -1,0 +1,763 @@
+' Stand-in for DevExpress.XtraEditors (not available here): forms, labels, buttons, panels, lists and message boxes on Windows Forms.
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+
+Namespace DevExpress.XtraEditors
+    Public Enum LabelAutoSizeMode
+        [Default]
+        None
+        Horizontal
+        Vertical
+    End Enum
+    Public Enum SplitFixedPanel
+        None
+        Panel1
+        Panel2
+    End Enum
+    Public Enum SplitPanelVisibility
+        Both
+        Panel1
+        Panel2
+    End Enum
+    Public Enum DropDownArrowStyle
+        [Default]
+        SplitButton
+        Show
+        Hide
+    End Enum
+    Public Enum FormBorderEffect
+        [Default]
+        None
+        Shadow
+        Glow
+    End Enum
+    Public Enum LineOrientation
+        [Default]
+        Horizontal
+        Vertical
+    End Enum
+
+    ' Appearance of a control; designers call BeginInit/EndInit on it.
+    Public Class ControlAppearance
+        Inherits AppearanceObject
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class ImageOptions
+        Friend Owner As Control
+        Private _image As Image
+        Public Property Image As Image
+            Get
+                Return _image
+            End Get
+            Set(value As Image)
+                _image = value
+                Dim b = TryCast(Owner, ButtonBase)
+                If b IsNot Nothing Then b.Image = value
+            End Set
+        End Property
+        Public Property ImageIndex As Integer = -1
+        Public Property ImageList As Object
+        Public Property ImageUri As Object
+        Public Property SvgImage As Object
+        Public Property SvgImageSize As Size
+        Public Property Location As ImageLocation
+        Public Property ImageToTextAlignment As ImageAlignToText
+        Public Property ImageToTextIndent As Integer
+        Public Property Alignment As ContentAlignment
+        Public Property AllowGlyphSkinning As DefaultBoolean
+        Public Property SvgImageColorizationMode As Object
+    End Class
+
+    Public Class XtraForm
+        Inherits Form
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property IconOptions As New FormIconOptions
+        Public Property FormBorderEffect As FormBorderEffect
+        Public Property AllowFormSkin As Boolean = True
+        Public Property ShowMdiChildCaptionInParentTitle As Boolean
+        Public Property HtmlText As String
+        Public Property InactiveGlowColor As Color
+        Public Property ActiveGlowColor As Color
+        Public Property CloseBox As Boolean = True
+    End Class
+
+    Public Class FormIconOptions
+        Public Property Icon As Icon
+        Public Property Image As Image
+        Public Property SvgImage As Object
+        Public Property ShowIcon As Boolean = True
+    End Class
+
+    Public Class XtraUserControl
+        Inherits UserControl
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property Appearance As New ControlAppearance
+    End Class
+
+    Public Class LabelControl
+        Inherits Label
+        Public Sub New()
+            AutoSize = True
+            ImageOptions.Owner = Me
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property AppearanceHovered As New ControlAppearance
+        Public ReadOnly Property AppearanceDisabled As New ControlAppearance
+        Public ReadOnly Property AppearancePressed As New ControlAppearance
+        Public ReadOnly Property ImageOptions As New ImageOptions
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property ImageAlignToText As ImageAlignToText
+        Public Property AllowHtmlString As Boolean
+        Public Property AllowGlyphSkinning As DefaultBoolean
+        Public Property StyleController As Object
+        Public Property ShowLineShadow As Boolean
+        Public Property LineVisible As Boolean
+        Public Property LineOrientation As LabelLineOrientation
+        Public Property LineLocation As Object
+        Public Property LineStyle As Drawing2D.DashStyle
+        Public Property ToolTip As String
+        Public Property SuperTip As SuperToolTip
+        Public Property IndentBetweenImageAndText As Integer
+        Private _autoSizeMode As LabelAutoSizeMode
+        Public Shadows Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _autoSizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                _autoSizeMode = value
+                AutoSize = value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal
+                If value = LabelAutoSizeMode.Vertical Then AutoSize = False
+            End Set
+        End Property
+        Public Property Image As Image
+            Get
+                Return MyBase.Image
+            End Get
+            Set(value As Image)
+                MyBase.Image = value
+            End Set
+        End Property
+    End Class
+
+    Public Enum LabelLineOrientation
+        [Default]
+        Horizontal
+        Vertical
+    End Enum
+
+    Public Class HyperlinkLabelControl
+        Inherits LinkLabel
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property AppearanceHovered As New ControlAppearance
+        Public ReadOnly Property AppearanceDisabled As New ControlAppearance
+        Public ReadOnly Property AppearancePressed As New ControlAppearance
+        Public Property AllowHtmlString As Boolean
+        Public Property AutoSizeMode As LabelAutoSizeMode
+        Public Event HyperlinkClick As EventHandler
+        Protected Overrides Sub OnLinkClicked(e As LinkLabelLinkClickedEventArgs)
+            MyBase.OnLinkClicked(e)
+            RaiseEvent HyperlinkClick(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    Public Enum ButtonStyles
+        [Default]
+        Simple
+        Flat
+        HotFlat
+        UltraFlat
+        Style3D
+        Office2003
+        NoBorder
+    End Enum
+    Public Enum PaintStyles
+        [Default]
+        Light
+    End Enum
+
+    Public Class BaseButton
+        Inherits Button
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Public Sub New()
+            ImageOptions.Owner = Me
+            TextImageRelation = TextImageRelation.ImageBeforeText
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property AppearanceHovered As New ControlAppearance
+        Public ReadOnly Property AppearancePressed As New ControlAppearance
+        Public ReadOnly Property AppearanceDisabled As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property ImageOptions As New ImageOptions
+        Public Property ButtonStyle As BorderStyles
+        Public Property PaintStyle As PaintStyles
+        Public Property AllowFocus As Boolean = True
+        Public Property AllowHtmlDraw As DefaultBoolean
+        Public Property AllowGlyphSkinning As DefaultBoolean
+        Public Property AutoWidthInLayoutControl As Boolean
+        Public Property StyleController As Object
+        Public Property ImageToTextAlignment As ImageAlignToText
+        Public Property ImageToTextIndent As Integer
+        Public Property ImageLocation As ImageLocation
+        Public Property ToolTip As String
+        Public Property ToolTipTitle As String
+        Public Property SuperTip As SuperToolTip
+        Public Property ShowFocusRectangle As DefaultBoolean
+        Public Property AllowTextAntialiasing As Boolean
+        Public Property MenuManager As Object
+        Public Shadows Property Image As Image
+            Get
+                Return ImageOptions.Image
+            End Get
+            Set(value As Image)
+                ImageOptions.Image = value
+            End Set
+        End Property
+        Public Property ImageIndex As Integer = -1
+        Public Property ImageList As Object
+        Public Property ImageAlignment As ContentAlignment
+        Public Property SvgImage As Object
+    End Class
+
+    Public Class SimpleButton
+        Inherits BaseButton
+    End Class
+
+    ' A button that opens DropDownControl (a popup menu or a context menu) from its arrow.
+    Public Class DropDownButton
+        Inherits BaseButton
+        Public Property DropDownControl As Object
+        Public Property DropDownArrowStyle As DropDownArrowStyle
+        Public Property ActAsDropDown As Boolean
+        Public ReadOnly Property AppearanceDropDown As New ControlAppearance
+        Public ReadOnly Property AppearanceDropDownHovered As New ControlAppearance
+        Public ReadOnly Property AppearanceDropDownPressed As New ControlAppearance
+        Public ReadOnly Property AppearanceDropDownDisabled As New ControlAppearance
+        Public Event ArrowButtonClick As EventHandler
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If ActAsDropDown OrElse PointToClient(Cursor.Position).X > Width - 18 AndAlso DropDownArrowStyle <> DropDownArrowStyle.Hide Then
+                RaiseEvent ArrowButtonClick(Me, EventArgs.Empty)
+                ShowDropDown()
+                If ActAsDropDown Then Return
+            End If
+            MyBase.OnClick(e)
+        End Sub
+        Public Sub ShowDropDown()
+            Dim dd = DropDownControl
+            If dd Is Nothing Then Return
+            Dim pt = PointToScreen(New Point(0, Height))
+            If TypeOf dd Is ContextMenuStrip Then
+                CType(dd, ContextMenuStrip).Show(pt)
+            Else
+                Try
+                    dd.ShowPopup(pt)
+                Catch ex As MissingMemberException
+                End Try
+            End If
+        End Sub
+        Public Sub HideDropDown()
+            Dim dd = DropDownControl
+            If TypeOf dd Is ContextMenuStrip Then
+                CType(dd, ContextMenuStrip).Close()
+            ElseIf dd IsNot Nothing Then
+                Try
+                    dd.HidePopup()
+                Catch ex As MissingMemberException
+                End Try
+            End If
+        End Sub
+    End Class
+
+    Public Class CheckButton
+        Inherits BaseButton
+        Private _checked As Boolean
+        Public Property GroupIndex As Integer = -1
+        Public Property AllowAllUnchecked As Boolean = True
+        Public Property Checked As Boolean
+            Get
+                Return _checked
+            End Get
+            Set(value As Boolean)
+                If _checked = value Then Return
+                _checked = value
+                FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
+                If value AndAlso GroupIndex >= 0 AndAlso Parent IsNot Nothing Then
+                    For Each b In Parent.Controls.OfType(Of CheckButton)()
+                        If b IsNot Me AndAlso b.GroupIndex = GroupIndex Then b.Checked = False
+                    Next
+                End If
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Event CheckedChanged As EventHandler
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If Not (Checked AndAlso GroupIndex >= 0 AndAlso Not AllowAllUnchecked) Then Checked = Not Checked
+            MyBase.OnClick(e)
+        End Sub
+    End Class
+
+    Public Class PanelControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Shadows Property BorderStyle As BorderStyles
+        Public Property ContentImage As Image
+        Public Property ContentImageAlignment As ContentAlignment
+        Public Property AllowTouchScroll As Boolean
+        Public Property ShowCaption As Boolean
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class GroupControl
+        Inherits PanelControl
+        Public Sub New()
+            Padding = New Padding(2, 22, 2, 2)
+        End Sub
+        Public ReadOnly Property AppearanceCaption As New ControlAppearance
+        Public Property CaptionLocation As Object
+        Public Property CaptionImage As Image
+        Public Property ShowCaption As Boolean = True
+        Public Property GroupStyle As Object
+        Public ReadOnly Property CustomHeaderButtons As New ArrayList
+        Public Event CustomButtonClick As EventHandler
+        <Browsable(True), EditorBrowsable(EditorBrowsableState.Always), DesignerSerializationVisibility(DesignerSerializationVisibility.Visible)>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                Invalidate()
+            End Set
+        End Property
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If ShowCaption Then
+                e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, Width - 1, Height - 1)
+                e.Graphics.DrawLine(SystemPens.ControlDark, 0, 20, Width, 20)
+                TextRenderer.DrawText(e.Graphics, Text, Font, New Point(4, 3), ForeColor)
+            End If
+        End Sub
+    End Class
+
+    Public Class SplitGroupPanel
+        Inherits Panel
+        Public Property ShowCaption As Boolean
+        Public ReadOnly Property Appearance As New ControlAppearance
+        <Browsable(True), EditorBrowsable(EditorBrowsableState.Always)>
+        Public Overrides Property Text As String
+    End Class
+
+    ' Two panels with a movable splitter (SplitContainer); Horizontal puts them side by side.
+    Public Class SplitContainerControl
+        Inherits SplitContainer
+        Implements ISupportInitialize
+        Public Sub BeginInitSplit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInitSplit() Implements ISupportInitialize.EndInit
+        End Sub
+        Private _fixed As SplitFixedPanel = SplitFixedPanel.Panel1
+        Private _visibility As SplitPanelVisibility
+        Public Sub New()
+            Orientation = Orientation.Vertical
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property ShowCaption As Boolean
+        Public Property Horizontal As Boolean
+            Get
+                Return Orientation = Orientation.Vertical
+            End Get
+            Set(value As Boolean)
+                Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
+            End Set
+        End Property
+        Public Property SplitterPosition As Integer
+            Get
+                Return If(_fixed = SplitFixedPanel.Panel2, If(Horizontal, Width, Height) - SplitterDistance - SplitterWidth, SplitterDistance)
+            End Get
+            Set(value As Integer)
+                Try
+                    If _fixed = SplitFixedPanel.Panel2 Then
+                        SplitterDistance = Math.Max(0, If(Horizontal, Width, Height) - value - SplitterWidth)
+                    Else
+                        SplitterDistance = Math.Max(0, value)
+                    End If
+                Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidOperationException
+                End Try
+            End Set
+        End Property
+        Public Shadows Property FixedPanel As SplitFixedPanel
+            Get
+                Return _fixed
+            End Get
+            Set(value As SplitFixedPanel)
+                _fixed = value
+                MyBase.FixedPanel = CType(CInt(value), System.Windows.Forms.FixedPanel)
+            End Set
+        End Property
+        Public Property PanelVisibility As SplitPanelVisibility
+            Get
+                Return _visibility
+            End Get
+            Set(value As SplitPanelVisibility)
+                _visibility = value
+                Panel1Collapsed = value = SplitPanelVisibility.Panel2
+                Panel2Collapsed = value = SplitPanelVisibility.Panel1
+            End Set
+        End Property
+        Public Property Collapsed As Boolean
+            Get
+                Return If(_fixed = SplitFixedPanel.Panel2, Panel2Collapsed, Panel1Collapsed)
+            End Get
+            Set(value As Boolean)
+                If _fixed = SplitFixedPanel.Panel2 Then Panel2Collapsed = value Else Panel1Collapsed = value
+            End Set
+        End Property
+        Public Property CollapsePanel As SplitCollapsePanel
+        Public Property AlwaysScrollActiveControlIntoView As Boolean
+        Public Sub SwapPanels()
+        End Sub
+    End Class
+
+    Public Enum SplitCollapsePanel
+        None
+        Panel1
+        Panel2
+    End Enum
+
+    Public Class SeparatorControl
+        Inherits Control
+        Implements ISupportInitialize
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property LineColor As Color = Color.Silver
+        Public Property LineThickness As Integer = 1
+        Public Property LineStyle As Drawing2D.DashStyle
+        Public Property LineOrientation As Orientation = Orientation.Horizontal
+        Public Property LineAlignment As Alignment
+        Public Property AutoSizeMode As Boolean
+        Public Property BackColor2 As Color
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r = DisplayRectangle
+            Using p As New Pen(If(LineColor.IsEmpty, Color.Silver, LineColor), Math.Max(1, LineThickness))
+                If LineOrientation = Orientation.Vertical Then
+                    e.Graphics.DrawLine(p, r.Left + r.Width \ 2, r.Top, r.Left + r.Width \ 2, r.Bottom)
+                Else
+                    e.Graphics.DrawLine(p, r.Left, r.Top + r.Height \ 2, r.Right, r.Top + r.Height \ 2)
+                End If
+            End Using
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class XtraScrollableControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Public Sub New()
+            AutoScroll = True
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property AllowTouchScroll As Boolean
+        Public Property FireScrollEventOnMouseWheel As Boolean
+    End Class
+
+    Public Class BaseListBoxControl
+        Inherits ListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property BorderStyle As BorderStyles
+        Public Property HotTrackItems As Boolean
+        Public Property AllowHtmlDraw As DefaultBoolean
+        Public Property StyleController As Object
+        Public ReadOnly Property ContextButtons As New List(Of ContextItem)
+        Public Event ContextButtonClick As ContextItemClickEventHandler
+        ' The context buttons are offered on the item's right-click menu.
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If e.Button <> MouseButtons.Right OrElse ContextButtons.Count = 0 Then Return
+            Dim i = IndexFromPoint(e.Location)
+            If i < 0 Then Return
+            SelectedIndex = i
+            Dim menu As New ContextMenuStrip()
+            For Each b In ContextButtons
+                Dim item = b
+                menu.Items.Add(If(String.IsNullOrEmpty(b.Caption), b.Name, b.Caption), b.Glyph, Sub() RaiseEvent ContextButtonClick(Me, New ContextItemClickEventArgs(item, Items(i), GetItemRectangle(i))))
+            Next
+            menu.Show(Me, e.Location)
+        End Sub
+    End Class
+
+    Public Class ListBoxControl
+        Inherits BaseListBoxControl
+    End Class
+
+    Public Class CheckedListBoxControl
+        Inherits CheckedListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Public Sub New()
+            CheckOnClick = True
+            AddHandler Items.CollectionChanged, Sub() Refill()
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Shadows ReadOnly Property Items As New CheckedListBoxItemCollection
+        Public Property CheckStyle As CheckStyles
+        Public Property CheckMode As Object
+        Private _filling As Boolean
+        Private Sub Refill()
+            _filling = True
+            MyBase.Items.Clear()
+            For Each it As CheckedListBoxItem In Items
+                MyBase.Items.Add(it, it.CheckState)
+            Next
+            _filling = False
+        End Sub
+        Protected Overrides Sub OnItemCheck(ice As System.Windows.Forms.ItemCheckEventArgs)
+            MyBase.OnItemCheck(ice)
+            If Not _filling AndAlso ice.Index < Items.Count Then Items(ice.Index).CheckState = ice.NewValue
+        End Sub
+        Public Sub SetItemChecked(index As Integer, value As Boolean, Optional dummy As Boolean = False)
+            Items(index).CheckState = If(value, CheckState.Checked, CheckState.Unchecked)
+            MyBase.SetItemChecked(index, value)
+        End Sub
+        Public Sub CheckAll()
+            For i = 0 To Items.Count - 1
+                SetItemChecked(i, True)
+            Next
+        End Sub
+        Public Sub UnCheckAll()
+            For i = 0 To Items.Count - 1
+                SetItemChecked(i, False)
+            Next
+        End Sub
+    End Class
+
+    Public Class StyleController
+        Inherits Component
+        Implements ISupportInitialize
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+        Public ReadOnly Property Appearance As New ControlAppearance
+        Public ReadOnly Property AppearanceFocused As New ControlAppearance
+        Public ReadOnly Property AppearanceDisabled As New ControlAppearance
+        Public ReadOnly Property AppearanceReadOnly As New ControlAppearance
+        Public ReadOnly Property AppearanceDropDown As New ControlAppearance
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property BorderStyle As BorderStyles
+        Public Property ButtonsStyle As BorderStyles
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ' A search box; its Client (a grid) is filtered by whatever the owner does with the text.
+    Public Class SearchControl
+        Inherits ButtonEdit
+        Protected Overrides Function CreateProperties() As Repository.RepositoryItem
+            Return New Repository.RepositoryItemSearchControl()
+        End Function
+        Public Shadows ReadOnly Property Properties As Repository.RepositoryItemSearchControl
+            Get
+                Return CType(MyBase.Properties, Repository.RepositoryItemSearchControl)
+            End Get
+        End Property
+        Public Property Client As Object
+        Public Event SelectedIndexChanged As EventHandler
+    End Class
+
+    ' Shows its Text as the code of a bar code; the drawing is a plain label of the value.
+    Public Class BarCodeControl
+        Inherits Label
+        Public Property Symbology As Object
+        Public Property BorderStyle As BorderStyles
+        Public Property ShowText As Boolean = True
+        Public Property AutoModule As Boolean
+        Public Property [Module] As Double
+        Public Property HorizontalAlignment As Object
+        Public Property HorizontalTextAlignment As Object
+        Public Property VerticalAlignment As Object
+        Public Property VerticalTextAlignment As Object
+        Public Property BinaryData As Byte()
+        Public Property Appearance As New ControlAppearance
+    End Class
+
+    Public Class XtraMessageBox
+        Public Shared Property AllowHtmlText As Boolean
+        Public Shared Property AllowCustomLookAndFeel As Boolean
+        Public Shared Property SmartTextWrap As Boolean
+        Public Shared Function Show(text As String) As DialogResult
+            Return MessageBox.Show(text)
+        End Function
+        Public Shared Function Show(text As String, caption As String) As DialogResult
+            Return MessageBox.Show(text, caption)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(text, caption, buttons)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
+            Return MessageBox.Show(owner, text)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
+            Return MessageBox.Show(owner, text, caption)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(lookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(args As XtraMessageBoxArgs) As DialogResult
+            Dim buttons = MessageBoxButtons.OK
+            If args.Buttons IsNot Nothing Then
+                Dim b = args.Buttons
+                If b.Contains(DialogResult.Yes) AndAlso b.Contains(DialogResult.Cancel) Then
+                    buttons = MessageBoxButtons.YesNoCancel
+                ElseIf b.Contains(DialogResult.Yes) Then
+                    buttons = MessageBoxButtons.YesNo
+                ElseIf b.Contains(DialogResult.Retry) Then
+                    buttons = MessageBoxButtons.RetryCancel
+                ElseIf b.Contains(DialogResult.Cancel) Then
+                    buttons = MessageBoxButtons.OKCancel
+                End If
+            End If
+            Return MessageBox.Show(args.Owner, args.Text, args.Caption, buttons)
+        End Function
+    End Class
+
+    Public Class XtraMessageBoxArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(owner As IWin32Window, text As String, caption As String, buttons As DialogResult())
+            Me.Owner = owner : Me.Text = text : Me.Caption = caption : Me.Buttons = buttons
+        End Sub
+        Public Property Owner As IWin32Window
+        Public Property Text As String = ""
+        Public Property Caption As String = ""
+        Public Property Buttons As DialogResult()
+        Public Property Icon As Icon
+        Public Property AutoCloseOptions As New AutoCloseOptions
+        Public Property DefaultButtonIndex As Integer
+        Public Property AllowHtmlText As DefaultBoolean
+    End Class
+
+    Public Class AutoCloseOptions
+        Public Property Delay As Integer
+        Public Property ShowTimerOnDefaultButton As Boolean
+    End Class
+
+    ' Asks for one line of text; returns it, or Nothing when cancelled.
+    Public Class XtraInputBox
+        Public Shared Function Show(prompt As String, title As String, defaultResponse As String) As String
+            Using f As New Form() With {.Text = title, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent, .ClientSize = New Size(360, 110), .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
+                Dim lbl As New Label() With {.Text = prompt, .Location = New Point(10, 10), .Size = New Size(340, 20)}
+                Dim tb As New TextBox() With {.Text = defaultResponse, .Location = New Point(10, 35), .Size = New Size(340, 20)}
+                Dim ok As New Button() With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(194, 72)}
+                Dim cancel As New Button() With {.Text = "Cancel", .DialogResult = DialogResult.Cancel, .Location = New Point(275, 72)}
+                f.Controls.AddRange(New Control() {lbl, tb, ok, cancel})
+                f.AcceptButton = ok : f.CancelButton = cancel
+                Return If(f.ShowDialog() = DialogResult.OK, tb.Text, Nothing)
+            End Using
+        End Function
+        Public Shared Function Show(args As XtraInputBoxArgs) As Object
+            Return Show(args.Prompt, args.Caption, Convert.ToString(args.DefaultResponse))
+        End Function
+    End Class
+
+    Public Class XtraInputBoxArgs
+        Public Property Prompt As String = ""
+        Public Property Caption As String = ""
+        Public Property DefaultResponse As Object
+        Public Property Editor As Object
+        Public Property DefaultButtonIndex As Integer
+        Public Property Owner As IWin32Window
+    End Class
+
+    ' Shows a control in a dialog with the given buttons.
+    Public Class XtraDialog
+        Public Shared Function Show(content As Control, caption As String) As DialogResult
+            Return Show(Nothing, content, caption, MessageBoxButtons.OKCancel)
+        End Function
+        Public Shared Function Show(content As Control, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return Show(Nothing, content, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, content As Control, caption As String) As DialogResult
+            Return Show(owner, content, caption, MessageBoxButtons.OKCancel)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, content As Control, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Using f As New Form() With {.Text = caption, .StartPosition = FormStartPosition.CenterParent, .ShowInTaskbar = False, .MinimizeBox = False, .MaximizeBox = False}
+                Dim bar As New FlowLayoutPanel() With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .Height = 36}
+                Dim results As DialogResult()
+                Select Case buttons
+                    Case MessageBoxButtons.OK : results = {DialogResult.OK}
+                    Case MessageBoxButtons.YesNo : results = {DialogResult.No, DialogResult.Yes}
+                    Case MessageBoxButtons.YesNoCancel : results = {DialogResult.Cancel, DialogResult.No, DialogResult.Yes}
+                    Case MessageBoxButtons.RetryCancel : results = {DialogResult.Cancel, DialogResult.Retry}
+                    Case MessageBoxButtons.AbortRetryIgnore : results = {DialogResult.Ignore, DialogResult.Retry, DialogResult.Abort}
+                    Case Else : results = {DialogResult.Cancel, DialogResult.OK}
+                End Select
+                For Each r In results
+                    bar.Controls.Add(New Button() With {.Text = r.ToString(), .DialogResult = r})
+                Next
+                Dim oldParent = content.Parent
+                content.Dock = DockStyle.Fill
+                f.ClientSize = New Size(Math.Max(content.Width, 240), content.Height + bar.Height)
+                f.Controls.Add(content)
+                f.Controls.Add(bar)
+                content.BringToFront()
+                Dim result = f.ShowDialog(owner)
+                f.Controls.Remove(content)
+                Return result
+            End Using
+        End Function
+    End Class
+End Namespace
