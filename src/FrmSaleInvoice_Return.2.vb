@@ -46,7 +46,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' The column must have at least one summary item. Only the first one is read.
     ''' </summary>
     Public Function GetTotal(col As GridColumn)
-        Return DirectCast(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+        Return CDbl(DirectCast(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
     End Function
 
     ''' <summary>

@@ -93,7 +93,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' summary defined. The result is an untyped Object.
     ''' </summary>
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
-        Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+        Return CDbl(CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
     End Function
 
     Sub save(ByVal noclose As String)

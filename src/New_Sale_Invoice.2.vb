@@ -69,7 +69,7 @@ Partial Public Class New_Sale_Invoice
     ''' defined in the grid.
     ''' </summary>
     Function GetTotal(col As DevExpress.XtraGrid.Columns.GridColumn)
-        Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+        Return CDbl(CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
     End Function
     Dim iDeletedDictionary As List(Of DeletedList) = New List(Of DeletedList)()
     Sub save(noclose As String)

@@ -146,7 +146,7 @@ Partial Public Class New_Sale_Invoice
                         End If
 
                     End If
-                    If Invoice_ID.ToString = "" Then
+                    If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
                         ' The number is Invoice_ID + 1 formatted with s as a custom numeric

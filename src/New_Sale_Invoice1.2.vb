@@ -67,7 +67,7 @@ Partial Public Class New_Sale_Invoice1
     ''' Expects the column to have at least one summary item; the first one is read.
     ''' </summary>
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
-        Return CType(col.Summary.Item(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+        Return CDbl(CType(col.Summary.Item(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
 
     End Function
     Private iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)

@@ -39,7 +39,7 @@ Partial Public Class New_Sale_Invoice1
                             .Debit = x
                         End If
                     End If
-                    If Invoice_ID.ToString = "" Then
+                    If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
                         ' s is a string of zeros used as the format mask. With s = "00000" and
@@ -49,7 +49,7 @@ Partial Public Class New_Sale_Invoice1
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(TextEdit2.EditValue)
-                    If globamode = Mode.NewRow Then
+                    If globamode <> Mode.UpdateRow Then
                         .Debit = GetTotal(colTotalAmt_)
                     End If
                     ' A new sale is a debit and lowers the balance. A previous closing balance of
@@ -197,7 +197,7 @@ Partial Public Class New_Sale_Invoice1
                     .Date = Now
                     .Note = ("<color=gray>") & Convert.ToDouble(rowcv).ToString & " Item Sold"
                     .Type = "Sale"
-                    If Invoice_ID.ToString = "" Then
+                    If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
                         .Doc_No = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", CDbl(Invoice_ID.ToString) + 1)

@@ -1,0 +1,447 @@
+Imports JalteNix
+Imports JalteNix.DrateNex_OfficeDataSetTableAdapters
+Imports System.Windows.Forms
+
+''' <summary>
+''' Sales documents (issue 14): each test opens the form the program opens, fills it as a user would,
+''' presses its button and reads the result back from the database.
+''' </summary>
+Public Class SalesTests
+
+    ''' <summary>A company chosen as Select_Company does, with a customer (opening ledger row) and an item (10 in stock).</summary>
+    Friend Class Shop
+        Public Company, Customer, Item As Integer
+        Sub New()
+            UseTestDatabase()
+            Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim c As New DrateNex_OfficeDataSet.CompanyDataTable
+            Dim r = c.NewRow()
+            r("CompanyName") = "Shop " & tag : r("CompanyState") = "Gujarat" : r("Invoice Length") = 3
+            For Each p In {"New Sale", "New Receipt", "New Expense"}
+                r(p & " Prefix") = p.Replace(" ", "").Substring(3, 2).ToUpper & tag : r(p & " Last") = 0
+            Next
+            r("DelivryChallan_Perfix") = "DC" & tag : r("DeliveryChallnLast") = 0
+            r("Qt_Perfix") = "QT" & tag : r("Qt_Last") = 0 : r("CN_Perfix") = "CN" & tag : r("CN_Last") = 0
+            c.Rows.Add(r)
+            Call New CompanyTableAdapter().Update(c)
+            Company = r("id")
+            _CompanyCode = Company : _CompayName = r("CompanyName") : _CompanyState = "Gujarat" : _InvoiceLength = 3
+            _NewSalePrefix = r("New Sale Prefix") : _NewReceiptPrefix = r("New Receipt Prefix")
+            _DeliveryChallanPrefix = r("DelivryChallan_Perfix") : _QTPrefix = r("Qt_Perfix") : _NewCN_Prefix = r("CN_Perfix")
+            _UserName = 1 : GblCounterName = "Counter 1"
+
+            Using db As New DataClasses1DataContext
+                Dim b As New linqBusiness With {.Business_Name = "Customer " & tag, .User_Name = "Customer " & tag, .Company_Code = Company, .Role = "Individual", .State = "Gujarat", .Mobile = "9000000001", .Email_ID = "c@example.com"}
+                db.linqBusinesses.InsertOnSubmit(b)
+                db.SubmitChanges()
+                Customer = b.id
+                db.AllowUserForCompanies.InsertOnSubmit(New AllowUserForCompany With {.UserName = 1, .Company = Company})
+                db.Business_Balance_Ledgers.InsertOnSubmit(New Business_Balance_Ledger With {.Date = Now, .Type = "Opening", .Company_Code = Company, .Identy = Customer, .Closing_Balance = 0, .Credit = 0})
+                Dim i As New linqItem With {.Item_Name = "Item " & tag, .Company_Code = Company, .Selling_Price = 100, .IGST = 18, .CGST = 9, .SGST = 9, .CESS = 0, .Type = "Goods", .Status = True}
+                db.linqItems.InsertOnSubmit(i)
+                db.SubmitChanges()
+                Item = i.id
+            End Using
+            Using n As New NewsDBMLDataContext
+                n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = Item, .Date = Now, .Type = "Opening", .Purchased = 10, .Available = 10})
+                n.SubmitChanges()
+            End Using
+        End Sub
+
+        Function Available() As Double
+            Using n As New NewsDBMLDataContext
+                Return n.tblinventoryledgers.Where(Function(l) l.Item = Item).OrderByDescending(Function(l) l.id).First().Available
+            End Using
+        End Function
+
+        Function Balance() As Double
+            Using db As New DataClasses1DataContext
+                Return db.Business_Balance_Ledgers.Where(Function(l) l.Identy = Customer And l.Company_Code = Company).OrderByDescending(Function(l) l.id).First().Closing_Balance
+            End Using
+        End Function
+    End Class
+
+    ''' <summary>Answers every modal dialog (message boxes, Child's dialogs) that opens while the action runs.</summary>
+    Friend Shared Sub Answering(answer As DialogResult, action As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then f.DialogResult = answer
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop() : t.Dispose()
+        End Try
+    End Sub
+
+    Friend Shared Sub Pump(ms As Integer)
+        Dim until = Now.AddMilliseconds(ms)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Types one line into an invoice-like grid: item, quantity, rate and taxes, then leaves the cell as a user does.</summary>
+    Friend Shared Sub TypeLine(g As DevExpress.XtraGrid.Views.Grid.GridView, item As Integer, qty As Double)
+        g.AddNewRow()
+        Dim h = g.FocusedRowHandle
+        For Each kv In {({"Item", item}), ({"Quantity", qty}), ({"1/Rate", 100}), ({"1/Discount", 0}), ({"IGST", 18}), ({"CGST", 9}), ({"SGST", 9}), ({"CESS", 0})}
+            g.SetRowCellValue(h, g.Columns(kv(0)), kv(1))
+        Next
+        g.FocusedColumn = g.VisibleColumns(2)
+        g.FocusedColumn = g.VisibleColumns(0)
+        g.UpdateCurrentRow()
+    End Sub
+
+    Friend Shared Function NewInvoice(s As Shop, qty As Double) As Sale_Invoice
+        Dim f As New New_Sale_Invoice(Mode.NewRow)
+        f.Show()
+        f.TextEdit2.EditValue = s.Customer
+        TypeLine(f.GridView1, s.Item, qty)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Return db.Sale_Invoices.Where(Function(i) i.Company_Code = s.Company).OrderByDescending(Function(i) i.id).FirstOrDefault()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub NewSaleInvoicePostsStockAndCustomerBalance()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Assert.NotNull(inv)
+        Assert.Equal(_NewSalePrefix & "001", inv.Invoice_ID)
+        Assert.Equal(236.0, CDbl(inv.Grand_Total), 2)
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.Sale_Invoice_Item_Lists.Count(Function(l) l.Invoice_Code = inv.id))
+        End Using
+        Assert.Equal(8.0, s.Available())
+        Assert.Equal(-236.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
+    Public Sub EditedSaleInvoicePostsOnlyTheChange()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        f.Show()
+        Pump(200)
+        SetQuantity(f.GridView1, 3)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.Sale_Invoices.Count(Function(i) i.Company_Code = s.Company))
+            Assert.Equal(354.0, CDbl(db.Sale_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
+            Assert.Equal(inv.Invoice_ID, db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer).OrderByDescending(Function(l) l.id).First().Doc_No)
+        End Using
+        Assert.Equal(7.0, s.Available())
+        Assert.Equal(-354.0, s.Balance(), 2)
+    End Sub
+
+    Friend Shared Sub SetQuantity(g As DevExpress.XtraGrid.Views.Grid.GridView, qty As Double)
+        g.FocusedRowHandle = 0
+        g.SetRowCellValue(0, g.Columns("Quantity"), qty)
+        g.FocusedColumn = g.VisibleColumns(2)
+        g.FocusedColumn = g.VisibleColumns(0)
+        g.UpdateCurrentRow()
+    End Sub
+
+    ''' <summary>Hosts a list screen (a user control the ribbon docks) in a form and loads its rows.</summary>
+    Friend Shared Function Host(Of T As Control)(list As T) As T
+        Dim f As New Form
+        list.Dock = DockStyle.Fill
+        f.Controls.Add(list)
+        f.Show()
+        Pump(800)
+        CallByName(list, "refresh", CallType.Method)
+        Pump(300)
+        Return list
+    End Function
+
+    Friend Shared Sub Focus(g As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer)
+        For r = 0 To g.RowCount - 1
+            If CInt(g.GetRowCellValue(r, "id")) = id Then g.FocusedRowHandle = r
+        Next
+    End Sub
+
+    Friend Shared Sub Press(o As Object, handler As String)
+        o.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(o, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedSaleInvoiceGivesBackStockAndBalance()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Dim w = Host(New Sale_InvoiceWindow)
+        Focus(w.GridView1, inv.id)
+        Assert.Equal(inv.Invoice_ID, w.GridView1.GetFocusedRowCellValue("Invoice ID"))
+        Answering(DialogResult.Yes, Sub() Press(w, "EditDelete"))
+        w.FindForm().Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.Sale_Invoices.Count(Function(i) i.id = inv.id))
+            Assert.Equal(0, db.Sale_Invoice_Item_Lists.Count(Function(i) i.Invoice_Code = inv.id))
+        End Using
+        Assert.Equal(10.0, s.Available())
+        Assert.Equal(0.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
+    Public Sub SaleReportExportsTheInvoice()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Dim csv = IO.Path.GetTempFileName()
+        Dim r As New Sale_Report(inv.id)
+        r.ExportToCsv(csv)
+        Dim text = IO.File.ReadAllText(csv)
+        Assert.Contains(inv.Invoice_ID, text)
+        Assert.Contains("236", text)
+        Dim pdf As New IO.MemoryStream
+        r.ExportToPdf(pdf)
+        Assert.True(pdf.Length > 1000)
+    End Sub
+
+    ''' <summary>Listens for one request as the SMS gateway would, shows the notify form and returns the URL it called.</summary>
+    Friend Shared Function SentSms(form As Form) As String
+        Dim l As New Net.HttpListener
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        l.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        l.Start()
+        _SMSAPI = "http://127.0.0.1:" & port & "/send?to=<MOBNO>&msg=<MSG>"
+        Dim t = l.GetContextAsync()
+        form.Show()
+        Dim until = Now.AddSeconds(20)
+        While Not t.IsCompleted AndAlso Now < until
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        End While
+        Dim url = If(t.IsCompleted, t.Result.Request.Url.ToString(), "")
+        If t.IsCompleted Then t.Result.Response.Close()
+        l.Close() : form.Dispose()
+        Return url
+    End Function
+
+    <Fact>
+    Public Sub SaleInvoiceSmsGoesToTheCustomer()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Assert.Contains("to=9000000001", SentSms(New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing)))
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceBecomesQuotationAndChallan()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim q As New Frm_Quotation1(Mode.ChangeAttenstion)
+        q.Show() : Pump(200)
+        Answering(DialogResult.OK, Sub() q.BarButtonItem1.PerformClick())
+        q.Dispose()
+        EditRecordID = inv.id
+        Dim c As New Frm_DeliveryChallan1(Mode.ChangeAttenstion)
+        c.Show() : Pump(200)
+        Answering(DialogResult.OK, Sub() c.BarButtonItem1.PerformClick())
+        c.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim qt = db.Quotations.Single(Function(x) x.Company_Code = s.Company)
+            Assert.Equal(_QTPrefix & "001", qt.Quotation_ID)
+            Assert.Equal(CStr(s.Customer), qt.Business_Name)
+            Assert.Equal(2.0, db.Quotation_Lists.Single(Function(x) x.Quotation_ID = qt.id).Quantity)
+            Dim ch = db.Delivery_Challans.Single(Function(x) x.Company_Code = s.Company)
+            Assert.Equal(_DeliveryChallanPrefix & "001", ch.Challan_ID)
+            Assert.Equal(2.0, db.Delivery_Challan_Lists.Single(Function(x) x.Challan_ID = ch.id).Quantity)
+        End Using
+    End Sub
+
+    Friend Shared Function NewQuotation(s As Shop, qty As Double) As Quotation
+        Dim f As New Frm_Quotation(Mode.NewRow)
+        f.Show()
+        f.TextEdit2.EditValue = s.Customer
+        TypeLine(f.GridView1, s.Item, qty)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Return db.Quotations.Where(Function(x) x.Company_Code = s.Company).OrderByDescending(Function(x) x.id).FirstOrDefault()
+        End Using
+    End Function
+
+    Friend Shared Function ExportedText(repx As String, id As Integer) As String
+        Dim r = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\" & repx, True)
+        r.FilterString = "[id] = " & id
+        Dim csv = IO.Path.GetTempFileName()
+        r.ExportToCsv(csv)
+        Return IO.File.ReadAllText(csv)
+    End Function
+
+    <Fact>
+    Public Sub QuotationIsWrittenEditedAndPrinted()
+        Dim s As New Shop()
+        Dim qt = NewQuotation(s, 2)
+        Assert.Equal(_QTPrefix & "001", qt.Quotation_ID)
+        EditRecordID = qt.id
+        Dim f As New Frm_Quotation(Mode.EditRow)
+        f.Show() : Pump(200)
+        SetQuantity(f.GridView1, 5)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.Quotations.Count(Function(x) x.Company_Code = s.Company))
+            Assert.Equal(5.0, db.Quotation_Lists.Single(Function(x) x.Quotation_ID = qt.id).Quantity)
+        End Using
+        Assert.Contains(qt.Quotation_ID, ExportedText("Quotation_Report.repx", qt.id))
+        Assert.Contains("to=9000000001", SentSms(New frmsaleinvoicenotify(qt.id, NotifyMode.SMS, Nothing, "Quotation")))
+    End Sub
+
+    <Fact>
+    Public Sub QuotationBecomesSaleInvoiceAndIsDeleted()
+        Dim s As New Shop()
+        Dim qt = NewQuotation(s, 2)
+        EditRecordID = qt.id
+        Dim f As New New_Sale_Invoice1(Mode.ChangeAttenstion)
+        f.Show() : Pump(200)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim inv = db.Sale_Invoices.Single(Function(i) i.Company_Code = s.Company)
+            Assert.Equal(_NewSalePrefix & "001", inv.Invoice_ID)
+            Assert.Equal(2.0, db.Sale_Invoice_Item_Lists.Single(Function(i) i.Invoice_Code = inv.id).Quantity)
+            Dim posted = db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer).OrderByDescending(Function(l) l.id).First()
+            Assert.Equal(inv.Invoice_ID, posted.Doc_No)
+            Assert.Equal(236.0, CDbl(posted.Debit), 2)
+        End Using
+        Assert.Equal(8.0, s.Available())
+        Assert.Equal(-236.0, s.Balance(), 2)
+        Dim w = Host(New FrmQuotation)
+        Focus(w.GridView1, qt.id)
+        Assert.Equal(qt.Quotation_ID, w.GridView1.GetFocusedRowCellValue("Quotation ID"))
+        Answering(DialogResult.Yes, Sub() Press(w, "RemoveRecord"))
+        w.FindForm().Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.Quotations.Count(Function(x) x.id = qt.id))
+            Assert.Equal(0, db.Quotation_Lists.Count(Function(x) x.Quotation_ID = qt.id))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryChallanIsWrittenEditedPrintedAndSent()
+        Dim s As New Shop()
+        Dim f As New Frm_DeliveryChallan(Mode.NewRow)
+        f.Show()
+        f.TextEdit2.EditValue = s.Customer
+        TypeLine(f.GridView1, s.Item, 2)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Dim ch As Delivery_Challan
+        Using db As New DataClasses1DataContext
+            ch = db.Delivery_Challans.Single(Function(x) x.Company_Code = s.Company)
+        End Using
+        Assert.Equal(_DeliveryChallanPrefix & "001", ch.Challan_ID)
+        EditRecordID = ch.id
+        Dim e As New Frm_DeliveryChallan(Mode.EditRow)
+        e.Show() : Pump(200)
+        SetQuantity(e.GridView1, 4)
+        Answering(DialogResult.OK, Sub() e.BarButtonItem1.PerformClick())
+        e.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.Delivery_Challans.Count(Function(x) x.Company_Code = s.Company))
+            Assert.Equal(4.0, db.Delivery_Challan_Lists.Single(Function(x) x.Challan_ID = ch.id).Quantity)
+        End Using
+        Assert.Contains(ch.Challan_ID, ExportedText("DeliveryChallan_Report.repx", ch.id))
+        Assert.Contains("to=9000000001", SentSms(New frmsaleinvoicenotify(ch.id, NotifyMode.SMS, Nothing, "Delivery_Challan")))
+    End Sub
+
+    Friend Shared Function NewReturn(s As Shop, inv As Sale_Invoice) As Sale_Invoice_Return
+        Dim f As New FrmSaleInvoice_Return(Mode.NewRow)
+        f.Show()
+        f.TextEdit1.Text = inv.Invoice_ID
+        Pump(200)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Return db.Sale_Invoice_Returns.SingleOrDefault(Function(x) x.Company_Code = s.Company)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub SalesReturnGivesBackStockAndBalanceAndPrintsCreditNote()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Dim ret = NewReturn(s, inv)
+        Assert.Equal(_NewCN_Prefix & "1", ret.CreditNoteNo)
+        Using db As New DataClasses1DataContext
+            Assert.Equal(2.0, db.Sale_Invoice_ReturnLists.Single(Function(x) x.Invoice_Code = ret.id).Quantity)
+        End Using
+        Assert.Equal(10.0, s.Available())
+        Assert.Equal(0.0, s.Balance(), 2)
+        Dim w = Host(New SaleInvoice_Return)
+        Focus(w.GridView1, ret.id)
+        Assert.Equal(inv.Invoice_ID, w.GridView1.GetFocusedRowCellValue("Invoice ID"))
+        w.FindForm().Dispose()
+        Dim csv = IO.Path.GetTempFileName()
+        Call New Sale_Retrun_ReportNew(ret.id).ExportToCsv(csv)
+        Assert.Contains(inv.Invoice_ID, IO.File.ReadAllText(csv))
+    End Sub
+
+    <Fact>
+    Public Sub EditedSalesReturnPostsOnlyTheChange()
+        Dim s As New Shop()
+        Dim ret = NewReturn(s, NewInvoice(s, 2))
+        EditRecordID = ret.id
+        Dim e As New FrmSaleInvoice_Return1(Mode.EditRow)
+        e.Show() : Pump(200)
+        SetQuantity(e.GridView1, 1)
+        Answering(DialogResult.OK, Sub() e.BarButtonItem1.PerformClick())
+        e.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1.0, db.Sale_Invoice_ReturnLists.Single(Function(x) x.Invoice_Code = ret.id).Quantity)
+        End Using
+        Assert.Equal(9.0, s.Available())
+        Assert.Equal(-118.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptIsRecordedEditedDeletedAndPrinted()
+        Dim s As New Shop()
+        Dim f As New New_Receipt(Mode.NewRow)
+        f.Show()
+        f.LookUpEdit1.EditValue = s.Customer
+        f.AmountSpinEdit.EditValue = 500
+        Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        f.Dispose()
+        Dim rc As tblReceipt
+        Using db As New DataClasses1DataContext
+            rc = db.tblReceipts.Single(Function(x) x.CompanyCode = s.Company)
+        End Using
+        Assert.Equal(_NewReceiptPrefix & "001", rc.ReceiptNumber)
+        Assert.Equal(500.0, s.Balance(), 2)
+        Dim w = Host(New Receipt)
+        Focus(w.GridView1, rc.id)
+        Assert.Equal(rc.ReceiptNumber, w.GridView1.GetFocusedRowCellValue("Receipt Number"))
+        w.FindForm().Dispose()
+        Assert.Contains(rc.ReceiptNumber, ExportedText("Receipt_Report.repx", rc.id))
+        Assert.Contains("to=9000000001", SentSms(New frmReceiptNotify(rc.id, NotifyMode.SMS, Nothing)))
+        EditRecordID = rc.id
+        Dim e As New New_Receipt(Mode.EditRow)
+        e.Show()
+        e.AmountSpinEdit.EditValue = 300
+        Answering(DialogResult.OK, Sub() e.SimpleButton1.PerformClick())
+        e.Dispose()
+        Assert.Equal(300.0, s.Balance(), 2)
+        Dim d As New New_Receipt(Mode.DeleteRow)
+        Answering(DialogResult.OK, Sub()
+                                       d.Show()
+                                       Pump(300)
+                                   End Sub)
+        d.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.tblReceipts.Count(Function(x) x.CompanyCode = s.Company))
+        End Using
+        Assert.Equal(0.0, s.Balance(), 2)
+    End Sub
+End Class
