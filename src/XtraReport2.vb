@@ -6,7 +6,7 @@ Public Class XtraReport2
     Public Sub New(ByVal CompanyCode As Integer, ByVal FromDate As Date, ByVal ToDate As Date)
         InitializeComponent()
         ' The query is the one the report screen shows, kept in that screen's resources.
-        CType(SqlDataSource1.Queries(0), DevExpress.DataAccess.Sql.CustomSqlQuery).Sql = New System.ComponentModel.ComponentResourceManager(GetType(Sales_ItemWise_Report)).GetString("CustomSqlQuery1.Sql")
+        CType(SqlDataSource1.Queries(0), DevExpress.DataAccess.Sql.CustomSqlQuery).Sql = New System.ComponentModel.ComponentResourceManager(GetType(Sales_ItemWise_Report)).GetString("CustomSqlQuery2.Sql")
         SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
         SqlDataSource1.Queries(0).Parameters(0).Value = CompanyCode
         SqlDataSource1.Queries(0).Parameters(1).Value = FromDate

@@ -486,12 +486,12 @@ Public Class frmGSTR_1_Json
             Dim b2cl As List(Of B2cl) = CType(function_b2cl(), List(Of B2cl)).Where(Function(b) b.Inv.Count > 0).ToList
             Dim b2cs As New List(Of B2cs)
             For r = 0 To GridView2.RowCount - 1
-                b2cs.Add(New B2cs With {.sply_ty = Gs1("sply_ty", r), .pos = Gs1("pos", r), .typ = "OE", .rt = R2(Gs1("rt", r)), .txval = R2(Gs1("txval", r)),
+                b2cs.Add(New B2cs With {.sply_ty = Convert.ToString(Gs1("sply_ty", r)), .pos = Convert.ToString(Gs1("pos", r)), .typ = "OE", .rt = R2(Gs1("rt", r)), .txval = R2(Gs1("txval", r)),
                          .iamt = R2(Gs1("iamt", r)), .camt = R2(Gs1("camt", r)), .samt = R2(Gs1("samt", r)), .csamt = R2(Gs1("csamt", r))})
             Next
             Dim hsn As New Hsn With {.data = New List(Of Datum)}
             For r = 0 To GridView1.RowCount - 1
-                hsn.data.Add(New Datum With {.num = r + 1, .hsn_sc = Gs("HSN/SAC", r), .desc = Gs("Description", r), .uqc = "OTH", .qty = R2(Gs("Sum_Quantity", r)),
+                hsn.data.Add(New Datum With {.num = r + 1, .hsn_sc = Convert.ToString(Gs("HSN/SAC", r)), .desc = Convert.ToString(Gs("Description", r)), .uqc = "OTH", .qty = R2(Gs("Sum_Quantity", r)),
                              .val = R2(Gs("Sum_Total Amt.", r)), .txval = R2(Gs("Sum_Taxable Values", r)), .iamt = R2(Gs("Sum_IGST Amt.", r)),
                              .camt = R2(Gs("Sum_CGST Amt.", r)), .samt = R2(Gs("Sum_SGST Amt.", r)), .csamt = R2(Gs("Sum_CESS Amt.", r))})
             Next
