@@ -13,6 +13,17 @@ find Images -type f 2>/dev/null | while read -r f; do
   ln -sfn "$out/$f" "images${win#Images}"
   ln -sfn "$out/$f" "../$base\\$win"
 done
+# Item icons and import templates are named from Application.StartupPath with doubled backslashes
+# (StartupPath & "\\Aikawns\\A.png"), the icon by the item name's first letter in either case, and the
+# templates with a trailing space, all of which Windows ignores.
+find Aikawns -type f 2>/dev/null | while read -r f; do
+  n=$(basename "$f")
+  ln -sfn "$out/$f" "../$base\\\\Aikawns\\\\$n"
+  ln -sfn "$out/$f" "../$base\\\\Aikawns\\\\${n,,}"
+done
+for n in Import_Item Import_Business; do
+  [ -e "Images/$n.xlsx" ] && ln -sfn "$out/Images/$n.xlsx" "../$base\\\\Images\\\\$n.xlsx "
+done
 for f in SetConnetionString.txt; do
   [ -e "$f" ] && ln -sfn "$out/$f" "../$base\\$f"
 done

@@ -45,7 +45,7 @@ Public Class FrmAdjust_ChangePwd
                 Exit Sub
             End If
 
-            GlobalModule.SetCurrentRowValueViaBinding(LoginBindingSource, "id", _UserName)
+            LoginBindingSource.Position = LoginBindingSource.Find("id", _UserName)
             GlobalModule.SetCurrentRowValueViaBinding(LoginBindingSource, "Adjust_Pwd", txtNewPwd.Text)
             Me.Validate()
             LoginBindingSource.EndEdit()

@@ -80,7 +80,7 @@ Public Class ManageCompany
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      'Create RibbonPageCategory
                      Dim pageCategory1 As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
 
@@ -214,7 +214,7 @@ Public Class ManageCompany
                      ' The category is attached on the UI thread only after all of its groups and
                      ' items exist.
                      Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(pageCategory1))
-                 End Sub)
+                 End Sub))
 
     End Sub
 

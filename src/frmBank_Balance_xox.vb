@@ -14,9 +14,9 @@ Public Class frmBank_Balance_xox
 
         HideAllHeader()
 
-        ' The page is built on a thread-pool task, so this method returns before the page exists.
-        ' Ribbon changes that must run on the UI thread go through Invoke.
-        Task.Run(Sub()
+        ' The page is built on the UI thread after this method returns: the default Startup
+        ' instance belongs to the UI thread.
+        BeginInvoke(New MethodInvoker(Sub()
 
 
                      Dim myPageCategory As RibbonPageCategory
@@ -198,7 +198,7 @@ Public Class frmBank_Balance_xox
 
                                 Startup.RibbonControl1.PageCategories.Add(myPageCategory)
                             End Sub)
-                 End Sub)
+                 End Sub))
     End Sub
 
     Private Sub frmBank_Balance_xox_Load(sender As Object, e As EventArgs) Handles MyBase.Load

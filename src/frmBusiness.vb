@@ -62,13 +62,13 @@ Public Class frmBusiness
 
     ''' <summary>
     ''' Each array takes the caption at index 0 and the name at index 1, so both must have at least
-    ''' two elements. The whole ribbon page is built on a background task. Only selecting the page
-    ''' and adding the category are marshalled back to the UI thread through Invoke.
+    ''' two elements. The ribbon page is built on the UI thread once Load has returned, since the
+    ''' default Startup instance belongs to the UI thread.
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         ' Other ribbon headers are hidden before this control's category is added.
         HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                               Dim category As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                               Dim page As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                               For Each cat As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
@@ -364,7 +364,7 @@ Public Class frmBusiness
                                             Startup.RibbonControl1.PageCategories.Add(category)
                                         End Sub)
 
-                          End Sub)
+                          End Sub))
     End Sub
 
     ''' <summary>

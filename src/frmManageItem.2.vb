@@ -316,9 +316,8 @@ Partial Public Class frmManageItem
 
 
     Public Sub refresh()
-        ' Task.Run only starts the work off the caller; Invoke marshals the whole body back to the
-        ' UI thread, so Fill still runs on the UI thread while the worker waits for it.
-        Task.Run(Sub()
+        ' BeginInvoke queues the body on the UI thread, so Fill runs after the caller returns.
+        BeginInvoke(New MethodInvoker(Sub()
                      Invoke(Sub()
                                 ' Rebuilt on every call, so a changed setting takes effect on the
                                 ' next refresh; the prefix selects the SQL Server provider for the
@@ -331,17 +330,17 @@ Partial Public Class frmManageItem
                                 SqlDataSource1.Fill()
 
                             End Sub)
-                 End Sub)
+                 End Sub))
 
     End Sub
     ''' <summary>
-    ''' The body is queued through Task.Run and Invoke, so Load returns first and the
+    ''' The body is queued through BeginInvoke, so Load returns first and the
     ''' OfficeBarPicking call below runs before the grid options, the ribbon page and the data load.
     ''' </summary>
     Private Sub frmManageItem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      Invoke(Sub()
                                 ' Grid grouping options are set before the ribbon is built, so
                                 ' groups start unfixed and collapsed.
@@ -351,7 +350,7 @@ Partial Public Class frmManageItem
                                 ' captioned Item.
                                 CreateOwnPage(New String() {"Item", "ctritemmanage"}, Color.FromArgb(203, 228, 86), New String() {"Item", "pageitems"})
                                 ApplyingNavBars()
-                                ' refresh queues its own Task.Run and Invoke, which cannot run
+                                ' refresh queues its own BeginInvoke, which cannot run
                                 ' until this UI callback returns, so StopAnimation below runs
                                 ' before the data source is filled.
                                 refresh()
@@ -359,7 +358,7 @@ Partial Public Class frmManageItem
                                 GlobalModule.StopAnimation()
 
                             End Sub)
-                 End Sub)
+                 End Sub))
 
 
         GlobalModule.OfficeBarPicking(Me.OfficeNavigationBar1)

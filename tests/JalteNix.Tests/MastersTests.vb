@@ -1,0 +1,479 @@
+Imports JalteNix
+Imports JalteNix.DrateNex_OfficeDataSetTableAdapters
+Imports System.Windows.Forms
+
+''' <summary>
+''' Masters (issue 16): items, stock, parties, banks, companies and users. Each test opens the form the
+''' program opens, fills it as a user would, presses its button and reads the result back from the database.
+''' </summary>
+Public Class MastersTests
+
+    ''' <summary>Runs the action while every modal dialog it opens is answered; returns the texts of the message boxes.</summary>
+    Friend Shared Function Answering(answer As DialogResult, action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then
+                                       seen.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                       f.DialogResult = answer
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop() : t.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>A company as Select_Company leaves it chosen, for the tests that work inside one.</summary>
+    Friend Shared Function UseCompany() As Integer
+        UseTestDatabase()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim c As New DrateNex_OfficeDataSet.CompanyDataTable
+        Dim r = c.NewRow()
+        r("CompanyName") = "Masters " & tag : r("CompanyState") = "Gujarat" : r("Invoice Length") = 3
+        c.Rows.Add(r)
+        Call New CompanyTableAdapter().Update(c)
+        _CompanyCode = r("id") : _CompayName = r("CompanyName") : _CompanyState = "Gujarat"
+        _UserName = 1 : GblCounterName = "Counter 1"
+        Return _CompanyCode
+    End Function
+
+    <Fact>
+    Public Sub NewCompanySavesTheCompanyWithItsVisitor()
+        UseTestDatabase()
+        Dim name = "Acme " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New NewCompany(Mode.NewRow)
+            f.Show()
+            f.CompanyNameTextEdit.EditValue = name
+            f.PhoneTextEdit.EditValue = "9876543210"
+            f.CompanyStateComboBoxEdit.EditValue = "Gujarat"
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton2.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim c = db.Companies.Single(Function(x) x.CompanyName = name)
+            Assert.Equal("Gujarat", c.CompanyState)
+            Assert.Equal("ACMRE", c.New_Receipt_Prefix)
+            Assert.Equal(1, db.linqBusinesses.Count(Function(b) b.Company_Code = c.id And b.Business_Name = "Visitor"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AllowedCompanyLetsTheUserSelectIt()
+        Dim company = UseCompany()
+        Using f As New frmAllowedCompany
+            f.Show()
+            f.LookUpEdit1.EditValue = 1
+            Dim row = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) CInt(f.GridView1.GetRowCellValue(i, f.colid)) = company)
+            f.GridView1.FocusedRowHandle = row
+            f.SimpleButton1.PerformClick()
+            f.SimpleButton3.PerformClick()
+        End Using
+        _availablecompany.Clear()
+        Using db As New DataClasses1DataContext
+            For Each a In db.AllowUserForCompanies.Where(Function(x) x.UserName = 1)
+                _availablecompany.Add(a.Company)
+            Next
+        End Using
+        Using s As New Select_Company
+            s.Show()
+            Dim row = Enumerable.Range(0, s.AdvBandedGridView1.RowCount).First(Function(i) CInt(s.AdvBandedGridView1.GetRowCellValue(i, s.colid)) = company)
+            s.AdvBandedGridView1.FocusedRowHandle = row
+            _CompanyCode = 0
+            s.SimpleButton2.PerformClick()
+            Assert.Equal(DialogResult.Yes, s.DialogResult)
+        End Using
+        Assert.Equal(company, _CompanyCode)
+    End Sub
+
+    <Fact>
+    Public Sub NewItemIsSavedWithItsOpeningStockOnce()
+        Dim company = UseCompany()
+        Dim name = "Soap " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using db As New DataClasses1DataContext
+            db.tblHSNs.InsertOnSubmit(New tblHSN With {.HSN_Code = "3401", .Description = "Soap", .IGST = 18, .CGST = 9, .SGST = 9, .CESS = 0})
+            db.SubmitChanges()
+        End Using
+        Using f As New Add_New_Item(Mode.NewRow, 0)
+            f.Show()
+            f.TextEdit1.EditValue = name
+            f.TabbedControlGroup1.SelectedTabPageIndex = 3
+            f.TextEdit7.EditValue = 25D
+            f.TabbedControlGroup1.SelectedTabPageIndex = 1
+            f.TextEdit2.EditValue = "3401"
+            f.IGSTTextEdit.EditValue = 18D
+            f.CESSTextEdit.EditValue = 0D
+            f.TabbedControlGroup1.SelectedTabPageIndex = 2
+            f.SpinEdit1.EditValue = 12D
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Dim id As Integer
+        Using db As New DataClasses1DataContext
+            Dim it = db.linqItems.Single(Function(i) i.Item_Name = name And i.Company_Code = company)
+            id = it.id
+            Assert.Equal(25D, CDec(it.Selling_Price))
+        End Using
+        EditRecordID = id
+        Using f As New Add_New_Item(Mode.EditRow, 0)
+            f.Show()
+            f.TabbedControlGroup1.SelectedTabPageIndex = 3
+            f.TextEdit7.EditValue = 30D
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Dim l = n.tblinventoryledgers.Where(Function(x) x.Item = id).ToList()
+            Assert.Single(l)
+            Assert.Equal(12.0, l(0).Available)
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(30D, CDec(db.linqItems.Single(Function(i) i.id = id).Selling_Price))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewCustomerIsSavedWithItsOpeningBalance()
+        Dim company = UseCompany()
+        Dim name = "Ravi " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New New_Business(Mode.NewRow, 1)
+            f.Show()
+            f.TextEdit1.EditValue = name
+            f.TextEdit3.EditValue = name
+            f.MobileTextEdit.EditValue = "9000000002"
+            f.StateComboBoxEdit.EditValue = "Gujarat"
+            f.CheckEdit1.Checked = True
+            f.SpinEdit1.EditValue = 500D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim b = db.linqBusinesses.Single(Function(x) x.Business_Name = name And x.Company_Code = company)
+            Dim l = db.Business_Balance_Ledgers.Single(Function(x) x.Identy = b.id And x.Company_Code = company)
+            Assert.Equal("Opening", l.Type)
+            Assert.Equal(-500.0, CDbl(l.Closing_Balance))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub AddHsnSavesTheCodeWithHalfTaxes()
+        UseTestDatabase()
+        Dim code = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using f As New Add_HSN
+            f.Show()
+            f.HSN_CodeTextEdit.EditValue = code
+            f.DescriptionMemoEdit.EditValue = "Biscuits"
+            f.IGSTTextEdit.EditValue = 12D
+            f.CESSTextEdit.EditValue = 0D
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim h = db.tblHSNs.Single(Function(x) x.HSN_Code = code)
+            Assert.Equal(6.0, h.CGST)
+            Assert.Equal(6.0, h.SGST)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewBankIsSavedWithItsOpeningBalanceAndAdjusted()
+        Dim company = UseCompany()
+        Dim name = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New Bank
+            f.Show()
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            f.GridView1.SetFocusedRowCellValue("Bank Name", name)
+            f.GridView1.SetFocusedRowCellValue("A/C No", "001122")
+            f.SimpleButton4.PerformClick()
+        End Using
+        Dim bank As Integer
+        Using db As New DataClasses1DataContext
+            bank = db.ExecuteQuery(Of Integer)("SELECT id FROM Banks WHERE [Bank Name] = {0} AND [Company Code] = {1}", name, company).Single()
+        End Using
+        Using f As New New_Bank_Ledger("new", 0)
+            f.Show()
+            f.BankNameTextEdit.EditValue = bank
+            f.SpinEdit1.EditValue = 1000D
+            f.ComboBoxEdit1.SelectedIndex = 0
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using f As New New_Bank_Ledger("adjust", bank)
+            f.Show()
+            f.SpinEdit1.EditValue = 300D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim l = db.Bank_Balance_Ledgers.Where(Function(x) x.identy = bank And x.Company_Code = company).OrderBy(Function(x) x.id).ToList()
+            Assert.Equal(2, l.Count)
+            Assert.Equal(1000.0, l(0).Closing_Balance)
+            Assert.Equal(700.0, l(1).Closing_Balance)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddUserSavesALoginThatCanSignInToManagement()
+        UseTestDatabase()
+        Dim name = "clerk" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New Add_Users_New
+            f.Show()
+            f.TextEdit1.Text = name
+            f.TextEdit2.Text = "pw1"
+            f.txtAdjustPwd.Text = "adj"
+            f.CheckEdit1.Checked = True
+            Answering(DialogResult.Cancel, Sub() f.btnSave.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.Logintables.Count(Function(l) l.UserName = name And l.UserPassword = "pw1" And l.ISManager = True))
+            Assert.Equal("Admin", db.Logintables.Single(Function(l) l.id = 1).UserName)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub NewStockRecordAndAdjustmentKeepTheLedger()
+        Dim company = UseCompany()
+        Dim item As New linqItem With {.Item_Name = "Rice " & Guid.NewGuid().ToString("N").Substring(0, 6), .Company_Code = company, .Type = "Goods", .Status = True}
+        Using db As New DataClasses1DataContext
+            db.linqItems.InsertOnSubmit(item)
+            db.SubmitChanges()
+        End Using
+        Using f As New frmNew_Inventory(Mode.NewRow)
+            f.Show()
+            f.LookUpEdit1.EditValue = item.id
+            f.SpinEdit1.EditValue = 5D
+            f.TextEdit1.Text = "2"
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            EditRecordID = db.tblInventorylinqs.Single(Function(i) i.Item = item.id).id
+        End Using
+        Using f As New frmNew_Inventory(Mode.Adjust)
+            f.Show()
+            f.SpinEdit1.EditValue = 2D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim inv = db.tblInventorylinqs.Single(Function(i) i.Item = item.id)
+            Assert.Equal(3.0, inv.CreditDebit)
+            Assert.Equal(2, inv.Warn_Quantity)
+        End Using
+        Using n As New NewsDBMLDataContext
+            Assert.Equal({5.0, 3.0}, n.tblinventoryledgers.Where(Function(l) l.Item = item.id).OrderBy(Function(l) l.id).Select(Function(l) l.Available.Value).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdjustingACustomerBalanceAddsToItsLedger()
+        Dim company = UseCompany()
+        Dim customer As New linqBusiness With {.Business_Name = "Mehta " & Guid.NewGuid().ToString("N").Substring(0, 6), .User_Name = "Mehta", .Company_Code = company, .Role = "Individual", .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.InsertOnSubmit(customer)
+            db.SubmitChanges()
+        End Using
+        Using f As New New_Ledger("new", 0)
+            f.Show()
+            f.BusinessLookUpEdit.EditValue = customer.id
+            f.SpinEdit1.EditValue = 500D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using f As New New_Ledger("adjust", customer.id)
+            f.Show()
+            f.SpinEdit1.EditValue = 200D
+            f.ComboBoxEdit1.SelectedIndex = 0
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim l = db.Business_Balance_Ledgers.Where(Function(x) x.Identy = customer.id And x.Company_Code = company).OrderBy(Function(x) x.id).ToList()
+            Assert.Equal({-500.0, -300.0}, l.Select(Function(x) x.Closing_Balance.Value).ToArray())
+            Assert.Equal(1, db.Business_Balances.Count(Function(b) b.Business = customer.id))
+        End Using
+    End Sub
+    ''' <summary>A login made through Add_Users_New, as Admin does; returns its id.</summary>
+    Private Shared Function NewLogin(adjustPwd As String) As Integer
+        UseTestDatabase()
+        Dim name = "user" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New Add_Users_New
+            f.Show()
+            f.TextEdit1.Text = name : f.TextEdit2.Text = "pw" : f.txtAdjustPwd.Text = adjustPwd
+            Answering(DialogResult.Cancel, Sub() f.btnSave.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Return n.TblLogins.Single(Function(l) l.UserName = name).id
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub ChangingTheAdjustPasswordChangesTheSignedInUsersOnly()
+        Dim clerk = NewLogin("a1")
+        _UserName = clerk
+        Using f As New FrmAdjust_ChangePwd
+            f.Show()
+            f.txtOldPwd.Text = "a1"
+            f.txtNewPwd.Text = "b2"
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Assert.Equal("b2", n.TblLogins.Single(Function(l) l.id = clerk).Adjust_Pwd)
+            Assert.Equal("Admin", n.TblLogins.Single(Function(l) l.id = 1).Adjust_Pwd)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AllowedActionsAreSavedForTheChosenUser()
+        Dim clerk = NewLogin("x")
+        Using f As New frmAllowedAction
+            f.Show()
+            f.LookUpEdit1.EditValue = clerk
+            f.CheckedListBoxControl1.Items(0).CheckState = CheckState.Unchecked
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Dim js = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Login_Json)(n.TblLogins.Single(Function(l) l.id = clerk).Json)
+            Assert.Equal(0, js.Expenses)
+            Assert.Equal(1, js.Receipt)
+            Assert.Contains("""Expenses"":1", n.TblLogins.Single(Function(l) l.id = 1).Json)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BulkPriceEditSavesTheEditedPrice()
+        Dim company = UseCompany()
+        Dim a As New linqItem With {.Item_Name = "Pen", .Company_Code = company, .Selling_Price = 10, .Type = "Goods", .Status = True}
+        Dim b As New linqItem With {.Item_Name = "Ink", .Company_Code = company, .Selling_Price = 20, .Type = "Goods", .Status = True}
+        Using db As New DataClasses1DataContext
+            db.linqItems.InsertAllOnSubmit({a, b})
+            db.SubmitChanges()
+        End Using
+        Using f As New FrmItemEditPrice("NewRow")
+            f.Show()
+            Dim row = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) CInt(f.GridView1.GetRowCellValue(i, "id")) = a.id)
+            f.GridView1.SetRowCellValue(row, "Selling_Price", "12.5")
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(12.5, db.linqItems.Single(Function(i) i.id = a.id).Selling_Price)
+            Assert.Equal(20.0, db.linqItems.Single(Function(i) i.id = b.id).Selling_Price)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PriceListSavesTheItemsCategoryPrice()
+        Dim company = UseCompany()
+        Dim cat As New Master_Category With {.dli = "Wholesale", .Company_Code = company}
+        Dim a As New linqItem With {.Item_Name = "Oil", .Company_Code = company, .Selling_Price = 100, .Type = "Goods", .Status = True, .Sell_Include_Tax = False}
+        Dim b As New linqItem With {.Item_Name = "Salt", .Company_Code = company, .Selling_Price = 20, .Type = "Goods", .Status = True, .Sell_Include_Tax = False}
+        Using db As New DataClasses1DataContext
+            db.Master_Categories.InsertOnSubmit(cat)
+            db.linqItems.InsertAllOnSubmit({a, b})
+            db.SubmitChanges()
+        End Using
+        Using f As New FrmMultiPrice_Set(cat.id)
+            f.Show()
+            Dim row = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) CInt(f.GridView1.GetRowCellValue(i, "Item_ID")) = a.id)
+            f.GridView1.SetRowCellValue(row, "Price", 90.0)
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim p = db.Multi_PriceMasters.Where(Function(m) m.Category_ID = cat.id).ToList()
+            Assert.Single(p)
+            Assert.Equal(a.id, p(0).Item)
+            Assert.Equal(90.0, p(0).Price)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesmanIsSavedForTheCompany()
+        Dim company = UseCompany()
+        Dim name = "Suresh " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New SalesMan_Master
+            f.Show()
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            f.GridView1.SetFocusedRowCellValue("Saleman_Name", name)
+            f.SimpleButton4.PerformClick()
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(1, db.ExecuteQuery(Of Integer)("SELECT COUNT(*) FROM SalesMan_Master WHERE Saleman_Name = {0} AND Company_ID = {1}", name, company).Single())
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PreCardIsIssuedWithItsBalanceAndAdjusted()
+        Dim company = UseCompany()
+        Dim no = CStr(New Random().Next(100000, 999999))
+        Using f As New FrmPreCardEntry(Mode.NewRow)
+            f.Show()
+            f.txtPreCardNo.EditValue = no
+            f.SpinEdit1.EditValue = 500D
+            f.ComboBoxEdit1.SelectedIndex = 0
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            EditRecordID = n.PrecardMasters.Single(Function(p) p.PreCardNo = no And p.CompanyId = company).id
+        End Using
+        Using f As New FrmPreCardEntry(Mode.Adjust)
+            f.Show()
+            f.txtPassword.Text = "Admin"
+            f.SpinEdit1.EditValue = 200D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Dim l = n.PerCard_listDetails.Where(Function(d) d.PreCardNo = no).OrderBy(Function(d) d.id).ToList()
+            Assert.Equal({500.0, 300.0}, l.Select(Function(d) d.CreditDebit.Value).ToArray())
+        End Using
+    End Sub
+    <Fact>
+    Public Sub WipingACompanysStockAndItemsLeavesOtherCompanies()
+        Dim other = UseCompany()
+        Dim kept As New linqItem With {.Item_Name = "Kept", .Company_Code = other, .Type = "Goods", .Status = True}
+        Dim company = UseCompany()
+        Dim gone As New linqItem With {.Item_Name = "Gone", .Company_Code = company, .Type = "Goods", .Status = True}
+        Using db As New DataClasses1DataContext
+            db.linqItems.InsertAllOnSubmit({kept, gone})
+            db.SubmitChanges()
+            db.tblInventorylinqs.InsertOnSubmit(New tblInventorylinq With {.Item = gone.id, .Company_Code = company, .CreditDebit = 4})
+            db.SubmitChanges()
+        End Using
+        Using n As New NewsDBMLDataContext
+            n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = gone.id, .Date = Now, .Type = "Opening", .Purchased = 4, .Available = 4})
+            n.SubmitChanges()
+        End Using
+        Using f As New FrmDelete
+            f.Show()
+            Answering(DialogResult.Yes, Sub() f.BtnDelInventory.PerformClick())
+            Answering(DialogResult.Yes, Sub() f.BtnDeleteAllItem.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.linqItems.Count(Function(i) i.Company_Code = company))
+            Assert.Equal(0, db.tblInventorylinqs.Count(Function(i) i.Company_Code = company))
+            Assert.Equal(1, db.linqItems.Count(Function(i) i.id = kept.id))
+        End Using
+        Using n As New NewsDBMLDataContext
+            Assert.Equal(0, n.tblinventoryledgers.Count(Function(l) l.Item = gone.id))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PriceListIsAssignedToACustomerOnce()
+        Dim company = UseCompany()
+        Dim cat As New Master_Category With {.dli = "Retail", .Company_Code = company}
+        Dim customer As New linqBusiness With {.Business_Name = "Joshi", .User_Name = "Joshi", .Company_Code = company, .Role = "Individual", .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.Master_Categories.InsertOnSubmit(cat)
+            db.linqBusinesses.InsertOnSubmit(customer)
+            db.SubmitChanges()
+        End Using
+        Using f As New FrmBusinessAssignPriceList
+            f.Show()
+            For i = 1 To 2
+                f.LookUpEdit1.EditValue = customer.id
+                f.LookUpEdit2.EditValue = cat.id
+                Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            Next
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim p = db.Business_PriceLists.Single(Function(x) x.Business_ID = customer.id)
+            Assert.Equal(cat.id, p.PriceList_CategoryID)
+            Assert.Equal("Joshi", p.Business_Name)
+            Assert.Equal("Retail", p.PriceList_CatName)
+        End Using
+    End Sub
+End Class
