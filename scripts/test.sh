@@ -1,5 +1,6 @@
 #!/usr/bin/env bash
-# Builds everything and runs the tests under Mono, against the database stand-in started (and stopped) here.
+# Builds everything and runs the tests under Mono, against the database stand-in and the local service
+# stand-ins started (and stopped) here.
 # ARTIFACTS (build folder) and TEST_DB_PORT (default 14331) may be set to run beside another build.
 set -euo pipefail
 cd "$(dirname "$0")/.."
@@ -11,11 +12,14 @@ out="$art/bin/JalteNix.Tests/debug"
 bash scripts/winpaths.sh "$out"
 data=$(mktemp -d)
 bash stubs/SqlServer/start.sh "$TEST_DB_PORT" "$data"
-trap 'bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
-runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+export SERVICES_STATE="$data/services"
+trap 'bash "$root/stubs/services.sh" stop "$SERVICES_STATE"; bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
+bash stubs/services.sh start "$SERVICES_STATE"
+# The runner is copied beside the tests so that Application.StartupPath is the program's output folder.
+cp "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"/xunit.runner.console/2.9.3/tools/net472/{xunit.console.exe,xunit.console.exe.config,xunit.runner.reporters.net452.dll,xunit.runner.utility.net452.dll} "$out"/
 cd "$out"
 set +e
-xvfb-run -a mono "$runner" JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
+xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
 rc=${PIPESTATUS[0]}
 set -e
 # The plain closing line: N passed, N failed.

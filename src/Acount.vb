@@ -95,7 +95,7 @@ Public Class Acount
 
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Try
-            Dim host4 = "ftp://ftp.drivehq.com/"
+            Dim host4 = My.Settings.UpdateServerUrl
             Dim dir4 = "Update Manager/Jasmine Studio - Proffesional/"
             Dim file4 = "Version.txt"
             WaitStart()
@@ -119,7 +119,7 @@ Public Class Acount
                         Exit Sub
                     End If
 
-                    Dim host = "ftp://ftp.drivehq.com/"
+                    Dim host = My.Settings.UpdateServerUrl
                     Dim dir = "Update Manager/Jasmine Studio - Proffesional/"
                     Dim zipName = "Version.zip"
                     Dim pathofzip = host & dir & zipName

@@ -216,7 +216,8 @@ Public Class Frm_FtpBackup
             connectionString = GblConectionString
             conn = New SqlConnection(connectionString)
             FileName = Date.Now.ToString("dd_MM_yyyy_HHmmss") + ".bak"
-            filetoupload = Application.StartupPath & "\\Temp\\" & FileName
+            filetoupload = IO.Path.Combine(Application.StartupPath, "Temp", FileName)
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(filetoupload))
             conn.Open()
             comm = New SqlCommand("BACKUP DATABASE @dbName TO DISK = @diskPath", conn)
             comm.Parameters.AddWithValue("@dbName", GblBackupPath)

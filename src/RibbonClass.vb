@@ -43,7 +43,7 @@ Public Class RibbonClass
                 Msg("W:At this moment we're going to grant the update permission to everyone, because it's may create major problem for everyone.")
                 Try
                     WaitStart()
-                    My.Computer.Network.DownloadFile("ftp://ftp.drivehq.com/Update Manager/Contoso Works - Proffesional/Version.txt", Path.GetTempPath + "\v123.batch", "<FTP_USER>", "<FTP_PASSWORD>", False, 60000, True) 'FTP Login
+                    My.Computer.Network.DownloadFile(My.Settings.UpdateServerUrl & "Update Manager/Contoso Works - Proffesional/Version.txt", Path.GetTempPath + "\v123.batch", "<FTP_USER>", "<FTP_PASSWORD>", False, 60000, True) 'FTP Login
                     Dim s As String = File.ReadLines(Path.GetTempPath + "\v123.batch").ElementAtOrDefault(0)
                     If s = _verson Then
                         Msg("Product is Up-to-date")
@@ -52,7 +52,7 @@ Public Class RibbonClass
                             If Not IO.File.Exists("Update.exe") Then
                                 Msg("We've no resource path to update version, Please reinstall software again")
                             Else
-                                Dim DownloadPAth As String = "ftp://ftp.drivehq.com/Update Manager/Contoso Works - Proffesional/Version.zip"
+                                Dim DownloadPAth As String = My.Settings.UpdateServerUrl & "Update Manager/Contoso Works - Proffesional/Version.zip"
                                 DownloadPAth = DownloadPAth.Replace(" ", "?")
                                 Process.Start("Update.exe", DownloadPAth & "|" & "<FTP_USER>" & "|" & "<FTP_PASSWORD>" & "|")
                                 Application.Exit()

@@ -18,14 +18,10 @@ Public Class Send_Email
                 ' holds the RTF bytes. Both branches write to resultingDocument.rtf in the working
                 ' directory and overwrite it each time.
                 Dim docBinaryData As Byte() = GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]"))
-                Dim fileStream As New FileStream("resultingDocument.rtf", FileMode.Create, FileAccess.Write)
-                fileStream.Write(docBinaryData, 0, docBinaryData.Length)
-                fileStream.Close()
+                File.WriteAllBytes("resultingDocument.rtf", docBinaryData)
             Else
                 Dim docBinaryData As Byte() = GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]"))
-                Dim fileStream As New FileStream("resultingDocument.rtf", FileMode.Create, FileAccess.Write)
-                fileStream.Write(docBinaryData, 0, docBinaryData.Length)
-                fileStream.Close()
+                File.WriteAllBytes("resultingDocument.rtf", docBinaryData)
             End If
 
         Catch ex As Exception
@@ -116,6 +112,7 @@ Public Class Send_Email
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             Me.DialogResult = DialogResult.No
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Send_Email sendingformail" & Environment.NewLine & ex.ToString)
             ErrorMessage(ex)
         End Try
     End Sub

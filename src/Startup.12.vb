@@ -96,7 +96,7 @@ Partial Public Class Startup
         Try
             ' showUI False downloads without a progress dialog, and the final True overwrites the
             ' temp file left by an earlier run.
-            My.Computer.Network.DownloadFile("ftp://ftp.drivehq.com/Update Manager/Jasmine Studio - Proffesional/Version.txt", (Path.GetTempPath & "\v123.batch"), "update.user@example.com", "YOUR_FTP_PASSWORD", False, 60000, True)
+            My.Computer.Network.DownloadFile(My.Settings.UpdateServerUrl & "Update Manager/Jasmine Studio - Proffesional/Version.txt", (Path.GetTempPath & "\v123.batch"), "update.user@example.com", "YOUR_FTP_PASSWORD", False, 60000, True)
             ' Only the first line of the downloaded file is compared with _verson, so any
             ' difference at all, older or newer, shows the notice.
             Dim lastLine = System.IO.File.ReadLines((Path.GetTempPath & "\v123.batch"))(0)

@@ -10,7 +10,8 @@ Public Class frmConnectionAdmine
         If ButtonEdit1.Text <> "." Then
 
             Try
-                If My.Computer.Network.Ping(a) Then
+                ' The master may be given as "host,port", as SQL Server takes it; only the host is pinged.
+                If My.Computer.Network.Ping(a.Split(","c)(0)) Then
                     SimpleButton1.Image = My.Resources.QuickStylesSetAsDefault
                 Else
                     SimpleButton1.Image = My.Resources.Exclamation_Mark_11px

@@ -5,6 +5,7 @@
 #   shop    cloud shop API on 8091 (stubs/ShopApi)             -> STATEDIR/shop/shop.json
 #   top-up  Recharge Grid WebSocket on 8092 (stubs/RechargeGrid) -> STATEDIR/rechargegrid/log.txt
 #   backup  FTP on 2121, Debian's pure-ftpd (stubs/Ftp)        -> STATEDIR/ftp/root/
+#   update  the same FTP, the update check's user              <- STATEDIR/ftp/update/
 # Usage: stubs/services.sh start|stop STATEDIR
 # Sign-ins come from the environment: SHOP_EMAIL SHOP_PASSWORD SHOP_COMPANY, RG_USER RG_KEY, FTP_USER
 # FTP_PASSWORD, and SMTP_USER SMTP_PASSWORD (unset: the SMTP stand-in takes any sign-in). Ports: SMTP_PORTS

@@ -75,6 +75,15 @@ Partial Friend NotInheritable Class Settings
             Return CType(Me("CloudStudioSoapUrl"), String)
         End Get
     End Property
+
+    'The update server the update checks read Version.txt and Version.zip from.
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+     Global.System.Configuration.DefaultSettingValueAttribute("ftp://127.0.0.1:2121/")>
+    Public ReadOnly Property UpdateServerUrl() As String
+        Get
+            Return CType(Me("UpdateServerUrl"), String)
+        End Get
+    End Property
 End Class
 
 Namespace My

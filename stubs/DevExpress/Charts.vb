@@ -284,10 +284,21 @@ Namespace DevExpress.XtraCharts
         End Property
     End Class
 
+    ' Changing the points redraws the chart that shows them.
     Public Class SeriesPointCollection
         Inherits List(Of SeriesPoint)
+        Friend Owner As Series
+        Private Sub Changed()
+            If Owner IsNot Nothing AndAlso Owner.Chart IsNot Nothing AndAlso Not Owner.Chart.Painting Then Owner.Chart.Invalidate()
+        End Sub
         Public Overloads Sub AddRange(points As SeriesPoint())
-            MyBase.AddRange(points)
+            MyBase.AddRange(points) : Changed()
+        End Sub
+        Public Shadows Sub Add(point As SeriesPoint)
+            MyBase.Add(point) : Changed()
+        End Sub
+        Public Shadows Sub Clear()
+            MyBase.Clear() : Changed()
         End Sub
     End Class
 
@@ -311,9 +322,12 @@ Namespace DevExpress.XtraCharts
         Inherits SeriesBase
         Public ReadOnly Property Points As New SeriesPointCollection
         Public Property DataSource As Object
+        Friend Chart As ChartControl
         Public Sub New()
+            Points.Owner = Me
         End Sub
         Public Sub New(name As String, viewType As ViewType)
+            Me.New()
             Me.Name = name
             Select Case viewType
                 Case ViewType.Pie : View = New PieSeriesView : Label = New PieSeriesLabel
@@ -450,7 +464,7 @@ Namespace DevExpress.XtraCharts
         Private _dataSource As Object
 
         Public Sub New()
-            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
             BackColor = Color.White
         End Sub
 
@@ -509,10 +523,19 @@ Namespace DevExpress.XtraCharts
             Next
         End Sub
 
+        Friend Painting As Boolean
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            BindPoints()
-            ChartPainter.Paint(e.Graphics, ClientRectangle, Series, Legend, Titles)
+            Painting = True
+            Try
+                For Each s In Series
+                    s.Chart = Me
+                Next
+                MyBase.OnPaint(e)
+                BindPoints()
+                ChartPainter.Paint(e.Graphics, ClientRectangle, Series, Legend, Titles)
+            Finally
+                Painting = False
+            End Try
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -382,8 +382,8 @@ Namespace DevExpress.DataAccess.Sql
         End Sub
 
         Friend Sub PrepareTable(q As SqlQuery)
-            If q Is Nothing OrElse String.IsNullOrEmpty(q.Name) OrElse Result.Tables.Contains(q.Name) Then Return
-            Dim t = Result.Tables.Add(q.Name)
+            If q Is Nothing OrElse String.IsNullOrEmpty(q.Name) Then Return
+            Dim t = If(Result.Tables(q.Name), Result.Tables.Add(q.Name))
             Dim sq = TryCast(q, SelectQuery)
             If sq Is Nothing Then Return
             For Each n In sq.ColumnNames()
@@ -493,9 +493,46 @@ Namespace DevExpress.DataAccess.Sql
             End Get
         End Property
 
+        Private _views As ResultViews
+
         Public Function GetList() As IList Implements IListSource.GetList
-            Return Result.DefaultViewManager
+            If _views Is Nothing Then _views = New ResultViews(Result)
+            Return _views
         End Function
+
+        ' The result tables as lists. The designer binds a BindingSource (DataMember "Query") before it
+        ' adds the queries, and Mono's BindingSource drops a member it can't find: a member asked for
+        ' gets its (empty) result table at once, which its query fills later.
+        Private Class ResultViews
+            Inherits DataViewManager
+            Implements ITypedList
+            Sub New(ds As DataSet)
+                MyBase.New(ds)
+            End Sub
+            Private Function GetItemProperties(accessors() As PropertyDescriptor) As PropertyDescriptorCollection Implements ITypedList.GetItemProperties
+                Dim p = DirectCast(New DataViewManager(DataSet), ITypedList).GetItemProperties(accessors)
+                If accessors IsNot Nothing AndAlso accessors.Length > 0 Then Return p
+                Return New Members(DataSet, p)
+            End Function
+            Private Function GetListName(accessors() As PropertyDescriptor) As String Implements ITypedList.GetListName
+                Return DirectCast(New DataViewManager(DataSet), ITypedList).GetListName(accessors)
+            End Function
+        End Class
+
+        Private Class Members
+            Inherits PropertyDescriptorCollection
+            Private ReadOnly _ds As DataSet
+            Sub New(ds As DataSet, p As PropertyDescriptorCollection)
+                MyBase.New(p.Cast(Of PropertyDescriptor).ToArray())
+                _ds = ds
+            End Sub
+            Public Overrides Function Find(name As String, ignoreCase As Boolean) As PropertyDescriptor
+                Dim p = MyBase.Find(name, ignoreCase)
+                If p IsNot Nothing OrElse String.IsNullOrEmpty(name) OrElse name.Contains(".") Then Return p
+                _ds.Tables.Add(name)
+                Return DirectCast(New DataViewManager(_ds), ITypedList).GetItemProperties(Nothing).Find(name, ignoreCase)
+            End Function
+        End Class
     End Class
 End Namespace
 

@@ -70,7 +70,7 @@ Namespace DevExpress.XtraEditors
         Protected Updating As Integer
 
         Public Sub New()
-            SetStyle(ControlStyles.Selectable, True)
+            SetStyle(ControlStyles.Selectable Or ControlStyles.SupportsTransparentBackColor, True)
             SetProperties(CreateProperties())
         End Sub
 
@@ -134,6 +134,10 @@ Namespace DevExpress.XtraEditors
 
         ' Changes EditValue, raising EditValueChanging (which may cancel) and EditValueChanged.
         Protected Function SetEditValue(value As Object, refresh As Boolean) As Boolean
+            If Not SameValue(_editValue, value) AndAlso SameKey(_editValue, value) Then
+                If refresh Then UpdateDisplaySafe()
+                Return True
+            End If
             If SameValue(_editValue, value) Then
                 _editValue = value
                 If refresh Then UpdateDisplaySafe()
@@ -151,7 +155,37 @@ Namespace DevExpress.XtraEditors
             If refresh OrElse Not Object.Equals(value, e.NewValue) Then UpdateDisplaySafe()
             OnEditValueChanged()
             Properties.RaiseEditValueChanged(Me, EventArgs.Empty)
+            WriteBindings()
             Return True
+        End Function
+
+        ' Windows Forms writes an editor's bindings when it validates or its BindingSource ends the
+        ' edit; Mono does neither (ContainerControl.Validate is empty), so a changed value is written
+        ' to the bound field here unless the field already holds it (the binding just showed it).
+        Private Sub WriteBindings()
+            If DataBindings.Count = 0 Then Return
+            For Each b As Binding In DataBindings
+                If (b.PropertyName <> "EditValue" AndAlso b.PropertyName <> "Text") OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never OrElse Not b.IsBinding Then Continue For
+                Try
+                    Dim cur = b.BindingManagerBase.Current
+                    Dim pd = TypeDescriptor.GetProperties(cur).Find(b.BindingMemberInfo.BindingField, True)
+                    Dim mine = If(b.PropertyName = "Text", CObj(Text), _editValue)
+                    If pd IsNot Nothing AndAlso SameBound(pd.GetValue(cur), mine) Then Continue For
+                    b.WriteValue()
+                Catch ex As Exception
+                End Try
+            Next
+        End Sub
+
+        Private Shared Function SameBound(src As Object, v As Object) As Boolean
+            If src Is Nothing OrElse IsDBNull(src) Then Return v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v) = "")
+            If v Is Nothing OrElse IsDBNull(v) Then Return False
+            Return src.Equals(v) OrElse Convert.ToString(src) = Convert.ToString(v)
+        End Function
+
+        ' Look-ups take the same key of another type (5 and "5", as a binding reads it back) as no change.
+        Protected Overridable Function SameKey(a As Object, b As Object) As Boolean
+            Return False
         End Function
 
         ' Sets the starting value (a grid cell's) without raising the change events.
@@ -236,6 +270,7 @@ Namespace DevExpress.XtraEditors
 
         Public Overridable ReadOnly Property DisplayText As String
             Get
+                If Properties Is Nothing Then Return ""
                 Return Properties.GetDisplayText(EditValue)
             End Get
         End Property
@@ -493,7 +528,7 @@ Namespace DevExpress.XtraEditors
                 Else
                     btn.Caption = ButtonCaption(b)
                 End If
-                If Not Inner.Visible AndAlso shown.Count = 1 Then btn.Dock = DockStyle.Fill
+                If TextStyleOf() = TextEditStyles.HideTextEditor AndAlso shown.Count = 1 Then btn.Dock = DockStyle.Fill
                 AddHandler btn.MouseDown, Sub() OnEditorButtonPressed(eb)
                 AddHandler btn.Click, Sub() OnEditorButtonClick(eb)
                 _buttons.Add(btn)

@@ -255,6 +255,9 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function ListItems() As IList
             Return Properties.GetList()
         End Function
+        Protected Overrides Function SameKey(a As Object, b As Object) As Boolean
+            Return RepositoryItemLookUpEditBase.KeyEquals(a, b)
+        End Function
         Protected Overrides Function ItemText(item As Object) As String
             Return Properties.RowText(item)
         End Function

@@ -85,7 +85,35 @@ Namespace DevExpress.XtraEditors
         Public Property InactiveGlowColor As Color
         Public Property ActiveGlowColor As Color
         Public Property CloseBox As Boolean = True
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            FollowAddedRecords(Me)
+            MyBase.OnLoad(e)
+        End Sub
     End Class
+
+    Friend Module BindingSourceFollow
+        Private ReadOnly Hooked As New System.Runtime.CompilerServices.ConditionalWeakTable(Of BindingSource, Object)
+
+        ' Windows Forms moves a BindingSource to the record AddNew adds (the forms then fill it through
+        ' Current); Mono's leaves Position where it was. The form's binding sources follow it here.
+        Friend Sub FollowAddedRecords(owner As Control)
+            For Each f In owner.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                If Not GetType(BindingSource).IsAssignableFrom(f.FieldType) Then Continue For
+                Dim bs = TryCast(f.GetValue(owner), BindingSource)
+                Dim o As Object = Nothing
+                If bs Is Nothing OrElse Hooked.TryGetValue(bs, o) Then Continue For
+                Hooked.Add(bs, Nothing)
+                AddHandler bs.ListChanged, AddressOf OnListChanged
+            Next
+        End Sub
+
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            Dim bs = DirectCast(sender, BindingSource)
+            If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= bs.Count OrElse bs.Position = e.NewIndex Then Return
+            Dim drv = TryCast(bs(e.NewIndex), DataRowView)
+            If drv IsNot Nothing AndAlso drv.IsNew Then bs.Position = e.NewIndex
+        End Sub
+    End Module
 
     Public Class FormIconOptions
         Public Property Icon As Icon
@@ -98,6 +126,10 @@ Namespace DevExpress.XtraEditors
         Inherits UserControl
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Appearance As New ControlAppearance
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            FollowAddedRecords(Me)
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class LabelControl
@@ -114,6 +146,23 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property ImageAlignToText As ImageAlignToText
         Public Property AllowHtmlString As Boolean
+        ' With AllowHtmlString the text's tags are markup: <br> breaks the line, the others are dropped.
+        Private Function ShownText() As String
+            If Not AllowHtmlString OrElse Not Text.Contains("<") Then Return Text
+            Dim t = System.Text.RegularExpressions.Regex.Replace(Text, "<br\s*/?>", vbCrLf, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Return System.Text.RegularExpressions.Regex.Replace(t, "<[^>]*>", "")
+        End Function
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If ShownText() = Text Then
+                MyBase.OnPaint(e)
+                Return
+            End If
+            TextRenderer.DrawText(e.Graphics, ShownText(), Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.WordBreak Or TextFormatFlags.NoPrefix)
+        End Sub
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If ShownText() = Text Then Return MyBase.GetPreferredSize(proposedSize)
+            Return TextRenderer.MeasureText(ShownText(), Font) + New Size(Padding.Horizontal + 2, Padding.Vertical + 2)
+        End Function
         Public Property AllowGlyphSkinning As DefaultBoolean
         Public Property StyleController As Object
         Public Property ShowLineShadow As Boolean
@@ -244,7 +293,9 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceDropDownDisabled As New ControlAppearance
         Public Event ArrowButtonClick As EventHandler
         Protected Overrides Sub OnClick(e As EventArgs)
-            If ActAsDropDown OrElse PointToClient(Cursor.Position).X > Width - 18 AndAlso DropDownArrowStyle <> DropDownArrowStyle.Hide Then
+            ' With the arrow hidden the whole button opens the drop-down.
+            Dim arrowHidden = DropDownArrowStyle = DropDownArrowStyle.Hide AndAlso DropDownControl IsNot Nothing
+            If ActAsDropDown OrElse arrowHidden OrElse PointToClient(Cursor.Position).X > Width - 18 AndAlso DropDownArrowStyle <> DropDownArrowStyle.Hide Then
                 RaiseEvent ArrowButtonClick(Me, EventArgs.Empty)
                 ShowDropDown()
                 If ActAsDropDown Then Return

@@ -167,14 +167,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub OnSourcePositionChanged(sender As Object, e As EventArgs)
             If _busy > 0 OrElse _bs Is Nothing Then Return
             Dim h = GetRowHandle(_bs.Position)
-            If h >= 0 AndAlso h <> _focused Then MoveFocus(h, True)
+            If IsValidRowHandle(h) AndAlso h <> _focused Then MoveFocus(h, True)
         End Sub
 
         Private Sub SyncSourcePosition()
-            If _bs Is Nothing OrElse Not IsValidRowHandle(_focused) OrElse _bs.Position = _rows(_focused) Then Return
+            If _bs Is Nothing OrElse Not IsValidRowHandle(_focused) OrElse _bs.Position = ListIndex(_focused) Then Return
             _busy += 1
             Try
-                _bs.Position = _rows(_focused)
+                _bs.Position = ListIndex(_focused)
             Catch ex As Exception
             Finally
                 _busy -= 1
@@ -388,12 +388,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             _busy += 1
             Dim oldCount = _rows.Count
             Dim oldFocused = _focused
+            Dim oldKey = _focusedKey
             Try
                 _rows.Clear()
                 If _list IsNot Nothing Then
                     If _pendingNew IsNot Nothing AndAlso Not _list.Contains(_pendingNew) Then _pendingNew = Nothing
                     Dim filters = ParseFilters()
-                    Dim pendingIndex = If(_pendingNew Is Nothing, -1, _list.IndexOf(_pendingNew))
+                    _pendingIndex = If(_pendingNew Is Nothing, -1, _list.IndexOf(_pendingNew))
+                    Dim pendingIndex = _pendingIndex
                     For i = 0 To _list.Count - 1
                         If i = pendingIndex Then Continue For
                         Dim ok = True
@@ -420,25 +422,24 @@ Namespace DevExpress.XtraGrid.Views.Base
                         _rows.Clear()
                         _rows.AddRange(sorted)
                     End If
-                    If pendingIndex >= 0 Then
-                        If OptionsView.NewItemRowPosition = Views.Grid.NewItemRowPosition.Top Then _rows.Insert(0, pendingIndex) Else _rows.Add(pendingIndex)
-                    End If
                 End If
                 Dim nf = GridControl.InvalidRowHandle
-                If _focusedKey IsNot Nothing Then
+                If _pendingNew IsNot Nothing AndAlso _focusedKey Is RowKey(_pendingNew) Then
+                    nf = GridControl.NewItemRowHandle
+                ElseIf _focusedKey IsNot Nothing Then
                     For h = 0 To _rows.Count - 1
                         If RowKey(_list(_rows(h))) Is _focusedKey Then nf = h : Exit For
                     Next
                 End If
                 If nf = GridControl.InvalidRowHandle AndAlso _rows.Count > 0 Then nf = Math.Max(0, Math.Min(If(oldFocused < 0, 0, oldFocused), _rows.Count - 1))
                 _focused = nf
-                _focusedKey = If(nf >= 0, RowKey(_list(_rows(nf))), Nothing)
+                _focusedKey = If(IsValidRowHandle(nf), RowKey(_list(ListIndex(nf))), Nothing)
             Finally
                 _busy -= 1
             End Try
             _footerDirty = True
             RefreshDisplay()
-            If _focused <> oldFocused Then SyncSourcePosition()
+            If _focused <> oldFocused OrElse _focusedKey IsNot oldKey Then SyncSourcePosition()
             If Quiet Then Return
             If _rows.Count <> oldCount Then RaiseEvent RowCountChanged(Me, EventArgs.Empty)
             If _focused <> oldFocused Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(oldFocused, _focused))
@@ -466,7 +467,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub RefreshRow(rowHandle As Integer)
-            Grid?.InvalidateRow(If(rowHandle >= 0 AndAlso rowHandle < Grid.RowCount, rowHandle, 0))
+            Dim d = DisplayIndexOf(rowHandle)
+            If Grid IsNot Nothing AndAlso d >= 0 AndAlso d < Grid.RowCount Then Grid.InvalidateRow(d)
         End Sub
 
         Public Sub RefreshRowCell(rowHandle As Integer, column As GridColumn)
@@ -499,7 +501,29 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
-            Return rowHandle >= 0 AndAlso rowHandle < _rows.Count
+            Return ListIndex(rowHandle) >= 0
+        End Function
+
+        ' The record added by AddNewRow has the new-item handle until it is committed: it is shown as
+        ' the grid's last line but is not one of the rows 0..RowCount-1.
+        Private _pendingIndex As Integer = -1
+
+        Friend Function ListIndex(rowHandle As Integer) As Integer
+            If rowHandle >= 0 AndAlso rowHandle < _rows.Count Then Return _rows(rowHandle)
+            If rowHandle <> GridControl.NewItemRowHandle OrElse _pendingNew Is Nothing Then Return -1
+            If _pendingIndex < 0 OrElse _pendingIndex >= _list.Count OrElse _list(_pendingIndex) IsNot _pendingNew Then _pendingIndex = _list.IndexOf(_pendingNew)
+            Return _pendingIndex
+        End Function
+
+        Friend Function HandleAt(displayIndex As Integer) As Integer
+            If displayIndex >= 0 AndAlso displayIndex < _rows.Count Then Return displayIndex
+            If displayIndex = _rows.Count AndAlso _pendingNew IsNot Nothing Then Return GridControl.NewItemRowHandle
+            Return GridControl.InvalidRowHandle
+        End Function
+
+        Friend Function DisplayIndexOf(rowHandle As Integer) As Integer
+            If rowHandle = GridControl.NewItemRowHandle Then Return If(_pendingNew IsNot Nothing, _rows.Count, -1)
+            Return If(rowHandle >= 0 AndAlso rowHandle < _rows.Count, rowHandle, -1)
         End Function
 
         Public Function IsDataRow(rowHandle As Integer) As Boolean
@@ -511,15 +535,16 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Public Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Return rowHandle = GridControl.NewItemRowHandle OrElse (IsValidRowHandle(rowHandle) AndAlso _pendingNew IsNot Nothing AndAlso _list(_rows(rowHandle)) Is _pendingNew)
+            Return rowHandle = GridControl.NewItemRowHandle
         End Function
 
         Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
-            Return If(IsValidRowHandle(rowHandle), _rows(rowHandle), -1)
+            Return ListIndex(rowHandle)
         End Function
 
         Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
             Dim h = _rows.IndexOf(dataSourceIndex)
+            If h < 0 AndAlso dataSourceIndex >= 0 AndAlso dataSourceIndex = ListIndex(GridControl.NewItemRowHandle) Then Return GridControl.NewItemRowHandle
             Return If(h < 0, GridControl.InvalidRowHandle, h)
         End Function
 
@@ -540,7 +565,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Public Function GetRow(rowHandle As Integer) As Object
-            Return If(IsValidRowHandle(rowHandle), _list(_rows(rowHandle)), Nothing)
+            Dim li = ListIndex(rowHandle)
+            Return If(li >= 0, _list(li), Nothing)
         End Function
 
         Public Function GetDataRow(rowHandle As Integer) As DataRow
@@ -572,12 +598,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
             If column Is Nothing OrElse Not IsValidRowHandle(rowHandle) Then Return Nothing
-            Return GetListValue(_rows(rowHandle), column.FieldName)
+            Return GetListValue(ListIndex(rowHandle), column.FieldName)
         End Function
 
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
             If Not IsValidRowHandle(rowHandle) Then Return Nothing
-            Return GetListValue(_rows(rowHandle), fieldName)
+            Return GetListValue(ListIndex(rowHandle), fieldName)
         End Function
 
         Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, fieldName As String) As Object
@@ -636,12 +662,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, col, value))
             _busy += 1
             Try
-                SetListValue(_rows(rowHandle), field, value)
+                SetListValue(ListIndex(rowHandle), field, value)
             Finally
                 _busy -= 1
             End Try
             _footerDirty = True
-            If Grid IsNot Nothing AndAlso rowHandle < Grid.RowCount Then Grid.InvalidateRow(rowHandle)
+            RefreshRow(rowHandle)
             UpdateFooter()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, col, GetRowCellValue(rowHandle, field)))
         End Sub
@@ -664,7 +690,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Friend Function MoveFocus(value As Integer, raiseLeave As Boolean) As Boolean
-            If value <> GridControl.InvalidRowHandle Then
+            If value = GridControl.NewItemRowHandle AndAlso _pendingNew IsNot Nothing Then
+            ElseIf value <> GridControl.InvalidRowHandle Then
                 If _rows.Count = 0 Then
                     value = GridControl.InvalidRowHandle
                 Else
@@ -682,7 +709,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If Not e.Allow Then Return False
             End If
             If _pendingNew IsNot Nothing AndAlso IsNewItemRow(_focused) Then
-                Dim targetKey = If(IsValidRowHandle(value), RowKey(_list(_rows(value))), Nothing)
+                Dim targetKey = If(IsValidRowHandle(value), RowKey(_list(ListIndex(value))), Nothing)
                 If Not UpdateCurrentRow() Then Return False
                 If value <> GridControl.InvalidRowHandle Then value = Math.Min(value, _rows.Count - 1)
                 For h = 0 To _rows.Count - 1
@@ -692,7 +719,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Dim prev = _focused
             _focused = value
-            _focusedKey = If(IsValidRowHandle(value), RowKey(_list(_rows(value))), Nothing)
+            _focusedKey = If(IsValidRowHandle(value), RowKey(_list(ListIndex(value))), Nothing)
             SyncDisplayFocus()
             SyncSourcePosition()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
@@ -707,7 +734,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return _focusedColumn
             End Get
             Set(value As GridColumn)
-                If value Is _focusedColumn Then Return
+                If value Is FocusedColumn Then Return
                 CloseEditor()
                 Dim prev = _focusedColumn
                 _focusedColumn = value
@@ -775,7 +802,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Finally
                 _busy -= 1
             End Try
-            If TypeOf item Is DataRowView Then _pendingNew = item
+            _pendingNew = item
             _focusedKey = RowKey(item)
             Dim prev = _focused
             Rebuild()
@@ -791,7 +818,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             PostEditor()
             If Not IsValidRowHandle(_focused) Then Return True
             Dim h = _focused
-            Dim item = _list(_rows(h))
+            Dim item = _list(ListIndex(h))
             Dim v As New ValidateRowEventArgs(h, item)
             RaiseEvent ValidateRow(Me, v)
             If Not v.Valid Then
@@ -823,28 +850,39 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub CancelUpdateCurrentRow()
             HideEditor()
             If _pendingNew IsNot Nothing Then
-                Dim drv = TryCast(_pendingNew, DataRowView)
-                _pendingNew = Nothing
-                _busy += 1
-                Try
-                    drv?.CancelEdit()
-                Finally
-                    _busy -= 1
-                End Try
+                CancelNew()
                 Rebuild()
             End If
+        End Sub
+
+        Private Sub CancelNew()
+            Dim item = _pendingNew
+            Dim idx = ListIndex(GridControl.NewItemRowHandle)
+            _pendingNew = Nothing
+            _busy += 1
+            Try
+                If TypeOf item Is DataRowView Then
+                    DirectCast(item, DataRowView).CancelEdit()
+                ElseIf TypeOf _list Is ICancelAddNew AndAlso idx >= 0 Then
+                    DirectCast(_list, ICancelAddNew).CancelNew(idx)
+                    If _list.Contains(item) Then _list.Remove(item)
+                ElseIf idx >= 0 Then
+                    _list.RemoveAt(idx)
+                End If
+            Finally
+                _busy -= 1
+            End Try
         End Sub
 
         Public Sub DeleteRow(rowHandle As Integer)
             If Not IsValidRowHandle(rowHandle) Then Return
             CloseEditor()
-            Dim idx = _rows(rowHandle)
+            Dim idx = ListIndex(rowHandle)
             Dim item = _list(idx)
             _busy += 1
             Try
                 If item Is _pendingNew Then
-                    _pendingNew = Nothing
-                    DirectCast(item, DataRowView).CancelEdit()
+                    CancelNew()
                 ElseIf TypeOf item Is DataRowView Then
                     DirectCast(item, DataRowView).Delete()
                 Else
@@ -869,11 +907,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim res As New List(Of Integer)
             If Grid IsNot Nothing AndAlso OptionsSelection.MultiSelect Then
                 For Each r As DataGridViewRow In Grid.SelectedRows
-                    If IsValidRowHandle(r.Index) Then res.Add(r.Index)
+                    If IsValidRowHandle(HandleAt(r.Index)) Then res.Add(HandleAt(r.Index))
                 Next
                 If res.Count = 0 Then
                     For Each c As DataGridViewCell In Grid.SelectedCells
-                        If IsValidRowHandle(c.RowIndex) AndAlso Not res.Contains(c.RowIndex) Then res.Add(c.RowIndex)
+                        If IsValidRowHandle(HandleAt(c.RowIndex)) AndAlso Not res.Contains(HandleAt(c.RowIndex)) Then res.Add(HandleAt(c.RowIndex))
                     Next
                 End If
             End If
@@ -893,11 +931,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub SelectRow(rowHandle As Integer)
             ApplySelectionOptions()
-            If Grid IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < Grid.RowCount Then Grid.Rows(rowHandle).Selected = True
+            Dim d = DisplayIndexOf(rowHandle)
+            If Grid IsNot Nothing AndAlso d >= 0 AndAlso d < Grid.RowCount Then Grid.Rows(d).Selected = True
         End Sub
 
         Public Sub UnselectRow(rowHandle As Integer)
-            If Grid IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < Grid.RowCount Then Grid.Rows(rowHandle).Selected = False
+            Dim d = DisplayIndexOf(rowHandle)
+            If Grid IsNot Nothing AndAlso d >= 0 AndAlso d < Grid.RowCount Then Grid.Rows(d).Selected = False
         End Sub
 
         Public Sub SelectRange(startRowHandle As Integer, endRowHandle As Integer)
@@ -1058,7 +1098,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If type = SummaryItemType.Count Then Return _rows.Count
             If type = SummaryItemType.None Then Return Nothing
             Dim vals As New List(Of Object)
-            For Each r In _rows
+            ' The line being added counts with its values (a total shown while it is typed in).
+            Dim pending = ListIndex(GridControl.NewItemRowHandle)
+            For Each r In If(pending >= 0, _rows.Concat({pending}), _rows)
                 Dim v = GetListValue(r, field)
                 If v IsNot Nothing AndAlso Not IsDBNull(v) Then vals.Add(v)
             Next
@@ -1196,8 +1238,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             _editor = ed : _editorColumn = col : _editorRow = rowHandle
-            Dim rect = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, rowHandle, False)
-            InitEditorValue(ed, GetRowCellValue(rowHandle, col))
+            Dim rect = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, DisplayIndexOf(rowHandle), False)
+            ed.InitEditValue(GetRowCellValue(rowHandle, col))
             ed.Bounds = New Rectangle(rect.X, rect.Y, Math.Max(rect.Width, 60), Math.Max(rect.Height, ed.Height))
             _syncing = True
             Try
@@ -1211,19 +1253,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler ed.Leave, AddressOf OverlayLeave
             ed.Focus()
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
-        End Sub
-
-        ' An editor opened on a cell starts with the cell's value without raising EditValueChanged.
-        Private Shared Sub InitEditorValue(ed As DevExpress.XtraEditors.BaseEdit, value As Object)
-            Const flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-            Dim f = GetType(DevExpress.XtraEditors.BaseEdit).GetField("_editValue", flags)
-            Dim m = GetType(DevExpress.XtraEditors.BaseEdit).GetMethod("UpdateDisplaySafe", flags)
-            If f Is Nothing OrElse m Is Nothing Then
-                ed.EditValue = value
-                Return
-            End If
-            f.SetValue(ed, value)
-            m.Invoke(ed, Nothing)
         End Sub
 
         Private Sub PushOverlayValue()
@@ -1362,7 +1391,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _syncing = True
             Try
                 If _layoutDirty Then Grid.RowCount = 0 : RebuildGridColumns()
-                Dim n = If(Grid.Columns.Count = 0, 0, _rows.Count)
+                Dim n = If(Grid.Columns.Count = 0, 0, _rows.Count + If(_pendingNew Is Nothing, 0, 1))
                 If Grid.RowCount <> n Then Grid.RowCount = n
                 Grid.Invalidate()
             Catch ex As Exception
@@ -1378,7 +1407,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Grid Is Nothing OrElse _syncing OrElse Grid.Columns.Count = 0 Then Return
             _syncing = True
             Try
-                If IsValidRowHandle(_focused) AndAlso _focused < Grid.RowCount Then
+                Dim d = DisplayIndexOf(_focused)
+                If d >= 0 AndAlso d < Grid.RowCount Then
                     Dim ci = 0
                     Dim fc = _focusedColumn
                     If fc IsNot Nothing Then
@@ -1386,8 +1416,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                             If Grid.Columns(i).Tag Is fc Then ci = i
                         Next
                     End If
-                    If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> _focused OrElse Grid.CurrentCell.ColumnIndex <> ci Then
-                        Grid.CurrentCell = Grid(ci, _focused)
+                    If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> d OrElse Grid.CurrentCell.ColumnIndex <> ci Then
+                        Grid.CurrentCell = Grid(ci, d)
                     End If
                 End If
             Catch ex As Exception
@@ -1412,8 +1442,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Grid_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
-            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
-            Dim v = GetRowCellValue(e.RowIndex, col)
+            Dim h = HandleAt(e.RowIndex)
+            If col Is Nothing OrElse Not IsValidRowHandle(h) Then Return
+            Dim v = GetRowCellValue(h, col)
             If TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
                 e.Value = CriteriaOperator.ToBool(v)
             Else
@@ -1423,15 +1454,16 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
-            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
-            Dim v = GetRowCellValue(e.RowIndex, col)
+            Dim h = HandleAt(e.RowIndex)
+            If col Is Nothing OrElse Not IsValidRowHandle(h) Then Return
+            Dim v = GetRowCellValue(h, col)
             If Not TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
-                e.Value = DisplayText(col, v, _rows(e.RowIndex))
+                e.Value = DisplayText(col, v, ListIndex(h))
                 e.FormattingApplied = True
             End If
             Dim ap As AppearanceObject = Nothing
             Dim rs = TryCast(Me, Views.Grid.GridView)
-            If rs IsNot Nothing Then ap = rs.RaiseRowStyle(e.RowIndex)
+            If rs IsNot Nothing Then ap = rs.RaiseRowStyle(h)
             If ap IsNot Nothing Then
                 If Not ap.BackColor.IsEmpty Then e.CellStyle.BackColor = ap.BackColor
                 If Not ap.ForeColor.IsEmpty Then e.CellStyle.ForeColor = ap.ForeColor
@@ -1468,9 +1500,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Grid_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
-            If col Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If col Is Nothing OrElse Not IsValidRowHandle(HandleAt(e.RowIndex)) Then Return
             Try
-                SetRowCellValue(e.RowIndex, col, e.Value)
+                SetRowCellValue(HandleAt(e.RowIndex), col, e.Value)
             Catch ex As Exception
                 Grid.Rows(e.RowIndex).ErrorText = ex.Message
             End Try
@@ -1481,7 +1513,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If col Is Nothing Then Return
             If col.ColumnEdit IsNot Nothing AndAlso Not IsCheckColumn(col) Then
                 e.Cancel = True
-                Grid.BeginInvoke(New MethodInvoker(Sub() If _editor Is Nothing AndAlso e.RowIndex = _focused AndAlso col Is _focusedColumn Then ShowOverlay(e.RowIndex, col)))
+                Grid.BeginInvoke(New MethodInvoker(Sub() If _editor Is Nothing AndAlso HandleAt(e.RowIndex) = _focused AndAlso col Is _focusedColumn Then ShowOverlay(_focused, col)))
                 Return
             End If
             Dim ce As New CancelEventArgs
@@ -1492,7 +1524,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Grid_CurrentCellChanged(sender As Object, e As EventArgs)
             If _syncing OrElse Grid.CurrentCell Is Nothing Then Return
             CloseOverlay(True)
-            Dim row = Grid.CurrentCell.RowIndex
+            Dim row = HandleAt(Grid.CurrentCell.RowIndex)
             Dim col = ColumnAt(Grid.CurrentCell.ColumnIndex)
             If row <> _focused Then
                 Dim moved As Boolean
@@ -1507,7 +1539,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Return
                 End If
             End If
-            If col IsNot Nothing AndAlso col IsNot _focusedColumn Then
+            If col IsNot Nothing AndAlso col IsNot FocusedColumn Then
                 Dim prev = _focusedColumn
                 _focusedColumn = col
                 RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, col))
@@ -1518,18 +1550,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim gv = TryCast(Me, Views.Grid.GridView)
             If gv Is Nothing OrElse e.RowIndex < 0 Then Return
             Dim col = ColumnAt(e.ColumnIndex)
-            gv.RaiseRowCellClick(New Views.Grid.RowCellClickEventArgs(e.RowIndex, col, MouseButtons.Left, 1, GetRowCellValue(e.RowIndex, col)))
+            Dim h = HandleAt(e.RowIndex)
+            gv.RaiseRowCellClick(New Views.Grid.RowCellClickEventArgs(h, col, MouseButtons.Left, 1, GetRowCellValue(h, col)))
         End Sub
 
         ' A click on a cell with an in-place editor opens it at once and passes the click on to a
         ' button of the editor under the mouse (e.g. a delete button in a ButtonEdit column).
         Private Sub Grid_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
-            If e.Button <> MouseButtons.Left OrElse col Is Nothing OrElse col.ColumnEdit Is Nothing OrElse IsCheckColumn(col) OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            Dim h = HandleAt(e.RowIndex)
+            If e.Button <> MouseButtons.Left OrElse col Is Nothing OrElse col.ColumnEdit Is Nothing OrElse IsCheckColumn(col) OrElse Not IsValidRowHandle(h) Then Return
             If Not CanOpenEditor(col) Then Return
-            If _editor Is Nothing OrElse _editorColumn IsNot col OrElse _editorRow <> e.RowIndex Then
+            If _editor Is Nothing OrElse _editorColumn IsNot col OrElse _editorRow <> h Then
                 CloseOverlay(True)
-                ShowOverlay(e.RowIndex, col)
+                ShowOverlay(h, col)
             End If
             If _editor Is Nothing Then Return
             Dim c As Control = _editor

@@ -112,34 +112,56 @@ Namespace DevExpress.XtraGrid
             doc.Save(path)
         End Sub
 
+        ' Draws the rows from row on into the bounds m; returns whether rows are left for another page.
+        Private Function DrawPage(g As Graphics, m As Rectangle, table As List(Of String()), title As String, ByRef row As Integer) As Boolean
+            Dim cols = If(table.Count = 0, 1, table.Max(Function(r) r.Length))
+            Using f As New Font("Arial", 8), fb As New Font("Arial", 8, FontStyle.Bold)
+                Dim w = CSng(m.Width) / cols
+                Dim y = CSng(m.Top)
+                If row = 0 AndAlso Not String.IsNullOrEmpty(title) Then g.DrawString(title, fb, Brushes.Black, m.Left, y) : y += 20
+                Do While row < table.Count AndAlso y < m.Bottom - 14
+                    For c = 0 To table(row).Length - 1
+                        g.DrawString(table(row)(c), If(row = 0, fb, f), Brushes.Black, New RectangleF(m.Left + c * w, y, w - 2, 14))
+                    Next
+                    y += 14
+                    row += 1
+                Loop
+            End Using
+            Return row < table.Count
+        End Function
+
         Private Function CreateDocument(table As List(Of String()), title As String) As PrintDocument
             Dim doc As New PrintDocument With {.DocumentName = If(String.IsNullOrEmpty(title), "Grid", title)}
             Dim row = 0
-            Dim cols = If(table.Count = 0, 1, table.Max(Function(r) r.Length))
             AddHandler doc.BeginPrint, Sub() row = 0
-            AddHandler doc.PrintPage,
-                Sub(s, e)
-                    Using f As New Font("Arial", 8), fb As New Font("Arial", 8, FontStyle.Bold)
-                        Dim m = e.MarginBounds
-                        Dim w = CSng(m.Width) / cols
-                        Dim y = CSng(m.Top)
-                        If row = 0 AndAlso Not String.IsNullOrEmpty(title) Then e.Graphics.DrawString(title, fb, Brushes.Black, m.Left, y) : y += 20
-                        Do While row < table.Count AndAlso y < m.Bottom - 14
-                            For c = 0 To table(row).Length - 1
-                                e.Graphics.DrawString(table(row)(c), If(row = 0, fb, f), Brushes.Black, New RectangleF(m.Left + c * w, y, w - 2, 14))
-                            Next
-                            y += 14
-                            row += 1
-                        Loop
-                        e.HasMorePages = row < table.Count
-                    End Using
-                End Sub
+            AddHandler doc.PrintPage, Sub(s, e) e.HasMorePages = DrawPage(e.Graphics, e.MarginBounds, table, title, row)
             Return doc
         End Function
 
+        ' With no printer installed the print preview shows nothing: the pages (A4 at 100 dpi) are drawn
+        ' into images instead.
         Friend Sub Preview(table As List(Of String()), title As String)
-            Using dlg As New PrintPreviewDialog With {.Document = CreateDocument(table, title), .Width = 900, .Height = 700}
-                dlg.ShowDialog()
+            If PrinterSettings.InstalledPrinters.Count > 0 Then
+                Using dlg As New PrintPreviewDialog With {.Document = CreateDocument(table, title), .Width = 900, .Height = 700}
+                    dlg.ShowDialog()
+                End Using
+                Return
+            End If
+            Using f As New Form With {.Text = "Preview - " & If(String.IsNullOrEmpty(title), "Grid", title), .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterScreen}
+                Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+                Dim row = 0
+                Do
+                    Dim bmp As New Bitmap(827, 1169)
+                    Dim more As Boolean
+                    Using g = Graphics.FromImage(bmp)
+                        g.Clear(Color.White)
+                        more = DrawPage(g, New Rectangle(100, 100, 627, 969), table, title, row)
+                    End Using
+                    pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
+                    If Not more Then Exit Do
+                Loop
+                f.Controls.Add(pages)
+                f.ShowDialog()
             End Using
         End Sub
 

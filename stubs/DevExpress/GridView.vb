@@ -83,12 +83,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' CustomDrawCell gets the cell's graphics and bounds; a handler that sets Handled has drawn it,
         ' a changed DisplayText or colour is drawn here.
         Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
-            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsValidRowHandle(HandleAt(e.RowIndex)) Then Return
             Dim col = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
             If col Is Nothing Then Return
+            Dim h = HandleAt(e.RowIndex)
             Dim text = If(TypeOf e.FormattedValue Is String, CStr(e.FormattedValue), Nothing)
-            Dim a As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, e.RowIndex, col, GetRowCellValue(e.RowIndex, col), text)
-            a.Cell = New ViewInfo.GridCellInfo With {.RowHandle = e.RowIndex, .Column = col, .Bounds = e.CellBounds, .CellValue = a.CellValue}
+            Dim a As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, h, col, GetRowCellValue(h, col), text)
+            a.Cell = New ViewInfo.GridCellInfo With {.RowHandle = h, .Column = col, .Bounds = e.CellBounds, .CellValue = a.CellValue}
             Try
                 RaiseEvent CustomDrawCell(Me, a)
             Catch ex As Exception
@@ -121,7 +122,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim hi As New ViewInfo.GridHitInfo
             If Grid Is Nothing Then Return hi
             Dim h = Grid.HitTest(pt.X, pt.Y)
-            hi.RowHandle = If(h.RowIndex >= 0, h.RowIndex, GridControl.InvalidRowHandle)
+            hi.RowHandle = HandleAt(h.RowIndex)
             If h.ColumnIndex >= 0 Then hi.Column = TryCast(Grid.Columns(h.ColumnIndex).Tag, GridColumn)
             hi.InRow = h.Type = DataGridViewHitTestType.Cell OrElse h.Type = DataGridViewHitTestType.RowHeader
             hi.InRowCell = h.Type = DataGridViewHitTestType.Cell

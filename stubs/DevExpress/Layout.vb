@@ -379,6 +379,7 @@ Namespace DevExpress.XtraLayout
         Private _root As LayoutControlGroup
         Private _init As Integer
         Private ReadOnly _hidden As New HashSet(Of Control)
+        Private _shifted As Boolean
         Public Sub New()
             AutoScroll = True
             Root = New LayoutControlGroup() With {.Name = "Root"}
@@ -471,10 +472,11 @@ Namespace DevExpress.XtraLayout
                     Controls.Add(ci.CaptionLabel)
                 End If
                 Dim l = ci.CaptionLabel
-                l.Text = ci.Text
+                ' Captions may carry DevExpress HTML tags (<color=red>*</color>): shown as plain text.
+                l.Text = System.Text.RegularExpressions.Regex.Replace(ci.Text, "</?(b|i|u|s|color|size|backcolor|br|font)\b[^>]*>", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                 If ci.AppearanceItemCaption.Font IsNot Nothing Then l.Font = ci.AppearanceItemCaption.Font
-                Dim sz = If(ci.TextSize.Width > 0, ci.TextSize, TextRenderer.MeasureText(ci.Text, l.Font))
-                sz = New Size(Math.Max(sz.Width, TextRenderer.MeasureText(ci.Text, l.Font).Width) + 2, Math.Max(sz.Height, l.Font.Height + 4))
+                Dim sz = If(ci.TextSize.Width > 0, ci.TextSize, TextRenderer.MeasureText(l.Text, l.Font))
+                sz = New Size(Math.Max(sz.Width, TextRenderer.MeasureText(l.Text, l.Font).Width) + 2, Math.Max(sz.Height, l.Font.Height + 4))
                 If ci.TextLocation = TextLocation.Top Then
                     l.Bounds = New Rectangle(c.Left, c.Top - sz.Height - 2, Math.Max(sz.Width, c.Width), sz.Height)
                 Else
@@ -507,6 +509,14 @@ Namespace DevExpress.XtraLayout
             Next
             Dim left = ctrls.Min(Function(c) c.Left) - 110
             Dim top = ctrls.Min(Function(c) c.Top)
+            ' Tab buttons need room above the page's first row: move the layout's controls down once.
+            If top < 30 AndAlso Not _shifted Then
+                _shifted = True
+                For Each c As Control In Controls
+                    If TypeOf c IsNot FlowLayoutPanel Then c.Top += 30 - top
+                Next
+                top = 30
+            End If
             h.Bounds = New Rectangle(Math.Max(0, left), Math.Max(0, top - 30), Math.Max(100, ctrls.Max(Function(c) c.Right) - Math.Max(0, left)), 26)
             h.Visible = True
             h.BringToFront()

@@ -25,6 +25,11 @@ Namespace DevExpress.XtraSplashScreen
             f.StartPosition = FormStartPosition.CenterScreen
             f.ShowInTaskbar = False
             f.TopMost = True
+            ' A wait form shown over a form goes with it (a dialog that closes right after its save).
+            Dim owner = If(Form.ActiveForm, Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible))
+            If TypeOf f Is DevExpress.XtraWaitForm.WaitForm AndAlso owner IsNot Nothing AndAlso owner IsNot f Then
+                AddHandler owner.FormClosed, Sub() If _form Is f Then CloseForm()
+            End If
             f.Show()
             f.Refresh()
         End Sub
@@ -43,6 +48,12 @@ Namespace DevExpress.XtraSplashScreen
 
         ' Shows a form of the given type (a WaitForm or a splash form) until CloseForm.
         Public Shared Sub ShowForm(type As Type)
+            ' Called from a worker thread, the form is made on the thread that runs the windows.
+            Dim ui = Application.OpenForms.Cast(Of Form)().FirstOrDefault()
+            If ui IsNot Nothing AndAlso ui.InvokeRequired Then
+                ui.Invoke(New MethodInvoker(Sub() ShowForm(type)))
+                Return
+            End If
             Present(CType(Activator.CreateInstance(type), Form))
         End Sub
         Public Shared Sub ShowForm(parent As Form, type As Type)
@@ -62,6 +73,13 @@ Namespace DevExpress.XtraSplashScreen
             Dim f = _form
             _form = Nothing
             If f IsNot Nothing AndAlso Not f.IsDisposed Then
+                If f.InvokeRequired Then
+                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                        f.Close()
+                                                        f.Dispose()
+                                                    End Sub))
+                    Return
+                End If
                 f.Close()
                 f.Dispose()
             End If

@@ -4,14 +4,14 @@ Imports System.IO
 Namespace Workstation
 
     ''' <summary>
-    ''' The trial of a product starts the first time it is asked about and lasts the given days. The
-    ''' first-use day and the latest day seen are kept in a file under the user's profile, so a later
-    ''' start, or a clock set back, counts from the same days. No key or activation is accepted here.
+    ''' The trial of a product starts the first time it is asked about and lasts the days given then.
+    ''' The first-use day, those days and the latest day seen are kept in a file under the user's profile, so a
+    ''' later start, or a clock set back, counts from the same days. No key or activation is accepted here.
     ''' </summary>
     Public Class LicenseManagement
         Private ReadOnly _firstUse As Date
         Private ReadOnly _lastSeen As Date
-        Private ReadOnly _days As Integer
+        Private _days As Integer
 
         Public Sub New(ByVal name As String, ByVal product As String, ByVal days As Integer)
             _days = days
@@ -23,10 +23,11 @@ Namespace Workstation
                 Dim lines = IO.File.ReadAllLines(file)
                 _firstUse = Date.ParseExact(lines(0), "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
                 If lines.Length > 1 Then _lastSeen = Date.ParseExact(lines(1), "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
+                If lines.Length > 2 Then _days = CInt(lines(2))
             End If
             If Today > _lastSeen Then _lastSeen = Today
             Directory.CreateDirectory(folder)
-            IO.File.WriteAllLines(file, {_firstUse.ToString("yyyy-MM-dd"), _lastSeen.ToString("yyyy-MM-dd")})
+            IO.File.WriteAllLines(file, {_firstUse.ToString("yyyy-MM-dd"), _lastSeen.ToString("yyyy-MM-dd"), _days.ToString})
         End Sub
 
         Public ReadOnly Property ExpireDate As Date

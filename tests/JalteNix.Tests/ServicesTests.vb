@@ -1,0 +1,288 @@
+Imports System.IO
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports JalteNix
+
+''' <summary>
+''' The outside-service jobs against the stand-ins that scripts/test.sh starts with stubs/services.sh into
+''' SERVICES_STATE (ports from SMS_PORT, SHOP_PORT, RG_PORT, FTP_PORT as there; SMTP on 587 and 25).
+''' </summary>
+Friend Module Services
+    Friend ReadOnly State As String = Environment.GetEnvironmentVariable("SERVICES_STATE")
+    Friend Messages As New List(Of String)
+    Private WithEvents Answerer As Timer
+    Private Answer As Func(Of Form, Boolean)
+
+    Friend Function Port(name As String, fallback As Integer) As Integer
+        Return CInt(If(Environment.GetEnvironmentVariable(name), fallback.ToString))
+    End Function
+
+    ''' <summary>Pumps the UI until the condition holds or the time is up.</summary>
+    Friend Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30) As Boolean
+        Dim until = Date.Now.AddSeconds(seconds)
+        Do
+            Application.DoEvents()
+            If condition() Then Return True
+            Threading.Thread.Sleep(50)
+        Loop While Date.Now < until
+        Return False
+    End Function
+
+    ''' <summary>Closes each message box a job shows (noting caption and text); a dialog the answer takes is left to it.</summary>
+    Friend Sub AnswerDialogs(Optional answerWith As Func(Of Form, Boolean) = Nothing)
+        Answer = answerWith
+        Messages.Clear()
+        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 200}
+        Answerer.Start()
+    End Sub
+
+    Friend Sub StopAnswering()
+        If Answerer IsNot Nothing Then Answerer.Stop()
+    End Sub
+
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not f.Modal Then Continue For
+            If Answer IsNot Nothing AndAlso Answer(f) Then Continue For
+            If f.GetType.Name.Contains("MessageBox") Then Messages.Add(f.Text & ": " & CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))) : f.Close()
+        Next
+    End Sub
+
+    ''' <summary>A new company row, made current as Select_Company does.</summary>
+    Friend Function UseNewCompany(name As String) As Integer
+        UseTestDatabase()
+        Using cn As New SqlConnection(ConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO Company (CompanyName, CompanyState) VALUES (@n, 'Gujarat'); SELECT SCOPE_IDENTITY()", cn)
+            cmd.Parameters.AddWithValue("@n", name)
+            GlobalModule._CompanyCode = CInt(cmd.ExecuteScalar())
+        End Using
+        GlobalModule._CompayName = name
+        Return GlobalModule._CompanyCode
+    End Function
+
+    Friend Function Scalar(sql As String) As Object
+        Using cn As New SqlConnection(ConnectionString)
+            cn.Open()
+            Return New SqlCommand(sql, cn).ExecuteScalar()
+        End Using
+    End Function
+End Module
+
+Public Class ServicesTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopAnswering()
+    End Sub
+
+    Private Shared Sub Enter(editor As Control, value As String)
+        editor.Focus()
+        editor.Text = value
+    End Sub
+
+    <Fact>
+    Public Sub EmailSettingsThenTemplatedMailWithPdfReachesSmtp()
+        Dim company = UseNewCompany("Mail Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        AnswerDialogs()
+        Dim manager As New Email_Manager
+        manager.Show()
+        Enter(manager.EmailHostTextEdit, "127.0.0.1")
+        Enter(manager.FromTextEdit, "shop@mail.test")
+        Enter(manager.EmailPasswordTextEdit, "secret1")
+        Enter(manager.EmailDisplayNameTextEdit, "My Shop")
+        manager.SimpleButton1.PerformClick()
+        Assert.Equal("127.0.0.1", Scalar("SELECT EmailHost FROM Company WHERE id = " & company))
+        Assert.Equal("shop@mail.test", GlobalModule._From)
+
+        Directory.CreateDirectory(Path.Combine(State, "mail"))
+        Dim before = Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length
+        File.WriteAllText("Email Templet\Invoice.rtf", "{\rtf1 Dear [Customer], your invoice [No] is attached.}")
+        Dim pdf As New MemoryStream(Text.Encoding.ASCII.GetBytes("%PDF-1.4 invoice"))
+        Dim dict As New Dictionary(Of String, Object) From {
+            {"[123%Mail Templet%123]", "Invoice"}, {"[%123_TO123%]", "buyer@mail.test"},
+            {"[123%UserNameOfBusiness%123]", "Buyer"}, {"[#123REPORTSET123#]", pdf}, {"Customer", "Buyer"}, {"No", "INV-7"}}
+        Dim sender As New Send_Email(dict, "EMAIL")
+        sender.Show()
+        Assert.True(WaitFor(Function() Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length > before), String.Join("; ", Messages))
+        Dim eml = File.ReadAllText(Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").OrderBy(Function(f) File.GetLastWriteTime(f)).Last)
+        Assert.Contains("buyer@mail.test", eml)
+        Assert.Contains("application/pdf", eml)
+        sender.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SmsGatewayFromRibbonThenMessageReachesGateway()
+        Dim company = UseNewCompany("Sms Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        Dim url = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>"
+        AnswerDialogs(Function(f)
+                          Dim manager = f.Controls.OfType(Of SMS_Manager).FirstOrDefault
+                          If manager Is Nothing Then Return False
+                          Enter(manager.SMSURLTextEdit, url)
+                          Enter(manager.SMSResponseTextEdit, "success")
+                          f.Controls.OfType(Of FlowLayoutPanel).SelectMany(Function(b) b.Controls.OfType(Of Button)).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+                          Return True
+                      End Function)
+        RibbonClass.SMSMMANAGER()
+        Assert.Equal(url, Scalar("SELECT SMSURL FROM Company WHERE id = " & company))
+        Assert.Equal(url, GlobalModule._SMSAPI)
+
+        Dim business = CInt(Scalar("INSERT INTO Business ([Business Name], Mobile, [Company Code]) VALUES ('Patel Traders', '98765-43210', " & company & "); SELECT SCOPE_IDENTITY()"))
+        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Credit, Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 0, 450, " & company & ", " & business & ", -450)")
+        Dim template As New SMS_WorkShop(New List(Of String) From {"Business Name", "Current Balance"}, "SMS Business Balance")
+        template.Show()
+        Dim greeting = "Dear" & Guid.NewGuid.ToString("N").Substring(0, 6)
+        template.RichEditControl1.Text = greeting & " [Business Name] your balance is [Current Balance]"
+        template.SimpleButton1.PerformClick()
+        template.Dispose()
+
+        Dim log = Path.Combine(State, "sms", "messages.jsonl")
+        Dim before = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
+        Dim notify As New frmUserBalanceNotify(business, NotifyMode.SMS, Nothing)
+        notify.Show()
+        Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length > before), String.Join("; ", Messages))
+        Dim line = File.ReadAllLines(log).Last
+        Assert.Contains("9876543210", line)
+        Assert.Contains(greeting & " Patel Traders your balance is 450 Debit", line)
+    End Sub
+
+    <Fact>
+    Public Sub EmailTemplateDesignerSavesWhatTheNotifyFormReads()
+        AnswerDialogs(Function(f)
+                          If f.Text <> "Message" OrElse Not f.GetType.Name.Contains("MessageBox") Then Return False
+                          f.DialogResult = DialogResult.Yes
+                          Return True
+                      End Function)
+        Dim designer As New Email_WorkShop(New List(Of String) From {"Invoice No"}, "Email Sale Invoice")
+        designer.Show()
+        Dim line = " Your bill [Invoice No] of " & Guid.NewGuid.ToString("N") & " is attached."
+        designer.RichEditControl1.Document.InsertText(designer.RichEditControl1.Document.Range.End, line)
+        designer.Close()
+        Assert.Contains(line, File.ReadAllText("EMAIL\EMAIL Sale Invoice.rtf"))
+    End Sub
+
+    <Fact>
+    Public Sub BackupFolderSetThenStartUpBackupWritesIt()
+        UseNewCompany("Backup Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        GlobalModule.GblBackupPath = "DrateNex Office"
+        Dim folder = Path.Combine(Path.GetTempPath, "bak" & Guid.NewGuid.ToString("N")) & "/"
+        Directory.CreateDirectory(folder)
+        AnswerDialogs()
+        Dim paths As New FrmBackupDatabase
+        paths.Show()
+        Enter(paths.txtPath, folder)
+        paths.SimpleButton2.PerformClick()
+
+        Dim startup As New FrmDatabackup
+        startup.Show()
+        Assert.True(WaitFor(Function() Directory.GetFiles(folder, "*.bak").Length = 1))
+        Assert.True(New FileInfo(Directory.GetFiles(folder, "*.bak")(0)).Length > 0)
+    End Sub
+
+    <Fact>
+    Public Sub FtpBackupUploadsTheDatabase()
+        UseTestDatabase()
+        GlobalModule.GblBackupPath = "DrateNex Office"
+        Dim root = Path.Combine(State, "ftp", "root")
+        Dim before = Directory.GetFiles(root, "*.bak", SearchOption.AllDirectories).Length
+        AnswerDialogs()
+        Dim ftp As New Frm_FtpBackup(1)
+        ftp.Show()
+        Enter(ftp.cmbFtp_URL, "ftp://127.0.0.1:" & Port("FTP_PORT", 2121))
+        Enter(ftp.txt_Username, If(Environment.GetEnvironmentVariable("FTP_USER"), "backup"))
+        Enter(ftp.txt_Password, If(Environment.GetEnvironmentVariable("FTP_PASSWORD"), "backup1"))
+        ftp.btnUpload.PerformClick()
+        Assert.True(WaitFor(Function() Directory.GetFiles(root, "*.bak", SearchOption.AllDirectories).Length > before, 60), String.Join("; ", Messages))
+    End Sub
+
+    <Fact>
+    Public Sub CloudShopSignInThenStockUploadArrives()
+        Dim company = UseNewCompany("Shop Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        Dim sku = "SKU" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim item = CInt(Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure) VALUES ('Apple', '" & sku & "', 'KG'); SELECT SCOPE_IDENTITY()"))
+        Scalar("INSERT INTO tblInventory (Item, [Company Code], CreditDebit) VALUES (" & item & ", " & company & ", 12)")
+        AnswerDialogs()
+        Dim login As New FrmLogingFruitVeg
+        login.Show()
+        Enter(login.txturl, "http://127.0.0.1:" & Port("SHOP_PORT", 8091))
+        Enter(login.txtUserName, If(Environment.GetEnvironmentVariable("SHOP_EMAIL"), "counter@shop.test"))
+        Enter(login.txtPassword, If(Environment.GetEnvironmentVariable("SHOP_PASSWORD"), "counter1"))
+        setreg(_ProductName, "regFruitCounterid", "")
+        login.BtnLogin.PerformClick()
+        Assert.NotEqual("", CStr(getreg(_ProductName, "regFruitCounterid")))
+        Assert.Equal("http://127.0.0.1:" & Port("SHOP_PORT", 8091), CStr(getreg(_ProductName, "regFruitUrl")))
+        login.Dispose()
+
+        Dim sync As New FrmFruitVeg
+        sync.Show()
+        sync.btnUploadCurrentStock.PerformClick()
+        Assert.Contains(sku, File.ReadAllText(Path.Combine(State, "shop", "shop.json")))
+        sync.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TopUpLinkSignsInAtItsService()
+        AnswerDialogs()
+        setreg(_ProductName, "RegUserName", "")
+        Dim settings As New frmMain
+        settings.Show()
+        Dim user = If(Environment.GetEnvironmentVariable("RG_USER"), "rguser")
+        Enter(settings.txtRgOffUser, user)
+        Enter(settings.txtRgOffUrl, "127.0.0.1:" & Port("RG_PORT", 8092))
+        Enter(settings.txtRgOffKey, If(Environment.GetEnvironmentVariable("RG_KEY"), "rgkey"))
+        settings.btnRgOffStart.PerformClick()
+        Assert.True(WaitFor(Function() CStr(getreg(_ProductName, "RegUserName")) = user), RgOffline_Log)
+        Rg_Offline_WebSoc.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MasterPcConnectionIsKept()
+        UseTestDatabase()
+        AnswerDialogs()
+        Dim master As New frmConnectionAdmine
+        master.Show()
+        Enter(master.ButtonEdit1, "127.0.0.1," & If(Environment.GetEnvironmentVariable("TEST_DB_PORT"), "14331"))
+        Enter(master.TextEdit1, "sa")
+        Enter(master.TextEdit2, "sa")
+        master.CheckEdit1.Checked = True
+        master.SimpleButton2.PerformClick()
+        Assert.Equal(DialogResult.Yes, master.DialogResult)
+        Assert.Equal(master.ButtonEdit1.Text, Global.JalteNix.Settings.Default.ip)
+        master.Dispose()
+        Global.JalteNix.Settings.Default.rea = False
+        Global.JalteNix.Settings.Default.Save()
+        UseTestDatabase()
+    End Sub
+
+    <Fact>
+    Public Sub AccountAndAboutShowTheOneTrial()
+        AnswerDialogs()
+        Dim host As New Form
+        Dim account As New Acount
+        host.Controls.Add(account)
+        host.Show()
+        Assert.True(WaitFor(Function() account.LabelControl6.Text.StartsWith("Limit: ")))
+        Dim about As New About
+        about.Show()
+        Dim expiry = Date.ParseExact(about.LabelControl9.Text.Substring(about.LabelControl9.Text.IndexOf("<B>") + 3), Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern, Nothing)
+        Assert.Contains("Limit: " & (expiry - Date.Today).Days & " days<br>Expire On: " & expiry.ToString("dddd, dd MMM yy"), account.LabelControl6.Text)
+        Assert.InRange((expiry - Date.Today).Days, 1, 15)
+        about.Dispose()
+        host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckReadsTheVersionFromTheUpdateServer()
+        Dim folder = Path.Combine(State, "ftp", "update", "Update Manager", "Jasmine Studio - Proffesional")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "Version.txt"), GlobalModule._verson & vbLf)
+        AnswerDialogs()
+        Dim host As New Form
+        Dim account As New Acount
+        host.Controls.Add(account)
+        host.Show()
+        account.BarButtonItem2.PerformClick()
+        Assert.Contains("Message: Product is Up-to-date", Messages)
+        host.Dispose()
+    End Sub
+End Class
