@@ -16,10 +16,11 @@ export SERVICES_STATE="$data/services"
 trap 'bash "$root/stubs/services.sh" stop "$SERVICES_STATE"; bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
 bash stubs/services.sh start "$SERVICES_STATE"
 # The runner is copied beside the tests so that Application.StartupPath is the program's output folder.
+# A test left waiting on a dialog ends the run after half an hour rather than hold it.
 cp "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"/xunit.runner.console/2.9.3/tools/net472/{xunit.console.exe,xunit.console.exe.config,xunit.runner.reporters.net452.dll,xunit.runner.utility.net452.dll} "$out"/
 cd "$out"
 set +e
-xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
+timeout 1800 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
 rc=${PIPESTATUS[0]}
 set -e
 # The plain closing line: N passed, N failed.
