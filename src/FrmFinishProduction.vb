@@ -407,12 +407,12 @@ Public Class FrmFinishProduction
                             End Using
                             If tblinv.Rows.Count > 0 Then
                                 ' New finished stock is current stock plus the batch, e.g. 40 + 25
-                                ' = 65. The ledger records the batch as a positive Sold.
+                                ' = 65. The ledger records the batch as Purchased.
                                 Dim invavl As Double = Convert.ToDouble(tblinv.Rows(0).Item("CreditDebit").ToString) + Convert.ToDouble(txtUnititem.Text.ToString.Trim)
                                 rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
-                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
+                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Purchased,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
                                 sqlcmdL.Parameters.AddWithValue("@Sold", Convert.ToInt32(txtUnititem.Text))
-                                sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Sold")
+                                sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Produced")
                                 sqlcmdL.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                 sqlcmdL.Parameters.AddWithValue("@User_ID", _UserName)
                                 rowinvL = sqlcmdL.ExecuteNonQuery()
@@ -450,10 +450,10 @@ Public Class FrmFinishProduction
                             If tblinv.Rows.Count > 0 Then
                                 ' Raw stock drops by the line quantity, e.g. 100 - 10 = 90, and
                                 ' nothing stops it going below zero. The ledger Sold is the
-                                ' negative of the line quantity.
+                                ' line quantity.
                                 Dim invavl As Double = Convert.ToDouble(tblinv.Rows(0).Item("CreditDebit").ToString) - Convert.ToDouble(r.Item("Unit"))
                                 rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
-                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(r.Item("P_ItemID")) & "," & Convert.ToInt32(r.Item("Unit")) * -1 & "," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
+                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(r.Item("P_ItemID")) & "," & Convert.ToInt32(r.Item("Unit")) & "," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
                                 sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & r.Item("Unit").ToString & " Item Sold")
                                 sqlcmdL.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                 sqlcmdL.Parameters.AddWithValue("@User_ID", _UserName)

@@ -145,7 +145,7 @@ Partial Public Class FrmNewPurchase_Order
     End Sub
 
     Private Sub WindowsUIButtonPanel1_ButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.ButtonEventArgs) Handles WindowsUIButtonPanel1.ButtonClick
-        If e.Button.Properties.Caption = "New" Then
+        If e.Button.Properties.Caption = "new" Then
 
             GridView1.AddNewRow()
             GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

@@ -61,12 +61,13 @@ Partial Public Class FrmNewPurchase_Order1
                     DateEdit2.DateTime = Now
                     Dim ss = (From i In ma.linqBusinesses Where (i.id = Val(da.Vendor_Name)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
                     If ss IsNot Nothing Then
-                        TextEdit2.Text = ss.Business_Name
+                        TextEdit2.EditValue = ss.id
                     End If
                     TextEdit1.Text = da.Invoice_ID
                     ReferenceTextEdit.Text = da.Reference
                     AdvanceTextEdit.EditValue = da.Advance
                     Me.Purchase_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Item_List, _CompanyCode, EditRecordID)
+                    txtGrandtot.EditValue = da.Grand_Total
                     ' Lets the first column change show the invoice's stored grand total instead
                     ' of the recomputed one.
                     flag = True

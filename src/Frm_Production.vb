@@ -245,7 +245,7 @@ Public Class Frm_Production
                 End Using
                 cn.Close()
                 If dt.Rows.Count > 0 Then
-                    lblPRowItem.Text = dt.Rows(0)("Measure")
+                    lblPRowItem.Text = dt.Rows(0)("Measure").ToString()
                 End If
 
             End If

@@ -112,7 +112,7 @@ Partial Public Class New_Purchase_Invoice
                     newtblinventoryledger.Type = "Purchase Item Again"
                     newtblinventoryledger.Available = Available + GridView1.GetRowCellValue(intRow, colQuantity)
                     newtblinventoryledger.Type = "Purchase Item"
-                    newtblinventoryledger.Purchased = GridView1.GetRowCellValue(intRow, colQuantity)
+                    newtblinventoryledger.Purchased = qty
                     With newtblinventoryledger
                         .Note = "<color=gray>" & GridView1.GetRowCellValue(intRow, colQuantity).ToString & " Item purchase From Edit Invoice"
                         .Counter_Name = GblCounterName
@@ -127,13 +127,13 @@ Partial Public Class New_Purchase_Invoice
                         ' Available drops by 3.
                         If GridView1.GetRowCellValue(intRow, colQuantity) < GridView1.GetRowCellValue(intRow, colLastQuantity) Then
                             .Type = "Purchase Item Returned"
-                            Dim qtydifference = GridView1.GetRowCellValue(intRow, colLastQuantity) - GridView1.GetRowCellValue(intRow, colQuantity)
+                            Dim qtydifference As Double = GridView1.GetRowCellValue(intRow, colLastQuantity) - GridView1.GetRowCellValue(intRow, colQuantity)
                             .Note = qtydifference.ToString & "Purchased Item Returned"
                             .Purchased = -1 * qtydifference
                             .Available = Val(Available) + (-1 * qtydifference)
                         Else
                             .Type = "Purchase Item"
-                            Dim qtydifference = GridView1.GetRowCellValue(intRow, colQuantity) - GridView1.GetRowCellValue(intRow, colLastQuantity)
+                            Dim qtydifference As Double = GridView1.GetRowCellValue(intRow, colQuantity) - GridView1.GetRowCellValue(intRow, colLastQuantity)
                             .Purchased = qtydifference
                             .Note = "<color=gray>" & qtydifference.ToString & " Purchase item"
                             .Available = Val(Available) + qtydifference

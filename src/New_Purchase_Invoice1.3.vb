@@ -196,14 +196,15 @@ Partial Public Class New_Purchase_Invoice1
                               Select i).FirstOrDefault
 
                     If Not vndr Is Nothing Then
-                        ' The vendor is shown by business name through Text, and stays empty if it
+                        ' The vendor is chosen by its id (the lookup shows its name), and stays empty if it
                         ' is not found.
-                        TextEdit2.Text = vndr.Business_Name
+                        TextEdit2.EditValue = vndr.id
                     End If
                     TextEdit1.Text = dd.Order_ID
                     ReferenceTextEdit.Text = dd.Reference
                     AdvanceTextEdit.EditValue = dd.Advance
                     Purchase_Invoice_Order_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Purchase_Invoice_Order_List, _CompanyCode, EditRecordID)
+                    txtGrandtot.EditValue = dd.Grand_Total
 
                     ' flag is set only when the order was found and loaded.
                     flag = True

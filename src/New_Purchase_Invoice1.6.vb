@@ -75,8 +75,7 @@ Partial Public Class New_Purchase_Invoice1
         Try
             TextEdit2.Focus()
             DxValidationProvider1.Validate()
-            ' Holds the invoice total from when the form is first shown.
-            OldValue = GetTotal(colTotalAmt_)
+            ' OldValue stays 0: the order becomes a new invoice, so its whole total is credited to the supplier.
         Catch ex As Exception
             Msg("Error")
         End Try

@@ -202,6 +202,7 @@ Public Class frm_Purchase_Invoice
                         If CheckRow(GridView1) Then
                             EditRecordID = GetRowValue(GridView1, colid)
                             Child(New New_Purchase_Invoice(Mode.EditRow), True)
+                            refresh()
                         End If
                     End Sub
 
