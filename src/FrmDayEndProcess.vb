@@ -75,7 +75,7 @@ Public Class FrmDayEndProcess
             Dim Db_Datacontext As New DataClasses1DataContext
             ' Only one day-end row is allowed per calendar date, and the lookup matches on the
             ' date alone.
-            Dim Obj_Check = (From i In Db_Datacontext.DayEndProcesses Where i.DayEndDate = Now.Date Order By i.DayEndDate Descending Select i).FirstOrDefault
+            Dim Obj_Check = (From i In Db_Datacontext.DayEndProcesses Where i.DayEndDate = Now.Date And i.Company_ID = _CompanyCode And i.Counter_Name = GblCounterName Order By i.DayEndDate Descending Select i).FirstOrDefault
             If Obj_Check IsNot Nothing Then
                 XtraMessageBox.Show("Today Exists record.!!!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

@@ -1,5 +1,5 @@
 Public Class FrmDueAmount
-    Public Sub New(ByVal TotAmt As Integer, ByVal ChangeAmt As Integer)
+    Public Sub New(ByVal TotAmt As Double, ByVal ChangeAmt As Integer)
         InitializeComponent()
         Me.txtTAmout.Text = TotAmt
         Me.txtChangeAmount.Text = ChangeAmt

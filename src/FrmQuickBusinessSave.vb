@@ -12,7 +12,7 @@ Public Class FrmQuickBusinessSave
         Dim dDataContext As New DataClasses1DataContext
         Dim linqBusiness As linqBusiness
         ' When several rows share this mobile, the one with the highest id is used.
-        linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text Order By i.id Descending Select i).FirstOrDefault
+        linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
 
         ' A known number selects that customer and closes without saving a new row.
@@ -80,7 +80,7 @@ Public Class FrmQuickBusinessSave
             Dim linqBusiness As linqBusiness
 
 
-            linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text Order By i.id Descending Select i).FirstOrDefault
+            linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
 
             If Not linqBusiness Is Nothing Then

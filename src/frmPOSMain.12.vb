@@ -140,7 +140,7 @@ Partial Public Class frmPOSMain
                     .Company_Code = _CompanyCode
                     .Identy = Val(LookUpEdit1.EditValue)
                     .Debit = GetTotal(colTotalAmt_)
-                    If data Is Nothing Then
+                    If data IsNot Nothing Then
                         .Closing_Balance = Convert.ToDouble(data.Closing_Balance) - GetTotal(colTotalAmt_)
                     Else
                         .Closing_Balance = -GetTotal(colTotalAmt_)

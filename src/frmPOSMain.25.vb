@@ -60,7 +60,6 @@ Partial Public Class frmPOSMain
                             Dim dr = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
-                            Dim s = New StringBuilder
                             s.Clear()
                             ' This builds a zero mask _InvoiceLength digits long. With length 5
                             ' and number 42 the shown ID is _NewSalePrefix followed by "00042".
@@ -68,7 +67,6 @@ Partial Public Class frmPOSMain
                                 s.Append("0")
                             Next
                             If dr IsNot Nothing Then
-                                Dim a As Integer = dr.Invoice_ID + 1
                                 Dim conn = New SqlConnection(GblConectionString)
                                 Try
                                     conn.Open()
@@ -162,13 +160,11 @@ Partial Public Class frmPOSMain
                             Dim dr = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
-                            Dim s = New StringBuilder
                             s.Clear()
                             For i As Integer = 1 To _InvoiceLength
                                 s.Append("0")
                             Next
                             If dr IsNot Nothing Then
-                                Dim a As Integer = dr.Invoice_ID + 1
                                 Dim conn = New SqlConnection(GblConectionString)
                                 Try
                                     conn.Open()

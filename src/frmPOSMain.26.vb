@@ -31,7 +31,7 @@ Partial Public Class frmPOSMain
             ' The id is an Integer, so FirstOrDefault yields 0 when no Visitor record matches. The
             ' check below relies on that.
             userid = (From i In dc.linqBusinesses
-                      Where i.User_Name = "Visitor" Or i.Business_Name = "Visitor" And i.Company_Code = _CompanyCode
+                      Where (i.User_Name = "Visitor" Or i.Business_Name = "Visitor") And i.Company_Code = _CompanyCode
                       Select i.id).FirstOrDefault
 
 

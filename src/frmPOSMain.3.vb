@@ -28,9 +28,9 @@ Partial Public Class frmPOSMain
 
 
     Dim characters As New StringBuilder()
-    Dim strInvoiceIDD As New StringBuilder()
     Dim numbers As New StringBuilder()
     Dim s As New StringBuilder()
+    Dim strInvoiceIDD As StringBuilder = s
     Dim Invoice_ID As Int64 = 0
     Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
@@ -116,6 +116,7 @@ Partial Public Class frmPOSMain
             ' The stored counter advances on every call, so a number fetched but not used is
             ' skipped.
             SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Sales_Order_No_Count + 1)
+            Invoice_ID = Sales_Order_No_Count + 1
 
             ' With _InvoiceLength 5 and a stored value of 41, this gives the prefix followed by
             ' "00042". A counter wider than the mask prints in full, so 123456 gives "123456".
@@ -202,7 +203,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
         Try
-            Return TryCast(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+            Return Convert.ToDouble(TryCast(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
 
         Catch ex As Exception
             ' On any failure the caller gets the string "None" instead of a number, so the result

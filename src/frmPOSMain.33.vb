@@ -13,14 +13,14 @@ Partial Public Class frmPOSMain
         Try
             ' The print screen opens first; the saved sale is reloaded into the grid afterwards,
             ' only while GblSalesID is set.
-            Child(New FrmSaleRecord_Print(getreg(_ProductName, "regposwiprint"), GetCurrentRowValueViaBinding(CompanyBindingSource, "IsSaleReturn")), False)
+            Child(New FrmSaleRecord_Print(Val(getreg(_ProductName, "regposwiprint")), Equals(GetCurrentRowValueViaBinding(CompanyBindingSource, "IsSaleReturn"), True)), False)
 
             If GblSalesID Then
                 Try
                     Dim _context = New DataClasses1DataContext
                     ' A header is reloaded only when it matches the invoice ID, the current date
                     ' check and the current company.
-                    Dim saleid = _context.Sale_Invoices.Where(Function(i) i.id = Val(GblSalesID) And i.Invoice_Date = DateTime.Now And i.Company_Code = _CompanyCode).FirstOrDefault()
+                    Dim saleid = _context.Sale_Invoices.Where(Function(i) i.id = Val(GblSalesID) And i.Invoice_Date = DateTime.Now.Date And i.Company_Code = _CompanyCode).FirstOrDefault()
                     If saleid IsNot Nothing Then
                         LookUpEdit1.EditValue = saleid.Business_Name
                         ' Nullable totals are read with .Value, so a saved invoice without totals

@@ -1,0 +1,257 @@
+Imports JalteNix
+Imports System.Windows.Forms
+
+''' <summary>
+''' Point of sale (issue 13): each test opens the counter as frmHandler does, works it as a cashier would
+''' and reads the result back from the database.
+''' </summary>
+Public Class PosTests
+
+    ''' <summary>SalesTests' shop (customer with a ledger row at 500) plus a packed item (barcode) and a loose one sold by weight.</summary>
+    Friend Class Counter
+        Inherits SalesTests.Shop
+        Public Code As String
+        Sub New()
+            MyBase.New()
+            Code = _NewSalePrefix
+            Using db As New DataClasses1DataContext
+                Dim t As New linqItem With {.Item_Name = "Tea " & Code, .SKU_Barcode = "T" & Code, .Company_Code = Company, .Selling_Price = 50, .IGST = 5, .CGST = 2.5, .SGST = 2.5, .CESS = 0, .Type = "Goods", .Status = True, .Measure = "Pcs", .AskWeight = False}
+                Dim g As New linqItem With {.Item_Name = "Sugar " & Code, .SKU_Barcode = "S" & Code, .Company_Code = Company, .Selling_Price = 40, .IGST = 5, .CGST = 2.5, .SGST = 2.5, .CESS = 0, .Type = "Goods", .Status = True, .Measure = "Kg", .AskWeight = True}
+                db.linqItems.InsertOnSubmit(t) : db.linqItems.InsertOnSubmit(g)
+                db.Business_Balance_Ledgers.InsertOnSubmit(New Business_Balance_Ledger With {.Date = Now, .Type = "Opening", .Company_Code = Company, .Identy = Customer, .Closing_Balance = 500, .Credit = 500})
+                db.SubmitChanges()
+            End Using
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Opens the counter the way Startup does in POS mode: the counter named in BillingCounter.txt, frmHandler, confirming the
+    ''' opening cash. Tests hide the window when done: disposing the sales screen ends the application, as in the program.
+    ''' </summary>
+    Friend Shared Function Open(c As Counter) As frmPOSMain
+        IO.File.WriteAllText(Application.StartupPath & "\BillingCounter.txt", GblCounterName)
+        Dim h As New frmHandler With {.Size = New Drawing.Size(1366, 768)}
+        SalesTests.Answering(DialogResult.Yes, Sub()
+                                                   h.Show()
+                                                   For n = 1 To 100
+                                                       SalesTests.Pump(100)
+                                                       If h.Controls.OfType(Of frmPOSMain).Any() Then Exit For
+                                                   Next
+                                               End Sub)
+        SalesTests.Pump(2000)
+        Dim p = h.Controls.OfType(Of frmPOSMain).Single()
+        p.ChkNoPrint.Checked = True : p.ChkPayOption.Checked = False : p.ChkDueAmount.Checked = False : p.CheckEdit5.Checked = False
+        p.LookUpEdit1.EditValue = c.Customer
+        Return p
+    End Function
+
+    Friend Shared Sub Scan(p As frmPOSMain, code As String)
+        p.TextEdit2.Text = code
+        Press(p, "TextEdit2_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    Friend Shared Function Press(o As Object, handler As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(o, args)
+    End Function
+
+    ''' <summary>Runs the action; when a modal dialog holding a T opens, fills it as the cashier would (fill presses its button). Other dialogs get OK.</summary>
+    Friend Shared Sub Answer(Of T As Control)(fill As Action(Of T), action As Action)
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    If Not f.Modal Then Continue For
+                                    Dim c = Find(Of T)(f)
+                                    If c IsNot Nothing Then fill(c) Else f.DialogResult = DialogResult.OK
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            action()
+        Finally
+            tm.Stop() : tm.Dispose()
+        End Try
+    End Sub
+
+    Friend Shared Function Find(Of T As Control)(c As Control) As T
+        If TypeOf c Is T Then Return c
+        For Each k As Control In c.Controls
+            Dim r = Find(Of T)(k)
+            If r IsNot Nothing Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    Friend Shared Function LastSale(c As Counter) As Sale_Invoice
+        Using db As New DataClasses1DataContext
+            Return db.Sale_Invoices.Where(Function(i) i.Company_Code = c.Company).OrderByDescending(Function(i) i.id).FirstOrDefault()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub OpeningTheCounterConfirmsTheCashAndShowsTheSalesScreen()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Using db As New DataClasses1DataContext
+            Dim o = db.Tbl_StaffMasters.Single(Function(s) s.Company_Code = c.Company)
+            Assert.Equal("Opening", o.Type)
+            Assert.Equal(0.0, CDbl(o.Closing_Amount))
+        End Using
+        Assert.True(p.Visible)
+        p.FindForm().Hide()
+    End Sub
+
+    <Fact>
+    Public Sub BillingByBarcodeAndWeightSavesTheSaleWithItsGstSplitTwice()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code & "*2")
+        Answer(Of FrmPriceWiseWeight)(Sub(w)
+                                          w.txtPrice.Text = "20"
+                                          w.SimpleButton1.PerformClick()
+                                      End Sub, Sub() Scan(p, "S" & c.Code))
+        Assert.Equal(2, p.GridView5.DataRowCount)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Dim inv = LastSale(c)
+        Assert.Equal(c.Code & "001", inv.Invoice_ID)
+        p.LookUpEdit1.EditValue = c.Customer
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        inv = LastSale(c)
+        Assert.Equal(c.Code & "002", inv.Invoice_ID)
+        Assert.Equal(52.5, CDbl(inv.Grand_Total), 2)
+        Assert.Equal(1.25, CDbl(inv.Total_CGST), 2)
+        Assert.Equal(1.25, CDbl(inv.Total_SGST), 2)
+        Using db As New DataClasses1DataContext
+            Assert.Equal(52.5, CDbl(db.Tbl_StaffMasters.Single(Function(s) s.Doc_No = inv.Invoice_ID).Amount), 2)
+            Assert.Equal(500 - 52.5, CDbl(db.Business_Balance_Ledgers.Single(Function(l) l.Doc_No = inv.Invoice_ID And l.Debit IsNot Nothing).Closing_Balance), 2)
+            Assert.Equal(500.0, CDbl(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = c.Customer).OrderByDescending(Function(l) l.id).First().Closing_Balance), 2)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub SplitPaymentIsStoredPerTypeAndTheChangeIsShown()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.ChkPayOption.Checked = True : p.ChkDueAmount.Checked = True
+        Scan(p, "T" & c.Code)
+        p.SimpleButton2.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "30" : p.btn_ok.PerformClick()
+        p.btn_CreditCard.PerformClick() : p.txtAmount.Text = "22.5" : p.btn_ok.PerformClick()
+        Dim change As String = Nothing
+        Answer(Of FrmDueAmount)(Sub(d)
+                                    d.txtCashAmount.Text = "100"
+                                    change = d.txtChangeAmount.Text
+                                    d.SimpleButton22.PerformClick()
+                                End Sub, Sub() p.SimpleButton15.PerformClick())
+        p.FindForm().Hide()
+        Dim inv = LastSale(c)
+        Assert.Equal("47.5", change)
+        Assert.Equal(47.5, CDbl(inv.ChangeAmount), 2)
+        Using db As New DataClasses1DataContext
+            Dim pays = db.tblPaymentOptions.Where(Function(o) o.Invoice_ID = inv.Invoice_ID).OrderBy(Function(o) o.Pay_ID).ToList()
+            Assert.Equal({"CASH", "CREDIT CARD"}, pays.Select(Function(o) o.PayType).ToArray())
+            Assert.Equal(52.5, pays.Sum(Function(o) CDbl(o.Amount)), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ParkedBillIsListedUnparkedAndDeleted()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code & "*2")
+        Answer(Of FrmPark_Invoice)(Sub(k)
+                                       k.TextEdit1.Text = "Table 5"
+                                       k.SimpleButton1.PerformClick()
+                                   End Sub, Sub() p.SimpleButton3.PerformClick())
+        Assert.Equal(0, p.GridView5.DataRowCount)
+        p.BarButtonItem1.PerformClick()
+        SalesTests.Pump(300)
+        Assert.Equal(1, p.GridView4.RowCount)
+        Assert.Equal("Table 5", p.GridView4.GetRowCellValue(0, "Business Name"))
+        p.GridView4.FocusedRowHandle = 0
+        Press(p, "RepUnPark_DoubleClick", Nothing, EventArgs.Empty)
+        SalesTests.Answering(DialogResult.OK, Sub()
+                                                  p.btnUnparkandDel.PerformClick()
+                                                  SalesTests.Pump(300)
+                                              End Sub)
+        Assert.Equal(1, p.GridView5.DataRowCount)
+        Assert.Equal(100.0, CDbl(p.GridView5.GetRowCellValue(0, p.colTaxableValues)), 2)
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.Parks.Count(Function(k) k.Company_Code = c.Company))
+            Assert.Equal(0, db.Park_List1s.Count(Function(k) k.Company_Code = c.Company))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub QuickAddedCustomerIsSavedForThisCompanyAndChosen()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.ChkQuickCust.Checked = True
+        Answer(Of FrmQuickBusinessSave)(Sub(q)
+                                            q.MobileTextEdit.Text = "98" & c.Company.ToString("00000000")
+                                            q.TextEdit1.Text = "Ravi " & c.Code
+                                            q.SimpleButton1.PerformClick()
+                                        End Sub, Sub() p.SimpleButton1.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Dim b = db.linqBusinesses.Single(Function(k) k.id = CInt(p.LookUpEdit1.EditValue))
+            Assert.Equal(c.Company, b.Company_Code)
+            Assert.Equal("Ravi " & c.Code, b.Business_Name)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CashBookDepositAndSalesMeetTheDayEndCount()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.BarButtonItem6.PerformClick()
+        p.ComboBoxEdit1.Text = "Deposit" : p.TextEdit3.Text = "500" : p.TextEdit4.Text = "float"
+        p.SimpleButton18.PerformClick()
+        p.BarButtonItem6.PerformClick()
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Assert.Equal("Cash Counter Rs.552", p.btnCashCounter.Caption)
+        Answer(Of FrmDayEndProcess)(Sub(d)
+                                        d.txtPassword.Text = "Admin"
+                                        d.txtCloseAmount.Text = "550"
+                                        Press(d, "txtCloseAmount_Leave", Nothing, EventArgs.Empty)
+                                        d.SimpleButton1.PerformClick()
+                                    End Sub, Sub() p.BtnDayEndProcess.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Dim d = db.DayEndProcesses.Single(Function(k) k.Company_ID = c.Company)
+            Assert.Equal(552.5D, d.Amount.Value)
+            Assert.Equal(-2.5D, d.Diff_Amount.Value)
+            Assert.Equal("Deposit", db.Tbl_StaffMasters.Where(Function(k) k.Company_Code = c.Company).OrderBy(Function(k) k.ID).Skip(1).First().Type)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PastBillIsReprintedAndSwitchedFromCashToWallet()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Dim inv = LastSale(c)
+        p.FindForm().Hide()
+        Dim r As New FrmSaleRecord_Print(0, False)
+        r.Show()
+        For n = 1 To 30
+            SalesTests.Pump(100)
+            If r.GridView1.RowCount > 0 Then Exit For
+        Next
+        r.GridView1.FocusedRowHandle = 0
+        r.CmbLayout.Text = "Cash -> Wallet"
+        SalesTests.Answering(DialogResult.OK, Sub() r.SimpleButton4.PerformClick())
+        r.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal("WALLET", db.tblPaymentOptions.Single(Function(o) o.Invoice_ID = inv.Invoice_ID).PayType)
+            Dim adj = db.Tbl_StaffMasters.Where(Function(k) k.Company_Code = c.Company).OrderByDescending(Function(k) k.ID).First()
+            Assert.Equal("Cash To Wallet", adj.Remark)
+            Assert.Equal(0.0, CDbl(adj.Closing_Amount), 2)
+        End Using
+        Dim csv = IO.Path.GetTempFileName()
+        Dim rep As New POS_Sale_Report(inv.id)
+        rep.ExportToCsv(csv)
+        Assert.Contains(inv.Invoice_ID, IO.File.ReadAllText(csv))
+    End Sub
+End Class
