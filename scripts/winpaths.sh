@@ -3,7 +3,7 @@
 # which Mono on Linux takes as plain file names. For each file shipped in the output folder this makes the
 # names the program asks for: "<dir>\<file>" beside it (relative to the working folder) and
 # "<folder>\<dir>\<file>" in the folder above (relative to Application.StartupPath).
-set -euo pipefail
+set -eu
 out=$(cd "$1" && pwd)
 base=$(basename "$out")
 cd "$out"
@@ -13,13 +13,17 @@ find Images -type f 2>/dev/null | while read -r f; do
   ln -sfn "$out/$f" "images${win#Images}"
   ln -sfn "$out/$f" "../$base\\$win"
 done
-# Item icons and import templates are named from Application.StartupPath with doubled backslashes
-# (StartupPath & "\\Aikawns\\A.png"), the icon by the item name's first letter in either case, and the
-# templates with a trailing space, all of which Windows ignores.
+# Item icons, sounds, the camera's placeholder images and the import templates are named from
+# Application.StartupPath with doubled backslashes (StartupPath & "\\Aikawns\\A.png"), the icon by the item
+# name's first letter in either case, and the templates with a trailing space, all of which Windows ignores.
 find Aikawns -type f 2>/dev/null | while read -r f; do
   n=$(basename "$f")
   ln -sfn "$out/$f" "../$base\\\\Aikawns\\\\$n"
   ln -sfn "$out/$f" "../$base\\\\Aikawns\\\\${n,,}"
+done
+find Sound -type f 2>/dev/null | while read -r f; do ln -sfn "$out/$f" "../$base\\\\${f//\//\\\\}"; done
+for f in No-Image-Found.png ErrorImage.jpg; do
+  [ -e "$f" ] && ln -sfn "$out/$f" "../$base\\\\$f"
 done
 for n in Import_Item Import_Business; do
   [ -e "Images/$n.xlsx" ] && ln -sfn "$out/Images/$n.xlsx" "../$base\\\\Images\\\\$n.xlsx "
