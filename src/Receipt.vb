@@ -230,9 +230,9 @@ Public Class Receipt
 
         GlobalModule.HideAllHeader()
 
-        ' Items are built on the UI thread once Load has returned, since the default Startup
-        ' instance belongs to that thread.
-        BeginInvoke(New MethodInvoker(Sub()
+        ' Items are built on a worker thread, but each change to the live ribbon (selected page,
+        ' adding the category) is marshalled back through Invoke.
+        Task.Run(Sub()
                      Dim myPageCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim myPage As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
@@ -442,7 +442,7 @@ Public Class Receipt
                                    Startup.RibbonControl1.PageCategories.Add(myPageCategory)
 
                                End Sub)
-                 End Sub))
+                 End Sub)
 
 
     End Sub

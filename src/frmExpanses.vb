@@ -198,11 +198,11 @@ Public Class frmExpanses
     ''' <summary>
     ''' Builds this screen's contextual category and page on the main Startup ribbon. Both arrays
     ''' need at least two entries: index 0 is the caption and index 1 is the name. The objects are
-    ''' built on the UI thread once Load has returned, since the default Startup instance belongs to it.
+    ''' built on a pool thread, and every change to the live ribbon goes through Invoke.
     ''' </summary>
     Public Sub CreateOwnPage(CategoryCaptionAndName As String(), CategoryColor As Color, PageCaptionAndName As String())
         HideAllHeader()
-        BeginInvoke(New MethodInvoker(Sub()
+        Task.Run(Sub()
                      Dim MemoryCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
                 .AutoStretchPageHeaders = True,
                 .Name = CategoryCaptionAndName(1)
@@ -507,7 +507,7 @@ Public Class frmExpanses
                      Invoke(Sub()
                                 Startup.RibbonControl1.PageCategories.Add(MemoryCategory)
                             End Sub)
-                 End Sub))
+                 End Sub)
     End Sub
     Private Sub Expanses_Load(sender As Object, e As EventArgs) Handles Me.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
