@@ -22,6 +22,16 @@ cd "$out"
 set +e
 timeout 1800 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
 rc=${PIPESTATUS[0]}
+# Mono's WinForms under Xvfb now and then aborts in native code before the runner sums up; such a run
+# (no summary line) is run once more. A run with failing tests has its summary and is not.
+if [ "$rc" -ne 0 ] && ! grep -q ' Total:' "$data/xunit.log"; then
+  echo "the test runner ended without a summary (exit $rc); running the tests once more on a new database"
+  bash "$root/stubs/SqlServer/stop.sh" "$data"
+  rm -f "$data/DrateNex_Office.sqlite"
+  bash "$root/stubs/SqlServer/start.sh" "$TEST_DB_PORT" "$data"
+  timeout 1800 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
+  rc=${PIPESTATUS[0]}
+fi
 set -e
 # The plain closing line: N passed, N failed.
 awk -F'[:,]' '/ Total:/ && !/GRAND/ {t+=$2; e+=$4; f+=$6; s+=$8} END {printf "%d passed, %d failed, %d skipped\n", t-f-e-s, f+e, s}' "$data/xunit.log"
