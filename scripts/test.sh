@@ -16,22 +16,25 @@ export SERVICES_STATE="$data/services"
 trap 'bash "$root/stubs/services.sh" stop "$SERVICES_STATE"; bash "$root/stubs/SqlServer/stop.sh" "$data"' EXIT
 bash stubs/services.sh start "$SERVICES_STATE"
 # The runner is copied beside the tests so that Application.StartupPath is the program's output folder.
-# A test left waiting on a dialog ends the run after half an hour rather than hold it.
 cp "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"/xunit.runner.console/2.9.3/tools/net472/{xunit.console.exe,xunit.console.exe.config,xunit.runner.reporters.net452.dll,xunit.runner.utility.net452.dll} "$out"/
 cd "$out"
 set +e
-timeout 1800 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
-rc=${PIPESTATUS[0]}
-# Mono's WinForms under Xvfb now and then aborts in native code before the runner sums up; such a run
-# (no summary line) is run once more. A run with failing tests has its summary and is not.
-if [ "$rc" -ne 0 ] && ! grep -q ' Total:' "$data/xunit.log"; then
-  echo "the test runner ended without a summary (exit $rc); running the tests once more on a new database"
-  bash "$root/stubs/SqlServer/stop.sh" "$data"
-  rm -f "$data/DrateNex_Office.sqlite"
-  bash "$root/stubs/SqlServer/start.sh" "$TEST_DB_PORT" "$data"
-  timeout 1800 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none | tee "$data/xunit.log"
-  rc=${PIPESTATUS[0]}
-fi
+# Each test class runs in its own Mono process, so that a class that Mono's WinForms aborts in native code or
+# leaves waiting on a dialog (ten minutes) doesn't take the others with it; a class whose run ends without
+# the runner's summary is run once more. A class with failing tests has its summary and is not.
+rc=0
+: >"$data/xunit.log"
+for cls in $(grep -ho '^Public Class [A-Za-z]*Tests' "$root"/tests/JalteNix.Tests/*.vb | awk '{print $3}'); do
+  for try in 1 2; do
+    timeout 600 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none -class "JalteNix.Tests.$cls" >"$data/$cls.log" 2>&1
+    r=$?
+    grep -E '^\s+(JalteNix|Discover|Start|Finish)|\[FAIL\]|Assert|Expected|Actual' "$data/$cls.log"
+    grep -q ' Total:' "$data/$cls.log" && break
+    echo "$cls: the runner ended without a summary (exit $r); running it once more"
+  done
+  [ "$r" -eq 0 ] || rc=1
+  grep ' Total:' "$data/$cls.log" >>"$data/xunit.log" || true
+done
 set -e
 # The plain closing line: N passed, N failed.
 awk -F'[:,]' '/ Total:/ && !/GRAND/ {t+=$2; e+=$4; f+=$6; s+=$8} END {printf "%d passed, %d failed, %d skipped\n", t-f-e-s, f+e, s}' "$data/xunit.log"
