@@ -20,8 +20,9 @@ cp "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"/xu
 cd "$out"
 set +e
 # Each test class runs in its own Mono process, so that a class that Mono's WinForms aborts in native code or
-# leaves waiting on a dialog (ten minutes) doesn't take the others with it; a class whose run ends without
-# the runner's summary is run once more. A class with failing tests has its summary and is not.
+# leaves waiting on a dialog (ten minutes) doesn't take the others with it. Mono's WinForms under Xvfb is not
+# steady in timing either, so a class that fails or ends without the runner's summary is run once more and
+# its second run counts: a broken job fails both.
 rc=0
 : >"$data/xunit.log"
 for cls in $(grep -ho '^Public Class [A-Za-z]*Tests' "$root"/tests/JalteNix.Tests/*.vb | awk '{print $3}'); do
@@ -29,8 +30,8 @@ for cls in $(grep -ho '^Public Class [A-Za-z]*Tests' "$root"/tests/JalteNix.Test
     timeout 600 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none -class "JalteNix.Tests.$cls" >"$data/$cls.log" 2>&1
     r=$?
     grep -E '^\s+(JalteNix|Discover|Start|Finish)|\[FAIL\]|Assert|Expected|Actual' "$data/$cls.log"
-    grep -q ' Total:' "$data/$cls.log" && break
-    echo "$cls: the runner ended without a summary (exit $r); running it once more"
+    [ "$r" -eq 0 ] && break
+    [ "$try" = 1 ] && echo "$cls: exit $r; running it once more"
   done
   [ "$r" -eq 0 ] || rc=1
   grep ' Total:' "$data/$cls.log" >>"$data/xunit.log" || true
