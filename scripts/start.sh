@@ -9,6 +9,8 @@ dotnet build src/JalteNix.vbproj --artifacts-path "$art" -nologo -clp:ErrorsOnly
 out="$art/bin/JalteNix/debug"
 bash scripts/winpaths.sh "$out"
 bash stubs/SqlServer/start.sh 14330 "$art/data"
+# DATA beside the exe is the database's folder; the program zips it at each start (StartupPath\DATA\).
+ln -sfn "$art/data" "$out\\DATA\\"
 trap 'bash "$root/stubs/SqlServer/stop.sh" "$art/data"' EXIT
 cd "$out"
 if [ -n "${DISPLAY:-}" ]; then

@@ -31,7 +31,8 @@ done
 for f in SetConnetionString.txt; do
   [ -e "$f" ] && ln -sfn "$out/$f" "../$base\\$f"
 done
-find EMAIL SMS Report -type f 2>/dev/null | while read -r f; do ln -sfn "$out/$f" "${f//\//\\}"; done
+find EMAIL SMS Report Taxation Agore -type f 2>/dev/null | while read -r f; do ln -sfn "$out/$f" "${f//\//\\}"; done
+for f in Agore/*.wav; do [ -e "$f" ] && ln -sfn "$out/$f" "agore\\${f#Agore/}"; done
 # The template designer spells four names "Email …" where the notify forms read "EMAIL …": one file on Windows.
 for n in "Sale Invoice" "Business Balance" "Expenses" "Receipt"; do
   [ -e "EMAIL/EMAIL $n.rtf" ] && ln -sfn "$out/EMAIL/EMAIL $n.rtf" "EMAIL\\Email $n.rtf"

@@ -89,7 +89,7 @@ Partial Public Class Add_New_Item
             ' Tax rates are written back only when an HSN code is chosen; a failure here only
             ' shows a message, and the item save still goes on.
             If Not IsDBNull(TextEdit2.EditValue) Then
-                SetCurrentRowValueViaBinding(HSNBindingSource, "Description", TextEdit3.Text)
+                If TextEdit3.Text <> "" Then SetCurrentRowValueViaBinding(HSNBindingSource, "Description", TextEdit3.Text)
                 SetCurrentRowValueViaBinding(HSNBindingSource, "IGST", IGSTTextEdit.Text)
                 SetCurrentRowValueViaBinding(HSNBindingSource, "SGST", SGSTTextEdit.Text)
                 SetCurrentRowValueViaBinding(HSNBindingSource, "CGST", CGSTTextEdit.Text)

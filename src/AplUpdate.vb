@@ -240,7 +240,7 @@ Public Class AplUpdate
                                 ' With no image name, or a failed download, the stored image is
                                 ' left as it was.
                                 If itm.itemimage <> "" Then
-                                    Dim str1 As Stream = GetApiImage(("http://images.example:8083/ItemImages/" & itm.itemimage))
+                                    Dim str1 As Stream = GetApiImage(getreg(_ProductName, "regFruitUrl") & "/ItemImages/" & itm.itemimage)
                                     Dim ms As New MemoryStream()
                                     str1.CopyTo(ms)
                                     Dim bytes As Byte() = ms.ToArray()
@@ -283,7 +283,7 @@ Public Class AplUpdate
                                 .AskWeight = If(itm.askweight = 0, False, True)
                                 Try
                                     If itm.itemimage <> "" Then
-                                        Dim str1 As Stream = GetApiImage(("http://images.example:8083/ItemImages/" & itm.itemimage))
+                                        Dim str1 As Stream = GetApiImage(getreg(_ProductName, "regFruitUrl") & "/ItemImages/" & itm.itemimage)
                                         Dim ms As New MemoryStream()
                                         str1.CopyTo(ms)
                                         Dim bytes As Byte() = ms.ToArray()
@@ -352,7 +352,7 @@ Public Class AplUpdate
             If My.Computer.FileSystem.FileExists(filename) Then
                 My.Computer.FileSystem.DeleteFile(filename)
             End If
-            Dim str1 As Stream = GetApiImage(("http://images.example:8083/ItemImages/" & imgName))
+            Dim str1 As Stream = GetApiImage(getreg(_ProductName, "regFruitUrl") & "/ItemImages/" & imgName)
 
         Catch ex As Exception
             Console.WriteLine(ex.Message)
@@ -426,7 +426,7 @@ Public Class AplUpdate
                                 .AskWeight = If(itm.askweight = 0, False, True)
                                 Try
                                     If itm.itemimage <> "" Then
-                                        Dim str1 As Stream = GetApiImage(("http://images.example:8083/ItemImages/" & itm.itemimage))
+                                        Dim str1 As Stream = GetApiImage(getreg(_ProductName, "regFruitUrl") & "/ItemImages/" & itm.itemimage)
                                         Dim ms As New MemoryStream()
                                         str1.CopyTo(ms)
                                         Dim bytes As Byte() = ms.ToArray()

@@ -499,13 +499,13 @@ Public Class DeliveryChallan
                         WaitStop()
                         tool.ShowPreviewDialog()
 
-                    Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim x1 As New MemoryStream
                         x.ExportToPdf(x1)
                         ' The stream is rewound so the notify form reads the PDF from its first
                         ' byte. Without this its position would be at the end of the written data.
                         x1.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, x1, "Delivery_Challan"), False)
+                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, x1, "Delivery_Challan", Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
 
                     Case JalteNix.Reporting.SMS
                         Child(New frmsaleinvoicenotify(id, NotifyMode.SMS, Nothing, "Delivery_Challan"), False)

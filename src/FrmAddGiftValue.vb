@@ -118,12 +118,12 @@ Public Class FrmAddGiftValue
             Return False
         Else
             Dim db As New NewsDBMLDataContext
-            ' A new band is rejected when an existing band of this company contains its from
+            ' A band is rejected when another band of this company contains its from
             ' price, contains its to price, or lies wholly inside it. With 100-200 stored, 150-300
             ' hits the first test, 50-120 the second and 50-250 the third. Touching ends also
             ' count, so 200-300 is refused.
             Dim Duplicate_List = From i In db.Set_GiftCardValues.AsEnumerable
-                                 Where i.Company_Code = GlobalModule._CompanyCode And ((i.From_Value <= CDbl(txtFromPrice.Text) And i.To_Value >= CDbl(txtFromPrice.Text)) Or (i.From_Value <= CDbl(txtToPrice.Text) And i.To_Value >= CDbl(txtToPrice.Text)) Or (i.From_Value >= CDbl(txtFromPrice.Text) And i.To_Value <= CDbl(txtToPrice.Text)))
+                                 Where i.Company_Code = GlobalModule._CompanyCode And i.Id <> UserId And ((i.From_Value <= CDbl(txtFromPrice.Text) And i.To_Value >= CDbl(txtFromPrice.Text)) Or (i.From_Value <= CDbl(txtToPrice.Text) And i.To_Value >= CDbl(txtToPrice.Text)) Or (i.From_Value >= CDbl(txtFromPrice.Text) And i.To_Value <= CDbl(txtToPrice.Text)))
                                  Select i
 
             If Duplicate_List IsNot Nothing Then

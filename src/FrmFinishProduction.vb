@@ -375,6 +375,16 @@ Public Class FrmFinishProduction
         End Try
     End Sub
 
+    ''' <summary>The item's current stock as purchases and sales keep it: the Available of its latest inventory-ledger
+    ''' entry, or the tblInventory figure when the item has no ledger entry yet.</summary>
+    Private Function LedgerStock(con As SqlConnection, item As Integer, creditDebit As Object) As Double
+        Using cmd As New SqlCommand("SELECT TOP 1 Available FROM tblinventoryledger WHERE Item = @Item ORDER BY id DESC", con)
+            cmd.Parameters.AddWithValue("@Item", item)
+            Dim v = cmd.ExecuteScalar()
+            Return If(v Is Nothing OrElse IsDBNull(v), Val(Convert.ToString(creditDebit)), Convert.ToDouble(v))
+        End Using
+    End Function
+
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
         Dim Row As Integer
         Try
@@ -408,7 +418,7 @@ Public Class FrmFinishProduction
                             If tblinv.Rows.Count > 0 Then
                                 ' New finished stock is current stock plus the batch, e.g. 40 + 25
                                 ' = 65. The ledger records the batch as Purchased.
-                                Dim invavl As Double = Convert.ToDouble(tblinv.Rows(0).Item("CreditDebit").ToString) + Convert.ToDouble(txtUnititem.Text.ToString.Trim)
+                                Dim invavl As Double = LedgerStock(SqlCon, Convert.ToInt32(cmdPItem.EditValue), tblinv.Rows(0).Item("CreditDebit")) + Convert.ToDouble(txtUnititem.Text.ToString.Trim)
                                 rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
                                 Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Purchased,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
                                 sqlcmdL.Parameters.AddWithValue("@Sold", Convert.ToInt32(txtUnititem.Text))
@@ -451,7 +461,7 @@ Public Class FrmFinishProduction
                                 ' Raw stock drops by the line quantity, e.g. 100 - 10 = 90, and
                                 ' nothing stops it going below zero. The ledger Sold is the
                                 ' line quantity.
-                                Dim invavl As Double = Convert.ToDouble(tblinv.Rows(0).Item("CreditDebit").ToString) - Convert.ToDouble(r.Item("Unit"))
+                                Dim invavl As Double = LedgerStock(SqlCon, Convert.ToInt32(r.Item("P_ItemID")), tblinv.Rows(0).Item("CreditDebit")) - Convert.ToDouble(r.Item("Unit"))
                                 rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
                                 Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(r.Item("P_ItemID")) & "," & Convert.ToInt32(r.Item("Unit")) & "," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
                                 sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & r.Item("Unit").ToString & " Item Sold")

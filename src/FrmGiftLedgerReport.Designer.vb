@@ -535,7 +535,7 @@ Partial Class FrmGiftLedgerReport
         '
         Me.colDocNo.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.colDocNo.AppearanceCell.Options.UseFont = True
-        Me.colDocNo.FieldName = "Doc No"
+        Me.colDocNo.FieldName = "Doc_No"
         Me.colDocNo.Name = "colDocNo"
         Me.colDocNo.Visible = True
         Me.colDocNo.VisibleIndex = 1

@@ -195,14 +195,15 @@ Partial Public Class FrmNewPurchase_Order
 
         ' Every line is removed whenever the supplier changes, so no line keeps values entered
         ' under the other set of tax columns. Entry through the button panel is allowed only while
-        ' a supplier is chosen.
+        ' a supplier is chosen. An order being edited keeps its lines: its supplier is fixed and is
+        ' only filled in as the form opens.
         If TextEdit2.Text <> "" Then
             GridView1.SelectAll()
-            GridView1.DeleteSelectedRows()
+            If globamode <> Mode.EditRow Then GridView1.DeleteSelectedRows()
             WindowsUIButtonPanel1.Enabled = True
         Else
             GridView1.SelectAll()
-            GridView1.DeleteSelectedRows()
+            If globamode <> Mode.EditRow Then GridView1.DeleteSelectedRows()
             WindowsUIButtonPanel1.Enabled = False
         End If
 

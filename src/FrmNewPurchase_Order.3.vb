@@ -54,6 +54,9 @@ Partial Public Class FrmNewPurchase_Order
 
         ' An empty order number stops the save before any database query runs.
         If (TextEdit1.Text = "") Then MsgBox("Please Enter Invoice ID") : Exit Sub
+        ' The cell still being edited is posted and its line worked out before anything is saved.
+        GridView1.CloseEditor()
+        If GridView1.FocusedRowHandle >= 0 Then LeaveOrEditvalueEvent() : GridView1.UpdateCurrentRow()
         Dim db As New DataClasses1DataContext
         If globamode = Mode.NewRow Then
             ' Order numbers are unique per Company_Code only, so the same number can exist in

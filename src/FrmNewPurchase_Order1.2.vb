@@ -113,7 +113,7 @@ Partial Public Class FrmNewPurchase_Order1
                 iDetails.Description = Convert.ToString(GridView1.GetRowCellValue(iRow, colDescription))
                 iDetails.Type = Convert.ToString(GridView1.GetRowCellValue(iRow, colType))
                 iDetails.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(iRow, colhsn_sac))
-                iDetails.Quantity = Convert.ToInt32(GridView1.GetRowCellValue(iRow, colQuantity))
+                iDetails.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(iRow, colQuantity))
                 iDetails._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(iRow, col1rate))
                 iDetails._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(iRow, col1discount))
                 iDetails.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(iRow, colTotalDiscount))
@@ -131,7 +131,7 @@ Partial Public Class FrmNewPurchase_Order1
                 ' The id comes from lMasterID, not from the grid's order id cell.
                 iDetails.Order_Id = Convert.ToInt32(lMasterID)
                 iDetails.Company_Code = Convert.ToInt32(_CompanyCode)
-                iDetails.Last_Quantity = Convert.ToInt32(GridView1.GetRowCellValue(iRow, colLastQuantity))
+                iDetails.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(iRow, colLastQuantity))
                 [lib].Purchase_Invoice_Order_Lists.InsertOnSubmit(iDetails)
                 ' Each line is submitted on its own, so if one fails, the earlier lines stay
                 ' stored, the error is shown and the form stays open.

@@ -29,6 +29,7 @@ Public Class FrmPosClosingSms
 
         ' The date goes in as a yyyy-MM-dd string so it does not depend on the culture.
         SQLExpenses.Queries(0).Parameters(0).Value = InvoiceDate.ToString("yyyy-MM-dd")
+        SQLExpenses.Queries(0).Parameters.Add(New DevExpress.DataAccess.Sql.QueryParameter With {.Name = "Parameter2", .Type = GetType(Integer), .Value = _CompanyCode})
         SQLExpenses.Fill()
         publicmode = mode
         PublicMEM = MEM

@@ -157,6 +157,7 @@ Public Class FrmPosCurrentSms
         ' The recipient columns read later from GridView1 come from this source, filled for the
         ' InvoiceDate argument, while Senditnow's totals always use today's date.
         SQLExpenses.Queries(0).Parameters(0).Value = InvoiceDate.ToString("yyyy-MM-dd")
+        SQLExpenses.Queries(0).Parameters.Add(New DevExpress.DataAccess.Sql.QueryParameter With {.Name = "Parameter2", .Type = GetType(Integer), .Value = _CompanyCode})
         SQLExpenses.Fill()
         publicmode = mode
         PublicMEM = MEM

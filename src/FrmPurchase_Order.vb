@@ -383,9 +383,9 @@ Public Class FrmPurchase_Order
 
     Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
-        ' Ribbon objects are built on a worker thread. Only SelectedPage and PageCategories.Add
-        ' are marshalled to the UI thread with Invoke.
-        Task.Run(Sub()
+        ' Ribbon objects are built on the UI thread once Load has returned, since the default
+        ' Startup instance belongs to that thread.
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim categoryNew As DevExpress.XtraBars.Ribbon.RibbonPageCategory =
                          New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim NewPage As DevExpress.XtraBars.Ribbon.RibbonPage =
@@ -582,7 +582,7 @@ Public Class FrmPurchase_Order
                                    Startup.RibbonControl1.PageCategories.Add(categoryNew)
                                End Sub)
 
-                 End Sub)
+                 End Sub))
     End Sub
     Function Reporting(Mode As JalteNix.Reporting)
         Try
@@ -704,6 +704,7 @@ Public Class FrmPurchase_Order
 
             EditRecordID = GetRowValue(GridView1, colid)
             Child(New FrmNewPurchase_Order(Mode.EditRow), True)
+            refresh()
 
 
         End If
@@ -760,7 +761,7 @@ Public Class FrmPurchase_Order
         If CheckRow(GridView1) Then
             Dim db As New DataClasses1DataContext
 
-            If Question("Are you sure to delete this Quotation?Series does not maintain.") Then
+            If Question("Are you sure to delete this Purchase Order?Series does not maintain.") Then
                 Dim db1 As New DataClasses1DataContext
                 Dim OrderID As Integer = Val(GetRowValue(GridView1, colid))
 

@@ -430,10 +430,8 @@ Partial Public Class FrmQuotation
 
     End Sub
     Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ' The work is queued off the Load event and then marshalled straight back with Invoke, so
-        ' all of it still runs on the UI thread, after Load has returned.
-        Task.Run(Sub()
-                     Invoke(New MethodInvoker(Sub()
+        ' The work is queued on the UI thread and runs after Load has returned.
+        BeginInvoke(New MethodInvoker(Sub()
                                                   GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                                   GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                                   GridView2.OptionsView.ShowColumnHeaders = False
@@ -450,7 +448,6 @@ Partial Public Class FrmQuotation
                                                   StopAnimation()
 
                                               End Sub))
-                 End Sub)
 
     End Sub
     ''' <summary>
@@ -495,7 +492,7 @@ Partial Public Class FrmQuotation
                         WaitStop()
 
                         printtool.ShowPreviewDialog()
-                    Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
 
                         Dim memoryStream As New MemoryStream()
                         report.ExportToPdf(memoryStream)
@@ -505,7 +502,7 @@ Partial Public Class FrmQuotation
 
                         ' The stream is handed over open and is not disposed here; the notify form
                         ' receives it as is.
-                        Child(New frmsaleinvoicenotify(ID, NotifyMode.Email, memoryStream, "Quotation"), False)
+                        Child(New frmsaleinvoicenotify(ID, NotifyMode.Email, memoryStream, "Quotation", Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
                     Case JalteNix.Reporting.SMS
 
                         Child(New frmsaleinvoicenotify(ID, NotifyMode.SMS, Nothing, "Quotation"), False)

@@ -229,7 +229,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 .Company_Code = _CompanyCode
                 .Identy = CInt(Val(TextEdit2.EditValue))
                 ' A new return credits the full grid total.
-                If globamode = Mode.NewRow Then .Credit = GetTotal(colTotalAmt_)
+                If globamode = Mode.NewRow Then .Credit = Convert.ToDouble(GetTotal(colTotalAmt_))
                 ' The closing balance is the previous closing plus the full grid total, in both
                 ' new and edit mode. For example, a previous closing of 1000 and a total of 350
                 ' give 1350. With no earlier row, the closing equals the total.

@@ -6,6 +6,7 @@ Public Class Info
     End Sub
 
     Private Sub DropDownButton1_Click(sender As Object, e As EventArgs) Handles DropDownButton1.Click
+        Child(New Manage_Credentials, False)
     End Sub
     Private Sub paintingthis(sender As Object, e As PaintEventArgs)
         Dim g As Drawing.Graphics = e.Graphics

@@ -682,7 +682,7 @@ Partial Public Class Itemslinqtable
     ''' The Image column loads in full with the row, because this mapping does not mark it as
     ''' delay-loaded.
     ''' </summary>
-    <Column(Storage:="_Image", DbType:="Image")>
+    <Column(Storage:="_Image", DbType:="Image", UpdateCheck:=UpdateCheck.Never)>
     Public Property Image() As System.Data.Linq.Binary
         Get
             Return Me._Image

@@ -275,15 +275,15 @@ Partial Public Class New_Purchase_Invoice
             End Set
         End Property
         Private newPropertyValue As Integer
-        Public Property ItemQuantity As Integer
+        Public Property ItemQuantity As Double
             Get
                 Return newPropertyValue2
             End Get
-            Set(ByVal Value As Integer)
+            Set(ByVal Value As Double)
                 newPropertyValue2 = Value
             End Set
         End Property
-        Private newPropertyValue2 As Integer
+        Private newPropertyValue2 As Double
         Public Property InvoicrID As Integer
             Get
                 Return newPropertyValue3

@@ -15,6 +15,9 @@ Partial Public Class New_Purchase_Invoice
             Msg("Invoice ID Already Exist.Please Enter Other Invoice ID...!")
             Exit Sub
         End If
+        ' The cell still being edited is posted and its line worked out before anything is saved.
+        GridView1.CloseEditor()
+        If GridView1.FocusedRowHandle >= 0 Then RecalculateLine()
         If DxValidationProvider1.Validate = True Then
             WaitStart()
             If globamode = Mode.EditRow Then Saveinventoryfor_edit_time() Else saveinventory()

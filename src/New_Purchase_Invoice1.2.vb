@@ -104,9 +104,7 @@ Partial Public Class New_Purchase_Invoice1
                 pi.Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
                 pi.Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
                 pi.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
-                ' Quantity is stored as a whole number. Convert.ToInt32 rounds a fractional value
-                ' to the nearest integer, with halves going to the even one.
-                pi.Quantity = Convert.ToInt32(GridView1.GetRowCellValue(i, colQuantity))
+                pi.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
                 pi._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
                 pi._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
                 pi.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
@@ -122,7 +120,7 @@ Partial Public Class New_Purchase_Invoice1
                 pi.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
                 pi.Invoice_Code = Convert.ToString(id)
                 pi.Company_Code = Convert.ToInt32(_CompanyCode)
-                pi.Last_Quantity = Convert.ToInt32(GridView1.GetRowCellValue(i, colLastQuantity))
+                pi.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
                 _DataContextDataContext.Purchase_Invoice_Item_Lists.InsertOnSubmit(pi)
                 ' Each line is submitted on its own. If row n fails, the header and the rows
                 ' before it stay stored, the rest are skipped, and the catch reports the error

@@ -48,8 +48,8 @@ Partial Public Class New_Sale_Invoice1
         Try
             Validate()
             CompanyBindingSource.EndEdit()
-            DrateNex_OfficeDataSet.Company.AcceptChanges()
             CompanyTableAdapter.Update(DrateNex_OfficeDataSet.Company)
+            DrateNex_OfficeDataSet.Company.AcceptChanges()
         Catch ex As Exception
             ErrorMessage(ex)
         End Try

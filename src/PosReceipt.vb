@@ -80,9 +80,9 @@ Public Class PosReceipt
                 .UserName = _UserName
                 .Type = "Cash Receipt"
                 .Amount = Convert.ToDouble(AmountSpinEdit.Text)
-                .Cr_Dr = "DR"
-                ' The amount is subtracted here, for example 1000 - 250 = 750.
-                .Closing_Amount = If(llc IsNot Nothing, Convert.ToDouble(llc.Closing_Amount), 0) - Convert.ToDouble(AmountSpinEdit.Text)
+                .Cr_Dr = "CR"
+                ' Cash taken in adds to the counter, for example 1000 + 250 = 1250.
+                .Closing_Amount = If(llc IsNot Nothing, Convert.ToDouble(llc.Closing_Amount), 0) + Convert.ToDouble(AmountSpinEdit.Text)
                 .Remark = AmountSpinEdit.Text & "Cash Receipt"
                 .Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
                 .Company_Code = _CompanyCode
@@ -179,25 +179,23 @@ Public Class PosReceipt
     End Sub
     Private Sub BusinessLedger()
         Dim lh = New DataClasses1DataContext
-        ' A new ledger row is added only when this customer already has one. Its closing balance
-        ' is the newest closing plus the amount, for example 500 + 200 = 700.
+        ' The closing balance is the newest closing (0 for a customer without ledger rows) plus the
+        ' amount, for example 500 + 200 = 700.
         Dim Business = lh.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-        If Business IsNot Nothing Then
-            Dim lc As New Business_Balance_Ledger
-            ' Fields are filled only in NewRow mode.
-            If gmode = Mode.NewRow Then
-                lc.Date = DateDateEdit.DateTime
-                lc.Type = "Payment"
-                lc.Note = AmountSpinEdit.Text.ToString & " Rupees credit added"
-                lc.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
-                lc.Company_Code = _CompanyCode
-                lc.Identy = Val(LookUpEdit1.EditValue)
-                lc.Credit = Val(AmountSpinEdit.EditValue)
-                lc.Closing_Balance = Convert.ToDouble(Business.Closing_Balance) + Val(AmountSpinEdit.EditValue)
-            End If
-            lh.Business_Balance_Ledgers.InsertOnSubmit(lc)
-            lh.SubmitChanges()
+        Dim lc As New Business_Balance_Ledger
+        ' Fields are filled only in NewRow mode.
+        If gmode = Mode.NewRow Then
+            lc.Date = DateDateEdit.DateTime
+            lc.Type = "Payment"
+            lc.Note = AmountSpinEdit.Text.ToString & " Rupees credit added"
+            lc.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
+            lc.Company_Code = _CompanyCode
+            lc.Identy = Val(LookUpEdit1.EditValue)
+            lc.Credit = Val(AmountSpinEdit.EditValue)
+            lc.Closing_Balance = If(Business IsNot Nothing, Convert.ToDouble(Business.Closing_Balance), 0) + Val(AmountSpinEdit.EditValue)
         End If
+        lh.Business_Balance_Ledgers.InsertOnSubmit(lc)
+        lh.SubmitChanges()
     End Sub
 
     Private Sub New_Receipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load

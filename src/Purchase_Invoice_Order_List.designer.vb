@@ -15,7 +15,7 @@ Public Class Purchase_Invoice_Order_List
 	
 	Private _HSN_SAC As String
 	
-	Private _Quantity As System.Nullable(Of Integer)
+	Private _Quantity As System.Nullable(Of Double)
 	
 	Private __1_Rate As System.Nullable(Of Double)
 	
@@ -47,7 +47,7 @@ Public Class Purchase_Invoice_Order_List
 	
 	Private _Company_Code As System.Nullable(Of Integer)
 	
-	Private _Last_Quantity As System.Nullable(Of Integer)
+	Private _Last_Quantity As System.Nullable(Of Double)
 	
 	Public Event PropertyChanging As System.ComponentModel.PropertyChangingEventHandler Implements System.ComponentModel.INotifyPropertyChanging.PropertyChanging
 	
@@ -124,8 +124,8 @@ Public Class Purchase_Invoice_Order_List
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_Quantity", DbType:="int")>  _
-	Public Property Quantity() As System.Nullable(Of Integer)
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_Quantity", DbType:="float")>  _
+	Public Property Quantity() As System.Nullable(Of Double)
 		Get
 			Return Me._Quantity
 		End Get
@@ -348,8 +348,8 @@ Public Class Purchase_Invoice_Order_List
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="[Last Quantity]", Storage:="_Last_Quantity", DbType:="int")>  _
-	Public Property Last_Quantity() As System.Nullable(Of Integer)
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="[Last Quantity]", Storage:="_Last_Quantity", DbType:="float")>  _
+	Public Property Last_Quantity() As System.Nullable(Of Double)
 		Get
 			Return Me._Last_Quantity
 		End Get

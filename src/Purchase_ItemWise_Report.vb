@@ -329,7 +329,7 @@ Public Class Purchase_ItemWise_Report
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            Task.Run(Sub() Invoke(Sub()
+            BeginInvoke(New MethodInvoker(Sub()
                                       DateEdit2.DateTime = Now.Date
                                       DateEdit1.DateTime = Now.Date
 

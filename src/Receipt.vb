@@ -105,9 +105,7 @@ Public Class Receipt
 
                                                GlobalModule.WaitStop()
                                                rpttool.ShowPreviewDialog()
-                                           Case JalteNix.Reporting.MAIL_RECEIPT
-
-                                           Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                                           Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
 
                                                Dim ms As New MemoryStream
                                                Report.ExportToPdf(ms)
@@ -116,7 +114,7 @@ Public Class Receipt
                                                ' to read the whole document.
                                                ms.Seek(0, SeekOrigin.Begin)
 
-                                               GlobalModule.Child(New frmReceiptNotify(row, NotifyMode.Email, ms))
+                                               GlobalModule.Child(New frmReceiptNotify(row, NotifyMode.Email, ms, Mode = JalteNix.Reporting.MAIL_RECEIPT))
 
                                            Case JalteNix.Reporting.SMS
 
@@ -230,9 +228,9 @@ Public Class Receipt
 
         GlobalModule.HideAllHeader()
 
-        ' Items are built on a worker thread, but each change to the live ribbon (selected page,
-        ' adding the category) is marshalled back through Invoke.
-        Task.Run(Sub()
+        ' Items are built on the UI thread once Load has returned, since the default Startup
+        ' instance belongs to that thread.
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim myPageCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim myPage As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
@@ -442,7 +440,7 @@ Public Class Receipt
                                    Startup.RibbonControl1.PageCategories.Add(myPageCategory)
 
                                End Sub)
-                 End Sub)
+                 End Sub))
 
 
     End Sub

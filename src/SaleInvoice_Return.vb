@@ -170,6 +170,8 @@ Public Class SaleInvoice_Return
         bsiExportItems.AddItems(New DevExpress.XtraBars.BarButtonItem() {btnSalePDF})
         pmnu.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnSaleInvoicePrint, bsiExportItems})
         BtnReport.DropDownControl = pmnu1
+        BtnSaleInvoice.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
+        BtnSaleInvoice.DropDownControl = pmnu
         'End Drop Down List Reports
 
         Dim BtnInventory3 As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -276,7 +278,19 @@ Public Class SaleInvoice_Return
         Dim BtnInventory7 As New RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         BtnInventory7.ItemLinks.AddRange({mBLFooter, mBL, mBLscroll})
 
-        BtnTab.Groups.AddRange({BtnInventory1, BtnInventory3, BtnInventory4, BtnInventory7, BtnInventory6})
+        ' Notify: the credit note by SMS, or by e-mail with or without the mail-merge message.
+        Dim BtnSms As New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Send" & vbCrLf & "Message", .LargeGlyph = New Bitmap("Images\custom mail 2.png")}
+        AddHandler BtnSms.ItemClick, Sub() Reporting(JalteNix.Reporting.SMS)
+        Dim BtnMailOnly As New BarButtonItem(Startup.RibbonControl1.Manager, "Only Receipt")
+        AddHandler BtnMailOnly.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT)
+        Dim BtnMailMessage As New BarButtonItem(Startup.RibbonControl1.Manager, "Receipt With Message")
+        AddHandler BtnMailMessage.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
+        Dim BtnMail As New BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images\CheckNames.png")}
+        BtnMail.AddItems({BtnMailOnly, BtnMailMessage})
+        Dim BtnInventory8 As New RibbonPageGroup("Notify") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        BtnInventory8.ItemLinks.AddRange({BtnSms, BtnMail})
+
+        BtnTab.Groups.AddRange({BtnInventory1, BtnInventory3, BtnInventory4, BtnInventory7, BtnInventory6, BtnInventory8})
 
 
         Startup.RibbonControl1.PageCategories.Add(BtnTabCategory)
@@ -347,13 +361,13 @@ Public Class SaleInvoice_Return
                         Dim tool As New ReportPrintTool(report)
                         WaitStop()
                         tool.ShowPreviewDialog()
-                    Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim memoryStream As New MemoryStream()
                         report.ExportToPdf(memoryStream)
                         ' ExportToPdf leaves the stream positioned at its end. Rewinding lets the
                         ' notify form read the PDF from the first byte.
                         memoryStream.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.Email, memoryStream, "Sale_Invoice_Return"), False)
+                        Child(New frmsaleinvoicenotify(Rowid, NotifyMode.Email, memoryStream, "Sale_Invoice_Return", Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
                     Case JalteNix.Reporting.SMS
                         Child(New frmsaleinvoicenotify(Rowid, NotifyMode.SMS, Nothing, "Sale_Invoice_Return"), False)
 

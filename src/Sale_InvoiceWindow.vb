@@ -296,14 +296,14 @@ Public Class Sale_InvoiceWindow
                         WaitStop()
                         tool.ShowPreviewDialog()
                         Exit Select
-                    Case Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    Case Global.JalteNix.Reporting.MAIL_RECEIPT, Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim m As New MemoryStream
                         report.ExportToPdf(m)
                         ' ExportToPdf leaves the position at the end of the stream. Rewinding lets
                         ' the notify form read the PDF from its first byte.
                         m.Seek(0, SeekOrigin.Begin)
 
-                        Child(New frmsaleinvoicenotify(rowid, NotifyMode.Email, m), False)
+                        Child(New frmsaleinvoicenotify(rowid, NotifyMode.Email, m, , Mode = Global.JalteNix.Reporting.MAIL_RECEIPT), False)
                         Exit Select
                     Case Global.JalteNix.Reporting.SMS
                         Child(New frmsaleinvoicenotify(rowid, NotifyMode.SMS, Nothing), False)
@@ -607,10 +607,10 @@ Public Class Sale_InvoiceWindow
     Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        ' Task.Run hands the work straight back to the UI thread through Invoke, so every step
+        ' BeginInvoke queues the work on the UI thread once Load has returned, so every step
         ' below runs on the UI thread. ApplyingNavBars reads GridView1.Columns, and refresh fills
         ' the data before StopAnimation ends the loading animation.
-        Task.Run(Sub() Invoke(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                                   GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                   GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                   ' The item grid shows without headers, find panel or horizontal

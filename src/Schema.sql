@@ -596,7 +596,7 @@ CREATE TABLE [Purchase Invoice Item List] (
     [Description] varchar(max),
     [Type] varchar(max),
     [HSN/SAC] varchar(50),
-    [Quantity] int,
+    [Quantity] float,
     [1/Rate] float,
     [1/Discount] float,
     [Total Discount] float,
@@ -612,7 +612,7 @@ CREATE TABLE [Purchase Invoice Item List] (
     [Total Amt.] float,
     [Invoice Code] varchar(50),
     [Company Code] int,
-    [Last Quantity] int
+    [Last Quantity] float
 );
 
 CREATE TABLE [Purchase_Invoice_Order] (
@@ -649,7 +649,7 @@ CREATE TABLE [Purchase_Invoice_Order_List] (
     [Description] varchar(max),
     [Type] varchar(max),
     [HSN/SAC] varchar(50),
-    [Quantity] int,
+    [Quantity] float,
     [1/Rate] float,
     [1/Discount] float,
     [Total Discount] float,
@@ -664,7 +664,7 @@ CREATE TABLE [Purchase_Invoice_Order_List] (
     [CESS Amt.] float,
     [Total Amt.] float,
     [Company Code] int,
-    [Last Quantity] int,
+    [Last Quantity] float,
     [Order_Id] int
 );
 

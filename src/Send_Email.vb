@@ -147,6 +147,7 @@ Public Class Send_Email
             attachments = New List(Of AttachementInfo)()
 
             Dim mainView = Me.CreateHtmlView()
+            If Me.message.Body Is Nothing Then Me.message.Body = ""
             Me.message.AlternateViews.Add(mainView)
             Me.message.IsBodyHtml = True
         End Sub

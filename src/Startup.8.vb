@@ -41,7 +41,8 @@ Partial Public Class Startup
 
     ''' <summary>
     ''' Same protocol as frmMain's handler: PONG updates the pong time; a LOGIN_RESPONSE is answered with a
-    ''' RECHARGE_RESPONSE. The user name and key are already in the registry, so nothing is stored here.
+    ''' RECHARGE_RESPONSE. The user name and key are already in the registry; a successful sign-in is logged,
+    ''' enables Stop and starts the state loop.
     ''' </summary>
     Private Sub RgOffline_MessageReceived(ByVal sender As Object, ByVal msg As WebSocket4Net.MessageReceivedEventArgs)
         If msg.Message = "PONG" Then
@@ -55,6 +56,18 @@ Partial Public Class Startup
         Dim ReqID As String = rowOBJ("reqid").ToString
         Try
             If rowOBJ("type").ToString = "LOGIN_RESPONSE" Then
+                RgOffline_Log = RgOffline_Log.Insert(0, " " & rowOBJ("errormsg").ToString & "-->" & Date.Now & vbCrLf)
+                If rowOBJ("errormsg").ToString = "LOGIN_SUCCESS" AndAlso Not Rg_Offline Then
+                    ' Signed in: remembered for the next start, Stop enabled, and the state loop started.
+                    setreg(_ProductName, "RegStart", 1)
+                    BeginInvoke(New MethodInvoker(Sub()
+                                                      btnRGStart.Enabled = False
+                                                      btnRGStop.Enabled = True
+                                                  End Sub))
+                    Rg_Offline = True
+                    thr_RgOffline = New Threading.Thread(AddressOf RgOffline_CheckState) With {.IsBackground = True}
+                    thr_RgOffline.Start()
+                End If
                 Dim newObj As New ArrayList()
                 newObj.Add(New With {.[to] = SenderID, .[from] = ReceiverID, .errormsg = "", .status = "", .message = rowOBJ, .reqid = ReqID, .type = "RECHARGE_RESPONSE"})
                 Rg_Offline_WebSoc.Send(JsonConvert.SerializeObject(newObj))

@@ -491,6 +491,7 @@ Partial Class Startup
         'BarButtonItem8
         '
         Me.BarButtonItem8.Caption = "Contacts"
+        Me.BarButtonItem8.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.BarButtonItem8.Id = 10
         Me.BarButtonItem8.Name = "BarButtonItem8"
         '
@@ -509,6 +510,7 @@ Partial Class Startup
         'BarButtonItem16
         '
         Me.BarButtonItem16.Caption = "Purchase"
+        Me.BarButtonItem16.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.BarButtonItem16.Id = 18
         Me.BarButtonItem16.Name = "BarButtonItem16"
         '
@@ -563,6 +565,7 @@ Partial Class Startup
         'BarButtonItem100
         '
         Me.BarButtonItem100.Caption = "Items"
+        Me.BarButtonItem100.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.BarButtonItem100.Id = 102
         Me.BarButtonItem100.Name = "BarButtonItem100"
         '
@@ -587,6 +590,7 @@ Partial Class Startup
         'BarButtonItem133
         '
         Me.BarButtonItem133.Caption = "Sales"
+        Me.BarButtonItem133.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.BarButtonItem133.Id = 135
         Me.BarButtonItem133.Name = "BarButtonItem133"
         '

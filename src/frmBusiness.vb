@@ -480,7 +480,7 @@ Public Class frmBusiness
 
     ''' <summary>
     ''' This is the handler that loads the invoice panels for the focused contact. Both designer
-    ''' queries take Parameter1 as a string and keep rows whose name column starts with it, so the
+    ''' queries take Parameter1 as a string and keep rows whose name column equals it, so the
     ''' id is passed as text.
     ''' </summary>
     Private Sub GridView1_FocusedRowChanged_1(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged

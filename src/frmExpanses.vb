@@ -133,7 +133,7 @@ Public Class frmExpanses
                                             Dim Print_Tool As New ReportPrintTool(ExpensesReport)
                                             WaitStop()
                                             Print_Tool.ShowPreviewDialog()
-                                        Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                                        Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE, JalteNix.Reporting.MAIL_RECEIPT
                                             Dim ms As New IO.MemoryStream
                                             ExpensesReport.ExportToPdf(ms)
                                             ' Rewind the stream so frmExprensesNotify reads the
@@ -198,11 +198,11 @@ Public Class frmExpanses
     ''' <summary>
     ''' Builds this screen's contextual category and page on the main Startup ribbon. Both arrays
     ''' need at least two entries: index 0 is the caption and index 1 is the name. The objects are
-    ''' built on a pool thread, and every change to the live ribbon goes through Invoke.
+    ''' built on the UI thread once Load has returned, since the default Startup instance belongs to it.
     ''' </summary>
     Public Sub CreateOwnPage(CategoryCaptionAndName As String(), CategoryColor As Color, PageCaptionAndName As String())
         HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim MemoryCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
                 .AutoStretchPageHeaders = True,
                 .Name = CategoryCaptionAndName(1)
@@ -343,7 +343,7 @@ Public Class frmExpanses
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False
             }
-                     group2.ItemLinks.AddRange({xx, ReceipButton})
+                     group2.ItemLinks.AddRange({xs, xx, ReceipButton})
                      'group3 start
                      Dim Filter As New DevExpress.XtraBars.BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Category" & vbNewLine + "Group", .LargeGlyph = SharedImageCollection1.ImageSource.Images.Item("GroupInkTools.png")}
                      Dim NewGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "New Category") With {
@@ -365,7 +365,9 @@ Public Class frmExpanses
                                                      End Sub
 
 
-                     Filter.AddItems(NewGroup, EditGroup)
+                     Dim CategoryGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Category Group") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
+                     AddHandler CategoryGroup.ItemClick, AddressOf BtnCategoryGroupclick
+                     Filter.AddItems(NewGroup, EditGroup, CategoryGroup)
 
                      Dim group3 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Group") With {
                .ShowCaptionButton = False,
@@ -379,6 +381,7 @@ Public Class frmExpanses
                   .AllowTextClipping = False
               }
                      gp4.ItemLinks.AddRange({btn2})
+                     AddHandler btn2.ItemClick, Sub() refresh()
                      Dim ClearSort As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {
                     .Id = Startup.RibbonControl1.Manager.GetNewItemId,
                     .Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
@@ -498,6 +501,9 @@ Public Class frmExpanses
                                                                SettingsPopup.ShowPopup(MousePosition)
                                                            End Sub
                      Mail.AddItems(OnlyReceiptButton, MessageWithMailMerge)
+                     AddHandler Message.ItemClick, Sub() Reporting(JalteNix.Reporting.SMS)
+                     AddHandler OnlyReceiptButton.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT)
+                     AddHandler MessageWithMailMerge.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
 
                      group7.ItemLinks.AddRange({Message, Mail})
                      MemoryPage.Groups.AddRange({Group, group2, group3, gp4, group5, group7})
@@ -507,7 +513,7 @@ Public Class frmExpanses
                      Invoke(Sub()
                                 Startup.RibbonControl1.PageCategories.Add(MemoryCategory)
                             End Sub)
-                 End Sub)
+                 End Sub))
     End Sub
     Private Sub Expanses_Load(sender As Object, e As EventArgs) Handles Me.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)

@@ -208,6 +208,7 @@ Partial Class frmExprensesNotify
         Join2.KeyColumns.Add(RelationColumnInfo2)
         Join2.Nested = Table3
         Join2.Parent = Table2
+        Join2.Type = DevExpress.Xpo.DB.JoinType.LeftOuter
         SelectQuery1.Relations.Add(Join1)
         SelectQuery1.Relations.Add(Join2)
         SelectQuery1.Tables.Add(Table2)

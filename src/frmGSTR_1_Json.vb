@@ -486,7 +486,7 @@ Public Class frmGSTR_1_Json
             Dim b2cl As List(Of B2cl) = CType(function_b2cl(), List(Of B2cl)).Where(Function(b) b.Inv.Count > 0).ToList
             Dim b2cs As New List(Of B2cs)
             For r = 0 To GridView2.RowCount - 1
-                b2cs.Add(New B2cs With {.sply_ty = Convert.ToString(Gs1("sply_ty", r)), .pos = Convert.ToString(Gs1("pos", r)), .typ = "OE", .rt = R2(Gs1("rt", r)), .txval = R2(Gs1("txval", r)),
+                b2cs.Add(New B2cs With {.sply_ty = Convert.ToString(Gs1("sply_ty", r)), .pos = Convert.ToString(Gs1("pos", r)), .typ = "OE", .rt = If(R2(Gs1("txval", r)) = 0, 0, R2(R2(Gs1("rt", r)) / R2(Gs1("txval", r)) * 100)), .txval = R2(Gs1("txval", r)),
                          .iamt = R2(Gs1("iamt", r)), .camt = R2(Gs1("camt", r)), .samt = R2(Gs1("samt", r)), .csamt = R2(Gs1("csamt", r))})
             Next
             Dim hsn As New Hsn With {.data = New List(Of Datum)}

@@ -207,6 +207,10 @@ Public Class frmGSTR_3_B
         db_purchase_Invoice.Queries(0).Parameters(1).Value = XYear
         db_purchase_Invoice.Queries(0).Parameters(2).Value = XMonth
         db_purchase_Invoice.Fill()
+        ' The cleared columns come back without their footer sums, which G reads.
+        GridView1.PopulateColumns()
+        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns : If c.FieldName.StartsWith("Total") Then c.Summary.Add(DevExpress.Data.SummaryItemType.Sum, c.FieldName)
+        Next
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)

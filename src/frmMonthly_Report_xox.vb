@@ -46,12 +46,12 @@ Public Class frmMonthly_Report_xox
 
     End Sub
     ''' <summary>
-    ''' Both arrays are read as caption at index 0 and name at index 1. The category is built on a
-    ''' worker task and only shows once it is added through Invoke at the end.
+    ''' Both arrays are read as caption at index 0 and name at index 1. The category is built on the
+    ''' UI thread once Load has returned, and only shows once it is added at the end.
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim ribbonPageCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim ribbonPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                      For Each pagecat As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
@@ -124,7 +124,7 @@ Public Class frmMonthly_Report_xox
 
                      ribbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup_sntl_Home_service, RibbonPageGroup_sntl_Home_service2, RibbonPageGroup_sntl_Home_service3})
                      Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(ribbonPageCategory))
-                 End Sub)
+                 End Sub))
     End Sub
     ''' <summary>
     ''' Returns the first summary item of the column with the same field name. Each numeric column
@@ -149,6 +149,10 @@ Public Class frmMonthly_Report_xox
             GridMajorProperty(GridView2, True, GridDesign.SimpleWithHeader, False)
             ChartControl1.Series(0).Label.PointOptions.PointView = DevExpress.XtraCharts.PointView.Values
             ChartControl2.Series(0).Label.PointOptions.PointView = DevExpress.XtraCharts.PointView.Values
+            ' The five year items are the last five years, the current one selected.
+            Dim years = {NavigationBarItem2, NavigationBarItem3, NavigationBarItem4, NavigationBarItem5, NavigationBarItem1}
+            For k = 0 To 4 : years(k).Text = CStr(Now.Year - 4 + k) : Next
+            OfficeNavigationBar1.SelectedItem = NavigationBarItem1
             ' Data must be loaded before ChartFill, because the charts read their values from the
             ' grid footer sums.
             FillSqlDataSource()

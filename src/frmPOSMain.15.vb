@@ -34,6 +34,8 @@ Partial Public Class frmPOSMain
             While GblTrue
                 Try
                     Thread.Sleep(1000)
+                    ' Mono never raises SerialPort.DataReceived: the scale's pending bytes are read here instead.
+                    If com1 IsNot Nothing AndAlso com1.IsOpen AndAlso com1.BytesToRead > 0 Then Invoke(Sub() port_DataReceived(com1, Nothing))
                     If getreg(_ProductName, "regImageChkAutoDetected") = True Then
                         If com1.IsOpen = True Then
                             Thread.Sleep(500)

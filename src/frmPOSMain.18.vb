@@ -247,7 +247,9 @@ Partial Public Class frmPOSMain
                     com1.RtsEnable = True
                     com1.ReadTimeout = 4000
                     AddHandler com1.DataReceived, AddressOf port_DataReceived
-                Catch
+                Catch When portname <> ""
+                    ' Mono's SerialPort cannot open a port without modem lines (a pseudo-terminal).
+                    Task.Run(Sub() ReadScaleDevice(portname))
                 End Try
 
             Catch
@@ -257,7 +259,7 @@ Partial Public Class frmPOSMain
 
 
             th1 = Nothing
-            th1 = New Thread(AddressOf serialtohere1)
+            th1 = New Thread(AddressOf serialtohere1) With {.IsBackground = True}
             th1.Start()
             Timer1.Start()
 
@@ -265,6 +267,22 @@ Partial Public Class frmPOSMain
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "POS Load Event " & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
+    End Sub
+    ''' <summary>Keeps the newest reading (one a line) of a scale device that SerialPort cannot open, as port_DataReceived does.</summary>
+    Private Sub ReadScaleDevice(portname As String)
+        Try
+            Using r As New StreamReader(New FileStream(portname, FileMode.Open, FileAccess.Read))
+                Dim line = r.ReadLine()
+                While line IsNot Nothing
+                    SyncLock readLock
+                        lastString = line.Trim
+                    End SyncLock
+                    line = r.ReadLine()
+                End While
+            End Using
+        Catch ex As Exception
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "POS ReadScaleDevice " & ex.Message)
+        End Try
     End Sub
     Public Sub port_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs)
 

@@ -8,13 +8,15 @@ Public Class frmReceiptNotify
     Private richcontrol
     Private publicmode As NotifyMode
     Private PublicMEM As IO.MemoryStream = Nothing
+    Private OnlyReceipt As Boolean
 
     Public Sub Replace(ByVal tag As String, ByVal value As String)
         richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
     End Sub
     Public Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\EMAIL Receipt.rtf")
+            ' "Only Receipt" sends the PDF with no mail-merge message.
+            If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Receipt.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)
         Else
             richcontrol.LoadDocument("SMS\SMS Receipt.rtf")
@@ -46,7 +48,7 @@ Public Class frmReceiptNotify
         ' The form closes whether sending worked or not.
         Me.Close()
     End Sub
-    Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As IO.MemoryStream)
+    Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As IO.MemoryStream, Optional onlyReceipt As Boolean = False)
         InitializeComponent()
 
         ' The provider prefix is added because the saved connection string is a plain SQL Server
@@ -59,6 +61,7 @@ Public Class frmReceiptNotify
 
         publicmode = mode
         PublicMEM = MEM
+        Me.OnlyReceipt = onlyReceipt
     End Sub
     Private Sub frmExprensesNotify_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps moving while the network call
@@ -90,6 +93,8 @@ Public Class frmReceiptNotify
             Dim url As String = _SMSAPI.Replace("<MOBNO>", s_MobileNo)
             url = url.Replace("<MSG>", richcontrol.Document.Text)
             Dim res As Net.HttpWebResponse = System.Net.HttpWebRequest.Create(url).GetResponse()
+            ' Closed so the connection goes back to the pool; open ones make the third send wait.
+            res.Close()
         Catch ex As Exception
             Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
             ErrorMessage(ex)

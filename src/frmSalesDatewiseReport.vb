@@ -76,7 +76,7 @@ Public Class frmSalesDatewiseReport
 & "SUM(TotCESS) as TotCESS,   SUM(TotGrandTot) as TotGrandTot,SUM(Cost) as Cost,(SUM(TotCost)) As TotCost,SUM(Sales)Sales,SUM(Sales)-SUM(TotCost) as Profite,CompanyName,Alert_Email   " _
 & " FROM(SELECT  [Invoice Date],Sum([Sale Invoice Item List].Quantity) AS Qty,Sum([Sale Invoice Item List].[Total Discount]) AS  TotDisount, " _
 & "		Sum([Sale Invoice Item List].[Taxable Values]) as TotTaxbleValue, " _
-& "		Sum([Total Tax]) AS TotTax,Sum([Sale Invoice Item List].[CGST Amt.]) AS TotIGST,Sum([Sale Invoice Item List].[SGST Amt.]) AS TotSGST,Sum([Sale Invoice Item List].[IGST Amt.]) AS TotCGST " _
+& "		Sum(ISNULL([Sale Invoice Item List].[IGST Amt.],0)+ISNULL([Sale Invoice Item List].[CGST Amt.],0)+ISNULL([Sale Invoice Item List].[SGST Amt.],0)+ISNULL([Sale Invoice Item List].[CESS Amt.],0)) AS TotTax,Sum([Sale Invoice Item List].[IGST Amt.]) AS TotIGST,Sum([Sale Invoice Item List].[SGST Amt.]) AS TotSGST,Sum([Sale Invoice Item List].[CGST Amt.]) AS TotCGST " _
 & "		,Sum([Sale Invoice Item List].[CESS Amt.]) AS TotCESS,Sum([Sale Invoice Item List].[Total Amt.]) AS TotGrandTot,Sum(Cost) AS Cost,0 As TotCost, ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2) AS Sales ,Company.CompanyName,Company.Alert_Email " _
 & " 	FROM  [dbo].[Sale Invoice] " _
 & "	left join Company ON [Sale Invoice].[Company Code]=Company.id left join [dbo].[Sale Invoice Item List]" _

@@ -86,13 +86,13 @@ Public Class frm_Purchase_Invoice
 
     ''' <summary>
     ''' Builds a ribbon category and page for this screen. Each array holds the caption at index 0
-    ''' and the name at index 1, so both arrays need at least two elements. The body runs on a pool
-    ''' thread and goes to the UI thread only through Invoke.
+    ''' and the name at index 1, so both arrays need at least two elements. The body runs on the UI
+    ''' thread once Load has returned, since the default Startup instance belongs to that thread.
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As System.Drawing.Color, ByVal PageCaptionAndName() As String)
 
         HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim RibbonPageCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With
                          {
                          .AutoStretchPageHeaders = True,
@@ -357,7 +357,7 @@ Public Class frm_Purchase_Invoice
                                 Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory)
                             End Sub)
 
-                 End Sub)
+                 End Sub))
     End Sub
     ''' <summary>
     ''' Task.Run plus Invoke hands the body back to the UI thread. It runs only after this Load

@@ -7,6 +7,8 @@ Public Class frmsaleinvoicenotify
     Dim richcontrol As Object
     Dim publicmode As NotifyMode
     Dim PublicMEM As MemoryStream = Nothing
+    Dim OnlyReceipt As Boolean
+    Dim Subject As String = "Sales Invoice"
 
     Sub Replace(ByVal tag As String, ByVal value As String)
         ' Template tags are written in square brackets, such as [Company Name].
@@ -16,7 +18,8 @@ Public Class frmsaleinvoicenotify
     Sub Senditnow(ByVal Mode As NotifyMode)
         Try
             If Mode = NotifyMode.Email Then
-                richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
+                ' "Only Receipt" sends the PDF with no mail-merge message.
+                If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
                 richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)
 
             Else
@@ -55,7 +58,7 @@ Public Class frmsaleinvoicenotify
         End Try
     End Sub
 
-    Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream, Optional document As String = "Sale Invoice")
+    Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream, Optional document As String = "Sale Invoice", Optional onlyReceipt As Boolean = False)
         ' This call is required by the designer.
         InitializeComponent()
         ' A quotation, challan or return is read from its own table under the invoice's name, its
@@ -79,6 +82,8 @@ Public Class frmsaleinvoicenotify
         SQLExpenses.Fill()
         publicmode = mode
         PublicMEM = MEM
+        Me.OnlyReceipt = onlyReceipt
+        If document <> "Sale Invoice" Then Subject = document.Replace("_", " ")
     End Sub
 
 
@@ -117,6 +122,8 @@ Public Class frmsaleinvoicenotify
             request.PreAuthenticate = True
             request.KeepAlive = False
             Dim GetResponse As System.Net.HttpWebResponse = request.GetResponse()
+            ' Closed so the connection goes back to the pool; open ones make the third send wait.
+            GetResponse.Close()
         Catch ex As Exception
             Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
             ErrorMessage(ex)
@@ -146,7 +153,7 @@ Public Class frmsaleinvoicenotify
                 mailMsg.[To].Add("sales@vendor.example")
             End If
 
-            mailMsg.Subject = "Sales Invoice: " & _CompayName
+            mailMsg.Subject = Subject & ": " & _CompayName
             ' The PDF is named from today's date in "dd MMM yy" form.
             Dim newAttachment As Attachment = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
             mailMsg.Attachments.Add(newAttachment)

@@ -6,10 +6,11 @@
 #   top-up  Recharge Grid WebSocket on 8092 (stubs/RechargeGrid) -> STATEDIR/rechargegrid/log.txt
 #   backup  FTP on 2121, Debian's pure-ftpd (stubs/Ftp)        -> STATEDIR/ftp/root/
 #   update  the same FTP, the update check's user              <- STATEDIR/ftp/update/
+#   images  image recognition on SMS_PORT+4 (stubs/ImageRecognition) -> STATEDIR/images/
 # Usage: stubs/services.sh start|stop STATEDIR
 # Sign-ins come from the environment: SHOP_EMAIL SHOP_PASSWORD SHOP_COMPANY, RG_USER RG_KEY, FTP_USER
 # FTP_PASSWORD, and SMTP_USER SMTP_PASSWORD (unset: the SMTP stand-in takes any sign-in). Ports: SMTP_PORTS
-# SMS_PORT SHOP_PORT RG_PORT FTP_PORT. Run as root (ports 25 and 587, pure-ftpd). Start builds the servers into
+# SMS_PORT SHOP_PORT RG_PORT FTP_PORT IMAGE_PORT. Run as root (ports 25 and 587, pure-ftpd). Start builds the servers into
 # STATEDIR/build, installs pure-ftpd if missing and trusts the stand-ins' own CA in Mono's store (the program's
 # SmtpClient checks the certificate); stop removes that trust again.
 set -euo pipefail
@@ -20,7 +21,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$state"
 state=$(cd "$state" && pwd)
 SMTP_PORTS=${SMTP_PORTS:-587,25} SMS_PORT=${SMS_PORT:-8090} SHOP_PORT=${SHOP_PORT:-8091}
-RG_PORT=${RG_PORT:-8092} FTP_PORT=${FTP_PORT:-2121}
+RG_PORT=${RG_PORT:-8092} FTP_PORT=${FTP_PORT:-2121} IMAGE_PORT=${IMAGE_PORT:-$((SMS_PORT + 4))}
 SHOP_EMAIL=${SHOP_EMAIL:-counter@shop.test} SHOP_PASSWORD=${SHOP_PASSWORD:-counter1} SHOP_COMPANY=${SHOP_COMPANY:-My Shop}
 RG_USER=${RG_USER:-rguser} RG_KEY=${RG_KEY:-rgkey}
 FTP_USER=${FTP_USER:-backup} FTP_PASSWORD=${FTP_PASSWORD:-backup1}
@@ -58,7 +59,7 @@ make_tls() {
   command -v openssl >/dev/null || { apt-get update -qq; DEBIAN_FRONTEND=noninteractive apt-get install -y -qq openssl >/dev/null; }
   if [ ! -f "$tls/smtp.pem" ]; then
     openssl req -x509 -newkey rsa:2048 -nodes -keyout "$tls/ca.key" -out "$tls/ca.pem" -days 3650 \
-      -subj "/CN=JalteNix stand-in CA $(uname -n)" 2>/dev/null
+      -subj "/CN=JalteNix stand-in CA $(uname -n) ${state//\//_}" 2>/dev/null
     openssl req -newkey rsa:2048 -nodes -keyout "$tls/smtp.key" -out "$tls/smtp.csr" -subj "/CN=127.0.0.1" 2>/dev/null
     printf 'subjectAltName=IP:127.0.0.1,DNS:127.0.0.1,DNS:localhost\nextendedKeyUsage=serverAuth\n' >"$tls/ext"
     openssl x509 -req -in "$tls/smtp.csr" -CA "$tls/ca.pem" -CAkey "$tls/ca.key" -CAcreateserial \
@@ -95,11 +96,12 @@ case $cmd in
     start_dotnet SmsGateway "$SMS_PORT" "$SMS_PORT" "$state/sms/messages.jsonl"
     start_dotnet ShopApi "$SHOP_PORT" "$SHOP_PORT" "$state/shop/shop.json" "$SHOP_EMAIL" "$SHOP_PASSWORD" "$SHOP_COMPANY"
     start_dotnet RechargeGrid "$RG_PORT" "$RG_PORT" "$state/rechargegrid/log.txt" "$RG_USER" "$RG_KEY"
+    start_dotnet ImageRecognition "$IMAGE_PORT" "$IMAGE_PORT" "$state/images"
     start_ftp
-    echo "stand-ins running: SMTP 127.0.0.1:$SMTP_PORTS, SMS :$SMS_PORT, shop API :$SHOP_PORT, Recharge Grid :$RG_PORT, FTP :$FTP_PORT"
+    echo "stand-ins running: SMTP 127.0.0.1:$SMTP_PORTS, SMS :$SMS_PORT, shop API :$SHOP_PORT, Recharge Grid :$RG_PORT, FTP :$FTP_PORT, images :$IMAGE_PORT"
     ;;
   stop)
-    for name in Smtp SmsGateway ShopApi RechargeGrid ftp; do
+    for name in Smtp SmsGateway ShopApi RechargeGrid ImageRecognition ftp; do
       if running "$name"; then
         pid=$(cat "$state/$name.pid")
         kill "$pid"

@@ -306,9 +306,38 @@ Namespace DevExpress.XtraBars
             MyBase.New(manager, caption)
             Me.ImageIndex = imageIndex
         End Sub
-        Public Property ButtonStyle As BarButtonStyle
+        Private _style As BarButtonStyle
+        Private _dropDown As Object
         Public Property ActAsDropDown As Boolean
+        Public Property ButtonStyle As BarButtonStyle
+            Get
+                Return _style
+            End Get
+            Set(value As BarButtonStyle)
+                _style = value
+                RebuildViews()
+            End Set
+        End Property
         Public Property DropDownControl As Object
+            Get
+                Return _dropDown
+            End Get
+            Set(value As Object)
+                _dropDown = value
+                RebuildViews()
+            End Set
+        End Property
+        ' Set after the links are shown, the style or menu re-creates their tool-strip items (a split button for a menu).
+        Private Sub RebuildViews()
+            For Each v In Views.ToArray()
+                Dim owner = v.Owner
+                Dim i = If(owner Is Nothing OrElse TypeOf v Is ToolStripMenuItem, -1, owner.Items.IndexOf(v))
+                If i < 0 Then Continue For
+                ForgetView(v)
+                owner.Items.Insert(i, GetView(TryCast(v.Tag, BarItemLink), False))
+                owner.Items.Remove(v)
+            Next
+        End Sub
         Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
         Public Property CloseSubMenuOnClick As Boolean = True
@@ -571,6 +600,8 @@ Namespace DevExpress.XtraBars
         Public Sub New(item As BarEditItem, link As BarItemLink)
             MyBase.New(New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False, .Margin = Padding.Empty})
             _item = item
+            ' Mono disposes a host's control from the finalizer thread, after the display is gone.
+            GC.SuppressFinalize(Me)
         End Sub
         Private ReadOnly Property Panel As FlowLayoutPanel
             Get
@@ -820,7 +851,8 @@ Namespace DevExpress.XtraBars
                 w += ps.Width + it.Margin.Horizontal
                 h = Math.Max(h, ps.Height + it.Margin.Vertical + 2)
             Next
-            strip.Size = New Size(w, h)
+            ' The strip's own measure may need more (e.g. a split button's arrow); no item is left out.
+            strip.Size = New Size(Math.Max(w, strip.GetPreferredSize(Size.Empty).Width) + 6, h)
         End Sub
 
         Friend Function CreateEditor(repo As Object) As Control
@@ -992,7 +1024,9 @@ Namespace DevExpress.XtraBars
         Public Sub ShowPopup(p As Point)
             If _host Is Nothing Then
                 _host = New ToolStripDropDown()
-                _host.Items.Add(New ToolStripControlHost(Me))
+                Dim h As New ToolStripControlHost(Me)
+                GC.SuppressFinalize(h)
+                _host.Items.Add(h)
             End If
             Visible = True
             _host.Show(p)

@@ -476,7 +476,7 @@ Namespace DevExpress.DataAccess.Sql
                 Dim ex = t.Columns(c.ColumnName)
                 If ex Is Nothing Then
                     t.Columns.Add(c.ColumnName, c.DataType)
-                ElseIf ex.DataType IsNot c.DataType AndAlso ex.DataType Is GetType(Object) Then
+                ElseIf ex.DataType IsNot c.DataType AndAlso (ex.DataType Is GetType(Object) OrElse t.Rows.Count = 0) Then
                     ex.DataType = c.DataType
                 End If
             Next

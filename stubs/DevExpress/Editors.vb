@@ -840,6 +840,7 @@ Namespace DevExpress.XtraEditors
             End If
             ClosePopup()
             Dim host As New ToolStripControlHost(c) With {.AutoSize = False, .Size = c.Size, .Margin = Padding.Empty, .Padding = Padding.Empty}
+            GC.SuppressFinalize(host)
             _popup = New ToolStripDropDown() With {.Padding = Padding.Empty}
             _popup.Items.Add(host)
             AddHandler _popup.Closed, Sub(s, e)

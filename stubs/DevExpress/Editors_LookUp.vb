@@ -269,16 +269,11 @@ Namespace DevExpress.XtraEditors
         End Function
         Protected Overrides Sub RaiseSelectedIndexChanged()
         End Sub
-        Protected Overrides Sub ApplyProperties()
-            MyBase.ApplyProperties()
-            If Inner Is Nothing Then Return
-            If Box.DropDownStyle = ComboBoxStyle.DropDown Then
-                Box.AutoCompleteSource = AutoCompleteSource.ListItems
-                Box.AutoCompleteMode = AutoCompleteMode.SuggestAppend
-            End If
-        End Sub
         Protected Overrides Sub OnUserText(text As String)
             If Box.DropDownStyle = ComboBoxStyle.DropDownList Then Return
+            ' While the user types, the row is taken on Enter or on leaving (CommitTyped), not from the
+            ' completion the box offers after the first letters.
+            If text <> "" AndAlso Box.ContainsFocus Then Return
             Dim l = ListItems()
             For i = 0 To l.Count - 1
                 If String.Equals(ItemText(l(i)), text, StringComparison.CurrentCultureIgnoreCase) Then

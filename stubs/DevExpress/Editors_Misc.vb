@@ -89,6 +89,20 @@ Namespace DevExpress.XtraEditors
             FollowAddedRecords(Me)
             MyBase.OnLoad(e)
         End Sub
+        ' Mono's Invoke from a pool thread may run the delegate right there; the code's
+        ' Task.Run(Sub() Invoke(...)) must reach the thread that made the window, as on .NET.
+        Private _uiThread As Threading.Thread
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            _uiThread = Threading.Thread.CurrentThread
+            MyBase.OnHandleCreated(e)
+        End Sub
+        Public Shadows Function Invoke(method As [Delegate]) As Object
+            Return Invoke(method, Nothing)
+        End Function
+        Public Shadows Function Invoke(method As [Delegate], ParamArray args As Object()) As Object
+            If IsHandleCreated AndAlso _uiThread IsNot Nothing AndAlso Threading.Thread.CurrentThread IsNot _uiThread Then Return EndInvoke(BeginInvoke(method, args))
+            Return MyBase.Invoke(method, args)
+        End Function
     End Class
 
     Friend Module BindingSourceFollow
@@ -130,6 +144,20 @@ Namespace DevExpress.XtraEditors
             FollowAddedRecords(Me)
             MyBase.OnLoad(e)
         End Sub
+        ' Mono's Invoke from a pool thread may run the delegate right there; the code's
+        ' Task.Run(Sub() Invoke(...)) must reach the thread that made the window, as on .NET.
+        Private _uiThread As Threading.Thread
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            _uiThread = Threading.Thread.CurrentThread
+            MyBase.OnHandleCreated(e)
+        End Sub
+        Public Shadows Function Invoke(method As [Delegate]) As Object
+            Return Invoke(method, Nothing)
+        End Function
+        Public Shadows Function Invoke(method As [Delegate], ParamArray args As Object()) As Object
+            If IsHandleCreated AndAlso _uiThread IsNot Nothing AndAlso Threading.Thread.CurrentThread IsNot _uiThread Then Return EndInvoke(BeginInvoke(method, args))
+            Return MyBase.Invoke(method, args)
+        End Function
     End Class
 
     Public Class LabelControl
@@ -292,6 +320,13 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceDropDownPressed As New ControlAppearance
         Public ReadOnly Property AppearanceDropDownDisabled As New ControlAppearance
         Public Event ArrowButtonClick As EventHandler
+        ' The arrow part (the last 18 pixels) shows a small triangle.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If DropDownArrowStyle = DropDownArrowStyle.Hide OrElse ActAsDropDown OrElse DropDownControl Is Nothing Then Return
+            Dim x = Width - 13, y = Height \ 2 - 2
+            e.Graphics.FillPolygon(New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText)), {New Point(x, y), New Point(x + 7, y), New Point(x + 3, y + 4)})
+        End Sub
         Protected Overrides Sub OnClick(e As EventArgs)
             ' With the arrow hidden the whole button opens the drop-down.
             Dim arrowHidden = DropDownArrowStyle = DropDownArrowStyle.Hide AndAlso DropDownControl IsNot Nothing
@@ -359,6 +394,27 @@ Namespace DevExpress.XtraEditors
     Public Class PanelControl
         Inherits Panel
         Implements ISupportInitialize
+
+        ' The panel with its children (labels' text, pictures, bar codes), each at its place; Mono's own
+        ' DrawToBitmap paints no children.
+        Public Shadows Sub DrawToBitmap(bitmap As Bitmap, target As Rectangle)
+            Using g = Graphics.FromImage(bitmap)
+                g.SetClip(target)
+                g.FillRectangle(New SolidBrush(BackColor), target)
+                For i = Controls.Count - 1 To 0 Step -1
+                    Dim c = Controls(i)
+                    If Not c.Visible Then Continue For
+                    Dim r As New Rectangle(target.X + c.Left, target.Y + c.Top, c.Width, c.Height)
+                    If TypeOf c Is BarCodeControl AndAlso TypeOf DirectCast(c, BarCodeControl).Symbology Is DevExpress.XtraPrinting.BarCode.BarCodeGeneratorBase Then
+                        DirectCast(c, BarCodeControl).PaintTo(g, r)
+                    ElseIf TypeOf c Is PictureBox AndAlso DirectCast(c, PictureBox).Image IsNot Nothing Then
+                        g.DrawImage(DirectCast(c, PictureBox).Image, r)
+                    Else
+                        TextRenderer.DrawText(g, c.Text, c.Font, r, c.ForeColor, TextFormatFlags.WordBreak)
+                    End If
+                Next
+            End Using
+        End Sub
         Public ReadOnly Property Appearance As New ControlAppearance
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Shadows Property BorderStyle As BorderStyles
@@ -668,6 +724,24 @@ Namespace DevExpress.XtraEditors
         Public Property VerticalTextAlignment As Object
         Public Property BinaryData As Byte()
         Public Property Appearance As New ControlAppearance
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If TypeOf Symbology Is DevExpress.XtraPrinting.BarCode.BarCodeGeneratorBase Then PaintTo(e.Graphics, ClientRectangle) Else MyBase.OnPaint(e)
+        End Sub
+
+        ' The bars of Text (with a quiet zone of ten modules each side) and, with ShowText, the text under them.
+        Friend Sub PaintTo(g As Graphics, r As Rectangle)
+            g.FillRectangle(New SolidBrush(BackColor), r)
+            Dim bars = DirectCast(Symbology, DevExpress.XtraPrinting.BarCode.BarCodeGeneratorBase).Encode(Text)
+            Dim th = If(ShowText, Font.Height, 0)
+            Dim unit = r.Width / (bars.Sum() + 20.0)
+            Dim x = r.X + 10 * unit
+            For i = 0 To bars.Length - 1
+                If i Mod 2 = 0 Then g.FillRectangle(Brushes.Black, CSng(x), r.Y, CSng(bars(i) * unit), r.Height - th)
+                x += bars(i) * unit
+            Next
+            If ShowText Then TextRenderer.DrawText(g, Text, Font, New Rectangle(r.X, r.Bottom - th, r.Width, th), ForeColor, TextFormatFlags.HorizontalCenter)
+        End Sub
     End Class
 
     Public Class XtraMessageBox

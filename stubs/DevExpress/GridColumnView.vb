@@ -20,6 +20,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _filterEnabled As Boolean = True
         Private _busy As Integer
         Private _pendingNew As Object
+        Private _lineRow As Boolean
+        Private _newTouched As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Private _layoutDirty As Boolean = True
         Private _syncing As Boolean
@@ -96,6 +98,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event SelectionChanged As EventHandler
 
         Public Sub New()
+            OptionsView.Owner = Me : OptionsBehavior.Owner = Me
             Columns = New GridColumnCollection(Me)
             SortInfo = New GridColumnSortInfoCollection(Me)
             GroupSummary = New GridSummaryItemCollection(Me)
@@ -515,15 +518,33 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return _pendingIndex
         End Function
 
+        ' Where the grid shows its new-item line: the record being added, or (NewItemRowPosition of an
+        ' editable grid view) an empty line that starts one when it is entered.
+        Private ReadOnly Property NewLinePosition As Views.Grid.NewItemRowPosition
+            Get
+                If TypeOf Me Is Views.Grid.GridView AndAlso OptionsView.NewItemRowPosition <> Views.Grid.NewItemRowPosition.None AndAlso _list IsNot Nothing AndAlso
+                   OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False Then Return OptionsView.NewItemRowPosition
+                Return If(_pendingNew Is Nothing, Views.Grid.NewItemRowPosition.None, Views.Grid.NewItemRowPosition.Bottom)
+            End Get
+        End Property
+
         Friend Function HandleAt(displayIndex As Integer) As Integer
+            Dim pos = NewLinePosition
+            If pos = Views.Grid.NewItemRowPosition.Top Then
+                If displayIndex = 0 Then Return GridControl.NewItemRowHandle
+                displayIndex -= 1
+            ElseIf pos <> Views.Grid.NewItemRowPosition.None AndAlso displayIndex = _rows.Count Then
+                Return GridControl.NewItemRowHandle
+            End If
             If displayIndex >= 0 AndAlso displayIndex < _rows.Count Then Return displayIndex
-            If displayIndex = _rows.Count AndAlso _pendingNew IsNot Nothing Then Return GridControl.NewItemRowHandle
             Return GridControl.InvalidRowHandle
         End Function
 
         Friend Function DisplayIndexOf(rowHandle As Integer) As Integer
-            If rowHandle = GridControl.NewItemRowHandle Then Return If(_pendingNew IsNot Nothing, _rows.Count, -1)
-            Return If(rowHandle >= 0 AndAlso rowHandle < _rows.Count, rowHandle, -1)
+            Dim pos = NewLinePosition
+            If rowHandle = GridControl.NewItemRowHandle Then Return If(pos = Views.Grid.NewItemRowPosition.None, -1, If(pos = Views.Grid.NewItemRowPosition.Top, 0, _rows.Count))
+            If rowHandle < 0 OrElse rowHandle >= _rows.Count Then Return -1
+            Return If(pos = Views.Grid.NewItemRowPosition.Top, rowHandle + 1, rowHandle)
         End Function
 
         Public Function IsDataRow(rowHandle As Integer) As Boolean
@@ -660,6 +681,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim col = ColumnOf(column)
             Dim field = FieldOf(column)
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, col, value))
+            If IsNewItemRow(rowHandle) Then _newTouched = True
             _busy += 1
             Try
                 SetListValue(ListIndex(rowHandle), field, value)
@@ -703,7 +725,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return True
             End If
             CloseEditor()
-            If raiseLeave AndAlso IsValidRowHandle(_focused) Then
+            Dim dropped = LineIdle AndAlso IsNewItemRow(_focused)
+            If dropped Then
+                ' A new row left untouched is dropped, as if it had never been started.
+                CancelNew()
+            ElseIf raiseLeave AndAlso IsValidRowHandle(_focused) Then
                 Dim e As New RowAllowEventArgs(_focused, True)
                 RaiseEvent BeforeLeaveRow(Me, e)
                 If Not e.Allow Then Return False
@@ -720,7 +746,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prev = _focused
             _focused = value
             _focusedKey = If(IsValidRowHandle(value), RowKey(_list(ListIndex(value))), Nothing)
-            SyncDisplayFocus()
+            If dropped Then
+                _footerDirty = True
+                RefreshDisplay()
+            Else
+                SyncDisplayFocus()
+            End If
             SyncSourcePosition()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
             Return True
@@ -783,10 +814,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ' A record started by entering the new-item line that nothing was written into yet.
+        Private ReadOnly Property LineIdle As Boolean
+            Get
+                Return _pendingNew IsNot Nothing AndAlso _lineRow AndAlso Not _newTouched
+            End Get
+        End Property
+
         ' Adds a record to the source and focuses it; UpdateCurrentRow (or leaving the row) commits it.
         Public Sub AddNewRow()
             If _list Is Nothing Then Return
+            If LineIdle Then CancelNew()
             If _pendingNew IsNot Nothing Then UpdateCurrentRow()
+            _lineRow = False
             CloseEditor()
             Dim item As Object = Nothing
             _busy += 1
@@ -808,6 +848,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Rebuild()
             If prev = _focused Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
             RaiseEvent InitNewRow(Me, New Views.Grid.InitNewRowEventArgs(_focused))
+            _newTouched = False
         End Sub
 
         Public Sub AddNewRow(values As Object)
@@ -816,7 +857,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function UpdateCurrentRow() As Boolean
             PostEditor()
-            If Not IsValidRowHandle(_focused) Then Return True
+            If Not IsValidRowHandle(_focused) OrElse (LineIdle AndAlso IsNewItemRow(_focused)) Then Return True
             Dim h = _focused
             Dim item = _list(ListIndex(h))
             Dim v As New ValidateRowEventArgs(h, item)
@@ -842,6 +883,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             Dim wasNew = _pendingNew Is item
             _pendingNew = Nothing
+            If wasNew Then _lineRow = False
             If wasNew Then Rebuild()
             RaiseEvent RowUpdated(Me, New RowObjectEventArgs(_focused, item))
             Return True
@@ -859,6 +901,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim item = _pendingNew
             Dim idx = ListIndex(GridControl.NewItemRowHandle)
             _pendingNew = Nothing
+            _lineRow = False
             _busy += 1
             Try
                 If TypeOf item Is DataRowView Then
@@ -1252,6 +1295,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler ed.KeyDown, AddressOf OverlayKeyDown
             AddHandler ed.Leave, AddressOf OverlayLeave
             ed.Focus()
+            Grid.BeginInvoke(New MethodInvoker(Sub() If _editor Is ed AndAlso Not ed.ContainsFocus Then ed.Focus()))
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
         End Sub
 
@@ -1276,6 +1320,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 CloseOverlay(True) : Grid.Focus()
             End If
             RaiseKeyDown(e)
+            If Not e.Handled AndAlso CommitNewLine(e.KeyCode, e.Shift) Then e.Handled = True
         End Sub
 
         Private Sub OverlayLeave(sender As Object, e As EventArgs)
@@ -1290,7 +1335,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             _editor = Nothing
             RemoveHandler ed.KeyDown, AddressOf OverlayKeyDown
             RemoveHandler ed.Leave, AddressOf OverlayLeave
+            Dim hadFocus = ed.ContainsFocus
             Grid.Controls.Remove(ed)
+            If hadFocus Then Grid.Focus()
             If Grid.IsHandleCreated AndAlso Not Grid.IsDisposed Then Grid.BeginInvoke(New MethodInvoker(AddressOf ed.Dispose)) Else ed.Dispose()
             RaiseEvent HiddenEditor(Me, EventArgs.Empty)
         End Sub
@@ -1301,7 +1348,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Protected Overrides Function CreateDisplay() As Control
             Dim host As New Panel With {.Dock = DockStyle.Fill}
-            Grid = New DataGridView With {
+            Grid = New ViewGrid With {
                 .Dock = DockStyle.Fill, .VirtualMode = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
                 .AllowUserToResizeRows = False, .SelectionMode = DataGridViewSelectionMode.CellSelect, .MultiSelect = False,
                 .RowHeadersWidth = 24, .BackgroundColor = SystemColors.Window, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2}
@@ -1324,13 +1371,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.ColumnHeaderMouseClick, AddressOf Grid_ColumnHeaderMouseClick
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.Scroll, Sub(s, e) CloseOverlay(True)
+            AddHandler Grid.Leave, Sub(s, e) If _lineRow AndAlso _newTouched AndAlso IsNewItemRow(_focused) AndAlso Not Grid.Disposing Then UpdateCurrentRow()
             AddHandler Grid.Click, Sub(s, e) RaiseClick(e)
             AddHandler Grid.DoubleClick, Sub(s, e) RaiseDoubleClick(e)
             AddHandler Grid.KeyDown, AddressOf Grid_KeyDown
             AddHandler Grid.KeyUp, Sub(s, e) RaiseKeyUp(e)
-            AddHandler Grid.KeyPress, Sub(s, e) RaiseKeyPress(e)
+            AddHandler Grid.KeyPress, AddressOf Grid_KeyPress
             AddHandler Grid.MouseDown, Sub(s, e) RaiseMouseDown(e)
-            AddHandler Grid.MouseUp, Sub(s, e) RaiseMouseUp(e)
+            AddHandler Grid.MouseUp, Sub(s, e)
+                                         RaiseMouseUp(e)
+                                         If _fitPending Then _fitPending = False : Grid.BeginInvoke(New MethodInvoker(AddressOf BestFitColumns))
+                                     End Sub
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             Return host
         End Function
@@ -1388,16 +1439,17 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overridable Sub RefreshDisplay()
             If Grid Is Nothing OrElse UpdateCount > 0 OrElse InitCount > 0 Then Return
             CloseOverlay(True)
+            Dim wasSyncing = _syncing
             _syncing = True
             Try
                 If _layoutDirty Then Grid.RowCount = 0 : RebuildGridColumns()
-                Dim n = If(Grid.Columns.Count = 0, 0, _rows.Count + If(_pendingNew Is Nothing, 0, 1))
+                Dim n = If(Grid.Columns.Count = 0, 0, _rows.Count + If(NewLinePosition = Views.Grid.NewItemRowPosition.None, 0, 1))
                 If Grid.RowCount <> n Then Grid.RowCount = n
                 Grid.Invalidate()
             Catch ex As Exception
                 Diagnostics.Debug.WriteLine(ex.Message)
             Finally
-                _syncing = False
+                _syncing = wasSyncing
             End Try
             SyncDisplayFocus()
             UpdateFooter()
@@ -1443,6 +1495,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Grid_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             Dim h = HandleAt(e.RowIndex)
+            If h = GridControl.NewItemRowHandle AndAlso _pendingNew Is Nothing AndAlso e.ColumnIndex = 0 AndAlso Not TypeOf Grid.Columns(0) Is DataGridViewCheckBoxColumn Then e.Value = NewItemRowText
             If col Is Nothing OrElse Not IsValidRowHandle(h) Then Return
             Dim v = GetRowCellValue(h, col)
             If TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
@@ -1526,6 +1579,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             CloseOverlay(True)
             Dim row = HandleAt(Grid.CurrentCell.RowIndex)
             Dim col = ColumnAt(Grid.CurrentCell.ColumnIndex)
+            If row = GridControl.NewItemRowHandle AndAlso _pendingNew Is Nothing Then
+                Grid.BeginInvoke(New MethodInvoker(Sub() EnterNewLine(col)))
+                Return
+            End If
             If row <> _focused Then
                 Dim moved As Boolean
                 _syncing = True
@@ -1546,6 +1603,34 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
 
+        ' Entering the empty new-item line (a click or the keys) starts a record there, as AddNewRow
+        ' does, with the cell's in-place editor open.
+        Private Sub EnterNewLine(col As GridColumn, Optional byUser As Boolean = False)
+            If Grid Is Nothing OrElse _pendingNew IsNot Nothing OrElse Grid.CurrentCell Is Nothing OrElse HandleAt(Grid.CurrentCell.RowIndex) <> GridControl.NewItemRowHandle Then Return
+            If Not byUser AndAlso Not Grid.ContainsFocus AndAlso Control.MouseButtons = MouseButtons.None Then Return
+            If col IsNot Nothing AndAlso col IsNot FocusedColumn Then FocusedColumn = col
+            If IsValidRowHandle(_focused) Then
+                Dim e As New RowAllowEventArgs(_focused, True)
+                RaiseEvent BeforeLeaveRow(Me, e)
+                If Not e.Allow Then SyncDisplayFocus() : Return
+            End If
+            AddNewRow()
+            _lineRow = _pendingNew IsNot Nothing
+            If _pendingNew IsNot Nothing AndAlso col IsNot Nothing AndAlso col.ColumnEdit IsNot Nothing AndAlso Not IsCheckColumn(col) AndAlso CanOpenEditor(col) Then ShowOverlay(_focused, col)
+        End Sub
+
+        ' Enter, or Tab past the last column, commits the line being added; the empty new-item line
+        ' then takes the focus for the next one.
+        Private Function CommitNewLine(key As Keys, shift As Boolean) As Boolean
+            If _pendingNew Is Nothing OrElse Not IsNewItemRow(_focused) OrElse Not _newTouched Then Return False
+            If key <> Keys.Enter AndAlso Not (key = Keys.Tab AndAlso Not shift AndAlso FocusedColumn Is VisibleColumns.LastOrDefault()) Then Return False
+            CloseEditor()
+            If _pendingNew Is Nothing OrElse Not IsNewItemRow(_focused) OrElse Not UpdateCurrentRow() Then Return True
+            Dim d = DisplayIndexOf(GridControl.NewItemRowHandle)
+            If d >= 0 AndAlso Grid.Columns.Count > 0 Then Grid.CurrentCell = Grid(0, d)
+            Return True
+        End Function
+
         Private Sub Grid_CellClick(sender As Object, e As DataGridViewCellEventArgs)
             Dim gv = TryCast(Me, Views.Grid.GridView)
             If gv Is Nothing OrElse e.RowIndex < 0 Then Return
@@ -1559,6 +1644,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Grid_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             Dim h = HandleAt(e.RowIndex)
+            If e.Button = MouseButtons.Left AndAlso h = GridControl.NewItemRowHandle AndAlso _pendingNew Is Nothing Then EnterNewLine(col, True) : Return
             If e.Button <> MouseButtons.Left OrElse col Is Nothing OrElse col.ColumnEdit Is Nothing OrElse IsCheckColumn(col) OrElse Not IsValidRowHandle(h) Then Return
             If Not CanOpenEditor(col) Then Return
             If _editor Is Nothing OrElse _editorColumn IsNot col OrElse _editorRow <> h Then
@@ -1619,11 +1705,33 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs)
             RaiseKeyDown(e)
             If e.Handled Then Return
+            If CommitNewLine(e.KeyCode, e.Shift) Then e.Handled = True : Return
             If e.Control AndAlso e.KeyCode = Keys.F AndAlso OptionsFind.AllowFindPanel Then ShowFindPanel()
         End Sub
 
+        ' A character typed on a cell with an in-place editor opens the editor with it.
+        Private Sub Grid_KeyPress(sender As Object, e As KeyPressEventArgs)
+            RaiseKeyPress(e)
+            If e.Handled OrElse Char.IsControl(e.KeyChar) OrElse _editor IsNot Nothing OrElse Grid.CurrentCell Is Nothing Then Return
+            Dim col = ColumnAt(Grid.CurrentCell.ColumnIndex)
+            If HandleAt(Grid.CurrentCell.RowIndex) = GridControl.NewItemRowHandle AndAlso _pendingNew Is Nothing Then EnterNewLine(col, True)
+            If col Is Nothing OrElse col.ColumnEdit Is Nothing OrElse IsCheckColumn(col) OrElse Not IsEditable(col) OrElse Not IsValidRowHandle(_focused) Then Return
+            If _editor Is Nothing Then ShowOverlay(_focused, col)
+            Dim box = If(TypeOf _editor Is DevExpress.XtraEditors.TextEdit, DirectCast(_editor, DevExpress.XtraEditors.TextEdit).Inner, Nothing)
+            If TypeOf box Is TextBoxBase OrElse TypeOf box Is ComboBox Then
+                box.Text = e.KeyChar
+                If TypeOf box Is TextBoxBase Then DirectCast(box, TextBoxBase).SelectionStart = 1 Else DirectCast(box, ComboBox).SelectionStart = 1
+                e.Handled = True
+            End If
+        End Sub
+
+        Private _fitPending As Boolean
+
+        ' While a mouse button is down (a click on a cell) the widths wait for its release, so the
+        ' click stays on the cell it was aimed at.
         Public Sub BestFitColumns()
             If Grid Is Nothing Then Return
+            If Control.MouseButtons <> MouseButtons.None Then _fitPending = True : Return
             Try
                 Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
             Catch ex As Exception
@@ -1670,6 +1778,40 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overrides Function ToString() As String
             Return _view.ActiveFilterString
         End Function
+    End Class
+
+    ' The view's grid leaves Enter and Escape to an in-place editor that has the focus.
+    Friend Class ViewGrid
+        Inherits DataGridView
+
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            Dim k = keyData And Keys.KeyCode
+            If (k = Keys.Enter OrElse k = Keys.Escape) AndAlso Controls.OfType(Of DevExpress.XtraEditors.BaseEdit)().Any(Function(c) c.ContainsFocus) Then Return False
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        ' A paint that meets columns rebuilt since it was queued (Mono throws there) is painted again.
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            If m.Msg <> &HF Then MyBase.WndProc(m) : Return
+            Try
+                MyBase.WndProc(m)
+                _paintFailures = 0
+            Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is ArgumentException
+                _paintFailures += 1
+                If _paintFailures < 3 Then BeginInvoke(New MethodInvoker(AddressOf Invalidate))
+            End Try
+        End Sub
+
+        Private _paintFailures As Integer
+
+        ' Mono's fill-column layout can throw on a resize (e.g. no rows, hidden columns); the grid keeps
+        ' its old widths then.
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            Try
+                MyBase.OnLayout(e)
+            Catch ex As IndexOutOfRangeException
+            End Try
+        End Sub
     End Class
 
 End Namespace

@@ -142,12 +142,20 @@ Namespace DevExpress.XtraGrid
         ' into images instead.
         Friend Sub Preview(table As List(Of String()), title As String)
             If PrinterSettings.InstalledPrinters.Count > 0 Then
-                Using dlg As New PrintPreviewDialog With {.Document = CreateDocument(table, title), .Width = 900, .Height = 700}
+                Using dlg As New PrintPreviewDialog With {.Document = CreateDocument(table, title), .Width = 900, .Height = 700, .KeyPreview = True}
+                    AddHandler dlg.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then dlg.Close()
                     dlg.ShowDialog()
                 End Using
                 Return
             End If
-            Using f As New Form With {.Text = "Preview - " & If(String.IsNullOrEmpty(title), "Grid", title), .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterScreen}
+            Using f As New Form With {.Text = "Preview - " & If(String.IsNullOrEmpty(title), "Grid", title), .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterScreen, .KeyPreview = True}
+                AddHandler f.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then f.Close()
+                Dim bar As New ToolStrip
+                Dim printItem As New ToolStripButton("Print")
+                AddHandler printItem.Click, Sub() Print(table, title)
+                Dim close As New ToolStripButton("Close")
+                AddHandler close.Click, Sub() f.Close()
+                bar.Items.AddRange({printItem, close})
                 Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
                 Dim row = 0
                 Do
@@ -161,11 +169,16 @@ Namespace DevExpress.XtraGrid
                     If Not more Then Exit Do
                 Loop
                 f.Controls.Add(pages)
+                f.Controls.Add(bar)
                 f.ShowDialog()
             End Using
         End Sub
 
         Friend Sub Print(table As List(Of String()), title As String)
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                ToPdf(table, DevExpress.XtraReports.UI.XtraReport.PrintedPath(If(String.IsNullOrEmpty(title), "Grid", title)), title)
+                Return
+            End If
             Dim doc = CreateDocument(table, title)
             Using dlg As New PrintDialog With {.Document = doc}
                 If dlg.ShowDialog() = DialogResult.OK Then doc.Print()

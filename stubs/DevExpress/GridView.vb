@@ -361,7 +361,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property EnableAppearanceFocusedRow As Boolean = True
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceHideSelection As Boolean = True
+        Friend Owner As ColumnView
+        Private _newItemRow As NewItemRowPosition
         Public Property NewItemRowPosition As NewItemRowPosition
+            Get
+                Return _newItemRow
+            End Get
+            Set(value As NewItemRowPosition)
+                If _newItemRow = value Then Return
+                _newItemRow = value
+                Owner?.LayoutChanged()
+            End Set
+        End Property
         Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
         Public Property GroupDrawMode As Integer
         Public Property AnimationType As GridAnimationType
@@ -378,7 +389,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Class
 
     Public Class GridOptionsBehavior
-        Public Property Editable As Boolean = True
+        Friend Owner As ColumnView
+        Private _editable As Boolean = True
+        Public Property Editable As Boolean
+            Get
+                Return _editable
+            End Get
+            Set(value As Boolean)
+                If _editable = value Then Return
+                _editable = value
+                Owner?.LayoutChanged()
+            End Set
+        End Property
         Public Property [ReadOnly] As Boolean
         Public Property AutoPopulateColumns As Boolean = True
         Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default

@@ -22,13 +22,29 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Public Sub Print(printerName As String)
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                ExportToPdf(PrintedPath(If(String.IsNullOrEmpty(DisplayName), If(String.IsNullOrEmpty(Name), [GetType]().Name, Name), DisplayName)))
+                Return
+            End If
             Dim d = CreatePrintDocument()
             If Not String.IsNullOrEmpty(printerName) Then d.PrinterSettings.PrinterName = printerName
             If Not PrintingSystem.ShowPrintStatusDialog Then d.PrintController = New StandardPrintController
             d.Print()
         End Sub
 
+        ' With no printer installed, what is printed goes to a PDF in the "Printed" folder beside the exe.
+        Friend Shared Function PrintedPath(title As String) As String
+            Dim dir = Path.Combine(Application.StartupPath, "Printed")
+            Directory.CreateDirectory(dir)
+            Dim name = String.Concat(If(String.IsNullOrWhiteSpace(title), "Report", title).Split(Path.GetInvalidFileNameChars()))
+            Return Path.Combine(dir, name & " " & Date.Now.ToString("yyyyMMdd-HHmmss-fff") & ".pdf")
+        End Function
+
         Public Function PrintDialog() As DialogResult
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                Print()
+                Return DialogResult.OK
+            End If
             Dim d = CreatePrintDocument()
             Using dlg As New PrintDialog With {.Document = d, .UseEXDialog = True}
                 Dim r = dlg.ShowDialog()
@@ -42,7 +58,9 @@ Namespace DevExpress.XtraReports.UI
                 CreateDocument()
                 Return New ReportPreviewForm(Me)
             End If
-            Return New PrintPreviewDialog With {.Document = CreatePrintDocument(), .Width = 900, .Height = 700, .Text = If(DisplayName, Name)}
+            Dim f As New PrintPreviewDialog With {.Document = CreatePrintDocument(), .Width = 900, .Height = 700, .Text = If(DisplayName, Name), .KeyPreview = True}
+            AddHandler f.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then f.Close()
+            Return f
         End Function
 
         Public Sub ShowPreview()
@@ -217,15 +235,19 @@ Namespace DevExpress.XtraReports.UI
                 pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
             Next
             Dim bar As New ToolStrip
-            Dim print As New ToolStripButton("Print") With {.Enabled = PrinterSettings.InstalledPrinters.Count > 0}
+            Dim print As New ToolStripButton("Print")
             AddHandler print.Click, Sub() _report.PrintDialog()
+            KeyPreview = True
+            AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then Me.Close()
+            Dim closeItem As New ToolStripButton("Close")
+            AddHandler closeItem.Click, Sub() Me.Close()
             Dim pdf As New ToolStripButton("Export PDF")
             AddHandler pdf.Click, Sub()
                                       Using dlg As New SaveFileDialog With {.Filter = "PDF (*.pdf)|*.pdf", .FileName = If(_report.Name, "Report") & ".pdf"}
                                           If dlg.ShowDialog(Me) = DialogResult.OK Then _report.ExportToPdf(dlg.FileName)
                                       End Using
                                   End Sub
-            bar.Items.AddRange({print, pdf, New ToolStripLabel(report.Pages.Count & " page(s)")})
+            bar.Items.AddRange({print, pdf, closeItem, New ToolStripLabel(report.Pages.Count & " page(s)")})
             Controls.Add(pages)
             Controls.Add(bar)
         End Sub

@@ -571,6 +571,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub UpdateTop()
             _top.Visible = _top.Items.Cast(Of ToolStripItem).Any(Function(i) i.Available)
+            _top.PerformLayout()
         End Sub
 
         Private Sub RefreshQuickToolbar()

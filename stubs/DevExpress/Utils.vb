@@ -97,7 +97,22 @@ Namespace DevExpress.Utils
         End Sub
 
         Private _popup As Form
+        Private _outer As OuterClick
         Private _home As Control
+
+        ' A mouse press in the owner window outside the panel closes it (no window manager may deactivate it).
+        Private Class OuterClick
+            Implements IMessageFilter
+            Public Panel As FlyoutPanel
+            Public Popup, Owner As Form
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If m.Msg <> &H201 AndAlso m.Msg <> &H204 Then Return False
+                Dim c = Control.FromHandle(m.HWnd)
+                Dim f = If(c Is Nothing, Nothing, c.FindForm())
+                If f IsNot Popup AndAlso (Owner Is Nothing OrElse f Is Owner) Then Panel.BeginInvoke(New MethodInvoker(Sub() If Panel._popup Is Popup Then Panel.HidePopup(True)))
+                Return False
+            End Function
+        End Class
         Private _homeIndex As Integer
 
         Public Property OwnerControl As Control
@@ -165,6 +180,7 @@ Namespace DevExpress.Utils
             Dim p = _popup
             If p Is Nothing Then Return
             _popup = Nothing
+            If _outer IsNot Nothing Then Application.RemoveMessageFilter(_outer) : _outer = Nothing
             p.Controls.Remove(Me)
             MyBase.Visible = False
             If _home IsNot Nothing AndAlso Not _home.IsDisposed Then
@@ -194,6 +210,17 @@ Namespace DevExpress.Utils
             If closeOnOuterClick Then
                 ' A click on the owner window closes it; a dialog opened from the panel does not.
                 AddHandler f.Deactivate, Sub() If _popup Is f Then BeginInvoke(New MethodInvoker(Sub() If _popup Is f AndAlso (Form.ActiveForm Is Nothing OrElse Form.ActiveForm Is ownerForm) Then HidePopup(True)))
+                _outer = New OuterClick With {.Panel = Me, .Popup = f, .Owner = ownerForm}
+                Application.AddMessageFilter(_outer)
+            End If
+            ' Escape, or the owner window closing or hiding, closes it too.
+            f.KeyPreview = True
+            AddHandler f.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape AndAlso _popup Is f Then HidePopup(True)
+            If ownerForm IsNot Nothing Then
+                Dim gone As EventHandler = Sub() If _popup Is f AndAlso (ownerForm.IsDisposed OrElse Not ownerForm.Visible) Then HidePopup(True)
+                AddHandler ownerForm.VisibleChanged, gone
+                AddHandler ownerForm.FormClosed, Sub() gone(Nothing, EventArgs.Empty)
+                AddHandler ownerForm.Disposed, gone
             End If
             If ownerForm IsNot Nothing AndAlso ownerForm IsNot f Then f.Show(ownerForm) Else f.Show()
             RaiseEvent Shown(Me, EventArgs.Empty)

@@ -322,6 +322,12 @@ Friend Module TSql
                         Case "@@ERROR", "@@FETCH_STATUS" : t = New Tok(TK.Num, "0")
                         Case Else : res.Vars.Add(t.Text.ToLowerInvariant())
                     End Select
+                Case TK.Num
+                    ' A number compared with text converts the text to a number first, as SQL Server does.
+                    If Not t.Text.StartsWith("X'") AndAlso ((o.Count > 0 AndAlso Compares(o(o.Count - 1))) OrElse (nxt IsNot Nothing AndAlso Compares(nxt))) Then
+                        o.AddRange({New Tok(TK.Word, "CAST"), New Tok(TK.Op, "("), t, New Tok(TK.Word, "AS"), New Tok(TK.Word, "NUMERIC")})
+                        t = New Tok(TK.Op, ")")
+                    End If
                 Case TK.Str
                     Dim dt As DateTime
                     If t.Text.Length >= 8 AndAlso t.Text.Length <= 10 AndAlso t.Text.Contains("/"c) AndAlso Conv.TryDate(t.Text, dt) Then t = New Tok(TK.Str, Conv.Canon(dt))
@@ -376,6 +382,10 @@ Friend Module TSql
         res.Toks = o
         res.Sql = Render(o)
         Return res
+    End Function
+
+    Private Function Compares(t As Tok) As Boolean
+        Return t.Kind = TK.Op AndAlso {"=", "<", ">", "<=", ">=", "<>", "!=", "!<", "!>"}.Contains(t.Text)
     End Function
 
     ''' <summary>CONVERT(type, x[, style]) and CAST(x AS type) become sqlconvert('type', x[, style]); date parts become text.</summary>

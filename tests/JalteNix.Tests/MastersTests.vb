@@ -15,7 +15,7 @@ Public Class MastersTests
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If f.Modal Then
-                                       seen.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                       seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                        f.DialogResult = answer
                                    End If
                                Next
@@ -27,6 +27,38 @@ Public Class MastersTests
             t.Stop() : t.Dispose()
         End Try
         Return seen
+    End Function
+
+    ''' <summary>Runs the action while the grid's edit form gets the values (in its editors' order) and Update; other dialogs get OK.</summary>
+    Friend Shared Sub Filling(values As Object(), action As Action)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If Not f.Modal Then Continue For
+                                   Dim eds = f.Controls.OfType(Of TableLayoutPanel).SelectMany(Function(p) p.Controls.Cast(Of Control)).Where(Function(c) Not TypeOf c Is Label AndAlso c.Enabled).ToList()
+                                   For i = 0 To Math.Min(values.Length, eds.Count) - 1
+                                       If TypeOf eds(i) Is DevExpress.XtraEditors.BaseEdit Then CType(eds(i), DevExpress.XtraEditors.BaseEdit).EditValue = values(i) Else eds(i).Text = CStr(values(i))
+                                   Next
+                                   f.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop() : t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Focuses the row whose field holds the value, as a click on it does.</summary>
+    Friend Shared Sub Focus(view As DevExpress.XtraGrid.Views.Base.ColumnView, field As String, value As Object)
+        view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(i) CStr(view.GetRowCellValue(i, field)) = CStr(value))
+    End Sub
+
+    Friend Shared Function Count(sql As String, ParamArray args As Object()) As Integer
+        Using db As New DataClasses1DataContext
+            Return db.ExecuteQuery(Of Integer)(sql, args).Single()
+        End Using
     End Function
 
     ''' <summary>A company as Select_Company leaves it chosen, for the tests that work inside one.</summary>
@@ -131,6 +163,7 @@ Public Class MastersTests
         End Using
         Using db As New DataClasses1DataContext
             Assert.Equal(30D, CDec(db.linqItems.Single(Function(i) i.id = id).Selling_Price))
+            Assert.Equal("Soap", db.tblHSNs.Single(Function(h) h.HSN_Code = "3401").Description)
         End Using
     End Sub
 
@@ -175,9 +208,9 @@ Public Class MastersTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub NewBankIsSavedWithItsOpeningBalanceAndAdjusted()
-        Dim company = UseCompany()
+    ''' <summary>A bank added through the Bank form, with its opening balance through New_Bank_Ledger; returns its id.</summary>
+    Private Shared Function NewBank(balance As Decimal) As Integer
+        Dim company = _CompanyCode
         Dim name = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Using f As New Bank
             f.Show()
@@ -193,10 +226,17 @@ Public Class MastersTests
         Using f As New New_Bank_Ledger("new", 0)
             f.Show()
             f.BankNameTextEdit.EditValue = bank
-            f.SpinEdit1.EditValue = 1000D
+            f.SpinEdit1.EditValue = balance
             f.ComboBoxEdit1.SelectedIndex = 0
             Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
         End Using
+        Return bank
+    End Function
+
+    <Fact>
+    Public Sub NewBankIsSavedWithItsOpeningBalanceAndAdjusted()
+        Dim company = UseCompany()
+        Dim bank = NewBank(1000D)
         Using f As New New_Bank_Ledger("adjust", bank)
             f.Show()
             f.SpinEdit1.EditValue = 300D
@@ -475,5 +515,288 @@ Public Class MastersTests
             Assert.Equal("Joshi", p.Business_Name)
             Assert.Equal("Retail", p.PriceList_CatName)
         End Using
+    End Sub
+    ''' <summary>Opens the list form, adds a row through its edit form and saves (a form that saves on the row's update has no save button).</summary>
+    Private Shared Sub AddRow(make As Func(Of Form), add As String, save As String, values As Object())
+        Using f = make()
+            f.Show()
+            Filling(values, Sub() CType(f.Controls.Find(add, True)(0), Button).PerformClick())
+            If save <> "" AndAlso Not f.IsDisposed Then CType(f.Controls.Find(save, True)(0), Button).PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>Opens the list form, focuses the row, deletes it and saves.</summary>
+    Private Shared Sub DeleteRow(make As Func(Of Form), del As String, save As String, field As String, value As Object)
+        Using f = make()
+            f.Show()
+            Focus(CType(f.Controls.Find("GridControl1", True)(0), DevExpress.XtraGrid.GridControl).MainView, field, value)
+            Answering(DialogResult.Yes, Sub() CType(f.Controls.Find(del, True)(0), Button).PerformClick())
+            If save <> "" AndAlso Not f.IsDisposed Then CType(f.Controls.Find(save, True)(0), Button).PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ItemAttributeListsAddAndDeleteTheirRows()
+        Dim company = UseCompany()
+        Dim n = Guid.NewGuid().ToString("N").Substring(0, 6)
+        AddRow(Function() New frmProductType, "SimpleButton2", "", {"Type" & n})
+        Dim type = Count("SELECT id FROM [Product Type] WHERE Name = {0} AND [Company Code] = {1}", "Type" & n, company)
+        Dim lists As Object() = {
+            ({CType(Function() New frmVariant, Func(Of Form)), "SimpleButton1", "SimpleButton3", "SimpleButton4", "[Variant Type]", "Type", "Variant" & n}),
+            ({CType(Function() New frmItemGroup, Func(Of Form)), "SimpleButton1", "SimpleButton2", "SimpleButton4", "[Item Group]", "Group Name", "Group" & n}),
+            ({CType(Function() New frmAddBrands(type), Func(Of Form)), "SimpleButton2", "SimpleButton3", "SimpleButton4", "Brand", "Name", "Brand" & n}),
+            ({CType(Function() New frmTags, Func(Of Form)), "SimpleButton1", "SimpleButton2", "SimpleButton4", "Tag", "Name", "Tag" & n}),
+            ({CType(Function() New frmForm, Func(Of Form)), "SimpleButton1", "SimpleButton2", "SimpleButton4", "tblOffer", "Name", "Offer" & n}),
+            ({CType(Function() New frmProductType, Func(Of Form)), "", "SimpleButton4", "", "[Product Type]", "Name", "Type" & n})}
+        For Each l As Object() In lists
+            If l(1) <> "" Then AddRow(l(0), l(1), l(3), {l(6)})
+            Dim sql = "SELECT COUNT(*) FROM " & l(4) & " WHERE [" & l(5) & "] = {0} AND [Company Code] = {1}"
+            Assert.True(Count(sql, l(6), company) = 1, l(6))
+            If l(4) = "Brand" Then Assert.Equal(1, Count("SELECT COUNT(*) FROM Brand WHERE Name = {0} AND ProductType = {1}", l(6), type))
+            DeleteRow(l(0), l(2), l(3), l(5), l(6))
+            Assert.True(Count(sql, l(6), company) = 0, l(6))
+        Next
+        AddRow(Function() New FrmMeasurement, "SimpleButton1", "SimpleButton4", {"Box" & n, "12"})
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM Measurement WHERE Name = {0} AND Value = '12'", "Box" & n))
+        DeleteRow(Function() New FrmMeasurement, "SimpleButton2", "SimpleButton4", "Name", "Box" & n)
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM Measurement WHERE Name = {0}", "Box" & n))
+    End Sub
+    <Fact>
+    Public Sub PriceCategoryAddedThenChosenOpensItsPrices()
+        Dim company = UseCompany()
+        Dim name = "Wholesale " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New frmMultiPrice
+            f.Show()
+            Dim t As New Timer With {.Interval = 150}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.OfType(Of FrmADD_Category).Where(Function(x) x.Modal).ToList()
+                                       t.Stop()
+                                       m.BeginInvoke(Sub()
+                                                         Filling({name}, Sub() m.SimpleButton1.PerformClick())
+                                                         m.SimpleButton4.PerformClick()
+                                                     End Sub)
+                                   Next
+                               End Sub
+            t.Start()
+            f.LookUpEdit1.PerformClick(f.LookUpEdit1.Properties.Buttons(1))
+            t.Dispose()
+            Assert.Equal(1, f.LookUpEdit1.Properties.DataSource.Count)
+        End Using
+        Dim seen As List(Of String) = Nothing
+        Using f As New frmMultiPrice
+            f.Show()
+            f.LookUpEdit1.EditValue = Count("SELECT id FROM [Master Category] WHERE [Master Category] = {0} AND [Company Code] = {1}", name, company)
+            Assert.Equal(name, f.LookUpEdit1.Text)
+            seen = Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Assert.Contains(seen, Function(s) s.StartsWith("FrmMultiPrice_Set"))
+        DeleteRow(Function() New FrmADD_Category, "SimpleButton3", "SimpleButton4", "Master Category", name)
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM [Master Category] WHERE [Master Category] = {0}", name))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerGroupGetsAPriceListOnce()
+        Dim company = UseCompany()
+        Dim group = "Dealers " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cat As New Master_Category With {.dli = "Dealer price", .Company_Code = company}
+        Using db As New DataClasses1DataContext
+            db.Master_Categories.InsertOnSubmit(cat)
+            db.SubmitChanges()
+        End Using
+        AddRow(Function() New frmBusiness_Group, "SimpleButton1", "SimpleButton4", {group})
+        Dim id = Count("SELECT id FROM tblBusinessGroup WHERE GroupName = {0} AND [Company Code] = {1}", group, company)
+        Using f As New FrmBusiness_CatAssignPriceList
+            f.Show()
+            For i = 1 To 2
+                f.LookUpEdit1.EditValue = id
+                f.LookUpEdit2.EditValue = cat.id
+                Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            Next
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim p = db.Business_CategoryWisePriceLists.Single(Function(x) x.Business_CategoryID = id)
+            Assert.Equal(group, p.Business_CatName)
+            Assert.Equal("Dealer price", p.PriceList_CatName)
+        End Using
+        DeleteRow(Function() New frmBusiness_Group, "SimpleButton3", "SimpleButton4", "GroupName", group)
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM tblBusinessGroup WHERE id = {0}", id))
+    End Sub
+
+    <Fact>
+    Public Sub LoginsAndTheirCompaniesAreAddedAndDeleted()
+        Dim company = UseCompany()
+        Dim name = "cashier" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AddRow(Function() New Add_Users, "SimpleButton1", "", {name, "pw9"})
+        Dim id = Count("SELECT id FROM Login WHERE UserName = {0} AND UserPassword = 'pw9'", name)
+        Using f As New Manage_Credentials
+            f.Show()
+            f.NavigationPane1.SelectedPage = f.NavigationPage4
+            Filling({id, company}, Sub() f.NavigationPage4.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of Button).Single(Function(b) b.Text = "Add New").PerformClick())
+        End Using
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM AllowUserForCompany WHERE UserName = {0} AND Company = {1}", id, company))
+        Using f As New Manage_Credentials
+            f.Show()
+            f.NavigationPane1.SelectedPage = f.NavigationPage3
+            Focus(f.GridView1, "id", id)
+            f.NavigationPage3.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of Button).Single(Function(b) b.Text = "Delete").PerformClick()
+        End Using
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM Login WHERE id = {0}", id))
+        DeleteRow(Function() New Add_Users, "SimpleButton3", "", "id", 1)
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM Login WHERE id = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub GiftPointBandsAreAddedEditedAndDeleted()
+        Dim company = UseCompany()
+        Using f As New FrmAddGiftValue
+            f.Show()
+            f.txtFromPrice.Text = "100" : f.txtToPrice.Text = "500" : f.txtGiftPrice.Text = "5"
+            Dim seen = Answering(DialogResult.OK, Sub() f.btnSave.PerformClick())
+            f.txtFromPrice.Text = "400" : f.txtToPrice.Text = "900" : f.txtGiftPrice.Text = "9"
+            seen.AddRange(Answering(DialogResult.OK, Sub() f.btnSave.PerformClick()))
+            Assert.True(seen.Count = 1 AndAlso f.GridView1.RowCount = 1, String.Join(" | ", seen) & " rows " & f.GridView1.RowCount & " db " & Count("SELECT COUNT(*) FROM Set_GiftCardValue WHERE Company_Code = {0}", company) & " " & String.Join(",", f.GridControl1.Controls.Cast(Of Control).Select(Function(c) c.GetType.Name)))
+            Focus(f.GridView1, "From_Value", 100)
+            Dim grid = f.GridControl1.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control).Concat({c})).OfType(Of DataGridView).Single()
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+            f.txtGiftPrice.Text = "6"
+            Assert.Empty(Answering(DialogResult.OK, Sub() f.btnSave.PerformClick()))
+        End Using
+        Assert.Equal(6, Count("SELECT Point FROM Set_GiftCardValue WHERE From_Value = 100 AND To_Value = 500 AND Company_Code = {0}", company))
+        Using f As New FrmAddGiftValue
+            f.Show()
+            Focus(f.GridView1, "From_Value", 100)
+            Answering(DialogResult.Yes, Sub() f.SimpleButton3.PerformClick())
+        End Using
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM Set_GiftCardValue WHERE Company_Code = {0}", company))
+    End Sub
+
+    <Fact>
+    Public Sub GiftLedgerShowsEachCustomersPointsAndMovements()
+        Dim company = UseCompany()
+        Dim customer As New linqBusiness With {.Business_Name = "Gift " & Guid.NewGuid().ToString("N").Substring(0, 6), .Company_Code = company, .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.InsertOnSubmit(customer)
+            db.SubmitChanges()
+            db.ExecuteCommand("INSERT INTO GiftLedgerMaster (Business_Id, Company_Code, CreditDebit) VALUES ({0}, {1}, 7)", customer.id, company)
+            db.ExecuteCommand("INSERT INTO GiftLedgerDetail ([Date], Type, Doc_No, Credit, Debit, Company_Code, Identy, Closing_Balance) VALUES ({0}, 'Sale', '5', 9, 2, {1}, {2}, 7)", Today, company, customer.id)
+        End Using
+        Dim f As New Form
+        Dim ledger As New FrmGiftLedgerReport With {.Dock = DockStyle.Fill}
+        f.Controls.Add(ledger)
+        f.Show()
+        Focus(ledger.AdvBandedGridView2, "Business Name", customer.Business_Name)
+        Assert.Equal(1, ledger.GridView1.RowCount)
+        Assert.Equal(9.0, CDbl(ledger.GridView1.GetRowCellValue(0, "Credit")))
+        Assert.Equal(2.0, CDbl(ledger.GridView1.GetRowCellValue(0, "Debit")))
+        Assert.Equal("5", ledger.GridView1.GetRowCellDisplayText(0, ledger.colDocNo))
+        f.Dispose()
+    End Sub
+    <Fact>
+    Public Sub BankBalanceScreenShowsTheLedgerAndRemovesTheBalance()
+        Dim company = UseCompany()
+        Dim bank = NewBank(800D)
+        Dim f As New Form
+        Dim b As New frmBank_Balance With {.Dock = DockStyle.Fill}
+        f.Controls.Add(b)
+        f.Show()
+        Focus(b.TileView1, "BankName", bank)
+        Assert.Equal(800.0, CDbl(b.AdvBandedGridView1.GetRowCellValue(0, "Credit")))
+        b.remove()
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = {0}", bank))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BalanceIsMailedToTheCustomer()
+        Dim company = UseCompany()
+        _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "Shop"
+        Dim customer As New linqBusiness With {.Business_Name = "Mail " & Guid.NewGuid().ToString("N").Substring(0, 6), .Email_ID = "buyer@mail.test", .Mobile = "9000000009", .Company_Code = company, .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.InsertOnSubmit(customer)
+            db.SubmitChanges()
+            db.Business_Balance_Ledgers.InsertOnSubmit(New Business_Balance_Ledger With {.Date = Today, .Type = "Opening", .Credit = 0, .Debit = 450, .Identy = customer.id, .Company_Code = company, .Closing_Balance = -450})
+            db.SubmitChanges()
+        End Using
+        Dim f As New frmUserBalanceNotify(customer.id, NotifyMode.Email, New IO.MemoryStream(Text.Encoding.ASCII.GetBytes("%PDF-1.4 ledger")))
+        Dim seen = Answering(DialogResult.OK, Sub()
+                                                  f.Show()
+                                                  Dim until = Now.AddSeconds(30)
+                                                  While f.DialogResult = DialogResult.None AndAlso Now < until
+                                                      Application.DoEvents() : Threading.Thread.Sleep(20)
+                                                  End While
+                                              End Sub)
+        Assert.True(f.DialogResult = DialogResult.OK, String.Join(" | ", seen))
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Whether the picture has any dark pixel (printed text), not just a blank background.</summary>
+    Private Shared Function Inked(img As Drawing.Image) As Boolean
+        Dim b = New Drawing.Bitmap(img)
+        Return Enumerable.Range(0, b.Width).Any(Function(x) Enumerable.Range(0, b.Height).Any(Function(y) b.GetPixel(x, y).GetBrightness() < 0.4))
+    End Function
+
+    <Fact>
+    Public Sub BarcodeSheetRepeatsTheItemsLabel()
+        UseTestDatabase()
+        Dim filled = -1
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each p As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                   Dim r = TryCast(p.GetType().GetField("_report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(p), BarCodeSheet_Report)
+                                   If r IsNot Nothing Then filled = {r.pictureBox0, r.pictureBox1, r.pictureBox5, r.pictureBox7, r.pictureBox10, r.pictureBox12}.Count(Function(x) x.Image IsNot Nothing AndAlso Inked(x.Image))
+                                   p.Close()
+                               Next
+                           End Sub
+        Using f As New frmBarCode_Generator("Soap", "8901234567890", 25)
+            f.Show()
+            Assert.Equal("₹ 25.00", f.LabelControl2.Text)
+            f.SpinEdit1.EditValue = 4D
+            t.Start()
+            f.SimpleButton1.PerformClick()
+            t.Stop()
+        End Using
+        Assert.Equal(4, filled)
+    End Sub
+    <Fact>
+    Public Sub EditingAnItemKeepsItsHsnDescription()
+        Dim company = UseCompany()
+        Dim code = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim item As New linqItem With {.Item_Name = "Tea " & code, .Company_Code = company, .Type = "Goods", .Status = True, .HSN_SAC = code, .Selling_Price = 50}
+        Using db As New DataClasses1DataContext
+            db.tblHSNs.InsertOnSubmit(New tblHSN With {.HSN_Code = code, .Description = "Tea leaves", .IGST = 5, .CGST = 2.5, .SGST = 2.5, .CESS = 0})
+            db.linqItems.InsertOnSubmit(item)
+            db.SubmitChanges()
+        End Using
+        EditRecordID = item.id
+        Using f As New Add_New_Item(Mode.EditRow, 0)
+            f.Show()
+            f.TabbedControlGroup1.SelectedTabPageIndex = 3
+            f.TextEdit7.EditValue = 55D
+            Answering(DialogResult.Cancel, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(55D, CDec(db.linqItems.Single(Function(i) i.id = item.id).Selling_Price))
+            Dim h = db.tblHSNs.Single(Function(x) x.HSN_Code = code)
+            Assert.Equal({"Tea leaves", "5"}, {h.Description, CStr(h.IGST)})
+        End Using
+    End Sub
+    <Fact>
+    Public Sub ContactHistoryShowsOnlyThatContactsInvoices()
+        Dim company = UseCompany()
+        Dim c As New linqBusiness With {.Business_Name = "Hist " & Guid.NewGuid().ToString("N").Substring(0, 6), .Company_Code = company, .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.InsertOnSubmit(c)
+            db.SubmitChanges()
+            For Each who In {CStr(c.id), c.id & "0", c.id & "1"}
+                db.ExecuteCommand("INSERT INTO [Sale Invoice] ([Invoice Date], [Business Name], [Company Code], [Grand Total]) VALUES ({0}, {1}, {2}, {3})", Today, who, company, who.Length)
+            Next
+        End Using
+        Dim f As New Form
+        Dim list As New frmBusiness With {.Dock = DockStyle.Fill}
+        f.Controls.Add(list)
+        f.Show()
+        Focus(list.GridView1, "id", c.id)
+        Assert.Equal({CStr(CStr(c.id).Length)}, Enumerable.Range(0, list.GridView2.DataRowCount).Select(Function(i) CStr(list.GridView2.GetRowCellValue(i, "Expr"))).ToArray())
+        f.Dispose()
     End Sub
 End Class

@@ -254,4 +254,127 @@ Public Class PosTests
         rep.ExportToCsv(csv)
         Assert.Contains(inv.Invoice_ID, IO.File.ReadAllText(csv))
     End Sub
+
+    ''' <summary>Runs the action; fills the first T dialog that opens, once and outside the timer's tick (its own dialogs are answered), answers every other dialog with OK.</summary>
+    Friend Shared Sub AnswerOnce(Of T As Control)(fill As Action(Of T), action As Action)
+        Dim done = False
+        Answer(Of T)(Sub(d)
+                         If done Then Return
+                         done = True
+                         d.BeginInvoke(Sub() fill(d))
+                     End Sub, action)
+    End Sub
+
+    <Fact>
+    Public Sub CounterReceiptCreditsTheCustomerAddsTheCashAndPrints()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        AnswerOnce(Of PosReceipt)(Sub(r)
+                                      r.LookUpEdit1.EditValue = c.Customer
+                                      r.AmountSpinEdit.EditValue = 200
+                                      r.ImageComboBoxEdit1.EditValue = "Cash"
+                                      r.SimpleButton1.PerformClick()
+                                  End Sub, Sub() p.BarButtonItem4.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Dim rc = db.tblReceipts.Single(Function(x) x.CompanyCode = c.Company)
+            Assert.Equal(_NewReceiptPrefix & "001", rc.ReceiptNumber)
+            Assert.Equal(700.0, CDbl(db.Business_Balance_Ledgers.Single(Function(l) l.Doc_No = rc.ReceiptNumber).Closing_Balance), 2)
+            Dim cash = db.Tbl_StaffMasters.Single(Function(s) s.Doc_No = rc.ReceiptNumber)
+            Assert.Equal(200.0, CDbl(cash.Closing_Amount), 2)
+            Dim csv = IO.Path.GetTempFileName()
+            Call New XtraReport1(rc.ReceiptNumber).ExportToCsv(csv)
+            Assert.Contains(rc.ReceiptNumber, IO.File.ReadAllText(csv))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CounterReturnGivesBackStockAndBalanceAndIsSaved()
+        Dim c As New Counter()
+        Dim tea As Integer
+        Using db As New DataClasses1DataContext
+            tea = db.linqItems.Single(Function(i) i.SKU_Barcode = "T" & c.Code).id
+        End Using
+        Using n As New NewsDBMLDataContext
+            n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = tea, .Date = Now, .Type = "Opening", .Purchased = 10, .Available = 10})
+            n.SubmitChanges()
+        End Using
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code & "*2")
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Dim inv = LastSale(c)
+        AnswerOnce(Of FrmSaleInvoice_ReturnPOS)(Sub(r)
+                                                    r.TextEdit1.EditValue = inv.id
+                                                    r.TxtBarcode.Text = "T" & c.Code
+                                                    Press(r, "TxtBarcode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+                                                    r.BarButtonItem1.PerformClick()
+                                                End Sub, Sub() p.SimpleButton36.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Dim ret = db.Sale_Invoice_Returns.Single(Function(x) x.Company_Code = c.Company)
+            Assert.Equal(inv.Invoice_ID, ret.Invoice_ID)
+            Assert.Equal(52.5, CDbl(ret.Grand_Total), 2)
+            Assert.Equal(1.0, db.Sale_Invoice_ReturnLists.Single(Function(x) x.Invoice_Code = ret.id).Quantity)
+            Assert.Equal(552.5, CDbl(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = c.Customer).OrderByDescending(Function(l) l.id).First().Closing_Balance), 2)
+        End Using
+        Using n As New NewsDBMLDataContext
+            Dim last = n.tblinventoryledgers.Where(Function(l) l.Item = tea).OrderByDescending(Function(l) l.id).First()
+            Assert.Equal("Sale Return", last.Type)
+            Assert.Equal(9.0, CDbl(last.Available))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CurrentAndClosingBalanceGoBySmsToTheAlertNumber()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            db.ExecuteCommand("update Company set Alter_SMS = {0} where id = {1}", "9811111111", c.Company)
+        End Using
+        Dim current = Uri.UnescapeDataString(SalesTests.SentSms(New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing))).Replace("+", " ")
+        Assert.Contains("to=9811111111", current)
+        Assert.Contains("CASH = 52.5", current)
+        Dim closing = Uri.UnescapeDataString(SalesTests.SentSms(New FrmPosClosingSms(Now.Date, NotifyMode.SMS, Nothing))).Replace("+", " ")
+        Assert.Contains("Tot Invoice = 1", closing)
+    End Sub
+
+    <Fact>
+    Public Sub ChosenCameraIsStoredForTheCounter()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.BarButtonItem10.PerformClick()
+        Assert.Equal("Generated camera", p.ComboBoxEdit3.Text)
+        p.SimpleButton24.PerformClick()
+        p.SimpleButton25.PerformClick()
+        p.SimpleButton29.PerformClick()
+        p.FindForm().Hide()
+        Using db As New NewsDBMLDataContext
+            Dim s = db.ImageData_stores.Single(Function(i) i.Company_Id = c.Company)
+            Assert.Equal(0, CInt(s.CaptureDevice))
+            Assert.Equal(GblCounterName, s.Counter_Name)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub WeightIsReadFromTheScaleThePortSettingNames()
+        Dim c As New Counter()
+        Dim scale = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(scale, "01250" & vbLf)
+        Dim setting = Application.StartupPath & "\PortSetting.txt"
+        IO.File.WriteAllText(setting, scale)
+        Try
+            Dim p = Open(c)
+            SalesTests.Pump(500)
+            For i = 0 To p.TileView1.RowCount - 1
+                If CStr(p.TileView1.GetRowCellValue(i, "Item Name")) = "Sugar " & c.Code Then p.TileView1.FocusedRowHandle = i
+            Next
+            Press(p, "TileView1_ItemClick", p.TileView1, Nothing)
+            p.FindForm().Hide()
+            Assert.Equal(1.25, CDbl(p.GridView5.GetRowCellValue(0, p.colQuantity)), 3)
+        Finally
+            IO.File.Delete(setting)
+        End Try
+    End Sub
 End Class

@@ -10,7 +10,7 @@ Public Class PurchaseTests
         Using db As New DataClasses1DataContext()
             Dim c As New Company With {.CompanyName = "Shop " & Guid.NewGuid().ToString("N").Substring(0, 6), .CompanyState = "Gujarat"}
             db.Companies.InsertOnSubmit(c) : db.SubmitChanges()
-            Dim b As New linqBusiness With {.Business_Name = "Supplier", .User_Name = "Ravi", .Role = "Vendor", .State = "Gujarat", .Company_Code = c.id}
+            Dim b As New linqBusiness With {.Business_Name = "Supplier", .User_Name = "Ravi", .Role = "Vendor", .Mobile = "9000000002", .State = "Gujarat", .Company_Code = c.id}
             Dim i As New linqItem With {.Item_Name = "Flour", .Measure = "KG", .Type = "Goods", .Purchase_Price = 40, .Cost = 40, .Selling_Price = 50, .CGST = 2.5, .SGST = 2.5, .IGST = 5, .CESS = 0, .Discount = 0, .Company_Code = c.id}
             db.linqBusinesses.InsertOnSubmit(b) : db.linqItems.InsertOnSubmit(i) : db.SubmitChanges()
             db.Business_Balance_Ledgers.InsertOnSubmit(New Business_Balance_Ledger With {.Date = Now, .Type = "Opening", .Credit = 100, .Closing_Balance = 100, .Company_Code = c.id, .Identy = b.id, .Doc_No = "Not Available"})
@@ -60,7 +60,7 @@ Public Class PurchaseTests
     End Sub
 
     ''' <summary>A new purchase invoice typed as a user does: number, supplier, a line picked in the grid, Save.</summary>
-    Private Shared Function NewInvoice(supplier As Integer, item As Integer, qty As Integer) As Purchase_Invoice
+    Private Shared Function NewInvoice(supplier As Integer, item As Integer, qty As Double) As Purchase_Invoice
         Using a As New Answer(), f As New New_Purchase_Invoice(Mode.NewRow)
             f.Show() : Pump()
             f.TextEdit1.EditValue = "PI-" & qty
@@ -68,7 +68,6 @@ Public Class PurchaseTests
             f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
             TypeCell(f.GridView1, f.colItem, item)
             TypeCell(f.GridView1, f.colQuantity, qty)
-            f.GridView1.FocusedColumn = f.colDescription
             f.BarButtonItem1.PerformClick() : Pump()
             Assert.Empty(a.Texts)
         End Using
@@ -110,15 +109,15 @@ Public Class PurchaseTests
     Public Sub NewPurchaseInvoicePostsStockAndSupplierBalance()
         Dim supplier, item As Integer
         NewShop(supplier, item)
-        Dim inv = NewInvoice(supplier, item, 2)
-        Assert.Equal("PI-2", inv.Invoice_ID)
+        Dim inv = NewInvoice(supplier, item, 2.5)
+        Assert.Equal("PI-2.5", inv.Invoice_ID)
         Assert.Equal(CStr(supplier), inv.Vendor_Name)
-        Assert.Equal(84.0, CDbl(inv.Grand_Total), 2)
+        Assert.Equal(105.0, CDbl(inv.Grand_Total), 2)
         Using db As New DataClasses1DataContext()
-            Assert.Equal(2, db.Purchase_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = CStr(inv.id)).Quantity)
+            Assert.Equal(2.5, db.Purchase_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = CStr(inv.id)).Quantity)
         End Using
-        Assert.Equal(12.0, Stock(item))
-        Assert.Equal(184.0, Balance(supplier), 2)
+        Assert.Equal(12.5, Stock(item))
+        Assert.Equal(205.0, Balance(supplier), 2)
     End Sub
 
     <Fact>
@@ -130,15 +129,15 @@ Public Class PurchaseTests
         Using a As New Answer(), f As New New_Purchase_Invoice(Mode.EditRow)
             f.Show() : Pump()
             f.GridView1.FocusedRowHandle = 0
-            TypeCell(f.GridView1, f.colQuantity, 3)
+            TypeCell(f.GridView1, f.colQuantity, 3.5)
             f.GridView1.FocusedColumn = f.colDescription
             f.BarButtonItem1.PerformClick() : Pump()
             Assert.Empty(a.Texts)
         End Using
-        Assert.Equal(13.0, Stock(item))
-        Assert.Equal(226.0, Balance(supplier), 2)
+        Assert.Equal(13.5, Stock(item))
+        Assert.Equal(247.0, Balance(supplier), 2)
         Using db As New DataClasses1DataContext()
-            Assert.Equal(126.0, CDbl(db.Purchase_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
+            Assert.Equal(147.0, CDbl(db.Purchase_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
         End Using
         EditRecordID = inv.id
         Using a As New Answer(), f As New FrmNewPurchase_Order1(Mode.ChangeAttenstion)
@@ -150,8 +149,8 @@ Public Class PurchaseTests
         Using db As New DataClasses1DataContext()
             Dim o = db.Purchase_Invoice_Orders.Single(Function(i) i.Company_Code = _CompanyCode)
             Assert.Equal(CStr(supplier), o.Vendor_Name)
-            Assert.Equal(126.0, CDbl(o.Grand_Total), 2)
-            Assert.Equal(3, db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = o.id).Quantity)
+            Assert.Equal(147.0, CDbl(o.Grand_Total), 2)
+            Assert.Equal(3.5, db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = o.id).Quantity)
         End Using
     End Sub
 
@@ -165,16 +164,29 @@ Public Class PurchaseTests
             f.TextEdit2.EditValue = supplier
             f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
             TypeCell(f.GridView1, f.colItem, item)
-            TypeCell(f.GridView1, f.colQuantity, 5)
-            f.GridView1.FocusedColumn = f.colDescription
+            TypeCell(f.GridView1, f.colQuantity, 4.5)
             f.BarButtonItem1.PerformClick() : Pump()
             Assert.Empty(a.Texts)
         End Using
         Dim order As Purchase_Invoice_Order
         Using db As New DataClasses1DataContext()
             order = db.Purchase_Invoice_Orders.Single(Function(i) i.Company_Code = _CompanyCode)
-            Assert.Equal(210.0, CDbl(order.Grand_Total), 2)
-            Assert.Equal(5, db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = order.id).Quantity)
+            Assert.Equal(189.0, CDbl(order.Grand_Total), 2)
+            Assert.Equal(4.5, db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = order.id).Quantity)
+        End Using
+        EditRecordID = order.id
+        Using a As New Answer(), f As New FrmNewPurchase_Order(Mode.EditRow)
+            f.Show() : Pump()
+            Assert.Equal(1, f.GridView1.DataRowCount)
+            f.GridView1.FocusedRowHandle = 0
+            TypeCell(f.GridView1, f.colQuantity, 5)
+            f.GridView1.FocusedColumn = f.colDescription
+            f.BarButtonItem1.PerformClick() : Pump()
+            Assert.Empty(a.Texts)
+        End Using
+        Using db As New DataClasses1DataContext()
+            Assert.Equal(210.0, CDbl(db.Purchase_Invoice_Orders.Single(Function(i) i.id = order.id).Grand_Total), 2)
+            Assert.Equal(5.0, db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = order.id).Quantity)
         End Using
         Dim report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Rpt_PurchaseOrder1.repx", True)
         report.FilterString = "id=" & order.id
@@ -192,6 +204,7 @@ Public Class PurchaseTests
             Dim inv = db.Purchase_Invoices.Single(Function(i) i.Company_Code = _CompanyCode)
             Assert.Equal(CStr(supplier), inv.Vendor_Name)
             Assert.Equal(210.0, CDbl(inv.Grand_Total), 2)
+            Assert.Equal(5.0, db.Purchase_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = CStr(inv.id)).Quantity)
         End Using
         Assert.Equal(15.0, Stock(item))
         Assert.Equal(310.0, Balance(supplier), 2)
@@ -239,10 +252,12 @@ Public Class PurchaseTests
             f.BarButtonItem1.PerformClick() : Pump()
             Assert.Empty(a.Texts)
         End Using
+        Dim local As Integer
         Using n As New NewsDBMLDataContext()
             Dim ex = n.tblExpenses.Where(Function(e) e.Company_Code = _CompanyCode).OrderBy(Function(e) e.id).ToList()
             Assert.Equal(2, ex.Count)
             Assert.Equal(30.0, CDbl(ex(0).Amount), 2)
+            local = ex(0).id
             Assert.Equal(50.0, CDbl(ex(1).Amount), 2)
         End Using
         Assert.Equal(100.0 + 30 + 84 - 50, Balance(supplier), 2)
@@ -250,6 +265,7 @@ Public Class PurchaseTests
         CallByName(register, "refresh", CallType.Method) : Pump()
         Assert.Equal(2, register.GridView1.RowCount)
         register.FindForm().Dispose()
+        Assert.Contains("to=9000000002", SalesTests.SentSms(New frmExprensesNotify(local, NotifyMode.SMS, Nothing)))
     End Sub
 
     <Fact>
@@ -304,13 +320,14 @@ Public Class PurchaseTests
             f.BtnSave.PerformClick() : Pump()
             Assert.Single(a.Texts)
         End Using
+        NewInvoice(supplier, flour, 2.5)
         Using a As New Answer(Windows.Forms.DialogResult.Yes), f As New FrmFinishProduction(Mode.NewRow)
             f.Show() : Pump()
             f.cmdPItem.EditValue = bread
             f.txtUnititem.EditValue = "3"
             f.BtnSave.PerformClick() : Pump()
         End Using
-        Assert.Equal(4.0, Stock(flour))
+        Assert.Equal(6.5, Stock(flour))
         Assert.Equal(3.0, Stock(bread))
         Using n As New NewsDBMLDataContext()
             Assert.Equal(6.0, n.tblinventoryledgers.Where(Function(l) l.Item = flour).OrderByDescending(Function(l) l.id).First().Sold)

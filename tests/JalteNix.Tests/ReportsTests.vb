@@ -214,6 +214,7 @@ Public Class ReportsTests
         Dim json = IO.File.ReadAllText(WriteGstr1("Json", ".json"))
         Assert.Contains("""gt"": 5000000", json)
         Assert.Contains("""txval"": 400.0", json)
+        Assert.Contains("""rt"": 5.0", json)
         Assert.True(Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(WriteGstr1("Excel", ".xlsx"))).StartsWith("PK"))
         GlobalModule.EditRecordInvoiceID = "csv"
         Dim zip = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(WriteGstr1("Excel", ".zip")))

@@ -317,6 +317,9 @@ Public Class SalesTests
         End Using
         Assert.Equal(8.0, s.Available())
         Assert.Equal(-236.0, s.Balance(), 2)
+        Dim co As New DrateNex_OfficeDataSet.CompanyDataTable
+        Call New CompanyTableAdapter().Fill(co)
+        Assert.Equal(1, CInt(co.Select("id = " & s.Company)(0)("New Sale Last")))
         Dim w = Host(New FrmQuotation)
         Focus(w.GridView1, qt.id)
         Assert.Equal(qt.Quotation_ID, w.GridView1.GetFocusedRowCellValue("Quotation ID"))
@@ -386,6 +389,28 @@ Public Class SalesTests
         Dim csv = IO.Path.GetTempFileName()
         Call New Sale_Retrun_ReportNew(ret.id).ExportToCsv(csv)
         Assert.Contains(inv.Invoice_ID, IO.File.ReadAllText(csv))
+    End Sub
+
+    <Fact>
+    Public Sub SalesReturnIsMailedWithOnlyItsPdf()
+        Dim s As New Shop()
+        Dim ret = NewReturn(s, NewInvoice(s, 2))
+        _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "Shop"
+        Dim w = Host(New SaleInvoice_Return)
+        Focus(w.GridView1, ret.id)
+        Dim sent As frmsaleinvoicenotify = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               sent = If(sent, Application.OpenForms.OfType(Of frmsaleinvoicenotify)().FirstOrDefault())
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x IsNot sent).ToList()
+                                   f.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        w.Reporting(JalteNix.Reporting.MAIL_RECEIPT)
+        t.Stop()
+        w.FindForm().Dispose()
+        Assert.Equal(DialogResult.OK, sent.DialogResult)
     End Sub
 
     <Fact>

@@ -67,6 +67,55 @@ Friend Module Services
             Return New SqlCommand(sql, cn).ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>The shop owner's side: adds records to the shop stand-in's list NAME.</summary>
+    Friend Sub ShopAdmin(name As String, json As String)
+        Using web As New Net.WebClient
+            web.Headers(Net.HttpRequestHeader.ContentType) = "application/json"
+            web.UploadString("http://127.0.0.1:" & Port("SHOP_PORT", 8091) & "/admin/" & name, json)
+        End Using
+    End Sub
+
+    ''' <summary>The last record the shop stand-in keeps in its list NAME, as compact JSON.</summary>
+    Friend Function ShopLast(name As String) As String
+        Return Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Path.Combine(State, "shop", "shop.json")))(name).Last.ToString(Newtonsoft.Json.Formatting.None)
+    End Function
+
+    ''' <summary>Signs the counter in to the shop through its sign-in form.</summary>
+    Friend Sub ShopSignIn()
+        Dim login As New FrmLogingFruitVeg
+        login.Show()
+        login.txturl.Text = "http://127.0.0.1:" & Port("SHOP_PORT", 8091)
+        login.txtUserName.Text = If(Environment.GetEnvironmentVariable("SHOP_EMAIL"), "counter@shop.test")
+        login.txtPassword.Text = If(Environment.GetEnvironmentVariable("SHOP_PASSWORD"), "counter1")
+        login.BtnLogin.PerformClick()
+        login.Dispose()
+    End Sub
+
+    Friend Function ShopOrder(orderId As Integer) As String
+        Dim orders = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Path.Combine(State, "shop", "shop.json")))("orders")
+        Return orders.Children.First(Function(o As Newtonsoft.Json.Linq.JToken) CInt(o("order_id")) = orderId).ToString(Newtonsoft.Json.Formatting.None)
+    End Function
+
+    ''' <summary>Answers Mono's open or save file dialog as a user would: types the file's name and presses Open/Save.</summary>
+    Friend Function ChooseFile(dialog As Form, file As String) As Boolean
+        Dim all = Descendants(dialog).ToList
+        Dim name = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        Dim accept = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+        If name Is Nothing OrElse accept Is Nothing Then Return False
+        name.Text = file
+        accept.PerformClick()
+        Return True
+    End Function
+
+    Private Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each d In Descendants(c)
+                Yield d
+            Next
+        Next
+    End Function
 End Module
 
 Public Class ServicesTests
@@ -236,6 +285,28 @@ Public Class ServicesTests
     End Sub
 
     <Fact>
+    Public Sub TopUpStartsAndStopsFromTheRibbonWithItsLog()
+        AnswerDialogs()
+        setreg(_ProductName, "RegUserName", If(Environment.GetEnvironmentVariable("RG_USER"), "rguser"))
+        setreg(_ProductName, "regAPIKey", If(Environment.GetEnvironmentVariable("RG_KEY"), "rgkey"))
+        setreg(_ProductName, "regURL", "127.0.0.1:" & Port("RG_PORT", 8092))
+        RgOffline_Log = ""
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Assert.NotEqual(IntPtr.Zero, main.Handle)
+        main.btnRGStart.PerformClick()
+        Assert.True(WaitFor(Function() RgOffline_Log.Contains("LOGIN_SUCCESS") AndAlso RgOffline_Log.Contains("PONG"), 45), RgOffline_Log)
+        Dim viewer As New FrmMain_LOGFile
+        viewer.Show()
+        Assert.Contains("PONG", viewer.txtRgOffLog.Text)
+        viewer.Dispose()
+        Assert.True(main.btnRGStop.Enabled)
+        main.btnRGStop.PerformClick()
+        Assert.True(WaitFor(Function() Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Closed))
+        Assert.True(main.btnRGStart.Enabled)
+        Assert.Contains("RECHARGE_RESPONSE", File.ReadAllText(Path.Combine(State, "rechargegrid", "log.txt")))
+    End Sub
+
+    <Fact>
     Public Sub MasterPcConnectionIsKept()
         UseTestDatabase()
         AnswerDialogs()
@@ -276,6 +347,7 @@ Public Class ServicesTests
         Dim folder = Path.Combine(State, "ftp", "update", "Update Manager", "Jasmine Studio - Proffesional")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "Version.txt"), GlobalModule._verson & vbLf)
+        Global.JalteNix.Settings.Default("UpdateServerUrl") = "ftp://127.0.0.1:" & Port("FTP_PORT", 2121) & "/"
         AnswerDialogs()
         Dim host As New Form
         Dim account As New Acount
@@ -284,5 +356,140 @@ Public Class ServicesTests
         account.BarButtonItem2.PerformClick()
         Assert.Contains("Message: Product is Up-to-date", Messages)
         host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CloudShopItemsPricesAndTodaysSalesSync()
+        Dim company = UseNewCompany("Sync Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        Dim sku = "7" & (Date.Now.Ticks Mod 100000000).ToString
+        Dim category = "Fruit " & sku
+        AnswerDialogs()
+        ShopSignIn()
+        ShopAdmin("categories", "{""categoryname"":""" & category & """}")
+        ShopAdmin("units", "{""base_unit"":""KG""}")
+        Directory.CreateDirectory(Path.Combine(State, "shop", "ItemImages"))
+        Using picture As New Drawing.Bitmap(4, 4)
+            picture.Save(Path.Combine(State, "shop", "ItemImages", sku & ".png"))
+        End Using
+        ShopAdmin("items", "{""itemcode"":""" & sku & """,""itemname"":""Mango"",""categoryname"":""" & category & """,""type"":""Goods"",""hsh_sac"":""0804"",""igst"":5,""sgst"":2.5,""cgst"":2.5,""cess"":0,""itemprice"":80,""mrp"":90,""purchase_rate"":60,""baseunit"":""KG"",""status"":1,""itemimage"":""" & sku & ".png""}")
+        Dim sync As New FrmFruitVeg
+        sync.Show()
+        sync.BtnUpdateAllItem.PerformClick()
+        Dim item = CInt(Scalar("SELECT id FROM Item WHERE [SKU/Barcode] = '" & sku & "' AND [Company Code] = " & company))
+        Assert.Equal(category, Scalar("SELECT g.[Group Name] FROM Item i JOIN [Item Group] g ON g.id = i.[Group] WHERE i.id = " & item))
+        Assert.IsType(Of Byte())(Scalar("SELECT Image FROM Item WHERE id = " & item))
+
+        Scalar("UPDATE Item SET [Selling Price] = 1 WHERE id = " & item)
+        sync.btnPriceOFAllItem.PerformClick()
+        Assert.Equal(80.0, CDbl(Scalar("SELECT [Selling Price] FROM Item WHERE id = " & item)))
+
+        Dim invoice = CInt(Scalar("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Company Code]) VALUES ('S1', '" & Date.Today.ToString("yyyy-MM-dd") & "', " & company & "); SELECT SCOPE_IDENTITY()"))
+        Scalar("INSERT INTO [Sale Invoice Item List] (Item, Quantity, [Invoice Code], [Company Code]) VALUES ('" & item & "', 3, " & invoice & ", " & company & ")")
+        sync.BtnUploadSalesItem.PerformClick()
+        Dim sales = ShopLast("todaysales")
+        Assert.Contains("""itemcode"":""" & sku & """", sales)
+        Assert.Contains("""itemcurrentstock"":3", sales)
+        sync.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CloudShopPurchaseOrderUploadArrives()
+        Dim company = UseNewCompany("Order Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        Dim sku = "6" & (Date.Now.Ticks Mod 100000000).ToString
+        Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure, [Purchase Price], IGST, SGST, CGST, CESS, Discount, [Company Code]) VALUES ('Guava', '" & sku & "', 'KG', 40, 0, 0, 0, 0, 0, " & company & ")")
+        Dim supplier = CInt(Scalar("INSERT INTO Business ([Business Name], [User Name], Role, State, [Company Code]) VALUES ('Farm Supply', 'Farm Supply', 'Vendor', 'Gujarat', " & company & "); SELECT SCOPE_IDENTITY()"))
+        AnswerDialogs()
+        ShopSignIn()
+        Dim order As New FrmPurchaseOrderFruitApi(0, "NewRow")
+        order.Show()
+        order.txtOrderId.Text = "PO-" & sku
+        order.txtSupplierName.EditValue = supplier
+        order.GridView1.SetRowCellValue(0, "Price", 6)
+        order.SimpleButton1.PerformClick()
+        Dim sent = ShopLast("purchaseorders")
+        Assert.Contains("""order_id"":""PO-" & sku & """", sent)
+        Assert.Contains("""supplier_id"":""" & supplier & """", sent)
+        Assert.Contains("{""itemcode"":""" & sku & """,""itemcurrentstock"":""6", sent)
+        order.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CloudShopOnlineOrderIsBilledAndItsStatusSet()
+        Dim company = UseNewCompany("Online Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        Dim sku = "5" & (Date.Now.Ticks Mod 100000000).ToString
+        Dim orderId = CInt(Date.Now.Ticks Mod 1000000000)
+        Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure, [Selling Price], IGST, SGST, CGST, CESS, Discount, [Sell Include Tax], AskWeight, [Company Code]) VALUES ('Papaya', '" & sku & "', 'KG', 50, 0, 0, 0, 0, 0, 0, 0, " & company & ")")
+        AnswerDialogs()
+        ShopSignIn()
+        ShopAdmin("orders", "{""order_id"":" & orderId & ",""customer_name"":""Online Buyer"",""billingstatus"":0,""orderstatus"":""New"",""grandtotal"":100}")
+        ShopAdmin("orderdetails", "{""order_id"":" & orderId & ",""itemcode"":""" & sku & """,""itemname"":""Papaya"",""baseqty"":""2"",""itemquantity"":2,""itemprice"":50}")
+        ShopAdmin("orderstatus", "{""orderstatus"":""Delivered""}")
+        Dim host As New Form
+        Dim list As New Orderlist With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dim row = -1
+        Assert.True(WaitFor(Function()
+                                row = list.GridView1.LocateByValue("order_id", orderId)
+                                Return row >= 0
+                            End Function), String.Join("; ", Messages))
+        list.GridView1.FocusedRowHandle = row
+        list.SaveBilled()
+        Assert.Equal(100.0, CDbl(Scalar("SELECT [Total Invoice] FROM [Sale Invoice] WHERE [Company Code] = " & company)))
+        Assert.Contains("""billingstatus"":1", ShopOrder(orderId))
+
+        Dim status As New FrmOrderStatusEdit(orderId)
+        status.Show()
+        status.ComboBoxEdit1.Text = "Delivered"
+        status.SimpleButton1.PerformClick()
+        Assert.Contains("""orderstatus"":""Delivered""", ShopOrder(orderId))
+        host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RestoreThroughTheFileDialogBringsTheBackupBack()
+        Dim company = UseNewCompany("Restore Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        GlobalModule.GblBackupPath = "DrateNex Office"
+        Dim file = Path.Combine(Path.GetTempPath, "restore" & Guid.NewGuid.ToString("N") & ".bak")
+        AnswerDialogs(Function(f) ChooseFile(f, file))
+        Dim host As New Form
+        Dim screen As New Backup
+        host.Controls.Add(screen)
+        host.Show()
+        screen.DropDownButton4.PerformClick()
+        Assert.True(IO.File.Exists(file), String.Join("; ", Messages))
+        Scalar("UPDATE Company SET CompanyName = 'Renamed' WHERE id = " & company)
+        screen.DropDownButton2.PerformClick()
+        Assert.Contains("Restore Database Successfully.....", String.Join("; ", Messages))
+        Assert.StartsWith("Restore Co ", CStr(Scalar("SELECT CompanyName FROM Company WHERE id = " & company)))
+        host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ImageRecognitionTrainingPictureReachesTheService()
+        Dim c As New PosTests.Counter
+        Dim url = "http://127.0.0.1:" & Port("IMAGE_PORT", Port("SMS_PORT", 8090) + 4)
+        AnswerDialogs()
+        Dim settings As New FrmImagePermission
+        settings.Show()
+        settings.ChkTraning.Checked = True
+        Enter(settings.txtTraning, url & "/train")
+        Enter(settings.txtAutoDetected, url & "/detect")
+        Enter(settings.txtComapny, "Test Shop")
+        settings.BtnLogin.PerformClick()
+        settings.Dispose()
+        StopAnswering()
+        Using db As New NewsDBMLDataContext
+            db.ImageData_stores.InsertOnSubmit(New ImageData_store With {.Counter_Name = GblCounterName, .Company_Id = c.Company, .CaptureDevice = "0", .cropX = 0, .cropY = 0, .cropWidth = 40, .cropHeight = 30, .PictureWidth = 160, .PictureHeight = 120, .SaveFlag = True})
+            db.SubmitChanges()
+        End Using
+        Dim p = PosTests.Open(c)
+        Dim camera = DirectCast(p.GetType.GetProperty("pictureBox1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p), PictureBox)
+        Assert.True(WaitFor(Function() camera.Image IsNot Nothing))
+        Dim log = Path.Combine(State, "images", "requests.jsonl")
+        p.ProcessDataAsync("Sugar " & c.Code)
+        Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllText(log).Contains("""product_name"":""Sugar " & c.Code & """")))
+        Assert.Contains("""client_name"":""Test Shop""", File.ReadAllLines(log).Last)
+        p.FindForm().Hide()
     End Sub
 End Class
