@@ -280,9 +280,9 @@ Public Class CustomerProductMatrixMonthWIse
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
-            ' Invoke marshals the work back to the UI thread. BeginInvoke only delays the
+            ' Invoke marshals the work back to the UI thread. The background task only delays the
             ' fill, the ribbon build and the grid load until Load has returned.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(New MethodInvoker(Sub()
                                                       ' The contact lookup is filtered by company code.
                                                       ' ClearBeforeFill is True, so a repeat fill replaces
@@ -301,7 +301,7 @@ Public Class CustomerProductMatrixMonthWIse
                                                       ' been filled.
                                                       GlobalModule.StopAnimation()
                                                   End Sub))
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             'Log system Error And Error Message
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "INVENTORY REPORT LOAD" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -238,13 +238,13 @@ Public Class CustomerWiseItemDisplay
     End Sub
 
     ''' <summary>
-    ''' The work is queued with BeginInvoke, so every step
-    ''' runs on the UI thread. Exceptions raised inside the invoked block surface in the queued call, not
+    ''' The work is handed to Task.Run but immediately marshalled back with Invoke, so every step
+    ''' runs on the UI thread. Exceptions raised inside the invoked block surface on the task, not
     ''' in this Try.
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' The year and the contact list must be set before refresh,
                                     ' which reads both. On first load no contact is chosen yet.
@@ -254,7 +254,7 @@ Public Class CustomerWiseItemDisplay
                                     refresh()
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "CUSTOMERWISEITEMDISPLAY REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -269,7 +269,7 @@ Public Class DailyCashCounterReport_Manage
                         StopAnimation()
                     End Sub))
               End Sub)
-            BeginInvoke(I)
+            Task.Run(I)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "DAILY CASH COUNTER REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

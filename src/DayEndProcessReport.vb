@@ -261,10 +261,10 @@ Public Class DayEndProcessReport
 
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' BeginInvoke returns at once and its call is never awaited, so the Catch below does not
+            ' Task.Run returns at once and its task is never awaited, so the Catch below does not
             ' see exceptions thrown inside the delegate. The work itself runs on the UI thread
             ' through Invoke.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Me.Invoke(Sub()
                                        ' The dates are set before refresh so the first load asks
                                        ' for today only. Refresh runs before FillCounter, while
@@ -282,7 +282,7 @@ Public Class DayEndProcessReport
                                        FillCounter()
                                        StopAnimation()
                                    End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & " DAY END PROCESS REPORT LOAD" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

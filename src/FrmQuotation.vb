@@ -430,8 +430,10 @@ Partial Public Class FrmQuotation
 
     End Sub
     Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ' The work is queued on the UI thread and runs after Load has returned.
-        BeginInvoke(New MethodInvoker(Sub()
+        ' The work is queued off the Load event and then marshalled straight back with Invoke, so
+        ' all of it still runs on the UI thread, after Load has returned.
+        Task.Run(Sub()
+                     Invoke(New MethodInvoker(Sub()
                                                   GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                                   GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                                   GridView2.OptionsView.ShowColumnHeaders = False
@@ -448,6 +450,7 @@ Partial Public Class FrmQuotation
                                                   StopAnimation()
 
                                               End Sub))
+                 End Sub)
 
     End Sub
     ''' <summary>

@@ -237,12 +237,12 @@ Public Class Inventory_ClosingBalance_Reprot
         SqlDataSource1.Fill()
     End Sub
     ''' <summary>
-    ''' All work inside the queued call is marshalled back through Invoke, so the ribbon, the editor and
+    ''' All work inside the task is marshalled back through Invoke, so the ribbon, the editor and
     ''' the grid are touched only on the UI thread.
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            BeginInvoke(New MethodInvoker(Sub()
+            System.Threading.Tasks.Task.Run(Sub()
                                                 Me.Invoke(New MethodInvoker(Sub()
                                                                                 ' The date is set before refresh so the first query
                                                                                 ' uses today's date.
@@ -262,7 +262,7 @@ Public Class Inventory_ClosingBalance_Reprot
                                                                             End Sub
                                                                       ))
                                             End Sub
-                                                              ))
+                                                              )
         Catch ex As Exception
             Call System.IO.File.AppendAllText(Application.StartupPath & "\\Setting" & "\\log.txt", Environment.NewLine & "INVENTORY CLOSING BALANCE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

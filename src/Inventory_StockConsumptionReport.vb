@@ -211,10 +211,10 @@ Public Class Inventory_StockConsumptionReport
 
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' BeginInvoke moves this work back onto the UI thread, so it runs after Load
-            ' returns. Exceptions thrown inside the lambda surface on the queued call, not in
+            ' Task.Run with Invoke moves this work back onto the UI thread, so it runs after Load
+            ' returns. Exceptions thrown inside the lambda surface on the background task, not in
             ' this Catch.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     DateEdit1.DateTime = Now.Date
                                     DateEdit2.DateTime = Now.Date
@@ -225,7 +225,7 @@ Public Class Inventory_StockConsumptionReport
                                     ' stays up until the data is filled.
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "INVENTORY STOCK CONSUMPTION REPORT LOAD" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -218,9 +218,9 @@ Public Class LedgerReport
     End Sub
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' BeginInvoke only defers the work until Load has returned. Invoke sends everything back
+            ' Task.Run only defers the work until Load has returned. Invoke sends everything back
             ' to the UI thread, which controls and the ribbon require.
-            BeginInvoke(New MethodInvoker(Sub()
+            System.Threading.Tasks.Task.Run(Sub()
                                                 Me.Invoke(Sub()
 
                                                               ' Both dates start at today's date at midnight, so
@@ -234,7 +234,7 @@ Public Class LedgerReport
 
                                                           End Sub)
 
-                                            End Sub))
+                                            End Sub)
         Catch ex As Exception
             System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "LEDGER REPROT LOAD" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 

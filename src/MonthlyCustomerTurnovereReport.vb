@@ -195,10 +195,10 @@ Public Class MonthlyCustomerTurnovereReport
 
   Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
     Try
-      ' Invoke sends all the work back to the UI thread, so BeginInvoke only delays it until after
-      ' Load returns. Exceptions raised inside the queued call stay in the queued call and never reach this
+      ' Invoke sends all the work back to the UI thread, so Task.Run only delays it until after
+      ' Load returns. Exceptions raised inside the task stay in the task and never reach this
       ' Catch.
-      BeginInvoke(New MethodInvoker(Sub()
+      Task.Run(Sub()
                  Invoke(New Action(Sub()
                                      DateEdit1.DateTime = Date.Now.ToString("MM-yyyy")
                                      ' ClearBeforeFill is True, so a repeated fill replaces the
@@ -211,7 +211,7 @@ Public Class MonthlyCustomerTurnovereReport
                                      refresh()
                                      StopAnimation()
                                    End Sub))
-               End Sub))
+               End Sub)
     Catch ex As Exception
       File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE ITEM MATRIX REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
     End Try

@@ -351,13 +351,13 @@ Public Class Purchase_CategoryWise_Report
     End Sub
 
     ''' <summary>
-    ''' The work goes to BeginInvoke but runs entirely inside Invoke on the UI thread, so the UI
-    ''' thread runs it after Load; exceptions raised in the inner lambda surface in that call and never
+    ''' The work goes to Task.Run but runs entirely inside Invoke on the UI thread, so the pool
+    ''' thread only waits; exceptions raised in the inner lambda surface in that task and never
     ''' reach this Catch.
     ''' </summary>
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' Both dates are set to today's date at midnight before
                                     ' refresh reads them into the query parameters.
@@ -369,7 +369,7 @@ Public Class Purchase_CategoryWise_Report
                                     ' finished.
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "PURCHASE CATEGORY WISE REPORT LOAD" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

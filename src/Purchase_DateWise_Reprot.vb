@@ -375,10 +375,10 @@ Public Class Purchase_DateWise_Reprot
 
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' BeginInvoke only hands the lambda back to the UI thread through Invoke, so every step
+            ' Task.Run only hands the lambda back to the UI thread through Invoke, so every step
             ' below runs on the UI thread after Load has returned, and this Try does not see
             ' exceptions raised inside the lambda.
-            BeginInvoke(New Action(Sub()
+            Task.Run(Sub() Invoke(New Action(Sub()
                                                  DateEdit2.DateTime = Now.Date
                                                  DateEdit1.DateTime = Now.Date
                                                  ' These category and page names are the ones
@@ -394,7 +394,7 @@ Public Class Purchase_DateWise_Reprot
                                                  ' The loading animation stops only after the first
                                                  ' fill has finished.
                                                  StopAnimation()
-                                             End Sub))
+                                             End Sub)))
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "PURCHASE DATE WISE REPORT LOAD" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

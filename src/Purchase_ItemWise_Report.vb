@@ -329,7 +329,7 @@ Public Class Purchase_ItemWise_Report
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub() Invoke(Sub()
                                       DateEdit2.DateTime = Now.Date
                                       DateEdit1.DateTime = Now.Date
 

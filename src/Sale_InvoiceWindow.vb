@@ -607,10 +607,10 @@ Public Class Sale_InvoiceWindow
     Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        ' BeginInvoke queues the work on the UI thread once Load has returned, so every step
+        ' Task.Run hands the work straight back to the UI thread through Invoke, so every step
         ' below runs on the UI thread. ApplyingNavBars reads GridView1.Columns, and refresh fills
         ' the data before StopAnimation ends the loading animation.
-        BeginInvoke(New MethodInvoker(Sub()
+        Task.Run(Sub() Invoke(Sub()
                                   GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                   GridMajorProperty(GridView2, False, GridDesign.SimpleWithHeader, True)
                                   ' The item grid shows without headers, find panel or horizontal

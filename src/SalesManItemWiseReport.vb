@@ -205,8 +205,8 @@ Public Class SalesManItemWiseReport
         Try
             ' The delegate runs back on the UI thread through Invoke, so control access inside it
             ' is allowed. Exceptions thrown inside it are not caught by this Try, which only
-            ' covers queueing the call.
-            BeginInvoke(New MethodInvoker(Sub()
+            ' covers starting the task.
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' Both dates are set before refresh so the first query uses
                                     ' today's date and not the designer defaults.
@@ -217,7 +217,7 @@ Public Class SalesManItemWiseReport
                                     StopAnimation()
 
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALESMAN ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -164,10 +164,10 @@ Public Class SalesManWiseReport
     End Sub
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' BeginInvoke only hands the work straight back through Invoke, so everything below runs
-            ' on the UI thread. The surrounding Try covers queueing the call. Anything thrown
-            ' inside the lambda ends up in the queued call, not in this Catch.
-            BeginInvoke(New MethodInvoker(Sub()
+            ' Task.Run only hands the work straight back through Invoke, so everything below runs
+            ' on the UI thread. The surrounding Try covers starting the task. Anything thrown
+            ' inside the lambda ends up on the task, not in this Catch.
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' Both dates are set before refresh reads them, so the first
                                     ' load shows today's range.
@@ -178,7 +178,7 @@ Public Class SalesManWiseReport
                                     ' Stopped only after the first fill has completed.
                                     GlobalModule.StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES MAN WISE REPORT LOAD" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

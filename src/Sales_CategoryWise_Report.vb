@@ -350,9 +350,9 @@ Public Class Sales_CategoryWise_Report
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Invoke moves all the work back onto the UI thread. The Try only covers starting the
-            ' call: an exception inside the delegate stays in the queued call, which is never
+            ' task: an exception inside the delegate stays in the returned Task, which is never
             ' awaited, so it never reaches this Catch.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' The dates must be set before refresh, which reads them as
                                     ' the query parameters. Both start as today at midnight.
@@ -362,7 +362,7 @@ Public Class Sales_CategoryWise_Report
                                     refresh()
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

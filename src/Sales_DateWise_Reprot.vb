@@ -428,10 +428,10 @@ Public Class Sales_DateWise_Reprot
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
-            ' BeginInvoke only delays the work until Load has returned. The body runs on the UI
-            ' thread through Invoke. An exception thrown inside it surfaces on the message loop,
+            ' The task only delays the work until Load has returned. The body runs on the UI
+            ' thread through Invoke. An exception thrown inside it surfaces on the task's thread,
             ' so the Catch below does not see it.
-            BeginInvoke(New MethodInvoker(Sub()
+            System.Threading.Tasks.Task.Run(Sub()
                                                 Invoke(Sub()
                                                            ' Both ends are set to today's date at midnight
                                                            ' before the first query runs.
@@ -441,7 +441,7 @@ Public Class Sales_DateWise_Reprot
                                                            refresh()
                                                            GlobalModule.StopAnimation()
                                                        End Sub)
-                                            End Sub))
+                                            End Sub)
 
 
         Catch ex As Exception

@@ -414,11 +414,11 @@ Public Class Sales_ItemWise_Report
 
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' The work is marshalled straight back to the UI thread by Invoke, so the queued call only
+            ' The work is marshalled straight back to the UI thread by Invoke, so the task only
             ' delays it until after Load has returned. This Try catches errors from starting the
-            ' call only. An error inside the delegate stays inside the queued call and never reaches the
+            ' task only. An error inside the delegate stays inside the task and never reaches the
             ' log below.
-            BeginInvoke(New MethodInvoker(Sub()
+            Threading.Tasks.Task.Run(Sub()
                                          Invoke(New MethOd_Invoke(Sub()
                                                                       ' Both dates are set before refresh reads them, so
                                                                       ' the first load covers today only.
@@ -431,7 +431,7 @@ Public Class Sales_ItemWise_Report
                                                                       StopAnimation()
                                                                   End Sub))
 
-                                     End Sub))
+                                     End Sub)
 
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

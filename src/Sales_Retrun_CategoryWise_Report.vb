@@ -361,9 +361,9 @@ Public Class Sales_Retrun_CategoryWise_Report
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The body runs through Invoke, so the controls and the ribbon are touched only on the
-            ' UI thread. BeginInvoke just lets Load return first. An exception thrown inside the
-            ' posted work is raised in the queued call and never reaches this Catch.
-            BeginInvoke(New MethodInvoker(Sub()
+            ' UI thread. Task.Run just lets Load return first. An exception thrown inside the
+            ' posted work is raised in the task and never reaches this Catch.
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' Both dates are set to today before the first refresh, so the
                                     ' first load covers a single day.
@@ -377,7 +377,7 @@ Public Class Sales_Retrun_CategoryWise_Report
                                     refresh()
                                     GlobalModule.StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt",
                               Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

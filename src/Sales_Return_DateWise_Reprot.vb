@@ -401,15 +401,15 @@ Public Class Sales_Return_DateWise_Reprot
 
     End Sub
     ''' <summary>
-    ''' The queued call marshals its whole body back to the UI thread with Invoke, so controls
+    ''' The task immediately marshals its whole body back to the UI thread with Invoke, so controls
     ''' and the ribbon are only touched from the UI thread.
     ''' </summary>
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' This Try covers only queueing the call. An exception inside the delegate ends up on the
-        ' queued call, not in this Catch.
+        ' This Try covers only starting the task. An exception inside the delegate ends up on the
+        ' task, not in this Catch.
         Try
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Me.Invoke(Sub()
                                        ' Both dates are set to today before the first query, so
                                        ' the screen opens showing today's returns. Now.Date drops
@@ -425,7 +425,7 @@ Public Class Sales_Return_DateWise_Reprot
                                        GlobalModule.StopAnimation()
                                    End Sub)
 
-                     End Sub))
+                     End Sub)
 
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SALES Return Date WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -372,10 +372,10 @@ Public Class Sales_Return_ItemWise_Report
     End Sub
     Private Sub Sales_ItemWise_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The Try only covers queueing the call, so exceptions thrown inside the delegate do
+            ' The Try only covers scheduling the task, so exceptions thrown inside the delegate do
             ' not reach this Catch. Invoke runs the whole body back on the UI thread, because
             ' every step touches controls or the ribbon.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' The dates must be set before refresh() below, since refresh
                                     ' reads them. Both start at today's date, so the first load
@@ -388,7 +388,7 @@ Public Class Sales_Return_ItemWise_Report
                                     refresh()
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
 
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "SALES RETURN ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

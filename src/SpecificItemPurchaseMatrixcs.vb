@@ -292,8 +292,8 @@ Public Class SpecificItemPurchaseMatrixcs
     Private Sub Sales_ItemWise_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Invoke runs the whole body back on the UI thread, because it fills bound data and
-            ' builds ribbon items. BeginInvoke only defers it until after Load returns.
-            BeginInvoke(New MethodInvoker(Sub()
+            ' builds ribbon items. Task.Run only defers it until after Load returns.
+            Task.Run(Sub() Invoke(Sub()
                                       ' The lookup list is filled first, so cmdItem has items when
                                       ' the ribbon appears. At this point no item is selected yet.
                                       ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)

@@ -277,7 +277,7 @@ Public Class SpecificItemSalesMatrixcs
         Try
             ' The work is marshalled straight back to the UI thread with Invoke, because it
             ' touches controls and the ribbon.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     ' The lookup list is loaded for the current company before the
                                     ' page and query run. With ClearBeforeFill set, a reload
@@ -289,7 +289,7 @@ Public Class SpecificItemSalesMatrixcs
                                     refresh()
                                     StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Item Matrix Report LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -239,10 +239,10 @@ Public Class StaffMaster_Report
         Me.SqlDataSource2.Fill()
     End Sub
     Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' BeginInvoke hops straight back to the UI thread through Invoke, so all setup runs
+        ' The task only hops straight back to the UI thread through Invoke, so all setup runs
         ' there after Load has returned. The order matters: the grid is styled first, and the nav
         ' bar lists its designer columns. StopAnimation runs only after the data is filled.
-        BeginInvoke(New Action(Sub()
+        Task.Run(New Action(Sub()
                                 Invoke(Sub()
                                            GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
                                            CreateOwnPage({"Staff", "ctrStaff"}, Color.FromArgb(146, 200, 152), {"Staff", "pagesforStaff"})

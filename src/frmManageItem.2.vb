@@ -316,8 +316,9 @@ Partial Public Class frmManageItem
 
 
     Public Sub refresh()
-        ' BeginInvoke queues the body on the UI thread, so Fill runs after the caller returns.
-        BeginInvoke(New MethodInvoker(Sub()
+        ' Task.Run only starts the work off the caller; Invoke marshals the whole body back to the
+        ' UI thread, so Fill still runs on the UI thread while the worker waits for it.
+        Task.Run(Sub()
                      Invoke(Sub()
                                 ' Rebuilt on every call, so a changed setting takes effect on the
                                 ' next refresh; the prefix selects the SQL Server provider for the
@@ -330,17 +331,17 @@ Partial Public Class frmManageItem
                                 SqlDataSource1.Fill()
 
                             End Sub)
-                 End Sub))
+                 End Sub)
 
     End Sub
     ''' <summary>
-    ''' The body is queued through BeginInvoke, so Load returns first and the
+    ''' The body is queued through Task.Run and Invoke, so Load returns first and the
     ''' OfficeBarPicking call below runs before the grid options, the ribbon page and the data load.
     ''' </summary>
     Private Sub frmManageItem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        BeginInvoke(New MethodInvoker(Sub()
+        Task.Run(Sub()
                      Invoke(Sub()
                                 ' Grid grouping options are set before the ribbon is built, so
                                 ' groups start unfixed and collapsed.
@@ -350,7 +351,7 @@ Partial Public Class frmManageItem
                                 ' captioned Item.
                                 CreateOwnPage(New String() {"Item", "ctritemmanage"}, Color.FromArgb(203, 228, 86), New String() {"Item", "pageitems"})
                                 ApplyingNavBars()
-                                ' refresh queues its own BeginInvoke, which cannot run
+                                ' refresh queues its own Task.Run and Invoke, which cannot run
                                 ' until this UI callback returns, so StopAnimation below runs
                                 ' before the data source is filled.
                                 refresh()
@@ -358,7 +359,7 @@ Partial Public Class frmManageItem
                                 GlobalModule.StopAnimation()
 
                             End Sub)
-                 End Sub))
+                 End Sub)
 
 
         GlobalModule.OfficeBarPicking(Me.OfficeNavigationBar1)

@@ -229,13 +229,13 @@ Public Class inventory_Report
             ' The work runs after Load has returned but is marshalled back onto the UI thread,
             ' because the ribbon and grid may only be touched there. Exceptions raised inside it
             ' never reach this Catch; CreateOwnPage logs its own.
-            BeginInvoke(New MethodInvoker(Sub()
+            Task.Run(Sub()
                          Invoke(Sub()
                                     CreateOwnPage({"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), {"Inventory Report", "pagesforInventoryReport"})
                                     refresh()
                                     GlobalModule.StopAnimation()
                                 End Sub)
-                     End Sub))
+                     End Sub)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", [Environment].NewLine & "INVENTORY REPORT LOAD" & [Environment].NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
