@@ -309,6 +309,9 @@ Public Class PosTests
                                                     Press(r, "TxtBarcode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
                                                     r.BarButtonItem1.PerformClick()
                                                 End Sub, Sub() p.SimpleButton36.PerformClick())
+        p.btnClear.PerformClick()
+        Dim tile = Enumerable.Range(0, p.TileView1.DataRowCount).Single(Function(r) CInt(p.TileView1.GetRowCellValue(r, "id")) = tea)
+        Assert.Equal(9.0, CDbl(p.TileView1.GetRowCellValue(tile, "CreditDebit")))
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
             Dim ret = db.Sale_Invoice_Returns.Single(Function(x) x.Company_Code = c.Company)
