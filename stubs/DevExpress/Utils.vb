@@ -142,13 +142,13 @@ Namespace DevExpress.Utils
         End Function
 
         Public Function ShowBeakForm(location As Point, Optional immediate As Boolean = False) As Boolean
-            ShowAt(location, OptionsBeakPanel.CloseOnOuterClick)
+            ShowAt(BeakOrigin(location), OptionsBeakPanel.CloseOnOuterClick)
             Return True
         End Function
 
         Public Function ShowBeakForm(location As Point, immediate As Boolean, owner As Control) As Boolean
             If owner IsNot Nothing Then OwnerControl = owner
-            ShowAt(location, OptionsBeakPanel.CloseOnOuterClick)
+            ShowAt(BeakOrigin(location), OptionsBeakPanel.CloseOnOuterClick)
             Return True
         End Function
 
@@ -191,6 +191,16 @@ Namespace DevExpress.Utils
             p.Dispose()
             RaiseEvent Hidden(Me, EventArgs.Empty)
         End Sub
+
+        ' A beak form points at the location from beside it, so a click there still reaches the control under the pointer.
+        Private Function BeakOrigin(p As Point) As Point
+            Select Case OptionsBeakPanel.BeakLocation
+                Case BeakPanelBeakLocation.Bottom : Return New Point(p.X - Width \ 2, p.Y - Height - 8)
+                Case BeakPanelBeakLocation.Left : Return New Point(p.X + 8, p.Y - Height \ 2)
+                Case BeakPanelBeakLocation.Right : Return New Point(p.X - Width - 8, p.Y - Height \ 2)
+                Case Else : Return New Point(p.X - Width \ 2, p.Y + 8)
+            End Select
+        End Function
 
         Private Sub ShowAt(screenPoint As Point, closeOnOuterClick As Boolean)
             If _popup IsNot Nothing Then HidePopup(True)

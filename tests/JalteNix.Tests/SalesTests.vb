@@ -143,6 +143,27 @@ Public Class SalesTests
         Assert.Equal(-354.0, s.Balance(), 2)
     End Sub
 
+    <Fact>
+    Public Sub LineRemovedFromAnEditedInvoiceGivesBackItsStock()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        f.Show()
+        Pump(200)
+        TypeLine(f.GridView1, s.Item, 1)
+        f.GridView1.FocusedRowHandle = 0
+        Dim remove = f.WindowsUIButtonPanel1.Buttons.Cast(Of DevExpress.XtraBars.Docking2010.WindowsUIButton)().Single(Function(b) CStr(b.Properties.Tag) = "delete")
+        f.WindowsUIButtonPanel1.PerformClick(remove)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Assert.Equal({1.0}, db.Sale_Invoice_Item_Lists.Where(Function(l) l.Invoice_Code = inv.id).Select(Function(l) CDbl(l.Quantity)).ToArray())
+        End Using
+        Assert.Equal(9.0, s.Available())
+        Assert.Equal(-118.0, s.Balance(), 2)
+    End Sub
+
     Friend Shared Sub SetQuantity(g As DevExpress.XtraGrid.Views.Grid.GridView, qty As Double)
         g.FocusedRowHandle = 0
         g.SetRowCellValue(0, g.Columns("Quantity"), qty)
