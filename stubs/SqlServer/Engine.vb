@@ -525,6 +525,8 @@ Friend Class Engine
         Vars("@__trancount") = CLng(TranCount)
         Dim cmd = Conn.CreateCommand()
         cmd.CommandText = x.Sql
+        Dim nums = x.Compared.Where(Function(t) Vars.ContainsKey(t.Text) AndAlso TypeOf Vars(t.Text) IsNot String AndAlso IsNumeric(Vars(t.Text)) AndAlso TypeOf Vars(t.Text) IsNot Boolean).ToList()
+        If nums.Count > 0 Then cmd.CommandText = Render(x.Toks.SelectMany(Function(t) If(nums.Contains(t), {New Tok(TK.Word, "CAST"), New Tok(TK.Op, "("), t, New Tok(TK.Word, "AS"), New Tok(TK.Word, "NUMERIC"), New Tok(TK.Op, ")")}, {t})))
         For Each v In x.Vars
             Dim val As Object = Nothing
             If Not Vars.TryGetValue(v, val) Then cmd.Dispose() : Throw New SqlError($"Must declare the scalar variable ""{v}"".", 137)

@@ -55,6 +55,8 @@ Friend Class Translated
     Public Sql As String
     Public Vars As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
     Public Toks As List(Of Tok)
+    ''' <summary>Variables compared with another value: a number in one converts the text it meets, as SQL Server does.</summary>
+    Public Compared As New List(Of Tok)
 End Class
 
 Friend Module TSql
@@ -320,7 +322,9 @@ Friend Module TSql
                         Case "@@VERSION" : t = New Tok(TK.Str, Engine.VersionText)
                         Case "@@SPID" : t = New Tok(TK.Num, "51")
                         Case "@@ERROR", "@@FETCH_STATUS" : t = New Tok(TK.Num, "0")
-                        Case Else : res.Vars.Add(t.Text.ToLowerInvariant())
+                        Case Else
+                            res.Vars.Add(t.Text.ToLowerInvariant())
+                            If (o.Count > 0 AndAlso Compares(o(o.Count - 1))) OrElse (nxt IsNot Nothing AndAlso Compares(nxt)) Then res.Compared.Add(t)
                     End Select
                 Case TK.Num
                     ' A number compared with text converts the text to a number first, as SQL Server does.
