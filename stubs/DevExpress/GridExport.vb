@@ -148,28 +148,19 @@ Namespace DevExpress.XtraGrid
                 End Using
                 Return
             End If
-            Using f As New Form With {.Text = "Preview - " & If(String.IsNullOrEmpty(title), "Grid", title), .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterScreen, .KeyPreview = True}
-                AddHandler f.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then f.Close()
-                Dim bar As New ToolStrip
-                Dim printItem As New ToolStripButton("Print")
-                AddHandler printItem.Click, Sub() Print(table, title)
-                Dim close As New ToolStripButton("Close")
-                AddHandler close.Click, Sub() f.Close()
-                bar.Items.AddRange({printItem, close})
-                Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
-                Dim row = 0
-                Do
-                    Dim bmp As New Bitmap(827, 1169)
-                    Dim more As Boolean
-                    Using g = Graphics.FromImage(bmp)
-                        g.Clear(Color.White)
-                        more = DrawPage(g, New Rectangle(100, 100, 627, 969), table, title, row)
-                    End Using
-                    pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
-                    If Not more Then Exit Do
-                Loop
-                f.Controls.Add(pages)
-                f.Controls.Add(bar)
+            Dim images As New List(Of Image)
+            Dim row = 0
+            Do
+                Dim bmp As New Bitmap(827, 1169)
+                Dim more As Boolean
+                Using g = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    more = DrawPage(g, New Rectangle(100, 100, 627, 969), table, title, row)
+                End Using
+                images.Add(bmp)
+                If Not more Then Exit Do
+            Loop
+            Using f As New DevExpress.XtraReports.UI.ReportPreviewForm("Preview - " & If(String.IsNullOrEmpty(title), "Grid", title), images, Sub() Print(table, title))
                 f.ShowDialog()
             End Using
         End Sub

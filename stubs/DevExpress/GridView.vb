@@ -83,10 +83,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' CustomDrawCell gets the cell's graphics and bounds; a handler that sets Handled has drawn it,
         ' a changed DisplayText or colour is drawn here.
         Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
-            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsValidRowHandle(HandleAt(e.RowIndex)) Then Return
-            Dim col = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
-            If col Is Nothing Then Return
+            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim h = HandleAt(e.RowIndex)
+            Dim col = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            If col Is Nothing OrElse Not IsValidRowHandle(h) Then Return
             Dim text = If(TypeOf e.FormattedValue Is String, CStr(e.FormattedValue), Nothing)
             Dim a As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, h, col, GetRowCellValue(h, col), text)
             a.Cell = New ViewInfo.GridCellInfo With {.RowHandle = h, .Column = col, .Bounds = e.CellBounds, .CellValue = a.CellValue}

@@ -222,34 +222,41 @@ Namespace DevExpress.XtraReports.UI
     ''' <summary>Shows built pages as images; used where no printer is installed (the print preview needs one).</summary>
     Public Class ReportPreviewForm
         Inherits Form
+        Private ReadOnly _bar As New ToolStrip
         Private ReadOnly _report As XtraReport
 
         Public Sub New(report As XtraReport)
+            Me.New("Preview - " & If(report.DisplayName, If(report.Name, "Report")),
+                   report.Pages.Select(Function(p) ReportExport.Image(New List(Of ReportPage) From {p})), Sub() report.PrintDialog())
             _report = report
-            Text = "Preview - " & If(report.DisplayName, If(report.Name, "Report"))
-            Width = 900 : Height = 700
-            StartPosition = FormStartPosition.CenterScreen
-            Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
-            For Each p In report.Pages
-                Dim bmp = ReportExport.Image(New List(Of ReportPage) From {p})
-                pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
-            Next
-            Dim bar As New ToolStrip
-            Dim print As New ToolStripButton("Print")
-            AddHandler print.Click, Sub() _report.PrintDialog()
-            KeyPreview = True
-            AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then Me.Close()
-            Dim closeItem As New ToolStripButton("Close")
-            AddHandler closeItem.Click, Sub() Me.Close()
             Dim pdf As New ToolStripButton("Export PDF")
             AddHandler pdf.Click, Sub()
                                       Using dlg As New SaveFileDialog With {.Filter = "PDF (*.pdf)|*.pdf", .FileName = If(_report.Name, "Report") & ".pdf"}
                                           If dlg.ShowDialog(Me) = DialogResult.OK Then _report.ExportToPdf(dlg.FileName)
                                       End Using
                                   End Sub
-            bar.Items.AddRange({print, pdf, closeItem, New ToolStripLabel(report.Pages.Count & " page(s)")})
+            _bar.Items.Insert(1, pdf)
+            _bar.Items.Add(New ToolStripLabel(report.Pages.Count & " page(s)"))
+        End Sub
+
+        ' A window of page images with Print and Close; Escape closes it too.
+        Friend Sub New(title As String, pageImages As IEnumerable(Of Image), print As Action)
+            Text = title
+            Width = 900 : Height = 700
+            StartPosition = FormStartPosition.CenterScreen
+            Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+            For Each bmp In pageImages
+                pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
+            Next
+            Dim printItem As New ToolStripButton("Print")
+            AddHandler printItem.Click, Sub() print()
+            KeyPreview = True
+            AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then Me.Close()
+            Dim closeItem As New ToolStripButton("Close")
+            AddHandler closeItem.Click, Sub() Me.Close()
+            _bar.Items.AddRange({printItem, closeItem})
             Controls.Add(pages)
-            Controls.Add(bar)
+            Controls.Add(_bar)
         End Sub
     End Class
 

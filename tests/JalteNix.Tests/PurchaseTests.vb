@@ -46,29 +46,24 @@ Public Class PurchaseTests
         End Sub
     End Class
 
-    Private Shared Sub Pump(Optional ms As Integer = 300)
-        Dim t = Now.AddMilliseconds(ms)
-        While Now < t : Windows.Forms.Application.DoEvents() : Threading.Thread.Sleep(10) : End While
-    End Sub
-
     ''' <summary>Types a value into a grid cell through its cell editor, as a user does.</summary>
     Private Shared Sub TypeCell(v As DevExpress.XtraGrid.Views.Grid.GridView, col As DevExpress.XtraGrid.Columns.GridColumn, value As Object)
         v.FocusedColumn = col
         v.ShowEditor()
         If v.ActiveEditor IsNot Nothing Then v.ActiveEditor.EditValue = value : v.CloseEditor() Else v.SetRowCellValue(v.FocusedRowHandle, col, value)
-        Pump(50)
+        SalesTests.Pump(50)
     End Sub
 
     ''' <summary>A new purchase invoice typed as a user does: number, supplier, a line picked in the grid, Save.</summary>
     Private Shared Function NewInvoice(supplier As Integer, item As Integer, qty As Double) As Purchase_Invoice
         Using a As New Answer(), f As New New_Purchase_Invoice(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.TextEdit1.EditValue = "PI-" & qty
             f.TextEdit2.EditValue = supplier
             f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
             TypeCell(f.GridView1, f.colItem, item)
             TypeCell(f.GridView1, f.colQuantity, qty)
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Using db As New DataClasses1DataContext()
@@ -93,17 +88,9 @@ Public Class PurchaseTests
         Dim f As New Windows.Forms.Form
         list.Dock = Windows.Forms.DockStyle.Fill
         f.Controls.Add(list)
-        f.Show() : Pump(800)
+        f.Show() : SalesTests.Pump(800)
         Return list
     End Function
-
-    ''' <summary>Focuses the row with the given id and runs the list's ribbon action on it.</summary>
-    Private Shared Sub Press(list As Object, g As DevExpress.XtraGrid.Views.Grid.GridView, idField As String, id As Integer, action As String)
-        For r = 0 To g.RowCount - 1
-            If CInt(g.GetRowCellValue(r, idField)) = id Then g.FocusedRowHandle = r
-        Next
-        list.GetType().GetMethod(action, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(list, Nothing)
-    End Sub
 
     <Fact>
     Public Sub NewPurchaseInvoicePostsStockAndSupplierBalance()
@@ -127,11 +114,11 @@ Public Class PurchaseTests
         Dim inv = NewInvoice(supplier, item, 2)
         EditRecordID = inv.id
         Using a As New Answer(), f As New New_Purchase_Invoice(Mode.EditRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.GridView1.FocusedRowHandle = 0
             TypeCell(f.GridView1, f.colQuantity, 3.5)
             f.GridView1.FocusedColumn = f.colDescription
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Assert.Equal(13.5, Stock(item))
@@ -141,9 +128,9 @@ Public Class PurchaseTests
         End Using
         EditRecordID = inv.id
         Using a As New Answer(), f As New FrmNewPurchase_Order1(Mode.ChangeAttenstion)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.TextEdit1.EditValue = "PO-1"
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Using db As New DataClasses1DataContext()
@@ -159,13 +146,13 @@ Public Class PurchaseTests
         Dim supplier, item As Integer
         NewShop(supplier, item)
         Using a As New Answer(), f As New FrmNewPurchase_Order(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.TextEdit1.EditValue = "PO-7"
             f.TextEdit2.EditValue = supplier
             f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
             TypeCell(f.GridView1, f.colItem, item)
             TypeCell(f.GridView1, f.colQuantity, 4.5)
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Dim order As Purchase_Invoice_Order
@@ -176,12 +163,12 @@ Public Class PurchaseTests
         End Using
         EditRecordID = order.id
         Using a As New Answer(), f As New FrmNewPurchase_Order(Mode.EditRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             Assert.Equal(1, f.GridView1.DataRowCount)
             f.GridView1.FocusedRowHandle = 0
             TypeCell(f.GridView1, f.colQuantity, 5)
             f.GridView1.FocusedColumn = f.colDescription
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Using db As New DataClasses1DataContext()
@@ -195,9 +182,9 @@ Public Class PurchaseTests
         Assert.Contains("PO-7", IO.File.ReadAllText(csv))
         EditRecordID = order.id
         Using a As New Answer(), f As New New_Purchase_Invoice1(Mode.ChangeAttenstion)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.TextEdit1.EditValue = "PI-70"
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Using db As New DataClasses1DataContext()
@@ -210,7 +197,7 @@ Public Class PurchaseTests
         Assert.Equal(310.0, Balance(supplier), 2)
         Dim list = Host(New FrmPurchase_Order)
         Using a As New Answer(Windows.Forms.DialogResult.Yes)
-            Press(list, list.GridView1, "id", order.id, "itemRemove_ItemClick") : Pump()
+            SalesTests.Focus(list.GridView1, order.id) : SalesTests.Press(list, "itemRemove_ItemClick") : SalesTests.Pump()
         End Using
         list.FindForm().Dispose()
         Using db As New DataClasses1DataContext()
@@ -224,12 +211,12 @@ Public Class PurchaseTests
         Dim supplier, item As Integer
         NewShop(supplier, item)
         Using a As New Answer(), f As New frmNew_Category_xox(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.TextEdit1.EditValue = "Travel"
             f.GridView1.AddNewRow()
             f.GridView1.SetRowCellValue(f.GridView1.FocusedRowHandle, f.colSubCategory, "Fuel")
             f.GridView1.UpdateCurrentRow()
-            f.SimpleButton1.PerformClick() : Pump()
+            f.SimpleButton1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Dim cat As Integer
@@ -237,19 +224,19 @@ Public Class PurchaseTests
             cat = db.ExecuteQuery(Of Integer)("SELECT id FROM tblExpensesCategoryxoxo WHERE [Company Code] = {0} AND CategoryName = 'Travel' AND SubCategory = 'Fuel'", _CompanyCode).Single()
         End Using
         Using a As New Answer(), f As New frmNew_Expenses("")
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.CategoryGridLookUpEdit.EditValue = cat
             f.GridLookUpEdit1.EditValue = supplier
             f.AmountSpinEdit.EditValue = 30
-            f.BarButtonItem3.PerformClick() : Pump()
+            f.BarButtonItem3.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Dim inv = NewInvoice(supplier, item, 2)
         Using a As New Answer(), f As New frmNew_Expenses("Purchase")
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.AllPurchasesGridLookUpEdit.EditValue = inv.id
             f.AmountSpinEdit.EditValue = 50
-            f.BarButtonItem1.PerformClick() : Pump()
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Dim local As Integer
@@ -262,7 +249,7 @@ Public Class PurchaseTests
         End Using
         Assert.Equal(100.0 + 30 + 84 - 50, Balance(supplier), 2)
         Dim register = Host(New frmExpanses)
-        CallByName(register, "refresh", CallType.Method) : Pump()
+        CallByName(register, "refresh", CallType.Method) : SalesTests.Pump()
         Assert.Equal(2, register.GridView1.RowCount)
         register.FindForm().Dispose()
         Assert.Contains("to=9000000002", SalesTests.SentSms(New frmExprensesNotify(local, NotifyMode.SMS, Nothing)))
@@ -273,7 +260,7 @@ Public Class PurchaseTests
         Dim supplier, item As Integer
         NewShop(supplier, item)
         Using a As New Answer(), f As New frmAddCategory(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.LookUpEdit1.PerformClick(f.LookUpEdit1.Properties.Buttons(1))
             f.TextEdit1.EditValue = "Office"
             f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
@@ -282,14 +269,14 @@ Public Class PurchaseTests
             f.TextEdit2.EditValue = "Stationery"
             f.WindowsUIButtonPanel2.PerformClick(f.WindowsUIButtonPanel2.Buttons(0))
             f.LookUpEdit2.ItemIndex = f.DatasetExtra.Sub_Category.Rows.Count - 1
-            f.SimpleButton1.PerformClick() : Pump()
+            f.SimpleButton1.PerformClick() : SalesTests.Pump()
             Assert.Empty(a.Texts)
         End Using
         Using db As New DataClasses1DataContext()
             Assert.Equal(1, db.ExecuteQuery(Of Integer)("SELECT COUNT(*) FROM ExpensesOfCategory e JOIN [Master Category] m ON m.id = e.[Master Category] JOIN [Sub Category] s ON s.id = e.[Sub Category] WHERE e.[Company Code] = {0} AND m.[Master Category] = 'Office' AND s.[Sub Category] = 'Stationery'", _CompanyCode).Single())
         End Using
         Using f As New frmGroup_Category()
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             Assert.Equal(1, f.GridView1.RowCount)
         End Using
     End Sub
@@ -311,21 +298,21 @@ Public Class PurchaseTests
             t.Update(inv)
         End Using
         Using a As New Answer(), f As New Frm_Production(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.cmdPItem.EditValue = bread
             f.txtUnititem.EditValue = "1"
             f.cmdPRow.EditValue = flour
             f.txtUnitRow.EditValue = "2"
             f.BtnAdd.PerformClick()
-            f.BtnSave.PerformClick() : Pump()
+            f.BtnSave.PerformClick() : SalesTests.Pump()
             Assert.Single(a.Texts)
         End Using
         NewInvoice(supplier, flour, 2.5)
         Using a As New Answer(Windows.Forms.DialogResult.Yes), f As New FrmFinishProduction(Mode.NewRow)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             f.cmdPItem.EditValue = bread
             f.txtUnititem.EditValue = "3"
-            f.BtnSave.PerformClick() : Pump()
+            f.BtnSave.PerformClick() : SalesTests.Pump()
         End Using
         Assert.Equal(6.5, Stock(flour))
         Assert.Equal(3.0, Stock(bread))
@@ -337,7 +324,7 @@ Public Class PurchaseTests
             EditRecordID = db.ExecuteQuery(Of Integer)("SELECT ID FROM Finished_Production_Master WHERE Company_ID = {0} AND P_ItemID = {1} AND Unit = 3", _CompanyCode, bread).Single()
         End Using
         Using f As New FrmFinishProduction(Mode.show)
-            f.Show() : Pump()
+            f.Show() : SalesTests.Pump()
             Assert.Equal(1, f.GridView1.RowCount)
             Assert.Equal(6, CInt(f.GridView1.GetRowCellValue(0, "Unit")))
         End Using
@@ -347,7 +334,7 @@ Public Class PurchaseTests
         End Using
         Dim list = Host(New FrmProduction)
         Using a As New Answer(Windows.Forms.DialogResult.Yes)
-            Press(list, list.GridView1, "ID", bom, "DeleteRecord") : Pump()
+            SalesTests.Focus(list.GridView1, bom, "ID") : SalesTests.Press(list, "DeleteRecord") : SalesTests.Pump()
         End Using
         list.FindForm().Dispose()
         Using db As New DataClasses1DataContext()

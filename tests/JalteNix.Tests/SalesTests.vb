@@ -77,7 +77,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    Friend Shared Sub Pump(ms As Integer)
+    Friend Shared Sub Pump(Optional ms As Integer = 300)
         Dim until = Now.AddMilliseconds(ms)
         While Now < until
             Application.DoEvents()
@@ -184,9 +184,9 @@ Public Class SalesTests
         Return list
     End Function
 
-    Friend Shared Sub Focus(g As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer)
+    Friend Shared Sub Focus(g As DevExpress.XtraGrid.Views.Grid.GridView, id As Integer, Optional idField As String = "id")
         For r = 0 To g.RowCount - 1
-            If CInt(g.GetRowCellValue(r, "id")) = id Then g.FocusedRowHandle = r
+            If CInt(g.GetRowCellValue(r, idField)) = id Then g.FocusedRowHandle = r
         Next
     End Sub
 
