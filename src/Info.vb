@@ -1,6 +1,6 @@
 Public Class Info
 
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles DropDownButton2.Click
         ErrorReport = "Internal"
         Child(Report, False)
     End Sub

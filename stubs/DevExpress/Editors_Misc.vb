@@ -328,12 +328,12 @@ Namespace DevExpress.XtraEditors
             e.Graphics.FillPolygon(New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText)), {New Point(x, y), New Point(x + 7, y), New Point(x + 3, y + 4)})
         End Sub
         Protected Overrides Sub OnClick(e As EventArgs)
-            ' With the arrow hidden the whole button opens the drop-down.
-            Dim arrowHidden = DropDownArrowStyle = DropDownArrowStyle.Hide AndAlso DropDownControl IsNot Nothing
-            If ActAsDropDown OrElse arrowHidden OrElse PointToClient(Cursor.Position).X > Width - 18 AndAlso DropDownArrowStyle <> DropDownArrowStyle.Hide Then
+            ' A click on the arrow (or, with the arrow hidden, anywhere) opens the drop-down only; the button part raises Click.
+            Dim arrow = DropDownControl IsNot Nothing AndAlso (DropDownArrowStyle = DropDownArrowStyle.Hide OrElse PointToClient(Cursor.Position).X > Width - 18)
+            If ActAsDropDown OrElse arrow Then
                 RaiseEvent ArrowButtonClick(Me, EventArgs.Empty)
                 ShowDropDown()
-                If ActAsDropDown Then Return
+                Return
             End If
             MyBase.OnClick(e)
         End Sub

@@ -269,6 +269,19 @@ Public Class MastersTests
         End Using
     End Sub
     <Fact>
+    Public Sub InfosCredentialsArrowOpensItsMenuOnlyAndSendReportOpensTheReport()
+        UseTestDatabase()
+        Dim info As New Info, host As New Form With {.Size = New Drawing.Size(900, 700)}
+        host.Controls.Add(info)
+        host.Show()
+        Cursor.Position = info.DropDownButton1.PointToScreen(New Drawing.Point(info.DropDownButton1.Width - 5, 5))
+        Assert.Empty(Answering(DialogResult.Cancel, Sub() info.DropDownButton1.PerformClick()))
+        Assert.True(info.PopupMenu1.Visible)
+        info.PopupMenu1.HidePopup()
+        Assert.Contains(Answering(DialogResult.Cancel, Sub() info.DropDownButton2.PerformClick()), Function(d) d.StartsWith("Report:"))
+        host.Dispose()
+    End Sub
+    <Fact>
     Public Sub NewStockRecordAndAdjustmentKeepTheLedger()
         Dim company = UseCompany()
         Dim item As New linqItem With {.Item_Name = "Rice " & Guid.NewGuid().ToString("N").Substring(0, 6), .Company_Code = company, .Type = "Goods", .Status = True}
