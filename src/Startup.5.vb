@@ -173,7 +173,7 @@ Partial Public Class Startup
   Private Sub BarButtonItem61_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem61.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
     PanelControl1.Controls.Clear()
-    PanelControl1.Controls.Add(New frmBank_Balance_xox With {.Dock = DockStyle.Fill})
+    PanelControl1.Controls.Add(New frmBank_Balance With {.Dock = DockStyle.Fill})
   End Sub
 
   Private Sub BarButtonItem84_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem84.ItemClick

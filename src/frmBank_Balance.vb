@@ -134,7 +134,45 @@ Public Class frmBank_Balance
         End If
     End Sub
 
+    ''' <summary>
+    ''' The screen's own ribbon page, as the other screens build theirs: each button runs one of the jobs above.
+    ''' </summary>
+    Public Sub CreateOwnPage()
+        HideAllHeader()
+        Dim manager = Startup.RibbonControl1.Manager
+        Dim customCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory("Bank Balance", Color.FromArgb(196, 101, 199), True) With {.AutoStretchPageHeaders = True, .Name = "ldgbankbalance"}
+        Dim customPage As New DevExpress.XtraBars.Ribbon.RibbonPage("Balance") With {.Name = "bankbalancepage"}
+        customCategory.Pages.Add(customPage)
+        Dim Button = Function(caption As String, job As Action) As DevExpress.XtraBars.BarButtonItem
+                         Dim item As New DevExpress.XtraBars.BarButtonItem(manager, caption) With {.Id = manager.GetNewItemId}
+                         AddHandler item.ItemClick, Sub() job()
+                         Return item
+                     End Function
+        Dim Group = Function(caption As String, items As DevExpress.XtraBars.BarItem()) As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+                        Dim g As New DevExpress.XtraBars.Ribbon.RibbonPageGroup(caption) With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                        g.ItemLinks.AddRange(items)
+                        Return g
+                    End Function
+        ' A click on Report shows the preview; its arrow opens Quick Print and the exports.
+        Dim xreportItems = Button("Report", AddressOf PrintShow)
+        xreportItems.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
+        xreportItems.ActAsDropDown = False
+        Dim ReportExportSubItem As New DevExpress.XtraBars.BarSubItem(manager, "Export To")
+        For Each ext In {".pdf", ".jpg", ".html", ".xls"}
+            ReportExportSubItem.AddItem(Button(ext.Substring(1).ToUpper, Sub() Export(ext)))
+        Next
+        Dim Report_PopupMenuControl As New DevExpress.XtraBars.PopupMenu(manager)
+        Report_PopupMenuControl.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Button("Quick Print", AddressOf QuickPrint), ReportExportSubItem})
+        xreportItems.DropDownControl = Report_PopupMenuControl
+        customPage.Groups.AddRange({Group("Action", {Button("Adjust", AddressOf adjust), Button("Remove", AddressOf remove), xreportItems}),
+                                    Group("Filter", {Button("Date Filter", AddressOf FilterByDate), Button("Reapply", AddressOf Reapplay), Button("Advanced", AddressOf Advanced), Button("Clear Filter", AddressOf Clear)}),
+                                    Group("Refresh", {Button("Refresh", AddressOf Refreshdbms)})})
+        Startup.RibbonControl1.PageCategories.Add(customCategory)
+        Startup.RibbonControl1.SelectedPage = customPage
+    End Sub
+
     Private Sub frmBank_Balance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        CreateOwnPage()
         GridMajorProperty(AdvBandedGridView1, False, GridDesign.SimpleWithHeader, True)
         AdvBandedGridView1.OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False
         AdvBandedGridView1.OptionsView.ShowGroupPanel = False

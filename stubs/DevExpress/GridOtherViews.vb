@@ -308,7 +308,7 @@ Namespace DevExpress.XtraGrid.Views.Tile
             If OptionsTiles.LayoutMode = TileViewLayoutMode.List Then sz = New Size(Math.Max(sz.Width, _panel.ClientSize.Width - 25), sz.Height)
             For h = 0 To Math.Min(RowCount, MaxTiles) - 1
                 Dim item = BuildItem(h)
-                Dim tile As New TileBox(item) With {.Size = sz, .Margin = New Padding(Math.Max(1, OptionsTiles.IndentBetweenItems))}
+                Dim tile As New TileBox(item, AddressOf BuildItem) With {.Size = sz, .Margin = New Padding(Math.Max(1, OptionsTiles.IndentBetweenItems))}
                 AddHandler tile.Click, AddressOf Tile_Click
                 AddHandler tile.DoubleClick, Sub(s, e) RaiseEvent ItemDoubleClick(Me, New TileViewItemClickEventArgs(DirectCast(s, TileBox).Item))
                 _tiles.Add(tile)
@@ -339,11 +339,13 @@ Namespace DevExpress.XtraGrid.Views.Tile
 
         Private Class TileBox
             Inherits Control
-            Public ReadOnly Item As TileViewItem
+            Public Item As TileViewItem
+            Private ReadOnly _build As Func(Of Integer, TileViewItem)
             Private _focused As Boolean
 
-            Public Sub New(item As TileViewItem)
+            Public Sub New(item As TileViewItem, build As Func(Of Integer, TileViewItem))
                 Me.Item = item
+                _build = build
                 SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
                 BackColor = Color.FromArgb(240, 240, 240)
                 Cursor = Cursors.Hand
@@ -362,6 +364,8 @@ Namespace DevExpress.XtraGrid.Views.Tile
 
             Protected Overrides Sub OnPaint(e As PaintEventArgs)
                 MyBase.OnPaint(e)
+                ' Texts are read when the tile is drawn, so a lookup filled after the rows shows its names.
+                Item = _build(Item.RowHandle)
                 Dim y = 4
                 For Each el In Item.Elements
                     If el.Image IsNot Nothing Then
