@@ -691,19 +691,71 @@ Public Class MastersTests
         Assert.Equal("5", ledger.GridView1.GetRowCellDisplayText(0, ledger.colDocNo))
         f.Dispose()
     End Sub
-    <Fact>
-    Public Sub BankBalanceScreenShowsTheLedgerAndRemovesTheBalance()
-        Dim company = UseCompany()
-        Dim bank = NewBank(800D)
-        Dim f As New Form
-        Dim b As New frmBank_Balance With {.Dock = DockStyle.Fill}
+    ''' <summary>
+    ''' Opens Bank Balance from the ribbon, as the program does; returns the screen. The main window is not shown here (its
+    ''' Shown event runs the start dialogs), so the screen it opened is shown in a window of its own.
+    ''' </summary>
+    Private Shared Function OpenBankBalance() As frmBank_Balance
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Assert.NotEqual(IntPtr.Zero, main.Handle)
+        main.BarButtonItem61.PerformClick()
+        Dim b = Assert.IsType(Of frmBank_Balance)(main.PanelControl1.Controls(0))
+        Dim f As New Form With {.Size = New Drawing.Size(900, 600)}
         f.Controls.Add(b)
         f.Show()
+        SalesTests.Pump()
+        Return b
+    End Function
+
+    ''' <summary>Clicks the button of the screen's ribbon page (or of its Report menu) with the caption.</summary>
+    Private Shared Sub Ribbon(caption As String)
+        Dim items = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)).Select(Function(l) l.Item).ToList()
+        items.AddRange(CType(CType(items.Single(Function(i) i.Caption = "Report"), DevExpress.XtraBars.BarButtonItem).DropDownControl, DevExpress.XtraBars.PopupMenu).ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink).Select(Function(l) l.Item))
+        items.Single(Function(i) i.Caption = caption).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub BankBalanceFromTheRibbonListsTheBanksAdjustsOneAndPrintsItsLedger()
+        Dim company = UseCompany()
+        Dim first = NewBank(5000D), second = NewBank(3000D)
+        Dim b = OpenBankBalance()
+        Assert.Equal({first, second}, Enumerable.Range(0, b.TileView1.RowCount).Select(Function(h) CInt(b.TileView1.GetRowCellValue(h, "BankName"))).ToArray())
+        Focus(b.TileView1, "BankName", second)
+        Assert.Equal(3000.0, CDbl(b.AdvBandedGridView1.GetRowCellValue(0, "Closing Balance")))
+        Focus(b.TileView1, "BankName", first)
+        PosTests.Answer(Of New_Bank_Ledger)(Sub(f)
+                                                f.SpinEdit1.EditValue = 1200D
+                                                f.ComboBoxEdit1.SelectedIndex = 1
+                                                f.SimpleButton1.PerformClick()
+                                            End Sub, Sub() Ribbon("Adjust"))
+        Assert.Equal({"Opening...", "Adjust"}, {0, 1}.Select(Function(h) CStr(b.AdvBandedGridView1.GetRowCellValue(h, "Type"))).ToArray())
+        Assert.Equal(3800.0, CDbl(b.AdvBandedGridView1.GetRowCellValue(1, "Closing Balance")))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM [Bank Balance Ledger] WHERE identy = {0} AND Type = 'Adjust' AND Debit = 1200 AND [Closing Balance] = 3800", first))
+        Dim printed = IO.Path.Combine(Application.StartupPath, "Printed")
+        Dim before = If(IO.Directory.Exists(printed), IO.Directory.GetFiles(printed, "Bank_Ledger_Report*.pdf").Length, 0)
+        Ribbon("Quick Print")
+        Assert.Equal(before + 1, IO.Directory.GetFiles(printed, "Bank_Ledger_Report*.pdf").Length)
+        Dim report = CType(b.GetType().GetField("Report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b), Bank_Ledger_Report)
+        Dim csv = IO.Path.GetTempFileName()
+        report.ExportToCsv(csv)
+        Assert.Contains("3,800.00", IO.File.ReadAllText(csv))
+    End Sub
+
+    <Fact>
+    Public Sub BankBalanceLedgerIsFilteredByDatesAndTheBalanceRemoved()
+        Dim company = UseCompany()
+        Dim bank = NewBank(800D)
+        Dim b = OpenBankBalance()
         Focus(b.TileView1, "BankName", bank)
-        Assert.Equal(800.0, CDbl(b.AdvBandedGridView1.GetRowCellValue(0, "Credit")))
-        b.remove()
+        For Each day In {Today.AddDays(-1), Today}
+            PosTests.Answer(Of DateBetween)(Sub(d)
+                                                d.DateEdit1.DateTime = day : d.DateEdit2.DateTime = day
+                                                d.FindForm().DialogResult = DialogResult.OK
+                                            End Sub, Sub() Ribbon("Date Filter"))
+            Assert.Equal(If(day = Today, 1, 0), b.AdvBandedGridView1.RowCount)
+        Next
+        Answering(DialogResult.OK, Sub() Ribbon("Remove"))
         Assert.Equal(0, Count("SELECT COUNT(*) FROM [Bank Balance] WHERE BankName = {0}", bank))
-        f.Dispose()
     End Sub
 
     <Fact>
