@@ -266,7 +266,7 @@ Namespace DevExpress.XtraBars.Docking2010
         End Sub
     End Class
 
-    ''' <summary>A row of buttons: a click raises ButtonClick with the button, then Click.</summary>
+    ''' <summary>A row of buttons, ButtonInterval apart, wrapped when WrapButtons: a button without a caption is its image, its tool tip a tool tip; a click raises ButtonClick with the button, then Click.</summary>
     Public Class WindowsUIButtonPanel
         Inherits FlowLayoutPanel
         Public Sub New()
@@ -278,6 +278,14 @@ Namespace DevExpress.XtraBars.Docking2010
         Public Property ButtonBackgroundImages As Object
         Public Property ButtonInterval As Integer
         Public Property WrapButtons As Boolean
+            Get
+                Return WrapContents
+            End Get
+            Set(value As Boolean)
+                WrapContents = value
+            End Set
+        End Property
+        Private ReadOnly _tips As New System.Windows.Forms.ToolTip()
         Public Property ContentAlignment As ContentAlignment
         Public Property Orientation As Orientation
         Public ReadOnly Property AppearanceButton As New DevExpress.XtraBars.Navigation.PageButtonAppearances()
@@ -293,13 +301,14 @@ Namespace DevExpress.XtraBars.Docking2010
                     Controls.Add(New Label With {.Width = 2, .Height = 32, .BorderStyle = BorderStyle.Fixed3D})
                     Continue For
                 End If
-                Dim c As New Button With {.AutoSize = True, .MinimumSize = New Size(40, 40), .FlatStyle = FlatStyle.Flat, .TextImageRelation = TextImageRelation.ImageAboveText}
-                c.FlatAppearance.BorderSize = 0
+                Dim c As New Button With {.FlatStyle = FlatStyle.Flat, .TextImageRelation = TextImageRelation.ImageAboveText, .Margin = New Padding(If(Controls.Count = 0, 0, ButtonInterval), 0, 0, 0)}
                 Dim bp = TryCast(b.Properties, ButtonProperties)
                 Dim update As Action = Sub()
-                                           Dim useCaption = bp Is Nothing OrElse bp.UseCaption
-                                           c.Text = If(useCaption OrElse String.IsNullOrEmpty(b.Properties.ToolTip), b.Properties.Caption, b.Properties.ToolTip)
+                                           c.Text = If(bp Is Nothing OrElse bp.UseCaption, b.Properties.Caption, "")
                                            c.Image = If(bp Is Nothing OrElse bp.UseImage, b.Properties.Image, Nothing)
+                                           c.AutoSize = c.Text <> ""
+                                           If c.Text = "" Then c.Size = If(c.Image Is Nothing, New Size(16, 16), c.Image.Size) + New Size(8, 8)
+                                           _tips.SetToolTip(c, b.Properties.ToolTip)
                                            c.Enabled = b.Properties.Enabled
                                            c.Visible = b.Properties.Visible
                                            c.BackColor = If(b.Properties.Checked, SystemColors.Highlight, Color.Transparent)

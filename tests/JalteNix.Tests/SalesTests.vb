@@ -153,8 +153,9 @@ Public Class SalesTests
         Pump(200)
         TypeLine(f.GridView1, s.Item, 1)
         f.GridView1.FocusedRowHandle = 0
-        Dim remove = f.WindowsUIButtonPanel1.Buttons.Cast(Of DevExpress.XtraBars.Docking2010.WindowsUIButton)().Single(Function(b) CStr(b.Properties.Tag) = "delete")
-        f.WindowsUIButtonPanel1.PerformClick(remove)
+        Dim remove = CType(f.WindowsUIButtonPanel1.Controls(1), Button)
+        Assert.True(f.WindowsUIButtonPanel1.ClientRectangle.Contains(remove.Bounds))
+        remove.PerformClick()
         Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
         f.Dispose()
         Using db As New DataClasses1DataContext
