@@ -1438,6 +1438,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overridable Sub RefreshDisplay()
             If Grid Is Nothing OrElse UpdateCount > 0 OrElse InitCount > 0 Then Return
+            ' Rows and sums are computed on the caller's thread; the control is updated on its own.
+            If Grid.InvokeRequired Then Grid.Invoke(New MethodInvoker(AddressOf RefreshDisplay)) : Return
             CloseOverlay(True)
             Dim wasSyncing = _syncing
             _syncing = True

@@ -24,7 +24,7 @@ Public Class ReportsFixture
             Rice = NewId(db, "INSERT INTO Item ([Item Name], [Group], Cost, Measure, [HSN/SAC], [Company Code], Is_Deleted) VALUES ({0}, {1}, 40, 'KG', '1006', {2}, 0)", "Rice", grains, Company)
             Oil = NewId(db, "INSERT INTO Item ([Item Name], [Group], Cost, Measure, [HSN/SAC], [Company Code], Is_Deleted) VALUES ({0}, {1}, 100, 'LTR', '1507', {2}, 0)", "Oil", oils, Company)
             Customer = NewId(db, "INSERT INTO Business ([Business Name], Role, State, [Company Code]) VALUES ({0}, 'Customer', 'Gujarat', {1})", "Asha Stores", Company)
-            Vendor = NewId(db, "INSERT INTO Business ([Business Name], Role, State, [Company Code]) VALUES ({0}, 'Vendor', 'Gujarat', {1})", "Shah Traders", Company)
+            Vendor = NewId(db, "INSERT INTO Business ([Business Name], Role, State, [Company Code]) VALUES ({0}, 'Business', 'Gujarat', {1})", "Shah Traders", Company)
             Salesman = NewId(db, "INSERT INTO SalesMan_Master (Saleman_Code, Saleman_Name, Company_ID) VALUES ('S1', {0}, {1})", "Ravi", Company)
             Dim sale = Function(table As String, d As Date, lines As Object()()) As Integer
                            Dim taxable = lines.Sum(Function(l) CDbl(l(2))), tax = taxable * 0.05
@@ -199,9 +199,6 @@ Public Class ReportsTests
             Assert.Equal(2, summary.GridView3.RowCount)
             Assert.Equal(400.0, CDbl(Cell(summary.GridView4, "HSN/SAC", "1006", "Sum_Taxable Values")))
         End Using
-        Using gstr3b As New frmGSTR_3_B("March", 2026)
-            Assert.Equal(640.0, CDbl(Cell(gstr3b.GridView1, "Role", "Customer", "Total Taxable")))
-        End Using
         Dim monthly As New MonthlyReport
         monthly.monthly(2026)
         Assert.Equal(672.0, CDbl(Cell(monthly.AdvBandedGridView1, "Of", "March", "Sale_Money")))
@@ -220,6 +217,23 @@ Public Class ReportsTests
         Dim zip = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(WriteGstr1("Excel", ".zip")))
         Assert.True(zip.StartsWith("PK") AndAlso {"b2b.csv", "b2cl.csv", "b2cs.csv", "hsn.csv"}.All(Function(n) zip.Contains(n)))
         GlobalModule.EditRecordInvoiceID = ""
+    End Sub
+
+    <Fact>
+    Public Sub Gstr3bWorkbookCarriesTheCompanyAndTheMonthsTaxes()
+        GlobalModule._CompayName = "Report Shop" : GlobalModule._CompanyGSTTin = "24AAACR5055K1Z5" : GlobalModule._CompanyState = "Gujarat"
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".xlsx")
+        AnswerDialogs(Function(f) ChooseFile(f, file))
+        Using gstr3b As New frmGSTR_3_B("March", 2026)
+            gstr3b.Show()
+            Assert.True(WaitFor(Function() gstr3b.SimpleButton1.Enabled))
+        End Using
+        StopAnswering()
+        Dim book As New DevExpress.Spreadsheet.Workbook
+        book.LoadDocument(file)
+        Dim cells = Function(sheet As Integer, refs As String) String.Join(" ", refs.Split(" "c).Select(Function(r) book.Worksheets(sheet).Range(r).Value))
+        Assert.Equal("Report Shop 24AAACR5055K1Z5 Gujarat", cells(0, "B2 B3 B4"))
+        Assert.Equal("640 16 16 1800 45 45", cells(1, "C3 F3 G3 C11 F11 G11"))
     End Sub
 
     ''' <summary>
