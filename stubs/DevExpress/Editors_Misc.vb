@@ -89,6 +89,14 @@ Namespace DevExpress.XtraEditors
             FollowAddedRecords(Me)
             MyBase.OnLoad(e)
         End Sub
+        ' .NET raises Shown once, the first time the form is shown; Mono's raises it each time the
+        ' form turns visible again.
+        Private _shownOnce As Boolean
+        Protected Overrides Sub OnShown(e As EventArgs)
+            If _shownOnce Then Return
+            _shownOnce = True
+            MyBase.OnShown(e)
+        End Sub
         ' Mono's Invoke from a pool thread may run the delegate right there; the code's
         ' Task.Run(Sub() Invoke(...)) must reach the thread that made the window, as on .NET.
         Private _uiThread As Threading.Thread

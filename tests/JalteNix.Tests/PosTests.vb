@@ -344,6 +344,52 @@ Public Class PosTests
         Assert.Contains("Tot Invoice = 1", closing)
     End Sub
 
+    ''' <summary>
+    ''' From the program's start in POS mode (Admin has the Manager and POS rights): sign in, choose the shop, confirm the cash,
+    ''' then "Go to Management". The mode selection shows once and the ribbon comes back for the same user and shop.
+    ''' </summary>
+    <Fact>
+    Public Sub GoToManagementOpensTheRibbonOfTheChosenShop()
+        Dim other As New SalesTests.Shop() ' a second shop of the user's, so the start asks which one
+        Dim c As New Counter()
+        IO.File.WriteAllText(Application.StartupPath & "\SetConnetionString.txt", ConnectionString)
+        IO.File.WriteAllText(Application.StartupPath & "\BillingCounter.txt", GblCounterName)
+        _UserName = 0
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Dim seen As New HashSet(Of Form), modes = 0, handed = False
+        Answer(Of Form)(Sub(f)
+                            seen.RemoveWhere(Function(x) Not x.Visible)
+                            If Not seen.Add(f) AndAlso Not TypeOf f Is frmHandler Then Return
+                            Dim s = Find(Of Sign_in)(f), p = Find(Of frmPOSMain)(f), sc = TryCast(f, Select_Company)
+                            If TypeOf f Is SelectMode Then
+                                modes += 1
+                                If modes = 1 Then f.BeginInvoke(Sub() DirectCast(f, SelectMode).SimpleButton2.PerformClick()) Else f.DialogResult = DialogResult.Cancel
+                            ElseIf s IsNot Nothing Then
+                                s.TextEdit1.Text = "Admin" : s.TextEdit2.Text = "Admin" : Press(s, "SimpleButton2_Click", Nothing, Nothing)
+                            ElseIf sc IsNot Nothing Then
+                                sc.AdvBandedGridView1.FocusedRowHandle = sc.AdvBandedGridView1.LocateByValue("id", c.Company)
+                                f.BeginInvoke(Sub() sc.SimpleButton2.PerformClick())
+                            ElseIf TypeOf f Is frmHandler Then
+                                If p IsNot Nothing AndAlso Not handed Then handed = True : f.BeginInvoke(Sub() p.SimpleButton11.PerformClick())
+                            Else
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub, Sub()
+                                     main.Show()
+                                     For n = 1 To 300
+                                         SalesTests.Pump(200)
+                                         If handed AndAlso main.Visible Then Exit For
+                                     Next
+                                     SalesTests.Pump(2000)
+                                 End Sub)
+        main.Hide()
+        Assert.Equal(1, modes)
+        Assert.False(main.RibbonPageGroup1.Visible)
+        Assert.Equal(1, CInt(_UserName))
+        Assert.Equal(c.Company, _CompanyCode)
+        Assert.Equal(_CompayName & " - Brasatix Pos And Accounting Software", main.Text)
+    End Sub
+
     <Fact>
     Public Sub ChosenCameraIsStoredForTheCounter()
         Dim c As New Counter()
