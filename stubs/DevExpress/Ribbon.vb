@@ -44,6 +44,21 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
+        ' The title shows the ribbon's document caption beside the caption the form is given.
+        Private _caption As String
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                _caption = value
+                ShowCaption()
+            End Set
+        End Property
+        Friend Sub ShowCaption()
+            Dim doc = If(Ribbon Is Nothing, "", Ribbon.ApplicationDocumentCaption)
+            MyBase.Text = If(doc = "", _caption, doc & " - " & _caption)
+        End Sub
     End Class
 
     Public Class RibbonPageGroupEventArgs
@@ -495,7 +510,16 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property RibbonStyle As RibbonControlStyle
         Public Property ColorScheme As RibbonControlColorScheme
         Public Property ApplicationCaption As String = ""
-        Public Property ApplicationDocumentCaption As String = ""
+        Private _documentCaption As String = ""
+        Public Property ApplicationDocumentCaption As String
+            Get
+                Return _documentCaption
+            End Get
+            Set(value As String)
+                _documentCaption = If(value, "")
+                TryCast(FindForm(), RibbonForm)?.ShowCaption()
+            End Set
+        End Property
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
         Public Property Toolbar As Object
         Public Property TransparentEditors As Boolean
