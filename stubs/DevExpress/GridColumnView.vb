@@ -785,9 +785,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public ReadOnly Property VisibleColumns As List(Of GridColumn)
             Get
-                Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+                Return Columns.Where(Function(c) c.Visible AndAlso Shows(c)).OrderBy(Function(c) c.VisibleIndex).ToList()
             End Get
         End Property
+        Friend Overridable Function Shows(c As GridColumn) As Boolean
+            Return True
+        End Function
 
         Public Function GetVisibleColumn(index As Integer) As GridColumn
             Dim v = VisibleColumns

@@ -102,6 +102,13 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Friend Overrides Function CreateColumn() As GridColumn
             Return New BandedGridColumn
         End Function
+        ' A banded column shows only in a visible band whose parent bands are visible too.
+        Friend Overrides Function Shows(c As GridColumn) As Boolean
+            Return InVisibleBand(Bands, TryCast(c, BandedGridColumn)?.OwnerBand)
+        End Function
+        Private Shared Function InVisibleBand(bands As GridBandCollection, band As GridBand) As Boolean
+            Return bands.Any(Function(b) b.Visible AndAlso (b Is band OrElse InVisibleBand(b.Children, band)))
+        End Function
     End Class
 
     Public Class AdvBandedGridView

@@ -331,7 +331,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowGroupPanel As Boolean = True
         Public Property ShowFooter As Boolean
         Public Property ShowIndicator As Boolean = True
-        Public Property ShowColumnHeaders As Boolean = True
+        Private _showColumnHeaders As Boolean = True
+        ' The grid shows or hides its headers at once, not only at its next re-layout.
+        Public Property ShowColumnHeaders As Boolean
+            Get
+                Return _showColumnHeaders
+            End Get
+            Set(value As Boolean)
+                If _showColumnHeaders = value Then Return
+                _showColumnHeaders = value
+                Owner?.LayoutChanged()
+            End Set
+        End Property
         Public Property ShowAutoFilterRow As Boolean
         Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
