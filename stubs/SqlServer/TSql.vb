@@ -358,6 +358,11 @@ Friend Module TSql
                             k = j : Continue While
                         Case "UNION", "EXCEPT", "INTERSECT" : flush(depth, True)
                         Case "ISNULL" : If isCall Then t = New Tok(TK.Word, "ifnull")
+                        Case "NULL"
+                            ' A condition comparing with the literal NULL means IS [NOT] NULL, as SQL Server takes it from clients that set ANSI_NULLS OFF.
+                            If o.Count > 1 AndAlso {"=", "<>", "!="}.Any(Function(x) o(o.Count - 1).IsOp(x)) AndAlso InCondition(o, o.Count - 2) Then
+                                o(o.Count - 1) = New Tok(TK.Word, If(o(o.Count - 1).Text = "=", "IS", "IS NOT"))
+                            End If
                         Case "SUBSTRING" : If isCall Then t = New Tok(TK.Word, "substr")
                         Case "LEFT", "RIGHT" : If isCall Then t = New Tok(TK.Word, "sql" & t.Text.ToLowerInvariant())
                         Case "SCOPE_IDENTITY" : If isCall Then t = New Tok(TK.Word, "last_insert_rowid")
@@ -386,6 +391,25 @@ Friend Module TSql
         res.Toks = o
         res.Sql = Render(o)
         Return res
+    End Function
+
+    Private ReadOnly Conditions As String() = {"WHERE", "ON", "AND", "OR", "NOT", "HAVING", "WHEN"}
+
+    ''' <summary>Whether the operand ending at index j stands in a condition (after WHERE, ON, AND, OR, NOT, HAVING, WHEN or a parenthesis), not in an assignment (SET, a list, DECLARE, EXEC).</summary>
+    Private Function InCondition(o As List(Of Tok), j As Integer) As Boolean
+        If o(j).IsOp(")") Then
+            Dim d = 0
+            Do
+                If o(j).IsOp(")") Then d += 1
+                If o(j).IsOp("(") Then d -= 1
+                j -= 1
+            Loop While d > 0 AndAlso j >= 0
+            If j >= 0 AndAlso o(j).Kind = TK.Word AndAlso Not o(j).IsWord(Conditions) Then j -= 1
+        Else
+            While j >= 2 AndAlso o(j - 1).IsOp(".") : j -= 2 : End While
+            j -= 1
+        End If
+        Return j < 0 OrElse o(j).IsOp("(") OrElse o(j).IsWord(Conditions)
     End Function
 
     Private Function Compares(t As Tok) As Boolean
