@@ -160,7 +160,7 @@ Partial Public Class frmPOSMain
                             .Invoice_Code = GblSalesID
                             .Company_Code = _CompanyCode
                             .Last_Quantity = Convert.ToDouble(GridView5.GetRowCellValue(i, colLastQuantity))
-                            .weightfrommachine = Convert.ToBoolean(GridView5.GetRowCellValue(i, colweightfrommachine))
+                            .weightfrommachine = Equals(GridView5.GetRowCellValue(i, colweightfrommachine), True)
                             .stablerate = Convert.ToDouble(GridView5.GetRowCellValue(i, stablerate))
                             .posweight = Convert.ToString(GridView5.GetRowCellValue(i, colposweight))
                             .mesure = Convert.ToString(GridView5.GetRowCellValue(i, colmesure))
