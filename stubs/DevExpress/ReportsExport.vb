@@ -696,7 +696,22 @@ Namespace DevExpress.XtraReports.UI
             Return _files
         End Function
 
+        ''' <summary>The face fontconfig gives System.Drawing for this family here, so that the PDF measures and wraps its text as the preview does.</summary>
+        Private Shared Function Matched(familyName As String, isBold As Boolean, isItalic As Boolean) As String
+            Try
+                Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("fc-match", "-f %{file} """ & familyName & ":weight=" & If(isBold, "bold", "regular") & ":slant=" & If(isItalic, "italic", "roman") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim f = p.StandardOutput.ReadToEnd().Trim()
+                    p.WaitForExit()
+                    If f.EndsWith(".ttf", StringComparison.OrdinalIgnoreCase) AndAlso File.Exists(f) Then Return f
+                End Using
+            Catch ex As Exception
+            End Try
+            Return Nothing
+        End Function
+
         Public Function ResolveTypeface(familyName As String, isBold As Boolean, isItalic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
+            Dim m = Matched(familyName, isBold, isItalic)
+            If m IsNot Nothing Then Return New FontResolverInfo(m)
             Dim fam = familyName.Replace(" ", "")
             Dim suffix = If(isBold AndAlso isItalic, {"-BoldItalic", "-BoldOblique", "bi", "z"}, If(isBold, {"-Bold", "bd", "b"}, If(isItalic, {"-Italic", "-Oblique", "i"}, {"-Regular", "", "-Book"})))
             For Each baseName In {fam, familyName, "segoeui", "arial", "Arial", "DejaVuSans", "LiberationSans", "NotoSans", "FreeSans"}
