@@ -50,6 +50,15 @@ Public Class PosTests
         Press(p, "TextEdit2_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
     End Sub
 
+    ''' <summary>Scans two of the packed item, then the loose one weighed for the given price.</summary>
+    Friend Shared Sub ScanTeaAndSugar(p As frmPOSMain, c As Counter, price As String)
+        Scan(p, "T" & c.Code & "*2")
+        Answer(Of FrmPriceWiseWeight)(Sub(w)
+                                          w.txtPrice.Text = price
+                                          w.SimpleButton1.PerformClick()
+                                      End Sub, Sub() Scan(p, "S" & c.Code))
+    End Sub
+
     Friend Shared Function Press(o As Object, handler As String, ParamArray args() As Object) As Object
         Return o.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(o, args)
     End Function
@@ -104,11 +113,7 @@ Public Class PosTests
     Public Sub BillingByBarcodeAndWeightSavesTheSaleWithItsGstSplitTwice()
         Dim c As New Counter()
         Dim p = Open(c)
-        Scan(p, "T" & c.Code & "*2")
-        Answer(Of FrmPriceWiseWeight)(Sub(w)
-                                          w.txtPrice.Text = "20"
-                                          w.SimpleButton1.PerformClick()
-                                      End Sub, Sub() Scan(p, "S" & c.Code))
+        ScanTeaAndSugar(p, c, "20")
         Assert.Equal(2, p.GridView5.DataRowCount)
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         Dim inv = LastSale(c)
@@ -324,6 +329,48 @@ Public Class PosTests
             Dim last = n.tblinventoryledgers.Where(Function(l) l.Item = tea).OrderByDescending(Function(l) l.id).First()
             Assert.Equal("Sale Return", last.Type)
             Assert.Equal(9.0, CDbl(last.Available))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedBillSavesTheChangedQuantityItsStockAndTotalAndARemovedLineGivesStockBack()
+        Dim c As New Counter()
+        Dim ids As Integer()
+        Using db As New DataClasses1DataContext
+            ids = {"T", "S"}.Select(Function(k) db.linqItems.Single(Function(i) i.SKU_Barcode = k & c.Code).id).ToArray()
+            db.ExecuteCommand("update Company set IsSaleReturn = 1 where id = {0}", c.Company)
+        End Using
+        Using n As New NewsDBMLDataContext
+            For Each id In ids
+                n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = id, .Date = Now, .Type = "Opening", .Purchased = 10, .Available = 10})
+            Next
+            n.SubmitChanges()
+        End Using
+        Dim p = Open(c)
+        ScanTeaAndSugar(p, c, "40")
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Dim inv = LastSale(c)
+        Answer(Of FrmSaleRecord_Print)(Sub(r)
+                                           If r.GridView1.RowCount = 0 Then Return
+                                           r.GridView1.FocusedRowHandle = 0
+                                           r.BtnReturnSale.PerformClick()
+                                       End Sub, Sub() p.SimpleButton8.PerformClick())
+        Assert.Equal(2, p.GridView5.DataRowCount)
+        p.GridView5.FocusedRowHandle = 0
+        Answer(Of ItemQuantity)(Sub(q)
+                                    q.TextEdit1.Text = "3"
+                                    q.SimpleButton1.PerformClick()
+                                End Sub, Sub() Press(p, "GridView5_RowCellClick", p.GridView5, New DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs(0, p.colposweight, MouseButtons.Left, 1)))
+        p.GridView5.FocusedRowHandle = 1
+        Press(p, "RepositoryItemButtonEdit4_ButtonClick", Nothing, Nothing)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(157.5, CDbl(db.Sale_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
+            Assert.Equal(3.0, CDbl(db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(ids(0))).Quantity))
+        End Using
+        Using n As New NewsDBMLDataContext
+            Assert.Equal({7.0, 10.0}, ids.Select(Function(id) CDbl(n.tblinventoryledgers.Where(Function(l) l.Item = id).OrderByDescending(Function(l) l.id).First().Available)).ToArray())
         End Using
     End Sub
 
