@@ -233,13 +233,13 @@ Public Class frmBusiness_Balance
                     Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
                     WaitStop()
                     printTool.ShowPreviewDialog()
-                Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                     Dim ms As New MemoryStream
                     report.ExportToPdf(ms)
                     ' Rewinds the stream after export so the notify form reads the PDF from its
                     ' first byte. The stream is handed over and not closed here.
                     ms.Seek(0, SeekOrigin.Begin)
-                    Child(New frmUserBalanceNotify(BusinessId, NotifyMode.Email, ms), False)
+                    Child(New frmUserBalanceNotify(BusinessId, NotifyMode.Email, ms, Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
                 Case JalteNix.Reporting.SMS
                     Child(New frmUserBalanceNotify(BusinessId, NotifyMode.SMS, Nothing), False)
                 Case JalteNix.Reporting.CSV

@@ -11,10 +11,11 @@ Public Class frmUserBalanceNotify
     End Sub
     Dim publicmode As NotifyMode
     Dim globalid As Integer
+    Dim OnlyReceipt As Boolean
     Public Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = 1 Then
-
-            richcontrol.LoadDocument("EMAIL\EMAIL Business Balance.rtf")
+            ' "Only Receipt" sends the PDF with no mail-merge message.
+            If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Business Balance.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)
         Else
             Threading.Thread.Sleep(500)
@@ -70,7 +71,7 @@ Public Class frmUserBalanceNotify
     End Sub
 #Region "loadeveryting"
     Dim PublicMEM As IO.MemoryStream = Nothing
-    Public Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As IO.MemoryStream)
+    Public Sub New(ByVal id As Integer, ByVal mode As NotifyMode, ByVal MEM As IO.MemoryStream, Optional onlyReceipt As Boolean = False)
 
         ' This call is required by the designer.
         InitializeComponent()
@@ -82,6 +83,7 @@ Public Class frmUserBalanceNotify
         SQLExpenses.Fill()
         publicmode = mode
         PublicMEM = MEM
+        Me.OnlyReceipt = onlyReceipt
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
@@ -113,6 +115,8 @@ Public Class frmUserBalanceNotify
             ' Parentheses and hyphens are taken out of the number, so "(12)345-678" becomes
             ' "12345678".
             Dim myHttpWebResponse As HttpWebResponse = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)).GetResponse(), HttpWebResponse)
+            ' Closed so the connection goes back to the pool; open ones make the third send wait.
+            myHttpWebResponse.Close()
         Catch ex As Exception
             Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine + "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
             ErrorMessage(ex)

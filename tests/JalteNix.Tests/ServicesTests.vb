@@ -196,6 +196,71 @@ Public Class ServicesTests
     End Sub
 
     <Fact>
+    Public Sub BalanceOnlyReceiptMailsTheLedgerPdfAndClearsTheWait()
+        Dim company = UseNewCompany("Ledger Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "My Shop"
+        Dim business = CInt(Scalar("INSERT INTO Business ([Business Name], [Email ID], [Company Code]) VALUES ('Shah Stores', 'shah@mail.test', " & company & "); SELECT SCOPE_IDENTITY()"))
+        Scalar("INSERT INTO [Business Balance] ([Company Code], Business, CreditDebit) VALUES (" & company & ", " & business & ", -840)")
+        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, " & company & ", " & business & ", -840)")
+        Directory.CreateDirectory(Path.Combine(State, "mail"))
+        Dim before = Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length
+        AnswerDialogs()
+        Dim host As New Form
+        Dim balance As New frmBusiness_Balance With {.Dock = DockStyle.Fill}
+        host.Controls.Add(balance)
+        host.Show()
+        MastersTests.Focus(balance.AdvBandedGridView2, "id", business)
+        SalesTests.Press(balance, "OnlyReceiptClick")
+        Assert.True(WaitFor(Function() Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length > before), String.Join("; ", Messages))
+        Dim eml = File.ReadAllText(Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").OrderBy(Function(f) File.GetLastWriteTime(f)).Last)
+        Assert.Contains("shah@mail.test", eml)
+        Assert.Contains("application/pdf", eml)
+        Assert.DoesNotContain("is attached", eml)
+        Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
+        host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BalanceSmsLeaveTheGatewayFreeForABulkSms()
+        Dim company = UseNewCompany("Bulk Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
+        _SMSAPI = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>" : _SMSRESPONSE = "success"
+        Dim ids = {"9811100001", "9811100002"}.Select(Function(m) CInt(Scalar("INSERT INTO Business ([Business Name], Mobile, [Company Code]) VALUES ('Buyer " & m & "', '" & m & "', " & company & "); SELECT SCOPE_IDENTITY()"))).ToList
+        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, " & company & ", " & ids(0) & ", -840)")
+        Dim log = Path.Combine(State, "sms", "messages.jsonl")
+        Dim before = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
+        AnswerDialogs(Function(f)
+                          Dim box = f.Controls.OfType(Of TextBox).FirstOrDefault
+                          If box Is Nothing Then Return False
+                          box.Text = "Sale today"
+                          f.AcceptButton.PerformClick()
+                          Return True
+                      End Function)
+        For n = 1 To 3
+            Call New frmUserBalanceNotify(ids(0), NotifyMode.SMS, Nothing).Show()
+            Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length = before + n), String.Join("; ", Messages))
+        Next
+        Dim host As New Form
+        Dim contacts As New frmBusiness With {.Dock = DockStyle.Fill}
+        host.Controls.Add(contacts)
+        host.Show()
+        Dim bulk As DevExpress.XtraBars.BarItem = Nothing
+        Assert.True(WaitFor(Function()
+                                bulk = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1.Manager.Items.Cast(Of DevExpress.XtraBars.BarItem).LastOrDefault(Function(i) i.Caption = "Custom" & vbCrLf & "Message")
+                                Return bulk IsNot Nothing
+                            End Function))
+        contacts.GridView1.ClearSelection()
+        For Each id In ids
+            contacts.GridView1.SelectRow(contacts.GridView1.LocateByValue("id", id))
+        Next
+        Dim took = Diagnostics.Stopwatch.StartNew
+        bulk.PerformClick()
+        Assert.True(took.Elapsed.TotalSeconds < 10)
+        Assert.Contains("Information: SUCCESS =  2", String.Join("; ", Messages))
+        Assert.Contains("Sale today", File.ReadAllLines(log).Last)
+        host.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub EmailTemplateDesignerSavesWhatTheNotifyFormReads()
         AnswerDialogs(Function(f)
                           If f.Text <> "Message" OrElse Not f.GetType.Name.Contains("MessageBox") Then Return False
