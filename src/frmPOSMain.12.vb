@@ -36,9 +36,9 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Public Sub GiftVoucharLedger()
         Try
-            ' Runs only when the company's IsGift value is 1. Val gives 0 for text that isn't
-            ' numeric, so such a value also turns this off.
-            If Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "IsGift")) = 1 Then
+            ' Runs only when the company's IsGift is on. Val gives -1 for True, and 0 for False or
+            ' for text that isn't numeric.
+            If Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "IsGift")) <> 0 Then
                 Dim dc As New DataClasses1DataContext
                 ' Walk-in customers are stored under the business name "Visitor" and earn no gift
                 ' credit.

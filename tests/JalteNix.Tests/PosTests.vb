@@ -345,6 +345,33 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub GiftBandPointsAreCreditedToANamedCustomerOnlyWhileTheSwitchIsOn()
+        Dim c As New Counter()
+        Dim visitor As New linqBusiness With {.Business_Name = "Visitor", .User_Name = "Visitor", .Company_Code = c.Company, .Role = "Individual", .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.InsertOnSubmit(visitor)
+            db.SubmitChanges()
+            db.ExecuteCommand("update Company set IsGift = 1 where id = {0}", c.Company)
+            db.ExecuteCommand("insert into Set_GiftCardValue (From_Value, To_Value, Point, Company_Code) values (100, 1000, 10, {0})", c.Company)
+        End Using
+        ' Each pass sells to the named customer, then to Visitor (chosen again after a save); the second pass, with the switch off, adds nothing.
+        For Each pass In {1, 2}
+            Dim p = Open(c)
+            For Each buyer In {c.Customer, visitor.id}
+                Scan(p, "T" & c.Code & "*5")
+                SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+                Assert.Equal(CStr(buyer), LastSale(c).Business_Name)
+            Next
+            p.FindForm().Hide()
+            Using db As New DataClasses1DataContext
+                Assert.Equal({0.0, 10.0}, db.GiftLedgerDetails.Where(Function(g) g.Identy = c.Customer).OrderBy(Function(g) g.id).Select(Function(g) CDbl(g.Closing_Balance)).ToArray())
+                Assert.Equal(0, db.GiftLedgerDetails.Count(Function(g) g.Identy = visitor.id))
+                db.ExecuteCommand("update Company set IsGift = 0 where id = {0}", c.Company)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ChosenCameraIsStoredForTheCounter()
         Dim c As New Counter()
         Dim p = Open(c)
