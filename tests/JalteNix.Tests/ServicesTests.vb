@@ -61,10 +61,14 @@ Friend Module Services
         Return GlobalModule._CompanyCode
     End Function
 
-    Friend Function Scalar(sql As String) As Object
+    Friend Function Scalar(sql As String, ParamArray args As Object()) As Object
         Using cn As New SqlConnection(ConnectionString)
             cn.Open()
-            Return New SqlCommand(sql, cn).ExecuteScalar()
+            Dim cmd As New SqlCommand(sql, cn)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            Return cmd.ExecuteScalar()
         End Using
     End Function
 
@@ -199,9 +203,9 @@ Public Class ServicesTests
     Public Sub BalanceOnlyReceiptMailsTheLedgerPdfAndClearsTheWait()
         Dim company = UseNewCompany("Ledger Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
         _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "My Shop"
-        Dim business = CInt(Scalar("INSERT INTO Business ([Business Name], [Email ID], [Company Code]) VALUES ('Shah Stores', 'shah@mail.test', " & company & "); SELECT SCOPE_IDENTITY()"))
-        Scalar("INSERT INTO [Business Balance] ([Company Code], Business, CreditDebit) VALUES (" & company & ", " & business & ", -840)")
-        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, " & company & ", " & business & ", -840)")
+        Dim business = CInt(Scalar("INSERT INTO Business ([Business Name], [Email ID], [Company Code]) VALUES ('Shah Stores', 'shah@mail.test', @p0); SELECT SCOPE_IDENTITY()", company))
+        Scalar("INSERT INTO [Business Balance] ([Company Code], Business, CreditDebit) VALUES (@p0, @p1, -840)", company, business)
+        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, @p0, @p1, -840)", company, business)
         Directory.CreateDirectory(Path.Combine(State, "mail"))
         Dim before = Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length
         AnswerDialogs()
@@ -224,8 +228,8 @@ Public Class ServicesTests
     Public Sub BalanceSmsLeaveTheGatewayFreeForABulkSms()
         Dim company = UseNewCompany("Bulk Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
         _SMSAPI = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>" : _SMSRESPONSE = "success"
-        Dim ids = {"9811100001", "9811100002"}.Select(Function(m) CInt(Scalar("INSERT INTO Business ([Business Name], Mobile, [Company Code]) VALUES ('Buyer " & m & "', '" & m & "', " & company & "); SELECT SCOPE_IDENTITY()"))).ToList
-        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, " & company & ", " & ids(0) & ", -840)")
+        Dim ids = {"9811100001", "9811100002"}.Select(Function(m) CInt(Scalar("INSERT INTO Business ([Business Name], Mobile, [Company Code]) VALUES (@p0, @p1, @p2); SELECT SCOPE_IDENTITY()", "Buyer " & m, m, company))).ToList
+        Scalar("INSERT INTO [Business Balance Ledger] ([Date], Debit, [Company Code], Identy, [Closing Balance]) VALUES ('2026-12-01', 840, @p0, @p1, -840)", company, ids(0))
         Dim log = Path.Combine(State, "sms", "messages.jsonl")
         Dim before = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
         AnswerDialogs(Function(f)
