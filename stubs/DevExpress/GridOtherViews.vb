@@ -273,7 +273,8 @@ Namespace DevExpress.XtraGrid.Views.Tile
             Return _panel
         End Function
 
-        Private Function BuildItem(h As Integer) As TileViewItem
+        ''' <summary>The tile of row h; a picture the tile already shows (shown) is kept rather than decoded again.</summary>
+        Private Function BuildItem(h As Integer, Optional shown As TileViewItem = Nothing) As TileViewItem
             Dim item As New TileViewItem(h)
             For Each el In TileTemplate
                 Dim c = el.Copy()
@@ -284,10 +285,14 @@ Namespace DevExpress.XtraGrid.Views.Tile
                         c.Image = DirectCast(v, Image) : c.Text = ""
                     ElseIf TypeOf v Is Byte() Then
                         c.Text = ""
-                        Try
-                            c.Image = Image.FromStream(New IO.MemoryStream(DirectCast(v, Byte())))
-                        Catch ex As ArgumentException
-                        End Try
+                        If shown IsNot Nothing Then
+                            c.Image = shown.Elements(item.Elements.Count).Image
+                        Else
+                            Try
+                                c.Image = Image.FromStream(New IO.MemoryStream(DirectCast(v, Byte())))
+                            Catch ex As ArgumentException
+                            End Try
+                        End If
                     Else
                         c.Text = GetRowCellDisplayText(h, el.Column)
                     End If
@@ -347,10 +352,10 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Private Class TileBox
             Inherits Control
             Public Item As TileViewItem
-            Private ReadOnly _build As Func(Of Integer, TileViewItem)
+            Private ReadOnly _build As Func(Of Integer, TileViewItem, TileViewItem)
             Private _focused As Boolean
 
-            Public Sub New(item As TileViewItem, build As Func(Of Integer, TileViewItem))
+            Public Sub New(item As TileViewItem, build As Func(Of Integer, TileViewItem, TileViewItem))
                 Me.Item = item
                 _build = build
                 SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -372,7 +377,7 @@ Namespace DevExpress.XtraGrid.Views.Tile
             Protected Overrides Sub OnPaint(e As PaintEventArgs)
                 MyBase.OnPaint(e)
                 ' Texts are read when the tile is drawn, so a lookup filled after the rows shows its names.
-                Item = _build(Item.RowHandle)
+                Item = _build(Item.RowHandle, Item)
                 Dim y = 4
                 For Each el In Item.Elements
                     If el.Image IsNot Nothing Then
