@@ -13,8 +13,9 @@ bash stubs/SqlServer/start.sh 14330 "$art/data"
 ln -sfn "$art/data" "$out\\DATA\\"
 trap 'bash "$root/stubs/SqlServer/stop.sh" "$art/data"' EXIT
 cd "$out"
+# --debug: stack traces carry file and line, as the program's loggers expect (see scripts/test.sh).
 if [ -n "${DISPLAY:-}" ]; then
-  mono JalteNix.exe
+  mono --debug JalteNix.exe
 else
-  xvfb-run -a -s "-screen 0 1366x768x24" mono JalteNix.exe
+  xvfb-run -a -s "-screen 0 1366x768x24" mono --debug JalteNix.exe
 fi

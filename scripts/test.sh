@@ -23,11 +23,13 @@ set +e
 # leaves waiting on a dialog (ten minutes) doesn't take the others with it. Mono's WinForms under Xvfb is not
 # steady in timing either, so a class that fails or ends without the runner's summary is run once more and
 # its second run counts: a broken job fails both.
+# mono --debug reads the symbols, so stack traces carry file and line as on .NET: the program's loggers cut them at
+# their last "c" (StackTrace.Substring(LastIndexOf("c"))), which without them may be missing and throw.
 rc=0
 : >"$data/xunit.log"
 for cls in $(grep -ho '^Public Class [A-Za-z]*Tests' "$root"/tests/JalteNix.Tests/*.vb | awk '{print $3}'); do
   for try in 1 2; do
-    timeout 600 xvfb-run -a mono xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none -class "JalteNix.Tests.$cls" >"$data/$cls.log" 2>&1
+    timeout 600 xvfb-run -a mono --debug xunit.console.exe JalteNix.Tests.dll -noshadow -parallel none -class "JalteNix.Tests.$cls" >"$data/$cls.log" 2>&1
     r=$?
     grep -E '^\s+(JalteNix|Discover|Start|Finish)|\[FAIL\]|Assert|Expected|Actual' "$data/$cls.log"
     [ "$r" -eq 0 ] && break
