@@ -109,16 +109,20 @@ Partial Public Class frmPOSMain
 
                             ' This equals Quantity because of the copy at the start of EditSave.
                             .Last_Quantity = Convert.ToDouble(GridView5.GetRowCellValue(i, colLastQuantity))
-                            .weightfrommachine = Convert.ToBoolean(GridView5.GetRowCellValue(i, colweightfrommachine))
+                            .weightfrommachine = Equals(GridView5.GetRowCellValue(i, colweightfrommachine), True)
                             .stablerate = Convert.ToDouble(GridView5.GetRowCellValue(i, stablerate))
-                            .posweight = Convert.ToDouble(GridView5.GetRowCellValue(i, colposweight))
+                            .posweight = Convert.ToString(GridView5.GetRowCellValue(i, colposweight))
                             .mesure = Convert.ToString(GridView5.GetRowCellValue(i, colmesure))
-                            .saving = Convert.ToDouble(GridView5.GetRowCellValue(i, colsaving))
+                            If IsDBNull(GridView5.GetRowCellValue(i, colsaving)) Then
+                                .saving = 0
+                            Else
+                                .saving = Convert.ToDouble(GridView5.GetRowCellValue(i, colsaving))
+                            End If
                             .GSTDiscount = Convert.ToDouble(GridView5.GetRowCellValue(i, colGSTDiscount))
                             .WithoutGSTRate_New = Convert.ToDouble(GridView5.GetRowCellValue(i, colWithoutGSTRate_New))
                             .withoutGSTTotal = Convert.ToDouble(GridView5.GetRowCellValue(i, colwithoutGSTTotal))
                             .B2cTaxable = Convert.ToDouble(GridView5.GetRowCellValue(i, colB2cTaxable))
-                            .GujaratiName = Convert.ToDouble(GridView5.GetRowCellValue(i, ColGujaratiName))
+                            .GujaratiName = Convert.ToString(GridView5.GetRowCellValue(i, ColGujaratiName))
                             .Sell_IncludeTax = Convert.ToBoolean(GridView5.GetRowCellValue(i, ColSell_Include_Tax))
 
                             ' An empty salesman cell is stored as 0. Any other value must convert

@@ -337,7 +337,9 @@ Public Class PosTests
         Dim c As New Counter()
         Dim ids As Integer()
         Using db As New DataClasses1DataContext
-            ids = {"T", "S"}.Select(Function(k) db.linqItems.Single(Function(i) i.SKU_Barcode = k & c.Code).id).ToArray()
+            db.linqItems.InsertOnSubmit(New linqItem With {.Item_Name = "Biscuit " & c.Code, .SKU_Barcode = "B" & c.Code, .Company_Code = c.Company, .Selling_Price = 20, .IGST = 5, .CGST = 2.5, .SGST = 2.5, .CESS = 0, .Type = "Goods", .Status = True, .Measure = "Pcs", .AskWeight = False})
+            db.SubmitChanges()
+            ids = {"T", "S", "B"}.Select(Function(k) db.linqItems.Single(Function(i) i.SKU_Barcode = k & c.Code).id).ToArray()
             db.ExecuteCommand("update Company set IsSaleReturn = 1 where id = {0}", c.Company)
         End Using
         Using n As New NewsDBMLDataContext
@@ -363,14 +365,15 @@ Public Class PosTests
                                 End Sub, Sub() Press(p, "GridView5_RowCellClick", p.GridView5, New DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs(0, p.colposweight, MouseButtons.Left, 1)))
         p.GridView5.FocusedRowHandle = 1
         Press(p, "RepositoryItemButtonEdit4_ButtonClick", Nothing, Nothing)
+        Scan(p, "B" & c.Code) ' an item added to the saved bill
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
-            Assert.Equal(157.5, CDbl(db.Sale_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
-            Assert.Equal(3.0, CDbl(db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(ids(0))).Quantity))
+            Assert.Equal(178.5, CDbl(db.Sale_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
+            Assert.Equal({3.0, 1.0}, {ids(0), ids(2)}.Select(Function(id) CDbl(db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(id)).Quantity)).ToArray())
         End Using
         Using n As New NewsDBMLDataContext
-            Assert.Equal({7.0, 10.0}, ids.Select(Function(id) CDbl(n.tblinventoryledgers.Where(Function(l) l.Item = id).OrderByDescending(Function(l) l.id).First().Available)).ToArray())
+            Assert.Equal({7.0, 10.0, 9.0}, ids.Select(Function(id) CDbl(n.tblinventoryledgers.Where(Function(l) l.Item = id).OrderByDescending(Function(l) l.id).First().Available)).ToArray())
         End Using
     End Sub
 
