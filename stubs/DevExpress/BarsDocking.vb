@@ -735,7 +735,8 @@ Namespace DevExpress.XtraBars.Alerter
             Show(owner, caption, text, image)
         End Sub
         Public Sub Show(owner As Form, caption As String, text As String, image As Image)
-            Dim f As New Form With {.Text = caption, .FormBorderStyle = FormBorderStyle.FixedToolWindow, .ShowInTaskbar = False, .TopMost = True, .StartPosition = FormStartPosition.Manual, .Size = New Size(320, 120), .ControlBox = ShowCloseButton}
+            ' Mono draws a tool window's close box itself and loses its click while a dialog is modal; the window manager's close box is used.
+            Dim f As New AlertForm With {.Text = caption, .FormBorderStyle = FormBorderStyle.FixedDialog, .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False, .TopMost = True, .StartPosition = FormStartPosition.Manual, .Size = New Size(320, 120), .ControlBox = ShowCloseButton}
             f.Controls.Add(New Label With {.Dock = DockStyle.Fill, .Text = text, .Padding = New Padding(8), .Image = image, .ImageAlign = ContentAlignment.MiddleLeft})
             Dim wa = Screen.PrimaryScreen.WorkingArea
             Dim x = If(FormLocation = AlertFormLocation.TopLeft OrElse FormLocation = AlertFormLocation.BottomLeft, wa.Left, wa.Right - f.Width)
@@ -749,6 +750,13 @@ Namespace DevExpress.XtraBars.Alerter
             f.Show()
             t.Start()
         End Sub
+        ''' <summary>Mono's Form drops WM_CLOSE (Close and the close box) while it is disabled or another form is modal, as when the alert is shown while a dialog is built or open; the alert closes all the same.</summary>
+        Private Class AlertForm
+            Inherits Form
+            Protected Overrides Sub WndProc(ByRef m As Message)
+                If m.Msg = &H10 Then Dispose() Else MyBase.WndProc(m)
+            End Sub
+        End Class
     End Class
 
 End Namespace

@@ -165,6 +165,38 @@ Public Class SalesTests
         Assert.Equal(-118.0, s.Balance(), 2)
     End Sub
 
+    <Fact>
+    Public Sub AlertOverAnEditedInvoiceClosesAfterItsDelayAndByItsCloseBox()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Using db As New DataClasses1DataContext
+            db.linqBusinesses.Single(Function(b) b.id = s.Customer).State = "Punjab"
+            db.SubmitChanges()
+        End Using
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        Dim alerts = Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text = "IGST Visible").ToList()
+        Dim seen As New List(Of Integer)
+        AddHandler f.Shown, Sub() seen.Add(alerts().Count)
+        ' The invoice is open as the program opens it (a dialog); 8 s later its alert has closed by itself.
+        Dim t As New Timer With {.Interval = 8000}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               seen.Add(alerts().Count)
+                               f.TextEdit2.EditValue = Nothing : f.TextEdit2.EditValue = s.Customer ' chosen again, the customer shows it again
+                               seen.Add(alerts().Count)
+                               alerts().ForEach(Sub(a) a.Close()) ' WM_CLOSE, as its close box sends
+                               seen.Add(alerts().Count)
+                               f.GridView1.FocusedRowHandle = 0
+                               CType(f.WindowsUIButtonPanel1.Controls(1), Button).PerformClick()
+                               seen.Add(f.GridView1.DataRowCount)
+                               f.DialogResult = DialogResult.Cancel
+                           End Sub
+        t.Start()
+        Child(f, False)
+        Assert.Equal({1, 0, 1, 0, 0}, seen)
+    End Sub
+
     Friend Shared Sub SetQuantity(g As DevExpress.XtraGrid.Views.Grid.GridView, qty As Double)
         g.FocusedRowHandle = 0
         g.SetRowCellValue(0, g.Columns("Quantity"), qty)
