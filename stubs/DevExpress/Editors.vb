@@ -1678,6 +1678,7 @@ Namespace DevExpress.XtraEditors
     Public Class RadioGroup
         Inherits BaseEdit
         Private ReadOnly _panel As FlowLayoutPanel
+        Private _index As Integer = -1 ' the item chosen last, as items may share a value (Nothing)
         Public Sub New()
             _panel = New FlowLayoutPanel() With {.Dock = DockStyle.Fill, .WrapContents = True}
             Controls.Add(_panel)
@@ -1696,16 +1697,19 @@ Namespace DevExpress.XtraEditors
             _panel.Controls.Clear()
             Dim n = Properties.Items.Count
             If n = 0 Then Return
-            Dim cols = If(Properties.Columns > 0, Properties.Columns, n)
+            ' Columns = 0: as many rows as fit the height at one item (text and a little room) each, the items in as few columns as that needs.
+            Dim fit = Properties.Columns <= 0 AndAlso Properties.ItemsLayout <> RadioGroupItemsLayout.Flow
+            Dim cols = If(Properties.Columns > 0, Properties.Columns, If(fit, CInt(Math.Ceiling(n / Math.Max(1, (Height - 4) \ (Font.Height + 6)))), n))
             Dim rows = CInt(Math.Ceiling(n / cols))
-            Dim w = Math.Max(40, (Width - 4) \ cols - 6)
-            Dim h = Math.Max(18, (Height - 4) \ rows - 6)
+            Dim w = Math.Max(40, (Width - 4) \ cols - If(fit, 0, 6))
+            Dim h = If(fit, (Height - 4) \ rows, Math.Max(18, (Height - 4) \ rows - 6))
             For i = 0 To n - 1
                 Dim idx = i
                 Dim it = Properties.Items(i)
-                Dim rb As New RadioButton() With {.Text = it.Description, .Enabled = it.Enabled AndAlso Not Properties.ReadOnly, .AutoSize = Properties.ItemsLayout = RadioGroupItemsLayout.Flow, .Size = New Size(w, h), .Tag = idx}
+                Dim rb As New RadioButton() With {.Text = it.Description, .Enabled = it.Enabled AndAlso Not Properties.ReadOnly, .AutoSize = Properties.ItemsLayout = RadioGroupItemsLayout.Flow, .Size = New Size(w, h), .Margin = If(fit, Padding.Empty, New Padding(3)), .Tag = idx}
                 AddHandler rb.CheckedChanged, Sub(s, e)
                                                   If Updating = 0 AndAlso CType(s, RadioButton).Checked Then
+                                                      _index = idx
                                                       If SetEditValue(Properties.Items(idx).Value, False) Then Properties.RaiseSelectedIndexChanged(Me)
                                                   End If
                                               End Sub
@@ -1726,9 +1730,11 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Property SelectedIndex As Integer
             Get
+                If _index >= 0 AndAlso _index < Properties.Items.Count AndAlso Object.Equals(Properties.Items(_index).Value, EditValue) Then Return _index
                 Return Properties.Items.GetItemIndexByValue(EditValue)
             End Get
             Set(value As Integer)
+                _index = value
                 If value >= 0 AndAlso value < Properties.Items.Count Then
                     If SetEditValue(Properties.Items(value).Value, True) Then Properties.RaiseSelectedIndexChanged(Me)
                 Else

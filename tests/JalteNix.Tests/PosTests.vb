@@ -160,6 +160,42 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub EveryPayTypeShowsAndACardOrAccountBillStaysOutOfTheCash()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Dim types = Find(Of FlowLayoutPanel)(p.RadioGroup2).Controls.Cast(Of RadioButton)().ToList()
+        Assert.Equal({"Cash", "Cheque", "Wallet", "Credit Card", "Debit Card", "ON A/C"}, types.Select(Function(b) b.Text).ToArray())
+        Assert.All(types, Sub(b) Assert.True(p.RadioGroup2.ClientRectangle.Contains(b.Bounds), b.Text))
+        For Each pay In {"Credit Card", "ON A/C"}
+            p.LookUpEdit1.EditValue = c.Customer
+            types.Single(Function(b) b.Text = pay).PerformClick()
+            Scan(p, "T" & c.Code)
+            SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+            Dim inv = LastSale(c)
+            Using db As New DataClasses1DataContext
+                Assert.Equal(pay.ToUpper, db.tblPaymentOptions.Single(Function(o) o.Invoice_ID = inv.Invoice_ID).PayType)
+                Assert.False(db.Tbl_StaffMasters.Any(Function(s) s.Doc_No = inv.Invoice_ID))
+            End Using
+        Next
+        ' The item discount dialog: its three kinds (all of value Nothing) show, and choosing MRP opens the MRP line.
+        Scan(p, "T" & c.Code)
+        Dim kinds As String() = Nothing, mrpOpen = False
+        Answer(Of frmdiscountbig)(Sub(d)
+                                      Dim b = Find(Of FlowLayoutPanel)(d.RadioGroup1).Controls.Cast(Of RadioButton)()
+                                      kinds = b.Where(Function(k) d.RadioGroup1.ClientRectangle.Contains(k.Bounds)).Select(Function(k) k.Text).ToArray()
+                                      b.Last().PerformClick()
+                                      mrpOpen = Not d.o3.Visible AndAlso d.o1.Visible
+                                      d.FindForm().DialogResult = DialogResult.Cancel
+                                  End Sub, Sub() Press(p, "RepositoryItemButtonEdit6_ButtonClick", Nothing, Nothing))
+        Assert.Equal({"Flat Discount", "Percent", "MRP"}, kinds)
+        Assert.True(mrpOpen)
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Assert.Equal(500 - 52.5, CDbl(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = c.Customer).OrderByDescending(Function(l) l.id).First().Closing_Balance), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ParkedBillIsListedUnparkedAndDeleted()
         Dim c As New Counter()
         Dim p = Open(c)
