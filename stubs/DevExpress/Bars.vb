@@ -1023,7 +1023,8 @@ Namespace DevExpress.XtraBars
         Private _host As ToolStripDropDown
         Public Sub ShowPopup(p As Point)
             If _host Is Nothing Then
-                _host = New ToolStripDropDown()
+                ' The container keeps its own font in the drop-down, as a DevExpress popup does (a tool strip's font is the menu font).
+                _host = New ToolStripDropDown() With {.Font = Font}
                 Dim h As New ToolStripControlHost(Me)
                 GC.SuppressFinalize(h)
                 _host.Items.Add(h)
