@@ -7,7 +7,8 @@ Imports DevExpress.XtraReports.UI
 Partial Public Class POS_Sale_Report
 
     ''' <summary>
-    ''' Widens or narrows every control with the paper, e.g. 300 to 200 for a 2-inch roll.
+    ''' Widens or narrows every control with the paper, e.g. 300 to 200 for a 2-inch roll. On a narrower
+    ''' roll the type shrinks with it, so each text keeps to its own line as on the 3-inch roll.
     ''' </summary>
     Protected Sub SetPaperWidth(width As Integer)
         Dim k As Single = CSng(width - Margins.Left - Margins.Right) / (PageWidth - Margins.Left - Margins.Right)
@@ -16,6 +17,7 @@ Partial Public Class POS_Sale_Report
             For Each c As XRControl In b.Controls
                 c.LeftF *= k
                 c.WidthF *= k
+                If k < 1 Then c.Font = New Font(c.Font.FontFamily, c.Font.Size * k, c.Font.Style)
             Next
         Next
     End Sub

@@ -539,4 +539,45 @@ Public Class PosTests
             IO.File.Delete(setting)
         End Try
     End Sub
+
+    ''' <summary>Bills the tea and the sugar at the counter and returns the sale's id, the number the receipts are printed for.</summary>
+    Friend Shared Function BilledTeaAndSugar(c As Counter) As Integer
+        Dim p = Open(c)
+        ScanTeaAndSugar(p, c, "20")
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Return LastSale(c).id
+    End Function
+
+    <Fact>
+    Public Sub WithOutGstA5ReceiptReadsInvoiceWithoutTheGstRowsOnAnA5Page()
+        Dim c As New Counter()
+        Dim r As New POS_Sale_210mm(BilledTeaAndSugar(c))
+        Dim csv = IO.Path.GetTempFileName()
+        r.ExportToCsv(csv)
+        Dim rows = IO.File.ReadAllLines(csv)
+        Assert.Contains("INVOICE", rows)
+        For Each gst In {"TAX INVOICE", "GSTIN", "Taxable Value", "CESS", "CGST", "IGST", "SGST"}
+            Assert.DoesNotContain(rows, Function(l) l.Contains(gst))
+        Next
+        For Each line In {"Tea " & c.Code, "Sugar " & c.Code, "NET AMOUNT"}
+            Assert.Contains(rows, Function(l) l.StartsWith(line))
+        Next
+        Assert.Equal({827.0F, 583.0F}, r.Pages.Select(Function(pg) {pg.Width, pg.Height}).Single())
+    End Sub
+
+    <Fact>
+    Public Sub TwoInchReceiptsPrintEveryLabelOnItsOwnLineWithNoTextOverAnother()
+        Dim id = BilledTeaAndSugar(New Counter())
+        Using g = Drawing.Graphics.FromImage(New Drawing.Bitmap(1, 1))
+            g.PageUnit = Drawing.GraphicsUnit.Inch : g.PageScale = 0.01F
+            For Each r As DevExpress.XtraReports.UI.XtraReport In {New POS_Sale_Report_without_GST1(id), New POS_SaleReport_with_5Pergst_2Inch(id)}
+                Dim texts = r.Pages.Single().Bricks.Where(Function(b) b.Kind = "text" AndAlso b.Text <> "").ToList()
+                For Each b In texts
+                    Assert.True(g.MeasureString(b.Text, b.Font).Width <= b.Rect.Width - b.Padding.Left - b.Padding.Right, b.Text & " runs out of its place")
+                    Assert.DoesNotContain(texts, Function(o) o IsNot b AndAlso o.Rect.IntersectsWith(b.Rect))
+                Next
+            Next
+        End Using
+    End Sub
 End Class
