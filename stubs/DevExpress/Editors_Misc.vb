@@ -199,6 +199,27 @@ Namespace DevExpress.XtraEditors
             If ShownText() = Text Then Return MyBase.GetPreferredSize(proposedSize)
             Return TextRenderer.MeasureText(ShownText(), Font) + New Size(Padding.Horizontal + 2, Padding.Vertical + 2)
         End Function
+        ' With UseFont set, Appearance gives the label's font, as in DevExpress; the designer sets it
+        ' before the label's place, size and text, so the label is sized in that font.
+        Public Overrides Property Font As Font
+            Get
+                Return If(Appearance IsNot Nothing AndAlso Appearance.Options.UseFont, Appearance.Font, MyBase.Font)
+            End Get
+            Set(value As Font)
+                MyBase.Font = value
+            End Set
+        End Property
+        ' Its colour and text alignment, which do not change its size, are taken when its window is made.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            If Appearance.Options.UseForeColor Then ForeColor = Appearance.ForeColor
+            If Appearance.Options.UseTextOptions Then
+                Select Case Appearance.TextOptions.HAlignment
+                    Case HorzAlignment.Center : TextAlign = ContentAlignment.TopCenter
+                    Case HorzAlignment.Far : TextAlign = ContentAlignment.TopRight
+                End Select
+            End If
+            MyBase.OnHandleCreated(e)
+        End Sub
         Public Property AllowGlyphSkinning As DefaultBoolean
         Public Property StyleController As Object
         Public Property ShowLineShadow As Boolean
@@ -568,6 +589,12 @@ Namespace DevExpress.XtraEditors
         Public Property LineAlignment As Alignment
         Public Property AutoSizeMode As Boolean
         Public Property BackColor2 As Color
+        ' Only the line is the separator's own: what lies under the rest of its box (a label) shows.
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            Dim r = DisplayRectangle, t = Math.Max(1, LineThickness)
+            Region = New Region(If(LineOrientation = Orientation.Vertical, New Rectangle(r.Left + r.Width \ 2 - t \ 2, r.Top, t, r.Height), New Rectangle(r.Left, r.Top + r.Height \ 2 - t \ 2, r.Width, t)))
+        End Sub
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim r = DisplayRectangle

@@ -1284,9 +1284,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             _editor = ed : _editorColumn = col : _editorRow = rowHandle
-            Dim rect = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, DisplayIndexOf(rowHandle), False)
             ed.InitEditValue(GetRowCellValue(rowHandle, col))
-            ed.Bounds = New Rectangle(rect.X, rect.Y, Math.Max(rect.Width, 60), Math.Max(rect.Height, ed.Height))
+            PlaceOverlay()
             _syncing = True
             Try
                 Grid.Controls.Add(ed)
@@ -1300,6 +1299,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             ed.Focus()
             Grid.BeginInvoke(New MethodInvoker(Sub() If _editor Is ed AndAlso Not ed.ContainsFocus Then ed.Focus()))
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        ' The open editor covers its cell, also after the columns are fitted or filled.
+        Private Sub PlaceOverlay()
+            If _editor Is Nothing Then Return
+            Dim gc = Grid.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(g) g.Tag Is _editorColumn)
+            If gc Is Nothing Then Return
+            Dim rect = Grid.GetCellDisplayRectangle(gc.Index, DisplayIndexOf(_editorRow), False)
+            _editor.Bounds = New Rectangle(rect.X, rect.Y, rect.Width, Math.Max(rect.Height, _editor.Height))
         End Sub
 
         Private Sub PushOverlayValue()
@@ -1374,6 +1382,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.ColumnHeaderMouseClick, AddressOf Grid_ColumnHeaderMouseClick
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.Scroll, Sub(s, e) CloseOverlay(True)
+            AddHandler Grid.ColumnWidthChanged, Sub(s, e) PlaceOverlay()
             AddHandler Grid.Leave, Sub(s, e) If _lineRow AndAlso _newTouched AndAlso IsNewItemRow(_focused) AndAlso Not Grid.Disposing Then UpdateCurrentRow()
             AddHandler Grid.Click, Sub(s, e) RaiseClick(e)
             AddHandler Grid.DoubleClick, Sub(s, e) RaiseDoubleClick(e)
@@ -1418,7 +1427,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 gc.Tag = c
                 gc.Name = c.Name
                 gc.HeaderText = c.Caption
-                gc.Width = Math.Max(20, c.Width)
+                ' As in DevExpress a column is never narrower than its MinWidth, and a FixedWidth one
+                ' keeps its width when the others fill the view.
+                gc.Width = Math.Max(20, Math.Max(c.Width, c.MinWidth))
+                If c.MinWidth > gc.MinimumWidth Then gc.MinimumWidth = c.MinWidth
+                If c.OptionsColumn.FixedWidth Then gc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 gc.ReadOnly = Not IsEditable(c) OrElse Not c.OptionsColumn.AllowFocus
                 gc.SortMode = DataGridViewColumnSortMode.Programmatic
                 If c.SortOrder = ColumnSortOrder.Ascending Then gc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
@@ -1645,7 +1658,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ' A click on a cell with an in-place editor opens it at once and passes the click on to a
-        ' button of the editor under the mouse (e.g. a delete button in a ButtonEdit column).
+        ' button of the editor under the mouse (e.g. a delete button in a ButtonEdit column); a
+        ' hidden text box (HideTextEditor) is not what lies under the mouse.
         Private Sub Grid_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             Dim h = HandleAt(e.RowIndex)
@@ -1659,11 +1673,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _editor Is Nothing Then Return
             Dim c As Control = _editor
             Do
-                Dim child = c.GetChildAtPoint(c.PointToClient(Cursor.Position))
+                Dim child = c.GetChildAtPoint(c.PointToClient(Cursor.Position), GetChildAtPointSkip.Invisible)
                 If child Is Nothing Then Exit Do
                 c = child
             Loop
             If TypeOf c Is IButtonControl Then DirectCast(c, IButtonControl).PerformClick()
+            ' The button's handler may have closed the editor (e.g. by moving the focus on).
+            If _editor Is Nothing Then Return
             ' A second click soon after, now landing on the editor, is the cell's double click.
             Dim opened = Environment.TickCount
             Dim ed = _editor
@@ -1733,12 +1749,18 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _fitPending As Boolean
 
         ' While a mouse button is down (a click on a cell) the widths wait for its release, so the
-        ' click stays on the cell it was aimed at.
+        ' click stays on the cell it was aimed at. FixedWidth columns keep their width; with
+        ' ColumnAutoWidth the fitted widths are then stretched to fill the view, as in DevExpress.
         Public Sub BestFitColumns()
             If Grid Is Nothing Then Return
             If Control.MouseButtons <> MouseButtons.None Then _fitPending = True : Return
             Try
-                Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+                For i = 0 To Grid.Columns.Count - 1
+                    If ColumnAt(i).OptionsColumn.FixedWidth Then Continue For
+                    Grid.AutoResizeColumn(i, DataGridViewAutoSizeColumnMode.DisplayedCells)
+                    Grid.Columns(i).FillWeight = Grid.Columns(i).Width
+                Next
+                Grid.PerformLayout()
             Catch ex As Exception
             End Try
         End Sub

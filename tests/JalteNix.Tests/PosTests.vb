@@ -539,4 +539,34 @@ Public Class PosTests
             IO.File.Delete(setting)
         End Try
     End Sub
+
+    ''' <summary>Issue 38: the bill's +, -, discount and information buttons keep their designed width as the focus moves between cells and rows.</summary>
+    <Fact>
+    Public Sub BillLineButtonsKeepTheirWidthAsTheFocusMoves()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        ScanTeaAndSugar(p, c, "20")
+        For Each h In {0, 1}
+            p.GridView5.FocusedRowHandle = h
+            For Each col In {p.colQuantity, p.GridColumn15, p.GridColumn14, p.perdiscount}
+                p.GridView5.FocusedColumn = col
+                SalesTests.Pump(100)
+            Next
+        Next
+        Dim g = Find(Of DataGridView)(p.GridControl2)
+        p.FindForm().Hide()
+        For Each col In {p.GridColumn15, p.GridColumn14, p.perdiscount, p.GridColumn8}
+            Assert.InRange(g.Columns(col.Name).Width, 46, 49)
+        Next
+    End Sub
+
+    ''' <summary>Issue 38: the Grand Total shows in its designed font, colour and alignment.</summary>
+    <Fact>
+    Public Sub GrandTotalShowsLargeGreenAndRightAligned()
+        Dim p = Open(New Counter())
+        p.FindForm().Hide()
+        Assert.Equal(15.75F, p.LabelControl10.Font.Size)
+        Assert.Equal(Drawing.Color.Green, p.LabelControl10.ForeColor)
+        Assert.Equal(Drawing.ContentAlignment.TopRight, p.LabelControl10.TextAlign)
+    End Sub
 End Class
