@@ -581,7 +581,7 @@ Public Class PosTests
         End Using
     End Sub
 
-    ''' <summary>Issue 38: the bill's +, -, discount and information buttons keep their designed width as the focus moves between cells and rows.</summary>
+    ''' <summary>The bill's +, -, discount and information buttons keep their designed width as the focus moves between cells and rows.</summary>
     <Fact>
     Public Sub BillLineButtonsKeepTheirWidthAsTheFocusMoves()
         Dim c As New Counter()
@@ -601,7 +601,7 @@ Public Class PosTests
         Next
     End Sub
 
-    ''' <summary>Issue 38: the Grand Total shows in its designed font, colour and alignment.</summary>
+    ''' <summary>The Grand Total shows in its designed font, colour and alignment.</summary>
     <Fact>
     Public Sub GrandTotalShowsLargeGreenAndRightAligned()
         Dim p = Open(New Counter())
