@@ -1561,6 +1561,11 @@ Namespace DevExpress.XtraEditors
             _box.CheckAlign = If(Properties.GlyphAlignment = HorzAlignment.Far, ContentAlignment.MiddleRight, ContentAlignment.MiddleLeft)
             If Properties.CheckStyle = CheckStyles.Radio Then _box.Appearance = System.Windows.Forms.Appearance.Normal
         End Sub
+        ' The caption takes Properties.Appearance's fore colour where UseForeColor is set, as in DevExpress.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            If Properties.Appearance.Options.UseForeColor Then _box.ForeColor = Properties.Appearance.ForeColor
+            MyBase.OnHandleCreated(e)
+        End Sub
         Protected Overrides Sub UpdateDisplay()
             If _box Is Nothing Then Return
             Dim v = EditValue

@@ -148,6 +148,15 @@ Namespace DevExpress.XtraEditors
         Inherits UserControl
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Appearance As New ControlAppearance
+        ' With UseBackColor set, Appearance gives the control's back colour (and so its children's), as in DevExpress.
+        Public Overrides Property BackColor As Color
+            Get
+                Return If(Appearance IsNot Nothing AndAlso Appearance.Options.UseBackColor, Appearance.BackColor, MyBase.BackColor)
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+            End Set
+        End Property
         Protected Overrides Sub OnLoad(e As EventArgs)
             FollowAddedRecords(Me)
             MyBase.OnLoad(e)
@@ -302,6 +311,23 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceHovered As New ControlAppearance
         Public ReadOnly Property AppearancePressed As New ControlAppearance
         Public ReadOnly Property AppearanceDisabled As New ControlAppearance
+        ' With UseBackColor or UseForeColor set, Appearance gives the button's colours, as in DevExpress.
+        Public Overrides Property BackColor As Color
+            Get
+                Return If(Appearance IsNot Nothing AndAlso Appearance.Options.UseBackColor, Appearance.BackColor, MyBase.BackColor)
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+            End Set
+        End Property
+        Public Overrides Property ForeColor As Color
+            Get
+                Return If(Appearance IsNot Nothing AndAlso Appearance.Options.UseForeColor, Appearance.ForeColor, MyBase.ForeColor)
+            End Get
+            Set(value As Color)
+                MyBase.ForeColor = value
+            End Set
+        End Property
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property ImageOptions As New ImageOptions
         Public Property ButtonStyle As BorderStyles
