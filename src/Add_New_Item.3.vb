@@ -276,6 +276,7 @@ Partial Public Class Add_New_Item
     End Sub
 
     Private Sub TypeTextEdit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TypeTextEdit.SelectedIndexChanged
+        Dim oldImage As System.Drawing.Image = TypeTextEdit.Properties.ContextImage
         If TypeTextEdit.SelectedIndex = 0 Then
             ' The path is relative to the working directory, and a missing file makes the Bitmap
             ' constructor throw.
@@ -283,6 +284,7 @@ Partial Public Class Add_New_Item
         ElseIf TypeTextEdit.SelectedIndex = 1 Then
             TypeTextEdit.Properties.ContextImage = New Bitmap("Images\S.png")
         End If
+        If oldImage IsNot Nothing AndAlso oldImage IsNot TypeTextEdit.Properties.ContextImage Then oldImage.Dispose()
     End Sub
 
     Private Sub ExpireDateDateEdit_MouseEnter(sender As Object, e As EventArgs) Handles ExpireDateDateEdit.MouseEnter
