@@ -63,7 +63,7 @@ Public Class Add_Users
                 Dim row_handle As Integer = 0
                 Dim rh As Integer = GridView1.GetVisibleRowHandle(row_handle)
                 Do While rh <> Integer.MinValue
-                    If CStr(GridView1.GetRowCellValue(rh, "UserName")).ToUpper = Convert.ToString(e.Value).ToUpper Then
+                    If rh <> GridView1.FocusedRowHandle AndAlso Convert.ToString(GridView1.GetRowCellValue(rh, "UserName")).ToUpper = Convert.ToString(e.Value).ToUpper Then
                         e.Valid = False
                         e.ErrorText = "Duplicated value"
                         Exit Sub
