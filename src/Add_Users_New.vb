@@ -8,6 +8,7 @@ Public Class Add_Users_New
             If UserId = 0 Then
                 Dim db As New NewsDBMLDataContext
                 If (From i In db.TblLogins Where i.UserName = TextEdit1.Text Order By i.UserName Descending Select i).FirstOrDefault IsNot Nothing Then
+                    XtraMessageBox.Show("User Name already exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
                 LoginBindingSource.AddNew()
@@ -30,6 +31,7 @@ Public Class Add_Users_New
             Else
                 Dim db As New NewsDBMLDataContext
                 If (From i In db.TblLogins Where i.UserName = TextEdit1.Text And i.id <> UserId Order By i.UserName Descending Select i).FirstOrDefault IsNot Nothing Then
+                    XtraMessageBox.Show("User Name already exists!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
                 SetCurrentRowValueViaBinding(LoginBindingSource, "id", UserId)
@@ -82,6 +84,7 @@ Public Class Add_Users_New
             GridView1.OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.False
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "Add User Load " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
