@@ -24,27 +24,27 @@ Public Class BackStage_View
                 ' the new content, so the two must bracket the changes. Each click builds a fresh
                 ' panel and empties the other two.
                 TransitionManager1.StartTransition(BackstageViewClientControl2)
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls().Clear()
+                ClearAndDispose(BackstageViewClientControl2)
+                ClearAndDispose(BackstageViewClientControl4)
+                ClearAndDispose(BackstageViewClientControl1)
                 BackstageViewClientControl2.Controls.Add(New Backup With {.Top = 0, .Left = 0})
                 TransitionManager1.EndTransition()
             Case "Account"
 
 
                 TransitionManager1.StartTransition(BackstageViewClientControl4)
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls().Clear()
+                ClearAndDispose(BackstageViewClientControl2)
+                ClearAndDispose(BackstageViewClientControl4)
+                ClearAndDispose(BackstageViewClientControl1)
                 BackstageViewClientControl4.Controls.Add(New Acount With {.Top = 0, .Left = 0})
                 TransitionManager1.EndTransition()
             Case "Info"
 
 
                 TransitionManager1.StartTransition(BackstageViewClientControl1)
-                BackstageViewClientControl2.Controls.Clear()
-                BackstageViewClientControl4.Controls.Clear()
-                BackstageViewClientControl1.Controls().Clear()
+                ClearAndDispose(BackstageViewClientControl2)
+                ClearAndDispose(BackstageViewClientControl4)
+                ClearAndDispose(BackstageViewClientControl1)
                 BackstageViewClientControl1.Controls.Add(New Info With {.Top = 0, .Left = 0})
                 TransitionManager1.EndTransition()
 
@@ -55,6 +55,13 @@ Public Class BackStage_View
             Case "Help"
                 GlobalModule.HelpDialoge("Manual", "Help")
         End Select
+    End Sub
+
+    Private Sub ClearAndDispose(panel As Control)
+        For i As Integer = panel.Controls.Count - 1 To 0 Step -1
+            panel.Controls(i).Dispose()
+        Next
+        panel.Controls.Clear()
     End Sub
 
     Private Sub BackstageViewControl1_Shown(sender As Object, e As EventArgs) Handles BackstageViewControl1.Shown
