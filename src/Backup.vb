@@ -42,7 +42,8 @@ Public Class Backup
 
             If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 If .FileName <> "" Then
-                    Dim cn As New SqlConnection(con)
+                    Try
+                    Using cn As New SqlConnection(con)
                     cn.Open()
                     ' Closing brackets in the name are doubled so it stays one bracketed
                     ' identifier. The file path goes in as a parameter, which BACKUP accepts for
@@ -51,6 +52,11 @@ Public Class Backup
                     cmnd.Parameters.AddWithValue("@path", .FileName)
                     cmnd.ExecuteNonQuery()
                     cn.Close()
+                    End Using
+                    Catch ex As Exception
+                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Backup Local Backup " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                        Msg(ex.Message)
+                    End Try
 
                 End If
 
@@ -67,6 +73,7 @@ Public Class Backup
             Dim serverConn As ServerConnection = New ServerConnection(connectionString)
             'Instance of sql connection class
             serverConn.Connect()
+            Try
             Dim smoServer As Server = New Server(serverConn) 'Smo server
             Dim dbBackup As Microsoft.SqlServer.Management.Smo.Backup = New Microsoft.SqlServer.Management.Smo.Backup() 'Smo backup class
 
@@ -84,6 +91,9 @@ Public Class Backup
             ' With Initialize set, this overwrites any backup sets already in the file instead of
             ' appending to them.
             dbBackup.SqlBackup(smoServer)
+            Finally
+                serverConn.Disconnect()
+            End Try
 
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "BackupLocal Restore " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -113,7 +123,7 @@ Public Class Backup
 
                 If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     If .FileName <> "" Then
-                        Dim cn As New SqlConnection(con)
+                        Using cn As New SqlConnection(con)
                         cn.Open()
                         Dim strpath = Application.StartupPath.Replace("\bin\x86\Release", "")
                         ' Same bracket escaping as the backup, since the name is used three times
@@ -132,6 +142,7 @@ Public Class Backup
                         ' Reached only when ExecuteNonQuery returns without throwing.
                         MessageBox.Show("Restore Database Successfully.....", "Error Message")
                         cn.Close()
+                        End Using
 
                     End If
                 End If
@@ -146,9 +157,9 @@ Public Class Backup
     Private Sub DropDownButton5_Click(sender As Object, e As EventArgs) Handles DropDownButton5.Click
 
         Try
-            ' A bare file name is resolved by the shell, not against the application folder. A
+            ' The file name is resolved against the application folder. A
             ' missing file throws and is logged below.
-            System.Diagnostics.Process.Start("BackupSoftware.exe")
+            System.Diagnostics.Process.Start(Path.Combine(Application.StartupPath, "BackupSoftware.exe"))
 
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Backup Local Folder Backup " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -241,6 +241,7 @@ Public Class Frm_FtpBackup
             Me.Close()
 
         Catch ex As Exception
+            conn.Close()
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Ftp Backup BackgroundWorker1.RunWorkerCompleted" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 

@@ -12,6 +12,9 @@ Namespace Microsoft.SqlServer.Management.Common
         Public Sub Connect()
             If Connection.State <> Data.ConnectionState.Open Then Connection.Open()
         End Sub
+        Public Sub Disconnect()
+            Connection.Close()
+        End Sub
     End Class
 End Namespace
 
