@@ -76,9 +76,9 @@ Public Class Bank_Balance_Ledger
 			If (Me._Date.Equals(value) = false) Then
 				Me.SendPropertyChanging
 				Me._Date = value
-				' The name raised here is "[Date]" with brackets, so handlers keyed on the
+				' The name raised here is "Date" without brackets, so handlers keyed on the
 				' property name must match that exact string.
-				Me.SendPropertyChanged("[Date]")
+				Me.SendPropertyChanged("Date")
 			End If
 		End Set
 	End Property
