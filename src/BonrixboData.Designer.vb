@@ -63,7 +63,7 @@ Public Class GiftLedgerDetail
 			If (Me._Date.Equals(value) = false) Then
 				Me.SendPropertyChanging
 				Me._Date = value
-				Me.SendPropertyChanged("[Date]")
+				Me.SendPropertyChanged("Date")
 			End If
 		End Set
 	End Property
