@@ -82,7 +82,7 @@ Public Class Business_Balance_Ledger
 						= true) Then
 				Me.SendPropertyChanging
 				Me._Date = value
-				Me.SendPropertyChanged("[Date]")
+				Me.SendPropertyChanged("Date")
 			End If
 		End Set
 	End Property
