@@ -247,7 +247,7 @@ Public Class Company
             If (String.Equals(Me._From, value) = false) Then
                 Me.SendPropertyChanging
                 Me._From = value
-                Me.SendPropertyChanged("[From]")
+                Me.SendPropertyChanged("From")
             End If
         End Set
     End Property
@@ -471,7 +471,7 @@ Public Class Company
             If (Me._date.Equals(value) = false) Then
                 Me.SendPropertyChanging
                 Me._date = value
-                Me.SendPropertyChanged("[date]")
+                Me.SendPropertyChanged("date")
             End If
         End Set
     End Property

@@ -436,7 +436,7 @@ Public Class Quotation
             If Me._Group.Equals(value) = False Then
                 Me.SendPropertyChanging()
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
         End Set
     End Property

@@ -469,7 +469,7 @@ Public Class Sale_Invoice
             If (Me._Group.Equals(value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
         End Set
     End Property

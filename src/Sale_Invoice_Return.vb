@@ -470,7 +470,7 @@ Public Class Sale_Invoice_Return
             If (Me._Group.Equals(value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
 
         End Set

@@ -624,7 +624,7 @@ Public Class Monthly_Report
 			If (String.Equals(Me._Of, value) = false) Then
 				Me.SendPropertyChanging
 				Me._Of = value
-				Me.SendPropertyChanged("[Of]")
+				Me.SendPropertyChanged("Of")
 			End If
 		End Set
 	End Property

@@ -314,7 +314,7 @@ Public Class linqBusiness
 				Me._Group = value
 				' The name raised is "[Group]" with brackets, not "Group". Handlers filtering by
 				' name must use the bracketed form.
-				Me.SendPropertyChanged("[Group]")
+				Me.SendPropertyChanged("Group")
 			End If
 		End Set
 	End Property
