@@ -19,12 +19,12 @@ Public Class CustomerProductMatrixMonthWIse
         mymainpage.Name = PageCaptionAndName(1)
 
         For Each page As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If page.Name Is RibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory)
+            If page.Name = RibbonPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(page)
                 Startup.RibbonControl1.Pages.Remove(mymainpage)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = mymainpage
 
         RibbonPageCategory.Pages.Add(mymainpage)
 
@@ -224,6 +224,7 @@ Public Class CustomerProductMatrixMonthWIse
         mymainpage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Action, Refresh, ExportToExcel, View, Additional4})
 
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory)
+        Startup.RibbonControl1.SelectedPage = mymainpage
 
     End Sub
 
@@ -256,6 +257,7 @@ Public Class CustomerProductMatrixMonthWIse
             End If
         Catch ex As Exception
             'Log system Error And Error Message
+            MessageBox.Show("Export could not be completed: " & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Export To " + Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -284,6 +286,7 @@ Public Class CustomerProductMatrixMonthWIse
             ' fill, the ribbon build and the grid load until Load has returned.
             Task.Run(Sub()
                          Invoke(New MethodInvoker(Sub()
+                                                      Try
                                                       ' The contact lookup is filtered by company code.
                                                       ' ClearBeforeFill is True, so a repeat fill replaces
                                                       ' the rows instead of adding to them.
@@ -297,9 +300,13 @@ Public Class CustomerProductMatrixMonthWIse
                                                       ' On first load no contact is chosen yet, so
                                                       ' Parameter2 gets the lookup's empty EditValue.
                                                       refresh()
-                                                      ' The busy animation stops only after the grid has
-                                                      ' been filled.
+                                                      ' On success the busy animation stops after the grid
+                                                      ' has been filled.
                                                       GlobalModule.StopAnimation()
+                                                      Catch ex As Exception
+                                                          GlobalModule.StopAnimation()
+                                                          File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "INVENTORY REPORT LOAD" + Environment.NewLine + ex.ToString())
+                                                      End Try
                                                   End Sub))
                      End Sub)
         Catch ex As Exception
