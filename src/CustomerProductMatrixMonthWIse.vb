@@ -175,7 +175,7 @@ Public Class CustomerProductMatrixMonthWIse
                                                            End Sub
 
         Dim BtnShowFooter As New DevExpress.XtraBars.BarEditItem With {
-            .EditValue = CBool(False),
+            .EditValue = CBool(True),
             .EditWidth = 110
         }
         BtnShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -187,9 +187,9 @@ Public Class CustomerProductMatrixMonthWIse
         BtnShowFooter.Edit = BtnShowFooterRepositoryCheckEdit
         BtnShowFooter.Edit.Appearance.BackColor = Color.Transparent
 
-        ' Same inverted mapping as Fixed Group Top: a False EditValue turns the footer on.
-        AddHandler BtnShowFooter.Edit.EditValueChanged, Sub()
-                                                            If BtnShowFooter.EditValue = False Then
+        ' Reads the editor's new value: True turns the footer on.
+        AddHandler BtnShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsView.ShowFooter = True
                                                             Else
                                                                 GridView1.OptionsView.ShowFooter = False

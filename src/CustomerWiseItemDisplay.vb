@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports System.IO
+Imports System.Linq
 Imports DevExpress.Data
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
@@ -25,10 +26,9 @@ Public Class CustomerWiseItemDisplay
         page.Name = PageCaptionAndName(1)
 
 
-        For Each item As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection '//here iam checking for category 
-            If item.Name Is category.Name Then  '//Same Name
-                Startup.RibbonControl1.PageCategories.Remove(category)
-                Startup.RibbonControl1.Pages.Remove(page)
+        For Each item As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection.Cast(Of RibbonPageCategory)().ToList() '//here iam checking for category 
+            If item.Name = category.Name Then  '//Same Name
+                Startup.RibbonControl1.PageCategories.Remove(item)
             End If
 
         Next
@@ -151,14 +151,14 @@ Public Class CustomerWiseItemDisplay
                                                                 End If
                                                             End Sub
 
-        ' Starts unchecked while the designer starts the grid with its footer shown. The handler
-        ' below maps False to shown.
-        Dim btnshowFooter As BarEditItem = New BarEditItem With {.EditValue = False, .EditWidth = 110}
+        ' Starts checked, as the designer starts the grid with its footer shown. The handler
+        ' below maps the editor's new value True to shown.
+        Dim btnshowFooter As BarEditItem = New BarEditItem With {.EditValue = True, .EditWidth = 110}
         btnshowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         btnshowFooter.Edit = New RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         btnshowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler btnshowFooter.Edit.EditValueChanged, Sub()
-                                                            If btnshowFooter.EditValue = False Then
+        AddHandler btnshowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsView.ShowFooter = True
                                                             Else
                                                                 GridView1.OptionsView.ShowFooter = False
@@ -216,6 +216,7 @@ Public Class CustomerWiseItemDisplay
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export failed: " & ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Only the part of the stack trace from its last letter "c" onward is logged.
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -239,13 +240,14 @@ Public Class CustomerWiseItemDisplay
 
     ''' <summary>
     ''' The work is handed to Task.Run but immediately marshalled back with Invoke, so every step
-    ''' runs on the UI thread. Exceptions raised inside the invoked block surface on the task, not
+    ''' runs on the UI thread. Exceptions raised inside the invoked block are handled there, not
     ''' in this Try.
     ''' </summary>
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Task.Run(Sub()
                          Invoke(Sub()
+                                    Try
                                     ' The year and the contact list must be set before refresh,
                                     ' which reads both. On first load no contact is chosen yet.
                                     DateEdit1.Text = DateTime.Now.ToString("yyyy")
@@ -253,6 +255,11 @@ Public Class CustomerWiseItemDisplay
                                     CreateOwnPage(New String() {"Item Wise Report", "ctrITemWiseReport"}, Color.FromArgb(146, 200, 152), New String() {"Customer Item Wise Report", "pagesforItemWiseReport"})
                                     refresh()
                                     StopAnimation()
+                                    Catch loadEx As Exception
+                                        StopAnimation()
+                                        MessageBox.Show("The report could not be loaded: " & loadEx.Message, "Customer Item Wise Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "CUSTOMERWISEITEMDISPLAY REPORT LOAD" & Environment.NewLine & loadEx.ToString)
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
@@ -265,6 +272,7 @@ Public Class CustomerWiseItemDisplay
 
             refresh()
         Catch ex As Exception
+            MessageBox.Show("The search failed; the rows shown may be out of date. " & ex.Message, "Customer Item Wise Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "CUSTOMERWISEITEMDISPLAY REPORT SEARCH" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

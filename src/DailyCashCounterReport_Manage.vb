@@ -155,9 +155,9 @@ Public Class DailyCashCounterReport_Manage
                                                            End Sub
 
         Dim ShowFooterBtn As BarEditItem = New BarEditItem
-        ' Starts False so that, under the inverted mapping below, the box agrees with the
+        ' Starts True so that, under the mapping below, the box agrees with the
         ' designer's ShowFooter = True.
-        ShowFooterBtn.EditValue = False
+        ShowFooterBtn.EditValue = True
         ShowFooterBtn.EditWidth = 110
         ShowFooterBtn.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim ShowFooterRepo As RepositoryItemCheckEdit = New RepositoryItemCheckEdit
@@ -166,8 +166,8 @@ Public Class DailyCashCounterReport_Manage
         ShowFooterRepo.AllowFocused = False
         ShowFooterBtn.Edit = ShowFooterRepo
         ShowFooterBtn.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFooterBtn.Edit.EditValueChanged, Sub()
-                                                            If ShowFooterBtn.EditValue = False Then
+        AddHandler ShowFooterBtn.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsView.ShowFooter = True
                                                             Else
                                                                 GridView1.OptionsView.ShowFooter = False

@@ -118,7 +118,7 @@ Public Class DayEndProcessReport
         bonusGroupPanelData1.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         bonusGroupPanelData1.Edit.Appearance.BackColor = Color.Transparent
         ' The grid option is set opposite to the bar item's EditValue as read in this handler. The
-        ' other two check items use the same inverted test, so change all three together.
+        ' Smooth Scrolling check item uses the same inverted test, so change both together.
         AddHandler bonusGroupPanelData1.Edit.EditValueChanged, Sub()
                                                                    If bonusGroupPanelData1.EditValue = False Then
                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
@@ -129,14 +129,14 @@ Public Class DayEndProcessReport
 
         Dim bonusFooter1 As New BarEditItem With
              {
-             .EditValue = False,
+             .EditValue = True,
              .EditWidth = 110,
              .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId
              }
         bonusFooter1.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         bonusFooter1.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler bonusFooter1.Edit.EditValueChanged, Sub()
-                                                           If bonusFooter1.EditValue = False Then
+        AddHandler bonusFooter1.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                GridView1.OptionsView.ShowFooter = True
                                                            Else
                                                                GridView1.OptionsView.ShowFooter = False

@@ -322,8 +322,8 @@ Public Class DeliveryChallan
         BBECanTransparentFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler BBECanTransparentFooter.Edit.EditValueChanged,
             Sub(sender9 As Object, e11 As EventArgs)
-                ' Same inverted pairing as above: EditValue False shows the footer.
-                If BBECanTransparentFooter.EditValue = False Then
+                ' Reads the editor's new value: True shows the footer.
+                If CBool(CType(sender9, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                     GridView1.OptionsView.ShowFooter = True
                 Else
                     GridView1.OptionsView.ShowFooter = False

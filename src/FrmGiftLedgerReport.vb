@@ -138,8 +138,8 @@ Public Class FrmGiftLedgerReport
             AddHandler .Edit.EditValueChanged, Sub()
                                                    ' This reads the bar item's EditValue rather than
                                                    ' the editor's new value. False switches fixed
-                                                   ' groups on and True switches them off. The footer
-                                                   ' and scrolling toggles below follow the same
+                                                   ' groups on and True switches them off. The
+                                                   ' scrolling toggle below follows the same
                                                    ' pattern.
                                                    If BtnFixedGroupTop.EditValue = False Then
                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
@@ -156,8 +156,8 @@ Public Class FrmGiftLedgerReport
             With .Edit
                 .Appearance.BackColor = Color.Transparent
             End With
-            AddHandler .Edit.EditValueChanged, Sub()
-                                                   If BtnShowFooter.EditValue = False Then
+            AddHandler .Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                        GridView1.OptionsView.ShowFooter = True
                                                    Else
                                                        GridView1.OptionsView.ShowFooter = False

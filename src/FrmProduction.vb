@@ -192,7 +192,7 @@ Public Class FrmProduction
         tabFooter.Edit = riCheckEdit8
         tabFooter.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler tabFooter.Edit.EditValueChanged, Sub(sender__1, e__2) If tabFooter.EditValue = CBool(False) Then GridView1.OptionsView.ShowFooter = True Else GridView1.OptionsView.ShowFooter = False
+        AddHandler tabFooter.Edit.EditValueChanged, Sub(sender__1, e__2) If CBool(CType(sender__1, DevExpress.XtraEditors.BaseEdit).EditValue) Then GridView1.OptionsView.ShowFooter = True Else GridView1.OptionsView.ShowFooter = False
         Dim tabInertiaScrolling As New DevExpress.XtraBars.BarEditItem() With {.EditValue = CBool(True),
        .EditWidth = 110}
         tabInertiaScrolling.Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId()

@@ -555,8 +555,8 @@ Public Class FrmPurchase_Order
                      bareditShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
                      bareditShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
                      bareditShowFooter.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler bareditShowFooter.Edit.EditValueChanged, Sub()
-                                                                           If bareditShowFooter.EditValue = False Then
+                     AddHandler bareditShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                GridView1.OptionsView.ShowFooter = True
                                                                            Else
                                                                                GridView1.OptionsView.ShowFooter = False

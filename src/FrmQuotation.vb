@@ -287,8 +287,8 @@ Partial Public Class FrmQuotation
         AddHandler barEditItem3.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
                                                            ' The option is set to the opposite of
                                                            ' barEditItem3.EditValue as read inside this
-                                                           ' handler. The same pattern is used for the footer
-                                                           ' and smooth scrolling toggles below.
+                                                           ' handler. The same pattern is used for the smooth
+                                                           ' scrolling toggle below.
                                                            If barEditItem3.EditValue = False Then
                                                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                            Else
@@ -311,7 +311,7 @@ Partial Public Class FrmQuotation
                .Caption = "Show Footer"}
         barEditItem.Edit.Appearance.BackColor = Color.Transparent
         AddHandler barEditItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
-                                                          If barEditItem.EditValue = False Then
+                                                          If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                               GridView1.OptionsView.ShowFooter = True
                                                           Else
                                                               GridView1.OptionsView.ShowFooter = False

@@ -134,8 +134,8 @@ Public Class Frm_FinishProduction
         chkShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         chkShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler chkShowFooter.Edit.EditValueChanged,
-            Sub()
-                If chkShowFooter.EditValue = False Then
+            Sub(sender As Object, e As EventArgs)
+                If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                     GridView1.OptionsView.ShowFooter = True
                 Else
                     GridView1.OptionsView.ShowFooter = False

@@ -140,7 +140,7 @@ Public Class Inventory_ClosingBalance_Reprot
         rpg_Additional.ItemLinks.AddRange(New BarItem() {bt_ClearGroup, bt_Clear_Sort, bt_ClearFiltAndGroup})
 
         Dim bei1 As New BarEditItem
-        ' Initial check states: Fixed Group Top starts checked, Show Footer unchecked and Smooth
+        ' Initial check states: Fixed Group Top starts checked, Show Footer checked and Smooth
         ' Scrolling checked.
         bei1.EditValue = True
         bei1.EditWidth = 110
@@ -153,11 +153,11 @@ Public Class Inventory_ClosingBalance_Reprot
         AddHandler Me.chkFixedGroupTop.Edit.EditValueChanged, AddressOf Me.FixedGroupTop_EditValueChanged
 
         Dim bei5 As New BarEditItem
-        bei5.EditValue = False
+        bei5.EditValue = True
         bei5.EditWidth = 110
         bei5.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bei5.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
-        ' Assigned before AddHandler for the same reason: ApplyShowFooter reads this field.
+        ' Assigned before AddHandler, which attaches through this field.
         Me.chkShowFooter = bei5
         Me.chkShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler Me.chkShowFooter.Edit.EditValueChanged, AddressOf Me.ShowFooter_EditValueChanged
@@ -350,11 +350,11 @@ Public Class Inventory_ClosingBalance_Reprot
 
     End Sub
     Private Sub ShowFooter_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ApplyShowFooter()
+        Me.ApplyShowFooter(sender)
 
     End Sub
-    Private Sub ApplyShowFooter()
-        If Me.chkShowFooter.EditValue = False Then
+    Private Sub ApplyShowFooter(ByVal sender As Object)
+        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
             Me.GridView1.OptionsView.ShowFooter = True
             Return
         End If

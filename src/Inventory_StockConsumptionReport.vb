@@ -125,15 +125,15 @@ Public Class Inventory_StockConsumptionReport
                                                                End If
                                                            End Sub
 
-        Dim cbeShowFooter = New BarEditItem() With {.EditValue = False, .EditWidth = 110}
+        Dim cbeShowFooter = New BarEditItem() With {.EditValue = True, .EditWidth = 110}
         cbeShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId
 
         cbeShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
 
         cbeShowFooter.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler cbeShowFooter.Edit.EditValueChanged, Sub()
-                                                            If cbeShowFooter.EditValue = False Then
+        AddHandler cbeShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsView.ShowFooter = True
                                                             Else
                                                                 GridView1.OptionsView.ShowFooter = False

@@ -125,16 +125,16 @@ Public Class LedgerReport
                                                          End If
                                                      End Sub
 
-        Dim ShowFixedFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
+        Dim ShowFixedFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
         ShowFixedFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFixedFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         ShowFixedFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFixedFooter.Edit.EditValueChanged, Sub()
-                                                              ' The caption is "Show Footer", but the box works in
-                                                              ' reverse: unchecked shows the footer and checked
-                                                              ' hides it. It starts unchecked, which matches the
+        AddHandler ShowFixedFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                              ' The caption is "Show Footer", and the box reads the
+                                                              ' editor's new value: checked shows the footer and
+                                                              ' unchecked hides it. It starts checked, which matches the
                                                               ' designer's ShowFooter = True.
-                                                              If ShowFixedFooter.EditValue = False Then
+                                                              If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                   GridView1.OptionsView.ShowFooter = True
                                                               Else
                                                                   GridView1.OptionsView.ShowFooter = False

@@ -172,8 +172,8 @@ Public Class ManageCompany
                      barEditPrintOption.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
                      barEditPrintOption.Edit.Appearance.BackColor = Color.Transparent
                      barEditPrintOption.Edit.AppearanceFocused.BackColor = Color.Transparent
-                     AddHandler barEditPrintOption.Edit.EditValueChanged, Sub()
-                                                                              If barEditPrintOption.EditValue = False Then
+                     AddHandler barEditPrintOption.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                              If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                   GridView1.OptionsView.ShowFooter = True
                                                                               Else
                                                                                   GridView1.OptionsView.ShowFooter = False

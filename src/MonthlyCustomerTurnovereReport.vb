@@ -112,15 +112,15 @@ Public Class MonthlyCustomerTurnovereReport
                                                      GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                    End If
                                                  End Sub
-    Dim ShowFooter As New BarEditItem With {.EditValue = False, .EditWidth = 110}
+    Dim ShowFooter As New BarEditItem With {.EditValue = True, .EditWidth = 110}
     ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId
     ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
     ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-    AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                   ' Same inverted mapping: False shows the footer,
-                                                   ' True hides it, starting from False while the
+    AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   ' Reads the editor's new value: True shows the
+                                                   ' footer, False hides it, starting from True as the
                                                    ' designer shows the footer.
-                                                   If ShowFooter.EditValue = False Then
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                      GridView1.OptionsView.ShowFooter = True
                                                    Else
                                                      GridView1.OptionsView.ShowFooter = False
@@ -131,8 +131,8 @@ Public Class MonthlyCustomerTurnovereReport
     SmoothScroll.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Smooth Scrolling", .AllowFocused = False}
     SmoothScroll.Edit.Appearance.BackColor = Color.Transparent
     AddHandler SmoothScroll.Edit.EditValueChanged, Sub()
-                                                     ' Same inverted mapping as the other two check
-                                                     ' items, starting from True.
+                                                     ' Same inverted mapping as the fixed group check
+                                                     ' item, starting from True.
                                                      If SmoothScroll.EditValue = False Then
                                                        GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                      Else

@@ -633,8 +633,8 @@ Select i.id).FirstOrDefault
         AddHandler bShowFixedGroup.Edit.EditValueChanged, Sub()
                                                               ' The handler branches on the item's EditValue; a
                                                               ' value of False turns the grid option on and True
-                                                              ' turns it off. The footer and smooth-scrolling
-                                                              ' toggles follow the same pattern.
+                                                              ' turns it off. The smooth-scrolling toggle
+                                                              ' follows the same pattern.
                                                               If bShowFixedGroup.EditValue = False Then
                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                               Else
@@ -651,8 +651,8 @@ Select i.id).FirstOrDefault
         ShowFooter.Edit = repositoryItemToggleSwitch1
         Dim bShowFooter As DevExpress.XtraBars.BarEditItem = ShowFooter
         bShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler bShowFooter.Edit.EditValueChanged, Sub()
-                                                          If bShowFooter.EditValue = False Then
+        AddHandler bShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                          If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                               GridView1.OptionsView.ShowFooter = True
                                                           Else
                                                               GridView1.OptionsView.ShowFooter = False

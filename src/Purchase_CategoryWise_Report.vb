@@ -139,7 +139,7 @@ Public Class Purchase_CategoryWise_Report
                                                   End If
                                               End Sub
         cbp = New DevExpress.XtraBars.BarEditItem With {
-                    .EditValue = False,
+                    .EditValue = True,
                     .EditWidth = 110
                 }
         cbp.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -149,8 +149,8 @@ Public Class Purchase_CategoryWise_Report
                     .AllowFocused = False
                 }
         cbp.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler cbp.Edit.EditValueChanged, Sub()
-                                                  If cbp.EditValue = False Then
+        AddHandler cbp.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                       GridView1.OptionsView.ShowFooter = True
                                                   Else
                                                       GridView1.OptionsView.ShowFooter = False

@@ -165,12 +165,12 @@ Public Class Purchase_DateWise_Reprot
                                                            End If
                                                        End Sub
 
-        Dim _boolIsFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
+        Dim _boolIsFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
         _boolIsFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         _boolIsFooter.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         _boolIsFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler _boolIsFooter.Edit.EditValueChanged, Sub()
-                                                            If _boolIsFooter.EditValue = False Then
+        AddHandler _boolIsFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsView.ShowFooter = True
                                                             Else
                                                                 GridView1.OptionsView.ShowFooter = False

@@ -128,7 +128,7 @@ Public Class Purchase_ItemWise_Report
         RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop = New BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
         RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
         ' Reads the bar item's stored value with an inverted test: False turns fixed groups on and
-        ' True turns them off. The other two view toggles use the same inverted mapping, so they
+        ' True turns them off. The Smooth Scrolling toggle uses the same inverted mapping, so they
         ' must be changed together.
         AddHandler RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
                                                                                                        If RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.EditValue = False Then
@@ -137,12 +137,12 @@ Public Class Purchase_ItemWise_Report
                                                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                                                                        End If
                                                                                                    End Sub
-        ' This starts as False while the designer turns the grid footer on, which matches the
-        ' inverted test below where False means the footer is shown.
-        RibbonPage_Category_Ribbon_Page_Group_View_ShowFooter = New BarEditItem() With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}}
+        ' This starts as True while the designer turns the grid footer on, which matches the
+        ' editor's new value read below where True means the footer is shown.
+        RibbonPage_Category_Ribbon_Page_Group_View_ShowFooter = New BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}}
         RibbonPage_Category_Ribbon_Page_Group_View_ShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler RibbonPage_Category_Ribbon_Page_Group_View_ShowFooter.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
-                                                                                                    If RibbonPage_Category_Ribbon_Page_Group_View_ShowFooter.EditValue = False Then
+                                                                                                    If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                                         GridView1.OptionsView.ShowFooter = True
                                                                                                     Else
                                                                                                         GridView1.OptionsView.ShowFooter = False

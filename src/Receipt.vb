@@ -368,8 +368,8 @@ Public Class Receipt
 
                      Dim ShowFooterBar As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId, .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}}
                      ShowFooterBar.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler ShowFooterBar.Edit.EditValueChanged, Sub()
-                                                                           If ShowFooterBar.EditValue = False Then
+                     AddHandler ShowFooterBar.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                GridView1.OptionsView.ShowFooter = True
                                                                            Else
                                                                                GridView1.OptionsView.ShowFooter = False

@@ -251,8 +251,8 @@ Public Class SaleInvoice_Return
             .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         End With
         mBLFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler mBLFooter.Edit.EditValueChanged, Sub()
-                                                        If mBLFooter.EditValue = False Then
+        AddHandler mBLFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                             Me.GridView1.OptionsView.ShowFooter = True
                                                         Else
                                                             Me.GridView1.OptionsView.ShowFooter = False

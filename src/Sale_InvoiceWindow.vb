@@ -193,8 +193,8 @@ Public Class Sale_InvoiceWindow
         GroupAdditional.AllowTextClipping = False
         GroupAdditional.ItemLinks.AddRange({ItemClearGroup, ItemClearSort, ItemClearFilter})
 
-        ' Each of the three view toggles applies the opposite of its own EditValue as read inside
-        ' the editor's change event. False there turns the option on, True turns it off.
+        ' The fixed-group and scrolling toggles apply the opposite of their own EditValue as read
+        ' inside the editor's change event. False there turns the option on, True turns it off.
         Dim ItemFixedGroup As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId, .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
         ItemFixedGroup.Edit.Appearance.BackColor = Color.Transparent
         AddHandler ItemFixedGroup.Edit.EditValueChanged, Sub()
@@ -207,8 +207,8 @@ Public Class Sale_InvoiceWindow
 
         Dim ItemShowFooter As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId, .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}}
         ItemShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ItemShowFooter.Edit.EditValueChanged, Sub()
-                                                             If ItemShowFooter.EditValue = False Then
+        AddHandler ItemShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  GridView1.OptionsView.ShowFooter = True
                                                              Else
                                                                  GridView1.OptionsView.ShowFooter = False

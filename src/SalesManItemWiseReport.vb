@@ -129,12 +129,12 @@ Public Class SalesManItemWiseReport
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
                                                             End If
                                                         End Sub
-        Dim ShowFooter As New BarEditItem With {.EditValue = False, .EditWidth = 110}
+        Dim ShowFooter As New BarEditItem With {.EditValue = True, .EditWidth = 110}
         ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId
         ShowFooter.Edit = New RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                         If ShowFooter.EditValue = False Then
+        AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsView.ShowFooter = True
                                                          Else
                                                              GridView1.OptionsView.ShowFooter = False

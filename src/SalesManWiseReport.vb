@@ -79,10 +79,10 @@ Public Class SalesManWiseReport
                                                                  GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
                                                              End If
                                                          End Sub
-        Dim rbeGroupPanel As BarEditItem = New BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Show Footer", .AllowFocused = False}}
+        Dim rbeGroupPanel As BarEditItem = New BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Show Footer", .AllowFocused = False}}
         rbeGroupPanel.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler rbeGroupPanel.Edit.EditValueChanged, Sub()
-                                                             If rbeGroupPanel.EditValue = False Then
+        AddHandler rbeGroupPanel.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  GridView1.OptionsView.ShowFooter = True
                                                              Else
                                                                  GridView1.OptionsView.ShowFooter = False

@@ -138,15 +138,15 @@ Public Class Sales_CategoryWise_Report
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
                                                             End If
                                                         End Sub
-        Dim editItem21 As New BarEditItem With {.EditValue = False, .EditWidth = 110}
+        Dim editItem21 As New BarEditItem With {.EditValue = True, .EditWidth = 110}
         editItem21.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         editItem21.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         Dim showFooter As BarEditItem = editItem21
         showFooter.Edit.Appearance.BackColor = Color.Transparent
-        ' Same inverted test as Fixed Group Top. The box starts unticked while the designer
+        ' Reads the editor's new value. The box starts ticked, as the designer
         ' already sets ShowFooter to True.
-        AddHandler showFooter.Edit.EditValueChanged, Sub()
-                                                         If showFooter.EditValue = False Then
+        AddHandler showFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsView.ShowFooter = True
                                                          Else
                                                              GridView1.OptionsView.ShowFooter = False

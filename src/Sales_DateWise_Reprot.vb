@@ -189,10 +189,10 @@ Public Class Sales_DateWise_Reprot
                                                                 End If
                                                             End Sub
 
-        ' Starts unchecked while the designer already shows the footer. The handler maps False to
-        ' ShowFooter = True, which matches that start state.
+        ' Starts checked, as the designer already shows the footer. The handler maps the editor's
+        ' new value True to ShowFooter = True, which matches that start state.
         Dim ShowFooter As DevExpress.XtraBars.BarEditItem = New DevExpress.XtraBars.BarEditItem With {
-            .EditValue = False,
+            .EditValue = True,
             .EditWidth = 110
         }
         ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -203,8 +203,8 @@ Public Class Sales_DateWise_Reprot
         }
         ShowFooter.Edit = CheckEdit2
         ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                         If ShowFooter.EditValue = False Then
+        AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsView.ShowFooter = True
                                                          Else
                                                              GridView1.OptionsView.ShowFooter = False
@@ -213,7 +213,7 @@ Public Class Sales_DateWise_Reprot
 
 
         ' Starts checked, and the handler maps a stored False to pixel scrolling on. This is the
-        ' same pattern as the two check items above.
+        ' same pattern as the Fixed Group Top item above.
         Dim AutoHeightPicEdit As DevExpress.XtraBars.BarEditItem = New DevExpress.XtraBars.BarEditItem With {
             .EditValue = True,
             .EditWidth = 110

@@ -162,7 +162,7 @@ Public Class Sales_ItemWise_Report
                                                End Sub
 
         Dim FooterD As New DevExpress.XtraBars.BarEditItem
-        FooterD.EditValue = False
+        FooterD.EditValue = True
         FooterD.EditWidth = 110
         FooterD.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim FooterNCD As DevExpress.XtraBars.BarEditItem = FooterD
@@ -173,11 +173,11 @@ Public Class Sales_ItemWise_Report
         DirectCast(FooterNCD, DevExpress.XtraBars.BarEditItem).Edit = btnFooter
         BEI2 = FooterD
         BEI2.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler BEI2.Edit.EditValueChanged, Sub()
-                                                   ' The box starts cleared while the designer shows
-                                                   ' the footer, so a cleared box means footer on and a
-                                                   ' ticked box hides it.
-                                                   If BEI2.EditValue = False Then
+        AddHandler BEI2.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   ' The box starts ticked while the designer shows
+                                                   ' the footer, so a ticked box means footer on and a
+                                                   ' cleared box hides it.
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                        GridView1.OptionsView.ShowFooter = True
                                                    Else
                                                        GridView1.OptionsView.ShowFooter = False

@@ -130,9 +130,9 @@ Public Class Sales_Retrun_CategoryWise_Report
 
         AddHandler chkMGroupTopItem.Edit.EditValueChanged, Sub()
                                                                ' A False item value turns fixed groups on and True
-                                                               ' turns them off. The footer and smooth-scrolling
-                                                               ' toggles use the same inverted mapping, so change
-                                                               ' all three together.
+                                                               ' turns them off. The smooth-scrolling toggle
+                                                               ' uses the same inverted mapping, so change
+                                                               ' both together.
                                                                If chkMGroupTopItem.EditValue = False Then
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                Else
@@ -140,15 +140,15 @@ Public Class Sales_Retrun_CategoryWise_Report
                                                                End If
                                                            End Sub
 
-        ' This item starts unchecked, while the group-top and scrolling items start checked.
-        Dim chkMostrafooterItem = New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
+        ' This item starts checked, like the group-top and scrolling items.
+        Dim chkMostrafooterItem = New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
         chkMostrafooterItem.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         chkMostrafooterItem.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler chkMostrafooterItem.Edit.EditValueChanged, Sub()
-                                                                  ' Same inverted mapping as the fixed group toggle:
-                                                                  ' False shows the footer.
-                                                                  If chkMostrafooterItem.EditValue = False Then
+        AddHandler chkMostrafooterItem.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                  ' Reads the editor's new value:
+                                                                  ' True shows the footer.
+                                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                       GridView1.OptionsView.ShowFooter = True
                                                                   Else
                                                                       GridView1.OptionsView.ShowFooter = False

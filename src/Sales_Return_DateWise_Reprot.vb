@@ -165,16 +165,16 @@ Public Class Sales_Return_DateWise_Reprot
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                                        End If
                                                                    End Sub
-        ' This item starts unchecked while the designer already shows the footer. A False value
-        ' read in the handler keeps ShowFooter on.
-        Dim CheckBarItem_Footerlinearbackground As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
+        ' This item starts checked, as the designer already shows the footer. A True value
+        ' read from the editor in the handler keeps ShowFooter on.
+        Dim CheckBarItem_Footerlinearbackground As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
 
         CheckBarItem_Footerlinearbackground.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 
         CheckBarItem_Footerlinearbackground.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         CheckBarItem_Footerlinearbackground.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler CheckBarItem_Footerlinearbackground.Edit.EditValueChanged, Sub()
-                                                                                  If CheckBarItem_Footerlinearbackground.EditValue = False Then
+        AddHandler CheckBarItem_Footerlinearbackground.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                       GridView1.OptionsView.ShowFooter = True
                                                                                   Else
                                                                                       GridView1.OptionsView.ShowFooter = False
@@ -184,7 +184,7 @@ Public Class Sales_Return_DateWise_Reprot
         CheckBarItem_SmoothScrolling.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         CheckBarItem_SmoothScrolling.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Smooth Scrolling", .AllowFocused = False}
         CheckBarItem_SmoothScrolling.Edit.Appearance.BackColor = Color.Transparent
-        ' Same mapping as the other view toggles: False turns pixel scrolling on.
+        ' Same mapping as the fixed group toggle: False turns pixel scrolling on.
         AddHandler CheckBarItem_SmoothScrolling.Edit.EditValueChanged, Sub()
                                                                            If CheckBarItem_SmoothScrolling.EditValue = False Then
                                                                                GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True

@@ -155,10 +155,10 @@ Public Class Sales_Return_ItemWise_Report
                                                                   End If
                                                               End Sub, EventHandler)
 
-        ' Unchecked means the footer is shown, which matches the designer default of ShowFooter =
+        ' Checked means the footer is shown, which matches the designer default of ShowFooter =
         ' True.
         Dim chkfooter As New BarEditItem With {
-            .EditValue = False,
+            .EditValue = True,
             .EditWidth = 110
         }
         chkfooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -168,8 +168,8 @@ Public Class Sales_Return_ItemWise_Report
             .AllowFocused = False
         }
         chkfooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler chkfooter.Edit.EditValueChanged, DirectCast(Sub()
-                                                                   If chkfooter.EditValue = False Then
+        AddHandler chkfooter.Edit.EditValueChanged, DirectCast(Sub(sender As Object, e As EventArgs)
+                                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                        GridView1.OptionsView.ShowFooter = True
                                                                    Else
 

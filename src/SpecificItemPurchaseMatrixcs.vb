@@ -128,14 +128,14 @@ Public Class SpecificItemPurchaseMatrixcs
                                                             End If
                                                         End Sub
 
-        ' The checkbox starts unchecked while the designer sets ShowFooter on the grid. The two
-        ' agree only after the first toggle.
-        Dim ShowFooter As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110}
+        ' The checkbox starts checked, as the designer sets ShowFooter on the grid. The two
+        ' agree from the start.
+        Dim ShowFooter As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110}
         ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Show Footer", .AllowFocused = False}
         ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                         If ShowFooter.EditValue = False Then
+        AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              Me.GridView1.OptionsView.ShowFooter = True
                                                          Else
                                                              Me.GridView1.OptionsView.ShowFooter = False

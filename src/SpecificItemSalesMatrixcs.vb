@@ -112,7 +112,7 @@ Public Class SpecificItemSalesMatrixcs
                                                                      End If
                                                                  End Sub
 
-        Dim barOptionsShowFooter As New BarEditItem() With {.EditValue = False, .EditWidth = 110}
+        Dim barOptionsShowFooter As New BarEditItem() With {.EditValue = True, .EditWidth = 110}
         barOptionsShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId
 
         barOptionsShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With { _
@@ -121,11 +121,11 @@ Public Class SpecificItemSalesMatrixcs
         barOptionsShowFooter.Edit.AllowFocused = False
 
         barOptionsShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler barOptionsShowFooter.Edit.EditValueChanged, Sub()
-                                                                   ' Unchecked shows the footer. The starting value of
-                                                                   ' False matches the ShowFooter = True set in the
+        AddHandler barOptionsShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                   ' Checked shows the footer. The starting value of
+                                                                   ' True matches the ShowFooter = True set in the
                                                                    ' designer.
-                                                                   If barOptionsShowFooter.EditValue = False Then
+                                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                        GridView1.OptionsView.ShowFooter = True
                                                                    Else
                                                                        GridView1.OptionsView.ShowFooter = False

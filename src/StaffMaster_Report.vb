@@ -175,8 +175,8 @@ Public Class StaffMaster_Report
         beiShowFooter.Edit = ctrlShowFooter
         beiShowFooter.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler beiShowFooter.Edit.EditValueChanged, Sub()
-                                                             If beiShowFooter.EditValue = False Then
+        AddHandler beiShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  GridView1.OptionsView.ShowFooter = True
                                                              Else
                                                                  GridView1.OptionsView.ShowFooter = False

@@ -199,7 +199,7 @@ Public Class frmBank
                                                                         ' Unchecked (False) turns fixed groups on and
                                                                         ' checked turns them off. The test reads the bar
                                                                         ' item's EditValue, not the editor's new value, and
-                                                                        ' the two toggles below follow the same inverted
+                                                                        ' the scrolling toggle below follows the same inverted
                                                                         ' pattern.
                                                                         If BarCheckItemFixedGroupTop.EditValue = False Then
                                                                             GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
@@ -215,9 +215,9 @@ Public Class frmBank
         BarCheckItemShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
 
         BarCheckItemShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler BarCheckItemShowFooter.Edit.EditValueChanged, Sub()
+        AddHandler BarCheckItemShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
 
-                                                                     If BarCheckItemShowFooter.EditValue = False Then
+                                                                     If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                          GridView1.OptionsView.ShowFooter = True
                                                                      Else
                                                                          GridView1.OptionsView.ShowFooter = False

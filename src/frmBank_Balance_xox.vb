@@ -171,9 +171,9 @@ Public Class frmBank_Balance_xox
                      btnShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId
                      btnShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
                      btnShowFooter.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler btnShowFooter.Edit.EditValueChanged, Sub()
+                     AddHandler btnShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
 
-                                                                         If btnShowFooter.EditValue = False Then GridView1.OptionsView.ShowFooter = True Else GridView1.OptionsView.ShowFooter = False
+                                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then GridView1.OptionsView.ShowFooter = True Else GridView1.OptionsView.ShowFooter = False
                                                                      End Sub
 
                      Dim btnSmoothScrolling As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110}

@@ -246,10 +246,10 @@ Public Class frmBusiness
                                   .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
                                   With .Edit
                                       .Appearance.BackColor = Color.Transparent
-                                      AddHandler .EditValueChanged, Sub()
-                                                                        ' Same mapping as above: a stored False shows the
+                                      AddHandler .EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                        ' Reads the editor's new value: True shows the
                                                                         ' footer.
-                                                                        If BarEditItem3.EditValue = False Then
+                                                                        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                             GridView1.OptionsView.ShowFooter = True
                                                                         Else
                                                                             GridView1.OptionsView.ShowFooter = False

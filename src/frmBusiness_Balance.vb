@@ -134,10 +134,10 @@ Public Class frmBusiness_Balance
         repoCheck2.Id = Startup.RibbonControl1.Manager.GetNewItemId
         repoCheck2.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         repoCheck2.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler repoCheck2.Edit.EditValueChanged, Sub()
-                                                         ' Same inverted mapping as above, with the initial
+        AddHandler repoCheck2.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         ' Reads the editor's new value, with the initial
                                                          ' EditValue False.
-                                                         If repoCheck2.EditValue = False Then
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsView.ShowFooter = True
                                                          Else
                                                              GridView1.OptionsView.ShowFooter = False

@@ -428,14 +428,14 @@ Public Class frmExpanses
                                                                          End If
                                                                      End Sub
 
-                     ' The item starts unchecked, and the handler shows the footer when the item's
-                     ' value reads False.
+                     ' The item starts unchecked, and the handler shows the footer when the editor's
+                     ' value reads True.
                      Dim ShowFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
                      Dim setshowfootervalue = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
                      ShowFooter.Edit = setshowfootervalue
                      ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                                      If ShowFooter.EditValue = False Then
+                     AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                      If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                           GridView1.OptionsView.ShowFooter = True
                                                                       Else
                                                                           GridView1.OptionsView.ShowFooter = False

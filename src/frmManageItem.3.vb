@@ -182,7 +182,7 @@ Partial Public Class frmManageItem
 
         Friend Sub WeightByDefault_EditValueChanged()
             ' The mapping is inverted. An unchecked editor turns the grid option on, and a checked
-            ' one turns it off. The next two handlers follow the same rule.
+            ' one turns it off. DDetailsByPixel_EditValueChanged follows the same rule.
             If WeightByDefault.EditValue = False Then
                 db.GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
             Else
@@ -190,8 +190,8 @@ Partial Public Class frmManageItem
             End If
         End Sub
 
-        Friend Sub ShowFooter_EditValueChanged()
-            If ShowFooter.EditValue = False Then
+        Friend Sub ShowFooter_EditValueChanged(sender As Object, e As EventArgs)
+            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                 db.GridView1.OptionsView.ShowFooter = True
             Else
                 db.GridView1.OptionsView.ShowFooter = False

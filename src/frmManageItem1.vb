@@ -247,8 +247,8 @@ Public Class frmManageItem1
         ShowFooter_Edit.AllowFocused = False
         ShowFooter.Edit = ShowFooter_Edit
         ShowFooter.Edit.Appearance.BackColor = Drawing.Color.Transparent
-        AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                          If ShowFooter.EditValue = False Then
+        AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                          If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                               GridView1.OptionsView.ShowFooter = True
                                                           Else
                                                               GridView1.OptionsView.ShowFooter = False

@@ -321,7 +321,7 @@ Public Class frm_Purchase_Invoice
                      barEditShowFooter.Edit.Appearance.BackColor = Color.Transparent
                      AddHandler barEditShowFooter.Edit.EditValueChanged,
                        Sub(ByVal sender As Object, ByVal e As EventArgs)
-                           If barEditShowFooter.EditValue = False Then
+                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                GridView1.OptionsView.ShowFooter = True
                            Else
                                GridView1.OptionsView.ShowFooter = False

@@ -142,12 +142,12 @@ Public Class inventory_Report
                                                                 End If
                                                             End Sub
 
-            Dim ShowFooter As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110}
+            Dim ShowFooter As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110}
             ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
             ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
             ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-            AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                             If ShowFooter.EditValue = False Then
+            AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  CType(GridView1, DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.ShowFooter = True
                                                              Else
                                                                  CType(GridView1, DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.ShowFooter = False

@@ -329,7 +329,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class GridOptionsView
         Public Property ShowGroupPanel As Boolean = True
+        Private _showFooter As Boolean
+        ' The grid shows or hides its footer at once, as a ribbon's Show Footer box expects.
         Public Property ShowFooter As Boolean
+            Get
+                Return _showFooter
+            End Get
+            Set(value As Boolean)
+                If _showFooter = value Then Return
+                _showFooter = value
+                Owner?.LayoutChanged()
+            End Set
+        End Property
         Public Property ShowIndicator As Boolean = True
         Private _showColumnHeaders As Boolean = True
         ' The grid shows or hides its headers at once, not only at its next re-layout.
