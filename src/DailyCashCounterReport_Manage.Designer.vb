@@ -286,12 +286,14 @@ Partial Class DailyCashCounterReport_Manage
         Me.GridView1.AppearancePrint.HeaderPanel.Options.UseTextOptions = True
         Me.GridView1.AppearancePrint.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colDate, Me.colBilling_Counter, Me.colUserName, Me.colSale, Me.colsift_No, Me.colOpnQty, Me.colOpening_Amount, Me.colCashSale, Me.colCashPurchase, Me.colCashExpense, Me.colWithDraw, Me.colDeposit, Me.colAdjust_CR, Me.colAdjust_DR, Me.colClsQty})
+        GridFormatRule1.Column = Me.colClsQty
         GridFormatRule1.Name = "Format0"
-        FormatConditionRuleExpression1.Expression = "[ClosingStock] > 0"
+        FormatConditionRuleExpression1.Expression = "[ClsQty] > 0"
         FormatConditionRuleExpression1.PredefinedName = "Green Bold Text"
         GridFormatRule1.Rule = FormatConditionRuleExpression1
+        GridFormatRule2.Column = Me.colClsQty
         GridFormatRule2.Name = "Format1"
-        FormatConditionRuleExpression2.Expression = "[ClosingStock] < 0"
+        FormatConditionRuleExpression2.Expression = "[ClsQty] < 0"
         FormatConditionRuleExpression2.PredefinedName = "Red Bold Text"
         GridFormatRule2.Rule = FormatConditionRuleExpression2
         Me.GridView1.FormatRules.Add(GridFormatRule1)
