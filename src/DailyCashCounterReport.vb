@@ -47,14 +47,17 @@ Public Class DailyCashCounterReport
             ' Fill run there.
             Task.Run(Sub()
                          Invoke(New Action(Sub()
-
-                                               ' Both dates start at today, so the first load shows
-                                               ' only the current day.
-                                               DateEdit1.DateTime = Now.Date
-                                               DateEdit2.DateTime = Now.Date
-                                               refresh()
-                                               StopAnimation()
-
+                                               Try
+                                                   ' Both dates start at today, so the first load shows
+                                                   ' only the current day.
+                                                   DateEdit1.DateTime = Now.Date
+                                                   DateEdit2.DateTime = Now.Date
+                                                   refresh()
+                                               Catch ex As Exception
+                                                   File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "RPTDATEWISESTAFFREPORT REPORT LOAD" + Environment.NewLine + ex.ToString)
+                                               Finally
+                                                   StopAnimation()
+                                               End Try
                                            End Sub))
                      End Sub)
         Catch ex As Exception
@@ -73,7 +76,8 @@ Public Class DailyCashCounterReport
         Try
             GridView1.ShowPrintPreview()
         Catch ex As Exception
-
+            File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "RPTDATEWISESTAFFREPORT PRINT PREVIEW" + Environment.NewLine + ex.ToString)
+            MessageBox.Show(ex.Message, "Print Preview", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
