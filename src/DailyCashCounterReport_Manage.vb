@@ -23,12 +23,15 @@ Public Class DailyCashCounterReport_Manage
         Dim MyPage As New RibbonPage(PageCaptionAndName(0))
         MyPage.Name = PageCaptionAndName(1)
 
+        Dim OldCategory As RibbonPageCategory = Nothing
         For Each C As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If C.Name Is MyCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(MyCategory)
-                Startup.RibbonControl1.Pages.Remove(MyPage)
+            If C.Name = MyCategory.Name Then
+                OldCategory = C
             End If
         Next
+        If OldCategory IsNot Nothing Then
+            Startup.RibbonControl1.PageCategories.Remove(OldCategory)
+        End If
 
         Startup.RibbonControl1.SelectedPage = MyPage
 
@@ -209,9 +212,9 @@ Public Class DailyCashCounterReport_Manage
             If GridView1.RowCount > 0 Then
                 SaveFileDialog1.Filter = "Excel File|*.xls"
                 SaveFileDialog1.Title = "DailyCashCounterReport"
-                ' hh is a 12-hour hour with no AM/PM marker, so exports at 02:07 and 14:07 on the
-                ' same day get the same name.
-                SaveFileDialog1.FileName = "DailyCashCounterReport" + Now.ToString("dd_MM_yyyyhh_mm")
+                ' HH is a 24-hour hour, so exports at 02:07 and 14:07 on the same day get
+                ' different names.
+                SaveFileDialog1.FileName = "DailyCashCounterReport" + Now.ToString("dd_MM_yyyyHH_mm")
                 If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     If SaveFileDialog1.FileName.Length > 0 Then
                         GridView1.ExportToXls(SaveFileDialog1.FileName.ToString())
@@ -253,11 +256,12 @@ Public Class DailyCashCounterReport_Manage
         Try
             ' The work is handed back to the UI thread through Invoke, so it runs after Load
             ' returns. The Try here only sees errors raised while starting the task; errors inside
-            ' the action stay with the Task.
+            ' the action are caught and logged there.
             Dim I As New Action(
               Sub()
                   Me.Invoke(New Action(
                     Sub()
+                      Try
                         Me.DateEdit1.DateTime = Now.Date.AddMonths(-1)
                         Me.DateEdit2.DateTime = Now.Date
                         Call CreateOwnPage(New String() {"DailyCashCounterReport", "ctrDailyCashCounterReport"}, Color.FromArgb(146, 200, 152), New String() {"Daily Cash Counter Report", "pagesforDailyCashCounterReport"})
@@ -266,7 +270,12 @@ Public Class DailyCashCounterReport_Manage
                         ' first query always goes out with an empty counter text.
                         refresh()
                         FillCounter()
+                      Catch ex As Exception
+                        IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "DAILY CASH COUNTER REPORT LOAD" & Environment.NewLine & ex.ToString)
+                        MessageBox.Show(ex.Message)
+                      Finally
                         StopAnimation()
+                      End Try
                     End Sub))
               End Sub)
             Task.Run(I)
@@ -286,6 +295,8 @@ Public Class DailyCashCounterReport_Manage
         Try
             GridView1.ShowPrintPreview()
         Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "DAILY CASH COUNTER REPORT PRINT" & Environment.NewLine & ex.ToString)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #Region "Ribbon Control Envent"
