@@ -342,7 +342,7 @@ Partial Class DayEndProcessReport
         Me.ColTime_Display.AppearanceHeader.Options.UseTextOptions = True
         Me.ColTime_Display.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.ColTime_Display.Caption = "Time"
-        Me.ColTime_Display.DisplayFormat.FormatString = "HH:mm tt"
+        Me.ColTime_Display.DisplayFormat.FormatString = "hh:mm tt"
         Me.ColTime_Display.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.ColTime_Display.FieldName = "Time_Display"
         Me.ColTime_Display.Name = "ColTime_Display"
