@@ -19,12 +19,15 @@ Public Class DayEndProcessReport
         }
         Dim PageForReport As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
+        Dim OldCategory As RibbonPageCategory = Nothing
         For Each Phase As RibbonPageCategory In My.Forms.Startup.RibbonControl1.TotalPageCategory.Collection
-            If Phase.Name Is PageCategory.Name Then
-                My.Forms.Startup.RibbonControl1.PageCategories.Remove(PageCategory)
-                My.Forms.Startup.RibbonControl1.Pages.Remove(PageForReport)
+            If Phase.Name = PageCategory.Name Then
+                OldCategory = Phase
             End If
         Next
+        If OldCategory IsNot Nothing Then
+            My.Forms.Startup.RibbonControl1.PageCategories.Remove(OldCategory)
+        End If
 
         My.Forms.Startup.RibbonControl1.SelectedPage = PageForReport
         PageCategory.Pages.Add(PageForReport)
@@ -34,7 +37,7 @@ Public Class DayEndProcessReport
         {
              .Caption = "Report",
              .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId,
-             .LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png"),
+             .LargeGlyph = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "Images\CreateReportInDesignView.png")),
              .ButtonStyle = BarButtonStyle.DropDown, .ActAsDropDown = False
          }
         AddHandler BonusCreateReport.ItemClick, AddressOf BonusCreateReport_OnClick
@@ -43,13 +46,13 @@ Public Class DayEndProcessReport
         Dim BonusQuickPrint As New BarButtonItem(My.Forms.Startup.RibbonControl1.Manager, "Quick Print") With
          {
             .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId,
-             .Glyph = New Bitmap("Images\PrintListRange (2).png")
+             .Glyph = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "Images\PrintListRange (2).png"))
          }
         AddHandler BonusQuickPrint.ItemClick, AddressOf BonusQuickPrint_OnClick
         Dim BonusExportOption As BarSubItem
         Dim BonusExportFinalOption As BarButtonItem
         BonusExportOption = New BarSubItem(My.Forms.Startup.RibbonControl1.Manager, "Export To") With
-        {.Glyph = New Bitmap("Images\SaveHollow.png")}
+        {.Glyph = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "Images\SaveHollow.png"))}
         BonusExportFinalOption = New BarButtonItem With
          {
               .Caption = "PDF",
@@ -57,7 +60,9 @@ Public Class DayEndProcessReport
                .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
           }
         BonusExportOption.AddItems(New BarButtonItem() {BonusExportFinalOption})
-        BonusQuickPrintPage.ItemLinks.AddRange(New BarItem() {BonusQuickPrint})
+        AddHandler BonusExportFinalOption.ItemClick, AddressOf BonusExportPdf_OnClick
+        BonusQuickPrintPage.ItemLinks.AddRange(New BarItem() {BonusQuickPrint, BonusExportOption})
+        BonusCreateReport.DropDownControl = BonusQuickPrintPage
 
         'popup menu link with bar button item 
         'page adding
@@ -68,7 +73,7 @@ Public Class DayEndProcessReport
          {
             .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId,
             .Caption = "Refresh",
-            .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+            .LargeGlyph = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "Images\RefreshMeetingDetails.png"))
          }
         Dim group4 As New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         group4.ItemLinks.AddRange(New BarButtonItem() {BonusRefresh})
@@ -79,7 +84,7 @@ Public Class DayEndProcessReport
         {
             .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId,
            .Caption = "Export To Excel",
-           .LargeGlyph = New Bitmap("Images\ExportExcel.png")
+           .LargeGlyph = New Bitmap(System.IO.Path.Combine(Application.StartupPath, "Images\ExportExcel.png"))
         }
         AddHandler BonusExcel.ItemClick, AddressOf BonusExcel_OnClick
         group5.ItemLinks.AddRange(New BarButtonItem() {BonusExcel})
@@ -171,6 +176,13 @@ Public Class DayEndProcessReport
     End Sub
     Private Sub BonusQuickPrint_OnClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs)
         GridView1.Print()
+    End Sub
+    Private Sub BonusExportPdf_OnClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs)
+        SaveFileDialog1.Filter = "PDF File|*.pdf"
+        SaveFileDialog1.FileName = "EXPORTTODAYENDPROCESSRPT" & DateTime.Now.ToString("dd_MM_yyyyhh_mm")
+        If SaveFileDialog1.ShowDialog = DialogResult.OK AndAlso SaveFileDialog1.FileName.Length > 0 Then
+            GridView1.ExportToPdf(SaveFileDialog1.FileName)
+        End If
     End Sub
 
     Private Sub BonusRefresh_OnClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs)
@@ -266,21 +278,27 @@ Public Class DayEndProcessReport
             ' through Invoke.
             Task.Run(Sub()
                          Me.Invoke(Sub()
-                                       ' The dates are set before refresh so the first load asks
-                                       ' for today only. Refresh runs before FillCounter, while
-                                       ' the counter box still holds its empty designer value.
-                                       DateEdit1.DateTime = Now.Date
-                                       DateEdit2.DateTime = Now.Date
+                                       Try
+                                           ' The dates are set before refresh so the first load asks
+                                           ' for today only. Refresh runs before FillCounter, while
+                                           ' the counter box still holds its empty designer value.
+                                           DateEdit1.DateTime = Now.Date
+                                           DateEdit2.DateTime = Now.Date
 
-                                       ' ctrDayEndProcessReport becomes the category name that the
-                                       ' loop in CreateOwnPage compares against.
-                                       CreateOwnPage({"DayEndProcessReport", "ctrDayEndProcessReport"},
-                                                     Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(152, Byte), Integer)),
-                                                     {"Day End Process Report", "pagesforDayEndProcessReport"})
+                                           ' ctrDayEndProcessReport becomes the category name that the
+                                           ' loop in CreateOwnPage compares against.
+                                           CreateOwnPage({"DayEndProcessReport", "ctrDayEndProcessReport"},
+                                                         Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(152, Byte), Integer)),
+                                                         {"Day End Process Report", "pagesforDayEndProcessReport"})
 
-                                       refresh()
-                                       FillCounter()
-                                       StopAnimation()
+                                           refresh()
+                                           FillCounter()
+                                       Catch loadEx As Exception
+                                           System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & " DAY END PROCESS REPORT LOAD" & Environment.NewLine & loadEx.ToString())
+                                           MessageBox.Show(loadEx.Message, "Day End Process Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                       Finally
+                                           StopAnimation()
+                                       End Try
                                    End Sub)
                      End Sub)
         Catch ex As Exception
