@@ -457,7 +457,7 @@ Public Class Delivery_Challan
             If (Me._Group.Equals(value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
         End Set
     End Property
