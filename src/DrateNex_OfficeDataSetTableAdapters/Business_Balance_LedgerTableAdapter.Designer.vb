@@ -182,9 +182,9 @@ Namespace DrateNex_OfficeDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [Business Balance Ledger] ([Date], [Type], [Doc No], [Bank Name], [Cr"& _ 
-                "edit], [Debit], [Company Code], [Identy], [Closing Balance], [Note], [Identy]) VA"& _ 
+                "edit], [Debit], [Company Code], [Identy], [Closing Balance], [Note]) VA"& _ 
                 "LUES (@Date, @Type, @Doc_No, @Bank_Name, @Credit, @Debit, @Company_Code, @Identy,"& _ 
-                " @Closing_Balance, @Note, @Expr1);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, Date, Type, [Doc No], [Bank Name], Credit, Deb"& _ 
+                " @Closing_Balance, @Note);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, Date, Type, [Doc No], [Bank Name], Credit, Deb"& _ 
                 "it, [Company Code], Identy, [Closing Balance], Note, Identy AS Expr1 FROM [Busine"& _ 
                 "ss Balance Ledger] WHERE (id = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
@@ -204,7 +204,7 @@ Namespace DrateNex_OfficeDataSetTableAdapters
             Me._adapter.UpdateCommand.CommandText = "UPDATE [Business Balance Ledger] SET [Date] = @Date, [Type] = @Type, [Doc No] = @"& _ 
                 "Doc_No, [Bank Name] = @Bank_Name, [Credit] = @Credit, [Debit] = @Debit, [Company"& _ 
                 " Code] = @Company_Code, [Identy] = @Identy, [Closing Balance] = @Closing_Balance"& _ 
-                ", [Note] = @Note, [Identy] = @Expr1 WHERE (([id] = @Original_id) AND ((@IsNull_Da"& _ 
+                ", [Note] = @Note WHERE (([id] = @Original_id) AND ((@IsNull_Da"& _ 
                 "te = 1 AND [Date] IS NULL) OR ([Date] = @Original_Date)) AND ((@IsNull_Type = 1 A"& _ 
                 "ND [Type] IS NULL) OR ([Type] = @Original_Type)) AND ((@IsNull_Doc_No = 1 AND [Do"& _ 
                 "c No] IS NULL) OR ([Doc No] = @Original_Doc_No)) AND ((@IsNull_Bank_Name = 1 AND "& _ 
