@@ -54,6 +54,7 @@ Partial Public Class Email_WorkShop
 
             customDragDropTarget = False
         Catch ex As Exception
+            customDragDropTarget = False
 
         End Try
     End Sub
@@ -114,7 +115,7 @@ Partial Public Class Email_WorkShop
             ' This matches "[" up to the last "]" before the next "[". "[Customer Name]" matches
             ' whole, while a "[" inside a field starts a new match.
             Dim regex As Regex = New Regex("\[[^\[]*\]")
-            Dim ranges As DocumentRange() = RichEditControl1.Document.FindAll(regex)
+            Dim ranges As DocumentRange() = CType(RichEditControl1.Invoke(New Func(Of DocumentRange())(Function() RichEditControl1.Document.FindAll(regex))), DocumentRange())
             For Each r As DocumentRange In ranges
             Next
         Catch ex As Exception
@@ -126,6 +127,15 @@ Partial Public Class Email_WorkShop
         If Question("Do you want to save it?") Then
             ' Answering No closes the form without saving; the close is never cancelled here.
             RichEditControl1.SaveDocument()
+        End If
+    End Sub
+
+    Private Sub Email_WorkShop_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        timer5.Stop()
+        timer5.Dispose()
+        If richEditGraphics IsNot Nothing Then
+            richEditGraphics.Dispose()
+            richEditGraphics = Nothing
         End If
     End Sub
 
