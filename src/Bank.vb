@@ -30,7 +30,7 @@ Public Class Bank
     Private Sub Bank_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.S Then
             SimpleButton4_Click(Nothing, Nothing)
-        ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+        ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
             Close()
         ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
             SimpleButton1_Click(Nothing, Nothing)

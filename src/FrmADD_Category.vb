@@ -16,10 +16,11 @@ Public Class FrmADD_Category
             ' misses the last change.
             Master_CategoryBindingSource.EndEdit()
             Master_CategoryTableAdapter.Update(DrateNex_OfficeDataSet.Master_Category)
-            ' The form closes only if Update succeeds; otherwise it stays open, keeps the edits
-            ' and the error goes only to the log.
+            ' The form closes only if Update succeeds; otherwise it stays open, keeps the edits,
+            ' tells the user the changes were not saved and writes the error to the log.
             Me.Close()
         Catch ex As Exception
+            MessageBox.Show("Changes were not saved." & Environment.NewLine & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "FrmADD_Category SimpleButton4_Click" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -46,7 +47,7 @@ Public Class FrmADD_Category
         Try
             If e.Control AndAlso e.KeyCode = Keys.S Then
                 Call SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
                 Call SimpleButton1_Click(Nothing, Nothing)

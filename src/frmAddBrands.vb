@@ -35,7 +35,7 @@ Public Class frmAddBrands
             ' edits kept.
             Me.Close()
         Catch ex As Exception
-
+            Msg(ex.Message)
         End Try
 
     End Sub
@@ -63,7 +63,7 @@ Public Class frmAddBrands
         Try
             If e.Control = True And e.KeyCode = Keys.S Then
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf (e.Control = True And e.KeyCode = Keys.X) Then
+            ElseIf (e.Control = True And e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing) Then
                 Me.Close()
             ElseIf (e.Control = True And e.KeyCode = Keys.A) Then
                 SimpleButton1_Click(Nothing, Nothing)

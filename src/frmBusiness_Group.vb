@@ -43,7 +43,7 @@ Public Class frmBusiness_Group
             ' KeyPreview makes these shortcuts fire even while the grid has focus.
             If e.Control = True AndAlso e.KeyCode = Keys.S Then
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control = True AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control = True AndAlso e.KeyCode = Keys.A Then
                 SimpleButton1_Click(Nothing, Nothing)

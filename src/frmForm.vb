@@ -30,7 +30,7 @@ Public Class frmForm
             ' changes kept.
             Me.Close()
         Catch ex As Exception
-
+            Msg(ex.Message)
         End Try
     End Sub
 
@@ -41,7 +41,7 @@ Public Class frmForm
         Try
             If e.Control = True AndAlso e.KeyCode = Keys.S Then
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control = True AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control = True AndAlso e.KeyCode = Keys.A Then
                 SimpleButton1_Click(Nothing, Nothing)

@@ -70,7 +70,7 @@ Public Class frmNew_Category_xox
         Try
             If e.Control = True And e.KeyCode = Windows.Forms.Keys.S Then
                 SimpleButton1_Click(Nothing, Nothing)
-            ElseIf e.Control = True And e.KeyCode = Windows.Forms.Keys.X Then
+            ElseIf e.Control = True And e.KeyCode = Windows.Forms.Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control = True And e.KeyCode = Windows.Forms.Keys.A Then
                 SimpleButton2_Click(Nothing, Nothing)

@@ -73,7 +73,7 @@ Public Class frmProductType
         Try
             If e.Control AndAlso e.KeyCode = Keys.B Then
                 SimpleButton1_Click(Nothing, Nothing)
-            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
                 SimpleButton2_Click(Nothing, Nothing)

@@ -29,6 +29,7 @@ Public Class frmTags
             Close()
 
         Catch ex As Exception
+            Msg(ex.Message)
 
         End Try
     End Sub
@@ -38,7 +39,7 @@ Public Class frmTags
             If e.Control AndAlso e.KeyCode = Keys.S Then
                 ' KeyPreview lets the form see these keys before the grid does.
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Close()
             ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
                 SimpleButton1_Click(Nothing, Nothing)

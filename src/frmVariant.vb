@@ -23,6 +23,7 @@ Public Class frmVariant
             Me.Close()
 
         Catch ex As Exception
+            Msg(ex.Message)
 
         End Try
     End Sub
@@ -51,7 +52,7 @@ Public Class frmVariant
 
             If e.Control AndAlso e.KeyCode = Keys.S Then
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control AndAlso e.KeyCode = Keys.X Then
+            ElseIf e.Control AndAlso e.KeyCode = Keys.X AndAlso Not GridView1.IsEditing Then
                 Me.Close()
             ElseIf e.Control AndAlso e.KeyCode = Keys.A Then
                 SimpleButton1_Click(Nothing, Nothing)
