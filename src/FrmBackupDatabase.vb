@@ -40,6 +40,7 @@ Public Class FrmBackupDatabase
             End If
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath() + "\\Setting\\" + "log.txt", Environment.NewLine + "Database Backup Path Set Save" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            DevExpress.XtraEditors.XtraMessageBox.Show("Backup path could not be saved." + Environment.NewLine + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
