@@ -48,6 +48,7 @@ Public Class FrmBusinessAssignPriceList
 
 
         Catch ex As Exception
+            MessageBox.Show("Price List Not Saved: " + ex.Message, "Error", MessageBoxButtons.OK)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + " Business Price List Save" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
 
@@ -55,8 +56,8 @@ Public Class FrmBusinessAssignPriceList
     End Sub
     Public Sub ClearAll()
         Try
-            Me.LookUpEdit1.EditValue = -1
-            Me.LookUpEdit2.EditValue = -1
+            Me.LookUpEdit1.EditValue = Nothing
+            Me.LookUpEdit2.EditValue = Nothing
 
             LookUpEdit1.Focus()
 
@@ -93,6 +94,8 @@ Public Class FrmBusinessAssignPriceList
 
             End If
         Catch ex As Exception
+            Me.DrateNex_OfficeDataSet.Business_PriceList.RejectChanges()
+            MessageBox.Show("Record Not Deleted: " + ex.Message, "Error", MessageBoxButtons.OK)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + " Business Price List DoubleClick " + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
 

@@ -41,6 +41,7 @@ Public Class FrmBusiness_CatAssignPriceList
                 MessageBox.Show("Please Select Category or Price List", "Warring", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
+            MessageBox.Show("Record could not be saved." & Environment.NewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " Business Assing Price List Save" & Environment.NewLine & ex.ToString & (ex.StackTrace).Substring((ex.StackTrace).LastIndexOf("c")))
         End Try
     End Sub

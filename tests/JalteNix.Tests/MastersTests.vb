@@ -529,6 +529,25 @@ Public Class MastersTests
             Assert.Equal("Retail", p.PriceList_CatName)
         End Using
     End Sub
+    <Fact>
+    Public Sub PriceListSavedAgainAfterTheFormClearsAddsNoRow()
+        Dim company = UseCompany()
+        Dim cat As New Master_Category With {.dli = "Retail", .Company_Code = company}
+        Dim customer As New linqBusiness With {.Business_Name = "Mehta", .User_Name = "Mehta", .Company_Code = company, .Role = "Individual", .State = "Gujarat"}
+        Using db As New DataClasses1DataContext
+            db.Master_Categories.InsertOnSubmit(cat)
+            db.linqBusinesses.InsertOnSubmit(customer)
+            db.SubmitChanges()
+        End Using
+        Using f As New FrmBusinessAssignPriceList
+            f.Show()
+            f.LookUpEdit1.EditValue = customer.id
+            f.LookUpEdit2.EditValue = cat.id
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM Business_PriceList WHERE Company_ID = {0}", company))
+    End Sub
     ''' <summary>Opens the list form, adds a row through its edit form and saves (a form that saves on the row's update has no save button).</summary>
     Private Shared Sub AddRow(make As Func(Of Form), add As String, save As String, values As Object())
         Using f = make()
