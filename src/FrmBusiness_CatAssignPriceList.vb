@@ -9,9 +9,9 @@ Public Class FrmBusiness_CatAssignPriceList
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            ' An empty lookup gives Nothing, which converts to 0, so both lookups must hold a
-            ' non-zero id.
-            If Convert.ToInt32(LookUpEdit1.EditValue) <> 0 And Convert.ToInt32(LookUpEdit2.EditValue) <> 0 Then
+            ' An empty lookup gives Nothing, which converts to 0, and Clear sets -1, so both
+            ' lookups must hold a positive id.
+            If Convert.ToInt32(LookUpEdit1.EditValue) > 0 And Convert.ToInt32(LookUpEdit2.EditValue) > 0 Then
                 Dim cls As New DataClasses1DataContext
                 Dim newEntry As New Business_CategoryWisePriceList
                 ' A category is refused if any link for it already exists; only whether a first
@@ -82,6 +82,8 @@ Public Class FrmBusiness_CatAssignPriceList
                 Me.Business_CategoryWisePriceListTableAdapter.Update(Me.DrateNex_OfficeDataSet.Business_CategoryWisePriceList)
             End If
         Catch Ex As Exception
+            Me.DrateNex_OfficeDataSet.Business_CategoryWisePriceList.RejectChanges()
+            MessageBox.Show("Record could not be deleted." & Environment.NewLine & Ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & " Business Assing Price List DoubleClick " & Environment.NewLine & Ex.ToString & (Ex.StackTrace).Substring((Ex.StackTrace).LastIndexOf("c")))
         End Try
     End Sub
