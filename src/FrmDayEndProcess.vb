@@ -45,8 +45,8 @@ Public Class FrmDayEndProcess
                  .Amount = Convert.ToDouble(txtCloseAmount.Text),
                  .Cr_Dr = If(Convert.ToDouble(txtAmount.Text) < Convert.ToDouble(txtCloseAmount.Text), "CR", "DR"),
                  .Closing_Amount = Convert.ToDouble(lblDiffAmt.Text),
-                 .Opening_Amount = Convert.ToDouble(CountUser.Closing_Amount),
-                 .Sift_No = CountUser.Sift_No,
+                 .Opening_Amount = If(CountUser IsNot Nothing, Convert.ToDouble(CountUser.Closing_Amount), Nothing),
+                 .Sift_No = If(CountUser IsNot Nothing, CountUser.Sift_No, Nothing),
                  .Remark = "Day End Process",
                  .Doc_No = "",
                  .Company_Code = _CompanyCode}

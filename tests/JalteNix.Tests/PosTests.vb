@@ -267,6 +267,22 @@ Public Class PosTests
         End Using
     End Sub
     <Fact>
+    Public Sub DayEndOnTheCountersFirstUseStillPostsTheAdjustment()
+        Dim company = MastersTests.UseCompany()
+        Using d As New FrmDayEndProcess(100)
+            d.Show()
+            d.txtPassword.Text = "Admin"
+            d.txtCloseAmount.Text = "90"
+            Press(d, "txtCloseAmount_Leave", Nothing, EventArgs.Empty)
+            d.SimpleButton1.PerformClick()
+        End Using
+        Using db As New DataClasses1DataContext
+            Dim a = db.Tbl_StaffMasters.Single(Function(k) k.Company_Code = company)
+            Assert.Equal("Adjust", a.Type)
+            Assert.Equal(-10.0, CDbl(a.Closing_Amount))
+        End Using
+    End Sub
+    <Fact>
     Public Sub PastBillIsReprintedAndSwitchedFromCashToWallet()
         Dim c As New Counter()
         Dim p = Open(c)
