@@ -62,9 +62,9 @@ Public Class FrmDelete
                     If query IsNot Nothing Then
                         For Each products In query
                             Try
-                                ' Any exception for one inventory row is swallowed by the inner
-                                ' Catch. That row and its ledger lines may stay while the loop
-                                ' moves on, and the success message still appears.
+                                ' Any exception for one inventory row is passed on by the inner
+                                ' Catch to the outer handler, which logs it; rows already removed
+                                ' stay removed and the success message does not appear.
                                 Dim pId = products.Item.Value
                                 ' Ledger lines are matched on item alone, not on company code, and
                                 ' are removed before the inventory row itself.
@@ -78,7 +78,7 @@ Public Class FrmDelete
                                 db.tblInventories.DeleteOnSubmit(products)
                                 db.SubmitChanges()
                             Catch ex As Exception
-
+                                Throw
                             End Try
 
                         Next
@@ -99,8 +99,8 @@ Public Class FrmDelete
                 Using db As New DataClasses1DataContext
                     Dim query = (From i In db.Business_Balances Where i.Company_Code = _CompanyCode Select i)
                     If query IsNot Nothing Then
-                        ' A failing balance row is skipped silently by the inner Catch, and the
-                        ' loop continues with the next row.
+                        ' A failing balance row is passed on by the inner Catch to the outer
+                        ' handler, which logs it and ends the loop without a success message.
                         For Each products In query
                             Try
                                 ' Ledger lines belong to a balance when Identy equals the Business
@@ -113,7 +113,7 @@ Public Class FrmDelete
                                 db.Business_Balances.DeleteOnSubmit(products)
                                 db.SubmitChanges()
                             Catch ex As Exception
-
+                                Throw
                             End Try
 
                         Next
