@@ -19,7 +19,8 @@ Public Class FrmDueAmount
     Private Sub SimpleButton22_Click(sender As Object, e As EventArgs) Handles SimpleButton22.Click
         ' Blank is tested first so the zero comparison never sees empty text. A negative change
         ' means the cash is short.
-        If Me.txtCashAmount.Text = "" OrElse Me.txtCashAmount.Text = 0 OrElse Convert.ToDouble(Me.txtChangeAmount.Text) < 0 Then
+        Dim cashValue As Double
+        If Me.txtCashAmount.Text = "" OrElse Not Double.TryParse(Me.txtCashAmount.Text, cashValue) OrElse cashValue = 0 OrElse Convert.ToDouble(Me.txtChangeAmount.Text) < 0 Then
             Msg("Please Enter Cash Amount...!!!")
             Return
         End If

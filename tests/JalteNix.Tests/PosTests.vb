@@ -160,6 +160,18 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub LettersInTheCashBoxAskForTheCashAgain()
+        Using f As New Form
+            Dim d As New FrmDueAmount(52.5, 0)
+            f.Controls.Add(d)
+            f.Show()
+            d.txtCashAmount.Text = "5O"
+            SalesTests.Answering(DialogResult.OK, Sub() d.SimpleButton22.PerformClick())
+            Assert.Equal(DialogResult.None, f.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EveryPayTypeShowsAndACardOrAccountBillStaysOutOfTheCash()
         Dim c As New Counter()
         Dim p = Open(c)
