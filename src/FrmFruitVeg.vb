@@ -23,7 +23,8 @@ Public Class FrmFruitVeg
             WaitStop()
         Catch ex As Exception
             WaitStop()
-            ' Failures show no message to the user; they are only appended to the log under the
+            XtraMessageBox.Show("Not Update Item Price", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Failures show the error box to the user and are appended to the log under the
             ' Setting folder.
             File.AppendAllText(Application.StartupPath() & "\\Setting\\log.txt", Environment.NewLine & "====== FRUITVEG FRM BTNPRICEOFALLITEM ==== " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -45,6 +46,7 @@ Public Class FrmFruitVeg
             WaitStop()
         Catch ex As Exception
             WaitStop()
+            XtraMessageBox.Show("Some Error Occur", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath() & "\\Setting\\log.txt", Environment.NewLine & "====== FRUITVEG FRM BTNUPDATEALLITEM ==== " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
@@ -64,6 +66,7 @@ Public Class FrmFruitVeg
             WaitStop()
         Catch ex As Exception
             WaitStop()
+            XtraMessageBox.Show("Some Error Occur", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath() & "\\Setting\\log.txt", Environment.NewLine & "====== FRUITVEG FRM BTNUPDATENEWITEMONLY ==== " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
