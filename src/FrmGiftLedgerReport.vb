@@ -36,11 +36,11 @@ Public Class FrmGiftLedgerReport
 
         For Each pgc As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
             If pgc.Name Is Category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Category)
+                Startup.RibbonControl1.PageCategories.Remove(pgc)
                 Startup.RibbonControl1.Pages.Remove(Page)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = Page
         Category.Pages.Add(Page)
         'End Delete  and Create New  Category1
 
@@ -186,6 +186,7 @@ Public Class FrmGiftLedgerReport
         Page.Groups.AddRange({ActionGroup, RefreshFilterGroup, PageGroupExportToExcel, PageGroupView, Group2})
         ' The category is attached last, after the page holds all of its groups.
         Startup.RibbonControl1.PageCategories.Add(Category)
+        Startup.RibbonControl1.SelectedPage = Page
     End Sub
 
     Private Sub ExporttoItem()
