@@ -23,7 +23,7 @@ Public Class FrmImagePermission
             ChkTraning.Checked = False
             txtTraning.Text = ""
             CkhAutoDetected.Checked = False
-            txtAutoDetected.Text = ""
+            txtAutoDetected.Text = "0"
             txtComapny.Text = ""
         Catch ex As Exception
 
