@@ -31,7 +31,7 @@ Public Class FrmLogingFruitVeg
             Dim lapi As New AplUpdate
             Dim outputka As String = ""
 
-            outputka = lapi.GetApi(txturl.Text & "/counterlogin?email=" & txtUserName.Text & "&password=" & txtPassword.Text)
+            outputka = lapi.GetApi(txturl.Text & "/counterlogin?email=" & Uri.EscapeDataString(txtUserName.Text) & "&password=" & Uri.EscapeDataString(txtPassword.Text))
             Dim vv As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(outputka)
             For Each dd As LoginCounter In vv
                 If CBool(dd.Login) Then
@@ -59,6 +59,7 @@ Public Class FrmLogingFruitVeg
 
 
         Catch ex As Exception
+            XtraMessageBox.Show("Fail login: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
