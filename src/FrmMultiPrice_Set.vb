@@ -126,7 +126,7 @@ Public Class FrmMultiPrice_Set
             For Each expnce In expenses999__
                 Dim qqq As DataClasses1DataContext = New DataClasses1DataContext
                 ' If no Master_Category has this id, Category is Nothing. Reading Category.id then
-                ' throws, and the catch only logs it, leaving the grid partly filled.
+                ' throws, and the catch logs and shows it, leaving the grid partly filled.
                 Dim Category As Master_Category = (From i In qqq.Master_Categories Where i.id = Val(G_CID) Order By i.id Descending Select i).FirstOrDefault
                 ' If an item has several prices for this category, only the highest ID is shown
                 ' and later updated.
@@ -148,7 +148,9 @@ Public Class FrmMultiPrice_Set
             Next
 
         Catch ex As Exception
+            SimpleButton1.Enabled = False
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "FrmMultiPrice_Set Load" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
 
     End Sub
@@ -188,9 +190,9 @@ Public Class FrmMultiPrice_Set
                 Else
                     value = 0
                 End If
-                Dim conn As New SqlConnection(con)
+                Using conn As New SqlConnection(con)
                 conn.Open()
-                Dim query As SqlCommand = New SqlCommand("UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice,[Sell Include Tax] =@SellIncludeTax,[Price] =@Price, [Different] = @Different,[Per] =@Per WHERE [ID] = @ID", conn)
+                Using query As SqlCommand = New SqlCommand("UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice,[Sell Include Tax] =@SellIncludeTax,[Price] =@Price, [Different] = @Different,[Per] =@Per WHERE [ID] = @ID", conn)
                 query.Parameters.AddWithValue("@SellingPrice", rr.Item("Selling Price"))
                 query.Parameters.AddWithValue("@SellIncludeTax", value)
                 query.Parameters.AddWithValue("@Price", rr.Item("Price"))
@@ -199,6 +201,8 @@ Public Class FrmMultiPrice_Set
                 query.Parameters.AddWithValue("@ID", Convert.ToInt32(rr.Item("ID").ToString))
                 query.ExecuteNonQuery()
                 conn.Close()
+                End Using
+                End Using
             Next
 
             Dim dtInsert As DataTable = Me.dtDetail.Copy
@@ -224,6 +228,9 @@ Public Class FrmMultiPrice_Set
                 ' Each insert is committed on its own. If a later row fails, earlier rows stay
                 ' saved, the error is logged and shown, and the form stays open.
                 qqq.SubmitChanges()
+                For Each d As DataRow In Me.dtDetail.Select("ID = 0 AND Item_ID = " & rr.Item("Item_ID").ToString)
+                    d.Item("ID") = obj.ID
+                Next
             Next
 
             Me.Close()
