@@ -105,8 +105,11 @@ Partial Public Class FrmNewPurchase_Order
                 GridView1.AddNewRow()
 
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
-                Msg("Fill Data")
+                ' Clearing the item raises this event again; that pass finds it empty and stays quiet.
+                If CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue IsNot Nothing Then
+                    CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue = Nothing
+                    Msg("Fill Data")
+                End If
             End If
 
         Catch ex As Exception
@@ -330,7 +333,7 @@ Partial Public Class FrmNewPurchase_Order
                     TextEdit15.Text = ""
                 End Try
                 Try
-                    If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colSGST)) <> "0" Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100), 2))
                     End If
                 Catch ex As Exception

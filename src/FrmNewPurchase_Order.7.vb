@@ -268,7 +268,6 @@ Partial Public Class FrmNewPurchase_Order
                 End If
             Else
                 ' Reached when validation fails, even for keys other than Enter.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception
