@@ -277,17 +277,16 @@ Partial Public Class FrmNewPurchase_Order
     End Sub
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
         Try
-            ' Any exception in this handler is swallowed, so text that is not a number leaves the
-            ' grid unchanged and the flyout open.
+            ' Any exception in this handler is shown as a message, so text that is not a number
+            ' leaves the grid unchanged and the flyout open.
             If TextEdit15.Text.ToString.Trim <> "" Then
 
 
                 ' For columns other than the two discount columns, only taxes and the total are
                 ' worked out again from the current values.
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then 'HERE WE UNDERSTAND WHICH COLUMN USER IS ACCESING
-                    ' Quantity is rounded to whole units first, so a quantity that rounds to 0
-                    ' skips the update and avoids dividing by zero.
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    ' A zero quantity skips the update and avoids dividing by zero.
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString) 'ASSIGN VALUES TO GRID COLUMN
                         ' The unit rate is taxable value per unit plus the unit discount, so 450
                         ' taxable over 5 units with a discount of 10 gives 100.
@@ -298,7 +297,7 @@ Partial Public Class FrmNewPurchase_Order
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
                         ' When a total discount is entered, the rate is rebuilt as (taxable +
@@ -364,7 +363,7 @@ Partial Public Class FrmNewPurchase_Order
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -27,7 +27,7 @@ Partial Public Class FrmNewPurchase_Order
                 ' the taxes and the total are still recalculated from the existing taxable value.
                 If (GridView1.FocusedColumn.FieldName = "1/Discount") Then
                     'When [1/Discount] Column is Focused and enter 5 in Textbox then [Total Discount] Will be Calculate
-                    If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) = 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) = 0 Then
 
                     Else
                         ' This is the per-unit discount as a percentage of the unit rate. For
@@ -47,21 +47,19 @@ Partial Public Class FrmNewPurchase_Order
                         SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
                     End If
                 ElseIf (GridView1.FocusedColumn.FieldName = "Total Discount") Then
-                    ' Unlike the 1/Discount branch, this check uses CInt, so a fractional quantity
-                    ' is rounded by CInt instead of Math.Round.
-                    If CInt(GetRowValue(GridView1, colQuantity)) = 0 Then
+                    ' As in the 1/Discount branch, only a quantity of exactly zero is skipped.
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) = 0 Then
 
                     Else
                         Dim Discount As Double = 0
                         ' calculate rate into discount
-                        Discount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString)) / 100), 2)
+                        Discount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString)) / 100), 2)
                         SetRowValue(GridView1, colTotalDiscount, Discount.ToString)
                         Dim TaxableValue As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - Discount, 2)
                         SetRowValue(GridView1, colTaxableValues, TaxableValue)
 
                         ' The zero-quantity check above keeps this division from being by zero.
-                        ' CInt rounds, so a quantity of 0.3 is skipped, while 0.6 passes the check
-                        ' and divides by 0.6.
+                        ' A fractional quantity such as 0.3 passes the check and divides by 0.3.
                         Dim One_DiscountTotal As Double = Math.Round(Discount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, col1discount, One_DiscountTotal)
                     End If
@@ -137,7 +135,7 @@ Partial Public Class FrmNewPurchase_Order
                 End Try
 
                 ' The input is cleared and the flyout closed only when no exception reached the
-                ' outer Catch. That Catch swallows the error, so after a failure the flyout stays
+                ' outer Catch. That Catch reports the error, so after a failure the flyout stays
                 ' open.
                 TextEdit13.Text = ""
                 FlyoutPanel3.HideBeakForm(True)
@@ -148,6 +146,7 @@ Partial Public Class FrmNewPurchase_Order
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -160,7 +159,7 @@ Partial Public Class FrmNewPurchase_Order
                 If (GridView1.FocusedColumn.FieldName = "1/Discount") Then
                     'Calculation For Discount  When user Enter Any Value in TextBox From textearif[1/Discount] Column is Focused
                     'Here Discount Will be Calculate
-                    If CInt(GetRowValue(GridView1, colQuantity)) = 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) = 0 Then
 
                     Else
 
@@ -185,7 +184,7 @@ Partial Public Class FrmNewPurchase_Order
                 ElseIf (GridView1.FocusedColumn.FieldName = "Total Discount") Then
                     'Calculation For Discount When User Enter Any Value In TextEdit2 and from Column [Total Discount]
                     'Here For Calculate Total Discount 
-                    If CInt(GetRowValue(GridView1, colQuantity)) = 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) = 0 Then
 
                     Else
                         Dim Discount As Double = 0
@@ -275,6 +274,7 @@ Partial Public Class FrmNewPurchase_Order
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub RepbtnTotalAmt_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles RepbtnTotalAmt.ButtonClick

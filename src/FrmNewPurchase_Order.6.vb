@@ -13,7 +13,7 @@ Partial Public Class FrmNewPurchase_Order
             If Not TextEdit7.Text.ToString().Trim() = "" Then
                 Dim view1 As GridView = DirectCast(GridControl1.FocusedView, GridView)
                 Dim row1 As DataRowView = DirectCast(view1.GetRow(view1.FocusedRowHandle), DataRowView)
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = "0" Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then
 
                 Else
 

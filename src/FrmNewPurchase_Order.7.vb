@@ -32,7 +32,7 @@ Partial Public Class FrmNewPurchase_Order
             ' The bill amount and the rate are both required. The discount box is only ever
             ' cleared here.
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' The panel always prices exactly one unit.
                     SetRowValue(GridView1, colQuantity, "1")
 

@@ -18,9 +18,8 @@ Partial Public Class FrmNewPurchase_Order1
                 ' any other column focused, no discount is written, but the taxes and total below
                 ' are still recomputed.
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    ' Skips a quantity that rounds to zero, since both branches divide by
-                    ' quantity.
-                    If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                    ' Skips a zero quantity, since both branches divide by quantity.
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                         ' Example: taxable 900, quantity 10 and discount 10 give rate 100 and
                         ' total discount 100.
@@ -33,7 +32,7 @@ Partial Public Class FrmNewPurchase_Order1
                         SetRowValue(GridView1, colTotalDiscount, rdt)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
 
@@ -97,7 +96,7 @@ Partial Public Class FrmNewPurchase_Order1
                 End Try
 
                 ' The input is cleared and the pop-up closed only after a full pass. An exception
-                ' outside the inner Try blocks goes to the log and leaves the panel open.
+                ' outside the inner Try blocks is logged and shown, and leaves the panel open.
                 TextEdit15.Text = ""
                 FlyoutPanel3.HideBeakForm(True)
             Else
@@ -105,9 +104,10 @@ Partial Public Class FrmNewPurchase_Order1
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-            ' Appends to log.txt in the Setting folder beside the executable. Nothing is shown to
-            ' the user.
+            ' Appends to log.txt in the Setting folder beside the executable, then shows the error
+            ' to the user.
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1  WindowsUIButtonPanel7.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -119,7 +119,7 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             If TextEdit13.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim rdt As Double = 0
                         ' Example: rate 100, quantity 10 and 5% give a per-unit discount of 5,
                         ' taxable 950 and total discount 50.
@@ -135,8 +135,7 @@ Partial Public Class FrmNewPurchase_Order1
                         SetRowValue(GridView1, colTotalDiscount, rTot)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    ' CInt rounds, so a fractional quantity below one half counts as zero here.
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim rdt As Double = 0
                         ' The discount is taken on the whole line, then split per unit. Example:
                         ' rate 99.99, quantity 3 and 10% give a total of 30.00 (29.997 rounded),
@@ -204,6 +203,7 @@ Partial Public Class FrmNewPurchase_Order1
             End If
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1  WindowsUIButtonPanel5.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             If TextEdit14.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim rdt As Double = 0
                         ' rdt is the value net of the percentage. Example: taxable 1180 at 18%
                         ' gives rdt 1000, a discount of 180. Over quantity 10 that is 18 per unit
@@ -232,7 +232,7 @@ Partial Public Class FrmNewPurchase_Order1
                         SetRowValue(GridView1, col1rate, rTot)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim rdt As Double = 0
                         ' Same split as the per-unit branch: 1180 at 18% over quantity 10 gives a
                         ' total of 180, 18 per unit and a rate of 136.
@@ -298,6 +298,7 @@ Partial Public Class FrmNewPurchase_Order1
             End If
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1  WindowsUIButtonPanel6.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

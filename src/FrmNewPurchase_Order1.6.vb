@@ -37,7 +37,7 @@ Partial Public Class FrmNewPurchase_Order1
 
                 ' A zero quantity skips the whole recalculation, which divides by quantity. The
                 ' panel then stays open with the input kept.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     Dim ncnt As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                     SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                     Dim Taxable_Vaues As Double = 0

@@ -21,9 +21,9 @@ Partial Public Class FrmNewPurchase_Order1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                ' A zero quantity leaves the row untouched. A missing quantity makes CInt throw,
+                ' A zero quantity leaves the row untouched. A missing quantity makes the conversion throw,
                 ' which the outer Catch logs.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = CDbl("0") Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then
 
                 Else
 

@@ -207,6 +207,30 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PercentageOnTheTotalDiscountOfAnOrderLineIsTakenOnTheWholeLine()
+        Dim supplier, item As Integer
+        NewShop(supplier, item)
+        Using a As New Answer(), f As New FrmNewPurchase_Order(Mode.NewRow)
+            f.Show() : SalesTests.Pump()
+            f.TextEdit1.EditValue = "PO-8"
+            f.TextEdit2.EditValue = supplier
+            f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
+            TypeCell(f.GridView1, f.colItem, item)
+            TypeCell(f.GridView1, f.colQuantity, 4.5)
+            f.GridView1.FocusedColumn = f.colTotalDiscount
+            f.TextEdit13.Text = "10"
+            f.WindowsUIButtonPanel5.PerformClick(f.WindowsUIButtonPanel5.Buttons(0))
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
+            Assert.Empty(a.Texts)
+        End Using
+        Using db As New DataClasses1DataContext()
+            Dim order = db.Purchase_Invoice_Orders.Single(Function(i) i.Company_Code = _CompanyCode)
+            Assert.Equal(18.0, CDbl(db.Purchase_Invoice_Order_Lists.Single(Function(l) l.Order_Id = order.id).Total_Discount), 2)
+            Assert.Equal(170.1, CDbl(order.Grand_Total), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExpenseCategoryThenLocalExpenseAndPurchasePayment()
         Dim supplier, item As Integer
         NewShop(supplier, item)
