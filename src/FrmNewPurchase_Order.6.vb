@@ -20,11 +20,11 @@ Partial Public Class FrmNewPurchase_Order
 
                     Dim IRowIndex As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
-                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
                     Dim PrimaryUnitRate11 As Double = 0.0
                     Dim GridTexableTaxValue11 As Double = 0.0
 
                     PrimaryUnitRate11 = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
                     ' Rate is the per-unit discount plus taxable value per unit. With discount 5,
                     ' quantity 10 and taxable 1000: (50 + 1000) / 10 = 105.
                     GridTexableTaxValue11 = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + PrimaryUnitRate11) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
@@ -85,7 +85,7 @@ Partial Public Class FrmNewPurchase_Order
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -99,14 +99,14 @@ Partial Public Class FrmNewPurchase_Order
             If Not TextEdit8.Text.Trim() = "" And Not TextEdit9.Text.Trim() = "" And Not TextEdit8.Text.Trim() = "0" And Not TextEdit9.Text.Trim() = "0" Then
                 ' Gross value before discount, as the new quantity times the current rate.
                 Dim OrgRate88 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
 
                 Dim PrimaryUnitRate11 As Double = 0.0
 
                 ' Unlike the first handler, the taxable value is rounded before the discount is
                 ' derived from it.
                 PrimaryUnitRate11 = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(PrimaryUnitRate11).ToString("F"))
                 ' Per-unit discount. With quantity 10, rate 105 and total 1180 at 18%, the taxable
                 ' value is 1000, the gross is 1050, and the discount is (1050 - 1000) / 10 = 5.
@@ -170,6 +170,7 @@ Partial Public Class FrmNewPurchase_Order
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class

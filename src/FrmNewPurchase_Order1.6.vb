@@ -39,12 +39,12 @@ Partial Public Class FrmNewPurchase_Order1
                 ' panel then stays open with the input kept.
                 If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     Dim ncnt As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
-                    SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                     Dim Taxable_Vaues As Double = 0
                     Dim Rate As Double = 0
                     ' Backs the tax out of the entered gross total using the sum of all four
                     ' rates, e.g. 1180 with CGST 9 and SGST 9 gives 1180 / 1.18 = 1000.
                     Taxable_Vaues = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                     ' The per-unit rate is rebuilt as per-unit discount plus taxable value per
                     ' unit, e.g. discount 5, quantity 10, taxable 1000 gives (50 + 1000) / 10 =
                     ' 105.
@@ -117,6 +117,7 @@ Partial Public Class FrmNewPurchase_Order1
             End If
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "NewPurchase_Order1  WindowsUIButtonPanel3.Click" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -131,10 +132,10 @@ Partial Public Class FrmNewPurchase_Order1
             ' exact text "0" is rejected.
             If (TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "") And (TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0") Then
                 Dim oldAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, Me.colQuantity, TextEdit9.Text.ToString)
-                SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 Dim Taxable_Vaues As Double = 0
                 Taxable_Vaues = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))), 2)
+                SetRowValue(GridView1, Me.colQuantity, TextEdit9.Text.ToString)
+                SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Taxable_Vaues).ToString("F"))
                 ' The per-unit discount absorbs the gap between the old and new pre-tax amounts,
                 ' e.g. quantity 10 at rate 105 gives 1050; 1180 at 18% gives 1000; (1050 - 1000) /
@@ -211,6 +212,7 @@ Partial Public Class FrmNewPurchase_Order1
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
