@@ -131,7 +131,8 @@ Partial Public Class FrmNewPurchase_Order
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
-
+            GridView1.CancelUpdateCurrentRow()
+            MessageBox.Show("Please Enter a valid value.")
         End Try
     End Sub
 

@@ -127,9 +127,11 @@ Partial Public Class FrmNewPurchase_Order1
 
             End If
         Catch ex As Exception
-            ' Errors are appended to Setting\log.txt under the startup folder and not shown to the
-            ' user.
+            ' Errors are appended to Setting\log.txt under the startup folder, the row's changes
+            ' are cancelled and the user is told.
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "NewPurchase_Order1  WindowsUIButtonPanel2.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            GridView1.CancelUpdateCurrentRow()
+            MessageBox.Show("Please Enter a valid value.")
 
         End Try
     End Sub
