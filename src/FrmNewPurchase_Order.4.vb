@@ -5,6 +5,8 @@ Imports Purchase_Transactionbonrix
 Partial Public Class FrmNewPurchase_Order
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
+    Private deletingNoItemRows As Boolean
+
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         Try
             If DxValidationProvider1.Validate Then
@@ -122,11 +124,18 @@ Partial Public Class FrmNewPurchase_Order
 
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         'we are Deleting the empty dummy rows here
-        For RowIndex = 0 To GridView1.RowCount - 1
-            If GridView1.GetRowCellDisplayText(RowIndex, colItem) = "No Item" Then
-                GridView1.DeleteRow(RowIndex)
-            End If
-        Next
+        If Not deletingNoItemRows Then
+            deletingNoItemRows = True
+            Try
+                For RowIndex = GridView1.RowCount - 1 To 0 Step -1
+                    If GridView1.GetRowCellDisplayText(RowIndex, colItem) = "No Item" Then
+                        GridView1.DeleteRow(RowIndex)
+                    End If
+                Next
+            Finally
+                deletingNoItemRows = False
+            End Try
+        End If
         'we are doing format of Date collum day and number in grid
         'we are doing format of Double collum and import devexpress summary
         For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns

@@ -3,6 +3,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class FrmNewPurchase_Order1
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
+    Private deletingNoItemRows As Boolean
+
     Private Sub GridView1_BeforeLeaveRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs) Handles GridView1.BeforeLeaveRow
         Try
 
@@ -149,9 +151,11 @@ Partial Public Class FrmNewPurchase_Order1
 
                 GridView1.AddNewRow()
             Else
-
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
-                Msg("Fill Data")
+                ' Clearing the item raises this event again; that pass finds it empty and stays quiet.
+                If sender.EditValue IsNot Nothing Then
+                    sender.EditValue = Nothing
+                    Msg("Fill Data")
+                End If
             End If
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "NewPurchase_Order1 RepositoryItemSearchLookUpEdit1.EditValueChanged" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -160,12 +164,19 @@ Partial Public Class FrmNewPurchase_Order1
     End Sub
 
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For i = 0 To GridView1.RowCount - 1 Step 1
-            ' Rows whose item displays "No Item" are removed whenever the row count changes.
-            If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
-                GridView1.DeleteRow(i)
-            End If
-        Next
+        If Not deletingNoItemRows Then
+            deletingNoItemRows = True
+            Try
+                For i = GridView1.RowCount - 1 To 0 Step -1
+                    ' Rows whose item displays "No Item" are removed whenever the row count changes.
+                    If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
+                        GridView1.DeleteRow(i)
+                    End If
+                Next
+            Finally
+                deletingNoItemRows = False
+            End Try
+        End If
 
         ' Formats are reapplied on every row-count change. Every Double column also gets a Sum
         ' footer in the n2 format.

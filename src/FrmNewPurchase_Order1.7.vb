@@ -251,7 +251,6 @@ Partial Public Class FrmNewPurchase_Order1
                 End If
             Else
                 ' This runs for any key press while validation fails, not only for Enter.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception
