@@ -71,7 +71,7 @@ Partial Public Class FrmNewPurchase_Order1
                 End Try
 
                 Try
-                    If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                    If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
 
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                     End If
