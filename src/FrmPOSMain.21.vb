@@ -99,10 +99,12 @@ Partial Public Class frmPOSMain
                                             ' Leaving the weight box empty cancels the tap, and
                                             ' the line stays as it was.
                                             If frm.txtKg.Text.ToString = "" Then
+                                                Flyout.Dispose()
                                                 Return
                                             End If
 
                                             weight = Convert.ToDouble(frm.txtKg.Text)
+                                            Flyout.Dispose()
                                         Else
                                             Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
 
@@ -120,9 +122,11 @@ Partial Public Class frmPOSMain
                                             totalQty = totalQty + frm.ComboBoxEdit2.Text
 
                                             If frm.TextEdit1.Text.ToString = "" Then
+                                                Flyout.Dispose()
                                                 Return
                                             End If
                                             weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                            Flyout.Dispose()
                                         End If
 
                                         GridView5.SetRowCellValue(i, colQuantity, weight)
@@ -147,10 +151,12 @@ Partial Public Class frmPOSMain
                                         Flyout.ShowDialog()
 
                                         If frm.txtKg.Text.ToString = "" Then
+                                            Flyout.Dispose()
                                             Return
                                         End If
 
                                         weight = Convert.ToDouble(frm.txtKg.Text)
+                                        Flyout.Dispose()
                                     Else
 
                                         Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
@@ -169,9 +175,11 @@ Partial Public Class frmPOSMain
                                         totalQty = totalQty + frm.ComboBoxEdit2.Text
 
                                         If frm.TextEdit1.Text.ToString = "" Then
+                                            Flyout.Dispose()
                                             Return
                                         End If
                                         weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                        Flyout.Dispose()
                                     End If
 
                                     GridView5.SetRowCellValue(i, colQuantity, weight)
@@ -269,10 +277,12 @@ Partial Public Class frmPOSMain
                                     Flyout.ShowDialog()
 
                                     If frm.txtKg.Text.ToString = "" Then
+                                        Flyout.Dispose()
                                         Return
                                     End If
 
                                     weight = Convert.ToDouble(frm.txtKg.Text)
+                                    Flyout.Dispose()
                                 Else
 
                                     Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
@@ -291,10 +301,12 @@ Partial Public Class frmPOSMain
                                     totalQty = totalQty + frm.ComboBoxEdit2.Text
 
                                     If frm.TextEdit1.Text.ToString = "" Then
+                                        Flyout.Dispose()
                                         Return
                                     End If
 
                                     weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                    Flyout.Dispose()
 
                                 End If
                             End If
@@ -309,10 +321,12 @@ Partial Public Class frmPOSMain
                                 Flyout.ShowDialog()
 
                                 If frm.txtKg.Text.ToString = "" Then
+                                    Flyout.Dispose()
                                     Return
                                 End If
 
                                 weight = Convert.ToDouble(frm.txtKg.Text)
+                                Flyout.Dispose()
                             Else
                                 Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
 
@@ -330,13 +344,15 @@ Partial Public Class frmPOSMain
                                 totalQty = totalQty + frm.ComboBoxEdit2.Text
 
                                 If frm.TextEdit1.Text.ToString = "" Then
+                                    Flyout.Dispose()
                                     Return
                                 End If
                                 weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                Flyout.Dispose()
                             End If
                         End If
                     Catch ex1 As Exception
-
+                        Return
                     End Try
 
                 End Try
@@ -361,7 +377,7 @@ Partial Public Class frmPOSMain
             Try
                 ' A missing or unreadable expiry value skips this warning. An expired item is only
                 ' warned about and is still added.
-                If Now >= Convert.ToDateTime(colType, GetRowValue(Me.TileView4, Me.TileViewColumn56)) Then
+                If Now >= Convert.ToDateTime(GetRowValue(Me.TileView4, Me.TileViewColumn56)) Then
                     Msg("W:Keep in mind that item date has been expired!")
                 End If
             Catch ex As Exception
@@ -409,7 +425,7 @@ Partial Public Class frmPOSMain
             End If
 
             ' A true TileViewColumn70 asks for the price, prefilled with the tile or category
-            ' price. The entered text becomes the price for this line.
+            ' price. The entered text, when it is a number, becomes the price for this line.
             If GetRowValue(Me.TileView4, Me.TileViewColumn70) Then
 
                 Dim frm As New ItemQuantity
@@ -418,7 +434,11 @@ Partial Public Class frmPOSMain
                 Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                 Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                 Flyout.ShowDialog()
-                priceforclick = frm.TextEdit1.Text
+                Dim enteredPrice As Double
+                If Double.TryParse(frm.TextEdit1.Text, enteredPrice) Then
+                    priceforclick = enteredPrice
+                End If
+                Flyout.Dispose()
             End If
 
             ' Both rate columns start from the same price, entered or looked up, before any tax

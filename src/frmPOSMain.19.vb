@@ -136,10 +136,8 @@ Partial Public Class frmPOSMain
                 Dim form As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
                 form.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
                 form.ShowDialog()
-                ' Whatever is left in the box becomes the price. Text that is not a number throws
-                ' here; the outer handler logs it and the remaining columns of the new row stay
-                ' unset.
-                price = frm.TextEdit1.Text
+                ' A number left in the box becomes the price; other text keeps the prefilled price.
+                If IsNumeric(frm.TextEdit1.Text) Then price = frm.TextEdit1.Text
             End If
 
             ' Both of these columns keep the price as entered, before any tax is taken out.

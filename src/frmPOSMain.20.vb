@@ -327,7 +327,7 @@ Partial Public Class frmPOSMain
 
                         End If
                     Catch exp1 As Exception
-
+                        Exit Sub
                     End Try
                 End Try
 
@@ -392,7 +392,7 @@ Partial Public Class frmPOSMain
                 End If
 
             End If
-            ' The cashier may overwrite the rate. The entered text replaces sprice before both the
+            ' The cashier may overwrite the rate. An entered number replaces sprice before both the
             ' without-GST rates and the tax split below.
             If GetRowValue(TileView1, colRateEditable) Then
                 Dim fr As New ItemQuantity
@@ -401,7 +401,7 @@ Partial Public Class frmPOSMain
                 Dim fd As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fr)
                 fd.Properties.Style = FlyoutStyle.Popup
                 fd.ShowDialog()
-                sprice = fr.TextEdit1.Text
+                If IsNumeric(fr.TextEdit1.Text) Then sprice = fr.TextEdit1.Text
             End If
 
 

@@ -312,7 +312,7 @@ Partial Public Class frmPOSMain
 
                         End If
                     Catch pp As Exception
-
+                        Exit Sub
                     End Try
 
                 End Try
@@ -330,7 +330,7 @@ Partial Public Class frmPOSMain
             Try
                 ' The expiry date is only used for a warning. If it cannot be read, the error is
                 ' ignored and the item is still added.
-                If Now >= Convert.ToDateTime(colType, GetRowValue(TileView3, TileViewColumn20)) Then Msg("W:Keep in mind that item date has been expired!")
+                If Now >= Convert.ToDateTime(GetRowValue(TileView3, TileViewColumn20)) Then Msg("W:Keep in mind that item date has been expired!")
             Catch oo As Exception
             End Try
 
@@ -368,7 +368,7 @@ Partial Public Class frmPOSMain
 
 
             ' Tiles flagged in TileViewColumn34 ask for the price at sale, with ppt prefilled.
-            ' Whatever is entered replaces ppt.
+            ' A number entered replaces ppt.
             If GetRowValue(TileView3, TileViewColumn34) Then
                 Dim frm As New ItemQuantity()
                 frm.TextEdit1.Text = ppt
@@ -376,7 +376,7 @@ Partial Public Class frmPOSMain
                 Dim dlg As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                 dlg.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                 dlg.ShowDialog()
-                ppt = frm.TextEdit1.Text
+                If IsNumeric(frm.TextEdit1.Text) Then ppt = frm.TextEdit1.Text
             End If
             ' The rate before tax is stored in both columns so that both start from the same
             ' value.

@@ -201,8 +201,8 @@ Partial Public Class frmPOSMain
             Else
                 rate = GetRowValue(TileView5, TileViewColumn86)
             End If
-            ' For a new weighed item, abc stays 0 when manual entry fails. When strarr already
-            ' carries a typed quantity, abc is not used.
+            ' For a new weighed item, a failed manual entry ends the tap without a new line. When
+            ' strarr already carries a typed quantity, abc is not used.
             If GetRowValue(TileView5, TileViewColumn107) Then
                 Try
                     Dim t As Double = serialtohere()
@@ -267,7 +267,7 @@ Partial Public Class frmPOSMain
                             End If
                         End If
                     Catch ex1 As Exception
-
+                        Exit Sub
                     End Try
                 End Try
             End If
@@ -285,7 +285,7 @@ Partial Public Class frmPOSMain
             Try
                 ' The expiry check is a warning only, and the line is still added. A missing or
                 ' unreadable date is ignored.
-                If Now >= Convert.ToDateTime(colType, GetRowValue(TileView5, TileViewColumn92)) Then
+                If Now >= Convert.ToDateTime(GetRowValue(TileView5, TileViewColumn92)) Then
                     Msg("W:Keep in mind that item date has been expired!")
                 End If
             Catch ex As Exception
@@ -318,7 +318,7 @@ Partial Public Class frmPOSMain
                 End If
             End If
             ' When TileViewColumn106 is set, the cashier can edit the price, starting from the
-            ' list or tile rate. The entered value replaces rate for both the pre-tax columns and
+            ' list or tile rate. An entered number replaces rate for both the pre-tax columns and
             ' the tax calculation.
             If GetRowValue(TileView5, TileViewColumn106) Then
                 Dim i As New ItemQuantity
@@ -328,7 +328,7 @@ Partial Public Class frmPOSMain
                 f.Properties.Style = FlyoutStyle.MessageBox
 
                 f.ShowDialog()
-                rate = i.TextEdit1.Text
+                If IsNumeric(i.TextEdit1.Text) Then rate = i.TextEdit1.Text
             End If
             ' Both pre-tax rate columns start from the same value.
             SetRowValue(GridView5, colWithoutGSTRate, rate)

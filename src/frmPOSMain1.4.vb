@@ -205,7 +205,7 @@ Partial Public Class frmPOSMain1
 
             End If
         End If
-        ' For rate-editable items the price typed by the cashier replaces the looked-up price.
+        ' For rate-editable items a price typed by the cashier replaces the looked-up price.
         If GetRowValue(TileView1, colRateEditable) = True Then
             Dim ff As New ItemQuantity
             ff.TextEdit1.Text = costt
@@ -214,7 +214,7 @@ Partial Public Class frmPOSMain1
             Flyout.Properties.Style = FlyoutStyle.Popup
 
             Flyout.ShowDialog()
-            costt = ff.TextEdit1.Text
+            If IsNumeric(ff.TextEdit1.Text) Then costt = ff.TextEdit1.Text
         End If
         ' Both rate columns keep the price as entered, including tax if the tile price includes
         ' it.

@@ -123,7 +123,7 @@ Partial Public Class frmPOSMain1
         Try
             ' An expired item only produces a warning and is still added. A date that cannot be
             ' read is ignored.
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView4, TileViewColumn56)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView4, TileViewColumn56)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception
@@ -160,7 +160,7 @@ Partial Public Class frmPOSMain1
         End If
 
         ' For items priced at sale, the prompt opens with the current price, and whatever is
-        ' entered replaces it.
+        ' entered replaces it when it is a number.
         If GetRowValue(TileView4, TileViewColumn70) Then
             Dim fd As New ItemQuantity
             fd.TextEdit1.Text = d
@@ -169,7 +169,7 @@ Partial Public Class frmPOSMain1
             Dim form = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fd)
             form.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
             form.ShowDialog()
-            d = fd.TextEdit1.Text
+            If IsNumeric(fd.TextEdit1.Text) Then d = fd.TextEdit1.Text
         End If
 
         ' The price as entered is kept before any tax is taken out.

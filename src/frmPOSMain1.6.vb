@@ -115,7 +115,7 @@ Partial Public Class frmPOSMain1
         ' A measure of "0" is stored as empty text.
         GridView5.SetFocusedRowCellValue(colmesure, IIf(GetRowValue(TileView3, TileViewColumn16).ToString = "0", "", GetRowValue(TileView3, TileViewColumn16)))
         Try
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView3, TileViewColumn20)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView3, TileViewColumn20)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception
@@ -153,7 +153,7 @@ Partial Public Class frmPOSMain1
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
         End If
 
-        ' Price-asking items open a dialog prefilled with the list or tile price. The typed value
+        ' Price-asking items open a dialog prefilled with the list or tile price. A typed number
         ' becomes the price used for all rate columns below.
         If GetRowValue(TileView3, TileViewColumn34) Then
             Dim i As New ItemQuantity
@@ -162,7 +162,7 @@ Partial Public Class frmPOSMain1
             Dim ii As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, i)
             ii.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
             ii.ShowDialog()
-            item_price_kiit = CDbl(i.TextEdit1.Text)
+            If IsNumeric(i.TextEdit1.Text) Then item_price_kiit = CDbl(i.TextEdit1.Text)
         End If
 
         ' Both without-tax columns keep the price as entered, whatever tax handling follows.

@@ -110,7 +110,7 @@ Partial Public Class frmPOSMain1
         ' A measure of "0" is stored as an empty string on new rows.
         GridView5.SetFocusedRowCellValue(colmesure, IIf(GetRowValue(TileView5, TileViewColumn88).ToString = "0", "", GetRowValue(TileView5, TileViewColumn88)))
         Try
-            If Now >= Convert.ToDateTime(colType, GetRowValue(TileView5, TileViewColumn92)) Then
+            If Now >= Convert.ToDateTime(GetRowValue(TileView5, TileViewColumn92)) Then
                 Msg("W:Keep in mind that item date has been expired!")
             End If
         Catch ex As Exception
@@ -144,7 +144,7 @@ Partial Public Class frmPOSMain1
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
         End If
         ' TileViewColumn106 marks an item priced at the counter. The prompt is pre-filled with the
-        ' rate worked out so far, and the entered value replaces it.
+        ' rate worked out so far, and an entered number replaces it.
         If GetRowValue(TileView5, TileViewColumn106) Then
             Dim frm As New ItemQuantity
             frm.TextEdit1.Text = rate
@@ -152,7 +152,7 @@ Partial Public Class frmPOSMain1
             Dim dialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
             dialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
             dialog.ShowDialog()
-            rate = frm.TextEdit1.Text
+            If IsNumeric(frm.TextEdit1.Text) Then rate = frm.TextEdit1.Text
         End If
         SetRowValue(GridView5, colWithoutGSTRate, rate)
         SetRowValue(GridView5, colWithoutGSTRate_New, rate)

@@ -133,6 +133,29 @@ Public Class PosTests
             Assert.Equal(500.0, CDbl(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = c.Customer).OrderByDescending(Function(l) l.id).First().Closing_Balance), 2)
         End Using
     End Sub
+
+    ''' <summary>An item whose rate is asked at the counter, tapped on the item tiles: the cashier clears the price box and closes it, so the item's own price stays.</summary>
+    <Fact>
+    Public Sub ClosingAnEmptyPriceBoxKeepsTheItemPrice()
+        Dim c As New Counter()
+        Dim tea As Integer
+        Using db As New DataClasses1DataContext
+            tea = db.linqItems.Single(Function(i) i.SKU_Barcode = "T" & c.Code).id
+            db.ExecuteCommand("update Item set RateEditable = 1 where id = {0}", tea)
+        End Using
+        Dim p = Open(c)
+        For h = 0 To p.TileView4.DataRowCount - 1
+            If CInt(p.TileView4.GetRowCellValue(h, "id")) = tea Then p.TileView4.FocusedRowHandle = h
+        Next
+        Answer(Of ItemQuantity)(Sub(q)
+                                    q.TextEdit1.Text = ""
+                                    q.ParentForm.Close()
+                                End Sub, Sub() Press(p, "TileView4_ItemClick", Nothing, Nothing))
+        Assert.Equal(1, p.GridView5.DataRowCount)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Assert.Equal(52.5, CDbl(LastSale(c).Grand_Total), 2)
+    End Sub
     <Fact>
     Public Sub SplitPaymentIsStoredPerTypeAndTheChangeIsShown()
         Dim c As New Counter()
