@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net.Mail
 Imports System.Net
+Imports System.Threading
 Imports System.Runtime.InteropServices
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
@@ -103,10 +104,15 @@ Public Class FrmPosClosingSms
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
 
         'map sql and data table
-        Using mysqlDataAdapter As SqlDataAdapter = New SqlDataAdapter(cmd)
-            ' dt is a form field, so these rows add to any left in it.
-            mysqlDataAdapter.Fill(dt)
-        End Using
+        Try
+            Using mysqlDataAdapter As SqlDataAdapter = New SqlDataAdapter(cmd)
+                ' dt is a form field, so these rows add to any left in it.
+                mysqlDataAdapter.Fill(dt)
+            End Using
+        Finally
+            cmd.Dispose()
+            con.Dispose()
+        End Try
 
         Dim tot As String = ""
         Dim InvoiceDate As Date = Now.Date.ToString("yyyy-MM-dd")
@@ -115,7 +121,7 @@ Public Class FrmPosClosingSms
         Dim TotInvoice As Double = 0
 
         ' With no rows, CounterCash stays 0.
-        If dt.Rows.Count > 0 Then
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("CounterCash")) Then
             CounterCash = dt.Rows(0)("CounterCash").ToString
         End If
         tot = "Counter Cash = " & CounterCash.ToString & vbCrLf
@@ -125,12 +131,12 @@ Public Class FrmPosClosingSms
             tot = tot & rr3("Paytype") & " = " & rr3("Amount") & "/- " & vbCrLf
             InvoiceDate = rr3("Invoice Date").ToString
             Countinvoice = rr3("CountInvoice").ToString
-            CounterCash = rr3("CounterCash").ToString
+            If Not IsDBNull(rr3("CounterCash")) Then CounterCash = rr3("CounterCash").ToString
             TotInvoice = rr3("totinvoice").ToString
         Next
         ' Sums the per-type lines, for example CASH 1200 + CARD 800 gives Grand Tot 2000. Tot Amt
         ' is the rounded Grand Total from the query.
-        Dim Tot2 As Double = Convert.ToDouble(dt.Compute("SUM(Amount)", ""))
+        Dim Tot2 As Double = If(IsDBNull(dt.Compute("SUM(Amount)", "")), 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")))
         tot = tot & "Grand Tot = " & Tot2 & vbCrLf & "Tot Invoice = " & Countinvoice & vbCrLf & "Tot Amt =" & TotInvoice
 
         Replace("Paytype", IIf(tot.ToString() <> "0", tot, "[" + "Paytype".ToString() + " Empty]"))
@@ -150,7 +156,13 @@ Public Class FrmPosClosingSms
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Runs off the UI thread so the marquee keeps moving during the query and the send.
-        Task.Run(Sub() Senditnow(publicmode))
+        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
 
@@ -202,15 +214,19 @@ Public Class FrmPosClosingSms
             objWebRequest.PreAuthenticate = True
             objWebRequest.KeepAlive = False
 
-            Dim objStream As Stream
-            objStream = DirectCast(objWebRequest.GetResponse(), HttpWebResponse).GetResponseStream()
+            Using objResponse As HttpWebResponse = DirectCast(objWebRequest.GetResponse(), HttpWebResponse)
+                Dim objStream As Stream
+                objStream = objResponse.GetResponseStream()
 
-            Dim objStreamReader As StreamReader
-            objStreamReader = New StreamReader(objStream)
+                Dim objStreamReader As StreamReader
+                objStreamReader = New StreamReader(objStream)
 
-            response = objStreamReader.ReadToEnd()
+                Using objStreamReader
+                    response = objStreamReader.ReadToEnd()
 
-            objStreamReader.Close()
+                    objStreamReader.Close()
+                End Using
+            End Using
         Catch ex As Exception
             response = ex.Message
         End Try
@@ -224,7 +240,7 @@ Public Class FrmPosClosingSms
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Alter Email address not available.")
             Exit Sub
         End If

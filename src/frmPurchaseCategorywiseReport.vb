@@ -160,7 +160,7 @@ Public Class frmPurchaseCategorywiseReport
         End If
         ' The recipient comes from the first grid row of the designer data source, and "0" marks a
         ' missing address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
         End If

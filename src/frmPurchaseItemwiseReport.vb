@@ -127,7 +127,7 @@ Public Class frmPurchaseItemwiseReport
         End If
 
         ' A value of "0" in Alert_Email means the business has no address, so nothing is sent.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
 

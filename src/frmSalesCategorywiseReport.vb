@@ -166,7 +166,7 @@ Public Class frmSalesCategorywiseReport
         End If
         ' A value of "0" means no alert address. In that case nothing is sent and DialogResult is
         ' left unchanged.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
 

@@ -218,7 +218,7 @@ Public Class frmSalesDatewiseReport
 
         ' "0" stands for no stored business email address. This exit and the network exit leave
         ' DialogResult unset.
-        If GetRowValue(GridView1, colAlert_Email).ToString() = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString() = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
         End If

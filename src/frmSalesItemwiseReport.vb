@@ -130,7 +130,7 @@ Public Class frmSalesItemwiseReport
             Exit Sub
         End If
         ' A value of "0" means the company has no alert address, so nothing is sent.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
 
             Msg("Business Email address not available.")
         Else

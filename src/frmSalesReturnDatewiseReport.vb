@@ -183,7 +183,7 @@ Public Class frmSalesReturnDatewiseReport
 
 
         ' A stored Alert_Email of "0" is treated as no address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
         End If

@@ -158,7 +158,7 @@ Public Class frmSalesReturnItemwiseReport
             Msg("Internet not connected, Try after connect internet")
             Exit Sub
         End If
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
             Msg("Business Email address not available.")
             Exit Sub
         End If
