@@ -96,12 +96,16 @@ Public Class FrmPosCurrentSms
 
 
         cn.Open()
-        cmd = New SqlCommand(Qry, cn)
-        cmd.Parameters.AddWithValue("@InvoiceDate", Now.Date.ToString("yyyy-MM-dd"))
-        cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-        Using dataAdapter As New SqlDataAdapter(cmd)
-            dataAdapter.Fill(dt)
-        End Using
+        Try
+            cmd = New SqlCommand(Qry, cn)
+            cmd.Parameters.AddWithValue("@InvoiceDate", Now.Date.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            Using dataAdapter As New SqlDataAdapter(cmd)
+                dataAdapter.Fill(dt)
+            End Using
+        Finally
+            cn.Close()
+        End Try
 
 
         Dim description As String = ""
@@ -112,7 +116,7 @@ Public Class FrmPosCurrentSms
         Dim CounterCash As Double = 0
         Dim totinvoicecash As Double = 0
         ' With no rows, CounterCash stays 0; every row carries the same value.
-        If dt.Rows.Count > 0 Then
+        If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("CounterCash")) Then
             CounterCash = dt.Rows(0)("CounterCash").ToString
         End If
         description = "Counter Cash = " & CounterCash.ToString & vbCrLf
@@ -123,13 +127,14 @@ Public Class FrmPosCurrentSms
             description = description & dr("Paytype") & " = " & dr("Amount") & "/- " & vbCrLf
             invoicede = dr("Invoice Date").ToString
             totinvoice = dr("CountInvoice").ToString
-            CounterCash = dr("CounterCash").ToString
+            If Not IsDBNull(dr("CounterCash")) Then CounterCash = dr("CounterCash").ToString
             totinvoicecash = dr("totinvoice").ToString
         Next
 
         ' Grand Total sums the pay-type amounts without LAY OFF, so it can differ from Tot Amt,
         ' the summed invoice Grand Total; in the example it is 2000.
-        TotalAmt = Convert.ToDouble(dt.Compute("SUM(Amount)", ""))
+        Dim sumAmount As Object = dt.Compute("SUM(Amount)", "")
+        If Not IsDBNull(sumAmount) Then TotalAmt = Convert.ToDouble(sumAmount)
         description = description & "Grand Total =  " & TotalAmt & vbCrLf & "Tot Invoice = " & totinvoice & vbCrLf & "Tot Amt =" & totinvoicecash
 
         ' The whole multi-line summary goes in place of the single [Paytype] tag.
@@ -145,7 +150,7 @@ Public Class FrmPosCurrentSms
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
 
     End Sub
@@ -168,7 +173,12 @@ Public Class FrmPosCurrentSms
         ' query and send, and Senditnow closes the form when it finishes.
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(Sub(t)
+                                           If t.IsFaulted AndAlso Not IsDisposed Then
+                                               ErrorMessage(t.Exception.GetBaseException())
+                                               Me.Close()
+                                           End If
+                                       End Sub, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
 #Region "SMS Send"
@@ -179,7 +189,7 @@ Public Class FrmPosCurrentSms
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colAlter_SMS).ToString = "" Then
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS))).ToString = "" Then
             Msg("Alter Mobile Number not available")
             Exit Sub
         End If
@@ -187,7 +197,7 @@ Public Class FrmPosCurrentSms
         Try
             ' Alter_SMS may list several numbers separated by commas; each loses parentheses and
             ' hyphens, so "(12)345-678" is sent as "12345678".
-            Dim strArray() As String = CStr(GetRowValue(GridView1, colAlter_SMS)).Split(",")
+            Dim strArray() As String = CStr(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS)))).Split(",")
             For Each SingleStr In strArray
                 ' The message is the plain text of the filled template.
                 MakeWebRequest(SingleStr.ToString().Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, _SMSAPI)
@@ -212,16 +222,18 @@ Public Class FrmPosCurrentSms
             req.PreAuthenticate = True
             req.KeepAlive = False
 
-            Dim res As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
-            Dim stream As Stream = res.GetResponseStream()
-            Dim sr As StreamReader = New StreamReader(stream)
+            Using res As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
+                Dim stream As Stream = res.GetResponseStream()
+                Using sr As StreamReader = New StreamReader(stream)
 
-            Dim msgstaus As String = sr.ReadToEnd()
-            sr.Close()
+                    Dim msgstaus As String = sr.ReadToEnd()
+                    sr.Close()
 
 
 
-            Return msgstaus
+                    Return msgstaus
+                End Using
+            End Using
         Catch ex As Exception
             ' Failures come back as the exception text, so the caller's Catch never sees request
             ' errors.
@@ -237,8 +249,8 @@ Public Class FrmPosCurrentSms
             Exit Sub
         End If
 
-        ' An Alert_Email value of "0" counts as no address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" Then
+        ' An Alert_Email value of "0" or an empty one counts as no address.
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
             Msg("Alter Email address not available.")
             Exit Sub
         End If
@@ -246,33 +258,35 @@ Public Class FrmPosCurrentSms
 
         Try
             Dim _fromAddress As New MailAddress(_From, _EmailDisplayName)
-            Dim _to As New MailAddress(GetRowValue(GridView1, colAlert_Email), GetRowValue(GridView1, colCompanyName))
-            Dim _message As New MailMessage(_fromAddress, _to)
-            If _SendInvoiceCopyToMe = True Then
-                _message.To.Add("sales@mailhost.example")
-            End If
-            _message.Subject = "Current Balance: " + _CompayName
+            Dim _to As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colCompanyName))))
+            Using _message As New MailMessage(_fromAddress, _to)
+                If _SendInvoiceCopyToMe = True Then
+                    _message.To.Add("sales@mailhost.example")
+                End If
+                _message.Subject = "Current Balance: " + _CompayName
 
-            'Add HTML message
-            Dim exporter As New RichEditMailMessageExporter(richcontrol, _message)
-            exporter.Export()
+                'Add HTML message
+                Dim exporter As New RichEditMailMessageExporter(richcontrol, _message)
+                exporter.Export()
 
-            Dim _smtp As New SmtpClient(_EmailHost)
-            ' Port 587 with EnableSsl uses STARTTLS submission.
-            _smtp.Port = 587
+                Using _smtp As New SmtpClient(_EmailHost)
+                    ' Port 587 with EnableSsl uses STARTTLS submission.
+                    _smtp.Port = 587
 
-            Dim passwordDecrypt As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
+                    Dim passwordDecrypt As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
 
-            _smtp.Credentials = New System.Net.NetworkCredential(_From, passwordDecrypt)
-            _smtp.EnableSsl = True
+                    _smtp.Credentials = New System.Net.NetworkCredential(_From, passwordDecrypt)
+                    _smtp.EnableSsl = True
 
 
-            _smtp.Send(_message)
-            ' Only the email path sets DialogResult: OK when sent, No on failure.
-            Me.DialogResult = DialogResult.OK
+                    _smtp.Send(_message)
+                    ' Only the email path sets DialogResult: OK when sent, No on failure.
+                    Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = DialogResult.OK))
+                End Using
+            End Using
 
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = DialogResult.No))
             ErrorMessage(ex)
         End Try
 

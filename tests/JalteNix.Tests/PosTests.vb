@@ -481,6 +481,19 @@ Public Class PosTests
         Assert.Contains("Tot Invoice = 1", closing)
     End Sub
 
+    ''' <summary>A shop that sold today from the sales screen but never opened a counter has no closing cash yet: the SMS still goes, with counter cash 0.</summary>
+    <Fact>
+    Public Sub CurrentBalanceSmsGoesBeforeAnyCounterCash()
+        Dim s As New SalesTests.Shop()
+        SalesTests.NewInvoice(s, 2)
+        Using db As New DataClasses1DataContext
+            db.ExecuteCommand("update Company set Alter_SMS = {0} where id = {1}", "9811111111", s.Company)
+        End Using
+        Dim current = Uri.UnescapeDataString(SalesTests.SentSms(New FrmPosCurrentSms(Now.Date, NotifyMode.SMS, Nothing))).Replace("+", " ")
+        Assert.Contains("to=9811111111", current)
+        Assert.Contains("Counter Cash = 0", current)
+    End Sub
+
     ''' <summary>
     ''' From the program's start in POS mode (Admin has the Manager and POS rights): sign in, choose the shop, confirm the cash,
     ''' then "Go to Management". The mode selection shows once and the ribbon comes back for the same user and shop.
