@@ -22,9 +22,9 @@ Public Class FrmPreCard
         Dim RibbonPage As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
         For Each item As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If item.Name Is RibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory)
-                Startup.RibbonControl1.Pages.Remove(RibbonPage)
+            If item.Name = RibbonPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(item)
+                Exit For
             End If
         Next
 
@@ -55,27 +55,26 @@ Public Class FrmPreCard
                                                                          EditRecordID = GlobalModule.GetRowValue(TileView1, colid2)
 
                                                                          Dim db As New NewsDBMLDataContext
-                                                                         ' The master row is deleted and committed in its own
-                                                                         ' context before any detail row is removed. The two
-                                                                         ' deletes do not share a transaction.
+                                                                         ' The master row and its detail rows are marked for
+                                                                         ' deletion in one context and committed together by
+                                                                         ' a single SubmitChanges.
                                                                          Dim query = (From i In db.PrecardMasters Where i.id = EditRecordID).FirstOrDefault
                                                                          db.PrecardMasters.DeleteOnSubmit(query)
-                                                                         db.SubmitChanges()
 
                                                                          ' This is read before Refresh because the tile still
                                                                          ' holds the deleted card until the data source is
                                                                          ' refilled.
                                                                          Dim PreCardNo As String = GlobalModule.GetRowValue(TileView1, colPreCardNo)
 
-                                                                         Dim Db1 As New NewsDBMLDataContext
+                                                                         Dim Db1 As NewsDBMLDataContext = db
                                                                          ' AsEnumerable makes the PreCardNo filter run in
                                                                          ' memory after every detail row has been loaded.
-                                                                         ' Each match is then submitted on its own.
+                                                                         ' All matches are submitted with the master row.
                                                                          Dim query1 = (From i In Db1.PerCard_listDetails.AsEnumerable Where i.PreCardNo = PreCardNo)
                                                                          For Each Item As PerCard_listDetail In query1
                                                                              Db1.PerCard_listDetails.DeleteOnSubmit(Item)
-                                                                             Db1.SubmitChanges()
                                                                          Next
+                                                                         db.SubmitChanges()
 
                                                                          ' Reloads the tiles after both the master row and
                                                                          ' its detail rows are gone.
@@ -209,6 +208,9 @@ Public Class FrmPreCard
         RecentMessage.AddItem(BarMenu)
         RecentMessage.AddItem(BarMenu0)
 
+        SMSEmailPageGroup.ItemLinks.AddRange(New XtraBars.BarItem() {b1, RecentMessage})
+        RibbonPage.Groups.Add(SMSEmailPageGroup)
+
         ' The category is added to the ribbon only after its page and all its groups are built.
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory)
 
@@ -225,11 +227,11 @@ Public Class FrmPreCard
     End Sub
 
 
-    Private Sub TileView1_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemClick
+    Private Async Sub TileView1_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemClick
         Try
             ' Invoke moves the fill back onto the UI thread, so the task only defers it. An
-            ' exception thrown inside surfaces in the task and is not caught by the Catch below.
-            Task.Run(Sub()
+            ' exception thrown inside is rethrown by Await and caught by the Catch below.
+            Await Task.Run(Sub()
                          Invoke(Sub()
                                     ' The adapter has ClearBeforeFill set, so the detail table is
                                     ' emptied first. The grid then shows only the clicked card's
