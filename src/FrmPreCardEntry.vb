@@ -79,7 +79,7 @@ Public Class FrmPreCardEntry
                             ' one with the highest id. If the card has no ledger rows, the
                             ' exception is caught below and the form stays open. A row with a null
                             ' CreditDebit counts as 0.
-                            Dim CreditDebit As Double? = (From i In db99.PerCard_listDetails Where i.PreCardNo = Val(txtPreCardNo.EditValue) Order By i.id Descending Select i).FirstOrDefault().CreditDebit
+                            Dim CreditDebit As Double? = (From i In db99.PerCard_listDetails Where i.PreCardNo = txtPreCardNo.Text And i.Company_ID = _CompanyCode Order By i.id Descending Select i).FirstOrDefault().CreditDebit
                             Dim rec1 = New PerCard_listDetail()
                             With rec1
 

@@ -475,6 +475,50 @@ Public Class MastersTests
         End Using
     End Sub
     <Fact>
+    Public Sub PreCardNumberUsedByTwoCompaniesKeepsEachCompanysLedger()
+        Dim no = CStr(New Random().Next(100000, 999999))
+        Dim company = UseCompany()
+        Dim other = UseCompany()
+        For Each c In {company, other}
+            _CompanyCode = c
+            Using f As New FrmPreCardEntry(Mode.NewRow)
+                f.Show()
+                f.txtPreCardNo.EditValue = no
+                f.SpinEdit1.EditValue = If(c = company, 500D, 900D)
+                f.ComboBoxEdit1.SelectedIndex = 0
+                Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+            End Using
+        Next
+        _CompanyCode = company
+        Using n As New NewsDBMLDataContext
+            EditRecordID = n.PrecardMasters.Single(Function(p) p.PreCardNo = no And p.CompanyId = company).id
+        End Using
+        Using f As New FrmPreCardEntry(Mode.Adjust)
+            f.Show()
+            f.txtPassword.Text = "Admin"
+            f.SpinEdit1.EditValue = 200D
+            f.ComboBoxEdit1.SelectedIndex = 1
+            Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        End Using
+        Using n As New NewsDBMLDataContext
+            Dim l = n.PerCard_listDetails.Where(Function(d) d.PreCardNo = no And d.Company_ID = company).OrderBy(Function(d) d.id).ToList()
+            Assert.Equal({500.0, 300.0}, l.Select(Function(d) d.CreditDebit.Value).ToArray())
+        End Using
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Assert.NotEqual(IntPtr.Zero, main.Handle)
+        main.BarButtonItem264.PerformClick()
+        Dim cards = Assert.IsType(Of FrmPreCard)(main.PanelControl1.Controls(0))
+        Dim host As New Form With {.Size = New Drawing.Size(900, 600)}
+        host.Controls.Add(cards)
+        host.Show()
+        SalesTests.Pump()
+        Focus(cards.TileView1, "id", EditRecordID)
+        Answering(DialogResult.Yes, Sub() Ribbon("Remove"))
+        host.Dispose()
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM PerCard_listDetail WHERE PreCardNo = {0} AND Company_ID = {1}", no, company))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM PerCard_listDetail WHERE PreCardNo = {0} AND Company_ID = {1}", no, other))
+    End Sub
+    <Fact>
     Public Sub WipingACompanysStockAndItemsLeavesOtherCompanies()
         Dim other = UseCompany()
         Dim kept As New linqItem With {.Item_Name = "Kept", .Company_Code = other, .Type = "Goods", .Status = True}
