@@ -32,12 +32,16 @@ Public Class FrmPriceWiseWeight
 
     ''' <summary>
     ''' txtKg and txtgram each rewrite the other from their own TextChanged, so one edit sets off a
-    ''' round trip. It ends when the rounded value comes back as text equal to what the box already
+    ''' round trip. It ends when the rounded value comes back equal to the number the box already
     ''' holds: 1.5 kg gives 1500 g, which gives back 1.5.
     ''' </summary>
     Private Sub txtgram_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtgram.TextChanged
         Try
-            txtKg.Text = Math.Round(Convert.ToDouble(txtgram.Text) / 1000, 3)
+            Dim kg As Double = Math.Round(Convert.ToDouble(txtgram.Text) / 1000, 3)
+            Dim cur As Double
+            If Not Double.TryParse(txtKg.Text, cur) OrElse cur <> kg Then
+                txtKg.Text = kg
+            End If
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Price Wise Weight txtgram Changed" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -435,7 +439,7 @@ Public Class FrmPriceWiseWeight
     ''' </summary>
     Private Sub SimpleButton13_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton13.Click
         If txtPrice.Text <> "" Then
-            txtPrice.Text += "."
+            If Not txtPrice.Text.Contains(".") Then txtPrice.Text += "."
         Else
             txtPrice.Text = "0" & "."
         End If
