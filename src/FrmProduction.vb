@@ -58,9 +58,10 @@ Public Class FrmProduction
             }
 
         For Each rvx As RibbonPageCategory In My.Forms.Startup.RibbonControl1.TotalPageCategory.Collection
-            If rvx.Name Is cnaav.Name Then
-                My.Forms.Startup.RibbonControl1.PageCategories.Remove(cnaav)
+            If rvx.Name = cnaav.Name Then
+                My.Forms.Startup.RibbonControl1.PageCategories.Remove(rvx)
                 My.Forms.Startup.RibbonControl1.Pages.Remove(cabc)
+                Exit For
             End If
         Next
 
@@ -333,7 +334,7 @@ Public Class FrmProduction
             ' The match is on the lower-cased FieldName, so "id" keeps the ID column out of the
             ' group and sort lists.
             Select Case column.FieldName.ToLower()
-                Case ("id"), ("Company Code")
+                Case ("id"), ("company code")
 
                 Case Else
                     nbGroupSorting1.ItemLinks.Add(item)
@@ -374,6 +375,7 @@ Public Class FrmProduction
                 Dim kiiid As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
                 Dim CN As New SqlClient.SqlConnection(con)
                 CN.Open()
+                Try
                 ' The ID and company values are passed as parameters, not joined into the SQL
                 ' text.
                 Dim cm As New SqlClient.SqlCommand("Delete From Producttion_Master where ID = @ID and Company_ID = @CompanyID", CN)
@@ -390,7 +392,9 @@ Public Class FrmProduction
                         refresh()
                     End If
                 End If
-                CN.Close()
+                Finally
+                    CN.Close()
+                End Try
             End If
 
         End If
