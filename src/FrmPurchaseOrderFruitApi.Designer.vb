@@ -114,7 +114,7 @@ Partial Class FrmPurchaseOrderFruitApi
         '
         'txtSupplierName
         '
-        Me.txtSupplierName.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BusinessBindingSource, "id", True))
+        Me.txtSupplierName.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BusinessBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txtSupplierName.Location = New System.Drawing.Point(427, 14)
         Me.txtSupplierName.Name = "txtSupplierName"
         Me.txtSupplierName.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 10.0!)
@@ -327,7 +327,7 @@ Partial Class FrmPurchaseOrderFruitApi
         Me.colCurrentInventory.Name = "colCurrentInventory"
         Me.colCurrentInventory.OptionsColumn.AllowEdit = False
         Me.colCurrentInventory.OptionsColumn.AllowFocus = False
-        Me.colCurrentInventory.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Selling Price", "₹ {0:N2}")})
+        Me.colCurrentInventory.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CurrentInventory", "₹ {0:N2}")})
         Me.colCurrentInventory.Visible = True
         Me.colCurrentInventory.VisibleIndex = 3
         Me.colCurrentInventory.Width = 172
