@@ -76,8 +76,10 @@ Partial Public Class FrmSaleInvoice_Return
                             .Type = "Sale Item Return"
 
                             .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)))).ToString & "Item Returned"
-                            .Available = Convert.ToDouble(lastavailable) + Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
-                            .Sold = -Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Available = Convert.ToDouble(lastavailable) - Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Sold = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity) - GridView1.GetRowCellValue(i, colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
                         Else
                             .Type = "Sale Item Return"
 
@@ -85,7 +87,7 @@ Partial Public Class FrmSaleInvoice_Return
                             ' from data.
                             .Sold = -Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity)))
                             .Note = "<color=Red>" & data.Sold.ToString & " Item sale from Edit"
-                            .Available = Convert.ToDouble(lastavailable) + Convert.ToDouble(data.Sold)
+                            .Available = Convert.ToDouble(lastavailable) - Convert.ToDouble(data.Sold)
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
@@ -178,11 +180,12 @@ Partial Public Class FrmSaleInvoice_Return
                     .Date = Now,
                     .Doc_No = TextEdit10.Text,
                     .Item = Val(ii),
-                    .Available = Convert.ToDouble(lastavailable) + qq,
+                    .Available = Convert.ToDouble(lastavailable) - qq,
                      .Type = "Sale Item Return",
                     .Note = "<color=red>" & qq.ToString & " Return (Delete Sale Invoice)",
                   .Counter_Name = GblCounterName,
-                  .User_ID = _UserName
+                  .User_ID = _UserName,
+                    .Sold = qq
             }
                 DB.tblinventoryledgers.InsertOnSubmit(data1)
                 DB.SubmitChanges()
