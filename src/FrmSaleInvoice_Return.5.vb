@@ -317,7 +317,7 @@ Partial Public Class FrmSaleInvoice_Return
 
         Else
             ' This path runs when form validation fails, so no item values are filled.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub
