@@ -211,10 +211,10 @@ Partial Public Class FrmSaleInvoice_Return
 
 
                     Dim TotalDisCount As Double = 0
-                    ' The percentage is taken of the unit rate, not of rate times quantity. With
-                    ' rate 200, 10% and quantity 3, the total discount is 20, the taxable value is
-                    ' 580, and the per-unit discount is 6.67.
-                    TotalDisCount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    ' The percentage is taken of rate times quantity. With rate 200, 10% and
+                    ' quantity 3, the total discount is 60, the taxable value is 540, and the
+                    ' per-unit discount is 20.
+                    TotalDisCount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, TotalDisCount.ToString)
 
                     Dim TaxableAmt As Double = 0

@@ -446,6 +446,28 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub SalesReturnPercentOnTheTotalDiscountIsTakenOfTheWholeLine()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 3)
+        Dim f As New FrmSaleInvoice_Return(Mode.NewRow)
+        f.Show()
+        f.TextEdit1.Text = inv.Invoice_ID
+        Pump(200)
+        f.GridView1.FocusedRowHandle = 0
+        f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+        f.TextEdit13.Text = "10"
+        f.WindowsUIButtonPanel5.PerformClick(CType(f.WindowsUIButtonPanel5.Buttons(0), DevExpress.XtraBars.Docking2010.IButton))
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim ret = db.Sale_Invoice_Returns.Single(Function(x) x.Company_Code = s.Company)
+            Dim line = db.Sale_Invoice_ReturnLists.Single(Function(x) x.Invoice_Code = ret.id)
+            Assert.Equal(30.0, CDbl(line.Total_Discount), 2)
+            Assert.Equal(270.0, CDbl(line.Taxable_Values), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SalesReturnIsMailedWithOnlyItsPdf()
         Dim s As New Shop()
         Dim ret = NewReturn(s, NewInvoice(s, 2))
