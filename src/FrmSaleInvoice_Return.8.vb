@@ -150,7 +150,7 @@ Partial Public Class FrmSaleInvoice_Return
             End Try
 
             Try
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                     Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2)
                     SetRowValue(GridView1, colSGSTAmt_, C)
                 End If

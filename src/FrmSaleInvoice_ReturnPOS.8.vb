@@ -175,7 +175,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             End Try
             Try
 
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) = 0 Then
+                If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) = 0 Then
                 Else
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
