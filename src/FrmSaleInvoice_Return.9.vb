@@ -60,7 +60,7 @@ Partial Public Class FrmSaleInvoice_Return
             If DxValidationProvider1.Validate = True Then
 
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                RepositoryItemSearchLookUpEdit1.ValueMember = "id"
                 Msg("Business Name not available")
                 Exit Sub
             End If

@@ -141,7 +141,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                RepositoryItemSearchLookUpEdit1.ValueMember = "id"
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

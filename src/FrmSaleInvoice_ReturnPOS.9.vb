@@ -188,7 +188,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     End If
                 End If
             Else
-                CType(Me.RepositoryItemSearchLookUpEdit1, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).ValueMember = 0
+                CType(Me.RepositoryItemSearchLookUpEdit1, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).ValueMember = "id"
                 Msg("Business Name not available")
             End If
         Catch ex As Exception
