@@ -34,12 +34,13 @@ Partial Public Class FrmSaleInvoice_Return
       Try
          Me.Validate()
          Me.CompanyBindingSource.EndEdit()
-         ' A failure in this block is caught with no message and does not stop the return from
-         ' being saved.
+         ' A failure in this block is reported and the return is not saved.
          Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
          Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
          Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
       Catch ex As Exception
+         ErrorMessage(ex)
+         Return
       End Try
       Try
          Me.Validate()
@@ -47,6 +48,7 @@ Partial Public Class FrmSaleInvoice_Return
          Me.Sale_Invoice_ReturnTableAdapter1.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice_Return)
       Catch ex As Exception
          ErrorMessage(ex)
+         Return
       End Try
       ' The id is read only after the header Update, so every line item below links to this header
       ' through Invoice_Code.

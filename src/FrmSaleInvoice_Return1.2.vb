@@ -134,7 +134,7 @@ Partial Public Class FrmSaleInvoice_Return1
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Year", DateEdit1.DateTime.Year())
 
         ' The company row is written before the return so the advanced sale counter is stored
-        ' first. Any failure here is ignored and the return is still saved.
+        ' first. Any failure here is reported and the return is not saved.
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
@@ -144,7 +144,8 @@ Partial Public Class FrmSaleInvoice_Return1
             CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
 
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            Return
         End Try
         Try
             Me.Validate()
@@ -152,6 +153,7 @@ Partial Public Class FrmSaleInvoice_Return1
             Me.Sale_Invoice_ReturnTableAdapter1.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice_Return)
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         End Try
         ' Read after the header update so every line is stamped with the saved header's id. This
         ' must stay before the lines update.

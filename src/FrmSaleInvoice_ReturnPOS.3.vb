@@ -56,8 +56,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", MyMonths_(DateEdit1.DateTime.Month - 1))
         SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Year", DateEdit1.DateTime.Year)
 
-        ' Errors while saving the Company table are ignored, so a failure here does not stop the
-        ' return from saving.
+        ' Errors while saving the Company table are reported, and the return is then not saved.
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
@@ -66,7 +65,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            Return
         End Try
         Try
             Me.Validate()
