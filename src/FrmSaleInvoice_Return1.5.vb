@@ -85,7 +85,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
         Else
             ' Runs only when validation fails, so none of the item's values are applied.
-            RepositoryItemSearchLookUpEdit1.ValueMember = CStr(0)
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub
