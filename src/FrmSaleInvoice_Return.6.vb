@@ -106,13 +106,13 @@ Partial Public Class FrmSaleInvoice_Return
     Private Sub WindowsUIButtonPanel4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WindowsUIButtonPanel4.Click
 
         Try
-            ' Only blank text and the exact text "0" are refused here.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' Blank text, the exact text "0" and a quantity equal to zero are refused here.
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
                 ' Gross before discount at the unchanged rate, e.g. quantity 10 at rate 105 gives
                 ' 1050.
                 Dim tval As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 Dim val1 As Double = 0
                 ' Same tax strip as the total-only path, but rounded to two decimals before use.
                 val1 = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
@@ -182,11 +182,12 @@ Partial Public Class FrmSaleInvoice_Return
             End If
         Catch ex As Exception
 
-            ' Any other failure, such as non-numeric text, clears both inputs and leaves the
-            ' pop-up open. The exception is appended to log.txt in the Setting folder under the
-            ' startup path.
+            ' Any other failure, such as non-numeric text, clears both inputs, shows a message and
+            ' leaves the pop-up open. The exception is appended to log.txt in the Setting folder
+            ' under the startup path.
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show("Please enter valid numeric values.")
             System.IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting" + "\\" + "log.txt", Environment.NewLine + "SaleInvoice Return  WindowsUIButtonPanel4.Click " + Environment.NewLine + ex.ToString() + (ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))))
         End Try
 

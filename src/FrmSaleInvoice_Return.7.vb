@@ -28,8 +28,9 @@ Partial Public Class FrmSaleInvoice_Return
                     'Set Quantity to 1
 
 
-                    SetRowValue(GridView1, colQuantity, "1")
+                    Dim enteredRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
+                    SetRowValue(GridView1, colQuantity, "1")
 
 
                     Dim taxamt As Double = 0
@@ -39,7 +40,7 @@ Partial Public Class FrmSaleInvoice_Return
                     taxamt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxamt).ToString("F"))
 
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
+                    SetRowValue(GridView1, col1rate, enteredRate)
 
                     Dim dis As Double
                     ' This runs after the rate and taxable value are written, because it reads
@@ -140,6 +141,7 @@ Partial Public Class FrmSaleInvoice_Return
                 MessageBox.Show("Please Enter some value.")
             End If
         Catch ex As Exception
+            MessageBox.Show("Please enter valid numeric values.")
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "SaleInvoice Return  WindowsUIButtonPanel2.Click " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

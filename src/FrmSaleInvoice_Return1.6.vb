@@ -10,15 +10,15 @@ Partial Public Class FrmSaleInvoice_Return1
         Try
 
             ' Both the total amount (TextEdit8) and the quantity (TextEdit9) must be non-blank and
-            ' not the literal "0". Otherwise nothing in the row changes and only a message is
-            ' shown.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' not the literal "0", and the quantity must not be zero. Otherwise nothing in the row
+            ' changes and only a message is shown.
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
 
                 ' Gross value of the entered quantity at the row's existing unit rate. Its gap
                 ' from the taxable value becomes the discount below.
                 Dim amtForRateacawithDiscAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
                 Dim Rate As Double = 0.0
                 ' Backs the taxable value out of a tax-inclusive total by dividing by dratenex the
@@ -98,6 +98,7 @@ Partial Public Class FrmSaleInvoice_Return1
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show("Please enter valid numeric values.")
             File.AppendAllText(Application.StartupPath() + "\\Setting\\log.txt", Environment.NewLine + "SaleInvoice Return1 WindowsUIButtonPanel4.Click " + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -118,8 +119,9 @@ Partial Public Class FrmSaleInvoice_Return1
 
                     ' Quantity is forced to 1, so the per-unit discount and the total discount
                     ' written below are the same value.
-                    SetRowValue(GridView1, colQuantity, "1")
+                    Dim enteredRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
+                    SetRowValue(GridView1, colQuantity, "1")
 
                     Dim Rate As Double = 0.0
 
@@ -127,7 +129,7 @@ Partial Public Class FrmSaleInvoice_Return1
                     ' formatted with "F". For example, bill 1180 at 18% total tax gives 1000.
                     Rate = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Rate).ToString("F"))
-                    SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
+                    SetRowValue(GridView1, col1rate, enteredRate)
                     ' Discount is the entered rate minus the taxable value. For example, rate 1100
                     ' and taxable 1000 give 100.
                     Dim disctoalAmt As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
@@ -199,6 +201,7 @@ Partial Public Class FrmSaleInvoice_Return1
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Please enter valid numeric values.")
             File.AppendAllText(Application.StartupPath() + "\\Setting\\log.txt", Environment.NewLine + "SaleInvoice Return1 WindowsUIButtonPanel2.Click " + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -218,13 +221,13 @@ Partial Public Class FrmSaleInvoice_Return1
         End If
     End Sub
     ''' <summary>
-    ''' With a bill amount present, the rate is filled as bill amount minus discount. Without one,
+    ''' With a bill amount present, the rate is filled as bill amount plus discount. Without one,
     ''' the bill amount is filled as rate minus discount, when both are present.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
         If txtBillAmt.Text.ToString().Trim() <> "" Then
             If txtDis.Text.ToString().Trim() <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
             End If
         ElseIf (txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "") Then
             txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")

@@ -95,8 +95,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 ' Gross is taken from the row's existing "1/Rate" before the quantity is
                 ' overwritten. The rate column itself is left as it was.
                 Dim TotalAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 Dim newrate = 0.0R
                 newrate = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0R), 2)
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(newrate).ToString("F"))
@@ -165,8 +165,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
-            ' Any failure not caught by a step clears both inputs and appends to the log. The
-            ' flyout stays open.
+            ' Any failure not caught by a step clears both inputs, shows a message and appends to
+            ' the log. The flyout stays open.
+            MessageBox.Show("Please enter valid numeric values.")
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "SaleInvoice Return  WindowsUIButtonPanel4.Click " + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

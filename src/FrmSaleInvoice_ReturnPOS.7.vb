@@ -8,11 +8,12 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
                     ' Quantity is forced to 1, so the entered bill amount stands for one unit and
                     ' the per-unit discount can also be stored as the total discount.
-                    Call SetRowValue(GridView1, colQuantity, "1")
+                    Dim enteredRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
 
                     ' This is only a first total. The sum of taxable value and tax amounts
                     ' replaces it below, and this figure stays only if that summing step fails.
                     Call SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
+                    Call SetRowValue(GridView1, colQuantity, "1")
                     Dim res As Double = 0
                     ' Back-calculates the pre-tax value from the tax-inclusive bill amount:
                     ' taxable = bill / (1 + (CESS + IGST + SGST + CGST) / 100). For example, a
@@ -20,7 +21,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     res = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                     Call SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(res).ToString("F"))
 
-                    Call SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
+                    Call SetRowValue(GridView1, col1rate, enteredRate)
                     ' This reads "1/Rate" back from the grid, so it must run after the rate is
                     ' written above. Rate 120 against taxable 100 gives a per-unit discount of
                     ' 20.00.
@@ -119,8 +120,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             End If
 
         Catch ex As Exception
-            ' Errors are only appended to log.txt under the Setting folder; the user sees no
-            ' message.
+            ' Errors are shown to the user and appended to log.txt under the Setting folder.
+            MessageBox.Show("Please enter valid numeric values.")
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SaleInvoice Return  WindowsUIButtonPanel2.Click " & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub

@@ -507,6 +507,20 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub EditedSalesReturnFillsTheRateAsBillAmountPlusDiscount()
+        Dim s As New Shop()
+        Dim ret = NewReturn(s, NewInvoice(s, 2))
+        EditRecordID = ret.id
+        Dim e As New FrmSaleInvoice_Return1(Mode.EditRow)
+        e.Show() : Pump(200)
+        e.txtBillAmt.Text = "100"
+        e.txtDis.Text = "20"
+        PosTests.Press(e, "txtDis_Leave", Nothing, EventArgs.Empty)
+        Assert.Equal("120.00", e.txtRate.Text)
+        e.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ReceiptIsRecordedEditedDeletedAndPrinted()
         Dim s As New Shop()
         Dim f As New New_Receipt(Mode.NewRow)
