@@ -37,7 +37,7 @@ Partial Public Class FrmSaleInvoice_Return1
                 ' by quantity below.
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim Discount As Double = 0
-                    Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, Discount.ToString())
                     Dim TaxableValue As Double
                     ' The total discount is subtracted once from rate × qty.
