@@ -67,7 +67,7 @@ Partial Public Class FrmSaleInvoice_Return
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
-
+            WaitStop()
             ' The error is appended under the "Sale Invoice" label to Setting\log.txt in the
             ' startup folder. If that folder is missing, AppendAllText throws from inside the
             ' Catch.

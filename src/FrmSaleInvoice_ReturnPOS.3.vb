@@ -11,11 +11,14 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             ' message.
             If id > 0 = True Then
                 WaitStart()
-                Dim Report As DevExpress.XtraReports.UI.XtraReport = New Sale_Retrun_ReportNew(id)
+                Dim PrintTool1 As DevExpress.XtraReports.UI.ReportPrintTool = Nothing
+                Try
+                    Dim Report As DevExpress.XtraReports.UI.XtraReport = New Sale_Retrun_ReportNew(id)
 
-                Dim PrintTool1 As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
-
-                WaitStop()
+                    PrintTool1 = New DevExpress.XtraReports.UI.ReportPrintTool(Report)
+                Finally
+                    WaitStop()
+                End Try
                 PrintTool1.ShowPreviewDialog()
             Else
                 Msg("Please select one row after do action")
@@ -78,6 +81,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         Catch ex As Exception
 
             ErrorMessage(ex)
+            Return
 
         End Try
 
@@ -230,10 +234,17 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 .Identy = CInt(Val(TextEdit2.EditValue))
                 ' A new return credits the full grid total.
                 If globamode = Mode.NewRow Then .Credit = Convert.ToDouble(GetTotal(colTotalAmt_))
-                ' The closing balance is the previous closing plus the full grid total, in both
-                ' new and edit mode. For example, a previous closing of 1000 and a total of 350
-                ' give 1350. With no earlier row, the closing equals the total.
-                If B Is Nothing Then .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_)) Else .Closing_Balance = Convert.ToDouble(B.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
+                ' In new mode the closing balance is the previous closing plus the full grid total.
+                ' For example, a previous closing of 1000 and a total of 350 give 1350. In edit
+                ' mode only the posted difference is applied. With no earlier row, the closing
+                ' equals the total.
+                If B Is Nothing Then
+                    .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_))
+                ElseIf globamode = Mode.EditRow Then
+                    .Closing_Balance = Convert.ToDouble(B.Closing_Balance) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
+                Else
+                    .Closing_Balance = Convert.ToDouble(B.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
+                End If
             End With
             dbLinq.Business_Balance_Ledgers.InsertOnSubmit(NewBBL1)
             dbLinq.SubmitChanges()
