@@ -65,21 +65,23 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                         .Date = Now
                         .Doc_No = TextEdit5.Text
                         .Item = Val(ItemID)
-                        ' Example: last 5, now 3. Available becomes AvaStock + 2 and Sold becomes
-                        ' -2.
+                        ' Example: last 5, now 3. Available becomes AvaStock - 2 and Sold becomes
+                        ' 2.
                         If GridView1.GetRowCellValue(i, Me.colQuantity) < GridView1.GetRowCellValue(i, Me.colLastQuantity) Then
                             .Type = "Sale Item Return"
                             .Note = CDbl(CDbl(GridView1.GetRowCellValue(i, Me.colLastQuantity) - CDbl(GridView1.GetRowCellValue(i, Me.colQuantity)))).ToString & "Item Returned"
-                            .Available = AvaStock + (GridView1.GetRowCellValue(i, Me.colLastQuantity) - GridView1.GetRowCellValue(i, Me.colQuantity))
-                            .Sold = -(GridView1.GetRowCellValue(i, Me.colLastQuantity) - GridView1.GetRowCellValue(i, Me.colQuantity))
+                            .Available = AvaStock - (GridView1.GetRowCellValue(i, Me.colLastQuantity) - GridView1.GetRowCellValue(i, Me.colQuantity))
+                            .Sold = (GridView1.GetRowCellValue(i, Me.colLastQuantity) - GridView1.GetRowCellValue(i, Me.colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
                         Else
                             ' Example: last 3, now 5. Sold becomes -2 and Available becomes
-                            ' AvaStock - 2.
+                            ' AvaStock + 2.
                             .Type = "Sale Item Return"
                             .Sold = -(CDbl(GridView1.GetRowCellValue(i, Me.colQuantity)) - CDbl(GridView1.GetRowCellValue(i, Me.colLastQuantity)))
                             ' The note and Available read Sold, so Sold must be set first.
                             .Note = "<color=Red>" & tbil.Sold.ToString & " Item sale from Edit"
-                            .Available = AvaStock + tbil.Sold
+                            .Available = AvaStock - tbil.Sold
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
@@ -151,7 +153,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     End Sub
     ''' <summary>
     ''' Copies every grid row into the deleted list, then writes one ledger entry per list entry,
-    ''' adding its quantity to the item's latest balance.
+    ''' taking its quantity off the item's latest balance.
     ''' </summary>
     Public Sub deletinginventoryoperation()
         Dim db As NewsDBMLDataContext
@@ -174,11 +176,12 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     .Date = Now,
                     .Doc_No = TextEdit5.Text,
                     .Item = Val(ItemID),
-                    .Available = Available + ItemQuatity,
+                    .Available = Available - ItemQuatity,
                 .Type = "Sale Item Return",
                 .Note = "<color=red>" & ItemQuatity.ToString & " Return (Delete Sale Invoice)",
                 .Counter_Name = GblCounterName,
-                .User_ID = _UserName
+                .User_ID = _UserName,
+                .Sold = ItemQuatity
             }
                 db.tblinventoryledgers.InsertOnSubmit(tbil)
                 db.SubmitChanges()
