@@ -327,7 +327,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As System.Object, e As System.EventArgs) Handles GridView1.RowCountChanged
         Dim i As Integer = 0
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If (GridView1.GetRowCellDisplayText(i, colItem) = "No Item") Then
                 GridView1.DeleteRow(i)
 

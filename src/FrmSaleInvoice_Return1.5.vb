@@ -95,7 +95,7 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' and sums to the columns.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For i As Integer = 0 To GridView1.RowCount - 1
+        For i As Integer = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then GridView1.DeleteRow(i)
         Next
 

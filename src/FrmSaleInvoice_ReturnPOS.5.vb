@@ -280,14 +280,14 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             GridView1.AddNewRow()
         Else
             ' Without a valid business, the item pick is rejected.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
 
     End Sub
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
         ' Rows whose item displays as "No Item" are removed whenever the row count changes.
-        For i = 0 To GridView1.RowCount - 1
+        For i = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(i, colItem) = "No Item" Then
                 GridView1.DeleteRow(i)
             End If
