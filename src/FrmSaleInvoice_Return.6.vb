@@ -11,8 +11,8 @@ Partial Public Class FrmSaleInvoice_Return
     ''' and unit discount.
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WindowsUIButtonPanel3.Click
-
-        If TextEdit7.Text.ToString().Trim() <> "" Then
+        Dim xEntered As Double
+        If TextEdit7.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString(), xEntered) Then
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = view.GetRow(view.FocusedRowHandle)
             ' CInt rounds, so a quantity such as 0.5 counts as zero. Then nothing changes, no

@@ -185,8 +185,9 @@ Partial Public Class FrmSaleInvoice_Return1
     End Sub
 
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
-        ' A blank or whitespace entry is refused before any row value changes.
-        If TextEdit7.Text.ToString.Trim <> "" Then
+        ' A blank, whitespace or non-numeric entry is refused before any row value changes.
+        Dim xEntered As Double
+        If TextEdit7.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString, xEntered) Then
             Dim row As GridView = CType(GridControl1.FocusedView, GridView)
             Dim dataRow = CType(row.GetRow(row.FocusedRowHandle), DataRowView)
             ' Keeps the divisions by Quantity below from running on a zero quantity.

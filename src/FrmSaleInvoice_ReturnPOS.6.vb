@@ -10,6 +10,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If TextEdit7.Text.ToString.Trim = "" Then MessageBox.Show("Please Enter some value.") : Exit Sub
+        Dim xEntered As Double
+        If Not Double.TryParse(TextEdit7.Text.ToString, xEntered) Then MessageBox.Show("Please Enter some value.") : Exit Sub
         Dim gridview As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
         Dim row As DataRowView = gridview.GetRow(gridview.FocusedRowHandle)
         ' Quantity goes through CInt, so a quantity that rounds to zero also exits silently. This
@@ -89,8 +91,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
 
-            ' Only an exact "0" is rejected; "0.0" passes this check.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' A quantity equal to zero is rejected; for the total only an exact "0" is rejected.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
 
                 ' Gross is taken from the row's existing "1/Rate" before the quantity is
                 ' overwritten. The rate column itself is left as it was.
