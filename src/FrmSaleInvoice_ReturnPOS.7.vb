@@ -197,10 +197,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim dis As Double = 0
 
-                    ' Here the percentage of the single-unit rate becomes the total discount and
-                    ' is not multiplied by quantity. Rate 200 at 10% with quantity 3 gives a total
-                    ' of 20, taxable 580.00 and a per-unit discount of 6.67.
-                    dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    ' Here the percentage of the line value (rate × quantity) becomes the total
+                    ' discount. Rate 200 at 10% with quantity 3 gives a total of 60, taxable
+                    ' 540.00 and a per-unit discount of 20.00.
+                    dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     Call SetRowValue(GridView1, colTotalDiscount, dis.ToString())
 
                     Dim res As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - dis, 2)
