@@ -3,7 +3,8 @@ Partial Public Class FrmSaleInvoice_Return
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If TextEdit14.Text.ToString.Trim <> "" Then
+        Dim percentValue As Double
+        If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim x As Double = 0
@@ -102,7 +103,8 @@ Partial Public Class FrmSaleInvoice_Return
     ''' percentage.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If TextEdit15.Text.ToString.Trim <> "" Then
+        Dim amountValue As Double
+        If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' A quantity that rounds to 0 skips the discount step, but the tax and total
                 ' recalculation below still runs.

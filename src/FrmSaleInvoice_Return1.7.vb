@@ -111,7 +111,8 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' into discount and raises the rate to match.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
-        If (TextEdit14.Text.ToString.Trim <> "") Then
+        Dim percentValue As Double
+        If (TextEdit14.Text.ToString.Trim <> "") AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim TaxableValue As Double = 0
@@ -207,7 +208,8 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' adjusting the rate.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If (TextEdit15.Text.ToString.Trim <> "") Then
+        Dim amountValue As Double
+        If (TextEdit15.Text.ToString.Trim <> "") AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
                 If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then ' Button ('/Unit Disc' OR '1 Qty Disc') Clicks but Qty not Entered data at that time this condition is checkk to avoid Divide by zero Error.

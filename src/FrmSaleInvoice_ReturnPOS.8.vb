@@ -17,7 +17,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
 
         ' A blank box only shows a message. The flyout stays open and no row is touched.
-        If Not TextEdit14.Text.ToString.Trim = "" Then
+        Dim percentValue As Double
+        If Not TextEdit14.Text.ToString.Trim = "" AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' Quantities that convert to zero skip the discount step. This guards every later
@@ -132,7 +133,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' steps and total as the percentage button.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel7.Click
-        If Not TextEdit15.Text.ToString.Trim = "" Then
+        Dim amountValue As Double
+        If Not TextEdit15.Text.ToString.Trim = "" AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If Not CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) = 0 Then
