@@ -66,7 +66,7 @@ Partial Public Class FrmSaleInvoice_Return
             End If
 
             If e.KeyCode = Keys.Enter Then
-                Dim DB As New NewsDBMLDataContext
+                Using DB As New NewsDBMLDataContext
                 Dim i = (From r In DB.Itemslinqtables Where r.SKU_Barcode = TxtBarcode.Text And r.Company_Code = _CompanyCode Select r).FirstOrDefault
                 If i IsNot Nothing Then
 
@@ -184,6 +184,7 @@ Partial Public Class FrmSaleInvoice_Return
                 Else
                     Msg("BarCode Not Found")
                 End If
+                End Using
             End If
 
 

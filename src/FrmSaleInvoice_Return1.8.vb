@@ -18,7 +18,8 @@ Partial Public Class FrmSaleInvoice_Return1
             If DxValidationProvider1.Validate() Then
 
                 If e.KeyCode = Keys.Enter Then 'Add new row
-                    Dim qur = New NewsDBMLDataContext().Itemslinqtables
+                    Using db As New NewsDBMLDataContext
+                    Dim qur = db.Itemslinqtables
                     ' The match is limited to the current company. If a barcode occurs more than
                     ' once for that company, the first row returned is used.
                     Dim ItemTable As Itemslinqtable = (From i In qur
@@ -138,6 +139,7 @@ Partial Public Class FrmSaleInvoice_Return1
                     Else
                         Msg("BarCode Not Found")
                     End If
+                    End Using
 
                 End If
             Else

@@ -66,7 +66,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             If (rr) Then
 
                 If (e.KeyCode = Keys.Enter) Then
-                    Dim db As New NewsDBMLDataContext
+                    Using db As New NewsDBMLDataContext
                     Dim q As Itemslinqtable = (From i In db.Itemslinqtables
                                                Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode
                                        Select i).FirstOrDefault()
@@ -186,6 +186,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     Else
                         Msg("BarCode Not Found")
                     End If
+                    End Using
                 End If
             Else
                 CType(Me.RepositoryItemSearchLookUpEdit1, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).ValueMember = "id"
