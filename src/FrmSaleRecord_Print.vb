@@ -41,15 +41,19 @@ Public Class FrmSaleRecord_Print
     Private Sub Sales_ItemWise_Report_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The work is marshalled back to the UI thread, so Load returns and the form shows
-            ' first. Exceptions thrown inside stay in the task, and the Catch below never sees
-            ' them.
+            ' first. Exceptions thrown inside are logged there, because the Catch below never
+            ' sees them.
             Dim aaatask As Task = System.Threading.Tasks.Task.Run(Sub()
                                                                       Invoke(New Action(Sub()
-                                                                                            DateEdit1.DateTime = Date.Now.Date
-                                                                                            refresh()
-                                                                                            StopAnimation()
-                                                                                            TextEdit1.Focus()
-                                                                                            TextEdit1.SelectAll()
+                                                                                            Try
+                                                                                                DateEdit1.DateTime = Date.Now.Date
+                                                                                                refresh()
+                                                                                                StopAnimation()
+                                                                                                TextEdit1.Focus()
+                                                                                                TextEdit1.SelectAll()
+                                                                                            Catch ex As Exception
+                                                                                                File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "FrmSaleRecord_Print  LOAD" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                                            End Try
                                                                                         End Sub))
 
                                                                   End Sub)
@@ -80,22 +84,30 @@ Public Class FrmSaleRecord_Print
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Try
             ' The hidden id column is the invoice key passed to the report constructors. Any
-            ' failure is discarded without a log entry.
-            Dim aa As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, colid)
+            ' failure is logged and shown to the user.
+            Dim idValue = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, colid)
+            If idValue Is Nothing OrElse IsDBNull(idValue) Then
+                XtraMessageBox.Show("Please select an invoice to print.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
+            Dim aa As Integer = idValue
             Reporting(aa)
         Catch ex As Exception
-
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "FrmSaleRecord_Print Print" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            XtraMessageBox.Show("Unable to print the selected invoice.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
 
     Public Function Reporting(ByVal id As Integer)
 
+        Dim waitShown As Boolean = False
         Try
             WaitStart()
+            waitShown = True
             Dim report As Object
             ' G_printFormate is an Integer matched against string cases, so each case converts to
-            ' a number. Values 0 to 13 pick a layout, and any other value prints POS_Sale_Report.
+            ' a number. Values 0 to 14 pick a layout, and any other value prints POS_Sale_Report.
             Select Case G_printFormate
                 Case "0"
                     report = New POS_Sale_Report_without_GST(id)
@@ -127,6 +139,8 @@ Public Class FrmSaleRecord_Print
                     report = New POS_Sale_Report_without_FastionStore3Inch(id)
                 Case "13"
                     report = New POS_Sale_ReportFationStore(id)
+                Case "14"
+                    report = New POS_SaleReport_with_5Pergst_2Inch(id)
 
                 Case Else
                     report = New POS_Sale_Report(id)
@@ -137,6 +151,7 @@ Public Class FrmSaleRecord_Print
             ' The wait indicator closes before the document is built, so the build runs with no
             ' indicator shown.
             WaitStop()
+            waitShown = False
             ' Suppresses the printing progress dialog, so the receipt goes straight to the
             ' printer.
             printTool.PrintingSystem.ShowPrintStatusDialog = False
@@ -144,6 +159,7 @@ Public Class FrmSaleRecord_Print
             report.CreateDocument(False)
             printTool.Print()
         Catch ex As Exception
+            If waitShown Then WaitStop()
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "FrmSaleRecord_Print Reprot" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -194,8 +210,8 @@ Public Class FrmSaleRecord_Print
                             Dim _dlt = New DataClasses1DataContext
                             ' The opening balance comes from this user's latest ledger row for the
                             ' company and counter. If there is none, the lines below throw and the
-                            ' error is logged. The payment type change further down still runs,
-                            ' because it is in its own Try with its own data context.
+                            ' error is logged. The payment type change further down is then
+                            ' skipped.
                             Dim _aaa = _dlt.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
                             Dim pathh As String
@@ -248,6 +264,8 @@ Public Class FrmSaleRecord_Print
                             _dlt.SubmitChanges()
                         Catch ex As Exception
                             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Cash to Wallet---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                            XtraMessageBox.Show("Unable to record the ledger entry. Payment type not changed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
                         End Try
 
 
@@ -256,12 +274,13 @@ Public Class FrmSaleRecord_Print
                             Dim _dltt1 = New DataClasses1DataContext
                             Dim _AAADelete = _dltt1.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
                             ' Only the first row is changed. The one-row check was made earlier,
-                            ' in a different data context. A failed save is ignored and the
-                            ' receipt step still runs.
+                            ' in a different data context. A failed save stops the change and is
+                            ' logged and reported.
                             _AAADelete(0).PayType = "WALLET"
                             Try
                                 _dltt1.SubmitChanges()
                             Catch ex As Exception
+                                Throw
                             End Try
 
                             ' AsEnumerable loads every receipt into memory before filtering. Only
@@ -272,12 +291,14 @@ Public Class FrmSaleRecord_Print
                                 Try
                                     _dltt1.SubmitChanges()
                                 Catch ex As Exception
+                                    Throw
                                 End Try
                             End If
                             XtraMessageBox.Show("Convert to Cash to Wallet", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         Catch ex As Exception
-
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Cash to Wallet Payment Option---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                            XtraMessageBox.Show("Unable to save the payment type change.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                     Else
@@ -330,6 +351,8 @@ Public Class FrmSaleRecord_Print
 
                         Catch ex As Exception
                             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Wallet to Cash---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                            XtraMessageBox.Show("Unable to record the ledger entry. Payment type not changed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
                         End Try
 
                         Try
@@ -339,6 +362,7 @@ Public Class FrmSaleRecord_Print
                             Try
                                 _dltt1.SubmitChanges()
                             Catch ex As Exception
+                                Throw
                             End Try
 
                             Dim _dblaTbleReceipt = _dltt1.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
@@ -347,12 +371,14 @@ Public Class FrmSaleRecord_Print
                                 Try
                                     _dltt1.SubmitChanges()
                                 Catch ex As Exception
+                                    Throw
                                 End Try
                             End If
                             XtraMessageBox.Show("Convert to Wallet To Cash", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         Catch ex As Exception
-
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Wallet to Cash Payment Option---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                            XtraMessageBox.Show("Unable to save the payment type change.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                     Else
@@ -378,8 +404,8 @@ Public Class FrmSaleRecord_Print
         Try
             WaitStart()
             Dim report As Object
-            ' Same layout table as Reporting, plus case 14. In Reporting, 14 falls to Case Else,
-            ' so a preview and a print of that layout use different reports.
+            ' Same layout table as Reporting, so a preview and a print of a layout use the same
+            ' report.
             Select Case G_printFormate
                 Case "0"
                     report = New POS_Sale_Report_without_GST(id)
