@@ -115,6 +115,8 @@ Partial Public Class Frm_DeliveryChallan
             ' Reloads Company after saving so the form holds the stored counter.
             CompanyTableAdapter.FillBy(DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
+            ErrorMessage(ex)
+            Exit Sub
 
 
         End Try
@@ -127,6 +129,7 @@ Partial Public Class Frm_DeliveryChallan
             Me.Delivery_ChallanTableAdapter.Update(Me.DrateNex_OfficeDataSet.Delivery_Challan)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         Dim id As Object = GetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "id")
         For l = 0 To GridView1.DataRowCount - 1
