@@ -297,14 +297,14 @@ Partial Public Class Frm_DeliveryChallan
                 SetRowValue(GridView1, colSGST, 0)
             Else
                 SetRowValue(GridView1, colIGST, 0)
-                If Convert.ToDouble(GetFromSearchLookup(sender, "CGST")) = "0.00" Then
+                If IsDBNull(GetFromSearchLookup(sender, "CGST")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "CGST")) = "0.00" Then
                     SetRowValue(GridView1, colCGST, 0.0)
                 Else
                     SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
 
                 End If
 
-                If Convert.ToDouble(GetFromSearchLookup(sender, "SGST")) = "0.00" Then
+                If IsDBNull(GetFromSearchLookup(sender, "SGST")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "SGST")) = "0.00" Then
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
@@ -313,7 +313,7 @@ Partial Public Class Frm_DeliveryChallan
             End If
 
 
-            If Convert.ToDouble(GetFromSearchLookup(sender, "CESS")) = "0.00" Then
+            If IsDBNull(GetFromSearchLookup(sender, "CESS")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "CESS")) = "0.00" Then
                 SetRowValue(GridView1, colCESS, 0)
             Else
                 SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))
@@ -334,7 +334,7 @@ Partial Public Class Frm_DeliveryChallan
             GridView1.AddNewRow()
         Else
             ' Validation failed, so the item is not filled in.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
 
             Msg("Business Name not available")
         End If

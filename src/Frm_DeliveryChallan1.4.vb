@@ -85,20 +85,20 @@ Partial Public Class Frm_DeliveryChallan1
             Else
                 SetRowValue(GridView1, colIGST, 0)
 
-                If Convert.ToDouble(GetFromSearchLookup(sender, "CGST")) = "0.00" Then
+                If IsDBNull(GetFromSearchLookup(sender, "CGST")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "CGST")) = "0.00" Then
                     SetRowValue(GridView1, colCGST, 0.00)
                 Else
                     SetRowValue(GridView1, colCGST, GetFromSearchLookup(sender, "CGST"))
                 End If
 
-                If Convert.ToDouble(GetFromSearchLookup(sender, "SGST")) = "0.00" Then
+                If IsDBNull(GetFromSearchLookup(sender, "SGST")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "SGST")) = "0.00" Then
                     SetRowValue(GridView1, colSGST, 0)
                 Else
                     SetRowValue(GridView1, colSGST, GetFromSearchLookup(sender, "SGST"))
                 End If
 
             End If
-            If Convert.ToDouble(GetFromSearchLookup(sender, "CESS")) = "0.00" Then
+            If IsDBNull(GetFromSearchLookup(sender, "CESS")) OrElse Convert.ToDouble(GetFromSearchLookup(sender, "CESS")) = "0.00" Then
                 SetRowValue(GridView1, colCESS, 0)
             Else
                 SetRowValue(GridView1, colCESS, GetFromSearchLookup(sender, "CESS"))
@@ -120,7 +120,7 @@ Partial Public Class Frm_DeliveryChallan1
             GridView1.AddNewRow()                   ' Add Another row in grid after 1 row filled
 
         Else
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
 
         End If
