@@ -187,9 +187,9 @@ Partial Public Class Frm_DeliveryChallan
 
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Both boxes must be filled. Only the exact text "0" is rejected as zero, which guards
-            ' the division by quantity below.
-            If (TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0") Then
+            ' Both boxes must be filled. The amount is rejected as zero only for the exact text "0",
+            ' while any quantity equal to zero is rejected, which guards the division by quantity below.
+            If (TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0) Then
 
                 ' This gross amount uses the quantity typed in the box, because the row's quantity
                 ' is only written on the next line.

@@ -19,9 +19,9 @@ Partial Public Class Frm_DeliveryChallan1
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Only blank text and the exact text "0" are turned away. The quantity divides the
-            ' discount below.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' Blank text is turned away, the amount only as the exact text "0" and the quantity
+            ' whenever it equals zero. The quantity divides the discount below.
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
                 ' This is the list price for the entered quantity, and its gap to the taxable
                 ' value becomes the discount. Example: 2 at 600 gives 1200.00.
                 Dim _BillAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
