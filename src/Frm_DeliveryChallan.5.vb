@@ -9,6 +9,12 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim() <> "" And txtRate.Text.ToString.Trim <> "" Then
+                Dim d_Bill As Double = 0
+                Dim d_Rate As Double = 0
+                If Not Double.TryParse(txtBillAmt.Text.ToString.Trim(), d_Bill) OrElse Not Double.TryParse(txtRate.Text.ToString.Trim(), d_Rate) Then
+                    MessageBox.Show("Please Enter valid numeric values.")
+                    Exit Sub
+                End If
                 ' A zero quantity skips the recalculation, but the entry boxes are still cleared
                 ' afterwards.
                 If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
@@ -175,10 +181,10 @@ Partial Public Class Frm_DeliveryChallan
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim ss_per1 As Double = 0
-                    ' Here the percentage is taken of one unit's rate and used as the whole line's
-                    ' discount. For example, rate 500, quantity 4 and 10% give total discount 50,
-                    ' taxable value 1950 and per-unit discount 12.5.
-                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    ' Here the percentage is taken of the line amount (rate × quantity) and used as
+                    ' the whole line's discount. For example, rate 500, quantity 4 and 10% give total
+                    ' discount 200, taxable value 1800 and per-unit discount 50.
+                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, ss_per1.ToString)
                     Dim ss_Tax As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) - ss_per1, 2)
                     SetRowValue(GridView1, colTaxableValues, ss_Tax)

@@ -113,6 +113,12 @@ Partial Public Class Frm_DeliveryChallan1
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString().Trim() <> "" And txtRate.Text.ToString().Trim() <> "" Then
+                Dim d_Bill As Double = 0
+                Dim d_Rate As Double = 0
+                If Not Double.TryParse(txtBillAmt.Text.ToString().Trim(), d_Bill) OrElse Not Double.TryParse(txtRate.Text.ToString().Trim(), d_Rate) Then
+                    MessageBox.Show("Please Enter valid numeric values.")
+                    Exit Sub
+                End If
 
                 ' CInt rounds the stored quantity before the test, so a quantity that rounds to
                 ' zero skips the whole update.

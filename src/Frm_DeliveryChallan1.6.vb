@@ -38,9 +38,9 @@ Partial Public Class Frm_DeliveryChallan1
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim Totdiscount As Double = 0
-                    ' The percentage here is applied to the rate only, not to rate times quantity.
-                    ' The per-unit figure below is this amount divided by quantity.
-                    Totdiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2) 'calculate Total discount
+                    ' The percentage here is applied to rate times quantity. The per-unit figure
+                    ' below is this amount divided by quantity.
+                    Totdiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2) 'calculate Total discount
                     SetRowValue(GridView1, colTotalDiscount, Totdiscount.ToString)
                     Dim Taxablevalue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - Totdiscount, 2)
                     SetRowValue(GridView1, colTaxableValues, Taxablevalue)

@@ -413,6 +413,27 @@ Public Class SalesTests
         Assert.Contains("to=9000000001", SentSms(New frmsaleinvoicenotify(ch.id, NotifyMode.SMS, Nothing, "Delivery_Challan")))
     End Sub
 
+    <Fact>
+    Public Sub PercentOnAChallanLinesTotalDiscountTakesTheWholeLine()
+        Dim s As New Shop()
+        Dim f As New Frm_DeliveryChallan(Mode.NewRow)
+        f.Show()
+        f.TextEdit2.EditValue = s.Customer
+        TypeLine(f.GridView1, s.Item, 4)
+        f.GridView1.FocusedRowHandle = 0
+        f.GridView1.FocusedColumn = f.colTotalDiscount
+        f.TextEdit13.Text = "10"
+        f.WindowsUIButtonPanel5.PerformClick(f.WindowsUIButtonPanel5.Buttons(0))
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim ch = db.Delivery_Challans.Single(Function(x) x.Company_Code = s.Company)
+            Dim line = db.Delivery_Challan_Lists.Single(Function(x) x.Challan_ID = ch.id)
+            Assert.Equal(40.0, CDbl(line.Total_Discount), 2)
+            Assert.Equal(360.0, CDbl(line.Taxable_Values), 2)
+        End Using
+    End Sub
+
     Friend Shared Function NewReturn(s As Shop, inv As Sale_Invoice) As Sale_Invoice_Return
         Dim f As New FrmSaleInvoice_Return(Mode.NewRow)
         f.Show()
