@@ -202,6 +202,7 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
             ' Rows are added only when the form's validation passes.
+            If e.KeyCode <> Keys.Enter Then Exit Sub
             If DxValidationProvider1.Validate Then
 
                 If e.KeyCode = Keys.Enter Then

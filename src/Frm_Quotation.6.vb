@@ -193,8 +193,9 @@ Partial Public Class Frm_Quotation
 
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            ' Validation runs on every key, before Return is checked, so an invalid form answers
-            ' any key press with the message below.
+            ' Only Return is handled; validation runs then, and an invalid form answers with the
+            ' message below.
+            If e.KeyCode <> Keys.Return Then Exit Sub
             If DxValidationProvider1.Validate() Then
                 If e.KeyCode = Keys.Return Then
                     ' Each scan uses a new data context. The item must match both the barcode and
