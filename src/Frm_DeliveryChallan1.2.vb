@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Text
 Imports DevExpress.XtraLayout.Utils
 
@@ -78,8 +79,8 @@ Partial Public Class Frm_DeliveryChallan1
     End Function
 
     ''' <summary>
-    ''' Saves in three independent steps: company counter, challan header, then line items. A
-    ''' failure in one step does not stop the later ones.
+    ''' Saves in three steps: company counter, challan header, then line items. A failure in the
+    ''' counter or header step stops the later ones.
     ''' </summary>
     Sub save(ByVal noclose As String)
 
@@ -109,8 +110,7 @@ Partial Public Class Frm_DeliveryChallan1
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Year", DateEdit1.DateTime.Year)
 
 
-        ' Errors while saving the counter are swallowed. The challan is then still saved, but the
-        ' raised counter is not stored.
+        ' If saving the counter fails, the error is shown and the challan is not saved.
         Try
 
             Me.Validate()
@@ -125,7 +125,8 @@ Partial Public Class Frm_DeliveryChallan1
 
 
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            Return
         End Try
 
 
@@ -138,6 +139,7 @@ Partial Public Class Frm_DeliveryChallan1
 
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         End Try
 
 
@@ -155,6 +157,11 @@ Partial Public Class Frm_DeliveryChallan1
             Me.Validate()
 
             Dim db As New DataClasses1DataContext
+
+            ' Lines already stored for this challan are replaced by the grid's rows.
+            Dim challanId As Integer = Convert.ToInt32(id)
+            db.Delivery_Challan_Lists.DeleteAllOnSubmit(db.Delivery_Challan_Lists.Where(Function(l) l.Challan_ID.Equals(challanId)))
+            db.SubmitChanges()
 
             ' Each line is submitted on its own. If one row fails, the rows before it stay in the
             ' database, and the rest are skipped.
