@@ -73,6 +73,7 @@ Partial Public Class Frm_DeliveryChallan
         GridView1.FocusedColumn = GridView1.VisibleColumns(0)
         If DxValidationProvider1.Validate Then
             WaitStart()
+            Try
             If globamode = Mode.NewRow Then
 
                 Dim ctx As New DataClasses1DataContext
@@ -101,7 +102,11 @@ Partial Public Class Frm_DeliveryChallan
             End If
 
             save("")
-            WaitStop()
+            Catch ex As Exception
+                Msg(ex.Message)
+            Finally
+                WaitStop()
+            End Try
 
         End If
 
@@ -195,8 +200,8 @@ Partial Public Class Frm_DeliveryChallan
                 ss = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
             End If
             Dim iDelete As New DeletedList
-            iDelete.ItemID = GridView1.GetFocusedRowCellValue(colItem)
-            iDelete.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
+            iDelete.ItemID = If(IsDBNull(GridView1.GetFocusedRowCellValue(colItem)), 0, GridView1.GetFocusedRowCellValue(colItem))
+            iDelete.ItemQuantity = If(IsDBNull(GridView1.GetFocusedRowCellValue(colQuantity)), 0, GridView1.GetFocusedRowCellValue(colQuantity))
             iDelete.ChallanID = ss
 
             If iDelete.ChallanID <> 0 Then

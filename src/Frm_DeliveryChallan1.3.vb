@@ -150,6 +150,7 @@ Partial Public Class Frm_DeliveryChallan1
 
         If DxValidationProvider1.Validate Then
             WaitStart()
+            Try
             If globamode = Mode.NewRow Then
 
                 Dim dt = New DataClasses1DataContext
@@ -177,7 +178,11 @@ Partial Public Class Frm_DeliveryChallan1
 
             End If
             save("")
-            WaitStop()
+            Catch ex As Exception
+                Msg(ex.Message)
+            Finally
+                WaitStop()
+            End Try
 
         End If
     End Sub
@@ -268,8 +273,8 @@ Partial Public Class Frm_DeliveryChallan1
             ID = CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode))
         End If
         Dim d As New DeletedList With {
-            .ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)),
-            .ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity)),
+            .ItemID = If(IsDBNull(GridView1.GetFocusedRowCellValue(colItem)), 0, CInt(GridView1.GetFocusedRowCellValue(colItem))),
+            .ItemQuantity = If(IsDBNull(GridView1.GetFocusedRowCellValue(colQuantity)), 0, CInt(GridView1.GetFocusedRowCellValue(colQuantity))),
             .ChallanID = ID
         }
         ' For an Integer, <> Nothing means non-zero. So only saved rows are recorded for deletion,

@@ -434,6 +434,23 @@ Public Class SalesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BlankLineAddedToAChallanFromAnInvoiceCanBeRemoved()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim c As New Frm_DeliveryChallan1(Mode.ChangeAttenstion)
+        c.Show() : Pump(200)
+        c.WindowsUIButtonPanel1.PerformClick(c.WindowsUIButtonPanel1.Buttons(0))
+        c.WindowsUIButtonPanel1.PerformClick(c.WindowsUIButtonPanel1.Buttons(1))
+        Answering(DialogResult.OK, Sub() c.BarButtonItem1.PerformClick())
+        c.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim ch = db.Delivery_Challans.Single(Function(x) x.Company_Code = s.Company)
+            Assert.Equal({2.0}, db.Delivery_Challan_Lists.Where(Function(x) x.Challan_ID = ch.id).Select(Function(x) CDbl(x.Quantity)).ToArray())
+        End Using
+    End Sub
+
     Friend Shared Function NewReturn(s As Shop, inv As Sale_Invoice) As Sale_Invoice_Return
         Dim f As New FrmSaleInvoice_Return(Mode.NewRow)
         f.Show()
