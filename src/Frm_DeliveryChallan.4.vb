@@ -103,6 +103,11 @@ Partial Public Class Frm_DeliveryChallan
             MessageBox.Show("Please Enter some value.")
             Exit Sub
         End If
+        Dim enteredTotal As Double
+        If Not Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then
+            MessageBox.Show("Please enter a valid number.")
+            Exit Sub
+        End If
         Dim bindingSource As GridView = GridControl1.FocusedView
         Dim drv As DataRowView = bindingSource.GetRow(bindingSource.FocusedRowHandle)
         ' CInt rounds half to even, so any quantity up to 0.5 counts as zero and stops here,

@@ -264,6 +264,11 @@ Partial Public Class Frm_DeliveryChallan1
 
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If TextEdit7.Text.ToString.Trim <> "" Then
+            Dim enteredTotal As Double
+            If Not Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then
+                MessageBox.Show("Please enter a valid number.")
+                Return
+            End If
             Dim focusedView As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
             Dim row As DataRowView = focusedView.GetRow(focusedView.FocusedRowHandle)
             ' Quantity is the divisor at 286, so a zero quantity skips the whole calculation.
