@@ -159,7 +159,8 @@ Partial Public Class Frm_DeliveryChallan
     ''' focused, using the taxable value already in the row.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
-        If TextEdit13.Text.ToString.Trim() <> "" Then
+        Dim enteredPercent As Double
+        If TextEdit13.Text.ToString.Trim() <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, enteredPercent) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
                 ' Quantity is rounded to a whole number first, so any value from -0.5 to 0.5
@@ -195,8 +196,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             End If
 
-            ' As in the bill-amount handler, each tax has its own Try. A failure clears the
-            ' percentage box but lets the other taxes and the total still be computed.
+            ' Each tax has its own Try. A failure clears the percentage box, tells the user and
+            ' stops before the total is computed from a stale amount.
             Try
                 If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> 0 Then
                     Dim ss_IGSTAmt_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2)
@@ -204,6 +205,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
             End Try
 
             Try
@@ -213,6 +216,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
             End Try
 
             Try
@@ -222,6 +227,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
             End Try
 
             Try
@@ -231,6 +238,8 @@ Partial Public Class Frm_DeliveryChallan
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
             End Try
 
             Try
@@ -238,6 +247,7 @@ Partial Public Class Frm_DeliveryChallan
                 SetRowValue(GridView1, colTotalAmt_, ss_TotalAmt_)
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
             End Try
             ' The percentage box is cleared after every attempt, whether or not a discount column
             ' was focused.

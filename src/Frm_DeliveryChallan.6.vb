@@ -165,7 +165,7 @@ Partial Public Class Frm_DeliveryChallan
                 TextEdit15.Text = ""
             End Try
             Try
-                If Not CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) = "0" Then
+                If Not CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) = "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
             Catch ex As Exception

@@ -14,7 +14,8 @@ Partial Public Class Frm_DeliveryChallan1
     ''' amounts and the total are recomputed.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
-        If TextEdit13.Text.ToString.Trim <> "" Then
+        Dim enteredPercent As Double
+        If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, enteredPercent) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' The quantity is rounded to a whole number first, so a quantity below one half
@@ -61,6 +62,8 @@ Partial Public Class Frm_DeliveryChallan1
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
 
             End Try
 
@@ -70,6 +73,8 @@ Partial Public Class Frm_DeliveryChallan1
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
 
             End Try
 
@@ -80,6 +85,8 @@ Partial Public Class Frm_DeliveryChallan1
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
 
             End Try
 
@@ -90,6 +97,8 @@ Partial Public Class Frm_DeliveryChallan1
                 End If
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
+                Exit Sub
 
             End Try
 
@@ -100,13 +109,14 @@ Partial Public Class Frm_DeliveryChallan1
                 SetRowValue(GridView1, colTotalAmt_, Total_Amount)
             Catch ex As Exception
                 TextEdit13.Text = ""
+                MessageBox.Show("Please check the tax values of this row.")
 
             End Try
             ' The box is cleared on success too, so each click needs a fresh entry.
             TextEdit13.Text = ""
 
         Else
-            ' With an empty or blank entry, nothing in the row changes.
+            ' With an empty, blank or non-numeric entry, nothing in the row changes.
             MessageBox.Show("Please Enter some value.")
 
         End If
@@ -260,7 +270,7 @@ Partial Public Class Frm_DeliveryChallan1
             End Try
 
             Try
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
             Catch ex As Exception
