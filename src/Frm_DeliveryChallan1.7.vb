@@ -40,7 +40,7 @@ Partial Public Class Frm_DeliveryChallan1
         Try
             ' The form must pass validation before Enter is handled. Otherwise no lookup happens
             ' and the user is told the business name is missing.
-            If (DxValidationProvider1.Validate()) Then
+            If e.KeyCode <> Keys.Enter OrElse (DxValidationProvider1.Validate()) Then
                 If e.KeyCode = Keys.Enter Then
                     Dim dc As New NewsDBMLDataContext()
                     ' Matches on both barcode and the current company code. If several items

@@ -11,8 +11,9 @@ Partial Public Class Frm_Quotation1
     End Class
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            ' Validation runs on every key press, not only Enter. If it fails, the lookup is reset
-            ' and nothing is scanned.
+            ' Only Enter is handled; validation runs then. If it fails, the lookup is reset and
+            ' nothing is scanned.
+            If e.KeyCode <> Keys.Enter Then Exit Sub
             If DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
                     Dim _db As New NewsDBMLDataContext
