@@ -175,24 +175,23 @@ Public Class FrmPreCard
 
         Dim SMSEmailPageGroup As New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
 
+        Dim PopMenu As New PopupMenu(Startup.RibbonControl1.Manager)
+
+        Dim MailSetting As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
+
+        AddHandler MailSetting.ItemClick, Sub()
+                                              Child(My.Forms.Email_Manager, False)
+                                          End Sub
+
+        Dim SmsSetting As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
+        AddHandler SmsSetting.ItemClick, Sub()
+                                             RibbonClass.SMSMMANAGER()
+                                         End Sub
+
+        PopMenu.AddItem(MailSetting)
+        PopMenu.AddItem(SmsSetting)
         AddHandler SMSEmailPageGroup.CaptionButtonClick, Sub()
-                                                             Dim PopMenu As New PopupMenu(Startup.RibbonControl1.Manager)
-
-                                                             Dim MailSetting As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
-
-                                                             AddHandler MailSetting.ItemClick, Sub()
-                                                                                                   Child(My.Forms.Email_Manager, False)
-                                                                                               End Sub
-
-                                                             Dim SmsSetting As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
-                                                             AddHandler SmsSetting.ItemClick, Sub()
-                                                                                                  RibbonClass.SMSMMANAGER()
-                                                                                              End Sub
-
-                                                             PopMenu.AddItem(MailSetting)
-                                                             PopMenu.AddItem(SmsSetting)
-                                                             ' A new menu is built on every caption-button click
-                                                             ' and shown at the cursor.
+                                                             ' One menu, built above, is shown at the cursor on every caption-button click.
                                                              PopMenu.ShowPopup(MousePosition)
 
                                                          End Sub

@@ -226,32 +226,31 @@ Public Class FrmProduction
         BarButtonItem14.Glyph = New Bitmap("Images\MailMergeStartLabels.png")
 
         BarButtonItem14.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-        ' Only this group shows a caption button. Each click builds a new popup with the Mail and
-        ' SMS setting items and shows it at the mouse position.
+        ' Only this group shows a caption button. One popup with the Mail and SMS setting items is
+        ' built here and shown at the mouse position on every click.
         Dim rtg As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        Dim settingsMenu As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(My.Forms.Startup.RibbonControl1.Manager)
+
+        Dim BarButtonItemd23 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
+        BarButtonItemd23.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        BarButtonItemd23.Caption = "Mail Setting"
+
+        Dim BarButtonItemd228 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
+
+        BarButtonItemd228.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        BarButtonItemd228.Caption = "SMS Setting"
+        AddHandler BarButtonItemd228.ItemClick, Sub(sender11 As Object, e12 As DevExpress.XtraBars.ItemClickEventArgs)
+                                                    RibbonClass.SMSMMANAGER()
+                                                End Sub
+
+        AddHandler BarButtonItemd23.ItemClick, Sub(sender11 As Object, e12 As DevExpress.XtraBars.ItemClickEventArgs)
+                                                   Child(My.Forms.Email_Manager, False)
+
+                                               End Sub
+
+        settingsMenu.AddItem(BarButtonItemd23)
+        settingsMenu.AddItem(BarButtonItemd228)
         AddHandler rtg.CaptionButtonClick, Sub(sender__1, e__2)
-                                               Dim settingsMenu As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(My.Forms.Startup.RibbonControl1.Manager)
-
-                                               Dim BarButtonItemd23 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
-                                               BarButtonItemd23.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                               BarButtonItemd23.Caption = "Mail Setting"
-
-                                               Dim BarButtonItemd228 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
-
-                                               BarButtonItemd228.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                               BarButtonItemd228.Caption = "SMS Setting"
-                                               AddHandler BarButtonItemd228.ItemClick, Sub(sender11 As Object, e12 As DevExpress.XtraBars.ItemClickEventArgs)
-                                                                                           RibbonClass.SMSMMANAGER()
-                                                                                       End Sub
-
-                                               AddHandler BarButtonItemd23.ItemClick, Sub(sender11 As Object, e12 As DevExpress.XtraBars.ItemClickEventArgs)
-                                                                                          Child(My.Forms.Email_Manager, False)
-
-                                                                                      End Sub
-
-                                               settingsMenu.AddItem(BarButtonItemd23)
-                                               settingsMenu.AddItem(BarButtonItemd228)
-
                                                settingsMenu.ShowPopup(MousePosition)
                                            End Sub
         rtg.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem14})
@@ -299,7 +298,7 @@ Public Class FrmProduction
 
     ''' <summary>
     ''' This reloads the component list with the focused row's ID as P_ItemID. Any exception is
-    ''' caught and dropped, so the right-hand list keeps its previous contents.
+    ''' shown, and the right-hand list keeps its previous contents.
     ''' </summary>
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         Try
@@ -309,6 +308,7 @@ Public Class FrmProduction
             SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colID)
             SqlDataSource1.Fill()
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>

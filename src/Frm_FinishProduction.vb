@@ -33,9 +33,9 @@ Public Class Frm_FinishProduction
         ribbonPage1.Name = PageCaptionAndName(1)
 
         For Each cate As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If cate.Name Is ribbonCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(ribbonCategory)
-                Startup.RibbonControl1.Pages.Remove(ribbonPage1)
+            If cate.Name = ribbonCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(cate)
+                Exit For
             End If
         Next
 
@@ -172,23 +172,23 @@ Public Class Frm_FinishProduction
         biReceipt.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
 
         Dim pgMail As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
-        ' A fresh popup with the mail and SMS setting commands is built on every click and shown
-        ' at the cursor. MousePosition is in screen coordinates, which ShowPopup expects.
+        ' One popup with the mail and SMS setting commands is built here and shown at the cursor
+        ' on every click. MousePosition is in screen coordinates, which ShowPopup expects.
+        Dim rm1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        Dim btnMailSetting As New DevExpress.XtraBars.BarButtonItem
+        btnMailSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        btnMailSetting.Caption = "Mail Setting"
+        Dim btnSmsSetting As New DevExpress.XtraBars.BarButtonItem
+        btnSmsSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        btnSmsSetting.Caption = "SMS Setting"
+        Dim smsItem As DevExpress.XtraBars.BarButtonItem = btnSmsSetting
+        AddHandler smsItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        Dim mailItem As DevExpress.XtraBars.BarButtonItem = btnMailSetting
+        AddHandler mailItem.ItemClick, Sub() Child(My.Forms.Email_Manager, False)
+        rm1.AddItem(btnMailSetting)
+        rm1.AddItem(btnSmsSetting)
         AddHandler pgMail.CaptionButtonClick,
             Sub(s, e)
-                Dim rm1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-                Dim btnMailSetting As New DevExpress.XtraBars.BarButtonItem
-                btnMailSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                btnMailSetting.Caption = "Mail Setting"
-                Dim btnSmsSetting As New DevExpress.XtraBars.BarButtonItem
-                btnSmsSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                btnSmsSetting.Caption = "SMS Setting"
-                Dim smsItem As DevExpress.XtraBars.BarButtonItem = btnSmsSetting
-                AddHandler smsItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                Dim mailItem As DevExpress.XtraBars.BarButtonItem = btnMailSetting
-                AddHandler mailItem.ItemClick, Sub() Child(My.Forms.Email_Manager, False)
-                rm1.AddItem(btnMailSetting)
-                rm1.AddItem(btnSmsSetting)
                 rm1.ShowPopup(MousePosition)
             End Sub
 
@@ -210,7 +210,7 @@ Public Class Frm_FinishProduction
             SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colID)
             SqlDataSource1.Fill()
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -289,7 +289,7 @@ Public Class Frm_FinishProduction
             ' ToLower makes the ID field match "id". Its item is created but linked to no group,
             ' so it cannot be sorted or grouped from the panel.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     SortAscBar.ItemLinks.Add(MyItem)
                     SortDesBar.ItemLinks.Add(MyItem)
