@@ -60,14 +60,14 @@ Public Class Frm_Production
                 Dim Cost As Double = 0
                 Try
                     Dim dt1 As New DataTable
-                    Dim cntp As New SqlConnection(con)
+                    Using cntp As New SqlConnection(con)
                     cntp.Open()
                     Dim cmdp0 As New SqlCommand("Select Cost from [Item] where [id] = @id", cntp)
                     cmdp0.Parameters.AddWithValue("@id", Convert.ToInt32(dr("P_Row_ID")))
                     Using sdap0 As New SqlDataAdapter(cmdp0)
                         sdap0.Fill(dt1)
                     End Using
-                    cntp.Close()
+                    End Using
                     If dt1.Rows.Count > 0 Then
                         If Not dt1.Rows(0)("Cost").ToString() = "" Then
                             ' A material's cost is its quantity times the item's unit Cost, e.g. 3
@@ -176,6 +176,7 @@ Public Class Frm_Production
                 MessageBox.Show("Select Proper Raw Item")
             End If
         Catch ex As Exception
+            ErrorMessage(ex)
 
         End Try
     End Sub
@@ -296,9 +297,10 @@ Public Class Frm_Production
                     If Not cmdPItem.EditValue = 0 Then
                         Dim var As Integer
 
-                        Dim cn As New SqlConnection(con)
+                        Using cn As New SqlConnection(con)
                         cn.Open()
-                        Dim cmd As New SqlCommand("SELECT  count(*) FROM [dbo].[Producttion_Master]  where P_ItemID = @P_ItemID and Company_ID = @Company_ID", cn)
+                        Dim tr As SqlTransaction = cn.BeginTransaction()
+                        Dim cmd As New SqlCommand("SELECT  count(*) FROM [dbo].[Producttion_Master]  where P_ItemID = @P_ItemID and Company_ID = @Company_ID", cn, tr)
                         cmd.Parameters.AddWithValue("@P_ItemID", cmdPItem.EditValue)
                         cmd.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                         Dim dt As New DataTable
@@ -313,20 +315,20 @@ Public Class Frm_Production
                         If var > 0 Then
                             ' The master row is matched by EditRecordID alone. The Company_ID
                             ' filter was applied by the count check above.
-                            Dim cmd1 As New SqlCommand(" UPDATE [dbo].[Producttion_Master] SET [Unit] = @Unit,[Unit_Measurement] = @Unit_Measurement WHERE ID =@ID", cn)
+                            Dim cmd1 As New SqlCommand(" UPDATE [dbo].[Producttion_Master] SET [Unit] = @Unit,[Unit_Measurement] = @Unit_Measurement WHERE ID =@ID", cn, tr)
                             cmd1.Parameters.AddWithValue("@Unit", Convert.ToInt32(txtUnititem.Text))
                             cmd1.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString())
                             cmd1.Parameters.AddWithValue("@ID", EditRecordID)
                             If cmd1.ExecuteNonQuery() > 0 Then
-                                Dim cmdD As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @P_ItemID and Company_ID = @Company_ID", cn)
+                                Dim cmdD As New SqlCommand("Delete From Production_Row_Detail where P_ItemID = @P_ItemID and Company_ID = @Company_ID", cn, tr)
                                 cmdD.Parameters.AddWithValue("@P_ItemID", EditRecordID)
                                 cmdD.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                                 ' The old detail rows are re-inserted only when the delete removed
                                 ' at least one row. When none were removed, "Delete Fail" is
-                                ' shown, but the master row has already been updated above.
+                                ' shown, and the master row update above is rolled back.
                                 If cmdD.ExecuteNonQuery() > 0 Then
                                     For Each dr As DataRow In GblProRowTable.Rows
-                                        Dim cmd2 As New SqlCommand("INSERT INTO [dbo].[Production_Row_Detail] ([P_ItemID],[P_Row_ID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (@P_ItemID,@P_Row_ID,@Company_ID,@Unit,@Unit_Measurement)", cn)
+                                        Dim cmd2 As New SqlCommand("INSERT INTO [dbo].[Production_Row_Detail] ([P_ItemID],[P_Row_ID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (@P_ItemID,@P_Row_ID,@Company_ID,@Unit,@Unit_Measurement)", cn, tr)
                                         cmd2.Parameters.AddWithValue("@P_ItemID", EditRecordID)
                                         cmd2.Parameters.AddWithValue("@P_Row_ID", dr("P_ItemID"))
                                         cmd2.Parameters.AddWithValue("@Company_ID", _CompanyCode)
@@ -334,10 +336,12 @@ Public Class Frm_Production
                                         cmd2.Parameters.AddWithValue("@Unit_Measurement", dr("Unit_Measurement").ToString())
                                         cmd2.ExecuteNonQuery()
                                     Next
+                                    tr.Commit()
                                     MessageBox.Show("Update SuccessFully.")
                                     cn.Close()
                                     Call Clear()
                                 Else
+                                    tr.Rollback()
                                     MessageBox.Show("Delete Fail")
                                 End If
                             Else
@@ -346,6 +350,7 @@ Public Class Frm_Production
                         Else
                             MessageBox.Show("No Data Found.")
                         End If
+                        End Using
                     Else
                         MessageBox.Show("Please select proper Production Item.")
                     End If
@@ -357,7 +362,7 @@ Public Class Frm_Production
                     If Not cmdPItem.EditValue = 0 Then
                         Dim var As Integer
 
-                        Dim cn As New SqlConnection(con)
+                        Using cn As New SqlConnection(con)
                         cn.Open()
                         Dim cmd As New SqlCommand("SELECT  count(*) FROM [dbo].[Producttion_Master]  where P_ItemID = @P_ItemID and Company_ID = @Company_ID", cn)
                         cmd.Parameters.AddWithValue("@P_ItemID", cmdPItem.EditValue)
@@ -382,8 +387,10 @@ Public Class Frm_Production
                             If cmd1.ExecuteNonQuery() > 0 Then
                                 Dim Prod_ID As Integer
                                 ' The newly inserted master row's ID is read back as the highest
-                                ' ID in the table. All detail rows for this save are keyed to it.
-                                Dim cmd0 As New SqlCommand("SELECT MAX(ID) FROM [dbo].[Producttion_Master] ", cn)
+                                ' ID for this item and company. All detail rows for this save are keyed to it.
+                                Dim cmd0 As New SqlCommand("SELECT MAX(ID) FROM [dbo].[Producttion_Master] WHERE P_ItemID = @P_ItemID AND Company_ID = @Company_ID", cn)
+                                cmd0.Parameters.AddWithValue("@P_ItemID", Convert.ToInt32(cmdPItem.EditValue))
+                                cmd0.Parameters.AddWithValue("@Company_ID", Convert.ToInt32(_CompanyCode))
                                 Using sda0 As New SqlDataAdapter(cmd0)
                                     Dim dt0 As New DataTable
                                     sda0.Fill(dt0)
@@ -408,6 +415,7 @@ Public Class Frm_Production
                         Else
                             MessageBox.Show("Already Added.")
                         End If
+                        End Using
                     End If
                 End If
             End If
