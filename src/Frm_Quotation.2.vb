@@ -120,14 +120,15 @@ Partial Public Class Frm_Quotation
         SetCurrentRowValueViaBinding(QuotationBindingSource, "Year", DateEdit1.DateTime.Year)
         Try
             Me.Validate()
-            ' The company row is saved first so the advanced Qt_Last is stored. Each Try block
-            ' reports its own error and then lets the next save run.
+            ' The company row is saved first so the advanced Qt_Last is stored. If the company or
+            ' quotation save fails, the error is reported and the later saves do not run.
             Me.CompanyBindingSource.EndEdit()
             Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
             DrateNex_OfficeDataSet.Company.AcceptChanges()
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         Try
@@ -137,6 +138,7 @@ Partial Public Class Frm_Quotation
 
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' The id is read only after the quotation Update, so any key the adapter writes back is
