@@ -202,14 +202,15 @@ Partial Public Class Frm_Quotation
             GridView1.AddNewRow()
         Else
             ' Reached when form validation fails. The item pick is rejected.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            If CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue Is Nothing Then Return
+            CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue = Nothing
             Msg("Business Name not available")
         End If
     End Sub
     Private Sub GridView1_RowCountChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.RowCountChanged
         Dim count As Integer
         ' Rows whose item shows "No Item" are removed whenever the row count changes.
-        For count = 0 To GridView1.RowCount - 1
+        For count = GridView1.RowCount - 1 To 0 Step -1
             If GridView1.GetRowCellDisplayText(count, colItem) = "No Item" Then
                 GridView1.DeleteRow(count)
             End If

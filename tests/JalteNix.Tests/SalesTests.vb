@@ -386,6 +386,25 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub ItemPickedBeforeTheCustomerLeavesTheItemListWorking()
+        Dim s As New Shop()
+        Dim f As New Frm_Quotation(Mode.NewRow)
+        f.Show()
+        Dim g = f.GridView1
+        g.AddNewRow()
+        g.FocusedColumn = g.Columns("Item")
+        g.ShowEditor()
+        Answering(DialogResult.OK, Sub() g.ActiveEditor.EditValue = s.Item)
+        g.HideEditor()
+        f.TextEdit2.EditValue = s.Customer
+        g.FocusedColumn = g.Columns("Item")
+        g.ShowEditor()
+        Answering(DialogResult.OK, Sub() g.ActiveEditor.EditValue = s.Item)
+        Assert.Equal(100.0, CDbl(g.GetRowCellValue(0, "1/Rate")))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub DeliveryChallanIsWrittenEditedPrintedAndSent()
         Dim s As New Shop()
         Dim f As New Frm_DeliveryChallan(Mode.NewRow)
