@@ -29,21 +29,26 @@ Partial Public Class Frm_Quotation
 
                 Dim newRow = GridView1.GetRowHandle(GridView1.DataRowCount)
 
-                ' Provisional; the sum of the parts below overwrites it unless that step fails.
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
-
-
                 Dim TaxableValues_ As Double = 0
                 Dim _1rate As Double = 0
 
-                ' Backs the tax out of the typed total: taxable = total / (1 + sum of the four
-                ' rates / 100). With CGST 9 and SGST 9, a total of 118 gives 100. The value is not
-                ' rounded here; only its "F" text goes into the row.
-                TaxableValues_ = (Convert.ToDouble(TextEdit7.Text.ToString())) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                Try
+                    ' Backs the tax out of the typed total: taxable = total / (1 + sum of the four
+                    ' rates / 100). With CGST 9 and SGST 9, a total of 118 gives 100. The value is not
+                    ' rounded here; only its "F" text goes into the row.
+                    TaxableValues_ = (Convert.ToDouble(TextEdit7.Text.ToString())) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
 
-                ' Keeps the per-unit discount and derives the rate as (discount × quantity +
-                ' taxable) / quantity. Discount 2, quantity 5 and taxable 100 give a rate of 22.
-                _1rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TaxableValues_) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                    ' Keeps the per-unit discount and derives the rate as (discount × quantity +
+                    ' taxable) / quantity. Discount 2, quantity 5 and taxable 100 give a rate of 22.
+                    _1rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TaxableValues_) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                    MessageBox.Show(ex.Message)
+                    Return
+                End Try
+
+                ' Provisional; the sum of the parts below overwrites it unless that step fails.
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValues_).ToString("F"))
                 SetRowValue(GridView1, col1rate, _1rate.ToString())
@@ -127,24 +132,23 @@ Partial Public Class Frm_Quotation
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
 
-        ' Any failure, including text that is not a number, clears both inputs without a message.
+        ' Any failure, including text that is not a number, clears both inputs; one caught here also shows its message.
         Try
 
-            ' Only the exact text "0" is refused; a value such as "0.00" gets through.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' The quantity is refused when it is zero in any form; the total only as the exact text "0".
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
 
                 ' Undiscounted line value: quantity × per-unit rate, rounded to 2 places.
                 Dim CalRate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-
 
                 Dim TaxableValues_ As Double = 0
 
                 ' Unlike the total-only path, the taxable value is rounded before the discount is
                 ' derived from it.
                 TaxableValues_ = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString())) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValues_).ToString("F"))
 
                 ' Keeps the rate and derives the per-unit discount as (quantity × rate − taxable)
@@ -220,6 +224,7 @@ Partial Public Class Frm_Quotation
         Catch ex As Exception
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

@@ -290,12 +290,10 @@ Partial Public Class Frm_Quotation1
             If val1 <> "0" Then
 
                 Dim cc = GridView1.GetRowHandle(GridView1.DataRowCount)
-                ' The entered total is written first. The recomputed sum below then replaces it,
-                ' and that sum can differ by a paisa through rounding.
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                 Dim TaxableValue As Double = 0.0
                 Dim RateWithDiscount As Double = 0.0
 
+                Try
                 ' This backs the entered total out to a pre-tax value using the sum of all four
                 ' rates. For example, a total of 1180 with CGST 9 and SGST 9 gives 1180 / 1.18 =
                 ' 1000.
@@ -307,6 +305,15 @@ Partial Public Class Frm_Quotation1
                 ' quantity. For example, quantity 2, discount 5 and taxable 1000 give (10 + 1000)
                 ' / 2 = 505.00.
                 RateWithDiscount = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + TaxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                Catch ex As Exception
+                    TextEdit7.Text = ""
+                    MessageBox.Show(ex.Message)
+                    Return
+                End Try
+
+                ' The entered total is written first. The recomputed sum below then replaces it,
+                ' and that sum can differ by a paisa through rounding.
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
                 ' The taxable value is stored as two-decimal text. The tax amounts below read it
                 ' back from the cell, so this must come first.

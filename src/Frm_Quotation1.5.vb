@@ -12,18 +12,17 @@ Partial Public Class Frm_Quotation1
                 ' quantity 2 at 550 gives 1100.00.
                 Dim Rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
+                ' The entered amount includes tax, so the taxable value is backed out by dividing
+                ' by dratenex the summed rates. For example, 1180 with CGST 9 and SGST 9 gives
+                ' 1180 / 1.18 = 1000.00.
+                Dim TaxableValues As Double = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
                 ' The typed amount is only a placeholder. The total is rewritten below from the
                 ' taxable value plus the tax amounts, and it stays as typed only if that sum
                 ' fails.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
-
-
-                ' The entered amount includes tax, so the taxable value is backed out by dividing
-                ' by dratenex the summed rates. For example, 1180 with CGST 9 and SGST 9 gives
-                ' 1180 / 1.18 = 1000.00.
-                Dim TaxableValues As Double = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxableValues).ToString("F"))
 
 
