@@ -118,7 +118,7 @@ Partial Public Class Frm_Quotation1
         SetCurrentRowValueViaBinding(QuotationBindingSource, "Year", Me.DateEdit1.DateTime.Year)
 
         ' The Company row is saved first, so the advanced Qt_Last is written before the quotation.
-        ' Errors here are caught with no message, and the quotation save still goes ahead.
+        ' Errors here are shown and stop the save before the quotation is written.
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
@@ -127,7 +127,8 @@ Partial Public Class Frm_Quotation1
             ' The refill loads the Company row again from the database after the update.
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            Return
         End Try
         Try
             Me.Validate()
@@ -135,6 +136,7 @@ Partial Public Class Frm_Quotation1
             Me.QuotationTableAdapter.Update(Me.DrateNex_OfficeDataSet.Quotation)
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         End Try
         ' This is read after the quotation Update. Every line below gets this value as its
         ' Quotation_ID, and it is also written into the InvoiceCode cell of each grid row.
@@ -149,6 +151,9 @@ Partial Public Class Frm_Quotation1
         Try
             Me.Validate()
             Dim db As New DataClasses1DataContext
+            Dim qid As Integer = Convert.ToInt32(_CustomerID)
+            db.Quotation_Lists.DeleteAllOnSubmit(From q In db.Quotation_Lists Where q.Quotation_ID = qid)
+            db.SubmitChanges()
             For i As Integer = 0 To GridView1.DataRowCount - 1
 
 
