@@ -109,7 +109,7 @@ Partial Public Class Frm_Quotation
             Else
                 g = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
-            Dim a As New DeletedList With {.ItemID = GridView1.GetFocusedRowCellValue(colItem), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .QuotationID = g}
+            Dim a As New DeletedList With {.ItemID = If(IsNumeric(GridView1.GetFocusedRowCellValue(colItem)), CInt(GridView1.GetFocusedRowCellValue(colItem)), 0), .ItemQuantity = If(IsNumeric(GridView1.GetFocusedRowCellValue(colQuantity)), CInt(GridView1.GetFocusedRowCellValue(colQuantity)), 0), .QuotationID = g}
             If a.QuotationID <> 0 Then
                 iDeletedDictionary.Add(a)
             End If

@@ -246,8 +246,8 @@ Partial Public Class Frm_Quotation1
             End If
             Dim tmpDelete = New DeletedList()
 
-            tmpDelete.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem))
-            tmpDelete.ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity))
+            tmpDelete.ItemID = If(IsNumeric(GridView1.GetFocusedRowCellValue(colItem)), CInt(GridView1.GetFocusedRowCellValue(colItem)), 0)
+            tmpDelete.ItemQuantity = If(IsNumeric(GridView1.GetFocusedRowCellValue(colQuantity)), CInt(GridView1.GetFocusedRowCellValue(colQuantity)), 0)
             tmpDelete.QuotationID = rowInvoiceID
             ' Only rows with a nonzero code are recorded, with item and quantity. Rows that were
             ' never given a code are just removed from the grid.
