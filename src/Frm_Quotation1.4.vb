@@ -110,9 +110,10 @@ Partial Public Class Frm_Quotation1
             GridView1.AddNewRow()
 
         Else
-            ' When validation fails, the lookup's value member is reset and no row values are
+            ' When validation fails, the item selection is cleared and no row values are
             ' written.
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            If CType(sender, BaseEdit).EditValue Is Nothing Then Return
+            CType(sender, BaseEdit).EditValue = Nothing
             Msg("Business Name not available")
         End If
 
@@ -122,7 +123,7 @@ Partial Public Class Frm_Quotation1
     ''' Rows showing "No Item" are removed whenever the row count changes.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
-        For i As Integer = 0 To GridView1.RowCount - 1
+        For i As Integer = GridView1.RowCount - 1 To 0 Step -1
             Dim ItemDescription As String = GridView1.GetRowCellDisplayText(i, colItem)
             If ItemDescription = "No Item" Then
                 GridView1.DeleteRow(i)
