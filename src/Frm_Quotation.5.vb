@@ -119,29 +119,37 @@ Partial Public Class Frm_Quotation
     ''' 450 give discount 50.00.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
+            ElseIf txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        ElseIf txtDis.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtDis.Text.ToString.Trim <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtDis.Text.ToString.Trim <> "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
+            ElseIf txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    ' With no bill amount, bill = rate minus discount, the same as on leaving the rate
+                    ' field.
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        ElseIf txtDis.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                ' With no bill amount, bill = rate minus discount, the same as on leaving the rate
-                ' field.
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     ''' <summary>

@@ -4,9 +4,9 @@ Partial Public Class Frm_Quotation1
 
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' The test compares text, so only an exact "0" is rejected. A value like "0.00" passes
-            ' to the arithmetic below.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' The amount is compared as text, so only an exact "0" is rejected there. The quantity
+            ' is compared as a number, so a value like "0.00" is rejected as well.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
 
                 ' This is the gross value at the row's unit rate, before discount. For example,
                 ' quantity 2 at 550 gives 1100.00.
@@ -238,19 +238,23 @@ Partial Public Class Frm_Quotation1
     ''' 1200 - 1180 = 20.00. Only without one is the bill amount derived from rate minus discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                ' Here the discount is measured against the tax-inclusive bill amount as typed.
-                ' The panel button later recomputes the row's discount against the taxable value.
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
-            End If
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    ' Here the discount is measured against the tax-inclusive bill amount as typed.
+                    ' The panel button later recomputes the row's discount against the taxable value.
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
 
-        ElseIf txtDis.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
+            ElseIf txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
 
-        End If
+            End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     ''' <summary>
@@ -258,17 +262,21 @@ Partial Public Class Frm_Quotation1
     ''' 1180 + 20 = 1200.00. Otherwise the bill amount is derived from the rate.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtDis.Text.ToString.Trim <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtDis.Text.ToString.Trim <> "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
 
-        ElseIf txtDis.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim <> "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
+            ElseIf txtDis.Text.ToString.Trim <> "" Then
+                If txtRate.Text.ToString.Trim <> "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
 
-        End If
+            End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
 End Class
