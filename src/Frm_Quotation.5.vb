@@ -158,6 +158,7 @@ Partial Public Class Frm_Quotation
     ''' neither column is focused or the quantity is zero.
     ''' </summary>
     Private Sub WindowsUIButtonPanel5_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel5.Click
+        Try
         If TextEdit13.Text.ToString.Trim <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' The quantity is rounded to a whole number first, so a quantity that rounds to
@@ -181,10 +182,10 @@ Partial Public Class Frm_Quotation
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim totdisamt_ As Double = 0
-                    ' Here the percentage is taken of one unit's rate, not of rate times quantity.
-                    ' Example: rate 200, 10 percent and quantity 3 give a total discount of 20,
-                    ' taxable 580 and 6.67 per unit.
-                    totdisamt_ = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    ' Here the percentage is taken of rate times quantity, as in the per-unit branch.
+                    ' Example: rate 200, 10 percent and quantity 3 give a total discount of 60,
+                    ' taxable 540 and 20 per unit.
+                    totdisamt_ = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, totdisamt_.ToString)
 
                     Dim TaxValues As Double = 0
@@ -240,6 +241,9 @@ Partial Public Class Frm_Quotation
         Else
             MessageBox.Show("Please Enter some value.")
         End If
+        Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", "Quotation WindowsUIButtonPanel5.Click" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
     End Sub
 
 

@@ -10,6 +10,7 @@ Partial Public Class Frm_Quotation
     ''' total.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel6.Click
+        Try
         If TextEdit14.Text.ToString.Trim <> "" Then '' if textbox is not empty then  
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' Guards the divisions by quantity. CInt rounds, so a fractional quantity up to
@@ -100,6 +101,9 @@ Partial Public Class Frm_Quotation
         Else
             MessageBox.Show("Please Enter some value.")  '' If Value Not Contain There than
         End If
+        Catch ex As Exception
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Quotation WindowsUIButtonPanel6.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
     End Sub
 
     ''' <summary>
@@ -107,6 +111,7 @@ Partial Public Class Frm_Quotation
     ''' line depending on the focused column.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel7.Click
+        Try
         If TextEdit15.Text.ToString.Trim <> "" Then '' if textbox is not empty then  
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' Quantity is rounded to whole units before the zero check, as on the percentage
@@ -182,6 +187,9 @@ Partial Public Class Frm_Quotation
         Else
             MessageBox.Show("Please Enter some value.")
         End If
+        Catch ex As Exception
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Quotation WindowsUIButtonPanel7.Click" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
     End Sub
 
 

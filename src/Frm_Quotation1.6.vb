@@ -42,10 +42,10 @@ Partial Public Class Frm_Quotation1
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If CInt(GlobalModule.GetRowValue(GridView1, colQuantity)) <> "0" Then
                     Dim variable_totaldiscount As Double = Nothing
-                    ' The percentage is taken of the unit rate only, not multiplied by quantity.
-                    ' For example, rate 200 at 10% with quantity 4 gives total 20.00, taxable
-                    ' 780.00 and per-unit 5.00.
-                    variable_totaldiscount = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    ' The percentage is taken of the unit rate multiplied by quantity.
+                    ' For example, rate 200 at 10% with quantity 4 gives total 80.00, taxable
+                    ' 720.00 and per-unit 20.00.
+                    variable_totaldiscount = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, variable_totaldiscount.ToString())
 
                     Dim taxable_value As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity))) - variable_totaldiscount, 2)
@@ -117,6 +117,7 @@ Partial Public Class Frm_Quotation1
     ''' marked up by that percentage.
     ''' </summary>
     Private Sub WindowsUIButtonPanel6_Click(sender As System.Object, e As System.EventArgs) Handles WindowsUIButtonPanel6.Click
+        Try
         If TextEdit14.Text.ToString().Trim() = "" Then
             MessageBox.Show("Please Enter some value.")
             Exit Sub
@@ -197,6 +198,9 @@ Partial Public Class Frm_Quotation1
             TextEdit14.Text = ""
         End Try
         TextEdit14.Text = ""
+        Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", "Quotation1 WindowsUIButtonPanel6.Click" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
     End Sub
 
     ''' <summary>
@@ -204,6 +208,7 @@ Partial Public Class Frm_Quotation1
     ''' column.
     ''' </summary>
     Private Sub WindowsUIButtonPanel7_Click(sender As System.Object, e As System.EventArgs) Handles WindowsUIButtonPanel7.Click
+        Try
         If TextEdit15.Text.ToString().Trim() = "" Then
             MessageBox.Show("Please Enter some value.")
             Exit Sub
@@ -250,9 +255,8 @@ Partial Public Class Frm_Quotation1
             TextEdit15.Text = ""
         End Try
         Try
-            ' CInt rounds the SGST rate for this test only, so a rate below 0.5 counts as zero and
-            ' its amount is not recalculated.
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+            ' SGST is read by field name rather than through colSGST.
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                 Dim totalsgstamount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)
                 GlobalModule.SetRowValue(GridView1, colSGSTAmt_, totalsgstamount)
             End If
@@ -278,6 +282,9 @@ Partial Public Class Frm_Quotation1
             TextEdit15.Text = ""
         End Try
         TextEdit15.Text = ""
+        Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", "Quotation1 WindowsUIButtonPanel7.Click" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        End Try
     End Sub
 
     ''' <summary>

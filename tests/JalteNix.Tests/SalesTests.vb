@@ -405,6 +405,27 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub PercentOnTotalDiscountIsTakenOfTheWholeLine()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim q As New Frm_Quotation1(Mode.ChangeAttenstion)
+        q.Show() : Pump(200)
+        q.GridView1.FocusedRowHandle = 0
+        q.GridView1.FocusedColumn = q.GridView1.Columns("Total Discount")
+        q.TextEdit13.Text = "10"
+        q.GetType().GetMethod("WindowsUIButtonPanel5_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(q, {Nothing, EventArgs.Empty})
+        Answering(DialogResult.OK, Sub() q.BarButtonItem1.PerformClick())
+        q.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim qt = db.Quotations.Single(Function(x) x.Company_Code = s.Company)
+            Dim line = db.Quotation_Lists.Single(Function(x) x.Quotation_ID = qt.id)
+            Assert.Equal(20.0, CDbl(line.Total_Discount), 2)
+            Assert.Equal(180.0, CDbl(line.Taxable_Values), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeliveryChallanIsWrittenEditedPrintedAndSent()
         Dim s As New Shop()
         Dim f As New Frm_DeliveryChallan(Mode.NewRow)
