@@ -82,6 +82,10 @@ Module GlobalModule
         FlyOutHelp.HideBeakForm()
     End Sub
 
+    Private Sub FlyHelpOwnerLeave(ByVal sender As Object, ByVal e As EventArgs)
+        FlyHelpClose()
+    End Sub
+
     ''' <summary>
     ''' One shared FlyoutPanel is reused. Its old content is cleared before the new label is added.
     ''' </summary>
@@ -90,6 +94,9 @@ Module GlobalModule
             Dim hl As New FlyOutHelp
             hl.Dock = DockStyle.Fill
             hl.LabelControl1.Text = txt
+            While FlyOutHelp.Controls.Count > 0
+                FlyOutHelp.Controls(0).Dispose()
+            End While
             FlyOutHelp.Controls.Clear()
             FlyOutHelp.Controls.Add(hl)
             FlyOutHelp.OwnerControl = Owner
@@ -103,11 +110,10 @@ Module GlobalModule
             FlyOutHelp.OptionsBeakPanel.BackColor = Color.OrangeRed
             FlyOutHelp.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             FlyOutHelp.Options.AnimationType = DevExpress.Utils.Win.PopupToolWindowAnimation.None
-            ' Owner must be a Control, or DirectCast throws and the error is logged. Every call
-            ' adds another MouseLeave handler.
-            AddHandler DirectCast(Owner, Control).MouseLeave, Sub()
-                                                                  FlyHelpClose()
-                                                              End Sub
+            ' Owner must be a Control, or DirectCast throws and the error is logged. The
+            ' MouseLeave handler is attached once per owner.
+            RemoveHandler DirectCast(Owner, Control).MouseLeave, AddressOf FlyHelpOwnerLeave
+            AddHandler DirectCast(Owner, Control).MouseLeave, AddressOf FlyHelpOwnerLeave
             ' Fast mode shows the panel at the owner. Otherwise it is shown at the current cursor
             ' position.
             If Mode = FlyOutMode.Fast Then
@@ -489,6 +495,7 @@ Module GlobalModule
             Grid.SetFocusedRowCellValue(Column, value)
 
         Catch ex As Exception
+            Throw
         End Try
     End Function
     ''' <summary>
@@ -713,7 +720,12 @@ Module GlobalModule
         alerter.FormDisplaySpeed = DevExpress.XtraBars.Alerter.AlertFormDisplaySpeed.Moderate 'alert form speed.
         alerter.FormShowingEffect = DevExpress.XtraBars.Alerter.AlertFormShowingEffect.FadeIn ' alert form affect.
         ' The icon is loaded from a relative path, so a missing file throws here.
-        alerter.Show(frm, t, vbCrLf + i + vbCrLf, True, New Bitmap("Images\SharingOpenMailFolder.png"))
+        Dim img As New Bitmap("Images\SharingOpenMailFolder.png")
+        AddHandler alerter.FormClosed, Sub(s, e)
+                                           alerter.Dispose()
+                                           img.Dispose()
+                                       End Sub
+        alerter.Show(frm, t, vbCrLf + i + vbCrLf, True, img)
 
 
     End Sub
@@ -920,7 +932,9 @@ Module GlobalModule
         Dim pt As New Point((e.Bounds.Width / 2 - 23 * 2), e.Bounds.Height / 2 - 23 / 2)
         ' The image is loaded from a path relative to the current directory every time the empty
         ' grid is painted.
-        e.Graphics.DrawImage(New Bitmap("Images\0.png"), pt)
+        Using img As New Bitmap("Images\0.png")
+            e.Graphics.DrawImage(img, pt)
+        End Using
 
     End Sub
 

@@ -709,6 +709,15 @@ Namespace DevExpress.XtraBars.Alerter
         MoveVertical
     End Enum
 
+    Public Delegate Sub AlertFormClosedEventHandler(sender As Object, e As AlertFormClosedEventArgs)
+    Public Class AlertFormClosedEventArgs
+        Inherits EventArgs
+        Public Sub New(alertForm As Form)
+            Me.AlertForm = alertForm
+        End Sub
+        Public ReadOnly Property AlertForm As Form
+    End Class
+
     ''' <summary>Shows a small window with a caption and text near a screen corner; it closes itself after a few seconds.</summary>
     Public Class AlertControl
         Inherits Component
@@ -728,6 +737,8 @@ Namespace DevExpress.XtraBars.Alerter
         Public Property ShowPinButton As Boolean = True
         Public Property ShowToolTips As Boolean = True
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
+        ''' <summary>Raised once an alert window is gone, whether its delay ran out or the user closed it.</summary>
+        Public Event FormClosed As AlertFormClosedEventHandler
         Public Sub Show(owner As Form, caption As String, text As String)
             Show(owner, caption, text, Nothing)
         End Sub
@@ -742,6 +753,7 @@ Namespace DevExpress.XtraBars.Alerter
             Dim x = If(FormLocation = AlertFormLocation.TopLeft OrElse FormLocation = AlertFormLocation.BottomLeft, wa.Left, wa.Right - f.Width)
             Dim y = If(FormLocation = AlertFormLocation.TopLeft OrElse FormLocation = AlertFormLocation.TopRight, wa.Top, wa.Bottom - f.Height)
             f.Location = New Point(x, y)
+            AddHandler f.Disposed, Sub() RaiseEvent FormClosed(Me, New AlertFormClosedEventArgs(f))
             Dim t As New Timer With {.Interval = Math.Max(1000, AutoFormDelay)}
             AddHandler t.Tick, Sub()
                                    t.Dispose()
