@@ -2,6 +2,7 @@ Imports DevExpress.XtraBars.Ribbon
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraEditors
+Imports System.Linq
 
 ''' <summary>
 ''' User control that lists each item's closing stock for a chosen date. On load it builds its own
@@ -24,16 +25,14 @@ Public Class Inventory_ClosingBalance_Reprot
 
 
 
-        For Each ownCategoryWiseReport As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ownCategoryWiseReport.Name Is rpcOWNPAGE.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rpcOWNPAGE)
-                Startup.RibbonControl1.Pages.Remove(rp1)
+        For Each ownCategoryWiseReport As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection.Cast(Of RibbonPageCategory)().ToList()
+            If ownCategoryWiseReport.Name = rpcOWNPAGE.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ownCategoryWiseReport)
             End If
         Next
 
 
 
-        Startup.RibbonControl1.SelectedPage = rp1
         rpcOWNPAGE.Pages.Add(rp1)
 
 
@@ -78,8 +77,10 @@ Public Class Inventory_ClosingBalance_Reprot
         Dim b1_pdf As BarButtonItem
         b1_pdf = b1_1
         ExportTo.AddItems(New BarButtonItem() {b1_pdf})
+        AddHandler b1_pdf.ItemClick, AddressOf PdfItem
 
-        pm.ItemLinks.AddRange(New BarItem() {Prin1})
+        pm.ItemLinks.AddRange(New BarItem() {Prin1, ExportTo})
+        bt_Report.DropDownControl = pm
 
 
         rp1_1 = New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -181,6 +182,7 @@ Public Class Inventory_ClosingBalance_Reprot
         rp1.Groups.AddRange(New RibbonPageGroup() {rp1_1, rpg_Refresh, rpg_Export_To_Excel, rpg_View, rpg_Additional})
         ' The category is added only after its page and every group are built.
         Startup.RibbonControl1.PageCategories.Add(rpcOWNPAGE)
+        Startup.RibbonControl1.SelectedPage = rp1
 
     End Sub
     ''' <summary>
@@ -244,6 +246,7 @@ Public Class Inventory_ClosingBalance_Reprot
         Try
             System.Threading.Tasks.Task.Run(Sub()
                                                 Me.Invoke(New MethodInvoker(Sub()
+                                                                            Try
                                                                                 ' The date is set before refresh so the first query
                                                                                 ' uses today's date.
                                                                                 DateEdit1.DateTime = Now.Date
@@ -259,6 +262,10 @@ Public Class Inventory_ClosingBalance_Reprot
                                                                                 ' This runs only after Fill has returned, once the
                                                                                 ' first data is loaded.
                                                                                 Call GlobalModule.StopAnimation()
+                                                                            Catch exLoad As Exception
+                                                                                Call GlobalModule.StopAnimation()
+                                                                                Call System.IO.File.AppendAllText(Application.StartupPath & "\\Setting" & "\\log.txt", Environment.NewLine & "INVENTORY CLOSING BALANCE REPORT LOAD" & Environment.NewLine & exLoad.ToString & exLoad.StackTrace.Substring(exLoad.StackTrace.LastIndexOf("c")))
+                                                                            End Try
                                                                             End Sub
                                                                       ))
                                             End Sub
@@ -305,6 +312,13 @@ Public Class Inventory_ClosingBalance_Reprot
     End Sub
     Private Sub QuickPrintItem(sender As Object, e As ItemClickEventArgs)
         GridView1.Print()
+    End Sub
+    Private Sub PdfItem(sender As Object, e As ItemClickEventArgs)
+        SaveFileDialog1.Filter = "PDF File|*.pdf"
+        SaveFileDialog1.FileName = "EXPORTTOINVENTORYCLOSINGBALANCERPT" & Date.Now.ToString("dd_MM_yyyyHH_mm")
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName.Length > 0 Then
+            GridView1.ExportToPdf(SaveFileDialog1.FileName)
+        End If
     End Sub
     Private Sub Refreshh()
         refresh()
