@@ -10,9 +10,10 @@ Public Class Inventory_StockConsumptionReport
         Dim pagecategory As RibbonPageCategory = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim page As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         For Each RPC As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If RPC.Name Is pagecategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(pagecategory)
+            If RPC.Name = pagecategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(RPC)
                 Startup.RibbonControl1.Pages.Remove(page)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = page
@@ -212,18 +213,22 @@ Public Class Inventory_StockConsumptionReport
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Task.Run with Invoke moves this work back onto the UI thread, so it runs after Load
-            ' returns. Exceptions thrown inside the lambda surface on the background task, not in
+            ' returns. Exceptions thrown inside the lambda are logged inside the lambda, not in
             ' this Catch.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    DateEdit1.DateTime = Now.Date
-                                    DateEdit2.DateTime = Now.Date
-                                    CreateOwnPage({"stockconsumptionReport", "ctrstockconsumptionReport"}, Color.FromArgb(146, 200, 152), {"Stock Consumption Report", "pagesforstockconsumptionReport"})
-                                    refresh()
-
-                                    ' This is called only after refresh, so the loading animation
-                                    ' stays up until the data is filled.
-                                    StopAnimation()
+                                    Try
+                                        DateEdit1.DateTime = Now.Date
+                                        DateEdit2.DateTime = Now.Date
+                                        CreateOwnPage({"stockconsumptionReport", "ctrstockconsumptionReport"}, Color.FromArgb(146, 200, 152), {"Stock Consumption Report", "pagesforstockconsumptionReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "INVENTORY STOCK CONSUMPTION REPORT LOAD" + Environment.NewLine + ex.ToString)
+                                    Finally
+                                        ' This is called only after refresh, so the loading animation
+                                        ' stays up until the data is filled or loading fails.
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
