@@ -398,7 +398,7 @@ Public Class Itemslinqtable1
             If (String.Equals(Me._Group, value) = false) Then
                 Me.SendPropertyChanging
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
         End Set
     End Property

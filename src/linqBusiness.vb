@@ -312,8 +312,6 @@ Public Class linqBusiness
 			If (String.Equals(Me._Group, value) = false) Then
 				Me.SendPropertyChanging
 				Me._Group = value
-				' The name raised is "[Group]" with brackets, not "Group". Handlers filtering by
-				' name must use the bracketed form.
 				Me.SendPropertyChanged("Group")
 			End If
 		End Set
