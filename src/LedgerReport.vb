@@ -21,13 +21,13 @@ Public Class LedgerReport
 
         'Ribbon Control Prepare
         For Each mPageCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If mPageCategory.Name Is CustomRibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(CustomRibbonPageCategory)
-                Startup.RibbonControl1.Pages.Remove(CustomRibbonPage)
+            If mPageCategory.Name = CustomRibbonPageCategory.Name Then
+                mPageCategory.Pages.Clear()
+                Startup.RibbonControl1.PageCategories.Remove(mPageCategory)
+                Exit For
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = CustomRibbonPage
         CustomRibbonPageCategory.Pages.Add(CustomRibbonPage)
 
         'create button
@@ -39,7 +39,7 @@ Public Class LedgerReport
         ' The Bitmap path is relative to the current working directory, not to the executable, and
         ' the constructor throws if the file is missing.
         BarButtonItem2.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
-        BarButtonItem2.ButtonStyle = BarButtonStyle.Check
+        BarButtonItem2.ButtonStyle = BarButtonStyle.DropDown
         BarButtonItem2.ActAsDropDown = False
         AddHandler BarButtonItem2.ItemClick, AddressOf PrintPreviewOption_ItemClick
 
@@ -56,12 +56,14 @@ Public Class LedgerReport
         gh.Glyph = New Bitmap("Images\SaveHollow.png")
 
         '========================================================================================PDF
-        Dim PDFOption As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "PDF"}
+        Dim PDFOption As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         PDFOption.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         PDFOption.AllowStubGlyph = DefaultBoolean.True
+        AddHandler PDFOption.ItemClick, AddressOf PDFOption_ItemClick
 
         gh.AddItems(New DevExpress.XtraBars.BarItem() {PDFOption})
-        Popup_Menu2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ui})
+        Popup_Menu2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ui, gh})
+        BarButtonItem2.DropDownControl = Popup_Menu2
         Dim CustomRibbonPageGroup2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         CustomRibbonPageGroup2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem2})
 
@@ -161,6 +163,7 @@ Public Class LedgerReport
         CustomRibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {CustomRibbonPageGroup2, CustomRibbonPageGroup3, CustomRibbonPageGroup4, CustomRibbonPageGroupview, CustomRibbonPageGroup5})
         ' The category is added to the ribbon only after its page and groups are filled.
         Startup.RibbonControl1.PageCategories.Add(CustomRibbonPageCategory)
+        Startup.RibbonControl1.SelectedPage = CustomRibbonPage
 
     End Sub
     Private Sub ExporttoItem()
@@ -192,6 +195,7 @@ Public Class LedgerReport
                 Exit Sub
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Export To Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The Setting folder must already exist under the startup path. AppendAllText creates
             ' the file but not the folder.
             System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "EXPORT TO LEDGER REPROT " & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -222,6 +226,7 @@ Public Class LedgerReport
             ' to the UI thread, which controls and the ribbon require.
             System.Threading.Tasks.Task.Run(Sub()
                                                 Me.Invoke(Sub()
+                                                              Try
 
                                                               ' Both dates start at today's date at midnight, so
                                                               ' the first query covers today only.
@@ -231,6 +236,10 @@ Public Class LedgerReport
                                                               Me.refresh()
 
                                                               GlobalModule.StopAnimation()
+                                                              Catch ex As Exception
+                                                                  GlobalModule.StopAnimation()
+                                                                  System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "LEDGER REPROT LOAD" & Environment.NewLine & ex.ToString())
+                                                              End Try
 
                                                           End Sub)
 
@@ -262,6 +271,7 @@ Public Class LedgerReport
             cOutOfStockFormattingRuleInStock.Rule = outOfStockFormatConditionInStock
             GridView1.FormatRules.Add(cOutOfStockFormattingRuleInStock)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Ledger Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
             System.IO.File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "LEDGER REPROT REPORT SEARCH" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -280,6 +290,18 @@ Public Class LedgerReport
 
     Private Sub PrintPreviewOption_ItemClick(sender As Object, e As ItemClickEventArgs)
         GridView1.ShowPrintPreview()
+    End Sub
+
+    Private Sub PDFOption_ItemClick(sender As Object, e As ItemClickEventArgs)
+        Try
+            SaveFileDialog1.Filter = "PDF File|*.pdf"
+            SaveFileDialog1.FileName = "EXPORTTOLEDGERRPT" + DateTime.Now.ToString("dd_MM_yyyyhh_mm")
+            If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso SaveFileDialog1.FileName.Length > 0 Then
+                GridView1.ExportToPdf(SaveFileDialog1.FileName)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Export To PDF", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub ClearSortOption_ItemClick(sender As Object, e As ItemClickEventArgs)
         GridView1.ClearSorting()
