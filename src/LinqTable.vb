@@ -140,7 +140,7 @@ Partial Public Class tblinventoryledger
             If (Me._Date.Equals(value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Date = value
-                Me.SendPropertyChanged("[Date]")
+                Me.SendPropertyChanged("Date")
             End If
         End Set
     End Property
@@ -614,7 +614,7 @@ Partial Public Class Itemslinqtable
             If String.Equals(Me._Group, value) = False Then
                 Me.SendPropertyChanging()
                 Me._Group = value
-                Me.SendPropertyChanged("[Group]")
+                Me.SendPropertyChanged("Group")
             End If
         End Set
     End Property
