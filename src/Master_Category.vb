@@ -51,7 +51,7 @@ Public Class Master_Category
             If (String.Equals(Me._Master_Category, value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Master_Category = value
-                Me.SendPropertyChanged("Master_Category")
+                Me.SendPropertyChanged("dli")
             End If
         End Set
     End Property
