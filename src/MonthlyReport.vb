@@ -12,6 +12,7 @@ Public Class MonthlyReport
     ''' this gate every new row would redraw the chart from half-filled cells.
     ''' </summary>
     Dim AbleToAnimateLoad As Boolean = False
+    Dim LoadedYear As Integer
     Sub New()
 
         ' This call is required by the designer.
@@ -42,6 +43,8 @@ Public Class MonthlyReport
     ''' to the focused row, so it must follow that month's AddNewRow.
     ''' </summary>
     Sub monthly(ByVal theyear As Integer)
+        AbleToAnimateLoad = False
+        LoadedYear = theyear
         WaitStart()
         Dim db As New DataClasses1DataContext
         Dim monthName() As String = New String() {"January", "February", _
@@ -111,11 +114,11 @@ Public Class MonthlyReport
         Dim pg_gstr As DevExpress.XtraBars.Ribbon.RibbonPage
         pg_gstr = New DevExpress.XtraBars.Ribbon.RibbonPage("GSTR") With {.Name = "pg_gstr"}
         For Each ribbonCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ribbonCategory.Name Is rc_returns.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rc_returns)
+            If ribbonCategory.Name = rc_returns.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ribbonCategory)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = pg_gstr
         rc_returns.Pages.Add(pg_gstr)
         ' Create a page group.
         Dim rpg_gstr1 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("GSTR 1") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -165,6 +168,7 @@ Public Class MonthlyReport
 
         ' The category is attached only after its page and groups are fully built.
         Startup.RibbonControl1.PageCategories.Add(rc_returns)
+        Startup.RibbonControl1.SelectedPage = pg_gstr
     End Sub
     Private Sub MonthlyReport_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         AdvBandedGridView1.OptionsView.EnableAppearanceOddRow = True
@@ -223,7 +227,7 @@ Public Class MonthlyReport
             ' The row handle plus one is the month number, which holds only while rows stay in
             ' January to December order. For example, handle 10 in 2018 gives 2018-11-01. A
             ' negative handle gives month 0, and the constructor throws into the Catch.
-            Dim FromMonth As Date = New Date(Convert.ToInt32(OfficeNavigationBar1.SelectedItem.Text), AdvBandedGridView1.FocusedRowHandle + 1, 1)
+            Dim FromMonth As Date = New Date(LoadedYear, AdvBandedGridView1.FocusedRowHandle + 1, 1)
             ' Gives the last day of the month. For example, 2020-02-01 plus one month is
             ' 2020-03-01, and minus one day is 2020-02-29. Between includes both ends.
             Dim ToMonth As Date = FromMonth.AddMonths(+1).AddDays(-1)

@@ -194,6 +194,14 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub MonthlyReportDetailListsTheLoadedYearsCustomers()
+        Dim monthly As New MonthlyReport
+        monthly.monthly(2026)
+        monthly.AdvBandedGridView1.FocusedRowHandle = 2
+        Assert.Equal(2, CInt(Cell(monthly.GridView1, "Business Name", "Asha Stores", "Count_id")))
+    End Sub
+
+    <Fact>
     Public Sub GstScreensAndReturnFilesCarryTheMonthsSales()
         Using summary As New frmGSTR_1_Summary("March", 2026)
             Assert.Equal(2, summary.GridView3.RowCount)
