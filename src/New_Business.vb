@@ -59,6 +59,7 @@ Public Class New_Business
         Catch ex As Exception
             ErrorMessage(ex)
             File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\" & "Setting" & "\\" & "log.txt", Environment.NewLine + "New Business Save Function" & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Exit Sub
         End Try
         If def = Mode.NewRow Then
             If CheckEdit1.Checked Then
