@@ -136,7 +136,8 @@ Public Class FrmPosClosingSms
         Next
         ' Sums the per-type lines, for example CASH 1200 + CARD 800 gives Grand Tot 2000. Tot Amt
         ' is the rounded Grand Total from the query.
-        Dim Tot2 As Double = If(IsDBNull(dt.Compute("SUM(Amount)", "")), 0, Convert.ToDouble(dt.Compute("SUM(Amount)", "")))
+        Dim sumAmount As Object = dt.Compute("SUM(Amount)", "")
+        Dim Tot2 As Double = If(IsDBNull(sumAmount), 0, Convert.ToDouble(sumAmount))
         tot = tot & "Grand Tot = " & Tot2 & vbCrLf & "Tot Invoice = " & Countinvoice & vbCrLf & "Tot Amt =" & TotInvoice
 
         Replace("Paytype", IIf(tot.ToString() <> "0", tot, "[" + "Paytype".ToString() + " Empty]"))

@@ -66,13 +66,12 @@ Public Class FrmPreCard
                                                                          ' refilled.
                                                                          Dim PreCardNo As String = GlobalModule.GetRowValue(TileView1, colPreCardNo)
 
-                                                                         Dim Db1 As NewsDBMLDataContext = db
                                                                          ' AsEnumerable makes the PreCardNo and company filter run in
                                                                          ' memory after every detail row has been loaded.
                                                                          ' All matches are submitted with the master row.
-                                                                         Dim query1 = (From i In Db1.PerCard_listDetails.AsEnumerable Where i.PreCardNo = PreCardNo And i.Company_ID = _CompanyCode)
+                                                                         Dim query1 = (From i In db.PerCard_listDetails.AsEnumerable Where i.PreCardNo = PreCardNo And i.Company_ID = _CompanyCode)
                                                                          For Each Item As PerCard_listDetail In query1
-                                                                             Db1.PerCard_listDetails.DeleteOnSubmit(Item)
+                                                                             db.PerCard_listDetails.DeleteOnSubmit(Item)
                                                                          Next
                                                                          db.SubmitChanges()
 

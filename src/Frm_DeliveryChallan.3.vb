@@ -200,8 +200,8 @@ Partial Public Class Frm_DeliveryChallan
                 ss = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
             End If
             Dim iDelete As New DeletedList
-            iDelete.ItemID = If(IsDBNull(GridView1.GetFocusedRowCellValue(colItem)), 0, GridView1.GetFocusedRowCellValue(colItem))
-            iDelete.ItemQuantity = If(IsDBNull(GridView1.GetFocusedRowCellValue(colQuantity)), 0, GridView1.GetFocusedRowCellValue(colQuantity))
+            iDelete.ItemID = GetRowValue(GridView1, colItem)
+            iDelete.ItemQuantity = GetRowValue(GridView1, colQuantity)
             iDelete.ChallanID = ss
 
             If iDelete.ChallanID <> 0 Then

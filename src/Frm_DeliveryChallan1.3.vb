@@ -273,8 +273,8 @@ Partial Public Class Frm_DeliveryChallan1
             ID = CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode))
         End If
         Dim d As New DeletedList With {
-            .ItemID = If(IsDBNull(GridView1.GetFocusedRowCellValue(colItem)), 0, CInt(GridView1.GetFocusedRowCellValue(colItem))),
-            .ItemQuantity = If(IsDBNull(GridView1.GetFocusedRowCellValue(colQuantity)), 0, CInt(GridView1.GetFocusedRowCellValue(colQuantity))),
+            .ItemID = CInt(GetRowValue(GridView1, colItem)),
+            .ItemQuantity = CInt(GetRowValue(GridView1, colQuantity)),
             .ChallanID = ID
         }
         ' For an Integer, <> Nothing means non-zero. So only saved rows are recorded for deletion,
