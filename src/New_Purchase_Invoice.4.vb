@@ -200,51 +200,54 @@ Partial Public Class New_Purchase_Invoice
     ''' </summary>
     Public Sub deletingoperatin(ByVal totalamount As Double)
         GlobalModule.WaitStart()
-        deletinginventoryoperation()
-        deletingbusinessbalance()
-        If GlobalModule.Question("Dear sir, If you're sure this person had given you money, then may i add debit to him?") = True Then
-            Dim dn As New DataClasses1DataContext
-            ' This reads the newest balance row again, which is the one deletingbusinessbalance
-            ' has just written, so the refund lowers the balance a second time: 7,500 minus a
-            ' refund of 2,500 gives 5,000.
-            Dim obt As Business_Balance_Ledger = (From i As Business_Balance_Ledger In dn.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If obt IsNot Nothing Then
-                Dim ds As New Business_Balance_Ledger
-                ds.Date = DateEdit1.DateTime
-                ds.Type = "Payment Get Back"
-                ds.Note = totalamount.ToString & " Rupees get back"
-                ds.Debit = totalamount
-                ds.Doc_No = TextEdit1.Text
-                ds.Company_Code = GlobalModule._CompanyCode
-                ds.Identy = Val(TextEdit2.EditValue)
-                ds.Closing_Balance = Convert.ToDouble(obt.Closing_Balance) + -totalamount
-                dn.Business_Balance_Ledgers.InsertOnSubmit(ds)
-                dn.SubmitChanges()
+        Try
+            deletinginventoryoperation()
+            deletingbusinessbalance()
+            If GlobalModule.Question("Dear sir, If you're sure this person had given you money, then may i add debit to him?") = True Then
+                Dim dn As New DataClasses1DataContext
+                ' This reads the newest balance row again, which is the one deletingbusinessbalance
+                ' has just written, so the refund lowers the balance a second time: 7,500 minus a
+                ' refund of 2,500 gives 5,000.
+                Dim obt As Business_Balance_Ledger = (From i As Business_Balance_Ledger In dn.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If obt IsNot Nothing Then
+                    Dim ds As New Business_Balance_Ledger
+                    ds.Date = DateEdit1.DateTime
+                    ds.Type = "Payment Get Back"
+                    ds.Note = totalamount.ToString & " Rupees get back"
+                    ds.Debit = totalamount
+                    ds.Doc_No = TextEdit1.Text
+                    ds.Company_Code = GlobalModule._CompanyCode
+                    ds.Identy = Val(TextEdit2.EditValue)
+                    ds.Closing_Balance = Convert.ToDouble(obt.Closing_Balance) + -totalamount
+                    dn.Business_Balance_Ledgers.InsertOnSubmit(ds)
+                    dn.SubmitChanges()
+                End If
             End If
-        End If
-        ' Each Update has its own Try, so a failure saving the invoice header still lets the item
-        ' list be saved, and the form closes either way.
-        Try
-            Validate()
-            PurchaseInvoiceBindingSource.EndEdit()
-            Me.Purchase_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice)
+            ' Each Update has its own Try, so a failure saving the invoice header still lets the item
+            ' list be saved, and the form closes either way.
+            Try
+                Validate()
+                PurchaseInvoiceBindingSource.EndEdit()
+                Me.Purchase_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice)
 
-        Catch ex As Exception
+            Catch ex As Exception
 
-            GlobalModule.ErrorMessage(ex)
+                GlobalModule.ErrorMessage(ex)
+            End Try
+
+
+            Try
+                Validate()
+                PurchaseInvoiceItemListBindingSource.EndEdit()
+                Me.Purchase_Invoice_Item_ListTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Item_List)
+            Catch ex As Exception
+
+                GlobalModule.ErrorMessage(ex)
+            End Try
+
+        Finally
+            GlobalModule.WaitStop()
         End Try
-
-
-        Try
-            Validate()
-            PurchaseInvoiceItemListBindingSource.EndEdit()
-            Me.Purchase_Invoice_Item_ListTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Item_List)
-        Catch ex As Exception
-
-            GlobalModule.ErrorMessage(ex)
-        End Try
-
-        GlobalModule.WaitStop()
         Me.Close()
     End Sub
     Private Sub New_Purchase_Invoice_Shown(sender As Object, e As EventArgs) Handles Me.Shown
