@@ -27,10 +27,9 @@ Partial Public Class New_Purchase_Invoice
             If TextEdit15.Text.ToString().Trim() <> "" Then
 
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    ' Math.Round rounds half to even, so a quantity of 0.5 or less counts as zero.
-                    ' The discount is then skipped, which also keeps the divisions below from
-                    ' dividing by zero.
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    ' Only a quantity of exactly zero skips the discount, which keeps the
+                    ' divisions below from dividing by zero.
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
                         ' The rate is the per-unit taxable value plus the per-unit discount.
                         ' Taxable 900, quantity 10 and a discount of 5 give rate 95 and a total
@@ -144,10 +143,10 @@ Partial Public Class New_Purchase_Invoice
                     ' branch.
                     If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
                         Dim distotal As Double = 0
-                        ' The percentage is taken of one unit's rate, and the result is stored as
-                        ' the line's whole discount. For example, rate 100 at 10% with quantity 10
-                        ' gives a total discount of 10, a taxable value of 990 and 1 per unit.
-                        distotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
+                        ' The percentage is taken of the rate times the quantity, and the result is
+                        ' stored as the line's whole discount. For example, rate 100 at 10% with
+                        ' quantity 10 gives a total discount of 100, a taxable value of 900 and 10 per unit.
+                        distotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
                         SetRowValue(GridView1, colTotalDiscount, distotal.ToString())
                         Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - distotal, 2)
                         SetRowValue(GridView1, colTaxableValues, tot)
