@@ -37,7 +37,7 @@ Partial Public Class New_Purchase_Invoice
 
                 ' Guards the division by quantity in the rate below. With a zero quantity nothing
                 ' is written, no message shows and the flyout stays open.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     Dim rowhandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                     ' Provisional value, replaced by the recomputed total at the end, which can
@@ -136,9 +136,9 @@ Partial Public Class New_Purchase_Invoice
                 ' Gross value before discount. Example: quantity 10 at rate 120 gives 1200.
                 Dim _Rate1 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 Dim _Taxable_Values As Double = 0
+                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 ' Quantity must be in the grid before the total discount below reads it back.
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
-                SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 ' Rounded before use, unlike the single-total path, so discount and tax amounts
                 ' all work from the same two-decimal figure.
                 _Taxable_Values = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
