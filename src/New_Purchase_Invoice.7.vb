@@ -6,7 +6,8 @@ Partial Public Class New_Purchase_Invoice
         Try
             ' Both the bill amount and the rate are required; otherwise nothing on the row
             ' changes.
-            If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
+            Dim parsedValue As Double
+            If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" AndAlso Double.TryParse(txtBillAmt.Text, parsedValue) AndAlso Double.TryParse(txtRate.Text, parsedValue) Then
                 If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
                     ' Quantity is forced to 1, so the per-unit rate and discount below are also
                     ' the line totals.
@@ -114,9 +115,9 @@ Partial Public Class New_Purchase_Invoice
     Private Sub txtBorcode_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtBorcode.KeyDown
         Try
 
-            ' Validation runs on every key press, before the Enter check, so a failing form
-            ' reports "Fill Data" on any key.
-            If DxValidationProvider1.Validate = True Then
+            ' Validation runs only when Enter is pressed, so a failing form reports "Fill Data"
+            ' once per Enter.
+            If e.KeyCode = Keys.Enter AndAlso DxValidationProvider1.Validate = True Then
                 If e.KeyCode = Keys.Enter Then
                     Dim Newsdt22 As New NewsDBMLDataContext
                     ' This is the first match on barcode within the current company. A barcode
@@ -231,7 +232,7 @@ Partial Public Class New_Purchase_Invoice
                         txtBorcode.Focus()
                     End If
                 End If
-            Else
+            ElseIf e.KeyCode = Keys.Enter Then
                 RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
