@@ -100,7 +100,7 @@ Partial Public Class New_Purchase_Invoice1
             Else
                 ' When validation fails, nothing is filled in and the user is asked to complete
                 ' the form.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                GridView1.HideEditor()
                 Msg("Fill Data")
             End If
 
