@@ -41,7 +41,7 @@ Partial Public Class New_Purchase_Invoice
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())
                         ' Here the typed amount is the line's whole discount. Taxable 900 plus
                         ' 100, over quantity 10, gives rate 100 and 10 per unit.
@@ -76,7 +76,7 @@ Partial Public Class New_Purchase_Invoice
 
 
                 Try
-                    If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                    If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2))
                     End If
 
@@ -125,7 +125,7 @@ Partial Public Class New_Purchase_Invoice
         Try
             If TextEdit13.Text.ToString().Trim() <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim dis1 As Double = 0
                         ' Rate 100 at 10% gives 10 per unit. With quantity 10 the taxable value
                         ' becomes 1000 - 100 = 900 and the total discount 100.
@@ -139,9 +139,7 @@ Partial Public Class New_Purchase_Invoice
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    ' CInt also rounds half to even, so quantities of 0.5 or less skip this
-                    ' branch.
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim distotal As Double = 0
                         ' The percentage is taken of the rate times the quantity, and the result is
                         ' stored as the line's whole discount. For example, rate 100 at 10% with
@@ -218,7 +216,7 @@ Partial Public Class New_Purchase_Invoice
         Try
             If TextEdit14.Text.ToString().Trim() <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim Aomount As Double = 0
                         ' Aomount is the value before the percentage is added. Taxable 1100 at 10%
                         ' gives 1000, leaving 100 of discount.
@@ -236,7 +234,7 @@ Partial Public Class New_Purchase_Invoice
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                         Dim tpta As Double = 0
                         ' This is the same split as the other branch, stored directly as the
                         ' total. 1100 at 10% gives tpta 1000 and a total discount of 100, then 10

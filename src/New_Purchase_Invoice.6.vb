@@ -130,7 +130,7 @@ Partial Public Class New_Purchase_Invoice
         Try
 
             ' Blank or a literal "0" in either field is rejected. Non-numeric text fails
-            ' conversion and goes to the outer handler, which clears and closes without a message.
+            ' conversion and goes to the outer handler, which clears, closes and shows a message.
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim() <> "0" Then
 
                 ' Gross value before discount. Example: quantity 10 at rate 120 gives 1200.
@@ -196,7 +196,8 @@ Partial Public Class New_Purchase_Invoice
                 MessageBox.Show("Please Enter some value or Zero not allow.")
             End If
         Catch ex As Exception
-            ' Clears both inputs and closes the flyout. Nothing is logged here.
+            ' Clears both inputs, closes the flyout and tells the user. Nothing is logged here.
+            MessageBox.Show("Please Enter valid values.")
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True)

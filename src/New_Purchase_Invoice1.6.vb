@@ -136,9 +136,9 @@ Partial Public Class New_Purchase_Invoice1
         Try
             If TextEdit15.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    ' A quantity that rounds to 0 skips the discount, which keeps the divisions
-                    ' below from dividing by zero.
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    ' A zero quantity skips the discount, which keeps the divisions below from
+                    ' dividing by zero.
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         'Set Per Unit Discount
                         SetRowValue(GridView1, col1discount, (Convert.ToDouble(TextEdit15.Text.ToString)).ToString)
@@ -153,7 +153,7 @@ Partial Public Class New_Purchase_Invoice1
 
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         'Set Total Discount
                         SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
@@ -194,7 +194,7 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> "0" Then
+                    If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                         SetRowValue(GridView1, colSGSTAmt_, (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)))
                     End If
                 Catch ex As Exception
@@ -239,7 +239,7 @@ Partial Public Class New_Purchase_Invoice1
         Try
             If TextEdit13.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                    If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         Dim unit_discount As Double = 0
                         ' The per-unit discount is rate × percent / 100. For example, a rate of
@@ -258,14 +258,13 @@ Partial Public Class New_Purchase_Invoice1
 
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                    ' CInt rounds the quantity, so a quantity that rounds to 0 skips this branch.
-                    If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         Dim unit_discount As Double = 0
-                        ' Here the percentage of one unit's rate is taken once for the whole line.
-                        ' For example, a rate of 100 at 10% with quantity 5 gives a total discount
-                        ' of 10, taxable 490 and a per-unit discount of 2.
-                        unit_discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                        ' Here the percentage is taken of the rate times the quantity. For example,
+                        ' a rate of 100 at 10% with quantity 5 gives a total discount of 50,
+                        ' taxable 450 and a per-unit discount of 10.
+                        unit_discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                         SetRowValue(GridView1, colTotalDiscount, unit_discount.ToString)
 
                         Dim total_raw_price As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - unit_discount), 2)

@@ -19,10 +19,9 @@ Partial Public Class New_Purchase_Invoice1
 
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                    ' CInt rounds the quantity, so a fractional quantity below 0.5 counts as zero.
                     ' A zero quantity skips the discount maths, which would otherwise divide by
                     ' it.
-                    If Not CInt(GetRowValue(GridView1, colQuantity)) = "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         Dim taxablevalue As Double
                         Dim td As Double
@@ -50,7 +49,7 @@ Partial Public Class New_Purchase_Invoice1
 
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                    If Not CInt(GetRowValue(GridView1, colQuantity)) = "0" Then
+                    If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                         Dim taxablevalue As Double
                         Dim totaldis As Double
@@ -157,9 +156,9 @@ Partial Public Class New_Purchase_Invoice1
                 view = DirectCast(GridControl1.FocusedView, GridView)
                 row = DirectCast(view.GetRow(view.FocusedRowHandle), DataRowView)
 
-                ' As in the discount handler, a quantity that rounds to zero leaves the row
-                ' unchanged. The flyout also stays open.
-                If Not CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = "0" Then
+                ' As in the discount handler, a zero quantity leaves the row unchanged. The
+                ' flyout also stays open.
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     Dim r As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
