@@ -129,9 +129,10 @@ Partial Public Class New_Purchase_Invoice
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
 
-            ' Blank or a literal "0" in either field is rejected. Non-numeric text fails
-            ' conversion and goes to the outer handler, which clears, closes and shows a message.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' Blank or a literal "0" in either field, or a quantity of zero in any form, is
+            ' rejected. Non-numeric text fails conversion and goes to the outer handler, which
+            ' clears, closes and shows a message.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim()) <> 0 Then
 
                 ' Gross value before discount. Example: quantity 10 at rate 120 gives 1200.
                 Dim _Rate1 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)

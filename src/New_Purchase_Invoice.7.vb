@@ -8,7 +8,7 @@ Partial Public Class New_Purchase_Invoice
             ' changes.
             Dim parsedValue As Double
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" AndAlso Double.TryParse(txtBillAmt.Text, parsedValue) AndAlso Double.TryParse(txtRate.Text, parsedValue) Then
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' Quantity is forced to 1, so the per-unit rate and discount below are also
                     ' the line totals.
                     SetRowValue(GridView1, colQuantity, "1")

@@ -22,16 +22,15 @@ Partial Public Class New_Purchase_Invoice1
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Empty or "0" in either box is refused, which keeps the quantity from dividing by
-            ' zero in the per-unit discount below.
-            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" Then
+            ' Empty or "0" in either box, or a quantity of zero in any form, is refused, which
+            ' keeps the quantity from dividing by zero in the per-unit discount below.
+            If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim) <> 0 Then
                 ' Undiscounted line value at the row's current per-unit rate, e.g. 10 x 110 =
                 ' 1100.
                 Dim involveRate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
-                SetRowValue(GridView1, Me.colQuantity, TextEdit9.Text.ToString)
-
                 ' Provisional; the total is rebuilt from the computed parts at the end.
                 SetRowValue(GridView1, Me.colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
+                SetRowValue(GridView1, Me.colQuantity, TextEdit9.Text.ToString)
 
                 Dim rate As Double = 0
 
@@ -103,7 +102,8 @@ Partial Public Class New_Purchase_Invoice1
                 MessageBox.Show("Please Enter some value or Zero not allow.")
             End If
         Catch ex As Exception
-            ' Any other failure clears the inputs and closes the panel without a message.
+            ' Any other failure clears the inputs, shows a message and closes the panel.
+            MessageBox.Show("Please Enter valid values.")
             TextEdit8.Text = ""
             TextEdit9.Text = ""
             FlyoutPanel1.HideBeakForm(True) 'True makes transition animated.
@@ -116,11 +116,12 @@ Partial Public Class New_Purchase_Invoice1
     ''' </summary>
     Private Sub WindowsUIButtonPanel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
-            If (txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "") Then
+            Dim parsedValue As Double
+            If (txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "") AndAlso Double.TryParse(txtBillAmt.Text, parsedValue) AndAlso Double.TryParse(txtRate.Text, parsedValue) Then
 
                 ' Only rows with a nonzero quantity are recalculated; either way the inputs are
                 ' cleared and the panel hides afterwards.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     SetRowValue(GridView1, Me.colQuantity, "1")
 
