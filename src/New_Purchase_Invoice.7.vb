@@ -233,7 +233,6 @@ Partial Public Class New_Purchase_Invoice
                     End If
                 End If
             ElseIf e.KeyCode = Keys.Enter Then
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Fill Data")
             End If
         Catch ex As Exception

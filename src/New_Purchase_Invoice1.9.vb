@@ -68,9 +68,9 @@ Partial Public Class New_Purchase_Invoice1
 
     Private Sub txtBorcode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBorcode.KeyDown
         Try
-            ' Validation is checked before the key, so while the form is invalid every key pressed
-            ' here shows "Fill Data", not just Enter.
-            If DxValidationProvider1.Validate Then
+            ' Validation runs only when Enter is pressed, so a failing form reports "Fill Data"
+            ' once per Enter.
+            If e.KeyCode = Keys.Enter AndAlso DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
                     Dim dc As New NewsDBMLDataContext
                     ' Lookup is limited to the current company, and if several items share a
@@ -181,8 +181,7 @@ Partial Public Class New_Purchase_Invoice1
                         Msg("BarCode Not Found")
                     End If
                 End If
-            Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            ElseIf e.KeyCode = Keys.Enter Then
                 Msg("Fill Data")
             End If
         Catch ex As Exception
