@@ -1022,7 +1022,7 @@ Partial Class New_Purchase_Invoice1
         Me.colItem.Image = CType(resources.GetObject("colItem.Image"), System.Drawing.Image)
         Me.colItem.Name = "colItem"
         Me.colItem.OptionsColumn.FixedWidth = True
-        Me.colItem.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Item", "{0:0.##}")})
+        Me.colItem.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Item", "{0:0.##}")})
         Me.colItem.Visible = True
         Me.colItem.VisibleIndex = 0
         Me.colItem.Width = 152
