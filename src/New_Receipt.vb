@@ -116,6 +116,9 @@ Public Class New_Receipt
                     SetCurrentRowValueViaBinding(ReceiptBindingSource, "[Receipt Number]", _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1))
                 End If
             End If
+            ' A bank picked and then unticked is not kept on a new receipt, so a later edit or
+            ' delete adjusts no bank that was never credited.
+            If gmode = Mode.NewRow AndAlso Not CheckEdit1.Checked Then SetCurrentRowValueViaBinding(ReceiptBindingSource, "Account Name", DBNull.Value)
             ' Both ledgers are written and submitted, each through its own data context, before
             ' the receipt row is saved further down.
             BusinessLedger()
@@ -150,11 +153,11 @@ Public Class New_Receipt
         End If
     End Sub
     ''' <summary>
-    ''' Runs only when a bank value is set. Unticking the checkbox only disables the lookup and
-    ''' leaves its value in place.
+    ''' Runs only when a bank value is set and, for a new receipt, the bank checkbox is ticked.
+    ''' Unticking the checkbox disables the lookup and leaves its value in place.
     ''' </summary>
     Sub BankLedger()
-        If Not IsDBNull(LookUpEdit2.EditValue) Then
+        If Not IsDBNull(LookUpEdit2.EditValue) AndAlso (CheckEdit1.Checked OrElse gmode <> Mode.NewRow) Then
             Dim context = New DataClasses1DataContext
             Dim ledgercontext = context.Bank_Balance_Ledgers
             Dim latestrecord As Bank_Balance_Ledger
