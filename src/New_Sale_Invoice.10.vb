@@ -13,8 +13,8 @@ Partial Public Class New_Sale_Invoice
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
             ' Nothing is added unless the form's validation passes.
-            If (DxValidationProvider1.Validate) Then
-                If (e.KeyCode = System.Windows.Forms.Keys.Enter) Then
+            If (e.KeyCode = System.Windows.Forms.Keys.Enter) Then
+                If (DxValidationProvider1.Validate) Then
                     ' Only the first item with this barcode in the current company is used. No
                     ' match shows "BarCode Not Found".
                     Dim obj As Itemslinqtable = (From i In (New NewsDBMLDataContext()).Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
@@ -126,10 +126,10 @@ Partial Public Class New_Sale_Invoice
                     Else
                         Msg("BarCode Not Found")
                     End If
+                Else
+                    RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                    Msg("Business Name not available")
                 End If
-            Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
-                Msg("Business Name not available")
             End If
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", System.Environment.NewLine + "Sale Invoice BarCode" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -151,9 +151,9 @@ Partial Public Class New_Sale_Invoice1
     Private Sub TxtBarcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
 
-            If DxValidationProvider1.Validate = True Then
+            If e.KeyCode = Keys.Enter Then
 
-                If e.KeyCode = Keys.Enter Then
+                If DxValidationProvider1.Validate = True Then
                     Dim db As New NewsDBMLDataContext
 
                     Dim check = (From i In db.Itemslinqtables
@@ -261,10 +261,10 @@ Partial Public Class New_Sale_Invoice1
                     Else
                         GlobalModule.Msg("BarCode Not Found")
                     End If
+                Else
+                    RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                    Msg("Business Name not available")
                 End If
-            Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
-                Msg("Business Name not available")
             End If
 
         Catch ex As Exception
