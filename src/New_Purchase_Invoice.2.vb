@@ -110,7 +110,7 @@ Partial Public Class New_Purchase_Invoice
 
 
         ' Company, invoice header and item lines are saved in separate Try blocks, so an error in
-        ' one is reported and the following saves still run.
+        ' one is reported; after a failed header the item lines are not saved.
         Try
             Me.Validate()
             CompanyBindingSource.EndEdit()
@@ -125,6 +125,7 @@ Partial Public Class New_Purchase_Invoice
             Purchase_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Purchase_Invoice)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' The id is read only after the header update and stamped on every line, so the lines must
         ' be updated after the header and never before it.

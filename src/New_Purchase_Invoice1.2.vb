@@ -67,8 +67,8 @@ Partial Public Class New_Purchase_Invoice1
         ' which selects "March".
         GlobalModule.SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Month", months(DateEdit1.DateTime.Month - 1))
         GlobalModule.SetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "Year", DateEdit1.DateTime.Year)
-        ' The company, header and item saves each have their own Try. A failure in one is only
-        ' shown, and the next save still runs.
+        ' The company, header and item saves each have their own Try. A failure in one is shown;
+        ' after a failed header the item lines are not saved.
         Try
             Me.Validate()
             Me.CompanyBindingSource.EndEdit()
@@ -85,6 +85,7 @@ Partial Public Class New_Purchase_Invoice1
 
         Catch ex As Exception
             GlobalModule.ErrorMessage(ex)
+            Exit Sub
         End Try
 
         ' Read the header id only after the header update above, so that every item line is tagged

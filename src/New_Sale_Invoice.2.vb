@@ -109,7 +109,7 @@ Partial Public Class New_Sale_Invoice
             DrateNex_OfficeDataSet.Company.AcceptChanges()
             Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
         ' The header is written before the item lines, because the lines take the header's "id"
         ' below.
@@ -119,6 +119,7 @@ Partial Public Class New_Sale_Invoice
             Me.Sale_InvoiceTableAdapter.Update(Me.DrateNex_OfficeDataSet.Sale_Invoice)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         Dim _id = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
         For i = 0 To GridView1.DataRowCount - 1

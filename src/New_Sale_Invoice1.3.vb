@@ -61,6 +61,7 @@ Partial Public Class New_Sale_Invoice1
             Sale_InvoiceTableAdapter.Update(DrateNex_OfficeDataSet.Sale_Invoice)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' Read after the header update; every item row below is tied to this value as its invoice
         ' code.
