@@ -38,8 +38,8 @@ Partial Public Class New_Sale_Invoice
                                 Dim t As New tblinventoryledger
                                 If IsDBNull(GridView1.GetRowCellValue(i2, colLastQuantity)) Then
 
-                                    t.Sold = -(Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit))
-                                    t.Available = Convert.ToDouble(Av) + Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
+                                    t.Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
+                                    t.Available = Convert.ToDouble(Av) - Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
 
                                     t.Date = Now
                                     t.Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)).ToString & " Item Sold"
