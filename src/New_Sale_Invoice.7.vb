@@ -164,6 +164,11 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If (TextEdit7.Text.ToString.Trim <> "") Then
+            Dim _typedTotal As Double
+            If Not Double.TryParse(TextEdit7.Text.ToString, _typedTotal) Then
+                MessageBox.Show("Please Enter a numeric value.")
+                Return
+            End If
 
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = view.GetRow(view.FocusedRowHandle)
