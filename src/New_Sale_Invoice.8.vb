@@ -15,8 +15,10 @@ Partial Public Class New_Sale_Invoice
 
     Private Sub WindowsUIButtonPanel4_Click(sender As System.Object, e As System.EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Both the total and the quantity must be non-blank and not the literal text "0".
-            If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And Not TextEdit8.Text.Trim = "0" And Not TextEdit9.Text.Trim = "0" Then
+            ' Both the total and the quantity must be non-blank and not the literal text "0",
+            ' and the quantity must not parse to a zero value.
+            Dim qtyValue As Double
+            If Not TextEdit8.Text.Trim = "" And Not TextEdit9.Text.Trim = "" And Not TextEdit8.Text.Trim = "0" And Not TextEdit9.Text.Trim = "0" And Not (Double.TryParse(TextEdit9.Text.Trim, qtyValue) AndAlso qtyValue = 0) Then
                 ' Gross value of the line before discount, as quantity times unit rate.
                 Dim amt = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble((GridView1).GetRowCellValue((GridView1).FocusedRowHandle, "1/Rate")), 2)
 
