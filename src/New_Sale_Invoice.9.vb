@@ -58,9 +58,9 @@ Partial Public Class New_Sale_Invoice
 
                     Dim calculateTotalDiscount As Double = 0
 
-                    ' Example: rate 200, quantity 3 at 10% gives a total of 20.00, taxable 580.00
-                    ' and a per-unit discount of 6.67.
-                    calculateTotalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100), 2)
+                    ' Example: rate 200, quantity 3 at 10% gives a total of 60.00, taxable 540.00
+                    ' and a per-unit discount of 20.00.
+                    calculateTotalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100), 2)
 
                     SetRowValue(GridView1, colTotalDiscount, calculateTotalDiscount.ToString())
 
