@@ -154,6 +154,8 @@ Partial Public Class New_Sale_Invoice1
                             .Type = "Sale Item Returned"
                             .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)))).ToString & "Item Returned"
                             .Available = Convert.ToDouble(previousAvailable) + Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
+                            .Counter_Name = GblCounterName
+                            .User_ID = _UserName
                         Else
                             .Type = "Sale Item"
                             .Sold = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity)))
