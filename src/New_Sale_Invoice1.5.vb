@@ -63,7 +63,7 @@ Partial Public Class New_Sale_Invoice1
         Else
             Dim invid As Integer
             ' A row with no invoice code gets 0.
-            If GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing Then
+            If IsDBNull(GridView1.GetFocusedRowCellValue(colInvoiceCode)) OrElse GridView1.GetFocusedRowCellValue(colInvoiceCode) = Nothing Then
                 invid = 0
             Else
                 invid = GridView1.GetFocusedRowCellValue(colInvoiceCode)
