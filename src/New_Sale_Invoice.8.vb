@@ -99,8 +99,10 @@ Partial Public Class New_Sale_Invoice
                 MessageBox.Show("Please Enter some value or Zero not allow.")
             End If
         Catch ex As Exception
+            GridView1.CancelUpdateCurrentRow()
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
             ' The failure is appended to log.txt under the Setting folder next to the executable.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice WindowsUIButtonPanel4.Click " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

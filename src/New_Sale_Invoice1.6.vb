@@ -39,6 +39,11 @@ Partial Public Class New_Sale_Invoice1
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If TextEdit7.Text.ToString().Trim() <> "" Then
+            Dim gross As Double
+            If Not Double.TryParse(TextEdit7.Text.ToString(), gross) Then
+                MessageBox.Show("Please Enter a valid value.")
+                Return
+            End If
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
             ' The line must already have a nonzero quantity, because the rate divides by it.
@@ -119,8 +124,9 @@ Partial Public Class New_Sale_Invoice1
     ''' </summary>
     Private Sub WindowsUIButtonPanel4_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel4.Click
         Try
-            ' Only the literal text "0" is refused, and both boxes are compared as trimmed text.
-            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim() <> "0" Then
+            ' Blank boxes, the literal text "0" and a quantity that parses to zero are refused.
+            Dim qtyValue As Double
+            If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim() <> "0" And Not (Double.TryParse(TextEdit9.Text.Trim(), qtyValue) AndAlso qtyValue = 0) Then
                 ' Gives the undiscounted line value from the row's per-unit rate. Example: 10 ×
                 ' 120 = 1200.
                 Dim rate_with_tax As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
@@ -188,8 +194,10 @@ Partial Public Class New_Sale_Invoice1
                 MessageBox.Show("Please Enter some value or Zero not allow.")
             End If
         Catch ex As Exception
+            GridView1.CancelUpdateCurrentRow()
             TextEdit8.Text = ""
             TextEdit9.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
