@@ -15,9 +15,8 @@ Partial Public Class FrmSaleInvoice_Return
         If TextEdit7.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString(), xEntered) Then
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = view.GetRow(view.FocusedRowHandle)
-            ' CInt rounds, so a quantity such as 0.5 counts as zero. Then nothing changes, no
-            ' message shows and the pop-up stays open.
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+            ' A zero quantity changes nothing, no message shows and the pop-up stays open.
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                 Dim rowhandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' Written first so the cell holds the typed total if the sum at the end fails.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))

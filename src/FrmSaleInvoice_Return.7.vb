@@ -23,7 +23,7 @@ Partial Public Class FrmSaleInvoice_Return
             If txtBillAmt.Text.ToString().Trim() <> "" And txtRate.Text.ToString().Trim() <> "" Then
                 ' The rest runs only when the focused row's quantity is nonzero. Quantity is then
                 ' forced to 1, so the bill amount stands for the whole line.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     'Set Quantity to 1
 
@@ -189,7 +189,7 @@ Partial Public Class FrmSaleInvoice_Return
     Private Sub WindowsUIButtonPanel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsUIButtonPanel5.Click
         If TextEdit13.Text.ToString().Trim() <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim DisCount1 As Double = 0
                     ' With rate 200, 10% and quantity 3, the per-unit discount is 20, the taxable
                     ' value is 600 − 60 = 540, and the total discount is 60.
@@ -209,7 +209,7 @@ Partial Public Class FrmSaleInvoice_Return
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
 
                     Dim TotalDisCount As Double = 0

@@ -6,7 +6,7 @@ Partial Public Class FrmSaleInvoice_Return
         Dim percentValue As Double
         If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim x As Double = 0
                     ' The percentage is taken as already included in the taxable value, which is
                     ' not changed here. Example: taxable 118 at 18 gives x = 100, so the discount
@@ -25,7 +25,7 @@ Partial Public Class FrmSaleInvoice_Return
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 ' If the focused column is neither discount column, only the tax and total
                 ' recalculation below runs.
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim x As Double = 0
                     x = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                     ' The total discount is stored unrounded, and the per-unit value derived from
@@ -106,9 +106,9 @@ Partial Public Class FrmSaleInvoice_Return
         Dim amountValue As Double
         If TextEdit15.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' A quantity that rounds to 0 skips the discount step, but the tax and total
+                ' A zero quantity skips the discount step, but the tax and total
                 ' recalculation below still runs.
-                If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                     ' Rate is the taxable value per unit plus the per-unit discount. Example:
                     ' taxable 200, quantity 4, discount 5 gives a rate of 55.
@@ -120,7 +120,7 @@ Partial Public Class FrmSaleInvoice_Return
                     SetRowValue(GridView1, colTotalDiscount, y)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' The amount is rounded to 2 places before the rate and per-unit discount are
                     ' derived from it.
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)

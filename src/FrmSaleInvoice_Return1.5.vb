@@ -191,7 +191,7 @@ Partial Public Class FrmSaleInvoice_Return1
             Dim row As GridView = CType(GridControl1.FocusedView, GridView)
             Dim dataRow = CType(row.GetRow(row.FocusedRowHandle), DataRowView)
             ' Keeps the divisions by Quantity below from running on a zero quantity.
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                 Dim j = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' Put in first so the row keeps the entered total if the rebuilt sum below fails.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))

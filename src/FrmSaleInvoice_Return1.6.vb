@@ -115,7 +115,7 @@ Partial Public Class FrmSaleInvoice_Return1
 
                 ' A zero quantity skips the re-pricing. The inputs are still cleared and the
                 ' flyout hidden below.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     ' Quantity is forced to 1, so the per-unit discount and the total discount
                     ' written below are the same value.

@@ -15,9 +15,8 @@ Partial Public Class FrmSaleInvoice_Return1
             ' Only the "1/Discount" and "Total Discount" columns change the discount. On any other
             ' column the taxes and total are still recalculated from the current values.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' The quantity is rounded to a whole number first, so a quantity under 0.5 counts
-                ' as zero and the discount is left unchanged.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                ' A zero quantity leaves the discount unchanged.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim Discount As Double = 0 : 'Discount Value is Vary Instand and 1 pic of the Rate
                     ' The per-unit discount is a percentage of the unit rate: rate 200 at 10%
                     ' gives 20.00.
@@ -33,9 +32,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     SetRowValue(GridView1, colTotalDiscount, TotalDis)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                ' CInt rounds the quantity, so a quantity that rounds to zero skips the division
-                ' by quantity below.
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                ' A zero quantity skips the division by quantity below.
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim Discount As Double = 0
                     Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, Discount.ToString())
@@ -114,7 +112,7 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim percentValue As Double
         If (TextEdit14.Text.ToString.Trim <> "") AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim TaxableValue As Double = 0
                     ' Treats the entered percentage as already included in the current taxable
                     ' value: 1180 at 18% gives 1180 / 1.18 = 1000.00, and the 180 difference
@@ -137,7 +135,7 @@ Partial Public Class FrmSaleInvoice_Return1
                     SetRowValue(GridView1, col1rate, Rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim TaxableValue As Double = 0
                     TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
                     SetRowValue(GridView1, colTotalDiscount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) - TaxableValue).ToString())
@@ -212,7 +210,7 @@ Partial Public Class FrmSaleInvoice_Return1
         If (TextEdit15.Text.ToString.Trim <> "") AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then ' Button ('/Unit Disc' OR '1 Qty Disc') Clicks but Qty not Entered data at that time this condition is checkk to avoid Divide by zero Error.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then ' Button ('/Unit Disc' OR '1 Qty Disc') Clicks but Qty not Entered data at that time this condition is checkk to avoid Divide by zero Error.
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
                     ' With taxable 1000, qty 4 and 5 off per unit, the rate becomes 1000 / 4 + 5 =
                     ' 255, so the taxable value stays 1000.
@@ -226,7 +224,7 @@ Partial Public Class FrmSaleInvoice_Return1
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If (CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0) Then
+                If (CDbl(GetRowValue(GridView1, colQuantity)) <> 0) Then
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())
                     ' The taxable value stays fixed and the rate absorbs the discount: (1000 + 30)
                     ' / 4 = 257.50, with 7.50 per unit.

@@ -14,9 +14,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         If Not Double.TryParse(TextEdit7.Text.ToString, xEntered) Then MessageBox.Show("Please Enter some value.") : Exit Sub
         Dim gridview As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
         Dim row As DataRowView = gridview.GetRow(gridview.FocusedRowHandle)
-        ' Quantity goes through CInt, so a quantity that rounds to zero also exits silently. This
-        ' keeps the division by Quantity below off zero.
-        If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = "0" Then Exit Sub
+        ' A zero quantity also exits silently. This keeps the division by Quantity below off zero.
+        If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then Exit Sub
         Dim rowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
         SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
         Dim xrate As Double = 0.0R

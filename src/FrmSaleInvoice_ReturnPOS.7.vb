@@ -5,7 +5,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         Try
             If txtBillAmt.Text.ToString().Trim() <> "" And txtRate.Text.ToString().Trim() <> "" Then
 
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' Quantity is forced to 1, so the entered bill amount stands for one unit and
                     ' the per-unit discount can also be stored as the total discount.
                     Dim enteredRate As Double = Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2)
@@ -179,7 +179,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             ' value.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim dis As Double = 0
                     ' Per-unit discount = rate × percent / 100. Rate 200 at 10% gives 20.00. With
                     ' quantity 3, the taxable value is 600 − 60 = 540.00.
@@ -194,7 +194,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim dis As Double = 0
 
                     ' Here the percentage of the line value (rate × quantity) becomes the total

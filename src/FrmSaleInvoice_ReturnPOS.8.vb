@@ -21,9 +21,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         If Not TextEdit14.Text.ToString.Trim = "" AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantities that convert to zero skip the discount step. This guards every later
+                ' A zero quantity skips the discount step. This guards every later
                 ' division by quantity, but the tax and total steps below still run.
-                If Not CInt(GetRowValue(GridView1, colQuantity)) = "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim t1 As Double = 0.0
                     ' Treats the taxable value as already including the percentage and backs it
                     ' out. For example, taxable 1100 at 10% gives t1 = 1000, so the discount is
@@ -38,7 +38,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     SetRowValue(GridView1, col1rate, t2)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If Not CInt(GetRowValue(GridView1, colQuantity)) = "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim t As Double = 0.0
                     ' Same back-out as the per-unit branch. The total discount is stored first,
                     ' and the per-unit discount and rate are then derived from it. For example,
@@ -137,7 +137,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         If Not TextEdit15.Text.ToString.Trim = "" AndAlso Double.TryParse(TextEdit15.Text.ToString, amountValue) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If Not CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) = 0 Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, col1discount, (Convert.ToDouble(TextEdit15.Text.ToString)).ToString)
                     ' The rate is the per-unit taxable value plus the per-unit discount. For
                     ' example, taxable 1000, quantity 4 and discount 5 give a rate of 255 and a
@@ -146,7 +146,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * (Convert.ToDouble(GetRowValue(GridView1, col1discount))))
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If Not CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) = 0 Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' The entered amount is the whole-row discount. For example, 20 on taxable
                     ' 1000 with quantity 4 gives a rate of 255 and 5 per unit.
                     SetRowValue(GridView1, colTotalDiscount, (Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2)).ToString)

@@ -110,9 +110,8 @@ Partial Public Class Frm_DeliveryChallan
         End If
         Dim bindingSource As GridView = GridControl1.FocusedView
         Dim drv As DataRowView = bindingSource.GetRow(bindingSource.FocusedRowHandle)
-        ' CInt rounds half to even, so any quantity up to 0.5 counts as zero and stops here,
-        ' before the division by quantity below.
-        If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = "0" Then
+        ' A zero quantity stops here, before the division by quantity below.
+        If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then
             Exit Sub
         End If
         Dim getsellingProducts2 As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)

@@ -17,7 +17,7 @@ Partial Public Class Frm_DeliveryChallan
                 End If
                 ' A zero quantity skips the recalculation, but the entry boxes are still cleared
                 ' afterwards.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' Quantity is forced to 1 so the bill amount, rate and discount all describe
                     ' the whole line. That is why the same discount can go into both the per-unit
                     ' and total discount columns below.
@@ -163,9 +163,8 @@ Partial Public Class Frm_DeliveryChallan
         If TextEdit13.Text.ToString.Trim() <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, enteredPercent) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                ' Quantity is rounded to a whole number first, so any value from -0.5 to 0.5
-                ' counts as zero and skips the discount update.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                ' A zero quantity skips the discount update.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim ss_per1 As Double = 0
                     ' Per-unit discount is the percentage of the unit rate. Taxable value is then
                     ' quantity × (rate - discount). For example, rate 500 at 10% gives 50 per
@@ -180,7 +179,7 @@ Partial Public Class Frm_DeliveryChallan
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim ss_per1 As Double = 0
                     ' Here the percentage is taken of the line amount (rate × quantity) and used as
                     ' the whole line's discount. For example, rate 500, quantity 4 and 10% give total

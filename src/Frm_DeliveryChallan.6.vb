@@ -40,9 +40,8 @@ Partial Public Class Frm_DeliveryChallan
         If Not TextEdit14.Text.ToString.Trim = "" Then
             Dim p As Double = 0
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' CInt rounds the quantity, so a quantity of 0.4 becomes 0 and this branch is
-                ' skipped.
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                ' A zero quantity skips this branch.
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' Back-calculates a base from the taxable value, treating the entry as a
                     ' percentage. For example, taxable 118 with an entry of 18 gives p = 100.00.
                     p = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(TextEdit14.Text.ToString()) / 100))
@@ -56,7 +55,7 @@ Partial Public Class Frm_DeliveryChallan
                     SetRowValue(GridView1, col1rate, _rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     p = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(Me.TextEdit14.Text.ToString()) / 100))
                     p = Math.Round(p, 2)
                     SetRowValue(GridView1, colTotalDiscount, (System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - p).ToString())
@@ -127,9 +126,8 @@ Partial Public Class Frm_DeliveryChallan
         ' This button takes the discount itself as an amount, not a target percentage.
         If Not TextEdit15.Text.ToString.Trim = "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' The quantity is rounded to whole units before the zero check, which guards the
-                ' divisions below.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0.0# Then
+                ' The zero check on the quantity guards the divisions below.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(Me.TextEdit15.Text.ToString()).ToString())
                     ' The rate is the taxable value per unit plus the per-unit discount, with no
                     ' rounding. For example, 100 / 2 + 5 = 55.
@@ -140,7 +138,7 @@ Partial Public Class Frm_DeliveryChallan
                     SetRowValue(GridView1, colTotalDiscount, _total)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0.0# Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' The total discount is rounded to 2 places before the rate and per-unit
                     ' values are derived from it.
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(Me.TextEdit15.Text.ToString()), 2).ToString())
@@ -324,8 +322,7 @@ Partial Public Class Frm_DeliveryChallan
                     End If
                 End If
             Else
-                ' When validation fails, the lookup's value member is reset and the user is told.
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
+                ' When validation fails, the user is told.
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

@@ -272,7 +272,7 @@ Partial Public Class Frm_DeliveryChallan1
             Dim focusedView As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
             Dim row As DataRowView = focusedView.GetRow(focusedView.FocusedRowHandle)
             ' Quantity is the divisor at 286, so a zero quantity skips the whole calculation.
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                 Dim rowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' The entered total stays in the row if the sum at 326 fails. Otherwise 327
                 ' replaces it.

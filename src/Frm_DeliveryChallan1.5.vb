@@ -120,9 +120,8 @@ Partial Public Class Frm_DeliveryChallan1
                     Exit Sub
                 End If
 
-                ' CInt rounds the stored quantity before the test, so a quantity that rounds to
-                ' zero skips the whole update.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                ' A zero stored quantity skips the whole update.
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
 
@@ -188,7 +187,7 @@ Partial Public Class Frm_DeliveryChallan1
                     txtRate.Text = ""
                     txtDis.Text = ""
                 End If
-                ' Runs whether or not the row was updated, so a row whose quantity rounds to zero
+                ' Runs whether or not the row was updated, so a row whose quantity is zero
                 ' loses the entries with no message.
                 txtBillAmt.Text = ""
                 txtRate.Text = ""

@@ -18,10 +18,9 @@ Partial Public Class Frm_DeliveryChallan1
         If TextEdit13.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit13.Text.ToString, enteredPercent) Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' The quantity is rounded to a whole number first, so a quantity below one half
-                ' counts as zero and the row is left as it was. This also keeps the later
+                ' A zero quantity leaves the row as it was. This also keeps the later
                 ' divisions by quantity off zero.
-                If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim Totdiscount As Double = 0
                     ' The percentage is taken off one unit's rate and rounded to 2 places. For
                     ' example, rate 200 at 10% gives 20 per unit, and quantity 3 then gives
@@ -37,7 +36,7 @@ Partial Public Class Frm_DeliveryChallan1
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim Totdiscount As Double = 0
                     ' The percentage here is applied to rate times quantity. The per-unit figure
                     ' below is this amount divided by quantity.
@@ -131,7 +130,7 @@ Partial Public Class Frm_DeliveryChallan1
         If TextEdit14.Text.ToString.Trim <> "" Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim DiscountValue As Double = 0
                     ' The taxable value is treated as already including the percentage and is left
                     ' unchanged. Dividing by 1 plus the percentage gives the value before that
@@ -148,7 +147,7 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, col1rate, rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim Discount As Double = 0
                     Discount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString)) / 100)), 2)
 
@@ -225,7 +224,7 @@ Partial Public Class Frm_DeliveryChallan1
         If TextEdit15.Text.ToString.Trim <> "" Then
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, col1discount, (Convert.ToDouble(TextEdit15.Text.ToString)).ToString)
                     ' The taxable value stays fixed and the rate is raised by the flat per-unit
                     ' discount. For example, taxable 900, quantity 3 and 20 off give a rate of 320
@@ -236,7 +235,7 @@ Partial Public Class Frm_DeliveryChallan1
                     SetRowValue(GridView1, colTotalDiscount, Total_Discount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' The total is rounded to 2 places before it is stored, so the rate and the
                     ' per-unit discount below are built from the stored figure.
                     SetRowValue(GridView1, colTotalDiscount, (Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2)).ToString)

@@ -143,7 +143,6 @@ Partial Public Class Frm_DeliveryChallan1
                     End If
                 End If
             Else
-                Me.RepositoryItemSearchLookUpEdit1.ValueMember = (0)
                 Msg("Business Name not available")
             End If
         Catch ex As Exception

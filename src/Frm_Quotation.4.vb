@@ -20,9 +20,8 @@ Partial Public Class Frm_Quotation
         If TextEdit7.Text.ToString().Trim() <> "" Then
             Dim Aa As GridView = CType(GridControl1.FocusedView, GridView)
             Dim Quantity As DataRowView = CType(Aa.GetRow(Aa.FocusedRowHandle), DataRowView)
-            Dim Quantity1 As Integer = (GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
+            Dim Quantity1 As Double = (GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
             Dim Quantity2 As Double = "0"
-            ' The quantity is converted to Integer, so a fraction that rounds to 0 counts as zero.
             ' A zero quantity skips the update with no message, which also keeps the rate from
             ' being divided by zero.
             If Quantity1 <> Quantity2 Then

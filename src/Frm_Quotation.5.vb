@@ -27,9 +27,8 @@ Partial Public Class Frm_Quotation
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
-                ' Rows with zero quantity are left untouched. CInt rounds first, so a fractional
-                ' quantity below one half also counts as zero.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                ' Rows with zero quantity are left untouched.
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' Quantity is forced to one so that the per-unit discount and the total
                     ' discount can both take the same value below.
                     SetRowValue(GridView1, colQuantity, "1")
@@ -161,9 +160,8 @@ Partial Public Class Frm_Quotation
         Try
         If TextEdit13.Text.ToString.Trim <> "" Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' The quantity is rounded to a whole number first, so a quantity that rounds to
-                ' zero skips the discount.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                ' A zero quantity skips the discount.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim disamt_ As Double = 0
                     ' Example: rate 200, 10 percent and quantity 3 give 20 per unit, taxable 540
                     ' and a total discount of 60.
@@ -180,7 +178,7 @@ Partial Public Class Frm_Quotation
                     SetRowValue(GridView1, colTotalDiscount, totdisamt_)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim totdisamt_ As Double = 0
                     ' Here the percentage is taken of rate times quantity, as in the per-unit branch.
                     ' Example: rate 200, 10 percent and quantity 3 give a total discount of 60,

@@ -13,10 +13,9 @@ Partial Public Class Frm_Quotation
         Try
         If TextEdit14.Text.ToString.Trim <> "" Then '' if textbox is not empty then  
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Guards the divisions by quantity. CInt rounds, so a fractional quantity up to
-                ' 0.5 counts as zero and the discount step is skipped, but the tax and total steps
-                ' below still run.
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                ' Guards the divisions by quantity. A zero quantity skips the discount step, but
+                ' the tax and total steps below still run.
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim a1 As Double = 0
                     ' The entered percentage is taken out of the taxable value as if it were
@@ -36,7 +35,7 @@ Partial Public Class Frm_Quotation
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
 
                     Dim a1 As Double = 0
@@ -114,9 +113,8 @@ Partial Public Class Frm_Quotation
         Try
         If TextEdit15.Text.ToString.Trim <> "" Then '' if textbox is not empty then  
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantity is rounded to whole units before the zero check, as on the percentage
-                ' button.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                ' Quantity is checked for zero, as on the percentage button.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, col1discount, (Convert.ToDouble(TextEdit15.Text.ToString)).ToString)
 
                     ' The rate is taxable value per unit plus the entered amount, not rounded.
@@ -130,7 +128,7 @@ Partial Public Class Frm_Quotation
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
 
 
@@ -315,7 +313,6 @@ Partial Public Class Frm_Quotation
                     End If
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 MSG("Business Name not available")
             End If
         Catch ex As Exception

@@ -282,8 +282,7 @@ Partial Public Class Frm_Quotation1
 
             Dim dataRow As DataRowView = CType(View.GetRow(View.FocusedRowHandle), DataRowView)
 
-            ' Quantity is read as an Integer, so a fractional quantity is rounded here.
-            Dim val1 As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim val1 As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
 
             ' A zero quantity skips everything, which also avoids dividing by zero in the rate

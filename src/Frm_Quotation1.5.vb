@@ -120,7 +120,7 @@ Partial Public Class Frm_Quotation1
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
                 ' The line is recalculated only when the row's current quantity is nonzero. The
                 ' inputs are cleared either way below.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     ' Quantity is forced to 1, so the bill amount is the whole line and the
                     ' per-unit and total discount become the same figure.

@@ -23,9 +23,8 @@ Partial Public Class Frm_Quotation1
                 Exit Sub
             End If
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-                ' Quantity is rounded to whole units, so a quantity below 0.5 counts as zero and
-                ' the discount step is skipped.
-                If CDbl(Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                ' A zero quantity skips the discount step.
+                If CDbl(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim var_rate As Double = Nothing
                     ' The per-unit discount is rounded before it is multiplied by quantity. For
                     ' example, rate 200 at 10% gives 20.00; with quantity 3, taxable value is 600
@@ -40,7 +39,7 @@ Partial Public Class Frm_Quotation1
                     GlobalModule.SetRowValue(GridView1, colTotalDiscount, total_disc)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GlobalModule.GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                     Dim variable_totaldiscount As Double = Nothing
                     ' The percentage is taken of the unit rate multiplied by quantity.
                     ' For example, rate 200 at 10% with quantity 4 gives total 80.00, taxable
@@ -123,7 +122,7 @@ Partial Public Class Frm_Quotation1
             Exit Sub
         End If
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-            If CInt(GlobalModule.GetRowValue(GridView1, colQuantity)) <> "0" Then
+            If Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                 Dim var_rate As Double = Nothing
                 ' For example, taxable 540 at 8% gives base 540 / 1.08 = 500.00.
                 var_rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
@@ -141,7 +140,7 @@ Partial Public Class Frm_Quotation1
                 GlobalModule.SetRowValue(GridView1, col1rate, rate)
             End If
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-            If CInt(GlobalModule.GetRowValue(GridView1, colQuantity)) <> "0" Then
+            If Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                 Dim variable_totaldiscount As Double = Nothing
                 ' For example, taxable 540 at 8% gives 500.00, so total discount is 40.00,
                 ' per-unit discount is 13.33 and rate is (540 + 40) / 3 = 193.33.
@@ -214,7 +213,7 @@ Partial Public Class Frm_Quotation1
             Exit Sub
         End If
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-            If CDbl(Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+            If CDbl(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                 ' The rate is rebuilt as taxable per unit plus the discount. For example, taxable
                 ' 540, quantity 3 and amount 15 give rate 195 and total discount 45. These values
                 ' are not rounded.
@@ -226,7 +225,7 @@ Partial Public Class Frm_Quotation1
                 GlobalModule.SetRowValue(GridView1, colTotalDiscount, total_disc)
             End If
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-            If CDbl(Math.Round(GlobalModule.GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+            If CDbl(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
                 ' For example, a total of 45 with taxable 540 and quantity 3 gives rate (540 + 45)
                 ' / 3 = 195.00 and per-unit 15.00.
                 GlobalModule.SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())

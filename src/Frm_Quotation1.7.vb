@@ -11,8 +11,7 @@ Partial Public Class Frm_Quotation1
     End Class
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown
         Try
-            ' Only Enter is handled; validation runs then. If it fails, the lookup is reset and
-            ' nothing is scanned.
+            ' Only Enter is handled; validation runs then. If it fails, nothing is scanned.
             If e.KeyCode <> Keys.Enter Then Exit Sub
             If DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
@@ -138,7 +137,6 @@ Partial Public Class Frm_Quotation1
                     End If
                 End If
             Else
-                RepositoryItemSearchLookUpEdit1.ValueMember = 0
                 Msg("Business Name not available")
             End If
 

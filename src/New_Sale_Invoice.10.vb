@@ -127,7 +127,6 @@ Partial Public Class New_Sale_Invoice
                         Msg("BarCode Not Found")
                     End If
                 Else
-                    RepositoryItemSearchLookUpEdit1.ValueMember = 0
                     Msg("Business Name not available")
                 End If
             End If

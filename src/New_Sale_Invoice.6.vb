@@ -339,7 +339,7 @@ Partial Public Class New_Sale_Invoice
 
         Else
 
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available"
                     )
 

@@ -22,8 +22,8 @@ Partial Public Class New_Sale_Invoice
                 ' Gross value of the line before discount, as quantity times unit rate.
                 Dim amt = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble((GridView1).GetRowCellValue((GridView1).FocusedRowHandle, "1/Rate")), 2)
 
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString)
 
                 Dim TV As Double = 0
                 ' Back out the pre-tax value from the tax-inclusive total by dividing by dratenex
@@ -115,9 +115,14 @@ Partial Public Class New_Sale_Invoice
     Private Sub WindowsUIButtonPanel2_Click(sender As System.Object, e As System.EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If Not txtBillAmt.Text.ToString().Trim() = "" And Not txtRate.Text.ToString().Trim() = "" Then
+                Dim parsed_ As Double
+                If Not Double.TryParse(txtBillAmt.Text.Trim, parsed_) OrElse Not Double.TryParse(txtRate.Text.Trim, parsed_) Then
+                    MessageBox.Show("Please enter a valid number.")
+                    Exit Sub
+                End If
                 ' The line is recalculated only when the focused row's quantity is nonzero, and
                 ' the quantity is then forced to 1.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
 
@@ -215,14 +220,22 @@ Partial Public Class New_Sale_Invoice
 
             If Not txtRate.Text.ToString().Trim() = "" Then
 
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                Dim rate_ As Double
+                Dim bill_ As Double
+                If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtBillAmt.Text, bill_) Then
+                    txtDis.Text = (rate_ - bill_).ToString("F")
+                End If
             End If
         Else
             If Not txtDis.Text.ToString().Trim() = "" Then
                 If Not txtRate.Text.ToString().Trim() = "" Then
 
 
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    Dim rate_ As Double
+                    Dim dis_ As Double
+                    If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                        txtBillAmt.Text = (rate_ - dis_).ToString("F")
+                    End If
                 End If
             End If
 
@@ -238,12 +251,20 @@ Partial Public Class New_Sale_Invoice
 
             If Not txtDis.Text.ToString().Trim() = "" Then
 
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                Dim bill_ As Double
+                Dim dis_ As Double
+                If Double.TryParse(txtBillAmt.Text, bill_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                    txtRate.Text = (bill_ + dis_).ToString("F")
+                End If
             End If
         Else
             If Not txtDis.Text.ToString().Trim() = "" Then
                 If Not txtRate.Text.ToString().Trim() = "" Then
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    Dim rate_ As Double
+                    Dim dis_ As Double
+                    If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                        txtBillAmt.Text = (rate_ - dis_).ToString("F")
+                    End If
                 End If
             End If
 

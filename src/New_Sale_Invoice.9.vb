@@ -25,9 +25,8 @@ Partial Public Class New_Sale_Invoice
             ' recalculated.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                ' Quantity is rounded to a whole number first, so a quantity under 0.5 counts as
-                ' zero and skips the discount.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> "0" Then
+                ' A zero quantity skips the discount.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim calculateDiscount As Double = 0
 
@@ -54,7 +53,7 @@ Partial Public Class New_Sale_Invoice
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim calculateTotalDiscount As Double = 0
 
@@ -152,7 +151,7 @@ Partial Public Class New_Sale_Invoice
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim calculateDiscount As Double = 0
 
@@ -177,7 +176,7 @@ Partial Public Class New_Sale_Invoice
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim calculateTotalDiscount As Double = 0
 
@@ -276,8 +275,8 @@ Partial Public Class New_Sale_Invoice
             ' The typed amount is used as it stands, as a per-unit or a total discount.
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                ' Quantity rounds to a whole number, so a quantity under 0.5 skips the discount.
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                ' A zero quantity skips the discount.
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString()).ToString())
 
@@ -297,7 +296,7 @@ Partial Public Class New_Sale_Invoice
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
 
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> 0 Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     ' The total discount is rounded to two places before it is stored.
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString()), 2).ToString())
@@ -342,9 +341,8 @@ Partial Public Class New_Sale_Invoice
             End Try
 
             Try
-                ' CInt rounds the SGST rate to a whole number. A rate under 0.5 therefore counts
-                ' as zero, and the stored SGST amount is kept.
-                If (CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"))) <> "0" Then
+                ' A zero SGST rate keeps the stored SGST amount.
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
 
 
                     Dim sgst As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2)

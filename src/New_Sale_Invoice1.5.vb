@@ -175,7 +175,7 @@ Partial Public Class New_Sale_Invoice1
             GridView1.AddNewRow()
 
         Else
-            RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub

@@ -48,7 +48,7 @@ Partial Public Class New_Sale_Invoice1
             Dim row As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
             ' The line must already have a nonzero quantity, because the rate divides by it.
             ' Otherwise nothing changes and the entry stays in the box.
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> "0" Then
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                 Dim newrow As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' The entered gross is written first. At the end it is replaced by the sum of the
                 ' rounded parts, which can differ from it through rounding.
@@ -132,8 +132,8 @@ Partial Public Class New_Sale_Invoice1
                 Dim rate_with_tax As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 ' The quantity must be in the row before the total discount reads it back.
-                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
+                SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
 
                 Dim tv As Double = 0.0
                 ' Here the taxable value is rounded before the discount is derived from it.

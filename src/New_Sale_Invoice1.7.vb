@@ -10,9 +10,14 @@ Partial Public Class New_Sale_Invoice1
 
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
 
-                ' CInt rounds first, so a quantity below 0.5 counts as zero. An empty cell throws
-                ' here and the outer Catch ends the click with no message.
-                If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> CDbl("0") Then
+                Dim parsed_ As Double
+                If Not Double.TryParse(txtBillAmt.Text.Trim, parsed_) OrElse Not Double.TryParse(txtRate.Text.Trim, parsed_) Then
+                    MessageBox.Show("Please enter a valid number.")
+                    Exit Sub
+                End If
+
+                ' An empty cell throws here and the outer Catch ends the click with no message.
+                If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
                     ' Quantity is set to 1 so the per-unit discount and the total discount can
                     ' both take the same value below.
@@ -119,7 +124,7 @@ Partial Public Class New_Sale_Invoice1
 
     ''' <summary>
     ''' Keeps rate = bill amount + discount. The field that is still empty is derived from the other
-    ''' two. Text that is not numeric throws here.
+    ''' two. Text that is not numeric changes nothing.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
         If txtBillAmt.Text.ToString.Trim <> "" Then
@@ -128,7 +133,11 @@ Partial Public Class New_Sale_Invoice1
 
                 ' Rate 1200 and bill 1180 give a discount of 20.00. This discount is measured
                 ' against the tax-inclusive bill, unlike the grid discount.
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                Dim rate_ As Double
+                Dim bill_ As Double
+                If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtBillAmt.Text, bill_) Then
+                    txtDis.Text = (rate_ - bill_).ToString("F")
+                End If
 
             End If
 
@@ -138,7 +147,11 @@ Partial Public Class New_Sale_Invoice1
 
                 If txtRate.Text.ToString.Trim <> "" Then
 
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    Dim rate_ As Double
+                    Dim dis_ As Double
+                    If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                        txtBillAmt.Text = (rate_ - dis_).ToString("F")
+                    End If
 
                 End If
             End If
@@ -154,7 +167,11 @@ Partial Public Class New_Sale_Invoice1
 
             If txtDis.Text.ToString.Trim <> "" Then
 
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                Dim bill_ As Double
+                Dim dis_ As Double
+                If Double.TryParse(txtBillAmt.Text, bill_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                    txtRate.Text = (bill_ + dis_).ToString("F")
+                End If
 
             End If
 
@@ -163,7 +180,11 @@ Partial Public Class New_Sale_Invoice1
 
                 If txtRate.Text.ToString.Trim <> "" Then
 
-                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    Dim rate_ As Double
+                    Dim dis_ As Double
+                    If Double.TryParse(txtRate.Text, rate_) AndAlso Double.TryParse(txtDis.Text, dis_) Then
+                        txtBillAmt.Text = (rate_ - dis_).ToString("F")
+                    End If
 
                 End If
             End If
@@ -179,7 +200,7 @@ Partial Public Class New_Sale_Invoice1
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
 
-                If CDbl(Math.Round(GetRowValue(GridView1, colQuantity), 0)) <> CDbl("0") Then
+                If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim Total_Dis As Double = 0
                     ' Rate 500, 10% and quantity 3 give 50 per unit, a taxable value of 1350 and a
@@ -199,12 +220,12 @@ Partial Public Class New_Sale_Invoice1
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-                If CInt(GetRowValue(GridView1, colQuantity)) <> CDbl("0") Then
+                If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
                     Dim Total_Dis As Double = 0
-                    ' The percentage is taken of one unit's rate. Rate 500, 10% and quantity 3
-                    ' give a total discount of 50, a taxable value of 1450 and 16.67 per unit.
-                    Total_Dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    ' The percentage is taken of the whole line. Rate 500, 10% and quantity 3
+                    ' give a total discount of 150, a taxable value of 1350 and 50 per unit.
+                    Total_Dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
 
                     SetRowValue(GridView1, colTotalDiscount, Total_Dis.ToString)
 
@@ -212,7 +233,7 @@ Partial Public Class New_Sale_Invoice1
 
                     SetRowValue(GridView1, colTaxableValues, Taxable_Value_)
 
-                    ' Division is reached only when the quantity rounds to a nonzero integer.
+                    ' Division is reached only when the quantity is nonzero.
                     Dim colDiscount_ As Double = Math.Round(Total_Dis / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
                     SetRowValue(GridView1, col1discount, colDiscount_)

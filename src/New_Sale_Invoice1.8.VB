@@ -16,7 +16,7 @@ Partial Public Class New_Sale_Invoice1
         End If
 
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-            If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+            If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                 Dim TxblValu As Double = 0
                 TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                 SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
@@ -29,7 +29,7 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-            If CInt(GetRowValue(GridView1, colQuantity)) <> "0" Then
+            If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                 Dim TxblValu As Double = 0
                 TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                 SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu).ToString())
@@ -86,7 +86,7 @@ Partial Public Class New_Sale_Invoice1
             Exit Sub
         End If
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
-            If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+            If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                 SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString())
                 Dim Rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString()
                 SetRowValue(GridView1, col1rate, Rate)
@@ -95,7 +95,7 @@ Partial Public Class New_Sale_Invoice1
             End If
 
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
-            If Math.Round(GetRowValue(GridView1, colQuantity), 0) <> 0 Then
+            If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                 SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString())
                 Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                 SetRowValue(GridView1, col1rate, Prc)
@@ -118,7 +118,7 @@ Partial Public Class New_Sale_Invoice1
             TextEdit15.Text = ""
         End Try
         Try
-            If CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
+            If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
                 SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
             End If
         Catch ex As Exception
@@ -262,7 +262,6 @@ Partial Public Class New_Sale_Invoice1
                         GlobalModule.Msg("BarCode Not Found")
                     End If
                 Else
-                    RepositoryItemSearchLookUpEdit1.ValueMember = 0
                     Msg("Business Name not available")
                 End If
             End If
