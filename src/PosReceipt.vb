@@ -93,6 +93,7 @@ Public Class PosReceipt
         Catch ex As Exception
 
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "POS Staff Manage Submit" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
 
     End Sub
@@ -122,6 +123,9 @@ Public Class PosReceipt
         ' check.
         If DxValidationProvider1.Validate() = True Or gmode = Mode.DeleteRow Then
             WaitStart()
+            ' A bank picked and then unticked is not kept on a new receipt, so a later edit or
+            ' delete adjusts no bank that was never credited.
+            If gmode = Mode.NewRow AndAlso Not CheckEdit1.Checked Then SetCurrentRowValueViaBinding(ReceiptBindingSource, "Account Name", DBNull.Value)
             ' The ledger rows are written first and read "Receipt Number" from the unsaved receipt
             ' row. This number must already be set when they run.
             BusinessLedger()
@@ -138,6 +142,8 @@ Public Class PosReceipt
                 Me.CompanyBindingSource.EndEdit()
                 Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
             Catch ex As Exception
+                ErrorMessage(ex)
+                System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Receipt Company Update" & Environment.NewLine & ex.ToString())
             End Try
             Try
                 Me.Validate()
@@ -146,6 +152,8 @@ Public Class PosReceipt
             Catch ex As Exception
                 ErrorMessage(ex)
                 System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Receipt Button" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                WaitStop()
+                Exit Sub
             End Try
             Dim Name = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
             Reporting(Name)
@@ -154,8 +162,8 @@ Public Class PosReceipt
         End If
     End Sub
     Sub BankLedger()
-        ' This runs whenever a bank value is set. The check box only enables the picker.
-        If Not IsDBNull(LookUpEdit2.EditValue) Then
+        ' This runs when a bank value is set and, for a new receipt, the check box is ticked.
+        If Not IsDBNull(LookUpEdit2.EditValue) AndAlso (CheckEdit1.Checked OrElse gmode <> Mode.NewRow) Then
             Dim lh = New DataClasses1DataContext
             ' Same rule as the customer ledger: it needs an earlier row for this bank and adds the
             ' amount to its newest closing balance.
