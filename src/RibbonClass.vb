@@ -19,11 +19,12 @@ Public Class RibbonClass
     End Function
     Shared Function FireInternalDatabase(ByVal str As String)
         Try
-            Dim cn As New SqlConnection(My.Settings.DrateNex_OfficeConnectionString)
-            Dim cmd As New SqlCommand(str, cn)
-            cn.Open()
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            Using cn As New SqlConnection(My.Settings.DrateNex_OfficeConnectionString)
+                Dim cmd As New SqlCommand(str, cn)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+                cn.Close()
+            End Using
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "RibbonClass FireInternalDatabase" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
