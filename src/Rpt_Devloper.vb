@@ -64,6 +64,9 @@ Partial Public Class Rpt_Devloper
             ' Runs only after SaveReport returns without an exception.
             ReportDesigner1.ActiveDesignPanel.ExecCommand(CType(21, DevExpress.XtraReports.UserDesigner.ReportCommand))
         Catch ex As Exception
+            If ReportDesigner1.ActiveDesignPanel IsNot Nothing Then
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
 
     End Sub
