@@ -62,7 +62,7 @@ Partial Class SMS_Manager
         Me.SMSURLTextEdit.EditValue = ""
         Me.SMSURLTextEdit.Location = New System.Drawing.Point(100, 12)
         Me.SMSURLTextEdit.Name = "SMSURLTextEdit"
-        Me.SMSURLTextEdit.Properties.AllowHtmlDraw = DevExpress.Utils.DefaultBoolean.[True]
+        Me.SMSURLTextEdit.Properties.AllowHtmlDraw = DevExpress.Utils.DefaultBoolean.[False]
         Me.SMSURLTextEdit.Size = New System.Drawing.Size(183, 20)
         Me.SMSURLTextEdit.StyleController = Me.DataLayoutControl1
         Me.SMSURLTextEdit.TabIndex = 4
