@@ -485,6 +485,7 @@ Partial Class SaleInvoice_Return
         Column22.Expression = ColumnExpression27
         ColumnExpression28.ColumnName = "HSN/SAC"
         ColumnExpression28.Table = Table14
+        Column23.Alias = "HSN/SAC Detail"
         Column23.Expression = ColumnExpression28
         ColumnExpression29.ColumnName = "Total Amt."
         Table15.MetaSerializable = "30|30|125|645"
