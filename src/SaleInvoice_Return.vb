@@ -44,9 +44,10 @@ Public Class SaleInvoice_Return
         BtnTab.Name = PageCaptionAndName(1)
 
         For Each C As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If C.Name Is BtnTabCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(BtnTabCategory)
+            If C.Name = BtnTabCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(C)
                 Startup.RibbonControl1.Pages.Remove(BtnTab)
+                Exit For
             End If
         Next
 
@@ -345,21 +346,23 @@ Public Class SaleInvoice_Return
             If Rowid > 0 Then
                 WaitStart()
                 Dim report As XtraReport
-                ' SMS sends no document, so the report is built only for the other modes.
-                If Mode <> JalteNix.Reporting.SMS Then
-                    report = New Sale_Retrun_ReportNew(Rowid)
-                End If
+                Try
+                    ' SMS sends no document, so the report is built only for the other modes.
+                    If Mode <> JalteNix.Reporting.SMS Then
+                        report = New Sale_Retrun_ReportNew(Rowid)
+                    End If
+                Finally
+                    ' The wait indicator is closed before any dialog or export opens, so it does
+                    ' not stay over the dialog, and also when building the report fails.
+                    WaitStop()
+                End Try
 
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim tool As New ReportPrintTool(report)
-                        ' The wait indicator is closed before the print or preview dialog opens,
-                        ' so it does not stay over the dialog.
-                        WaitStop()
                         tool.Print()
                     Case JalteNix.Reporting.PRINTSHOW
                         Dim tool As New ReportPrintTool(report)
-                        WaitStop()
                         tool.ShowPreviewDialog()
                     Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim memoryStream As New MemoryStream()
@@ -425,12 +428,13 @@ Public Class SaleInvoice_Return
             ' Same provider prefix as refresh. The parameter filters Sale_Invoice_ReturnList by
             ' Invoice Code, using the id of the newly focused return.
             Me.SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
-            ' Any failure here, such as no focused row, is ignored so that moving through the grid
-            ' never raises an error.
+            ' On a failure the item grid is hidden, so it never shows another return's items.
             Me.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colid)
             Me.SqlDataSource1.Fill()
+            GridView2.GridControl.Visible = True
         Catch ex As Exception
-
+            GridView2.GridControl.Visible = False
+            Msg(ex.Message)
         End Try
     End Sub
     Private Sub ApplyingNavBars()
@@ -458,7 +462,7 @@ Public Class SaleInvoice_Return
             ' The comparison uses the lowercased field name, and the id column is kept out of the
             ' group and sort lists.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     navigationGroup1.ItemLinks.Add(item)
                     navigationGroup2.ItemLinks.Add(item)
