@@ -588,7 +588,7 @@ Partial Class Sale_InvoiceWindow
         SelectQuery5.Columns.Add(Column28)
         SelectQuery5.Columns.Add(Column29)
         SelectQuery5.Columns.Add(Column32)
-        SelectQuery5.FilterString = "StartsWith([Sale Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery5.FilterString = "[Sale Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery5.GroupFilterString = ""
         SelectQuery5.MetaSerializable = "20|20|100|103"
         SelectQuery5.Name = "Sale Invoice Item List"

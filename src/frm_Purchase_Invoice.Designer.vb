@@ -578,7 +578,7 @@ Partial Class frm_Purchase_Invoice
         SelectQuery2.Columns.Add(Column20)
         SelectQuery2.Columns.Add(Column21)
         SelectQuery2.Columns.Add(Column22)
-        SelectQuery2.FilterString = "StartsWith([Purchase Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery2.FilterString = "[Purchase Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery2.GroupFilterString = ""
         SelectQuery2.Name = "Purchase Invoice Item List"
         QueryParameter2.Name = "Parameter1"
