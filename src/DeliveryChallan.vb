@@ -59,9 +59,9 @@ Public Class DeliveryChallan
         'when page already added 
 
         For Each Page As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If Page.Name Is category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(category)
-                Startup.RibbonControl1.Pages.Remove(ownPage)
+            If Page.Name = category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(Page)
+                Exit For
             End If
         Next
 
@@ -120,7 +120,7 @@ Public Class DeliveryChallan
                         ' Line items are matched on Challan_ID against the header's id column, not
                         ' against the Challan ID shown in the grid. AsEnumerable loads the
                         ' Delivery_Challan_Lists rows and filters them in memory.
-                        Dim items = From i In dc.Delivery_Challan_Lists.AsEnumerable() Where i.Challan_ID = recordId Select i
+                        Dim items = (From i In dc.Delivery_Challan_Lists.AsEnumerable() Where i.Challan_ID = recordId Select i).ToList()
                         If items IsNot Nothing Then
                             ' Each item is submitted on its own, so items removed before a failing
                             ' SubmitChanges stay removed.
@@ -476,27 +476,29 @@ Public Class DeliveryChallan
             If id > 0 Then
                 WaitStart()
                 Dim x As DevExpress.XtraReports.UI.XtraReport
-                If Mode <> JalteNix.Reporting.SMS Then
+                Try
+                    If Mode <> JalteNix.Reporting.SMS Then
 
-                    x = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\DeliveryChallan_Report.repx", True)
-                    ' The filter limits the report to the focused challan, e.g. id 42 gives
-                    ' "id=42".
-                    x.FilterString = "id=" & id.ToString
-                End If
+                        x = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\DeliveryChallan_Report.repx", True)
+                        ' The filter limits the report to the focused challan, e.g. id 42 gives
+                        ' "id=42".
+                        x.FilterString = "id=" & id.ToString
+                    End If
+                Finally
+                    ' The wait indicator is stopped before any print, dialog or export starts,
+                    ' and also when loading the report fails.
+                    WaitStop()
+                End Try
 
 
                 Select Case Mode
 
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim tool As ReportPrintTool = New ReportPrintTool(x)
-                        ' The wait indicator is stopped before the print starts, and again before
-                        ' the preview dialog opens.
-                        WaitStop()
                         tool.Print()
 
                     Case JalteNix.Reporting.PRINTSHOW
                         Dim tool As New ReportPrintTool(x)
-                        WaitStop()
                         tool.ShowPreviewDialog()
 
                     Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
@@ -617,7 +619,7 @@ Public Class DeliveryChallan
 
             ' The FieldName is lowercased before matching, so the id column gets no link.
             Select Case column.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
 
                 Case Else
                     group2.ItemLinks.Add(item)

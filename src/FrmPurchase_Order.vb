@@ -259,7 +259,7 @@ Public Class FrmPurchase_Order
                 sort1Item.SmallImage = ImageCollection1.Images("Time_16x16")
             End If
             Select Case col.FieldName.ToLower()
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     group1.ItemLinks.Add(sort1Item)
                     group2.ItemLinks.Add(sort1Item)
@@ -392,9 +392,9 @@ Public Class FrmPurchase_Order
                          New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                      Dim Catego As DevExpress.XtraBars.Ribbon.RibbonPageCategory
                      For Each Catego In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If Catego.Name Is categoryNew.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(categoryNew)
-                             Startup.RibbonControl1.Pages.Remove(NewPage)
+                         If Catego.Name = categoryNew.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(Catego)
+                             Exit For
                          End If
                      Next
                      Me.Invoke(Sub()
@@ -774,7 +774,7 @@ Public Class FrmPurchase_Order
 
 
                 ' Lines belong to the header through an Order_Id equal to its id.
-                Dim itemlist = (From i In db1.Purchase_Invoice_Order_Lists.AsEnumerable() Where i.Order_Id = OrderID Select i)
+                Dim itemlist = (From i In db1.Purchase_Invoice_Order_Lists.AsEnumerable() Where i.Order_Id = OrderID Select i).ToList()
 
                 If Not itemlist Is Nothing Then
                     ' Each line delete is committed on its own.

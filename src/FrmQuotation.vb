@@ -71,9 +71,9 @@ Partial Public Class FrmQuotation
         Dim page As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
         For Each CurrentPageCategory As RibbonPageCategory In startup.RibbonControl1.TotalPageCategory
-            If CurrentPageCategory.Name Is category.Name Then
-                startup.RibbonControl1.PageCategories.Remove(category)
-                startup.RibbonControl1.Pages.Remove(page)
+            If CurrentPageCategory.Name = category.Name Then
+                startup.RibbonControl1.PageCategories.Remove(CurrentPageCategory)
+                Exit For
             End If
         Next
 
@@ -470,12 +470,18 @@ Partial Public Class FrmQuotation
 
                 ' In SMS mode no report file is loaded and report stays Nothing. Only the SMS case
                 ' below runs without using it.
-                If Mode <> JalteNix.Reporting.SMS Then
-                    report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Quotation_Report.repx", True)
-                    ' Limits the report to the focused quotation. For example, ID 42 gives the
-                    ' filter "id=42".
-                    report.FilterString = "id=" & ID.ToString
-                End If
+                Try
+                    If Mode <> JalteNix.Reporting.SMS Then
+                        report = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Quotation_Report.repx", True)
+                        ' Limits the report to the focused quotation. For example, ID 42 gives the
+                        ' filter "id=42".
+                        report.FilterString = "id=" & ID.ToString
+                    End If
+                Finally
+                    ' The wait indicator is stopped before any print, dialog or export starts,
+                    ' and also when loading the report fails.
+                    WaitStop()
+                End Try
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
 
@@ -483,16 +489,10 @@ Partial Public Class FrmQuotation
 
 
                         ' Send the report to the printer without showing the Print Preview document.
-
-                        WaitStop()
-
-
                         quickPrintTool.Print()
                     Case JalteNix.Reporting.PRINTSHOW
 
                         Dim printtool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-
-                        WaitStop()
 
                         printtool.ShowPreviewDialog()
                     Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
@@ -596,7 +596,7 @@ Partial Public Class FrmQuotation
 
             Select Case column.FieldName.ToLower()
                 ' The id column gets no links, so it cannot be grouped or sorted from the nav bar.
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
 
                     ' One NavBarItem is linked into all three groups. A click is told apart only
@@ -654,7 +654,7 @@ Partial Public Class FrmQuotation
                 ' AsEnumerable switches this query to LINQ to Objects, so the whole
                 ' Quotation_Lists table is read from the database and only then filtered by
                 ' Quotation_ID in memory.
-                Dim qry = From i In db.Quotation_Lists.AsEnumerable() Where i.Quotation_ID = ID Select i
+                Dim qry = (From i In db.Quotation_Lists.AsEnumerable() Where i.Quotation_ID = ID Select i).ToList()
                 ' A query expression is never Nothing, so the success message and refresh follow
                 ' even when the quotation had no line items.
                 If qry IsNot Nothing Then

@@ -66,9 +66,9 @@ Public Class Sale_InvoiceWindow
 
 
         For Each i As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If i.Name Is Category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Category)
-                Startup.RibbonControl1.Pages.Remove(Page)
+            If i.Name = Category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(i)
+                Exit For
             End If
         Next
 
@@ -279,21 +279,23 @@ Public Class Sale_InvoiceWindow
 
             If rowid > 0 Then
                 WaitStart()
-                ' SMS needs no report, so Sale_Report is built only for the other modes.
-                If Mode <> Global.JalteNix.Reporting.SMS Then
-                    report = New Sale_Report(rowid)
-                End If
+                Try
+                    ' SMS needs no report, so Sale_Report is built only for the other modes.
+                    If Mode <> Global.JalteNix.Reporting.SMS Then
+                        report = New Sale_Report(rowid)
+                    End If
+                Finally
+                    ' The wait indicator is closed before any dialog or export, so it does not
+                    ' stay over a modal window, and also when building the report fails.
+                    WaitStop()
+                End Try
                 Select Case Mode
                     Case Global.JalteNix.Reporting.QUICKPRINT
                         Dim tool As New ReportPrintTool(report)
-                        ' The wait indicator is closed before printing or showing the preview
-                        ' dialog so it does not stay over the modal window.
-                        WaitStop()
                         tool.Print()
                         Exit Select
                     Case Global.JalteNix.Reporting.PRINTSHOW
                         Dim tool As New ReportPrintTool(report)
-                        WaitStop()
                         tool.ShowPreviewDialog()
                         Exit Select
                     Case Global.JalteNix.Reporting.MAIL_RECEIPT, Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
@@ -353,8 +355,8 @@ Public Class Sale_InvoiceWindow
 
     ''' <summary>
     ''' Loads the items of the newly focused invoice into the right-hand grid. The item query
-    ''' matches Invoice Code by prefix against the invoice id, so id 12 also matches codes 120 and
-    ''' 121. Any failure is swallowed, and the item grid keeps what it showed before.
+    ''' matches Invoice Code equal to the invoice id. On a failure the item grid is hidden, so it
+    ''' never shows another invoice's items, and the error is shown.
     ''' </summary>
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         Try
@@ -363,8 +365,10 @@ Public Class Sale_InvoiceWindow
             SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
             SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(GridView1, colid)
             SqlDataSource1.Fill()
+            GridView2.GridControl.Visible = True
         Catch ex As Exception
-
+            GridView2.GridControl.Visible = False
+            Msg(ex.Message)
         End Try
     End Sub
 
@@ -398,7 +402,7 @@ Public Class Sale_InvoiceWindow
             Select Case i.FieldName.ToLower
                 ' The id column keeps its nav item but is left out of all three groups.
                 Case "id" : Continue For
-                Case "Company Code" : Continue For
+                Case "company code" : Continue For
             End Select
             GroupA.ItemLinks.Add(Item)
             GroupZ.ItemLinks.Add(Item)
@@ -454,11 +458,11 @@ Public Class Sale_InvoiceWindow
                 Bc.SubmitChanges()
 
                 ' Items are matched by Invoice_Code equal to the invoice id. AsEnumerable makes
-                ' the filter run in memory over the whole item table, and the query runs when the
-                ' loop enumerates it.
-                Dim items = (From i As Sale_Invoice_Item_List In Bc.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i)
+                ' the filter run in memory over the whole item table, and the query runs here,
+                ' before the loop.
+                Dim items = (From i As Sale_Invoice_Item_List In Bc.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i).ToList()
 
-                ' items holds a query object, not Nothing, so this block runs even for an invoice
+                ' items holds a list, not Nothing, so this block runs even for an invoice
                 ' without items.
                 If items IsNot Nothing Then
                     ' The newest ledger row by id for this business and company holds the running

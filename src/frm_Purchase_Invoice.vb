@@ -45,7 +45,7 @@ Public Class frm_Purchase_Invoice
             Select Case col.FieldName.ToLower
                 ' Columns that land in this case still get an item, but it is not linked into any
                 ' group.
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     SortAZNavBar.ItemLinks.Add(item)
                     SortZANavBar.ItemLinks.Add(item)
@@ -104,9 +104,9 @@ Public Class frm_Purchase_Invoice
                       }
 
                      For Each RibbonPageItem As Object In Startup.RibbonControl1.TotalPageCategory
-                         If RibbonPageItem.Name Is RibbonPageCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory)
-                             Startup.RibbonControl1.Pages.Remove(rbpg)
+                         If RibbonPageItem.Name = RibbonPageCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(RibbonPageItem)
+                             Exit For
                          End If
                      Next
 
@@ -173,9 +173,9 @@ Public Class frm_Purchase_Invoice
                                 dc.SubmitChanges()
                                 ' AsEnumerable loads the whole item table to the client, and the
                                 ' Invoice_Code filter then runs in memory.
-                                Dim invoiceItems As IEnumerable(Of Purchase_Invoice_Item_List) = From i In dc.Purchase_Invoice_Item_Lists.AsEnumerable
+                                Dim invoiceItems As IEnumerable(Of Purchase_Invoice_Item_List) = (From i In dc.Purchase_Invoice_Item_Lists.AsEnumerable
                                                                                                   Where i.Invoice_Code = PurchaseID
-                                                                                                  Select i
+                                                                                                  Select i).ToList()
                                 ' A LINQ query is never Nothing, so this branch always runs. The
                                 ' success message and reload appear even when the invoice had no
                                 ' items.
