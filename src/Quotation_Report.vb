@@ -121,6 +121,7 @@ Partial Public Class Quotation_Report
         ' Any exception while adding points is caught here, so the rest of the report still
         ' prints.
         Try
+            XrChart1.Series(0).Points.Clear()
             ' Only ItemRate is rounded to a whole number before charting; Convert.ToInt32 rounds
             ' halves to even, so 2.5 becomes 2 and 3.5 becomes 4.
             XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("ItemRate", New Double() {Convert.ToInt32(ItemRate)}))

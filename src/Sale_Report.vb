@@ -190,6 +190,7 @@ Partial Public Class Sale_Report
     Private Sub XrChart1_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles XrChart1.PrintOnPage
 
         Try
+            Me.XrChart1.Series(0).Points.Clear()
             ' Only the rate is rounded to a whole number, and Convert.ToInt32 rounds halves to
             ' even, so 12.5 gives 12 and 13.5 gives 14. The other points keep their decimals.
             Me.XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("ItemRate", New Double() {Convert.ToInt32(ItemRate)}))
