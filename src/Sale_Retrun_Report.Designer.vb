@@ -1604,7 +1604,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel15.StylePriority.UseFont = False
         xrSummary1.FormatString = "Total - {0}"
         xrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
-        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel15.Summary = xrSummary1
         Me.XrLabel15.Text = "XrLabel15"
         '
@@ -1685,7 +1685,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel53.StylePriority.UseForeColor = False
         Me.XrLabel53.StylePriority.UseTextAlignment = False
         xrSummary4.FormatString = "{0:n2}"
-        xrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel53.Summary = xrSummary4
         Me.XrLabel53.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1736,7 +1736,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel41.StylePriority.UseForeColor = False
         Me.XrLabel41.StylePriority.UseTextAlignment = False
         xrSummary5.FormatString = "{0:n2}"
-        xrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel41.Summary = xrSummary5
         Me.XrLabel41.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1762,7 +1762,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel33.StylePriority.UseFont = False
         Me.XrLabel33.StylePriority.UseForeColor = False
         xrSummary6.FormatString = "{0:n2}"
-        xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel33.Summary = xrSummary6
         '
         'XrLabel27
@@ -1778,7 +1778,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel27.StylePriority.UseFont = False
         Me.XrLabel27.StylePriority.UseForeColor = False
         xrSummary7.FormatString = "{0:n2}"
-        xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel27.Summary = xrSummary7
         '
         'XrLabel24
@@ -1794,7 +1794,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel24.StylePriority.UseFont = False
         Me.XrLabel24.StylePriority.UseForeColor = False
         xrSummary8.FormatString = "{0:n2}"
-        xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel24.Summary = xrSummary8
         '
         'XrLabel22
@@ -1810,7 +1810,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel22.StylePriority.UseFont = False
         Me.XrLabel22.StylePriority.UseForeColor = False
         xrSummary9.FormatString = "{0:n2}"
-        xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel22.Summary = xrSummary9
         '
         'XrLabel20
@@ -1826,7 +1826,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel20.StylePriority.UseFont = False
         Me.XrLabel20.StylePriority.UseForeColor = False
         xrSummary10.FormatString = "{0:n2}"
-        xrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel20.Summary = xrSummary10
         '
         'XrLabel18
@@ -1842,7 +1842,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel18.StylePriority.UseFont = False
         Me.XrLabel18.StylePriority.UseForeColor = False
         xrSummary11.FormatString = "{0:n2}"
-        xrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel18.Summary = xrSummary11
         '
         'XrLabel16
@@ -1858,7 +1858,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel16.StylePriority.UseFont = False
         Me.XrLabel16.StylePriority.UseForeColor = False
         xrSummary12.FormatString = "{0:n2}"
-        xrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel16.Summary = xrSummary12
         '
         'XrLabel14
@@ -1874,7 +1874,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel14.StylePriority.UseFont = False
         Me.XrLabel14.StylePriority.UseForeColor = False
         xrSummary13.FormatString = "{0:n2}"
-        xrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel14.Summary = xrSummary13
         '
         'XrLabel10
@@ -1890,7 +1890,7 @@ Partial Class Sale_Retrun_Report
         Me.XrLabel10.StylePriority.UseFont = False
         Me.XrLabel10.StylePriority.UseForeColor = False
         Me.XrLabel10.StylePriority.UseTextAlignment = False
-        xrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel10.Summary = xrSummary14
         Me.XrLabel10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
