@@ -29,12 +29,12 @@ Public Class SalesManItemWiseReport
         Dim RPage As New RibbonPage(PageCaptionAndName(0))
         RPage.Name = PageCaptionAndName(1)
         For Each item As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If item.Name Is Cate.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(Cate)
-                Startup.RibbonControl1.Pages.Remove(RPage)
+            If item.Name = Cate.Name Then
+                item.Pages.Clear()
+                Startup.RibbonControl1.PageCategories.Remove(item)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RPage
         Cate.Pages.Add(RPage)
         Dim ExportExcelButton As New BarButtonItem()
         With ExportExcelButton
@@ -48,6 +48,7 @@ Public Class SalesManItemWiseReport
         End With
         AddHandler ExportExcelButton.ItemClick, Sub() GridView1.ShowPrintPreview()
         Dim popup As New PopupMenu(Startup.RibbonControl1.Manager)
+        ExportExcelButton.DropDownControl = popup
         Dim QuickPrintMenu As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         QuickPrintMenu.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         QuickPrintMenu.Glyph = New Bitmap("Images\PrintListRange (2).png")
@@ -60,8 +61,13 @@ Public Class SalesManItemWiseReport
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
         End With
+        AddHandler ExportToPDFMenu.ItemClick, Sub()
+                                                  SaveFileDialog1.Filter = "PDF File|*.pdf"
+                                                  SaveFileDialog1.FileName = "EXPORTTOSALESMANITEMWISEREPORT" & DateTime.Now.ToString("dd_MM_yyyyhh_mm")
+                                                  If SaveFileDialog1.ShowDialog() = DialogResult.OK Then GridView1.ExportToPdf(SaveFileDialog1.FileName)
+                                              End Sub
         ExportSubMenu.AddItems(New BarButtonItem() {ExportToPDFMenu})
-        popup.ItemLinks.AddRange(New BarItem() {QuickPrintMenu})
+        popup.ItemLinks.AddRange(New BarItem() {QuickPrintMenu, ExportSubMenu})
         Dim ActionsGroupOutTrial As New RibbonPageGroup("Action")
         ActionsGroupOutTrial.ShowCaptionButton = False
         ActionsGroupOutTrial.AllowTextClipping = False
@@ -118,12 +124,12 @@ Public Class SalesManItemWiseReport
         AddiitonalGroup.ShowCaptionButton = False
         AddiitonalGroup.AllowTextClipping = False
         AddiitonalGroup.ItemLinks.AddRange(New BarItem() {Clear_Group, Clear_Sort, Clear_Filter})
-        Dim FixedGroupTop As New BarEditItem With {.EditValue = True, .EditWidth = 110}
+        Dim FixedGroupTop As New BarEditItem With {.EditValue = False, .EditWidth = 110}
         FixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId
         FixedGroupTop.Edit = New RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler FixedGroupTop.Edit.EditValueChanged, Sub()
-                                                            If FixedGroupTop.EditValue = False Then
+        AddHandler FixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                                                             Else
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
@@ -157,6 +163,7 @@ Public Class SalesManItemWiseReport
         ViewGroup.ItemLinks.AddRange(New BarItem() {ShowFooter, FixedGroupTop, AllowPixelScrolling})
         RPage.Groups.AddRange(New RibbonPageGroup() {ActionsGroupOutTrial, RefreshGroupOutTrial, GroupExportExcel, ViewGroup, AddiitonalGroup})
         Startup.RibbonControl1.PageCategories.Add(Cate)
+        Startup.RibbonControl1.SelectedPage = RPage
     End Sub
     Private Sub ExporttoItem()
         Try
@@ -204,17 +211,22 @@ Public Class SalesManItemWiseReport
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The delegate runs back on the UI thread through Invoke, so control access inside it
-            ' is allowed. Exceptions thrown inside it are not caught by this Try, which only
-            ' covers starting the task.
+            ' is allowed. Exceptions thrown inside it are caught by the inner Try; this outer Try
+            ' only covers starting the task.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' Both dates are set before refresh so the first query uses
-                                    ' today's date and not the designer defaults.
-                                    DateEdit1.DateTime = Now.Date
-                                    DateEdit2.DateTime = Now.Date
-                                    CreateOwnPage(New String() {"SalesManItemWiseReport", "ctrSalesManItemWiseReport"}, Color.FromArgb(146, 200, 152), New String() {"Sale's Man Item Wise Report", "pagesforSalesManItemWiseReport"})
-                                    refresh()
-                                    StopAnimation()
+                                    Try
+                                        ' Both dates are set before refresh so the first query uses
+                                        ' today's date and not the designer defaults.
+                                        DateEdit1.DateTime = Now.Date
+                                        DateEdit2.DateTime = Now.Date
+                                        CreateOwnPage(New String() {"SalesManItemWiseReport", "ctrSalesManItemWiseReport"}, Color.FromArgb(146, 200, 152), New String() {"Sale's Man Item Wise Report", "pagesforSalesManItemWiseReport"})
+                                        refresh()
+                                        StopAnimation()
+                                    Catch innerEx As Exception
+                                        StopAnimation()
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALESMAN ITEM WISE REPORT LOAD" & Environment.NewLine & innerEx.ToString() & innerEx.StackTrace.Substring(innerEx.StackTrace.LastIndexOf("c")))
+                                    End Try
 
                                 End Sub)
                      End Sub)
