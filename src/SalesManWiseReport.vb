@@ -16,13 +16,15 @@ Public Class SalesManWiseReport
         Dim rpcCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim rpCategoryPages As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
+        Dim existingCategory As RibbonPageCategory = Nothing
         For Each value As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If value.Name Is rpcCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rpcCategory)
-                Startup.RibbonControl1.Pages.Remove(rpCategoryPages)
+            If value.Name = rpcCategory.Name Then
+                existingCategory = value
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = rpCategoryPages
+        If existingCategory IsNot Nothing Then
+            Startup.RibbonControl1.PageCategories.Remove(existingCategory)
+        End If
         rpcCategory.Pages.Add(rpCategoryPages)
         Dim bbiReport As BarButtonItem = New BarButtonItem With {.Caption = "Report"}
         bbiReport.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -106,6 +108,7 @@ Public Class SalesManWiseReport
         rpCategoryPages.Groups.AddRange(New RibbonPageGroup() {rgActions, rgRefrsh, rgExportFile, rgView, rgClear})
         ' The category is added to the ribbon only after its page and groups are complete.
         Startup.RibbonControl1.PageCategories.Add(rpcCategory)
+        Startup.RibbonControl1.SelectedPage = rpCategoryPages
     End Sub
     Private Sub ExporttoItem()
         Try
@@ -169,14 +172,20 @@ Public Class SalesManWiseReport
             ' inside the lambda ends up on the task, not in this Catch.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' Both dates are set before refresh reads them, so the first
-                                    ' load shows today's range.
-                                    DateEdit1.DateTime = Now.Date
-                                    DateEdit2.DateTime = Now.Date
-                                    CreateOwnPage({"SalesManWiseReport", "ctrSalesManWiseReport"}, Color.FromArgb(146, 200, 152), {"Sale's Man Wise Report", "pagesforSalesManWiseReport"})
-                                    refresh()
-                                    ' Stopped only after the first fill has completed.
-                                    GlobalModule.StopAnimation()
+                                    Try
+                                        ' Both dates are set before refresh reads them, so the first
+                                        ' load shows today's range.
+                                        DateEdit1.DateTime = Now.Date
+                                        DateEdit2.DateTime = Now.Date
+                                        CreateOwnPage({"SalesManWiseReport", "ctrSalesManWiseReport"}, Color.FromArgb(146, 200, 152), {"Sale's Man Wise Report", "pagesforSalesManWiseReport"})
+                                        refresh()
+                                        ' Stopped only after the first fill has completed.
+                                        GlobalModule.StopAnimation()
+                                    Catch ex As Exception
+                                        GlobalModule.StopAnimation()
+                                        IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES MAN WISE REPORT LOAD" + Environment.NewLine + ex.ToString)
+                                        MessageBox.Show(ex.Message, "Sale's Man Wise Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
