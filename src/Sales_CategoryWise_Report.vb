@@ -21,15 +21,14 @@ Public Class Sales_CategoryWise_Report
 
         Dim rp As New RibbonPage(PageCaptionAndName(0))
         rp.Name = PageCaptionAndName(1)
+        Dim oldCategory As RibbonPageCategory = Nothing
         For Each ib As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ib.Name Is rb.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(rb)
+            If ib.Name = rb.Name Then
+                oldCategory = ib
                 Startup.RibbonControl1.Pages.Remove(rp)
             End If
         Next
-        ' The page is selected before it is added to the category. The category is only added to
-        ' the ribbon at the end of this method.
-        Startup.RibbonControl1.SelectedPage = rp
+        If oldCategory IsNot Nothing Then Startup.RibbonControl1.PageCategories.Remove(oldCategory)
         rb.Pages.Add(rp)
 
         Dim barButtonItem1 As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
@@ -198,10 +197,15 @@ Public Class Sales_CategoryWise_Report
         Dim Notify As New RibbonPageGroup("Notify")
         Notify.ShowCaptionButton = True
         Notify.AllowTextClipping = False
-        ' A new popup menu and new items are built on every caption button click, and the menu
-        ' opens at the mouse position.
+        ' The popup menu and its items are built on the first caption button click and reused
+        ' after that, and the menu opens at the mouse position.
+        Dim settingsMenu As PopupMenu = Nothing
         AddHandler Notify.CaptionButtonClick, Sub()
-                                                  Dim settingsMenu As New PopupMenu(Startup.RibbonControl1.Manager)
+                                                  If settingsMenu IsNot Nothing Then
+                                                      settingsMenu.ShowPopup(Control.MousePosition)
+                                                      Return
+                                                  End If
+                                                  settingsMenu = New PopupMenu(Startup.RibbonControl1.Manager)
                                                   Dim mailSetting As New BarButtonItem
                                                   mailSetting.AllowStubGlyph = DefaultBoolean.True
                                                   mailSetting.Caption = "Mail Setting"
@@ -219,6 +223,7 @@ Public Class Sales_CategoryWise_Report
         rp.Groups.AddRange(New RibbonPageGroup() {PrintGrp, RefreshGrp, ExportToExcel, View, Additional, Notify})
         ' The category is added last, after all groups are on the page.
         Startup.RibbonControl1.PageCategories.Add(rb)
+        Startup.RibbonControl1.SelectedPage = rp
     End Sub
     ''' <summary>
     ''' Exports the grid as shown, so current grouping, sorting and filters apply. Nothing happens
@@ -247,6 +252,7 @@ Public Class Sales_CategoryWise_Report
         Catch ex As Exception
             ' AppendAllText creates log.txt but not the Setting folder, which must already exist.
             ' VB does not escape backslashes, so each "\\" is two separators in the path.
+            Msg(ex.Message)
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -256,9 +262,11 @@ Public Class Sales_CategoryWise_Report
     ''' so it returns Nothing.
     ''' </summary>
     Public Function Reporting(ByVal Mode As JalteNix.Reporting)
+        Dim waitShown As Boolean = False
         Try
             If CStr(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")) <> "" Then
                 WaitStart()
+                waitShown = True
                 Dim SaleCatRpt As DevExpress.XtraReports.UI.XtraReport
                 ' In SMS mode no report is built and SaleCatRpt stays Nothing.
                 If Mode <> JalteNix.Reporting.SMS Then
@@ -274,12 +282,14 @@ Public Class Sales_CategoryWise_Report
                         ' WaitStop must come before ShowPreviewDialog, because that call blocks
                         ' until the preview is closed.
                         WaitStop()
+                        waitShown = False
                         tool.ShowPreviewDialog()
 
                     Case JalteNix.Reporting.QUICKPRINT ' If QUICK PRINT is clicked
 
                         Dim tool As New DevExpress.XtraReports.UI.ReportPrintTool(SaleCatRpt)
                         WaitStop()
+                        waitShown = False
                         tool.Print()
 
                     Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE ' If MAIL RECEIPT WITH MESSAGE is clicked
@@ -325,7 +335,10 @@ Public Class Sales_CategoryWise_Report
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
-            File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.Message)
+            File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SALES CATEGORY WISE REPORT" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        Finally
+            If waitShown Then WaitStop()
         End Try
     End Function
     ''' <summary>
@@ -350,17 +363,21 @@ Public Class Sales_CategoryWise_Report
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Invoke moves all the work back onto the UI thread. The Try only covers starting the
-            ' task: an exception inside the delegate stays in the returned Task, which is never
-            ' awaited, so it never reaches this Catch.
+            ' task: an exception inside the delegate is caught and logged by the delegate itself.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' The dates must be set before refresh, which reads them as
-                                    ' the query parameters. Both start as today at midnight.
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    Me.CreateOwnPage({"SaleCategoryWiseReport", "ctrSalesCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Category Wise Report", "pagesforSalesCatReport"})
-                                    refresh()
-                                    StopAnimation()
+                                    Try
+                                        ' The dates must be set before refresh, which reads them as
+                                        ' the query parameters. Both start as today at midnight.
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        Me.CreateOwnPage({"SaleCategoryWiseReport", "ctrSalesCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Category Wise Report", "pagesforSalesCatReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                    Finally
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
