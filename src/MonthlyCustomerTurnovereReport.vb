@@ -20,12 +20,11 @@ Public Class MonthlyCustomerTurnovereReport
     Dim page As New RibbonPage(PageCaptionAndName(0))
     page.Name = PageCaptionAndName(1)
     For Each ct As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-      If ct.Name Is category.Name Then
-        Startup.RibbonControl1.PageCategories.Remove(category)
-        Startup.RibbonControl1.Pages.Remove(page)
+      If ct.Name = category.Name Then
+        Startup.RibbonControl1.PageCategories.Remove(ct)
+        Exit For
       End If
     Next
-    Startup.RibbonControl1.SelectedPage = page
     category.Pages.Add(page)
     Dim QuickPrint As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
     QuickPrint.Id = Startup.RibbonControl1.Manager.GetNewItemId
@@ -149,6 +148,7 @@ Public Class MonthlyCustomerTurnovereReport
     page.Groups.AddRange(New RibbonPageGroup() {Action, Main, Main1, View, Additional})
     ' The category is added to the ribbon only after its page and all groups are built.
     Startup.RibbonControl1.PageCategories.Add(category)
+    Startup.RibbonControl1.SelectedPage = page
   End Sub
 
 

@@ -22,12 +22,11 @@ Public Class Purchase_CategoryWise_Report
             .Name = PageCaptionAndName(1)
         }
         For Each Page As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If Page.Name Is objPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(objPageCategory)
-                Startup.RibbonControl1.Pages.Remove(objPage)
+            If Page.Name = objPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(Page)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = objPage
         objPageCategory.Pages.Add(objPage)
 
         ' Items made with the ribbon's Manager register with it, and GetNewItemId keeps their ids
@@ -233,6 +232,7 @@ Public Class Purchase_CategoryWise_Report
         objPage.Groups.AddRange({Action, RefreshGroup, ExportExcel, Shortcut, Additional, Notify})
         ' The category is added to the ribbon last, after its page holds all of its groups.
         Startup.RibbonControl1.PageCategories.Add(objPageCategory)
+        Startup.RibbonControl1.SelectedPage = objPage
     End Sub
     ''' <summary>
     ''' Does nothing when the grid has no rows. The suggested name appends day, month and year, then
@@ -278,6 +278,7 @@ Public Class Purchase_CategoryWise_Report
                     ' grid sorting, grouping and filters do not change what it prints or exports.
                     XtraReport = New Rpt_PurchaseCatgoryWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                WaitStop()
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim PrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(XtraReport)
@@ -330,6 +331,8 @@ Public Class Purchase_CategoryWise_Report
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
+            Msg(ex.Message)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Purchase Invoice" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
@@ -359,15 +362,20 @@ Public Class Purchase_CategoryWise_Report
         Try
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' Both dates are set to today's date at midnight before
-                                    ' refresh reads them into the query parameters.
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    CreateOwnPage({"PurchaseCategoryWiseReport", "ctrPurchaseCatReport"}, Color.FromArgb(146, 200, 152), {"Purchase Category Wise Report", "pagesforPurchaseCatReport"})
-                                    refresh()
-                                    ' Stops the loading animation only after the first fill has
-                                    ' finished.
-                                    StopAnimation()
+                                    Try
+                                        ' Both dates are set to today's date at midnight before
+                                        ' refresh reads them into the query parameters.
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        CreateOwnPage({"PurchaseCategoryWiseReport", "ctrPurchaseCatReport"}, Color.FromArgb(146, 200, 152), {"Purchase Category Wise Report", "pagesforPurchaseCatReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                    Finally
+                                        ' Stops the loading animation only after the first fill has
+                                        ' finished.
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception

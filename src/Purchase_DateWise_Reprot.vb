@@ -25,12 +25,11 @@ Public Class Purchase_DateWise_Reprot
         _RibbonPage = New RibbonPage(PageCaptionAndName(0))
         _RibbonPage.Name = PageCaptionAndName(1)
         For Each i As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If i.Name Is _RibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(_RibbonPageCategory)
-                Startup.RibbonControl1.Pages.Remove(_RibbonPage)
+            If i.Name = _RibbonPageCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(i)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = _RibbonPage
         _RibbonPageCategory.Pages.Add(_RibbonPage)
 
         'Alll the Items are Here.
@@ -253,6 +252,7 @@ Public Class Purchase_DateWise_Reprot
         ' The category is added to the ribbon last, after every group has been attached to the
         ' page.
         Startup.RibbonControl1.PageCategories.Add(_RibbonPageCategory)
+        Startup.RibbonControl1.SelectedPage = _RibbonPage
     End Sub
 
     Private Sub ExporttoItem()
@@ -298,6 +298,7 @@ Public Class Purchase_DateWise_Reprot
                     ' focused row; the row check only gates the action.
                     report = New Rpt_PurchaseDateWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                WaitStop()
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim tool As New ReportPrintTool(report)
@@ -356,6 +357,8 @@ Public Class Purchase_DateWise_Reprot
                 Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            WaitStop()
+            Msg(ex.Message)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "Purchase Invoice" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Function
@@ -379,21 +382,26 @@ Public Class Purchase_DateWise_Reprot
             ' below runs on the UI thread after Load has returned, and this Try does not see
             ' exceptions raised inside the lambda.
             Task.Run(Sub() Invoke(New Action(Sub()
-                                                 DateEdit2.DateTime = Now.Date
-                                                 DateEdit1.DateTime = Now.Date
-                                                 ' These category and page names are the ones
-                                                 ' CreateOwnPage compares against the ribbon's
-                                                 ' existing categories.
-                                                 CreateOwnPage({"PurchaseDateWiseReport",
-                                                "ctrpurchaseDateReport"}, Color.FromArgb(146, 200, 152), {"Purchase Date Wise Report",
-                                                "pagesforPurchaseDateReport"})
-                                                 ' refresh reads both date editors, so it has to run
-                                                 ' after they are set above; with both set to today,
-                                                 ' the first load lists only today's purchases.
-                                                 refresh()
-                                                 ' The loading animation stops only after the first
-                                                 ' fill has finished.
-                                                 StopAnimation()
+                                                 Try
+                                                     DateEdit2.DateTime = Now.Date
+                                                     DateEdit1.DateTime = Now.Date
+                                                     ' These category and page names are the ones
+                                                     ' CreateOwnPage compares against the ribbon's
+                                                     ' existing categories.
+                                                     CreateOwnPage({"PurchaseDateWiseReport",
+                                                    "ctrpurchaseDateReport"}, Color.FromArgb(146, 200, 152), {"Purchase Date Wise Report",
+                                                    "pagesforPurchaseDateReport"})
+                                                     ' refresh reads both date editors, so it has to run
+                                                     ' after they are set above; with both set to today,
+                                                     ' the first load lists only today's purchases.
+                                                     refresh()
+                                                 Catch ex As Exception
+                                                     File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE DATE WISE REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                                 Finally
+                                                     ' The loading animation stops only after the first
+                                                     ' fill has finished.
+                                                     StopAnimation()
+                                                 End Try
                                              End Sub)))
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "PURCHASE DATE WISE REPORT LOAD" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -42,13 +42,12 @@ Public Class Purchase_ItemWise_Report
         Dim RibbonPage_Category_Ribbon_Page_Group_Mail As RibbonPageGroup
         ' handling the case, where the page category already exists 
         For Each rpc As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If rpc.Name Is RibbonPage_Category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPage_Category)
-                Startup.RibbonControl1.Pages.Remove(RibbonPage_Category_Ribbon_Page_One)
+            If rpc.Name = RibbonPage_Category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(rpc)
+                Exit For
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = RibbonPage_Category_Ribbon_Page_One
 
         ' Add Page(s) to the Category
         RibbonPage_Category.Pages.Add(RibbonPage_Category_Ribbon_Page_One)
@@ -198,6 +197,7 @@ Public Class Purchase_ItemWise_Report
         RibbonPage_Category_Ribbon_Page_One.Groups.AddRange(New RibbonPageGroup() {RibbonPage_Category_Ribbon_Page_Group_Action, RibbonPage_Category_Ribbon_Page_Group_Refresh, RibbonPage_Category_Ribbon_Page_Group_ExportExcel, RibbonPage_Category_Ribbon_Page_Group_View, RibbonPage_Category_Ribbon_Page_Group_Additional, RibbonPage_Category_Ribbon_Page_Group_Mail})
         ' Add Category to RibbonControl
         Startup.RibbonControl1.PageCategories.Add(RibbonPage_Category)
+        Startup.RibbonControl1.SelectedPage = RibbonPage_Category_Ribbon_Page_One
     End Sub
     ''' <summary>
     ''' Runs a report action for the given mode. It always returns Nothing, and the ribbon handlers
@@ -219,6 +219,7 @@ Public Class Purchase_ItemWise_Report
                 If Mode <> JalteNix.Reporting.SMS Then
                     REPORTCOMMAND = New Rpt_PurchaseItemWise(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
                 End If
+                WaitStop()
 
                 Select Case Mode
                     Case JalteNix.Reporting.CSV
@@ -265,6 +266,8 @@ Public Class Purchase_ItemWise_Report
 
             End If
         Catch ex As Exception
+            WaitStop()
+            Msg(ex.Message)
             ' The log path is built from the application startup folder.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -330,16 +333,21 @@ Public Class Purchase_ItemWise_Report
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             Task.Run(Sub() Invoke(Sub()
-                                      DateEdit2.DateTime = Now.Date
-                                      DateEdit1.DateTime = Now.Date
+                                      Try
+                                          DateEdit2.DateTime = Now.Date
+                                          DateEdit1.DateTime = Now.Date
 
-                                      ' The category name given here is the one the loop in
-                                      ' CreateOwnPage compares against existing categories.
-                                      CreateOwnPage({"PurchaseItemWiseReport", "ctrPurchaseItemReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Wise Report", "pagesforPurchaseItemReport"})
+                                          ' The category name given here is the one the loop in
+                                          ' CreateOwnPage compares against existing categories.
+                                          CreateOwnPage({"PurchaseItemWiseReport", "ctrPurchaseItemReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Wise Report", "pagesforPurchaseItemReport"})
 
-                                      'SET CONNECTION
-                                      refresh()
-                                      StopAnimation()
+                                          'SET CONNECTION
+                                          refresh()
+                                      Catch ex As Exception
+                                          File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                      Finally
+                                          StopAnimation()
+                                      End Try
                                   End Sub))
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + "PURCHASE ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

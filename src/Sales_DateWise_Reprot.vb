@@ -30,13 +30,12 @@ Public Class Sales_DateWise_Reprot
             .Name = PageCaptionAndName(1)
         End With
         For Each category As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If category.Name Is newCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(newCategory)
-                Startup.RibbonControl1.Pages.Remove(newPage)
+            If category.Name = newCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(category)
+                Exit For
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = newPage
         newCategory.Pages.Add(newPage)
 
         ' Every item takes its Id from GetNewItemId, so Ids stay unique within the ribbon's
@@ -272,23 +271,22 @@ Public Class Sales_DateWise_Reprot
             .ShowCaptionButton = True
             .AllowTextClipping = False
         End With
-        ' A new popup menu with new items is built on every caption-button click and shown at the
-        ' mouse position.
+        ' The popup menu with its items is built once and shown at the mouse position on every
+        ' caption-button click.
+        Dim ribbonPopupMenu1 As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
+        Dim btnSetting As New BarButtonItem With {
+            .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
+            .Caption = "Mail Setting"
+        }
+        Dim btnSMSSetting As New BarButtonItem With {
+            .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
+            .Caption = "SMS Setting"
+        }
+        AddHandler btnSMSSetting.ItemClick, AddressOf btnSMSSetting_Click
+        AddHandler btnSetting.ItemClick, AddressOf btnSetting_Click
+        ribbonPopupMenu1.AddItem(btnSetting)
+        ribbonPopupMenu1.AddItem(btnSMSSetting)
         AddHandler NotifyButton.CaptionButtonClick, Sub(sender, args)
-                                                        Dim ribbonPopupMenu1 As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
-                                                        Dim btnSetting As New BarButtonItem With {
-                                                            .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
-                                                            .Caption = "Mail Setting"
-                                                        }
-                                                        Dim btnSMSSetting As New BarButtonItem With {
-                                                            .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
-                                                            .Caption = "SMS Setting"
-                                                        }
-                                                        AddHandler btnSMSSetting.ItemClick, AddressOf btnSMSSetting_Click
-                                                        AddHandler btnSetting.ItemClick, AddressOf btnSetting_Click
-                                                        ribbonPopupMenu1.AddItem(btnSetting)
-                                                        ribbonPopupMenu1.AddItem(btnSMSSetting)
-
                                                         ribbonPopupMenu1.ShowPopup(MousePosition)
                                                     End Sub
         btnSendMessage.AddItems({btnSetMessager})
@@ -297,6 +295,7 @@ Public Class Sales_DateWise_Reprot
         newPage.Groups.AddRange({actionGroup, RefreshGroup, exportToExcell, ViewGroup, AdditionalGroup, NotifyButton})
         ' The category is added to the ribbon last, after all of its groups are on the page.
         Startup.RibbonControl1.PageCategories.Add(newCategory)
+        Startup.RibbonControl1.SelectedPage = newPage
 
     End Sub
 
@@ -341,20 +340,22 @@ Public Class Sales_DateWise_Reprot
 
                 Dim Prints As XtraReport = Nothing
                 ' SMS mode builds no report, so Prints stays Nothing in that mode.
-                If Not Mode = Global.JalteNix.Reporting.SMS Then
-                    Prints = New XtraReport4(GlobalModule._CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
-                End If
+                Try
+                    If Not Mode = Global.JalteNix.Reporting.SMS Then
+                        Prints = New XtraReport4(GlobalModule._CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime)
+                    End If
+                Finally
+                    GlobalModule.WaitStop()
+                End Try
 
                 Select Case Mode
                     Case Global.JalteNix.Reporting.QUICKPRINT
                         Dim printTool As ReportPrintTool = New ReportPrintTool(Prints)
                         ' The wait indicator is stopped before the print or preview dialog opens,
                         ' so it is not left showing over the dialog.
-                        GlobalModule.WaitStop()
                         printTool.Print()
                     Case Global.JalteNix.Reporting.PRINTSHOW
                         Dim printTool As ReportPrintTool = New ReportPrintTool(Prints)
-                        GlobalModule.WaitStop()
                         printTool.ShowPreviewDialog()
                     Case Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim stream As New MemoryStream
@@ -403,6 +404,7 @@ Public Class Sales_DateWise_Reprot
             End If
 
         Catch ex As Exception
+            GlobalModule.Msg(ex.Message)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
@@ -433,13 +435,18 @@ Public Class Sales_DateWise_Reprot
             ' so the Catch below does not see it.
             System.Threading.Tasks.Task.Run(Sub()
                                                 Invoke(Sub()
-                                                           ' Both ends are set to today's date at midnight
-                                                           ' before the first query runs.
-                                                           DateEdit2.DateTime = Now.Date
-                                                           DateEdit1.DateTime = Now.Date
-                                                           CreateOwnPage({"SaleDateWiseReport", "ctrSalesDateReport"}, Color.FromArgb(146, 200, 152), {"Sale Date Wise Report", "pagesforSalesDateReport"})
-                                                           refresh()
-                                                           GlobalModule.StopAnimation()
+                                                           Try
+                                                               ' Both ends are set to today's date at midnight
+                                                               ' before the first query runs.
+                                                               DateEdit2.DateTime = Now.Date
+                                                               DateEdit1.DateTime = Now.Date
+                                                               CreateOwnPage({"SaleDateWiseReport", "ctrSalesDateReport"}, Color.FromArgb(146, 200, 152), {"Sale Date Wise Report", "pagesforSalesDateReport"})
+                                                               refresh()
+                                                           Catch ex As Exception
+                                                               File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES Date WISE REPORT LOAD" & Environment.NewLine & ex.ToString())
+                                                           Finally
+                                                               GlobalModule.StopAnimation()
+                                                           End Try
                                                        End Sub)
                                             End Sub)
 

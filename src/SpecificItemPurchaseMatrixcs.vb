@@ -21,14 +21,13 @@ Public Class SpecificItemPurchaseMatrixcs
         Dim category As DevExpress.XtraBars.Ribbon.RibbonPageCategory = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim page As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         For Each pgeCategry As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pgeCategry.Name Is category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(category)
-                Startup.RibbonControl1.Pages.Remove(page)
+            If pgeCategry.Name = category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pgeCategry)
+                Exit For
             End If
         Next
 
 
-        Startup.RibbonControl1.SelectedPage = page
         category.Pages.Add(page)
 
         ' The bitmap path is relative, so it is resolved against the process's current directory.
@@ -163,6 +162,7 @@ Public Class SpecificItemPurchaseMatrixcs
         page.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {GroupAction, GroupRefresh, GroupExport, grpView, GroupReset})
         ' The category is added only after its page holds all groups.
         Startup.RibbonControl1.PageCategories.Add(category)
+        Startup.RibbonControl1.SelectedPage = page
 
     End Sub
 

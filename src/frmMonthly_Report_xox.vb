@@ -55,9 +55,9 @@ Public Class frmMonthly_Report_xox
                      Dim ribbonPageCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim ribbonPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                      For Each pagecat As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If pagecat.Name Is ribbonPageCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(ribbonPageCategory)
-                             Startup.RibbonControl1.Pages.Remove(ribbonPage)
+                         If pagecat.Name = ribbonPageCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(pagecat)
+                             Exit For
                          End If
                      Next
                      Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = ribbonPage)

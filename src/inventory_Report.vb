@@ -27,13 +27,12 @@ Public Class inventory_Report
 
             ''CHECK IF THE TOTAL PAGE CATEGORY IS EXISTING
             For Each cat As Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                If cat.Name Is NewCategory.Name Then
-                    Startup.RibbonControl1.PageCategories.Remove(NewCategory)
-                    Startup.RibbonControl1.Pages.Remove(NewPage)
+                If cat.Name = NewCategory.Name Then
+                    Startup.RibbonControl1.PageCategories.Remove(cat)
+                    Exit For
                 End If
             Next
 
-            Startup.RibbonControl1.SelectedPage = NewPage
             NewCategory.Pages.Add(NewPage)
 
             ''New Toolbar
@@ -176,6 +175,7 @@ Public Class inventory_Report
             NewPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {ShowReportToolbar, RefreshGp, ExportExcel, ViewGp, additionalTgp})
             ' The category is added only after its page and groups are complete.
             Startup.RibbonControl1.PageCategories.Add(NewCategory)
+            Startup.RibbonControl1.SelectedPage = NewPage
             ''END GROUP
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", [Environment].NewLine & "INVENTORY REPORT LOAD" & [Environment].NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
