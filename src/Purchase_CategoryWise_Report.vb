@@ -207,10 +207,12 @@ Public Class Purchase_CategoryWise_Report
                 .ShowCaptionButton = True,
                 .AllowTextClipping = False
         }
-        ' A new popup holding both setting items is built on every caption button click and shown
-        ' at the cursor.
+        ' The popup holding both setting items is built on the first caption button click, reused
+        ' after that, and shown at the cursor.
+        Dim SettingPopup As DevExpress.XtraBars.PopupMenu = Nothing
         AddHandler Notify.CaptionButtonClick, Sub()
-                                                  Dim SettingPopup As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                                                  If SettingPopup IsNot Nothing Then SettingPopup.ShowPopup(Control.MousePosition) : Return
+                                                  SettingPopup = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                                                   Dim MailSetting As New DevExpress.XtraBars.BarButtonItem With {
                                                       .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
                                                       .Caption = "Mail Setting"

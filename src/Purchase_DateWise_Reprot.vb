@@ -225,8 +225,10 @@ Public Class Purchase_DateWise_Reprot
         RibbonPageGroup2.ShowCaptionButton = True
         RibbonPageGroup2.AllowTextClipping = False
 
+        Dim popupMenu1 As DevExpress.XtraBars.PopupMenu = Nothing
         AddHandler RibbonPageGroup2.CaptionButtonClick, Sub(sender, e)
-                                                            Dim popupMenu1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                                                            If popupMenu1 IsNot Nothing Then popupMenu1.ShowPopup(Control.MousePosition) : Return
+                                                            popupMenu1 = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                                                             Dim btnEmailSetting As New BarButtonItem()
                                                             btnEmailSetting.AllowStubGlyph = DefaultBoolean.True
                                                             btnEmailSetting.Caption = "Mail Setting"

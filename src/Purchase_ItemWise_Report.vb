@@ -174,10 +174,13 @@ Public Class Purchase_ItemWise_Report
 
         ' The caption button is the only way into the mail and SMS settings from this page.
         RibbonPage_Category_Ribbon_Page_Group_Mail = New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        Dim dropdownmenu As PopupMenu = Nothing
         AddHandler RibbonPage_Category_Ribbon_Page_Group_Mail.CaptionButtonClick, Sub(ByVal sender As Object, ByVal e As RibbonPageGroupEventArgs)
-                                                                                      ' A new menu and new buttons are built on every
-                                                                                      ' click and shown at the current mouse position.
-                                                                                      Dim dropdownmenu As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
+                                                                                      ' The menu and its buttons are built on the first
+                                                                                      ' click, reused after that, and shown at the current
+                                                                                      ' mouse position.
+                                                                                      If dropdownmenu IsNot Nothing Then dropdownmenu.ShowPopup(Control.MousePosition) : Return
+                                                                                      dropdownmenu = New PopupMenu(Startup.RibbonControl1.Manager)
                                                                                       Dim setting_mail_button As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
                                                                                       Dim setting_sms_button As New BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
                                                                                       AddHandler setting_sms_button.ItemClick, Sub(ByVal sender2 As Object, ByVal e2 As ItemClickEventArgs) RibbonClass.SMSMMANAGER()

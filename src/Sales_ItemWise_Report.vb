@@ -16,12 +16,12 @@ Public Class Sales_ItemWise_Report
         ' Compares an existing category with the new one by name. The name passed from Load is
         ' "ctrSalesItemReport".
         For Each pa As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pa.Name Is categoryA.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(categoryA)
+            If pa.Name = categoryA.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pa)
                 Startup.RibbonControl1.Pages.Remove(pageA)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = pageA
         categoryA.Pages.Add(pageA)
         Dim SaveHollowSub As DevExpress.XtraBars.BarSubItem
 
@@ -241,29 +241,32 @@ Public Class Sales_ItemWise_Report
         tview.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Dim rbpgE As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, _
                         .AllowTextClipping = False}
-        ' The settings menu and its two items are created again on every click of the group
-        ' caption button.
+        ' The settings menu and its two items are created on the first click of the group
+        ' caption button and reused afterwards.
+        Dim SettingMenu As DevExpress.XtraBars.PopupMenu = Nothing
         AddHandler rbpgE.CaptionButtonClick, Sub()
                                                  Dim ShowSettingMenu As New MethOd_Invoke(Sub()
-                                                                                              Dim SettingMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-                                                                                              Dim MailSetting As New DevExpress.XtraBars.BarButtonItem()
-                                                                                              MailSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                                                                              MailSetting.Caption = "Mail Setting"
-                                                                                              Dim btnMailSetting As DevExpress.XtraBars.BarButtonItem = MailSetting
-                                                                                              Dim SMSSetting As New DevExpress.XtraBars.BarButtonItem()
-                                                                                              SMSSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-                                                                                              SMSSetting.Caption = "SMS Setting"
-                                                                                              Dim btnSMSSetting As DevExpress.XtraBars.BarButtonItem = SMSSetting
-                                                                                              AddHandler btnSMSSetting.ItemClick, Sub()
-                                                                                                                                      Dim OpenSMSManager As New MethOd_Invoke(Sub() RibbonClass.SMSMMANAGER())
-                                                                                                                                      OpenSMSManager.Invoke()
-                                                                                                                                  End Sub
-                                                                                              AddHandler btnMailSetting.ItemClick, Sub()
-                                                                                                                                       Dim OpenMailManager As New MethOd_Invoke(Sub() Child(Email_Manager, False))
-                                                                                                                                       OpenMailManager.Invoke()
-                                                                                                                                   End Sub
-                                                                                              SettingMenu.AddItem(btnMailSetting)
-                                                                                              SettingMenu.AddItem(btnSMSSetting)
+                                                                                              If SettingMenu Is Nothing Then
+                                                                                                  SettingMenu = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                                                                                                  Dim MailSetting As New DevExpress.XtraBars.BarButtonItem()
+                                                                                                  MailSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+                                                                                                  MailSetting.Caption = "Mail Setting"
+                                                                                                  Dim btnMailSetting As DevExpress.XtraBars.BarButtonItem = MailSetting
+                                                                                                  Dim SMSSetting As New DevExpress.XtraBars.BarButtonItem()
+                                                                                                  SMSSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+                                                                                                  SMSSetting.Caption = "SMS Setting"
+                                                                                                  Dim btnSMSSetting As DevExpress.XtraBars.BarButtonItem = SMSSetting
+                                                                                                  AddHandler btnSMSSetting.ItemClick, Sub()
+                                                                                                                                          Dim OpenSMSManager As New MethOd_Invoke(Sub() RibbonClass.SMSMMANAGER())
+                                                                                                                                          OpenSMSManager.Invoke()
+                                                                                                                                      End Sub
+                                                                                                  AddHandler btnMailSetting.ItemClick, Sub()
+                                                                                                                                           Dim OpenMailManager As New MethOd_Invoke(Sub() Child(Email_Manager, False))
+                                                                                                                                           OpenMailManager.Invoke()
+                                                                                                                                       End Sub
+                                                                                                  SettingMenu.AddItem(btnMailSetting)
+                                                                                                  SettingMenu.AddItem(btnSMSSetting)
+                                                                                              End If
                                                                                               ' The menu opens at the mouse position at the time
                                                                                               ' of the click.
                                                                                               SettingMenu.ShowPopup(Control.MousePosition)
@@ -278,6 +281,7 @@ Public Class Sales_ItemWise_Report
         pageA.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroup1, RibbonPageGroupD, RibbonPageGroupE, RibbonPageGroupF, RibbonPageGroupBlank, rbpgE})
         'Add & Visible Parts
         Startup.RibbonControl1.PageCategories.Add(categoryA)
+        Startup.RibbonControl1.SelectedPage = pageA
 
 
     End Sub
@@ -286,6 +290,7 @@ Public Class Sales_ItemWise_Report
     ''' exports it depending on Mode.
     ''' </summary>
     Function Reporting(ByVal Mode As Reporting)
+        Dim waitShown As Boolean = False
         Try
             ' Runs only when the focused row has an Item_Code above 0. With no focused row the
             ' value is Nothing, which CInt turns into 0, so the user gets the message below. A
@@ -293,6 +298,7 @@ Public Class Sales_ItemWise_Report
             ' to the log.
             If CInt(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Item_Code")) > 0 Then
                 WaitStart()
+                waitShown = True
 
                 Dim subStr As DevExpress.XtraReports.UI.XtraReport
                 Dim Streams As IO.MemoryStream
@@ -311,11 +317,13 @@ Public Class Sales_ItemWise_Report
                         ' The wait indicator is closed before the blocking print or preview call,
                         ' so it does not stay up while that call runs.
                         WaitStop()
+                        waitShown = False
                         reportPrintTool1.Print()
                     Case Global.JalteNix.Reporting.PRINTSHOW
 
                         Dim reportPrintTool1 As New DevExpress.XtraReports.UI.ReportPrintTool(subStr)
                         WaitStop()
+                        waitShown = False
                         reportPrintTool1.ShowPreviewDialog()
                     Case Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Streams = New IO.MemoryStream
@@ -361,6 +369,10 @@ Public Class Sales_ItemWise_Report
             ' Failures are only logged and never shown to the user. VB strings do not escape
             ' backslashes, so the path holds doubled separators, which Windows file APIs accept.
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        Finally
+            If waitShown Then
+                WaitStop()
+            End If
         End Try
 
     End Function
@@ -416,19 +428,23 @@ Public Class Sales_ItemWise_Report
         Try
             ' The work is marshalled straight back to the UI thread by Invoke, so the task only
             ' delays it until after Load has returned. This Try catches errors from starting the
-            ' task only. An error inside the delegate stays inside the task and never reaches the
-            ' log below.
+            ' task only. An error inside the delegate is logged by the delegate's own handler.
             Threading.Tasks.Task.Run(Sub()
                                          Invoke(New MethOd_Invoke(Sub()
-                                                                      ' Both dates are set before refresh reads them, so
-                                                                      ' the first load covers today only.
-                                                                      DateEdit2.DateTime = Now.Date
-                                                                      DateEdit1.DateTime = Now.Date
-                                                                      ' The ribbon page is built before the first query so
-                                                                      ' its buttons exist as soon as data appears.
-                                                                      CreateOwnPage({"SaleItemWiseReport", "ctrSalesItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Wise Report", "pagesforSalesItemReport"})
-                                                                      refresh()
-                                                                      StopAnimation()
+                                                                      Try
+                                                                          ' Both dates are set before refresh reads them, so
+                                                                          ' the first load covers today only.
+                                                                          DateEdit2.DateTime = Now.Date
+                                                                          DateEdit1.DateTime = Now.Date
+                                                                          ' The ribbon page is built before the first query so
+                                                                          ' its buttons exist as soon as data appears.
+                                                                          CreateOwnPage({"SaleItemWiseReport", "ctrSalesItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Wise Report", "pagesforSalesItemReport"})
+                                                                          refresh()
+                                                                      Catch ex As Exception
+                                                                          IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "SALES ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                                                      Finally
+                                                                          StopAnimation()
+                                                                      End Try
                                                                   End Sub))
 
                                      End Sub)
