@@ -250,7 +250,7 @@ Module GlobalModule
         Dim save As New SaveFileDialog
         save.Filter = "Save With|*" + Externstion
         save.Title = "Save File"
-        save.FileName = DefaultName
+        save.FileName = DefaultName.Replace("/", "-")
         If save.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Return save.FileName

@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.IO
+Imports System.Linq
 Imports DevExpress.Spreadsheet
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
@@ -22,15 +23,12 @@ Public Class Sales_Retrun_CategoryWise_Report
         'Add new page
         Dim CustomPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
-        For Each item As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If item.Name Is CustomCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(CustomCategory)
+        For Each item As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPageCategory).ToList()
+            If item.Name = CustomCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(item)
                 Startup.RibbonControl1.Pages.Remove(CustomPage)
             End If
         Next
-
-        'Make page select it self
-        Startup.RibbonControl1.SelectedPage = CustomPage
 
         ' Add the page to the category
         CustomCategory.Pages.Add(CustomPage)
@@ -226,6 +224,9 @@ Public Class Sales_Retrun_CategoryWise_Report
         ' Adding the category last means it appears already fully populated.
         Startup.RibbonControl1.PageCategories.Add(CustomCategory)
 
+        'Make page select it self
+        Startup.RibbonControl1.SelectedPage = CustomPage
+
     End Sub
     ''' <summary>
     ''' Exports the grid as it is shown, with filters, grouping and summaries, to a legacy .xls
@@ -263,17 +264,24 @@ Public Class Sales_Retrun_CategoryWise_Report
     ''' mode builds no report.
     ''' </summary>
     Public Function Reporting(ByVal Mode As Reporting)
+        Dim Waiting As Boolean = False
         Try
             ' With no focused row the cell value is Nothing, which VB compares equal to "", so the
             ' request falls to the message below. "Group Name" must match the column FieldName set
             ' in the designer, spaces included.
             If CStr(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Group Name")) <> "" Then
                 GlobalModule.WaitStart()
+                Waiting = True
                 Dim Rpt As DevExpress.XtraReports.UI.XtraReport
                 ' A report is created for every mode except SMS.
                 If Mode <> JalteNix.Reporting.SMS Then
                     Rpt = New Rpt_SaleReturn_CategoryWise(_CompanyCode,
                                                           DateEdit1.DateTime, DateEdit2.DateTime)
+                End If
+
+                If Mode <> JalteNix.Reporting.QUICKPRINT AndAlso Mode <> JalteNix.Reporting.PRINTSHOW Then
+                    GlobalModule.WaitStop()
+                    Waiting = False
                 End If
 
                 Select Case Mode
@@ -282,10 +290,12 @@ Public Class Sales_Retrun_CategoryWise_Report
                         ' The wait indicator is stopped before printing starts, so it is not shown
                         ' during the print.
                         GlobalModule.WaitStop()
+                        Waiting = False
                         PrintTool.Print()
                     Case JalteNix.Reporting.PRINTSHOW
                         Dim PrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(Rpt)
                         GlobalModule.WaitStop()
+                        Waiting = False
                         PrintTool.ShowPreviewDialog()
                     Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim MemStream As New MemoryStream
@@ -297,41 +307,44 @@ Public Class Sales_Retrun_CategoryWise_Report
                         GlobalModule.Child(New frmSalesReturnCategorywiseReport(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime, NotifyMode.Email, MemStream), False)
                     Case JalteNix.Reporting.CSV
 
-                        ' The default file name is the short date text followed by the mode name.
-                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
+                        ' The default file name is the date followed by the mode name.
+                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToString("dd_MM_yyyy") & JalteNix.Reporting.CSV.ToString)
                         Rpt.ExportToCsv(FileSave)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If GlobalModule.Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(FileSave), System.IO.Path.GetFileName(FileSave))
                         End If
                     Case JalteNix.Reporting.IMAGE
-                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
+                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToString("dd_MM_yyyy") & JalteNix.Reporting.IMAGE.ToString)
                         Rpt.ExportToImage(FileSave)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If GlobalModule.Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(FileSave), System.IO.Path.GetFileName(FileSave))
                         End If
                     Case JalteNix.Reporting.PDF
-                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
+                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToString("dd_MM_yyyy") & JalteNix.Reporting.PDF.ToString)
                         Rpt.ExportToPdf(FileSave)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If GlobalModule.Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(FileSave), System.IO.Path.GetFileName(FileSave))
                         End If
                     Case JalteNix.Reporting.WEBPAGE
-                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
+                        Dim FileSave = GlobalModule.SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToString("dd_MM_yyyy") & JalteNix.Reporting.WEBPAGE.ToString)
                         Rpt.ExportToHtml(FileSave)
                         GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If GlobalModule.Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                             System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(FileSave), System.IO.Path.GetFileName(FileSave))
                         End If
                 End Select
+                If Rpt IsNot Nothing Then Rpt.Dispose()
             Else
                 GlobalModule.Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            If Waiting Then GlobalModule.WaitStop()
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt",
-                                              Environment.NewLine & "Sale Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                              Environment.NewLine & "SALES RETURN CATEGORY WISE REPORT" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            GlobalModule.Msg(ex.Message)
         End Try
 
 
@@ -365,17 +378,24 @@ Public Class Sales_Retrun_CategoryWise_Report
             ' posted work is raised in the task and never reaches this Catch.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' Both dates are set to today before the first refresh, so the
-                                    ' first load covers a single day.
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    ' Index 0 of each array is the caption and index 1 is the
-                                    ' Name.
-                                    CreateOwnPage({"SaleReturnCategoryWiseReport", "ctrSalesreturnCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Category Wise Report", "pagesforSalesreturnCatReport"})
-                                    ' Runs after CreateOwnPage, so the ribbon page exists before
-                                    ' the data loads.
-                                    refresh()
-                                    GlobalModule.StopAnimation()
+                                    Try
+                                        ' Both dates are set to today before the first refresh, so the
+                                        ' first load covers a single day.
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        ' Index 0 of each array is the caption and index 1 is the
+                                        ' Name.
+                                        CreateOwnPage({"SaleReturnCategoryWiseReport", "ctrSalesreturnCatReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Category Wise Report", "pagesforSalesreturnCatReport"})
+                                        ' Runs after CreateOwnPage, so the ribbon page exists before
+                                        ' the data loads.
+                                        refresh()
+                                        GlobalModule.StopAnimation()
+                                    Catch ex As Exception
+                                        GlobalModule.StopAnimation()
+                                        File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt",
+                                                           Environment.NewLine & "SALES CATEGORY WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                        GlobalModule.Msg(ex.Message)
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
