@@ -22,17 +22,17 @@ Public Class Sales_Return_DateWise_Reprot
         Dim _Page As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         ' Each load of this control builds a fresh category and page with the same names on the
         ' shared startup ribbon, so existing categories are checked first.
+        Dim _ExistingCategory As RibbonPageCategory = Nothing
         For Each _pc As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If _pc.Name Is _PageCategory.Name Then
+            If _pc.Name = _PageCategory.Name Then
 
-                Startup.RibbonControl1.PageCategories.Remove(_PageCategory)
-                Startup.RibbonControl1.Pages.Remove(_Page)
+                _ExistingCategory = _pc
 
             End If
         Next
+        If _ExistingCategory IsNot Nothing Then Startup.RibbonControl1.PageCategories.Remove(_ExistingCategory)
 
 
-        Startup.RibbonControl1.SelectedPage = _Page
         _PageCategory.Pages.Add(_Page)
 
 
@@ -102,6 +102,7 @@ Public Class Sales_Return_DateWise_Reprot
         BarSubItem3.AddItems(New DevExpress.XtraBars.BarButtonItem() {ExporttoPDF1})
 
         PopupMenuPrintList.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {_Search_BarItem1})
+        PrintList.DropDownControl = PopupMenuPrintList
 
 
         BarSubItem1.AddItems(New DevExpress.XtraBars.BarButtonItem() {ExporttoPDF})
@@ -226,10 +227,15 @@ Public Class Sales_Return_DateWise_Reprot
         XtraMail_AttachReceipt_With_Msg.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
 
         ' The caption button opens a menu with the mail and SMS settings. The menu and its items
-        ' are created again on every click.
+        ' are created on the first click and reused afterwards.
         Dim _RPG_Notify As RibbonPageGroup = New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        Dim _SMS_Mail_Menu As DevExpress.XtraBars.PopupMenu = Nothing
         AddHandler _RPG_Notify.CaptionButtonClick, Sub()
-                                                       Dim _SMS_Mail_Menu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                                                       If _SMS_Mail_Menu IsNot Nothing Then
+                                                           _SMS_Mail_Menu.ShowPopup(MousePosition)
+                                                           Return
+                                                       End If
+                                                       _SMS_Mail_Menu = New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
 
                                                        Dim _Mail_MailSetting As New DevExpress.XtraBars.BarButtonItem
                                                        With _Mail_MailSetting
@@ -264,6 +270,7 @@ Public Class Sales_Return_DateWise_Reprot
         _Page.Groups.AddRange(New RibbonPageGroup() {RibbonPageGroup1, RibbonPageGroup2, RibbonPageGroup3, RibbonPageGroup8, RibbonPageGroup4, _RPG_Notify})
         ' The category is added to the ribbon only after every group is on the page.
         Startup.RibbonControl1.PageCategories.Add(_PageCategory)
+        Startup.RibbonControl1.SelectedPage = _Page
 
     End Sub
     ''' <summary>
@@ -291,8 +298,9 @@ Public Class Sales_Return_DateWise_Reprot
 
             End If
         Catch ex As Exception
-            ' Errors are only appended to Setting\log.txt under the startup folder and are never
-            ' shown. AppendAllText throws if the Setting folder does not exist.
+            ' Errors are shown to the user and appended to Setting\log.txt under the startup
+            ' folder. AppendAllText throws if the Setting folder does not exist.
+            GlobalModule.Msg(ex.Message)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Sales Return Date Wise   Export To " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -301,6 +309,7 @@ Public Class Sales_Return_DateWise_Reprot
     ''' There is no Return, so the result is always Nothing.
     ''' </summary>
     Function Reporting(Mode As Global.JalteNix.Reporting) As Object
+        Dim _Waiting As Boolean = False
         Try
 
 
@@ -310,6 +319,7 @@ Public Class Sales_Return_DateWise_Reprot
 
 
                 GlobalModule.WaitStart()
+                _Waiting = True
                 Dim rpt As DevExpress.XtraReports.UI.XtraReport
 
                 ' For SMS no report is built, and rpt stays Nothing.
@@ -319,6 +329,10 @@ Public Class Sales_Return_DateWise_Reprot
                     ' the focused row. The row check only makes sure there is data.
                     rpt = New Rpt_SaleReturn_DateWise(GlobalModule._CompanyCode, Me.DateEdit1.DateTime, Me.DateEdit2.DateTime)
                 End If
+                If Mode <> Global.JalteNix.Reporting.QUICKPRINT AndAlso Mode <> Global.JalteNix.Reporting.PRINTSHOW Then
+                    GlobalModule.WaitStop()
+                    _Waiting = False
+                End If
                 Select Case Mode
                     Case Global.JalteNix.Reporting.QUICKPRINT
                         Dim _ReportPrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(rpt)
@@ -326,6 +340,7 @@ Public Class Sales_Return_DateWise_Reprot
                         ' The wait form is stopped before printing so it does not sit over the
                         ' print dialogs.
                         GlobalModule.WaitStop()
+                        _Waiting = False
                         _ReportPrintTool.Print()
                     Case Global.JalteNix.Reporting.PRINTSHOW    'Print Show
                         Dim _ReportPrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(rpt)
@@ -333,6 +348,7 @@ Public Class Sales_Return_DateWise_Reprot
                         ' ShowPreviewDialog is modal, so the wait form has to be closed before it
                         ' opens.
                         GlobalModule.WaitStop()
+                        _Waiting = False
                         _ReportPrintTool.ShowPreviewDialog()
                     Case Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         'Mail with Receipt
@@ -377,6 +393,8 @@ Public Class Sales_Return_DateWise_Reprot
                 GlobalModule.Msg("Please select one row after do action")
             End If
         Catch ex As Exception
+            If _Waiting Then GlobalModule.WaitStop()
+            GlobalModule.Msg(ex.Message)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Sale Return Invoice" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -406,23 +424,28 @@ Public Class Sales_Return_DateWise_Reprot
     ''' </summary>
     Private Sub Sales_CategoryWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' This Try covers only starting the task. An exception inside the delegate ends up on the
-        ' task, not in this Catch.
+        ' This Try covers only starting the task. An exception inside the delegate is caught
+        ' within the delegate, not in this Catch.
         Try
             Task.Run(Sub()
                          Me.Invoke(Sub()
-                                       ' Both dates are set to today before the first query, so
-                                       ' the screen opens showing today's returns. Now.Date drops
-                                       ' the time part.
-                                       Me.DateEdit2.DateTime = Now.Date
-                                       Me.DateEdit1.DateTime = Now.Date
-                                       CreateOwnPage(New String() {"SaleReturnDateWiseReport", "ctrSalesReturnDateReport"}, Color.FromArgb(146, 200, 152), New String() {"Sale Return Date Wise Report", "pagesforSalesReturnDateReport"})
+                                       Try
+                                           ' Both dates are set to today before the first query, so
+                                           ' the screen opens showing today's returns. Now.Date drops
+                                           ' the time part.
+                                           Me.DateEdit2.DateTime = Now.Date
+                                           Me.DateEdit1.DateTime = Now.Date
+                                           CreateOwnPage(New String() {"SaleReturnDateWiseReport", "ctrSalesReturnDateReport"}, Color.FromArgb(146, 200, 152), New String() {"Sale Return Date Wise Report", "pagesforSalesReturnDateReport"})
 
-                                       ' The query runs after the ribbon page is built. The
-                                       ' startup animation stops only after the first fill
-                                       ' completes.
-                                       refresh()
-                                       GlobalModule.StopAnimation()
+                                           ' The query runs after the ribbon page is built. The
+                                           ' startup animation stops only after the first fill
+                                           ' completes.
+                                           refresh()
+                                           GlobalModule.StopAnimation()
+                                       Catch ex As Exception
+                                           GlobalModule.StopAnimation()
+                                           System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "SALES Return Date WISE REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                                       End Try
                                    End Sub)
 
                      End Sub)
