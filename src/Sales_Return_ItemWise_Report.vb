@@ -24,12 +24,12 @@ Public Class Sales_Return_ItemWise_Report
         HomePage.Name = PageCaptionAndName(1)
 
         For Each kasd As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If kasd.Name Is categoryinfo.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(categoryinfo)
+            If kasd.Name = categoryinfo.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(kasd)
                 Startup.RibbonControl1.Pages.Remove(HomePage)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = HomePage
         categoryinfo.Pages.Add(HomePage)
 
         '==================================================================================================================================================================================
@@ -247,9 +247,11 @@ Public Class Sales_Return_ItemWise_Report
         HomePage.Groups.AddRange(New RibbonPageGroup() {grouprpt, grprfsh, grpeexcel, grpview, grphelp, grpsr})
         ' The category is added last, after its page and groups are complete.
         Startup.RibbonControl1.PageCategories.Add(categoryinfo)
+        Startup.RibbonControl1.SelectedPage = HomePage
     End Sub
 
     Public Function Reporting(ByVal Mode As Reporting)
+        Dim waiting As Boolean = False
         Try
 
             ' Nothing goes ahead unless the focused row's "Item_Code" converts to a number above
@@ -257,6 +259,7 @@ Public Class Sales_Return_ItemWise_Report
             ' message branch runs.
             If CInt(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Item_Code")) > 0 Then
                 WaitStart()
+                waiting = True
                 Dim report As XtraReport
                 ' SMS mode builds no report. Every case below uses the report, and none of them
                 ' handles SMS.
@@ -270,11 +273,13 @@ Public Class Sales_Return_ItemWise_Report
                     Case Global.JalteNix.Reporting.QUICKPRINT
                         Dim pr As New DevExpress.XtraReports.UI.ReportPrintTool(report)
                         WaitStop()
+                        waiting = False
                         pr.Print()
                     Case Global.JalteNix.Reporting.PRINTSHOW
 
                         Dim pr As New DevExpress.XtraReports.UI.ReportPrintTool(report)
                         WaitStop()
+                        waiting = False
                         pr.ShowPreviewDialog()
 
                     Case Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
@@ -284,10 +289,14 @@ Public Class Sales_Return_ItemWise_Report
                         Dim stream = New MemoryStream()
                         report.ExportToPdf(stream)
                         stream.Seek(0, SeekOrigin.Begin)
+                        WaitStop()
+                        waiting = False
                         Child(New frmSalesReturnItemwiseReport(_CompanyCode, DateEdit1.DateTime, DateEdit2.DateTime, NotifyMode.Email, stream), False)
                     Case Global.JalteNix.Reporting.CSV
                         ' The default file name is the short date text followed by the mode name,
                         ' for example the date then "CSV".
+                        WaitStop()
+                        waiting = False
                         Dim Path = SaveFile(Mode.[CSV].ToString(), Now.ToShortDateString() + Mode.[CSV].ToString())
                         report.ExportToCsv(Path)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -297,6 +306,8 @@ Public Class Sales_Return_ItemWise_Report
                             Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                         End If
                     Case Global.JalteNix.Reporting.IMAGE
+                        WaitStop()
+                        waiting = False
                         Dim Path = SaveFile(Mode.[IMAGE].ToString(), Now.ToShortDateString() + Mode.[IMAGE].ToString())
                         report.ExportToImage(Path)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -304,6 +315,8 @@ Public Class Sales_Return_ItemWise_Report
                             Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                         End If
                     Case Global.JalteNix.Reporting.PDF
+                        WaitStop()
+                        waiting = False
                         Dim Path = SaveFile(Mode.[PDF].ToString(), Now.ToShortDateString() + Mode.[PDF].ToString())
                         report.ExportToPdf(Path)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -311,6 +324,8 @@ Public Class Sales_Return_ItemWise_Report
                             Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                         End If
                     Case Global.JalteNix.Reporting.WEBPAGE
+                        WaitStop()
+                        waiting = False
                         Dim Path = SaveFile(Mode.[WEBPAGE].ToString(), Now.ToShortDateString() + Mode.[WEBPAGE].ToString())
                         report.ExportToHtml(Path)
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -325,6 +340,10 @@ Public Class Sales_Return_ItemWise_Report
             ' Failures are appended to Setting\log.txt under the startup folder instead of being
             ' shown. The stack trace is cut from its last "c" onward.
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "SALES RETURN ITEM WISE REPORTING" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+        Finally
+            If waiting Then
+                WaitStop()
+            End If
         End Try
     End Function
     ''' <summary>
@@ -380,13 +399,18 @@ Public Class Sales_Return_ItemWise_Report
                                     ' The dates must be set before refresh() below, since refresh
                                     ' reads them. Both start at today's date, so the first load
                                     ' asks for a single day.
-                                    DateEdit2.DateTime = Now.Date
-                                    DateEdit1.DateTime = Now.Date
-                                    CreateOwnPage({"SaleReturnItemWiseReport", "ctrSalesReturnItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Item Wise Report", "pagesforSalesReturnItemReport"})
-                                    ' Runs after CreateOwnPage so the ribbon page exists before
-                                    ' the first fill.
-                                    refresh()
-                                    StopAnimation()
+                                    Try
+                                        DateEdit2.DateTime = Now.Date
+                                        DateEdit1.DateTime = Now.Date
+                                        CreateOwnPage({"SaleReturnItemWiseReport", "ctrSalesReturnItemReport"}, Color.FromArgb(146, 200, 152), {"Sale Return Item Wise Report", "pagesforSalesReturnItemReport"})
+                                        ' Runs after CreateOwnPage so the ribbon page exists before
+                                        ' the first fill.
+                                        refresh()
+                                        StopAnimation()
+                                    Catch ex As Exception
+                                        StopAnimation()
+                                        File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & "SALES RETURN ITEM WISE REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                    End Try
                                 End Sub)
                      End Sub)
 
