@@ -16,6 +16,8 @@ Imports DevExpress.XtraEditors
 ''' session globals and closes with DialogResult.Yes.
 ''' </summary>
 Public Class Select_Company
+    Private allowedCompanyFilter As String = "[id] = -1"
+
     Public Sub New()
         InitializeComponent()
         ' Load every company first, then hide those not in _availablecompany with a grid filter.
@@ -29,7 +31,8 @@ Public Class Select_Company
         ' If _availablecompany is empty, companyFilter stays Nothing and Remove throws, so no row
         ' matches and the grid shows nothing.
         Try
-            AdvBandedGridView1.ActiveFilterString = companyFilter.Remove(companyFilter.Length - 4, 4)
+            allowedCompanyFilter = companyFilter.Remove(companyFilter.Length - 4, 4)
+            AdvBandedGridView1.ActiveFilterString = allowedCompanyFilter
         Catch ex As Exception
             AdvBandedGridView1.ActiveFilterString = "[id] = -1"
         End Try
@@ -87,9 +90,13 @@ Public Class Select_Company
                     ' A company without a logo gets a 45x43 picture, centred in the cell, named
                     ' after the first character of its name. An empty name or a missing file falls
                     ' back to 0-9.bmp.
-                    e.Graphics.DrawImage(New Bitmap("Images\" & AdvBandedGridView1.GetRowCellDisplayText(e.RowHandle, colCompanyName).ToString.Substring(0, 1) & ".bmp"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2 - 22), e.Bounds.Y + (e.Bounds.Height / 2 - 21), 45, 43))
+                    Using logoBitmap As New Bitmap("Images\" & AdvBandedGridView1.GetRowCellDisplayText(e.RowHandle, colCompanyName).ToString.Substring(0, 1) & ".bmp")
+                        e.Graphics.DrawImage(logoBitmap, New Rectangle(e.Bounds.X + (e.Bounds.Width / 2 - 22), e.Bounds.Y + (e.Bounds.Height / 2 - 21), 45, 43))
+                    End Using
                 Catch ex As Exception
-                    e.Graphics.DrawImage(New Bitmap("Images\0-9.bmp"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2 - 22), e.Bounds.Y + (e.Bounds.Height / 2 - 21), 45, 43))
+                    Using fallbackBitmap As New Bitmap("Images\0-9.bmp")
+                        e.Graphics.DrawImage(fallbackBitmap, New Rectangle(e.Bounds.X + (e.Bounds.Width / 2 - 22), e.Bounds.Y + (e.Bounds.Height / 2 - 21), 45, 43))
+                    End Using
                 End Try
                 e.Handled = True
                 Return
@@ -180,7 +187,7 @@ Public Class Select_Company
 
     Private Sub SearchControl3_EditValueChanged(sender As Object, e As EventArgs) Handles SearchControl3.EditValueChanged
         ' Quotes are doubled so a name containing an apostrophe still makes a valid filter string.
-        AdvBandedGridView1.ActiveFilterString = "CompanyName LIKE '%" + Replace(CStr(sender.editvalue), "'", "''") + "%'"
+        AdvBandedGridView1.ActiveFilterString = "(" & allowedCompanyFilter & ") AND CompanyName LIKE '%" + Replace(CStr(sender.editvalue), "'", "''") + "%'"
     End Sub
 
     Private Sub SearchControl3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SearchControl3.SelectedIndexChanged
