@@ -199,10 +199,10 @@ Public Class Receipt
             Barrr.Caption = item.FieldName
             ' Date columns are marked with a small clock image so they stand out in the lists.
             If item.ColumnType.ToString = "System.DateTime" Then Barrr.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
-            ' The field name is lowercased before matching, so the "id" column is left out of all
-            ' three groups.
+            ' The field name is lowercased before matching, so the "id" and "company code" columns
+            ' are left out of all three groups.
             Select Case item.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
 
                 Case Else
 

@@ -54,7 +54,7 @@ Public Class StaffMasterRpt_Pos
                 item.SmallImage = ImageCollection1.Images("Time_16x16.png")
             End If
             Select Case column.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     sortUp.ItemLinks.Add(item)
                     sortDown.ItemLinks.Add(item)
