@@ -31,14 +31,14 @@ Public Class StaffMaster_Report
             .Name = PageCaptionAndName(1)}
 
         For Each RibbonPageCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If RibbonPageCategory.Name Is temppagecategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(temppagecategory)
+            If RibbonPageCategory.Name = temppagecategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory)
                 Startup.RibbonControl1.Pages.Remove(temppage)
+                Exit For
             End If
         Next
 
 
-        Startup.RibbonControl1.SelectedPage = temppage
         temppagecategory.Pages.Add(temppage)
 
         ' Glyph paths are relative, so they resolve against the current working directory. The
@@ -218,6 +218,7 @@ Public Class StaffMaster_Report
 
         ' The category joins the ribbon only after its page and groups are filled in.
         Startup.RibbonControl1.PageCategories.Add(temppagecategory)
+        Startup.RibbonControl1.SelectedPage = temppage
 
     End Sub
 
@@ -270,10 +271,10 @@ Public Class StaffMaster_Report
             If col.ColumnType.ToString = "System.DateTime" Then
                 newItemL.SmallImage = ImageCollection1.Images("Time_16x16.png")
             End If
-            ' The field name is lowered before matching, so only "id" can match here. That leaves
-            ' the ID column as the only one kept out of the three lists.
+            ' The field name is lowered before matching, so the cases are written in lower case.
+            ' That keeps the ID and company code columns out of the three lists.
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     ' One item is linked into all three groups, and the group that is active when
                     ' it is clicked decides the action.
