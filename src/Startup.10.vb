@@ -53,35 +53,36 @@ Partial Public Class Startup
                         con.SubmitChanges()
                     End If
 
-                    Dim DX As New DataClasses1DataContext
-                    ' Only the newest production recipe for this item within company_ID is used.
-                    ' Each of its component rows is deducted as well as the item itself.
-                    Dim res1 = DX.Production_Masters.OrderByDescending(Function(i) i.ID).Where(Function(i) i.P_ItemID = Val(_item) And i.Company_ID = company_ID).FirstOrDefault()
-                    If res1 IsNot Nothing Then
-                        For Each x As Production_Row_Detail In DX.Production_Row_Details.AsEnumerable().Where(Function(items) items.P_ID = res1.ID).Select(Function(i) i)
-                            Dim dx1 As tblinventoryledger
-                            dx1 = con.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(x.P_Row_ID)).FirstOrDefault()
-                            If dx1 IsNot Nothing Then
-                                Dim avalble As Double? = dx1.Available
-                                Dim dd As tblinventoryledger
-                                dd = New tblinventoryledger
-                                ' The component quantity is the sold quantity times the recipe
-                                ' Unit. For example, 2 sold with a Unit of 0.5 books 1 of the
-                                ' component.
-                                dd.Sold = p * Convert.ToDouble(x.Unit)
-                                dd.Available = Convert.ToDouble(avalble) - p * Convert.ToDouble(x.Unit)
-                                dd.Date = Now
-                                dd.Note = "<color=gray>" & (p * Convert.ToDouble(x.Unit)).ToString & " Item Sold"
-                                dd.Type = "Sale"
-                                dd.Doc_No = Invoice_ID.ToString
-                                dd.Item = Val(x.P_Row_ID)
-                                dd.Counter_Name = GblCounterName
-                                dd.User_ID = _UserName
-                                con.tblinventoryledgers.InsertOnSubmit(dd)
-                                con.SubmitChanges()
-                            End If
-                        Next
-                    End If
+                    Using DX As New DataClasses1DataContext
+                        ' Only the newest production recipe for this item within company_ID is used.
+                        ' Each of its component rows is deducted as well as the item itself.
+                        Dim res1 = DX.Production_Masters.OrderByDescending(Function(i) i.ID).Where(Function(i) i.P_ItemID = Val(_item) And i.Company_ID = company_ID).FirstOrDefault()
+                        If res1 IsNot Nothing Then
+                            For Each x As Production_Row_Detail In DX.Production_Row_Details.AsEnumerable().Where(Function(items) items.P_ID = res1.ID).Select(Function(i) i)
+                                Dim dx1 As tblinventoryledger
+                                dx1 = con.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(x.P_Row_ID)).FirstOrDefault()
+                                If dx1 IsNot Nothing Then
+                                    Dim avalble As Double? = dx1.Available
+                                    Dim dd As tblinventoryledger
+                                    dd = New tblinventoryledger
+                                    ' The component quantity is the sold quantity times the recipe
+                                    ' Unit. For example, 2 sold with a Unit of 0.5 books 1 of the
+                                    ' component.
+                                    dd.Sold = p * Convert.ToDouble(x.Unit)
+                                    dd.Available = Convert.ToDouble(avalble) - p * Convert.ToDouble(x.Unit)
+                                    dd.Date = Now
+                                    dd.Note = "<color=gray>" & (p * Convert.ToDouble(x.Unit)).ToString & " Item Sold"
+                                    dd.Type = "Sale"
+                                    dd.Doc_No = Invoice_ID.ToString
+                                    dd.Item = Val(x.P_Row_ID)
+                                    dd.Counter_Name = GblCounterName
+                                    dd.User_ID = _UserName
+                                    con.tblinventoryledgers.InsertOnSubmit(dd)
+                                    con.SubmitChanges()
+                                End If
+                            Next
+                        End If
+                    End Using
                 Next
             End Using
         Catch ex As Exception
@@ -142,14 +143,14 @@ Partial Public Class Startup
                 ElseIf Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Open Then
                     RgOffline_Log = RgOffline_Log.Insert(0, " WebSocket Open-->" & DateTime.Now & vbCrLf)
                     Try
-                        If (DateTime.Now - PingTime).Seconds > PingInterval Then
+                        If (DateTime.Now - PingTime).TotalSeconds > PingInterval Then
                             Rg_Offline_WebSoc.Send("PING," & getreg(_ProductName, "RegUserName") & "")
                             RgOffline_Log = RgOffline_Log.Insert(0, " PING-->" & DateTime.Now & vbCrLf)
                             PingTime = DateTime.Now
                             ' If no pong has been recorded for more than two ping intervals, the
                             ' socket is reopened. Both timestamps are reset afterwards, so the
                             ' restart is not repeated on the next pass.
-                            If (DateTime.Now - PongTime).Seconds > (PingInterval + PingInterval) Then
+                            If (DateTime.Now - PongTime).TotalSeconds > (PingInterval + PingInterval) Then
                                 RgOffline_Log = RgOffline_Log.Insert(0, " Restarting RgOffline Server -->" & DateTime.Now & vbCrLf)
                                 Rg_Offline_WebSoc.Close()
                                 System.Threading.Thread.Sleep(3000)
@@ -169,7 +170,7 @@ Partial Public Class Startup
                     System.Threading.Thread.Sleep(3000)
                     ' The state is checked again after the 3-second wait, so Open is not called
                     ' while a connect is already in progress.
-                    If Not Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Connecting Then
+                    If Rg_Offline AndAlso Not Rg_Offline_WebSoc.State = WebSocket4Net.WebSocketState.Connecting Then
                         Rg_Offline_WebSoc.Open()
                     End If
 
@@ -199,6 +200,7 @@ Partial Public Class Startup
         Try
             Child(New frmMain, False)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub BarButtonItem250_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem250.ItemClick
