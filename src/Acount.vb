@@ -146,7 +146,7 @@ Public Class Acount
         ElseIf ComboBoxEdit2.SelectedItem = "Colorfull" Then
             Startup.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle("Office 2016 Colorful")
         ElseIf ComboBoxEdit2.SelectedItem = "Apple" Then
-            Startup.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle("DevExpess Style")
+            Startup.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle("DevExpress Style")
 
         End If
         setreg(_ProductName, "Theme", ComboBoxEdit2.Text)

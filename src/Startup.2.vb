@@ -64,6 +64,7 @@ Partial Public Class Startup
             Case "Blue"
                 RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.Blue
             Case "DarkBlue"
+                RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.DarkBlue
             Case "Orange"
                 RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.Orange
             Case "Purple"
@@ -83,7 +84,7 @@ Partial Public Class Startup
                 Me.LookAndFeel.SetSkinStyle("Office 2016 Colorful")
 
             Case "Apple"
-                Me.LookAndFeel.SetSkinStyle("DevExpess Style")
+                Me.LookAndFeel.SetSkinStyle("DevExpress Style")
 
         End Select
         Try
@@ -109,8 +110,8 @@ Partial Public Class Startup
                         Dim datacontext As New DataClasses1DataContext
                         Dim tblItems = (From i In datacontext.Sale_Invoices.AsEnumerable() Where i.Company_Code = _CompanyCode And i.IsUpload = False Select i)
                         For Each md In tblItems
+                            Dim conn As SqlConnection = New SqlConnection()
                             Try
-                                Dim conn As SqlConnection = New SqlConnection()
                                 Dim cmd As SqlCommand = New SqlCommand()
 
                                 Dim details As New DataTable
@@ -164,8 +165,8 @@ Partial Public Class Startup
                                 invSale.user_id = md.User_ID.ToString
                                 invSale.sales_id = md.Salesman_ID.ToString
                                 invSale.isupload = 1
-                                invSale.CashAmount = md.CashAmount.Value
-                                invSale.ChangeAmount = md.ChangeAmount.Value
+                                invSale.CashAmount = md.CashAmount.GetValueOrDefault()
+                                invSale.ChangeAmount = md.ChangeAmount.GetValueOrDefault()
                                 invSale.items = details
                                 Dim jsoninv = Newtonsoft.Json.JsonConvert.SerializeObject(invSale)
                                 Dim bl As String = apifunc.PostApI(getreg(_ProductName, "regFruitUrl") & "/salesinvoice", Newtonsoft.Json.JsonConvert.SerializeObject(invSale))
@@ -181,7 +182,9 @@ Partial Public Class Startup
                                 End Try
                                 conn.Close()
                             Catch ex As Exception
-
+                                System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos SavingData_Api" & Environment.NewLine & ex.ToString)
+                            Finally
+                                conn.Close()
                             End Try
                         Next
 
