@@ -88,9 +88,9 @@ Partial Public Class Startup
     .ButtonSize = New Size(100, 40),
     .Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox}
 
-    ' This is a relative path, so it resolves against the current working directory. Background
-    ' mode returns at once, so the dialog appears while the sound plays.
-    My.Computer.Audio.Play("agore\alert.wav", AudioPlayMode.Background)
+    ' The path is resolved against the application folder, not the current working directory.
+    ' Background mode returns at once, so the dialog appears while the sound plays.
+    My.Computer.Audio.Play(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "agore\alert.wav"), AudioPlayMode.Background)
 
 
     DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog.Show(Me, actPermistion, props)
@@ -137,7 +137,9 @@ Partial Public Class Startup
   Private Sub PanelControl2_Paint(sender As Object, e As PaintEventArgs) Handles PanelControl2.Paint
     ' Height - 1 is the last visible pixel row. Drawing at Height would fall outside the panel, so
     ' this draws a 1-pixel rule along the bottom edge.
-    e.Graphics.DrawLine(New System.Drawing.Pen(Color.FromArgb(208, 208, 124), 1), 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+    Using rulePen As New System.Drawing.Pen(Color.FromArgb(208, 208, 124), 1)
+      e.Graphics.DrawLine(rulePen, 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+    End Using
   End Sub
 
   Private Sub ToolTipController1_BeforeShow_1(sender As Object, e As ToolTipControllerShowEventArgs) Handles ToolTipController1.BeforeShow
@@ -336,7 +338,7 @@ Partial Public Class Startup
   End Sub
 
   Private Sub ListBoxControl1_ContextButtonClick(sender As Object, e As ContextItemClickEventArgs) Handles ListBoxControl1.ContextButtonClick
-    ListBoxControl1.Items.Remove(ListBoxControl1.SelectedValue)
+    ListBoxControl1.Items.Remove(e.DataItem)
     ' Called with only the third flag set, after the item is removed, matching the single-removal
     ' case.
     CreateBedger(False, False, True)
