@@ -34,7 +34,7 @@ Partial Public Class Startup
             Dim db As New DataClasses1DataContext()
 
             ' Latest counter-register row for this user, counter and company. Its closing amount
-            ' becomes the opening amount of the new row, so at least one earlier row must exist.
+            ' becomes the opening amount of the new row; with no earlier row the opening amount is zero.
             Dim wah = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = company_ID And i.Billing_Counter = GblCounterName Order By i.ID Descending).FirstOrDefault
 
             ' Strips the Release build folder so the counter file is found beside the project when
@@ -72,10 +72,12 @@ Partial Public Class Startup
                 .Amount = Convert.ToDouble(TotalAmt)
 
                 .Cr_Dr = "CR"
-                .Opening_Amount = Convert.ToDouble(wah.Closing_Amount)
+                .Opening_Amount = If(wah IsNot Nothing, Convert.ToDouble(wah.Closing_Amount), 0)
                 ' Running total, e.g. earlier closing 500 plus a sale of 120 gives 620.
-                .Closing_Amount = Convert.ToDouble(wah.Closing_Amount) + Convert.ToDouble(TotalAmt)
-                .Sift_No = wah.Sift_No
+                .Closing_Amount = If(wah IsNot Nothing, Convert.ToDouble(wah.Closing_Amount), 0) + Convert.ToDouble(TotalAmt)
+                If wah IsNot Nothing Then
+                    .Sift_No = wah.Sift_No
+                End If
                 .Remark = ""
                 .Doc_No = Invoice_ID.ToString()
                 .Company_Code = company_ID
