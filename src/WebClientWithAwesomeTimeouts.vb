@@ -2,13 +2,13 @@ Imports System.Net
 Public Class WebClientWithAwesomeTimeouts
     Inherits WebClient
     ''' <summary>
-    ''' Milliseconds, copied onto every request. It stays zero unless set before the call.
+    ''' Milliseconds, copied onto every request when not zero. It stays zero unless set before the call.
     ''' </summary>
     Public Timeout As Integer
 
     Protected Overrides Function GetWebRequest(ByVal address As Uri) As WebRequest
         Dim result As WebRequest = MyBase.GetWebRequest(address)
-        result.Timeout = Timeout
+        If Timeout <> 0 Then result.Timeout = Timeout
         Return result
     End Function
 
