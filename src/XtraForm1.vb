@@ -15,35 +15,37 @@ Public Class XtraForm1
             Dim yyy As Integer = 10
             Dim Dt As New DataTable
             Dim CmD As SqlCommand
-            Dim cn As New SqlConnection(con)
-            cn.Open()
-            CmD = New SqlCommand("SELECT [id],[Group Name],[Company Code] FROM [dbo].[Item Group]", cn)
-            Using sda = New SqlDataAdapter(CmD)
-                sda.Fill(Dt)
+            Using cn As New SqlConnection(con)
+                cn.Open()
+                CmD = New SqlCommand("SELECT [id],[Group Name],[Company Code] FROM [dbo].[Item Group]", cn)
+                Using sda = New SqlDataAdapter(CmD)
+                    sda.Fill(Dt)
 
+                End Using
+
+                ' One button per Item Group row for every company; no rows leaves the panel empty.
+                For Each dr As DataRow In Dt.Rows
+
+                    Dim b As New DevExpress.XtraEditors.SimpleButton
+                    Me.Controls.Add(b)
+
+                    b.Text = Convert.ToString(dr("Group Name"))
+
+                    CType(b, DevExpress.XtraEditors.SimpleButton).Size = New Size(46, 20)
+
+                    b.Location = New Point(xxx, yyy)
+
+                    ' Adding the button to the panel moves it off the form, and the panel's flow
+                    ' layout then sets its position.
+                    FlowLayoutPanel1.Controls.Add(b)
+
+                    xxx = xxx + 50
+
+                Next
+                cn.Close()
             End Using
-
-            ' One button per Item Group row for every company; no rows leaves the panel empty.
-            For Each dr As DataRow In Dt.Rows
-
-                Dim b As New DevExpress.XtraEditors.SimpleButton
-                Me.Controls.Add(b)
-
-                b.Text = Convert.ToString(dr("Group Name"))
-
-                CType(b, DevExpress.XtraEditors.SimpleButton).Size = New Size(46, 20)
-
-                b.Location = New Point(xxx, yyy)
-
-                ' Adding the button to the panel moves it off the form, and the panel's flow
-                ' layout then sets its position.
-                FlowLayoutPanel1.Controls.Add(b)
-
-                xxx = xxx + 50
-
-            Next
-            cn.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -55,6 +57,7 @@ Public Class XtraForm1
             Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, 2151)
             FillUrl()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
