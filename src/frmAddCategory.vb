@@ -65,8 +65,11 @@ Public Class frmAddCategory
             LookUpEdit1.EditValue = GetCurrentRowValueViaBinding(ExpensesOfCategoryBindingSource, "[Master Category]")
             LookUpEdit2.EditValue = GetCurrentRowValueViaBinding(ExpensesOfCategoryBindingSource, "[Sub Category]")
         ElseIf mode = Mode.DeleteRow Then
-            ExpensesOfCategoryBindingSource.Find("id", EditRecordID)
-            ExpensesOfCategoryBindingSource.RemoveCurrent()
+            Dim index As Integer = ExpensesOfCategoryBindingSource.Find("id", EditRecordID)
+            If index >= 0 Then
+                ExpensesOfCategoryBindingSource.Position = index
+                ExpensesOfCategoryBindingSource.RemoveCurrent()
+            End If
             Validate()
             ExpensesOfCategoryBindingSource.EndEdit()
             ' In delete mode the removal is written at once.
