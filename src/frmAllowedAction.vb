@@ -33,7 +33,7 @@ Public Class frmAllowedAction
 
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
         Try
-            Dim Js As Login_Json = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Login_Json)(GetCurrentRowValueViaBinding(LoginBindingSource, "Json"))
+            Dim Js As Login_Json = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Login_Json)(Convert.ToString(LookUpEdit1.GetColumnValue("Json")))
             CheckedListBoxControl1.Items(0).CheckState = Js.Expenses
             CheckedListBoxControl1.Items(1).CheckState = Js.Receipt
         Catch ex As Exception
