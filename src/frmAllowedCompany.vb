@@ -22,29 +22,39 @@ Public Class frmAllowedCompany
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
         ' The UserName column holds the Login id, because its lookup's ValueMember is id, so this
         ' filter compares ids rather than names.
-        GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString()
+        GridView2.ActiveFilterString = UserFilter()
     End Sub
+
+    Private Function UserFilter() As String
+        If LookUpEdit1.EditValue Is Nothing OrElse IsDBNull(LookUpEdit1.EditValue) Then Return "[UserName] Is Null"
+        Return "[UserName]=" & LookUpEdit1.EditValue.ToString()
+    End Function
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         ' The filter is off and editing is on only while the new row is added and filled. Both are
         ' restored below.
-        GridView2.ActiveFilterString = ""
-        GridView2.OptionsBehavior.Editable = True
+        Try
+            GridView2.ActiveFilterString = ""
+            GridView2.OptionsBehavior.Editable = True
 
-        GridView1.OptionsView.NewItemRowPosition = NewItemRowPosition.None
-        GridView2.AddNewRow()
-        GridView2.SetFocusedRowCellValue(colUserName, LookUpEdit1.EditValue)
-        ' The company id comes from the row focused in the left grid.
-        GridView2.SetFocusedRowCellValue(colCompany, GridView1.GetFocusedRowCellValue(colid))
+            GridView1.OptionsView.NewItemRowPosition = NewItemRowPosition.None
+            GridView2.AddNewRow()
+            GridView2.SetFocusedRowCellValue(colUserName, LookUpEdit1.EditValue)
+            ' The company id comes from the row focused in the left grid.
+            GridView2.SetFocusedRowCellValue(colCompany, GridView1.GetFocusedRowCellValue(colid))
 
-        Validate()
-        Me.AllowUserForCompanyBindingSource.EndEdit()
-        ' An added company is saved at once. Fill then reloads the table, which is cleared first
-        ' since ClearBeforeFill is set.
-        Me.AllowUserForCompanyTableAdapter.Update(Me.DatasetExtra.AllowUserForCompany)
-        Me.AllowUserForCompanyTableAdapter.Fill(Me.DatasetExtra.AllowUserForCompany)
-        GridView2.OptionsBehavior.Editable = False
-        GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString()
+            Validate()
+            Me.AllowUserForCompanyBindingSource.EndEdit()
+            ' Only the added company is saved at once; its insert reads back the new id. Rows marked
+            ' deleted stay pending for OK or Ctrl+S.
+            Me.AllowUserForCompanyTableAdapter.Update(Me.DatasetExtra.AllowUserForCompany.Select("", "", DataViewRowState.Added))
+        Catch ex As Exception
+            System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\" & "log.txt", Environment.NewLine + "Allowed Company  SimpleButton1.Click" & Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
+        Finally
+            GridView2.OptionsBehavior.Editable = False
+            GridView2.ActiveFilterString = UserFilter()
+        End Try
 
     End Sub
 
