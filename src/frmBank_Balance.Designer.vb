@@ -531,11 +531,11 @@ Partial Class frmBank_Balance
         Me.colCredit1.AppearanceCell.ForeColor = System.Drawing.Color.Gray
         Me.colCredit1.AppearanceCell.Options.UseFont = True
         Me.colCredit1.AppearanceCell.Options.UseForeColor = True
-        Me.colCredit1.DisplayFormat.FormatString = "Debit: ₹ {0:n2}"
+        Me.colCredit1.DisplayFormat.FormatString = "Credit: ₹ {0:n2}"
         Me.colCredit1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colCredit1.FieldName = "Credit"
         Me.colCredit1.Name = "colCredit1"
-        Me.colCredit1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Credit", "SUM=Debit: ₹ {0:n2}")})
+        Me.colCredit1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Credit", "SUM=Credit: ₹ {0:n2}")})
         Me.colCredit1.Visible = True
         '
         'colDebit1
@@ -544,12 +544,12 @@ Partial Class frmBank_Balance
         Me.colDebit1.AppearanceCell.ForeColor = System.Drawing.Color.Black
         Me.colDebit1.AppearanceCell.Options.UseFont = True
         Me.colDebit1.AppearanceCell.Options.UseForeColor = True
-        Me.colDebit1.DisplayFormat.FormatString = "Credit: ₹ {0:n2}"
+        Me.colDebit1.DisplayFormat.FormatString = "Debit: ₹ {0:n2}"
         Me.colDebit1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colDebit1.FieldName = "Debit"
         Me.colDebit1.Name = "colDebit1"
         Me.colDebit1.RowIndex = 1
-        Me.colDebit1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Debit", "SUM=Credit: ₹ {0:n2}")})
+        Me.colDebit1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Debit", "SUM=Debit: ₹ {0:n2}")})
         Me.colDebit1.Visible = True
         '
         'colClosing_Balance1
