@@ -12,6 +12,7 @@ Public Class frmBank_Balance
     Dim Report As New Bank_Ledger_Report
     Dim d As New DateBetween
     Dim LastQueryFilter As String = ""
+    Private bankTileImage As System.Drawing.Image
     Public Sub QuickPrint()
         If CheckRow(TileView1) Then
             ' The report's first query parameter is set to the focused tile's id before printing,
@@ -55,6 +56,7 @@ Public Class frmBank_Balance
                     ElseIf format = ".XLS" Then
                         Report.ExportToXls(FileName)
                     End If
+                    WaitStop()
                     alert(Me.FindForm, format.Replace(".", "") + " Exported !", format.Replace(".", "").ToUpper + " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " + format.Replace(".", "").ToUpper + "?") Then
                         ' Opens the folder, passing the file name as the argument.
@@ -104,7 +106,8 @@ Public Class frmBank_Balance
             ' GridColumn1 holds "Credit ₹ ..." whenever Credit is not null, so this picks tiles
             ' that carry a credit; any failure leaves the tile unstyled.
             If TileView1.GetRowCellValue(e.RowHandle, GridColumn1).ToString.Contains("Credit") Then
-                e.Item.Elements(0).Image = New System.Drawing.Bitmap("Images\bb.png")
+                If bankTileImage Is Nothing Then bankTileImage = New System.Drawing.Bitmap("Images\bb.png")
+                e.Item.Elements(0).Image = bankTileImage
                 ' Leading spaces leave room for the left-aligned image.
                 e.Item.Elements(0).Text = "        " + TileView1.GetRowCellDisplayText(e.RowHandle, colbank).ToString
                 e.Item.Elements(0).ImageAlignment = DevExpress.XtraEditors.TileItemContentAlignment.MiddleLeft
@@ -222,22 +225,34 @@ Public Class frmBank_Balance
                 Dim value As Object = AdvBandedGridView1.GetRowCellValue(e.RowHandle, colType)
                 If value = "Receipt" Then
                     ' Centres a 32x32 icon, e.g. a 64-wide cell at X=0 gives 0 + 32 - 16 = 16.
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\Receipt.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\Receipt.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 ElseIf value = "Opening..." Then
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\TimeInsert.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\TimeInsert.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 ElseIf value = "Sale" Then
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\sale.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\sale.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 ElseIf value = "Adjust" Then
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\GroupBackgroundRemovalMode.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\GroupBackgroundRemovalMode.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 ElseIf value = "Expenses" Then
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\GroupControlsGallery.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\GroupControlsGallery.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 ElseIf value = "Credit (Payment)" Then
-                    e.Graphics.DrawImage(New System.Drawing.Bitmap("Images\GroupWorkflowSummaryActions.png"), New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    Using img As New System.Drawing.Bitmap("Images\GroupWorkflowSummaryActions.png")
+                        e.Graphics.DrawImage(img, New System.Drawing.Rectangle(e.Bounds.X + e.Bounds.Width / 2 - 16, e.Bounds.Y + e.Bounds.Height / 2 - 16, 32, 32))
+                    End Using
                     e.Handled = True
                 End If
             End If
