@@ -175,7 +175,7 @@ Partial Class frmConnectionAdmine
         '
         'frmConnectionAdmine
         '
-        Me.AcceptButton = Me.SimpleButton1
+        Me.AcceptButton = Me.SimpleButton2
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(541, 231)
