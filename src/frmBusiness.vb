@@ -320,7 +320,7 @@ Public Class frmBusiness
                                                                                ' template. Brackets and hyphens are stripped from
                                                                                ' the number, so "(12) 345-678" becomes "12 345678",
                                                                                ' and spaces are kept.
-                                                                               Dim request As HttpWebRequest = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", view.GetRowCellDisplayText(selectedRows(index), colMobile).ToString().Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", messageText)), HttpWebRequest)
+                                                                               Dim request As HttpWebRequest = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", view.GetRowCellDisplayText(selectedRows(index), colMobile).ToString().Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(messageText))), HttpWebRequest)
                                                                                request.Timeout = 60000
                                                                                request.AllowAutoRedirect = True
                                                                                request.PreAuthenticate = True

@@ -75,8 +75,9 @@ Public Class frmExprensesNotify
         Try
             ' <MOBNO> and <MSG> in the SMS API string are replaced with the number, stripped of
             ' brackets and dashes, and the filled template text.
-            Dim client As HttpWebRequest = HttpWebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text))
+            Dim client As HttpWebRequest = HttpWebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text)))
             Dim response As HttpWebResponse = client.GetResponse
+            response.Close()
         Catch ex As Exception
             Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
             ErrorMessage(ex)
@@ -89,26 +90,28 @@ Public Class frmExprensesNotify
         Try
             Dim sendfrom As New MailAddress(_From, _EmailDisplayName)
             Dim sendto As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-            Dim mail As New MailMessage(sendfrom, sendto)
-            If _SendInvoiceCopyToMe = True Then
-                mail.To.Add("sales.copy@vendor.example")
-            End If
-            mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
-            Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
-            mail.Attachments.Add(att)
+            Using mail As New MailMessage(sendfrom, sendto)
+                If _SendInvoiceCopyToMe = True Then
+                    mail.To.Add("sales.copy@vendor.example")
+                End If
+                mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
+                Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
+                mail.Attachments.Add(att)
 
-            Dim exporter = New RichEditMailMessageExporter(richcontrol, mail)
-            exporter.Export()
+                Dim exporter = New RichEditMailMessageExporter(richcontrol, mail)
+                exporter.Export()
 
-            Dim SmtpServer As New SmtpClient(_EmailHost)
-            SmtpServer.Port = 587
-            Dim pass As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_EMAIL_PASSWORD", _EmailPassword)
-            SmtpServer.Credentials = New System.Net.NetworkCredential(_From, pass)
-            SmtpServer.EnableSsl = True
-            SmtpServer.Send(mail)
+                Using SmtpServer As New SmtpClient(_EmailHost)
+                    SmtpServer.Port = 587
+                    Dim pass As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_EMAIL_PASSWORD", _EmailPassword)
+                    SmtpServer.Credentials = New System.Net.NetworkCredential(_From, pass)
+                    SmtpServer.EnableSsl = True
+                    SmtpServer.Send(mail)
+                End Using
 
-            ' OK is set only after Send returns; any exception sets No.
-            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+                ' OK is set only after Send returns; any exception sets No.
+                Me.DialogResult = System.Windows.Forms.DialogResult.OK
+            End Using
         Catch ex As Exception
             Me.DialogResult = System.Windows.Forms.DialogResult.No
             ErrorMessage(ex)

@@ -89,9 +89,9 @@ Public Class frmReceiptNotify
             ' Spaces stay.
             Dim s_MobileNo As String = GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")
             ' The SMS URL template must contain <MOBNO> and <MSG>. The message text goes in
-            ' without escaping.
+            ' escaped, so spaces, line breaks and "&" reach the gateway whole.
             Dim url As String = _SMSAPI.Replace("<MOBNO>", s_MobileNo)
-            url = url.Replace("<MSG>", richcontrol.Document.Text)
+            url = url.Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))
             Dim res As Net.HttpWebResponse = System.Net.HttpWebRequest.Create(url).GetResponse()
             ' Closed so the connection goes back to the pool; open ones make the third send wait.
             res.Close()

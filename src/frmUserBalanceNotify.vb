@@ -114,7 +114,7 @@ Public Class frmUserBalanceNotify
 
             ' Parentheses and hyphens are taken out of the number, so "(12)345-678" becomes
             ' "12345678".
-            Dim myHttpWebResponse As HttpWebResponse = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)).GetResponse(), HttpWebResponse)
+            Dim myHttpWebResponse As HttpWebResponse = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))).GetResponse(), HttpWebResponse)
             ' Closed so the connection goes back to the pool; open ones make the third send wait.
             myHttpWebResponse.Close()
         Catch ex As Exception

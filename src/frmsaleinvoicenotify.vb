@@ -111,8 +111,8 @@ Public Class frmsaleinvoicenotify
         Try
             Dim mySourceString As String
             ' Parentheses and dashes are removed from the number before it goes into <MOBNO>, and
-            ' the plain document text replaces <MSG>.
-            mySourceString = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            ' the escaped document text replaces <MSG>.
+            mySourceString = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))
             Dim request As System.Net.HttpWebRequest
 
             request = System.Net.WebRequest.Create(mySourceString)
