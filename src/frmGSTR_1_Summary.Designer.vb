@@ -231,7 +231,7 @@ Partial Class frmGSTR_1_Summary
         ColumnExpression8.Table = Table3
         Column8.Expression = ColumnExpression8
         Column9.Alias = "Sum_Total Tax"
-        ColumnExpression9.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Sum
+        ColumnExpression9.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Max
         ColumnExpression9.ColumnName = "Total Tax"
         ColumnExpression9.Table = Table2
         Column9.Expression = ColumnExpression9
