@@ -29,6 +29,7 @@ Public Class frmGSTR_3_B
     ''' column or no summary, gives 0 so the sheet still gets a number.
     ''' </summary>
     Function G(col As String)
+        If InvokeRequired Then Return Invoke(Function() G(col))
         Dim vv
         Try
             vv = GridView1.Columns(col).Summary(0).SummaryValue
@@ -77,7 +78,7 @@ Public Class frmGSTR_3_B
                          ' The footer sums follow the active filter. Each block below sets a
                          ' filter, then reads its totals. If setting a filter throws, the previous
                          ' filter stays in force.
-                         Me.GridView1.ActiveFilterString = "[State] = '" & _CompanyState.ToString & "'"
+                         Invoke(Sub() Me.GridView1.ActiveFilterString = "[State] = '" & _CompanyState.ToString & "'")
                      Catch ex As Exception
                      End Try
                      ' The value is rounded to two places by text and then read back, e.g.
@@ -94,7 +95,7 @@ Public Class frmGSTR_3_B
                      NewSheet.Range("h3").Value = Val(Format(G("Total CESS"), "0.00"))
 
                      Try
-                         GridView1.ActiveFilterString = String.Format("[State] <> '{0}' and [Role] = '{1}'", _CompanyState, "Individual")
+                         Invoke(Sub() GridView1.ActiveFilterString = String.Format("[State] <> '{0}' and [Role] = '{1}'", _CompanyState, "Individual"))
                      Catch ex As Exception
                      End Try
                      NewSheet.Range("C4").Value = Val(Format(G("Total Taxable"), "0.00"))
@@ -107,7 +108,7 @@ Public Class frmGSTR_3_B
                      NewSheet.Range("h4").Value = Val(Format(G("Total CESS"), "0.00"))
 
                      Try
-                         Me.GridView1.ActiveFilterString = String.Format("[State] <> '{0}' and [Role] = '{1}'", _CompanyState, "Business")
+                         Invoke(Sub() Me.GridView1.ActiveFilterString = String.Format("[State] <> '{0}' and [Role] = '{1}'", _CompanyState, "Business"))
                      Catch ex As Exception
                      End Try
 
@@ -124,7 +125,7 @@ Public Class frmGSTR_3_B
 
                      NewSheet = Workbook1.Worksheets(2)
                      Try
-                         GridView1.ActiveFilterString = "[State] <> '" & _CompanyState.ToString & "' and [Role] = 'Individual'"
+                         Invoke(Sub() GridView1.ActiveFilterString = "[State] <> '" & _CompanyState.ToString & "' and [Role] = 'Individual'")
                      Catch ex As Exception
                      End Try
                      Invoke(Sub()
@@ -132,14 +133,16 @@ Public Class frmGSTR_3_B
                             End Sub)
                      ' One template row per remaining grid row, starting at row 3, so i = 0 writes
                      ' A3:D3.
-                     For i As Int32 = 0 To Me.GridView1.DataRowCount - 1
-                         Dim rw As Int32 = 3 + i
+                     Invoke(Sub()
+                                For i As Int32 = 0 To Me.GridView1.DataRowCount - 1
+                                    Dim rw As Int32 = 3 + i
 
-                         NewSheet.Range("A" & rw.ToString).Value = Me.GridView1.GetRowCellValue(i, colState).ToString 'State
-                         NewSheet.Range("B" & rw.ToString).Value = "Unregitered Person"
-                         NewSheet.Range("C" & rw.ToString).Value = Val(Format(Me.GridView1.GetRowCellValue(i, colTotalTaxable), "0.00"))
-                         NewSheet.Range("D" & rw.ToString).Value = Val(Format(Me.GridView1.GetRowCellValue(i, colTotalIGST), "0.00"))
-                     Next
+                                    NewSheet.Range("A" & rw.ToString).Value = Me.GridView1.GetRowCellValue(i, colState).ToString 'State
+                                    NewSheet.Range("B" & rw.ToString).Value = "Unregitered Person"
+                                    NewSheet.Range("C" & rw.ToString).Value = Val(Format(Me.GridView1.GetRowCellValue(i, colTotalTaxable), "0.00"))
+                                    NewSheet.Range("D" & rw.ToString).Value = Val(Format(Me.GridView1.GetRowCellValue(i, colTotalIGST), "0.00"))
+                                Next
+                            End Sub)
 
                      '------------------------------------------------------------------------------------
 
@@ -153,7 +156,7 @@ Public Class frmGSTR_3_B
                      ' The purchase query is grouped by Role only and has no State column, so only
                      ' Role can be used as a filter.
                      Try
-                         GridView1.ActiveFilterString = String.Format("[Role] = '{0}'", "Business")
+                         Invoke(Sub() GridView1.ActiveFilterString = String.Format("[Role] = '{0}'", "Business"))
                      Catch ex As Exception
                      End Try
                      NewSheet.Range("C11").Value = Val(Format(G("Total Taxable"), "0.00"))
@@ -166,7 +169,7 @@ Public Class frmGSTR_3_B
                      NewSheet.Range("h11").Value = Val(Format(G("Total CESS"), "0.00"))
 
                      Try
-                         GridView1.ActiveFilterString = String.Format("[Role] = '{0}'", "Individual")
+                         Invoke(Sub() GridView1.ActiveFilterString = String.Format("[Role] = '{0}'", "Individual"))
                      Catch ex As Exception
                      End Try
                      NewSheet.Range("C12").Value = Val(Format(G("Total Taxable"), "0.00"))
@@ -178,12 +181,15 @@ Public Class frmGSTR_3_B
                                     ErrorMessage(ex)
                                     Close()
                                 End Sub)
+                         Return
                      End Try
                      ' Progress reaches 100 and the button is enabled only after this point, so OK
                      ' is never offered before the save.
                      Invoke(Sub()
                                 Try
+                                    Dim oldImage = PictureEdit1.Image
                                     PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
+                                    If oldImage IsNot Nothing Then oldImage.Dispose()
                                     ProgressBarControl1.EditValue = 100
                                     SimpleButton1.Enabled = True
                                     SimpleButton1.Text = "OK"
@@ -191,7 +197,13 @@ Public Class frmGSTR_3_B
                                 Catch ex As Exception
                                 End Try
                             End Sub)
-                 End Sub)
+                 End Sub).ContinueWith(Sub(t)
+                                           If IsDisposed Then Return
+                                           BeginInvoke(Sub()
+                                                           ErrorMessage(t.Exception.GetBaseException())
+                                                           Close()
+                                                       End Sub)
+                                       End Sub, TaskContinuationOptions.OnlyOnFaulted)
     End Sub
 
     ''' <summary>
