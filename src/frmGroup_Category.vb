@@ -63,8 +63,10 @@ Public Class frmGroup_Category
                 Call SimpleButton3_Click(Nothing, Nothing)
             End If
         Catch ex As Exception
-            ' Exceptions from any shortcut action go to the log file and are not shown to the
-            ' user.
+            ' Exceptions from any shortcut action are shown to the user and go to the log file;
+            ' unsaved category changes are rolled back so the grid matches the database.
+            Me.DatasetExtra.ExpensesOfCategory.RejectChanges()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "GroupCategory MyBase.KeyDown " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
