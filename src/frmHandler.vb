@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Imports System.IO
 Public Class frmHandler
     Private Sub frmHandler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Any error below is swallowed, and the form then stays open without the sales screen.
+        ' Any error below is reported; if the sales screen is not up yet, the application then closes.
         Try
             ' Registration must come before SetSkinStyle so the bonus skin name can be resolved.
             DevExpress.UserSkins.BonusSkins.Register()
@@ -79,6 +79,8 @@ Public Class frmHandler
                     db.Tbl_StaffMasters.InsertOnSubmit(ObjStaffMaster1)
                     db.SubmitChanges()
 
+                Else
+                    Application.Exit()
                 End If
 
             Else
@@ -171,6 +173,8 @@ Public Class frmHandler
             End If
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Controls.Count = 0 Then Application.Exit()
         End Try
 
 
