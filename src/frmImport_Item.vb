@@ -265,8 +265,9 @@ Public Class FrmImport_Item
                     ' missing, or the name is blank after trimming, this throws and the item row
                     ' is not inserted.
                     Dim fsettings As String = Application.StartupPath + "\\Aikawns\\" + Convert.ToString(row("Item Name")).Trim.Substring(0, 1) + ".png"
-                    Dim image As System.Drawing.Image = System.Drawing.Image.FromFile(fsettings)
-                    image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+                    Using image As System.Drawing.Image = System.Drawing.Image.FromFile(fsettings)
+                        image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+                    End Using
                     Dim data As Byte() = ms.ToArray()
                     objItem.Image = CType(data, Byte())
 
@@ -301,7 +302,7 @@ Public Class FrmImport_Item
                     'For Item Inventory Save.
                     objItem = Nothing
 
-                    ' Errors from the inventory or ledger writes are caught here without logging.
+                    ' Errors from the inventory or ledger writes are caught and logged here.
                     ' The item row already submitted stays saved.
                     Try
                         Dim db1 As New NewsDBMLDataContext
@@ -323,7 +324,7 @@ Public Class FrmImport_Item
 
                         SaveLedgerByLINQ(getid.id)
                     Catch ex2 As Exception
-
+                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import_Item Save Inventory" & Environment.NewLine & ex2.Message.ToString & ex2.StackTrace.Substring(ex2.StackTrace.LastIndexOf("c")))
                     End Try
 
 
@@ -331,6 +332,7 @@ Public Class FrmImport_Item
                     ' A failing row is logged and the loop continues. Rows saved before it stay
                     ' saved.
                     File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import_Item Save" & Environment.NewLine & ex1.Message.ToString & ex1.StackTrace.Substring(ex1.StackTrace.LastIndexOf("c")))
+                    db = New DataClasses1DataContext
                 End Try
             Next
 
