@@ -7,10 +7,10 @@ Public Class frmMain
     Private Sub btnRgOffStart_Click(sender As Object, e As EventArgs) Handles btnRgOffStart.Click
         Try
             If txtRgOffUser.Text <> "" And txtRgOffUrl.Text <> "" And txtRgOffKey.Text <> "" Then
-                Rg_Offline_WebSoc = New WebSocket("ws://" & txtRgOffUrl.Text.Trim & "/" & "wsclient")
-                If (Rg_Offline_WebSoc.State = WebSocketState.Open) Then
+                If (Rg_Offline_WebSoc IsNot Nothing AndAlso Rg_Offline_WebSoc.State = WebSocketState.Open) Then
                     Rg_Offline_WebSoc.Close()
                 End If
+                Rg_Offline_WebSoc = New WebSocket("ws://" & txtRgOffUrl.Text.Trim & "/" & "wsclient")
                 AddHandler Rg_Offline_WebSoc.Opened, AddressOf RgOffline_WebSocloggedIn
                 AddHandler Rg_Offline_WebSoc.MessageReceived, AddressOf RgOffline_MessageReceived
                 AddHandler Rg_Offline_WebSoc.Error, AddressOf RgOffline_WebSocError
