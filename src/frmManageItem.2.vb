@@ -26,9 +26,10 @@ Partial Public Class frmManageItem
 
         Dim myCustomPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         For Each pag1 As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pag1.Name Is pages.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(pages)
+            If pag1.Name = pages.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pag1)
                 Startup.RibbonControl1.Pages.Remove(myCustomPage)
+                Exit For
             End If
         Next
 
@@ -320,15 +321,19 @@ Partial Public Class frmManageItem
         ' UI thread, so Fill still runs on the UI thread while the worker waits for it.
         Task.Run(Sub()
                      Invoke(Sub()
-                                ' Rebuilt on every call, so a changed setting takes effect on the
-                                ' next refresh; the prefix selects the SQL Server provider for the
-                                ' data source.
-                                SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
-                                ' Assumes the first query has at least one parameter; it is set on
-                                ' every refresh, so the list follows whatever company code is
-                                ' current at that moment.
-                                SqlDataSource1.Queries(0).Parameters(0).Value = GlobalModule._CompanyCode
-                                SqlDataSource1.Fill()
+                                Try
+                                    ' Rebuilt on every call, so a changed setting takes effect on the
+                                    ' next refresh; the prefix selects the SQL Server provider for the
+                                    ' data source.
+                                    SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString
+                                    ' Assumes the first query has at least one parameter; it is set on
+                                    ' every refresh, so the list follows whatever company code is
+                                    ' current at that moment.
+                                    SqlDataSource1.Queries(0).Parameters(0).Value = GlobalModule._CompanyCode
+                                    SqlDataSource1.Fill()
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message)
+                                End Try
 
                             End Sub)
                  End Sub)
@@ -343,20 +348,25 @@ Partial Public Class frmManageItem
 
         Task.Run(Sub()
                      Invoke(Sub()
-                                ' Grid grouping options are set before the ribbon is built, so
-                                ' groups start unfixed and collapsed.
-                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
-                                GridView1.OptionsBehavior.AutoExpandAllGroups = False
-                                ' Category named ctritemmanage and page named pageitems, both
-                                ' captioned Item.
-                                CreateOwnPage(New String() {"Item", "ctritemmanage"}, Color.FromArgb(203, 228, 86), New String() {"Item", "pageitems"})
-                                ApplyingNavBars()
-                                ' refresh queues its own Task.Run and Invoke, which cannot run
-                                ' until this UI callback returns, so StopAnimation below runs
-                                ' before the data source is filled.
-                                refresh()
+                                Try
+                                    ' Grid grouping options are set before the ribbon is built, so
+                                    ' groups start unfixed and collapsed.
+                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
+                                    GridView1.OptionsBehavior.AutoExpandAllGroups = False
+                                    ' Category named ctritemmanage and page named pageitems, both
+                                    ' captioned Item.
+                                    CreateOwnPage(New String() {"Item", "ctritemmanage"}, Color.FromArgb(203, 228, 86), New String() {"Item", "pageitems"})
+                                    ApplyingNavBars()
+                                    ' refresh queues its own Task.Run and Invoke, which cannot run
+                                    ' until this UI callback returns, so StopAnimation below runs
+                                    ' before the data source is filled.
+                                    refresh()
 
-                                GlobalModule.StopAnimation()
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message)
+                                Finally
+                                    GlobalModule.StopAnimation()
+                                End Try
 
                             End Sub)
                  End Sub)
