@@ -53,13 +53,14 @@ Partial Public Class frmManageItem
 
             End If
         Catch em As Exception
+            MessageBox.Show("The file could not be exported." & Environment.NewLine & em.Message, "Export", MessageBoxButtons.OK, MessageBoxIcon.Error)
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Export To " & Environment.NewLine & em.Message.ToString & em.StackTrace.Substring(em.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
     Private Sub ApplyingNavBars()
-        Dim A As NavBarGroup = NavBarControl1.Groups.Add()
-        Dim s As NavBarGroup = NavBarControl1.Groups.Add()
-        Dim z As NavBarGroup = NavBarControl1.Groups.Add()
+        Dim A As NavBarGroup = New NavBarGroup()
+        Dim s As NavBarGroup = New NavBarGroup()
+        Dim z As NavBarGroup = New NavBarGroup()
         A.Caption = "Group"
         A.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
 
