@@ -67,7 +67,7 @@ Partial Public Class frmManageItem
         If CheckRow(GridView1) AndAlso Question("Are you sure to delete this record?") Then
             Using db As New NewsDBMLDataContext
                 Dim item = (From i In db.Itemslinqtable1s Where i.id = Val(GetRowValue(GridView1, colid)) Select i).FirstOrDefault()
-                db.Itemslinqtable1s.DeleteOnSubmit(item)
+                If item IsNot Nothing Then db.Itemslinqtable1s.DeleteOnSubmit(item)
                 db.SubmitChanges()
             End Using
             GridView1.DeleteSelectedRows()

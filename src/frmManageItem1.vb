@@ -35,8 +35,10 @@ Public Class frmManageItem1
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show("Export failed: " + ex.Message, "Export To", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Errors are appended to Setting\log.txt under the startup folder. The doubled
             ' backslashes are literal in VB, and Windows accepts them as one separator.
+            Directory.CreateDirectory(Application.StartupPath + "\\" + "Setting")
             File.AppendAllText(Application.StartupPath + "\\" + "Setting" + "\\" + "log.txt", Environment.NewLine + "Export To " + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
@@ -72,7 +74,7 @@ Public Class frmManageItem1
                 Case "id"
 
 
-                Case "Company Code"
+                Case "company code"
                 Case Else
                     ''''''' For Sort A-Z
                     sortingGroup.ItemLinks.Add(navBarItem)
@@ -108,12 +110,16 @@ Public Class frmManageItem1
         New_RibbonPageCategory.Name = CategoryCaptionAndName(1)
         Dim New_RibbonPage As New RibbonPage(PageCaptionAndName(0))
         New_RibbonPage.Name = PageCaptionAndName(1)
+        Dim existingCategory As RibbonPageCategory = Nothing
         For Each item As Object In Startup.RibbonControl1.TotalPageCategory.Collection
-            If CType(item, RibbonPageCategory).Name Is New_RibbonPageCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(New_RibbonPageCategory)
-                Startup.RibbonControl1.Pages.Remove(New_RibbonPage)
+            If CType(item, RibbonPageCategory).Name = New_RibbonPageCategory.Name Then
+                existingCategory = CType(item, RibbonPageCategory)
             End If
         Next
+        If existingCategory IsNot Nothing Then
+            Startup.RibbonControl1.PageCategories.Remove(existingCategory)
+            Startup.RibbonControl1.Pages.Remove(New_RibbonPage)
+        End If
         Startup.RibbonControl1.SelectedPage = New_RibbonPage
         '''''''''''''''''''
         New_RibbonPageCategory.Pages.Add(New_RibbonPage)
@@ -373,18 +379,21 @@ Public Class frmManageItem1
     Private Sub Removeitem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         If CheckRow(GridView1) Then
             If Question("Are you sure to delete this record?") = True Then
-                ' The id is read before the rows are deleted, because deleting moves focus to
-                ' another row and colid would then give that row's id.
-                Dim rowId As Double = Val(GetRowValue(GridView1, colid))
-                ' The grid row is removed before the database delete. If no item matches rowId, da
-                ' is Nothing and DeleteOnSubmit throws after the row has already left the grid.
-                GridView1.DeleteSelectedRows()
+                Dim rowId As Double
+                ' Every selected row is deleted from the table before the grid rows are removed.
+                ' Rows with no matching item are skipped.
                 Using dbConnect As New NewsDBMLDataContext
-                    Dim uiquery = From i In dbConnect.Itemslinqtables Where i.id = rowId Select i
-                    Dim da As Itemslinqtable = uiquery.FirstOrDefault()
-                    dbConnect.Itemslinqtables.DeleteOnSubmit(da)
+                    For Each rowHandle As Integer In GridView1.GetSelectedRows()
+                        rowId = Val(GridView1.GetRowCellValue(rowHandle, colid))
+                        Dim uiquery = From i In dbConnect.Itemslinqtables Where i.id = rowId Select i
+                        Dim da As Itemslinqtable = uiquery.FirstOrDefault()
+                        If da IsNot Nothing Then
+                            dbConnect.Itemslinqtables.DeleteOnSubmit(da)
+                        End If
+                    Next
                     dbConnect.SubmitChanges()
                 End Using
+                GridView1.DeleteSelectedRows()
                 alert(Me.FindForm, "Row Deleted", "We have succesfully deleted the row just you clicked")
                 ' Reloading brings the grid back in line with the table and recalculates the sums.
                 refresh()
