@@ -24,7 +24,7 @@ Partial Public Class frmPOSMain
             Dim db As New DataClasses1DataContext
             Dim Olddr As Tbl_StaffMaster
             ' The newest register row for this user, company and counter supplies the new row's
-            ' opening amount and shift number, so such a row must already exist.
+            ' opening amount and shift number; without one, the opening amount starts at zero.
             Olddr = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
             Dim fs As String
             Dim start As String = Application.StartupPath.Replace("\bin\x86\Release", "")
@@ -55,11 +55,11 @@ Partial Public Class frmPOSMain
                     .Billing_Counter = fullname
                     .UserName = _UserName
                     .Type = "BUY"
-                    .Opening_Amount = Olddr.Closing_Amount
-                    .Sift_No = Olddr.Sift_No
+                    .Opening_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount)
+                    If Olddr IsNot Nothing Then .Sift_No = Olddr.Sift_No
                     .Remark = ""
                     .Amount = 0
-                    .Closing_Amount = Olddr.Closing_Amount
+                    .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount)
 
                     ' LabelControl10.Text is converted to a number for these comparisons. When the
                     ' old and new totals are equal, neither branch runs, so Cr_Dr stays unset and
@@ -70,12 +70,12 @@ Partial Public Class frmPOSMain
                         .Cr_Dr = "CR"
                         Dim Diff As Double = LabelControl10.Text - OldGrandTotal
                         .Amount = Diff
-                        .Closing_Amount = Olddr.Closing_Amount + Diff
+                        .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount) + Diff
                     ElseIf OldGrandTotal > LabelControl10.Text Then
                         .Cr_Dr = "DR"
                         Dim Diff As Double = OldGrandTotal - LabelControl10.Text
                         .Amount = -Diff
-                        .Closing_Amount = Olddr.Closing_Amount - Diff
+                        .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount) - Diff
                     End If
                     .Doc_No = OldInvoice
                     .Company_Code = _CompanyCode
@@ -117,7 +117,7 @@ Partial Public Class frmPOSMain
             ' leaves the payment saved.
             db.SubmitChanges()
 
-            If LookUpEdit1.EditValue.ToString <> "" Then
+            If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
                 Dim LA As Business_Balance_Ledger
                 ' A ledger entry is only added when this customer already has a ledger row.
                 LA = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
