@@ -95,6 +95,7 @@ Partial Public Class frmPOSMain
             Next
         Catch ex As Exception
             IO.File.AppendAllText((Application.StartupPath & "\\Setting\\log.txt"), Environment.NewLine & "Pos Save Inventory" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Sub
 
