@@ -12,8 +12,7 @@ Partial Public Class frmPOSMain
             Dim db As New DataClasses1DataContext
 
             ' The opening balance comes from this user's latest row on this counter. If there is
-            ' none, q is Nothing and reading it below throws, so the error is logged and no ledger
-            ' row is written.
+            ' none, the opening amount starts at zero.
             Dim q = db.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
             ' When the program runs from bin\x86\Release, that part is stripped so the file is
@@ -45,9 +44,9 @@ Partial Public Class frmPOSMain
                 objStaffLedger.Type = "BUY"
                 objStaffLedger.Amount = LabelControl10.Text
                 objStaffLedger.Cr_Dr = "CR"
-                objStaffLedger.Opening_Amount = q.Closing_Amount
-                objStaffLedger.Closing_Amount = q.Closing_Amount + LabelControl10.Text
-                objStaffLedger.Sift_No = q.Sift_No
+                objStaffLedger.Opening_Amount = If(q Is Nothing, 0, q.Closing_Amount)
+                objStaffLedger.Closing_Amount = If(q Is Nothing, 0, q.Closing_Amount) + LabelControl10.Text
+                If q IsNot Nothing Then objStaffLedger.Sift_No = q.Sift_No
                 objStaffLedger.Remark = ""
 
                 If Invoice_ID.ToString = "" Then
@@ -99,9 +98,8 @@ Partial Public Class frmPOSMain
                 db.SubmitChanges()
             End With
 
-            ' An empty customer selection skips the balance ledger and the receipt. A Nothing
-            ' EditValue throws here and is logged after the payment row is already stored.
-            If LookUpEdit1.EditValue.ToString <> "" Then
+            ' An empty or Nothing customer selection skips the balance ledger and the receipt.
+            If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
 
                 Dim objBussinessLastBalance As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where CDbl(i.Identy) = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
                 ' The balance entry needs an earlier ledger row for this customer so it can carry
@@ -204,9 +202,8 @@ Partial Public Class frmPOSMain
             Try
 
                 ' The two digits after the point become the round-off, e.g. "149.75" gives 75.
-                ' With one decimal digit, as in "149.5", Substring runs past the end, the
-                ' exception is swallowed and RoundUpValue keeps its old value.
-                Dim NpayRoundUp As String = LabelControl10.Text.Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
+                ' With one decimal digit, as in "149.5", a zero is appended first, giving 50.
+                Dim NpayRoundUp As String = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
                 SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(NpayRoundUp))
             Catch ex As Exception
             End Try

@@ -245,9 +245,8 @@ Partial Public Class frmPOSMain1
         Try
             Dim strHaystack As String
             ' The two digits after the point are stored as RoundUpValue, e.g. 75 from "240.75".
-            ' With one decimal digit, as in "240.5", Substring throws and RoundUpValue is left
-            ' unchanged.
-            strHaystack = LabelControl10.Text.Substring((LabelControl10.Text.IndexOf(".") + 1), 2)
+            ' With one decimal digit, as in "240.5", a zero is appended first, giving 50.
+            strHaystack = (LabelControl10.Text & "0").Substring((LabelControl10.Text.IndexOf(".") + 1), 2)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(strHaystack))
         Catch ex As Exception
         End Try
