@@ -48,6 +48,8 @@ Partial Public Class frmPOSMain
                 PicRgOff.Image = My.Resources.Green
             End If
         Catch ex As Exception
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS TAKE_ORDERHANDLER" & Environment.NewLine & ex.ToString)
+            Msg("Bill Now failed: " & ex.Message)
 
         End Try
     End Sub
