@@ -136,7 +136,7 @@ Partial Public Class frmPOSMain
                                                 Else
                                                     update_RgOffImgHandler(pictureBox1)
                                                 End If
-                                                cropIamge.SizeMode = PictureBoxSizeMode.Normal
+                                                Invoke(New MethodInvoker(Sub() cropIamge.SizeMode = PictureBoxSizeMode.Normal))
 
 
 
@@ -152,7 +152,8 @@ Partial Public Class frmPOSMain
                                                 ' pixels, not frame pixels. Example: a 640x480 frame
                                                 ' in a 320x240 box with crop (10, 10, 100, 100)
                                                 ' takes frame pixels 20 to 220 on each axis.
-                                                Dim source As New Bitmap(cropIamge.Image, cropIamge.Width, cropIamge.Height)
+                                                Dim source As Bitmap = Nothing
+                                                Invoke(New MethodInvoker(Sub() source = New Bitmap(cropIamge.Image, cropIamge.Width, cropIamge.Height)))
 
                                                 Dim MainBp As New Bitmap(Convert.ToInt32(ImageData_store.cropWidth), Convert.ToInt32(ImageData_store.cropHeight))
 
@@ -181,6 +182,9 @@ Partial Public Class frmPOSMain
                                                 g.CompositingQuality = CompositingQuality.HighQuality
 
                                                 g.DrawImage(source, 0, 0, cloneRect, GraphicsUnit.Pixel)
+                                                g.Dispose()
+                                                gMain.Dispose()
+                                                source.Dispose()
 
                                                 Dim ImageAutoName As String = Application.StartupPath & "\\CapImages\\" & CurrentTime.ToString.Trim & ".jpg"
 
@@ -191,11 +195,12 @@ Partial Public Class frmPOSMain
                                                     Directory.CreateDirectory(Application.StartupPath & "\\CapImages")
                                                     MainBp.Save(ImageAutoName, jgpEncoder, myEncoderParameters)
                                                 End If
+                                                MainBp.Dispose()
 
                                                 ' The on-screen image comes from dupe, a separate
                                                 ' bitmap, so MainBp serves only the file that is
                                                 ' uploaded.
-                                                Dim im As System.Drawing.Image = System.Drawing.Image.FromHbitmap(dupe.GetHbitmap())
+                                                Dim im As System.Drawing.Image = dupe
                                                 If InvokeRequired Then
                                                     Dim d As New update_RgOffImg12(AddressOf update_RgOffImgHandler12)
                                                     Invoke(d, New Object() {im})
@@ -244,7 +249,9 @@ Partial Public Class frmPOSMain
                                                             GetExceptionHandler(response.ErrorMessage)
                                                         End If
                                                         Dim aBmp As New MemoryStream()
-                                                        System.Drawing.Image.FromFile(Application.StartupPath & "\\ErrorImage.jpg").Save(aBmp, ImageFormat.Png)
+                                                        Using errorImg As System.Drawing.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\\ErrorImage.jpg")
+                                                            errorImg.Save(aBmp, ImageFormat.Png)
+                                                        End Using
                                                         aBmp.Position = 0
                                                         Dim latestnewImg As System.Drawing.Image = Nothing
                                                         latestnewImg = System.Drawing.Bitmap.FromStream(aBmp)
@@ -273,13 +280,12 @@ Partial Public Class frmPOSMain
 
 
                                                 Dim getImageFromUlt As New ImageUplaodDetected
-                                                ' A failed request still reaches this parse. If the
-                                                ' result is Nothing, the next line throws into the
-                                                ' outer Catch, which restarts FinalFrame but skips
-                                                ' deleting the upload file.
+                                                ' A failed request still reaches this parse. A
+                                                ' result of Nothing skips both branches below, so
+                                                ' the upload file is still deleted.
                                                 getImageFromUlt = JsonConvert.DeserializeObject(Of ImageUplaodDetected)(response.Content)
 
-                                                If getImageFromUlt.success Then
+                                                If getImageFromUlt IsNot Nothing AndAlso getImageFromUlt.success Then
 
                                                     Dim dataClassesDataContext As New DataClasses1DataContext
                                                     ' The service's label must match Item_Name exactly,
@@ -292,7 +298,9 @@ Partial Public Class frmPOSMain
 
                                                         Dim newImg As System.Drawing.Image = Nothing
                                                         Using ms As New MemoryStream(blob)
-                                                            newImg = System.Drawing.Bitmap.FromStream(ms)
+                                                            Using streamImg As System.Drawing.Image = System.Drawing.Bitmap.FromStream(ms)
+                                                                newImg = New System.Drawing.Bitmap(streamImg)
+                                                            End Using
 
                                                         End Using
 
@@ -314,7 +322,9 @@ Partial Public Class frmPOSMain
 
                                                     Else
                                                         Dim aBmp As New MemoryStream()
-                                                        System.Drawing.Image.FromFile(Application.StartupPath & "\\No-Image-Found.png").Save(aBmp, ImageFormat.Png)
+                                                        Using noImg As System.Drawing.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\\No-Image-Found.png")
+                                                            noImg.Save(aBmp, ImageFormat.Png)
+                                                        End Using
                                                         aBmp.Position = 0
                                                         Dim latestnewImg As System.Drawing.Image = Nothing
                                                         latestnewImg = System.Drawing.Bitmap.FromStream(aBmp)
@@ -349,7 +359,7 @@ Partial Public Class frmPOSMain
 
                                                         If InvokeRequired Then
                                                             Dim d As New InsertItemGrid(AddressOf InsertItemGridHandler)
-                                                            Invoke(d, New Object() {ItemCode.Item_Name, Convert.ToDouble(txtWeightDisplay.Text)})
+                                                            Invoke(d, New Object() {ItemCode.Item_Name, Convert.ToDouble(CStr(Invoke(New Func(Of String)(Function() txtWeightDisplay.Text))))})
                                                         Else
                                                             InsertItemGridHandler(ItemCode.Item_Name, Convert.ToDouble(txtWeightDisplay.Text))
                                                         End If
@@ -388,7 +398,7 @@ Partial Public Class frmPOSMain
                                                     End If
 
 
-                                                Else
+                                                ElseIf getImageFromUlt IsNot Nothing Then
                                                     If InvokeRequired Then
                                                         Dim d As New update_RgOffItemName(AddressOf update_RgOffImgHandlerItemName)
                                                         Invoke(d, New Object() {getImageFromUlt.data, ""})
