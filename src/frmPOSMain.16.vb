@@ -57,9 +57,8 @@ Partial Public Class frmPOSMain
                     .Salesman_ID = Convert.ToInt32(cmbSales.EditValue)
                 End With
                 I_Db.Parks.InsertOnSubmit(TBill)
-                ' The header is submitted first and each item row on its own. If one row fails,
-                ' the header and the rows before it stay saved.
-                I_Db.SubmitChanges()
+                ' The header and all item rows are submitted together after the loop. If one row
+                ' fails, none of them are saved.
                 For j As Integer = 0 To GridView5.DataRowCount - 1
                     Dim _Item As Integer = GridView5.GetRowCellValue(j, colItem)
                     Dim _Quantity As Double = GridView5.GetRowCellValue(j, colQuantity)
@@ -94,8 +93,8 @@ Partial Public Class frmPOSMain
                         End If
                     End With
                     I_Db.Park_List1s.InsertOnSubmit(BillChild)
-                    I_Db.SubmitChanges()
                 Next
+                I_Db.SubmitChanges()
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "Pos Save Park 2" & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
@@ -207,11 +206,11 @@ Partial Public Class frmPOSMain
                         .Cr_Dr = "CR"
                         ' Opening and closing carry on from the latest ledger row for this user at
                         ' this counter. For example, a closing of 500 and a cash amount of 200
-                        ' give an opening of 500 and a closing of 700. If no such row exists,
-                        ' objstaff is Nothing and the catch below ends the method.
-                        .Opening_Amount = Convert.ToDouble(objstaff.Closing_Amount)
-                        .Closing_Amount = Convert.ToDouble(objstaff.Closing_Amount) + Convert.ToDouble(row("Amount"))
-                        .Sift_No = objstaff.Sift_No
+                        ' give an opening of 500 and a closing of 700. If no such row exists, the
+                        ' opening amount starts at zero.
+                        .Opening_Amount = If(objstaff Is Nothing, 0, Convert.ToDouble(objstaff.Closing_Amount))
+                        .Closing_Amount = If(objstaff Is Nothing, 0, Convert.ToDouble(objstaff.Closing_Amount)) + Convert.ToDouble(row("Amount"))
+                        If objstaff IsNot Nothing Then .Sift_No = objstaff.Sift_No
                         .Remark = ""
                         If Invoice_ID.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
@@ -224,6 +223,8 @@ Partial Public Class frmPOSMain
                     ' Each cash row is submitted on its own, so rows saved before a failure stay
                     ' saved.
                     DB.SubmitChanges()
+                    obj2 = Stf
+                    objstaff = Stf
                 End If
             Next
         Catch ex As Exception

@@ -168,7 +168,6 @@ Partial Public Class frmPOSMain1
                                                      .Counter_Name = GblCounterName,
                                                      .User_ID = _UserName}
                 db.Parks.InsertOnSubmit(MainRcd)
-                db.SubmitChanges()
 
                 ' DataRowCount excludes the new-item row, so only real cart lines are saved.
                 For i As Integer = 0 To Me.GridView5.DataRowCount - 1
@@ -199,12 +198,10 @@ Partial Public Class frmPOSMain1
                          .Invoice_Code = Invoice_ID,
                         .mesure = Convert.ToString(GridView5.GetRowCellValue(i, Me.colmesure))}
                     db.Park_List1s.InsertOnSubmit(SecondRcd)
-
-                    ' Each line is submitted on its own, so a failure part way leaves the header
-                    ' and the earlier lines stored; the catch below logs it and the remaining
-                    ' lines are skipped.
-                    db.SubmitChanges()
                 Next
+                ' The header and all lines are submitted together, so a failure stores none of
+                ' them; the catch below logs it.
+                db.SubmitChanges()
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park 2" &
                                    Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -103,11 +103,11 @@ Partial Public Class frmPOSMain1
                             .Type = "BUY"
                             .Amount = Convert.ToDouble(Row.Item("Amount"))
                             .Cr_Dr = "CR"
-                            .Opening_Amount = Convert.ToDouble(acc.Closing_Amount)
+                            .Opening_Amount = If(acc Is Nothing, 0, Convert.ToDouble(acc.Closing_Amount))
                             ' The closing amount is the previous closing plus this payment, e.g.
                             ' 1000 + 250 = 1250.
-                            .Closing_Amount = Convert.ToDouble(acc.Closing_Amount) + Convert.ToDouble(Row.Item("Amount"))
-                            .Sift_No = acc.Sift_No
+                            .Closing_Amount = If(acc Is Nothing, 0, Convert.ToDouble(acc.Closing_Amount)) + Convert.ToDouble(Row.Item("Amount"))
+                            If acc IsNot Nothing Then .Sift_No = acc.Sift_No
                             .Remark = ""
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
@@ -120,6 +120,8 @@ Partial Public Class frmPOSMain1
                         db1.Tbl_StaffMasters.InsertOnSubmit(st)
                         ' Each cash row is saved on its own as it is reached.
                         db1.SubmitChanges()
+                        acc = st
+                        accJV = st
                     End If
                 End If
             Next
