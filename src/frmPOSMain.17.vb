@@ -50,7 +50,7 @@ Partial Public Class frmPOSMain
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", DateTime.Now.Year)
 
             ' Company, invoice and items are saved in that order, each in its own Try. A failure
-            ' in one step is logged and shown, and the later steps still run.
+            ' in one step is logged and shown; the later steps still run unless the invoice failed.
             Try
 
                 Validate()
@@ -74,6 +74,7 @@ Partial Public Class frmPOSMain
             Catch ex As Exception
                 IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Return
             End Try
 
             ' The id is read only after the invoice update. Every item row then takes the id the
@@ -111,6 +112,7 @@ Partial Public Class frmPOSMain
 
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
 
 
         End Try
@@ -118,20 +120,20 @@ Partial Public Class frmPOSMain
     Sub FillCheque()
         Try
             Dim ds As New DataTable()
-            Dim sqlCon As New SqlConnection(con)
-            sqlCon.Open()
-            Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", sqlCon)
-            Using da As New SqlDataAdapter(cmd)
-                da.Fill(ds)
-            End Using
-            ' The list is cleared only after the query has filled the table. If the query fails,
-            ' the previous entries stay.
-            cmbBank.Properties.Items.Clear()
+            Using sqlCon As New SqlConnection(con)
+                sqlCon.Open()
+                Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", sqlCon)
+                Using da As New SqlDataAdapter(cmd)
+                    da.Fill(ds)
+                End Using
+                ' The list is cleared only after the query has filled the table. If the query fails,
+                ' the previous entries stay.
+                cmbBank.Properties.Items.Clear()
 
-            For Each dataRow As DataRow In ds.Rows
-                cmbBank.Properties.Items.Add(dataRow("Detail"))
-            Next
-            sqlCon.Close()
+                For Each dataRow As DataRow In ds.Rows
+                    cmbBank.Properties.Items.Add(dataRow("Detail"))
+                Next
+            End Using
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Fill Cheque" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -140,18 +142,18 @@ Partial Public Class frmPOSMain
     Sub FillWallet()
         Try
             Dim ds As New DataTable()
-            Dim sqlCon As New SqlConnection(con)
-            sqlCon.Open()
-            Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", sqlCon)
-            Using da As New SqlDataAdapter(cmd)
-                da.Fill(ds)
-            End Using
-            CmbWallet.Properties.Items.Clear()
+            Using sqlCon As New SqlConnection(con)
+                sqlCon.Open()
+                Dim cmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", sqlCon)
+                Using da As New SqlDataAdapter(cmd)
+                    da.Fill(ds)
+                End Using
+                CmbWallet.Properties.Items.Clear()
 
-            For Each dataRow As DataRow In ds.Rows
-                CmbWallet.Properties.Items.Add(dataRow("Detail"))
-            Next
-            sqlCon.Close()
+                For Each dataRow As DataRow In ds.Rows
+                    CmbWallet.Properties.Items.Add(dataRow("Detail"))
+                Next
+            End Using
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Fill Wallet" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -216,7 +216,7 @@ Partial Public Class frmPOSMain1
 
             End Try
             ' Each save has its own Try, so a failure is logged and shown and the next save still
-            ' runs.
+            ' runs, unless the invoice failed.
             Try
                 Me.Validate()
                 Me.SaleInvoiceBindingSource.EndEdit()
@@ -225,6 +225,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
                 System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Return
             End Try
 
             ' The item rows take their invoice id only after the invoice update above. Moving this
@@ -246,26 +247,26 @@ Partial Public Class frmPOSMain1
 
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Save" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
     Public Sub FillCheque()
         Try
             Dim dt As New DataTable
-            Dim conn As New System.Data.SqlClient.SqlConnection(con)
-            conn.Open()
-            ' The bank list comes from the distinct details of earlier cheque and card payments.
-            ' It is empty until one has been recorded.
-            Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", conn)
-            Using sdad As New SqlDataAdapter(sqlcmd)
-                sdad.Fill(dt)
+            Using conn As New System.Data.SqlClient.SqlConnection(con)
+                conn.Open()
+                ' The bank list comes from the distinct details of earlier cheque and card payments.
+                ' It is empty until one has been recorded.
+                Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", conn)
+                Using sdad As New SqlDataAdapter(sqlcmd)
+                    sdad.Fill(dt)
+                End Using
+                ' Clearing first keeps repeated calls from adding the same banks twice.
+                cmbBank.Properties.Items.Clear()
+                For Each dr1 As DataRow In dt.Rows
+                    cmbBank.Properties.Items.Add(dr1("Detail"))
+                Next
             End Using
-            ' Clearing first keeps repeated calls from adding the same banks twice.
-            cmbBank.Properties.Items.Clear()
-            For Each dr1 As DataRow In dt.Rows
-                cmbBank.Properties.Items.Add(dr1("Detail"))
-            Next
-
-            conn.Close()
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Fill Cheque" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -273,19 +274,18 @@ Partial Public Class frmPOSMain1
     Public Sub FillWallet()
         Try
             Dim dt As New DataTable
-            Dim conn As New System.Data.SqlClient.SqlConnection(con)
-            conn.Open()
-            Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", conn)
-            Using sdad As New SqlDataAdapter(sqlcmd)
-                sdad.Fill(dt)
+            Using conn As New System.Data.SqlClient.SqlConnection(con)
+                conn.Open()
+                Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", conn)
+                Using sdad As New SqlDataAdapter(sqlcmd)
+                    sdad.Fill(dt)
+                End Using
+                ' Cleared first so that reloading does not duplicate wallet names.
+                CmbWallet.Properties.Items.Clear()
+                For Each dr1 As DataRow In dt.Rows
+                    CmbWallet.Properties.Items.Add(dr1("Detail"))
+                Next
             End Using
-            ' Cleared first so that reloading does not duplicate wallet names.
-            CmbWallet.Properties.Items.Clear()
-            For Each dr1 As DataRow In dt.Rows
-                CmbWallet.Properties.Items.Add(dr1("Detail"))
-            Next
-
-            conn.Close()
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Fill Wallet" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
