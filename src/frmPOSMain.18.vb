@@ -297,37 +297,42 @@ Partial Public Class frmPOSMain
             Dim indata As String = sp.ReadExisting
 
             ' New bytes are appended to what was kept from the last event. Below, lastString is
-            ' cut back to the parsed value, so a reading split across two events is joined here.
-            lastString += indata
+            ' cut back to the parsed value, followed by a line feed once the data ended with a line
+            ' break, so a reading split across two events is joined here and the next one is not.
+            Me.Invoke(New MethodInvoker(Sub()
+                lastString += indata
 
-            lastString = lastString.Trim
-            ' Readings are separated by line feeds, and only the last piece (the newest reading)
-            ' is used.
-            Dim stringArr As String() = lastString.Split(New Char() {Chr(&HA)})
+                Dim complete As Boolean = lastString.EndsWith(vbLf) OrElse lastString.EndsWith(vbCr)
+                lastString = lastString.Trim
+                ' Readings are separated by line feeds, and only the last piece (the newest reading)
+                ' is used.
+                Dim stringArr As String() = lastString.Split(New Char() {Chr(&HA)})
 
-            If stringArr.Length > 0 Then
-                txtWeightDisplay.BackColor = Color.White
+                If stringArr.Length > 0 Then
+                    txtWeightDisplay.BackColor = Color.White
 
-                If CheckEdit4.Checked = True Then
+                    If CheckEdit4.Checked = True Then
 
-                    lastString1 = stringArr(stringArr.Length - 1)
-                    ' In this mode the reading is the first space-separated token with its leading
-                    ' zeros removed. For example, "00125 kg" becomes "125", and "000" becomes
-                    ' empty, so 0 is shown.
-                    Dim stringArr1 As String() = lastString1.Split(New Char() {" "c})
+                        lastString1 = stringArr(stringArr.Length - 1)
+                        ' In this mode the reading is the first space-separated token with its leading
+                        ' zeros removed. For example, "00125 kg" becomes "125", and "000" becomes
+                        ' empty, so 0 is shown.
+                        Dim stringArr1 As String() = lastString1.Split(New Char() {" "c})
 
-                    lastString = stringArr1(0)
-                    lastString = lastString.TrimStart("0"c)
-                    txtWeightDisplay.Text = If(lastString <> "", lastString, 0)
+                        lastString = stringArr1(0)
+                        lastString = lastString.TrimStart("0"c)
+                        txtWeightDisplay.Text = If(lastString <> "", lastString, 0)
 
-                Else
-                    lastString = stringArr(stringArr.Length - 1)
-                    ' In this mode the scale sends grams, which are shown as kilograms. For
-                    ' example, "1250" becomes 1.25. A non-numeric reading raises an error and is
-                    ' only logged below.
-                    txtWeightDisplay.Text = If(lastString <> "", lastString, 0) / 1000
+                    Else
+                        lastString = stringArr(stringArr.Length - 1)
+                        ' In this mode the scale sends grams, which are shown as kilograms. For
+                        ' example, "1250" becomes 1.25. A non-numeric reading raises an error and is
+                        ' only logged below.
+                        txtWeightDisplay.Text = If(lastString <> "", lastString, 0) / 1000
+                    End If
                 End If
-            End If
+                If complete Then lastString &= vbLf
+            End Sub))
 
 
         Catch ex As Exception
