@@ -43,7 +43,11 @@ Partial Public Class frmPOSMain
                         ' A customer in the company's own state gets the CGST and SGST columns;
                         ' any other state gets IGST only.
                         If LookUpColumn(sender, "State") = _CompanyState Then
-
+                            If Object.Equals(Me.colIGST.Tag, True) Then
+                                Me.GridView5.SelectAll()
+                                Me.GridView5.DeleteSelectedRows()
+                                rr()
+                            End If
                             Me.colIGST.Tag = False
                             Me.colIGSTAmt_.Tag = False
                             Me.colSGST.Tag = True
@@ -53,9 +57,11 @@ Partial Public Class frmPOSMain
                         Else
                             ' Every line already in the grid is removed before switching to IGST,
                             ' so no row keeps amounts from the CGST/SGST split.
-                            Me.GridView5.SelectAll()
-                            Me.GridView5.DeleteSelectedRows()
-                            rr()
+                            If Not Object.Equals(Me.colIGST.Tag, True) Then
+                                Me.GridView5.SelectAll()
+                                Me.GridView5.DeleteSelectedRows()
+                                rr()
+                            End If
                             Me.colIGST.Tag = True
                             Me.colIGSTAmt_.Tag = True
                             Me.colSGST.Tag = False
@@ -65,10 +71,10 @@ Partial Public Class frmPOSMain
 
 
                         End If
-                        SetCurrentRowValueViaBinding(Me.SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
-                        SetCurrentRowValueViaBinding(Me.SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
                         Me.Tag = LookUpColumn(sender, "State")
                     End If
+                    SetCurrentRowValueViaBinding(Me.SaleInvoiceBindingSource, "GST Tin", LookUpColumn(sender, "GST Tin"))
+                    SetCurrentRowValueViaBinding(Me.SaleInvoiceBindingSource, "Role", LookUpColumn(sender, "Role"))
                     Dim dc As New DataClasses1DataContext()
                     ' The newest price list assigned to this customer wins; without one, the
                     ' newest list for the customer's group is used.

@@ -63,12 +63,18 @@ Partial Public Class frmPOSMain1
 
         If globalchangenames = True Then
             ' The control's Tag holds the last State applied. Picking another customer from the
-            ' same state skips the column switch and keeps the grid rows.
+            ' same state skips the column switch and keeps the grid rows; the party fields are
+            ' set for every customer.
             If LookUpColumn(sender, "State") <> Tag Then
 
                 ' A customer in the company's own state gets the CGST and SGST pair. Any other
                 ' state, including the "" returned when the lookup fails, gets IGST.
                 If LookUpColumn(sender, "State") = _CompanyState Then
+                    If Object.Equals(colIGST.Tag, True) Then
+                        GridView5.SelectAll()
+                        GridView5.DeleteSelectedRows()
+                        rr()
+                    End If
                     colIGST.Tag = False
                     colIGSTAmt_.Tag = False
 
@@ -80,10 +86,12 @@ Partial Public Class frmPOSMain1
 
 
                 Else
-                    ' Every invoice row is removed only when switching to the IGST layout.
-                    GridView5.SelectAll()
-                    GridView5.DeleteSelectedRows()
-                    rr()
+                    ' Every invoice row is removed when the tax layout switches either way.
+                    If Not Object.Equals(colIGST.Tag, True) Then
+                        GridView5.SelectAll()
+                        GridView5.DeleteSelectedRows()
+                        rr()
+                    End If
 
                     colIGST.Tag = True
                     colIGSTAmt_.Tag = True
@@ -97,16 +105,15 @@ Partial Public Class frmPOSMain1
                 End If
 
 
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin",
-                                             LookUpColumn(sender, "GST Tin"))
-
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role",
-                                             LookUpColumn(sender, "Role"))
-
-                ' Tag is stored last, so it records a State whose columns and party fields have
-                ' already been set.
+                ' Tag is stored last, so it records a State whose columns have already been set.
                 Tag = LookUpColumn(sender, "State")
             End If
+
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin",
+                                         LookUpColumn(sender, "GST Tin"))
+
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role",
+                                         LookUpColumn(sender, "Role"))
         End If
 
 
