@@ -93,6 +93,8 @@ Partial Public Class frmPOSMain
                                     ' If fetching the number fails in any way, the connection is
                                     ' closed and nothing of the sale is written.
                                     conn.Close()
+                                    Msg("Invoice number could not be fetched. The sale was not saved.")
+                                    File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS GetInvoiceNo" + Environment.NewLine + ex.ToString)
                                     Exit Sub
                                 End Try
                                 ' The company's "New Sale Last" gets the issued number before the
@@ -185,6 +187,8 @@ Partial Public Class frmPOSMain
                                     End If
                                 Catch ex As Exception
                                     conn.Close()
+                                    Msg("Invoice number could not be fetched. The sale was not saved.")
+                                    File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS GetInvoiceNo" + Environment.NewLine + ex.ToString)
                                     Exit Sub
                                 End Try
                                 SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Invoice_ID.ToString)
