@@ -66,7 +66,7 @@ Partial Public Class frmPOSMain
                             frgrm = grm.TextEdit1.Text
 
                         Catch ex1 As Exception
-
+                            Throw
                         End Try
                     End Try
 
