@@ -73,8 +73,10 @@ Partial Public Class frmPOSMain
                      Select i).FirstOrDefault
             ' The parked header is deleted only after its lines are in the grid. If an exception
             ' occurs earlier, the parked invoice stays stored.
-            db.Parks.DeleteOnSubmit(s)
-            db.SubmitChanges()
+            If s IsNot Nothing Then
+                db.Parks.DeleteOnSubmit(s)
+                db.SubmitChanges()
+            End If
 
             ' Second run of the deferred query; it deletes the same lines that were copied above.
             For Each i As Park_List1 In res

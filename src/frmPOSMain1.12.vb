@@ -64,11 +64,12 @@ Partial Public Class frmPOSMain1
                 Next
 
                 Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = Convert.ToString(IId) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
-                ' Without a matching header, FirstOrDefault gives Nothing and DeleteOnSubmit
-                ' throws. The handler stops with the items already loaded into the grid, and their
-                ' park rows are kept.
-                dbDataContext.Parks.DeleteOnSubmit(datasource4)
-                dbDataContext.SubmitChanges()
+                ' Without a matching header there is no header to delete; the park rows of the
+                ' items already loaded into the grid are still removed below.
+                If datasource4 IsNot Nothing Then
+                    dbDataContext.Parks.DeleteOnSubmit(datasource4)
+                    dbDataContext.SubmitChanges()
+                End If
                 ' Each delete is committed on its own. A failure partway through leaves the
                 ' earlier rows deleted and the rest still parked.
                 For Each r In datasource
