@@ -48,7 +48,9 @@ Partial Public Class frmPOSMain
                             ' CreditDebit before it is shown.
                             Dim obj As Object = dtDetail.Compute("Sum(Amount)", "PayType = 'PRECARD'")
 
-                            If obj <> "0.00" Then
+                            If IsDBNull(obj) Then
+                                LabelControl59.Text = a.CreditDebit.Value
+                            ElseIf obj <> "0.00" Then
                                 LabelControl59.Text = a.CreditDebit - obj
                             End If
 
@@ -86,7 +88,9 @@ Partial Public Class frmPOSMain
                     ' prepaid cards.
                     Dim obj As Object = dtDetail.Compute("Sum(Amount)", "PayType = 'GIFTCARD'")
 
-                    If obj <> "0.00" Then
+                    If IsDBNull(obj) Then
+                        lblGiftPoint.Text = a.CreditDebit.Value
+                    ElseIf obj <> "0.00" Then
                         lblGiftPoint.Text = a.CreditDebit - obj
                     End If
 
