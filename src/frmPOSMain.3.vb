@@ -59,42 +59,43 @@ Partial Public Class frmPOSMain
     Private Sub Fill_SaleAmt()
         Try
             Dim dt As New DataTable
-            Dim connection As New SqlConnection(con)
-            connection.Open()
-            ' Grouping includes Counter_Name, so the query returns one row per counter for the
-            ' day, and only the first row's sum is shown.
-            Dim cmd As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code],Counter_Name from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code],Counter_Name", connection)
-            cmd.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
-            cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-            Using sda As New SqlDataAdapter(cmd)
-                sda.Fill(dt)
-            End Using
+            Using connection As New SqlConnection(con)
+                connection.Open()
+                ' Grouping by date and company gives one row with the day's total across all
+                ' counters.
+                Dim cmd As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", connection)
+                cmd.Parameters.AddWithValue("@InvoiceDate", Date.Now.Date.ToString("yyyy-MM-dd"))
+                cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+                Using sda As New SqlDataAdapter(cmd)
+                    sda.Fill(dt)
+                End Using
 
-            If dt.Rows.Count > 0 Then
-                ' Convert.ToInt32 rounds to the nearest whole number, and halves go to the even
-                ' value, so 1234.5 shows as 1234.
-                btnTodaySales.Caption = "Today Sales Rs." & System.Convert.ToInt32(dt.Rows(0)("Sale_Amt"))
-            End If
+                If dt.Rows.Count > 0 Then
+                    ' Convert.ToInt32 rounds to the nearest whole number, and halves go to the even
+                    ' value, so 1234.5 shows as 1234.
+                    btnTodaySales.Caption = "Today Sales Rs." & System.Convert.ToInt32(dt.Rows(0)("Sale_Amt"))
+                End If
 
-            'Select recent cash availabe for the counter
-            Dim cmd1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@Counter and Company_Code=@CompanyCode order by P_Date desc", connection)
-            ' A Nothing counter name becomes an empty string, so the parameter always carries a
-            ' value.
-            cmd1.Parameters.AddWithValue("@Counter", If(GblCounterName, ""))
-            cmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-            ' Clear drops the sale rows so that Rows(0) below is the staff record. The table keeps
-            ' the columns from the first query, and this fill adds the new ones beside them.
-            dt.Clear()
-            Using sda As New SqlDataAdapter(cmd1)
-                sda.Fill(dt)
+                'Select recent cash availabe for the counter
+                Dim cmd1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@Counter and Company_Code=@CompanyCode order by P_Date desc", connection)
+                ' A Nothing counter name becomes an empty string, so the parameter always carries a
+                ' value.
+                cmd1.Parameters.AddWithValue("@Counter", If(GblCounterName, ""))
+                cmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+                ' Clear drops the sale rows so that Rows(0) below is the staff record. The table keeps
+                ' the columns from the first query, and this fill adds the new ones beside them.
+                dt.Clear()
+                Using sda As New SqlDataAdapter(cmd1)
+                    sda.Fill(dt)
+                End Using
+                ' The query orders by P_Date descending and takes the top row, so the cash shown is
+                ' the latest record's closing amount for this counter and company.
+                If dt.Rows.Count > 0 Then
+                    btnCashCounter.Caption = "Cash Counter Rs." & System.Convert.ToInt32(dt.Rows(0)("Closing_Amount"))
+                    GblCashAmount = System.Convert.ToDouble(dt.Rows(0)("Closing_Amount"))
+                End If
+                connection.Close()
             End Using
-            ' The query orders by P_Date descending and takes the top row, so the cash shown is
-            ' the latest record's closing amount for this counter and company.
-            If dt.Rows.Count > 0 Then
-                btnCashCounter.Caption = "Cash Counter Rs." & System.Convert.ToInt32(dt.Rows(0)("Closing_Amount"))
-                GblCashAmount = System.Convert.ToDouble(dt.Rows(0)("Closing_Amount"))
-            End If
-            connection.Close()
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Fill Sale Amt" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -142,6 +143,7 @@ Partial Public Class frmPOSMain
 
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS GETCODE_Park  FUNCTION " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Function
 
@@ -193,6 +195,7 @@ Partial Public Class frmPOSMain
 
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS NEW  FUNCTION " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
 
 

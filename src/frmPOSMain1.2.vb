@@ -27,41 +27,43 @@ Partial Public Class frmPOSMain1
         Try
             Dim dtNew As New DataTable
 
-            Dim conn1 As New SqlConnection(con)
-            conn1.Open()
-            Dim Select_query As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code],Counter_Name from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate group by [Invoice Date],[Company Code],Counter_Name", conn1)
-            ' Only today's invoices are summed. The date goes in as a yyyy-MM-dd string, so the
-            ' filter does not depend on the machine's culture.
-            Select_query.Parameters.AddWithValue("@InvoiceDate", DateTime.Now.Date.ToString("yyyy-MM-dd"))
-            Using dataadptr As New SqlDataAdapter(Select_query)
-                dataadptr.Fill(dtNew)
+            Using conn1 As New SqlConnection(con)
+                conn1.Open()
+                Dim Select_query As New SqlCommand("Select Sum([Grand Total]) as Sale_Amt,[Invoice Date],[Company Code] from [dbo].[Sale Invoice] where [Invoice Date] = @InvoiceDate and [Company Code]=@CompanyCode group by [Invoice Date],[Company Code]", conn1)
+                ' Only today's invoices are summed. The date goes in as a yyyy-MM-dd string, so the
+                ' filter does not depend on the machine's culture.
+                Select_query.Parameters.AddWithValue("@InvoiceDate", DateTime.Now.Date.ToString("yyyy-MM-dd"))
+                Select_query.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+                Using dataadptr As New SqlDataAdapter(Select_query)
+                    dataadptr.Fill(dtNew)
+                End Using
+                ' The query groups by date and company, so it returns one row: the day's total across
+                ' all counters.
+                If dtNew.Rows.Count > 0 Then
+                    ' Convert.ToInt32 rounds half to even, so 1234.5 shows as 1234 and 1235.5 shows as
+                    ' 1236.
+                    btnTodaySales.Caption = "Today Sales Rs." & Convert.ToInt32(dtNew.Rows(0).Item("Sale_Amt"))
+                End If
+
+                ' This takes the latest Staff_Master record for this counter and company. A counter
+                ' name of Nothing is sent as an empty string.
+                Dim comm1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@BillingCounter and Company_Code=@CompanyCode order by P_Date desc", conn1)
+                comm1.Parameters.AddWithValue("@BillingCounter", If(GblCounterName, ""))
+                comm1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+                ' Clear removes the rows but keeps the first query's columns. The second fill adds its
+                ' own columns beside them, and the row count afterwards reflects only the second
+                ' query.
+                dtNew.Clear()
+                Using dataadptr As New SqlDataAdapter(comm1)
+                    dataadptr.Fill(dtNew)
+                End Using
+                If dtNew.Rows.Count > 0 Then
+                    btnCashCounter.Caption = "Cash Counter Rs." & Convert.ToInt32(dtNew.Rows(0).Item("Closing_Amount"))
+                End If
+
+
+                conn1.Close()
             End Using
-            ' The query groups by date, company and counter, so it can return several rows. The
-            ' caption shows only the first row's sum.
-            If dtNew.Rows.Count > 0 Then
-                ' Convert.ToInt32 rounds half to even, so 1234.5 shows as 1234 and 1235.5 shows as
-                ' 1236.
-                btnTodaySales.Caption = "Today Sales Rs." & Convert.ToInt32(dtNew.Rows(0).Item("Sale_Amt"))
-            End If
-
-            ' This takes the latest Staff_Master record for this counter and company. A counter
-            ' name of Nothing is sent as an empty string.
-            Dim comm1 As New SqlCommand("select top 1 (Closing_Amount) as Closing_Amount,Company_Code,Billing_Counter, P_Date from Staff_Master where Billing_Counter=@BillingCounter and Company_Code=@CompanyCode order by P_Date desc", conn1)
-            comm1.Parameters.AddWithValue("@BillingCounter", If(GblCounterName, ""))
-            comm1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-            ' Clear removes the rows but keeps the first query's columns. The second fill adds its
-            ' own columns beside them, and the row count afterwards reflects only the second
-            ' query.
-            dtNew.Clear()
-            Using dataadptr As New SqlDataAdapter(comm1)
-                dataadptr.Fill(dtNew)
-            End Using
-            If dtNew.Rows.Count > 0 Then
-                btnCashCounter.Caption = "Cash Counter Rs." & Convert.ToInt32(dtNew.Rows(0).Item("Closing_Amount"))
-            End If
-
-
-            conn1.Close()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Fill Sale Amt" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
