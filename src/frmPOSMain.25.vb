@@ -234,6 +234,10 @@ Partial Public Class frmPOSMain
             End If
 
         Catch ex As Exception
+            ' A save step that failed stops the sale; the cashier is told, and customer changes
+            ' are followed again.
+            globalchangenames = True
+            MessageBox.Show("Sale could not be completed: " & ex.Message)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS Take Order" + Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try

@@ -81,6 +81,7 @@ Partial Public Class frmPOSMain
                     End If
                 Catch exp As Exception
                     con.Close()
+                    MessageBox.Show("Invoice number could not be obtained: " & exp.Message)
                     Exit Sub
                 End Try
 
@@ -101,7 +102,7 @@ Partial Public Class frmPOSMain
             Linq_Management_ForNew()
 
             ' Each row is submitted by itself. A failure partway through keeps the rows already
-            ' written, and the outer Catch only logs the error.
+            ' written, and the outer Catch logs the error and shows it to the user.
             With New DataClasses1DataContext
                 For Each row As DataRow In dtDetail.Rows
                     Dim StudentsTable = New tblPaymentOption
@@ -127,7 +128,7 @@ Partial Public Class frmPOSMain
 
                 ' The ledger, gift-card, prepaid-card and receipt rows are written only when a
                 ' customer is picked.
-                If LookUpEdit1.EditValue.ToString <> "" Then
+                If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
 
                     ' The latest ledger row for this customer holds the running balance that the
                     ' new credits build on.
@@ -162,6 +163,7 @@ Partial Public Class frmPOSMain
                                             End With
                                             .Business_Balance_Ledgers.InsertOnSubmit(StudentsTable)
                                             .SubmitChanges()
+                                            LdgTBAL = StudentsTable
                                         End If
                                     End If
                                 End If
@@ -196,6 +198,7 @@ Partial Public Class frmPOSMain
                                 End With
                                 .GiftLedgerDetails.InsertOnSubmit(StudentsTable)
                                 .SubmitChanges()
+                                LdgTBALGiftNew = StudentsTable
                             End If
                         Next
                     End If
@@ -328,8 +331,10 @@ Partial Public Class frmPOSMain
             Fill_SaleAmt()
         Catch ex As Exception
 
-            ' Errors are appended to log.txt in the Setting folder under the application folder,
-            ' not shown to the user.
+            ' Errors are shown to the user and appended to log.txt in the Setting folder under the
+            ' application folder. Customer changes are followed again.
+            globalchangenames = True
+            MessageBox.Show("Sale could not be completed: " & ex.Message)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine + "POS Submit" + Environment.NewLine + ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try

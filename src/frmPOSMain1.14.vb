@@ -80,7 +80,7 @@ Partial Public Class frmPOSMain1
                         db1.SubmitChanges()
                     Next
 
-                    If LookUpEdit1.EditValue.ToString <> "" Then
+                    If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
                         Dim bb = (From i In db1.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
                         ' Ledger credits are added only when the customer already has a ledger row
                         ' to carry the balance forward. Receipts below are written either way.
@@ -106,13 +106,14 @@ Partial Public Class frmPOSMain1
                                         .Identy = Val(LookUpEdit1.EditValue)
                                         .Credit = Convert.ToDouble(dr.Item("Amount"))
                                         ' Every new ledger row builds on the closing balance of
-                                        ' the one row read before the loop. With a balance of 500
-                                        ' and payments of 100 and 200, the closing balances
-                                        ' written are 600 and 700.
+                                        ' the row written before it. With a balance of 500 and
+                                        ' payments of 100 and 200, the closing balances written
+                                        ' are 600 and 800.
                                         .Closing_Balance = Convert.ToDouble(bb.Closing_Balance) + Convert.ToDouble(dr("Amount"))
                                     End With
                                     db1.Business_Balance_Ledgers.InsertOnSubmit(itemPurchase)
                                     db1.SubmitChanges()
+                                    bb = itemPurchase
                                 End If
 
                             Next
@@ -155,6 +156,7 @@ Partial Public Class frmPOSMain1
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Sale could not be completed: " & ex.Message)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Submit" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
