@@ -190,13 +190,13 @@ Partial Public Class frmPOSMain
                     If gb Is Nothing = False Then
                         ' The layout combo decides which tile view gets the group filter. Any
                         ' other text, including empty, filters TileView1.
-                        If CmbLayout.SelectedText = "LayOut2" Then
+                        If CmbLayout.Text = "LayOut2" Then
                             ' The Group column is filtered by the group id, not its name. When
                             ' names repeat, the highest id is used.
                             TileView3.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
-                        ElseIf CmbLayout.SelectedText = "LayOut3" Then
+                        ElseIf CmbLayout.Text = "LayOut3" Then
                             TileView4.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
-                        ElseIf CmbLayout.SelectedText = "LayOut4" Then
+                        ElseIf CmbLayout.Text = "LayOut4" Then
                             TileView5.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
                         Else
                             TileView1.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))

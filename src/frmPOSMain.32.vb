@@ -16,12 +16,12 @@ Partial Public Class frmPOSMain
             ' Any text other than these two, including empty, removes the Item Name sort from all
             ' four views. Each view must have an "Item Name" column. The views are set in order,
             ' so a failure part way leaves the earlier ones changed.
-            If CmbOrder.SelectedText = "Ascending" Then
+            If CmbOrder.Text = "Ascending" Then
                 TileView1.Columns("Item Name").SortOrder = ColumnSortOrder.Ascending
                 TileView3.Columns("Item Name").SortOrder = ColumnSortOrder.Ascending
                 TileView4.Columns("Item Name").SortOrder = ColumnSortOrder.Ascending
                 TileView5.Columns("Item Name").SortOrder = ColumnSortOrder.Ascending
-            ElseIf CmbOrder.SelectedText = "Descending" Then
+            ElseIf CmbOrder.Text = "Descending" Then
                 TileView1.Columns("Item Name").SortOrder = ColumnSortOrder.Descending
                 TileView3.Columns("Item Name").SortOrder = ColumnSortOrder.Descending
                 TileView4.Columns("Item Name").SortOrder = ColumnSortOrder.Descending
@@ -42,17 +42,17 @@ Partial Public Class frmPOSMain
         Try
             ' Exactly one of the four grids is left visible. Any unmatched text, including empty,
             ' falls back to GridControl1.
-            If CmbLayout.SelectedText = "LayOut2" Then
+            If CmbLayout.Text = "LayOut2" Then
                 GridControl6.Visible = True
                 GridControl1.Visible = False
                 GridControl7.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut3" Then
+            ElseIf CmbLayout.Text = "LayOut3" Then
                 GridControl7.Visible = True
                 GridControl6.Visible = False
                 GridControl1.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut4" Then
+            ElseIf CmbLayout.Text = "LayOut4" Then
                 GridControl8.Visible = True
                 GridControl7.Visible = False
                 GridControl6.Visible = False

@@ -155,11 +155,11 @@ Partial Public Class frmPOSMain1
                     If GetGrp IsNot Nothing Then
                         ' Uses the same layout names as CmbLayout_SelectedIndexChanged. Any other
                         ' selection, including none, filters TileView1.
-                        If CmbLayout.SelectedText = "LayOut2" Then
+                        If CmbLayout.Text = "LayOut2" Then
                             TileView3.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(GetGrp.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut3" Then
+                        ElseIf CmbLayout.Text = "LayOut3" Then
                             TileView4.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(GetGrp.id)
-                        ElseIf CmbLayout.SelectedText = "LayOut4" Then
+                        ElseIf CmbLayout.Text = "LayOut4" Then
                             TileView5.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(GetGrp.id)
                         Else
                             TileView1.Columns("Group").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo(GetGrp.id)
@@ -179,12 +179,12 @@ Partial Public Class frmPOSMain1
         Try
             ' Every tile view is sorted, not only the visible one, so switching layout keeps the
             ' chosen order. Any other selection clears the sort.
-            If CmbOrder.SelectedText = "Ascending" Then
+            If CmbOrder.Text = "Ascending" Then
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView4.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
                 TileView5.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
-            ElseIf CmbOrder.SelectedText = "Descending" Then
+            ElseIf CmbOrder.Text = "Descending" Then
                 TileView1.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 TileView3.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
                 TileView4.Columns("Item Name").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
@@ -205,17 +205,17 @@ Partial Public Class frmPOSMain1
         Try
             ' Exactly one grid is shown at a time. Any selection other than LayOut2, LayOut3 or
             ' LayOut4 shows GridControl1.
-            If CmbLayout.SelectedText = "LayOut2" Then
+            If CmbLayout.Text = "LayOut2" Then
                 GridControl6.Visible = True
                 GridControl1.Visible = False
                 GridControl7.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut3" Then
+            ElseIf CmbLayout.Text = "LayOut3" Then
                 GridControl7.Visible = True
                 GridControl6.Visible = False
                 GridControl1.Visible = False
                 GridControl8.Visible = False
-            ElseIf CmbLayout.SelectedText = "LayOut4" Then
+            ElseIf CmbLayout.Text = "LayOut4" Then
                 GridControl8.Visible = True
                 GridControl7.Visible = False
                 GridControl6.Visible = False
