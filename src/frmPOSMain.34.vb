@@ -24,7 +24,10 @@ Partial Public Class frmPOSMain
                     Exit Sub
                 End If
             Catch ex As Exception
-
+                IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", _
+                    Environment.NewLine & "POS  SimpleButton27_Click" & Environment.NewLine & _
+                    ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                Exit Sub
             End Try
 
             Try
@@ -129,6 +132,7 @@ Partial Public Class frmPOSMain
                         cropX = e.X
                         cropY = e.Y
                         ' A new pen is created on each press.
+                        If cropPen IsNot Nothing Then cropPen.Dispose()
                         cropPen = New Pen(Color.Black, 1)
                         cropPen.DashStyle = Drawing2D.DashStyle.DashDotDot
                     End If
@@ -167,7 +171,9 @@ Partial Public Class frmPOSMain
                         ' gives negative values, and those are saved as they are.
                         cropWidth = (e.X - cropX)
                         cropHeight = e.Y - cropY
-                        pictureBox1.CreateGraphics.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                        Using g As Graphics = pictureBox1.CreateGraphics
+                            g.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                        End Using
                     End If
                 Catch ex As Exception
 
