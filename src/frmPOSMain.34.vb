@@ -350,8 +350,8 @@ Partial Public Class frmPOSMain
 
 
             Else
-                ' The update takes the first row this query returns, with no ordering.
-                Dim I_Rec As ImageData_store = db.ImageData_stores.Where(Function(i) [i].Company_Id = _CompanyCode And [i].Counter_Name = GblCounterName).ToList()(0)
+                ' The update takes the newest row, the one the capture code reads.
+                Dim I_Rec As ImageData_store = db.ImageData_stores.Where(Function(i) [i].Company_Id = _CompanyCode And [i].Counter_Name = GblCounterName).OrderByDescending(Function(i) [i].id).First()
                 I_Rec.cropX = cropX
                 I_Rec.cropY = cropY
                 I_Rec.cropWidth = cropWidth

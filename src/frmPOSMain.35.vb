@@ -32,7 +32,7 @@ Partial Public Class frmPOSMain
                 ' Otherwise nothing is written.
                 Dim img = (From i In _db.ImageData_stores Where i.Company_Id = _CompanyCode And i.Counter_Name = GblCounterName Order By i.id Descending Select i).FirstOrDefault
                 If Not img Is Nothing Then
-                    Dim img2 = (From i In _db.ImageData_stores Where i.Company_Id = _CompanyCode And i.Counter_Name = GblCounterName).ToList()(0)
+                    Dim img2 = img
                     img2.PictureWidth = CInt(lblWidth.Text)
                     img2.PictureHeight = CInt(lblHieght.Text)
                     _db.SubmitChanges()
@@ -179,10 +179,10 @@ Partial Public Class frmPOSMain
 
     Private Sub SimpleButton36_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton36.Click
         Try
-            ' A failure while opening the return invoice is discarded without a log entry.
+            ' A failure while opening the return invoice is written to the log.
             Child(New FrmSaleInvoice_ReturnPOS(Mode.NewRow), False)
         Catch ex As Exception
-
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS  " & "SimpleButton36_Click" + Environment.NewLine + ex.Message.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Public Class DeletedList
         Private newPropertyValue As Integer
-        Private newPropertyValue2 As Integer
+        Private newPropertyValue2 As Double
         Private newPropertyValue3 As Integer
 
         Public Property ItemID() As Integer
@@ -232,9 +232,8 @@ Partial Public Class frmPOSMain
                 Return newPropertyValue2
             End Get
             Set(ByVal value As Double)
-                ' CInt rounds to the nearest whole number, with halves going to the even one. So a
-                ' Double quantity loses its fraction: 2.7 is stored as 3, 2.5 as 2 and 3.5 as 4.
-                newPropertyValue2 = CInt(value)
+                ' The quantity is stored as given, so fractional quantities keep their fraction.
+                newPropertyValue2 = value
             End Set
         End Property
 
