@@ -77,7 +77,7 @@ Partial Public Class frmPOSMain
                                             Else
                                                 update_RgOffImgHandlerT(pictureBox1)
                                             End If
-                                            cropIamgeT.SizeMode = PictureBoxSizeMode.Normal
+                                            Me.Invoke(New MethodInvoker(Sub() cropIamgeT.SizeMode = PictureBoxSizeMode.Normal))
 
                                             Dim cropcapture2 As New System.Media.SoundPlayer
 
@@ -92,7 +92,7 @@ Partial Public Class frmPOSMain
                                             ' W=100, H=80, the output is the 100x80 area starting
                                             ' at (40,20) of the scaled frame.
                                             Dim cropRectangle2 As Rectangle = New Rectangle(CType(imagestore2.cropX, Integer), CType(imagestore2.cropY, Integer), CType(imagestore2.cropWidth, Integer), CType(imagestore2.cropHeight, Integer))
-                                            Dim img As New Bitmap(cropIamgeT.Image, cropIamgeT.Width, cropIamgeT.Height)
+                                            Dim img As Bitmap = CType(Me.Invoke(New Func(Of Bitmap)(Function() New Bitmap(cropIamgeT.Image, cropIamgeT.Width, cropIamgeT.Height))), Bitmap)
                                             Dim target As New Bitmap(Convert.ToInt32(imagestore2.cropWidth), Convert.ToInt32(imagestore2.cropHeight))
 
                                             Dim g As Graphics = Graphics.FromImage(target)
@@ -104,6 +104,8 @@ Partial Public Class frmPOSMain
                                             ' origin without scaling, because the target is the
                                             ' same size as the rectangle.
                                             g.DrawImage(img, 0, 0, cropRectangle2, GraphicsUnit.Pixel)
+                                            g.Dispose()
+                                            img.Dispose()
 
                                             Dim CodeImageCropt As System.Drawing.Imaging.ImageCodecInfo = GetEncoderInfo("image/jpeg")
                                             Dim myEncoderT As System.Drawing.Imaging.Encoder = System.Drawing.Imaging.Encoder.Quality
@@ -120,25 +122,25 @@ Partial Public Class frmPOSMain
                                                 Directory.CreateDirectory(Application.StartupPath + "\\CapImages")
                                                 target.Save(ImageCropT, CodeImageCropt, myEncoderParameters2)
                                             End If
+                                            target.Dispose()
 
-                                            Dim boundary As String = String.Format("----------{0:N}", Guid.NewGuid())
                                             Dim uploadUrl As String = CStr(getreg(GlobalModule._ProductName, "regImageTxtTraning"))
                                             Dim client As New RestClient(uploadUrl)
                                             ' The timeout is 15000 ms, which is 15 seconds.
-                                            ' Execute's response is not inspected, so an HTTP or
-                                            ' network failure does not stop the delete step below.
+                                            ' The local file is deleted only when Execute's
+                                            ' response reports success.
                                             client.Timeout = 15000
                                             Dim request As New RestRequest(Method.POST)
-                                            request.AddHeader("Content-Type", "multipart/form-databoundary = " & boundary)
+                                            request.AlwaysMultipartFormData = True
                                             request.AddFile("file", ImageCropT, Nothing)
                                             request.AddParameter("product_name", item)
                                             Dim clientName As String = CStr(getreg(GlobalModule._ProductName, "regImageCompanyName"))
                                             request.AddParameter("client_name", clientName)
-                                            client.Execute(request)
+                                            Dim response As IRestResponse = client.Execute(request)
                                             ' A failed delete is ignored, so the camera restart
                                             ' below still runs.
                                             Try
-                                                If ChkDeleteUploadFile.Checked Then
+                                                If ChkDeleteUploadFile.Checked AndAlso response.IsSuccessful Then
                                                     File.Delete(ImageCropT)
                                                 End If
                                             Catch ex As Exception
