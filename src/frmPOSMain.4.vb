@@ -50,8 +50,8 @@ Partial Public Class frmPOSMain
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", Date.Now.Year)
 
             ' Each save step has its own Try. A failure is logged and shown, and the following
-            ' steps still run. The company is saved first, then reloaded for this company code
-            ' only.
+            ' steps still run, except after a failed invoice save. The company is saved first, then
+            ' reloaded for this company code only.
             Try
                 Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -73,6 +73,7 @@ Partial Public Class frmPOSMain
 
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Exit Sub
             End Try
 
             ' The id is read after the invoice update and written into every grid row before the
@@ -163,12 +164,14 @@ Partial Public Class frmPOSMain
                             Using sda As SqlDataAdapter = New SqlDataAdapter(SqlCommand)
                                 sda.Fill(dt)
                             End Using
+                            ConnectionString.Close()
                             ' An error while printing any group lands in the Catch below, so the
                             ' remaining groups are not printed.
                             For Each row As Object In dt.Rows
                                 Report_kitchen(id, row("Group"), 0)
                             Next
                         Catch ex As Exception
+                        Finally
                             connection.Close()
                         End Try
                     Else
