@@ -13,20 +13,17 @@ Partial Public Class frmPOSMain
             Dim taxvalue As Object = GetRowValue(GridView5, colTaxableValues)
 
             SetRowValue(GridView5, colwithoutGSTTotal, (GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
-            ' Reads the taxable value left by the previous recalculation, because colTaxableValues
-            ' is rewritten only further down.
-            SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
             If GetRowValue(GridView5, ColSell_Include_Tax) = True Then
 
                 Dim result As Double = 0.0
                 Dim resultMRP As Double = 0.0
 
-                ' Backs tax out of a tax-inclusive rate using the IGST rate from TileView1, not
-                ' from this row. With rate 118, unit discount 10, quantity 2 and 18%: (118 - 10) /
-                ' 1.18 = 91.53, plus 10 * 2 gives 111.53.
-                resultMRP = Convert.ToDouble(GetRowValue(GridView5, colWithoutGSTRate_New) - GetRowValue(GridView5, GridColumn3)) / (1.0 + (Convert.ToDouble(GetRowValue(TileView1, colIGST1)) / 100.0))
+                ' Backs tax out of a tax-inclusive rate using this row's GST rate (IGST, or CGST
+                ' plus SGST). With rate 118, unit discount 10, quantity 2 and 18%: (118 - 10) /
+                ' 1.18 = 91.53, plus 10 gives 101.53.
+                resultMRP = Convert.ToDouble(GetRowValue(GridView5, colWithoutGSTRate_New) - GetRowValue(GridView5, GridColumn3)) / (1.0 + (Convert.ToDouble(GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST)) / 100.0))
 
-                result = Math.Round(Convert.ToDouble((GetRowValue(GridView5, GridColumn3) * Convert.ToDouble(GetRowValue(GridView5, colQuantity))) + resultMRP), 2)
+                result = Math.Round(Convert.ToDouble(Convert.ToDouble(GetRowValue(GridView5, GridColumn3)) + resultMRP), 2)
 
                 SetRowValue(GridView5, GridColumn2, result.ToString)
 
@@ -39,6 +36,8 @@ Partial Public Class frmPOSMain
             ' Must follow the rate update above, since it multiplies the new GridColumn2 value.
             ' For example, 100 * 3 - 15 = 285.
             SetRowValue(GridView5, colTaxableValues, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
+            ' Reads the taxable value just set above, so rate, quantity and taxable value agree.
+            SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
             Dim rowwise As Object = GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS)
             ' Divides the gross line by dratenex the sum of all four rates. With 118 * 1, no
             ' discount and CGST 9 + SGST 9: 118 / 1.18 = 100.
