@@ -61,43 +61,44 @@ Partial Public Class frmPOSMain
 
                     End If
                     '___________________BOM
-                    Dim _Context2 As New DataClasses1DataContext
-                    ' The newest production master for this item and company is taken as its bill
-                    ' of material.
-                    Dim BOM = (From i In _Context2.Production_Masters Order By i.ID Descending Where i.P_ItemID = Val(deleteditem) AndAlso i.Company_ID = _CompanyCode Select i).FirstOrDefault
+                    Using _Context2 As New DataClasses1DataContext
+                        ' The newest production master for this item and company is taken as its bill
+                        ' of material.
+                        Dim BOM = (From i In _Context2.Production_Masters Order By i.ID Descending Where i.P_ItemID = Val(deleteditem) AndAlso i.Company_ID = _CompanyCode Select i).FirstOrDefault
 
-                    If BOM IsNot Nothing Then
+                        If BOM IsNot Nothing Then
 
-                        Dim all As IEnumerable(Of Production_Row_Detail) = _Context2.Production_Row_Details.AsEnumerable.Where(Function(i) i.P_ID = BOM.ID)
-                        If all IsNot Nothing Then
+                            Dim all As IEnumerable(Of Production_Row_Detail) = _Context2.Production_Row_Details.AsEnumerable.Where(Function(i) i.P_ID = BOM.ID)
+                            If all IsNot Nothing Then
 
-                            For Each row In all
-                                Dim lastquantity_bom = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(row.P_Row_ID) And i.Available <> Nothing Select i).FirstOrDefault
-                                If lastquantity_bom IsNot Nothing Then
+                                For Each row In all
+                                    Dim lastquantity_bom = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(row.P_Row_ID) And i.Available <> Nothing Select i).FirstOrDefault
+                                    If lastquantity_bom IsNot Nothing Then
 
-                                    Dim Pro_Qty = lastquantity_bom.Available
+                                        Dim Pro_Qty = lastquantity_bom.Available
 
-                                    Dim inventoryEntry_bom As New tblinventoryledger
-                                    inventoryEntry_bom.Sold = -(deleteditemquantity * row.Unit)
-                                    ' Each component gets back the deleted quantity times its
-                                    ' Unit. For example, 2 deleted with Unit 0.5 returns 1.
-                                    inventoryEntry_bom.Available = (Pro_Qty) + (deleteditemquantity * row.Unit)
-                                    inventoryEntry_bom.Date = Now
-                                    With inventoryEntry_bom
-                                        .Note = "<color=gray>" & (deleteditemquantity * row.Unit).ToString & " Item Sold"
-                                        .Type = "Sale"
-                                        .Doc_No = OldInvoice
-                                        .Item = Val(row.P_Row_ID)
-                                    End With
-                                    _Context11.tblinventoryledgers.InsertOnSubmit(inventoryEntry_bom)
-                                    _Context11.SubmitChanges()
+                                        Dim inventoryEntry_bom As New tblinventoryledger
+                                        inventoryEntry_bom.Sold = -(deleteditemquantity * row.Unit)
+                                        ' Each component gets back the deleted quantity times its
+                                        ' Unit. For example, 2 deleted with Unit 0.5 returns 1.
+                                        inventoryEntry_bom.Available = (Pro_Qty) + (deleteditemquantity * row.Unit)
+                                        inventoryEntry_bom.Date = Now
+                                        With inventoryEntry_bom
+                                            .Note = "<color=gray>" & (deleteditemquantity * row.Unit).ToString & " Item Sold"
+                                            .Type = "Sale"
+                                            .Doc_No = OldInvoice
+                                            .Item = Val(row.P_Row_ID)
+                                        End With
+                                        _Context11.tblinventoryledgers.InsertOnSubmit(inventoryEntry_bom)
+                                        _Context11.SubmitChanges()
 
-                                End If
+                                    End If
 
-                            Next
+                                Next
 
+                            End If
                         End If
-                    End If
+                    End Using
                 Next
 
                 For rowIndex As Integer = 0 To GridView5.DataRowCount - 1
