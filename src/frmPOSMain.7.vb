@@ -32,8 +32,8 @@ Partial Public Class frmPOSMain
                                 ' No last quantity, so the whole quantity times the component unit
                                 ' is booked, e.g. 3 × 0.5 = 1.5.
                                 If IsDBNull(GridView5.GetRowCellValue(rowIndex, colLastQuantity)) Then
-                                    _inventoryLedgerNew.Sold = -(Convert.ToDouble(_Quantity) * Convert.ToDouble(item.Unit))
-                                    _inventoryLedgerNew.Available = Convert.ToDouble(_prevInventoryLedgerBalance) + (Convert.ToDouble(_Quantity) * Convert.ToDouble(item.Unit))
+                                    _inventoryLedgerNew.Sold = (Convert.ToDouble(_Quantity) * Convert.ToDouble(item.Unit))
+                                    _inventoryLedgerNew.Available = Convert.ToDouble(_prevInventoryLedgerBalance) - (Convert.ToDouble(_Quantity) * Convert.ToDouble(item.Unit))
                                     _inventoryLedgerNew.Date = Now
                                     With _inventoryLedgerNew
                                         _inventoryLedgerNew.Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(item.Unit)).ToString() & " Item Sold"
