@@ -43,7 +43,7 @@ Partial Public Class frmPOSMain
                 .Identy = Val(LookUpEdit1.EditValue)
                 ' This starting value survives only when the old and new totals are equal, and
                 ' then no debit or credit is set. Otherwise the branches below replace it.
-                .Closing_Balance = Convert.ToDouble(passportDTO1.Closing_Balance) + (-GetTotal(colTotalAmt_))
+                .Closing_Balance = Convert.ToDouble(passportDTO1.Closing_Balance)
                 If Oldvalue > GetTotal(colTotalAmt_) Then
                     Dim db As Object = Oldvalue - GetTotal(colTotalAmt_)
 
@@ -64,6 +64,7 @@ Partial Public Class frmPOSMain
             dbdatacontext2.SubmitChanges()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "" & "\\Setting\\" & "log.txt", Environment.NewLine & "POS EDITDLINQ_MANAGEMENT_FORNEW" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
 
         End Try
     End Sub
@@ -101,9 +102,9 @@ Partial Public Class frmPOSMain
                             .Doc_No = OldInvoice
                             .Company_Code = _CompanyCode
                             .Identy = Val(LookUpEdit1.EditValue)
-                            ' When the totals are equal, the entry keeps this credit but gets no
-                            ' note and no closing balance.
-                            .Credit = point.Point
+                            ' When the totals are equal, the entry keeps this closing balance and
+                            ' gets no note, credit or debit.
+                            .Closing_Balance = Convert.ToDouble(passportDTO.Closing_Balance)
                             If Oldvalue > GetTotal(colTotalAmt_) Then
                                 Dim db As Object = Oldvalue - GetTotal(colTotalAmt_)
                                 .Note = point.Point.ToString + " Ruppes Credit added"
@@ -127,6 +128,7 @@ Partial Public Class frmPOSMain
             End If
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "" & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos GiftVoucharLedger Function" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Sub
 End Class
