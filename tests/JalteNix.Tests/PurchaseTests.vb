@@ -366,4 +366,50 @@ Public Class PurchaseTests
             Assert.Equal(0, db.ExecuteQuery(Of Integer)("SELECT COUNT(*) FROM Production_Row_Detail WHERE P_ItemID = {0}", bom).Single())
         End Using
     End Sub
+    <Fact>
+    Public Sub PercentageOnTheTotalDiscountOfAnInvoiceLineIsTakenOnTheWholeLine()
+        Dim supplier, item As Integer
+        NewShop(supplier, item)
+        Using a As New Answer(), f As New New_Purchase_Invoice(Mode.NewRow)
+            f.Show() : SalesTests.Pump()
+            f.TextEdit1.EditValue = "PI-P"
+            f.TextEdit2.EditValue = supplier
+            f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
+            TypeCell(f.GridView1, f.colItem, item)
+            TypeCell(f.GridView1, f.colQuantity, 4.5)
+            f.GridView1.FocusedColumn = f.colTotalDiscount
+            f.TextEdit13.Text = "10"
+            f.WindowsUIButtonPanel5.PerformClick(f.WindowsUIButtonPanel5.Buttons(0))
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
+            Assert.Empty(a.Texts)
+        End Using
+        Using db As New DataClasses1DataContext()
+            Dim inv = db.Purchase_Invoices.Single(Function(i) i.Company_Code = _CompanyCode)
+            Assert.Equal(18.0, CDbl(db.Purchase_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = CStr(inv.id)).Total_Discount), 2)
+            Assert.Equal(170.1, CDbl(inv.Grand_Total), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FlatDiscountOnAWeighedInvoiceLineIsApplied()
+        Dim supplier, item As Integer
+        NewShop(supplier, item)
+        Using a As New Answer(), f As New New_Purchase_Invoice(Mode.NewRow)
+            f.Show() : SalesTests.Pump()
+            f.TextEdit1.EditValue = "PI-W"
+            f.TextEdit2.EditValue = supplier
+            f.WindowsUIButtonPanel1.PerformClick(f.WindowsUIButtonPanel1.Buttons(0))
+            TypeCell(f.GridView1, f.colItem, item)
+            TypeCell(f.GridView1, f.colQuantity, 0.5)
+            f.GridView1.FocusedColumn = f.col1discount
+            f.TextEdit15.Text = "2"
+            f.WindowsUIButtonPanel7.PerformClick(f.WindowsUIButtonPanel7.Buttons(0))
+            f.BarButtonItem1.PerformClick() : SalesTests.Pump()
+            Assert.Empty(a.Texts)
+        End Using
+        Using db As New DataClasses1DataContext()
+            Dim inv = db.Purchase_Invoices.Single(Function(i) i.Company_Code = _CompanyCode)
+            Assert.Equal(1.0, CDbl(db.Purchase_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = CStr(inv.id)).Total_Discount), 2)
+        End Using
+    End Sub
 End Class
