@@ -703,4 +703,23 @@ Public Class SalesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PercentOnAnInvoiceLinesTotalDiscountTakesTheWholeLine()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        f.Show() : Pump(200)
+        f.GridView1.FocusedRowHandle = 0
+        f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
+        f.TextEdit13.Text = "10"
+        f.GetType().GetMethod("WindowsUIButtonPanel5_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim line = db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id)
+            Assert.Equal(20.0, CDbl(line.Total_Discount), 2)
+            Assert.Equal(180.0, CDbl(line.Taxable_Values), 2)
+        End Using
+    End Sub
 End Class
