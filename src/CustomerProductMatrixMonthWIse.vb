@@ -152,7 +152,7 @@ Public Class CustomerProductMatrixMonthWIse
         View.AllowTextClipping = False
 
         Dim BtnFixedGroupTop As New DevExpress.XtraBars.BarEditItem With {
-            .EditValue = CBool(True),
+            .EditValue = CBool(False),
             .EditWidth = 110
         }
         BtnFixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -164,10 +164,10 @@ Public Class CustomerProductMatrixMonthWIse
         BtnFixedGroupTop.Edit = BtnFixedGroupTopRepositoryCheckEdit
         BtnFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
 
-        ' The grid setting is always the opposite of the item's EditValue as read inside this
-        ' handler. Keep both sides in step if either one changes.
-        AddHandler BtnFixedGroupTop.Edit.EditValueChanged, Sub()
-                                                               If BtnFixedGroupTop.EditValue = False Then
+        ' Starts unticked, as the grid starts with fixed groups off. The handler maps the editor's
+        ' new value True to fixed groups on.
+        AddHandler BtnFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                               If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                Else
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -209,7 +209,7 @@ Public Class CustomerProductMatrixMonthWIse
         BtnSmoothScrolling.Edit = BtnSmoothScrollingRepositoryCheckEdit
         BtnSmoothScrolling.Edit.Appearance.BackColor = Color.Transparent
 
-        ' Same inverted mapping: a False EditValue turns pixel scrolling on.
+        ' Inverted mapping: a False EditValue turns pixel scrolling on.
         AddHandler BtnSmoothScrolling.Edit.EditValueChanged, Sub()
                                                                  If BtnSmoothScrolling.EditValue = False Then
                                                                      GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True

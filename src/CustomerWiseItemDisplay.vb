@@ -135,16 +135,15 @@ Public Class CustomerWiseItemDisplay
                                                  refresh()
                                              End Sub
 
-        Dim btnShowFixedGroup As BarEditItem = New BarEditItem With {.EditValue = True, .EditWidth = 110}
+        Dim btnShowFixedGroup As BarEditItem = New BarEditItem With {.EditValue = False, .EditWidth = 110}
         btnShowFixedGroup.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         btnShowFixedGroup.Edit = New RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         btnShowFixedGroup.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler btnShowFixedGroup.Edit.EditValueChanged, Sub()
-                                                                ' Fixed groups are turned on when the bar item's
-                                                                ' stored value reads False. The branch is keyed to
-                                                                ' that value, not to the editor's new value, so
-                                                                ' changing either side flips the toggle's meaning.
-                                                                If btnShowFixedGroup.EditValue = False Then
+        AddHandler btnShowFixedGroup.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                ' Starts unticked, as the grid starts with fixed
+                                                                ' groups off; the editor's new value True turns
+                                                                ' them on.
+                                                                If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

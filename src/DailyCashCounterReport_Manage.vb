@@ -137,7 +137,7 @@ Public Class DailyCashCounterReport_Manage
         ButtonGroup222.ItemLinks.AddRange(New BarItem() {BtnClearGroup, BtnClearSort, BtnClearFilter})
 
         Dim FixedGroupTopBtn As BarEditItem = New BarEditItem
-        FixedGroupTopBtn.EditValue = True
+        FixedGroupTopBtn.EditValue = False
         FixedGroupTopBtn.EditWidth = 110
         FixedGroupTopBtn.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim FixedGroupTopRepo As RepositoryItemCheckEdit = New RepositoryItemCheckEdit
@@ -146,11 +146,11 @@ Public Class DailyCashCounterReport_Manage
         FixedGroupTopRepo.AllowFocused = False
         FixedGroupTopBtn.Edit = FixedGroupTopRepo
         FixedGroupTopBtn.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler FixedGroupTopBtn.Edit.EditValueChanged, Sub()
-                                                               ' The mapping is inverted: a False value switches
-                                                               ' the option on and True switches it off. Keep the
-                                                               ' initial EditValue consistent with this.
-                                                               If FixedGroupTopBtn.EditValue = False Then
+        AddHandler FixedGroupTopBtn.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                               ' The editor's new value True turns the option on;
+                                                               ' the box starts unticked, as the grid starts with
+                                                               ' fixed groups off.
+                                                               If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                Else
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -116,16 +116,16 @@ Public Class DayEndProcessReport
         'For own page1
         Dim bonusGroupPanelData1 As New BarEditItem With
              {
-             .EditValue = True,
+             .EditValue = False,
              .EditWidth = 110,
              .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId
              }
         bonusGroupPanelData1.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         bonusGroupPanelData1.Edit.Appearance.BackColor = Color.Transparent
-        ' The grid option is set opposite to the bar item's EditValue as read in this handler. The
-        ' Smooth Scrolling check item uses the same inverted test, so change both together.
-        AddHandler bonusGroupPanelData1.Edit.EditValueChanged, Sub()
-                                                                   If bonusGroupPanelData1.EditValue = False Then
+        ' Starts unticked, as the grid starts with fixed groups off. The handler maps the editor's
+        ' new value True to fixed groups on.
+        AddHandler bonusGroupPanelData1.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                    Else
                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -65,7 +65,6 @@ Public Class DeliveryChallan
             End If
         Next
 
-        Startup.RibbonControl1.SelectedPage = ownPage
         category.Pages.Add(ownPage)
 
         '' each group can add their items
@@ -305,9 +304,9 @@ Public Class DeliveryChallan
         BBECanTransparent.Edit.Appearance.BackColor = Color.Transparent
         AddHandler BBECanTransparent.Edit.EditValueChanged,
             Sub(sender8 As Object, e10 As EventArgs)
-                ' The branches run opposite to the checkbox. EditValue False turns fixed groups on
-                ' and True turns them off, so reading the value another way means swapping them.
-                If BBECanTransparent.EditValue = False Then
+                ' Ticked turns fixed groups on. It starts ticked, as GridMajorProperty turns them
+                ' on in Load.
+                If CBool(CType(sender8, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                 Else
                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -338,7 +337,7 @@ Public Class DeliveryChallan
         BBECanTransparentSmooth.Edit.Appearance.BackColor = Color.Transparent
         AddHandler BBECanTransparentSmooth.Edit.EditValueChanged,
             Sub(sender10 As Object, e12 As EventArgs)
-                ' Same inverted pairing: EditValue False turns pixel scrolling on.
+                ' Inverted pairing: EditValue False turns pixel scrolling on.
                 If BBECanTransparentSmooth.EditValue = False Then
                     GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                 Else
@@ -417,6 +416,7 @@ Public Class DeliveryChallan
 
         ' The category is added last, once the page holds all its groups.
         Startup.RibbonControl1.PageCategories.Add(category)
+        Startup.RibbonControl1.SelectedPage = ownPage
     End Sub
 
     ''' <summary>

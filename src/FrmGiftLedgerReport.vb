@@ -35,7 +35,7 @@ Public Class FrmGiftLedgerReport
         Dim Page As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
         For Each pgc As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pgc.Name Is Category.Name Then
+            If pgc.Name = Category.Name Then
                 Startup.RibbonControl1.PageCategories.Remove(pgc)
                 Startup.RibbonControl1.Pages.Remove(Page)
                 Exit For
@@ -135,13 +135,11 @@ Public Class FrmGiftLedgerReport
             With .Edit
                 .Appearance.BackColor = Color.Transparent
             End With
-            AddHandler .Edit.EditValueChanged, Sub()
-                                                   ' This reads the bar item's EditValue rather than
-                                                   ' the editor's new value. False switches fixed
-                                                   ' groups on and True switches them off. The
-                                                   ' scrolling toggle below follows the same
-                                                   ' pattern.
-                                                   If BtnFixedGroupTop.EditValue = False Then
+            AddHandler .Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   ' The editor's new value True switches fixed
+                                                   ' groups on. It starts ticked, as GridMajorProperty
+                                                   ' turns them on in Load.
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                    Else
                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -172,7 +172,7 @@ Public Class FrmProduction
         tabView.Edit = riFixedGroupHeaderRight
         tabView.Edit.Appearance.BackColor = Color.Transparent
         AddHandler tabView.Edit.EditValueChanged, Sub(sender__1, e__2)
-                                                      If tabView.EditValue = CBool(False) Then
+                                                      If CBool(CType(sender__1, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                           GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                       Else
                                                           GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -397,9 +397,6 @@ Public Class FrmPurchase_Order
                              Exit For
                          End If
                      Next
-                     Me.Invoke(Sub()
-                                   Startup.RibbonControl1.SelectedPage = NewPage
-                               End Sub)
                      categoryNew.Pages.Add(NewPage)
                      ' ===========================================custom Item 
                      Dim btnItem = New DevExpress.XtraBars.BarButtonItem()
@@ -544,8 +541,8 @@ Public Class FrmPurchase_Order
                      bareditFixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId()
                      bareditFixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
                      bareditFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler bareditFixedGroupTop.Edit.EditValueChanged, Sub()
-                                                                              If bareditFixedGroupTop.EditValue = False Then
+                     AddHandler bareditFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                              If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                               Else
                                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -580,6 +577,7 @@ Public Class FrmPurchase_Order
                      NewPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {bgrp1, bgrp2REmove, bgrpAction, bgrpRefresh, gprgView, bgrp3})
                      Me.Invoke(Sub()
                                    Startup.RibbonControl1.PageCategories.Add(categoryNew)
+                                   Startup.RibbonControl1.SelectedPage = NewPage
                                End Sub)
 
                  End Sub))
@@ -628,6 +626,7 @@ Public Class FrmPurchase_Order
 
 
         Catch ex As Exception
+            WaitStop()
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine _
                                                       & "Sale Invoice" & Environment.NewLine _
                                                        & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

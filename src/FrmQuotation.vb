@@ -77,7 +77,6 @@ Partial Public Class FrmQuotation
             End If
         Next
 
-        startup.RibbonControl1.SelectedPage = page
         category.Pages.Add(page)
 
 
@@ -285,11 +284,10 @@ Partial Public Class FrmQuotation
     }
         barEditItem3.Edit.Appearance.BackColor = Color.Transparent
         AddHandler barEditItem3.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
-                                                           ' The option is set to the opposite of
-                                                           ' barEditItem3.EditValue as read inside this
-                                                           ' handler. The same pattern is used for the smooth
-                                                           ' scrolling toggle below.
-                                                           If barEditItem3.EditValue = False Then
+                                                           ' The editor's new value True turns the option on.
+                                                           ' The box starts ticked, as GridMajorProperty
+                                                           ' turns it on in Load.
+                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                            Else
                                                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -416,6 +414,7 @@ Partial Public Class FrmQuotation
         ' The category is attached to the ribbon only after every group has been built and added
         ' to the page.
         startup.RibbonControl1.PageCategories.Add(category)
+        startup.RibbonControl1.SelectedPage = page
     End Sub
     Public Sub refresh()
         ' The XpoProvider prefix tells the DevExpress data layer which provider to use. It is
@@ -655,7 +654,7 @@ Partial Public Class FrmQuotation
                 ' Quotation_Lists table is read from the database and only then filtered by
                 ' Quotation_ID in memory.
                 Dim qry = (From i In db.Quotation_Lists.AsEnumerable() Where i.Quotation_ID = ID Select i).ToList()
-                ' A query expression is never Nothing, so the success message and refresh follow
+                ' qry holds a list, never Nothing, so the success message and refresh follow
                 ' even when the quotation had no line items.
                 If qry IsNot Nothing Then
                     For Each i In qry

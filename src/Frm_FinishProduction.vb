@@ -119,8 +119,8 @@ Public Class Frm_FinishProduction
         chkFixedGroup.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         chkFixedGroup.Edit.Appearance.BackColor = Color.Transparent
         AddHandler chkFixedGroup.Edit.EditValueChanged,
-            Sub()
-                If chkFixedGroup.EditValue = False Then
+            Sub(sender As Object, e As EventArgs)
+                If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                 Else
                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -141,14 +141,12 @@ Public Class Inventory_ClosingBalance_Reprot
         rpg_Additional.ItemLinks.AddRange(New BarItem() {bt_ClearGroup, bt_Clear_Sort, bt_ClearFiltAndGroup})
 
         Dim bei1 As New BarEditItem
-        ' Initial check states: Fixed Group Top starts checked, Show Footer checked and Smooth
-        ' Scrolling checked.
-        bei1.EditValue = True
+        ' Initial check states: Fixed Group Top starts unchecked (the grid's fixed groups are off),
+        ' Show Footer checked and Smooth Scrolling checked.
+        bei1.EditValue = False
         bei1.EditWidth = 110
         bei1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bei1.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
-        ' The field is assigned before the handler is attached because ApplyFixedGroupTop reads
-        ' the field, not the sender.
         chkFixedGroupTop = bei1
         Me.chkFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
         AddHandler Me.chkFixedGroupTop.Edit.EditValueChanged, AddressOf Me.FixedGroupTop_EditValueChanged
@@ -345,18 +343,17 @@ Public Class Inventory_ClosingBalance_Reprot
     End Sub
     ''' <summary>
     ''' These fields are set only inside CreateOwnPage. Until it runs they are Nothing, and the
-    ''' Apply methods below would fail on them.
+    ''' ApplySmoothScrolling below would fail on chkSmoothScrolling.
     ''' </summary>
     Private chkFixedGroupTop As DevExpress.XtraBars.BarEditItem
     Private chkShowFooter As DevExpress.XtraBars.BarEditItem
     Private chkSmoothScrolling As DevExpress.XtraBars.BarEditItem
     Private Sub FixedGroupTop_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.ApplyFixedGroupTop()
+        Me.ApplyFixedGroupTop(sender)
 
     End Sub
-    Private Sub ApplyFixedGroupTop()
-        ' The result depends only on the stored check value, not on the event's sender.
-        If Me.chkFixedGroupTop.EditValue = False Then
+    Private Sub ApplyFixedGroupTop(ByVal sender As Object)
+        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
             Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
             Return
         End If

@@ -111,15 +111,15 @@ Public Class Inventory_StockConsumptionReport
         Dim ribbonpageGroup_view As RibbonPageGroup = New RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
 
 
-        Dim cbeFixedGroupTop = New BarEditItem() With {.EditValue = True, .EditWidth = 110}
+        Dim cbeFixedGroupTop = New BarEditItem() With {.EditValue = False, .EditWidth = 110}
         cbeFixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId
 
         cbeFixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
 
         cbeFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler cbeFixedGroupTop.Edit.EditValueChanged, Sub()
-                                                               If cbeFixedGroupTop.EditValue = False Then
+        AddHandler cbeFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                               If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                                                                Else
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]

@@ -111,16 +111,15 @@ Public Class LedgerReport
         '========================================================================================Views
         Dim CustomRibbonPageGroupview As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
 
-        Dim ShowFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
+        Dim ShowFooter As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
         ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         ShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowFooter.Edit.EditValueChanged, Sub()
-                                                         ' The caption is "Fixed Group Top". Unchecked turns
-                                                         ' fixed groups on and checked turns them off. The
-                                                         ' grid is untouched until the first toggle, because
-                                                         ' the handler runs only on change.
-                                                         If ShowFooter.EditValue = False Then
+        AddHandler ShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         ' The caption is "Fixed Group Top". Checked turns
+                                                         ' fixed groups on; it starts unchecked, as the grid
+                                                         ' starts with them off.
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                          Else
                                                              GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False

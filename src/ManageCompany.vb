@@ -86,12 +86,11 @@ Public Class ManageCompany
 
                      Dim RibbonPage1 As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                      For Each pc As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If pc.Name Is pageCategory1.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(pageCategory1)
-                             Startup.RibbonControl1.Pages.Remove(RibbonPage1)
+                         If pc.Name = pageCategory1.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(pc)
+                             Exit For
                          End If
                      Next
-                     Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
 
                      pageCategory1.Pages.Add(RibbonPage1)
 
@@ -185,8 +184,8 @@ Public Class ManageCompany
                      Bar_FixedGroupTopOption.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
                      Bar_FixedGroupTopOption.Edit.Appearance.BackColor = Color.Transparent
                      Bar_FixedGroupTopOption.Edit.AppearanceFocused.BackColor = Color.Transparent
-                     AddHandler Bar_FixedGroupTopOption.Edit.EditValueChanged, Sub()
-                                                                                   If Bar_FixedGroupTopOption.EditValue = False Then
+                     AddHandler Bar_FixedGroupTopOption.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                                    Else
                                                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -214,6 +213,7 @@ Public Class ManageCompany
                      ' The category is attached on the UI thread only after all of its groups and
                      ' items exist.
                      Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(pageCategory1))
+                     Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
                  End Sub))
 
     End Sub

@@ -97,15 +97,15 @@ Public Class MonthlyCustomerTurnovereReport
 
     ' EditValue is set in the initializer before Edit and the handler exist, so the starting value
     ' fires nothing and the grid keeps its designer setting until the first toggle.
-    Dim fixedgroup As New BarEditItem With {.EditValue = True, .EditWidth = 110}
+    Dim fixedgroup As New BarEditItem With {.EditValue = False, .EditWidth = 110}
     fixedgroup.Id = Startup.RibbonControl1.Manager.GetNewItemId
     fixedgroup.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
     fixedgroup.Edit.Appearance.BackColor = Color.Transparent
-    AddHandler fixedgroup.Edit.EditValueChanged, Sub()
-                                                   ' A False EditValue turns fixed groups on and True
-                                                   ' turns them off; keep this mapping together with
-                                                   ' the starting value of True.
-                                                   If fixedgroup.EditValue = False Then
+    AddHandler fixedgroup.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   ' The editor's new value True turns fixed groups on;
+                                                   ' the box starts unticked, as the grid starts with
+                                                   ' them off.
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                      GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                    Else
                                                      GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

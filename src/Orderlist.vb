@@ -323,8 +323,8 @@ Select i.id).FirstOrDefault
                 End Using
             End If
 
-            ' With no earlier row for this user and counter, TableName is Nothing, the insert is
-            ' not reached, and the catch only logs.
+            ' With no earlier row for this user and counter, TableName is Nothing and the row opens
+            ' at zero.
             Dim InvoiceNewTable As New Tbl_StaffMaster With {
                                   .Sr_No = If((stfTableName Is Nothing), 1, stfTableName.Sr_No + 1),
                                  .P_Date = DateTime.Now,
@@ -333,9 +333,9 @@ Select i.id).FirstOrDefault
                                     .Type = "BUY",
                                     .Amount = Convert.ToDouble(TotalAmt),
                                     .Cr_Dr = "CR",
-                                    .Opening_Amount = Convert.ToDouble(TableName.Closing_Amount),
-                                    .Closing_Amount = Convert.ToDouble(TableName.Closing_Amount) + Convert.ToDouble(TotalAmt),
-                                    .Sift_No = TableName.Sift_No,
+                                    .Opening_Amount = If(TableName Is Nothing, 0, Convert.ToDouble(TableName.Closing_Amount)),
+                                    .Closing_Amount = If(TableName Is Nothing, 0, Convert.ToDouble(TableName.Closing_Amount)) + Convert.ToDouble(TotalAmt),
+                                    .Sift_No = If(TableName Is Nothing, Nothing, TableName.Sift_No),
                                     .Remark = "",
                                     .Doc_No = Invoice_ID.ToString,
                             .Company_Code = company_ID}
@@ -542,12 +542,11 @@ Select i.id).FirstOrDefault
 
         RibbonPage1.Name = PageCaptionAndName(1)
         For Each item In Startup.RibbonControl1.TotalPageCategory.Collection
-            If CType(item, DevExpress.XtraBars.Ribbon.RibbonPageCategory).Name Is RibbonPageCategory1.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonPageCategory1)
-                Startup.RibbonControl1.Pages.Remove(RibbonPage1)
+            If CType(item, DevExpress.XtraBars.Ribbon.RibbonPageCategory).Name = RibbonPageCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(item)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = RibbonPage1
         RibbonPageCategory1.Pages.Add(RibbonPage1)
         Dim BarButtonItemOne As New DevExpress.XtraBars.BarButtonItem()
         BarButtonItemOne.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -630,12 +629,11 @@ Select i.id).FirstOrDefault
         ShowFixedGroup.Edit = repositoryItemToggleSwitch3
         Dim bShowFixedGroup As DevExpress.XtraBars.BarEditItem = ShowFixedGroup
         bShowFixedGroup.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler bShowFixedGroup.Edit.EditValueChanged, Sub()
-                                                              ' The handler branches on the item's EditValue; a
-                                                              ' value of False turns the grid option on and True
-                                                              ' turns it off. The smooth-scrolling toggle
-                                                              ' follows the same pattern.
-                                                              If bShowFixedGroup.EditValue = False Then
+        AddHandler bShowFixedGroup.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                              ' The editor's new value True turns the grid option
+                                                              ' on. The box starts ticked, as GridMajorProperty
+                                                              ' turns it on in Load.
+                                                              If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                               Else
                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -682,6 +680,7 @@ Select i.id).FirstOrDefault
         Vieworder.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {bShowFooter, bShowFixedGroup, bSmoothScrolling})
         RibbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {RibbonPageGroupOne, RibbonPageGroupfeEditDlatesale, RibbonPageGroupRefresh, Vieworder, RibbonPageGroupAdditional})
         Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory1)
+        Startup.RibbonControl1.SelectedPage = RibbonPage1
     End Sub
 
     ''' <summary>

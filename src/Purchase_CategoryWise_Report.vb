@@ -120,7 +120,7 @@ Public Class Purchase_CategoryWise_Report
         ' EditValue is the starting check state and is set before the handler below is attached,
         ' so the starting value does not raise EditValueChanged.
         cbo = New DevExpress.XtraBars.BarEditItem With {
-                    .EditValue = True,
+                    .EditValue = False,
                     .EditWidth = 110
                 }
         cbo.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -130,8 +130,8 @@ Public Class Purchase_CategoryWise_Report
                     .AllowFocused = False
                 }
         cbo.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler cbo.Edit.EditValueChanged, Sub()
-                                                  If cbo.EditValue = False Then
+        AddHandler cbo.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                       GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                   Else
                                                       GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -284,14 +284,10 @@ Public Class Purchase_CategoryWise_Report
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim PrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(XtraReport)
-                        ' The wait indicator is stopped before the blocking print or preview call
-                        ' so it is not left showing while the dialog is open.
-                        WaitStop()
                         PrintTool.Print()
 
                     Case JalteNix.Reporting.PRINTSHOW
                         Dim PrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(XtraReport)
-                        WaitStop()
                         PrintTool.ShowPreviewDialog()
 
                     Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE

@@ -152,12 +152,12 @@ Public Class Purchase_DateWise_Reprot
         _RibbonPageGroupAdditional.ItemLinks.AddRange(New BarItem() {_barBtnclearGroup, _barBtnClearSort, _barbtnClearFilter})
 
         '------------------VIEW------------------------
-        Dim _boolIsFixed As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
+        Dim _boolIsFixed As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
         _boolIsFixed.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         _boolIsFixed.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         _boolIsFixed.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler _boolIsFixed.Edit.EditValueChanged, Sub()
-                                                           If _boolIsFixed.EditValue = False Then
+        AddHandler _boolIsFixed.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                            Else
                                                                GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
@@ -292,8 +292,7 @@ Public Class Purchase_DateWise_Reprot
             ' CStr of Nothing gives "", so when no row is focused the code falls through to the
             ' message instead of building a report.
             If CStr(CType(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Invoice Date")) <> "" Then
-                ' The print and preview cases call WaitStop before opening their dialogs so the
-                ' wait form does not sit over them.
+                ' WaitStop runs once the report is built, before any dialog opens.
                 WaitStart()
                 If Mode <> JalteNix.Reporting.SMS Then
                     ' The report always covers the whole date range from the editors, not just the
@@ -304,11 +303,9 @@ Public Class Purchase_DateWise_Reprot
                 Select Case Mode
                     Case JalteNix.Reporting.QUICKPRINT
                         Dim tool As New ReportPrintTool(report)
-                        WaitStop()
                         tool.Print()
                     Case JalteNix.Reporting.PRINTSHOW
                         Dim tool As New ReportPrintTool(report)
-                        WaitStop()
                         tool.ShowPreviewDialog()
                     Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         Dim tempStream As New MemoryStream

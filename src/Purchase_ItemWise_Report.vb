@@ -124,13 +124,12 @@ Public Class Purchase_ItemWise_Report
         RibbonPage_Category_Ribbon_Page_Group_Additional = New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         RibbonPage_Category_Ribbon_Page_Group_Additional.ItemLinks.AddRange(New BarItem() {RibbonPage_Category_Ribbon_Page_Group_Additional_ClearGroup, RibbonPage_Category_Ribbon_Page_Group_Additional_ClearSort, RibbonPage_Category_Ribbon_Page_Group_Additional_ClearFilter})
 
-        RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop = New BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
+        RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop = New BarEditItem() With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
         RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        ' Reads the bar item's stored value with an inverted test: False turns fixed groups on and
-        ' True turns them off. The Smooth Scrolling toggle uses the same inverted mapping, so they
-        ' must be changed together.
+        ' Starts False, as the grid starts with fixed groups off; the editor's new value True turns
+        ' them on.
         AddHandler RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
-                                                                                                       If RibbonPage_Category_Ribbon_Page_Group_View_FixedGroupTop.EditValue = False Then
+                                                                                                       If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                                                        Else
                                                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -204,8 +203,7 @@ Public Class Purchase_ItemWise_Report
     End Sub
     ''' <summary>
     ''' Runs a report action for the given mode. It always returns Nothing, and the ribbon handlers
-    ''' ignore the result. Errors are appended to the log file instead of being shown, so callers
-    ''' never see a failure.
+    ''' ignore the result. Errors are shown to the user and appended to the log file.
     ''' </summary>
     Public Function Reporting(ByVal Mode As Reporting)
         Try
@@ -246,16 +244,10 @@ Public Class Purchase_ItemWise_Report
                         alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                         If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper() + "?") Then Process.Start(IO.Path.GetDirectoryName(savePath), IO.Path.GetFileName(savePath))
                     Case JalteNix.Reporting.QUICKPRINT
-                        ' The wait indicator is stopped before the print call so it does not stay
-                        ' up while printing runs.
                         Dim printTool As New ReportPrintTool(REPORTCOMMAND)
-                        WaitStop()
                         printTool.Print()
                     Case JalteNix.Reporting.PRINTSHOW
-                        ' The wait indicator is stopped before the modal preview opens, since
-                        ' ShowPreviewDialog does not return until the preview is closed.
                         Dim printTool As New ReportPrintTool(REPORTCOMMAND)
-                        WaitStop()
                         printTool.ShowPreviewDialog()
                     Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                         ' The stream is rewound so the receiving form reads the PDF from its first

@@ -235,18 +235,13 @@ Public Class Receipt
                      Dim myPage As New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
                      For Each item In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If CType(item, RibbonPageCategory).Name Is myPageCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(myPageCategory)
-                             Startup.RibbonControl1.Pages.Remove(myPage)
+                         If CType(item, RibbonPageCategory).Name = myPageCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(item)
+                             Exit For
                          End If
                      Next
 
 
-                     Me.Invoke(Sub()
-                                   ' Selecting the page only takes effect once the category
-                                   ' holding it is added at the end of this method.
-                                   Startup.RibbonControl1.SelectedPage = myPage
-                               End Sub)
                      myPageCategory.Pages.Add(myPage)
 
                      ' ========================NEW Group========================================
@@ -358,8 +353,8 @@ Public Class Receipt
 
                      Dim FixedGroupTopBar As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId, .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
                      FixedGroupTopBar.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler FixedGroupTopBar.Edit.EditValueChanged, Sub()
-                                                                              If FixedGroupTopBar.EditValue = False Then
+                     AddHandler FixedGroupTopBar.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                              If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                                               Else
                                                                                   GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
@@ -438,6 +433,7 @@ Public Class Receipt
                      myPage.Groups.AddRange({NewGroup, DeleteGroup, ActionGroup1, RefreshGroup, ViewGroup, AdditionalToolsGroup, NotifyGroup})
                      Me.Invoke(Sub()
                                    Startup.RibbonControl1.PageCategories.Add(myPageCategory)
+                                   Startup.RibbonControl1.SelectedPage = myPage
 
                                End Sub)
                  End Sub))

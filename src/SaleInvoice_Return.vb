@@ -227,17 +227,16 @@ Public Class SaleInvoice_Return
         'Fixed Group Top
         Dim mBL As New BarEditItem()
         With mBL
-            ' This box starts checked and the handler below reads the opposite value. If the
-            ' initial EditValue is changed, check that the pairing still gives the intended grid
-            ' state.
+            ' This box starts checked, as GridMajorProperty turns fixed groups on in Load; the
+            ' handler below reads the editor's new value.
             .EditValue = True
             .EditWidth = 110
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         End With
         mBL.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler mBL.Edit.EditValueChanged, Sub()
-                                                  If mBL.EditValue = False Then
+        AddHandler mBL.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                       Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                   Else
                                                       Me.GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

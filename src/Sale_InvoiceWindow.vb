@@ -193,12 +193,13 @@ Public Class Sale_InvoiceWindow
         GroupAdditional.AllowTextClipping = False
         GroupAdditional.ItemLinks.AddRange({ItemClearGroup, ItemClearSort, ItemClearFilter})
 
-        ' The fixed-group and scrolling toggles apply the opposite of their own EditValue as read
-        ' inside the editor's change event. False there turns the option on, True turns it off.
+        ' The fixed-group toggle reads the editor's new value: ticked turns fixed groups on. The
+        ' scrolling toggle applies the opposite of its own EditValue as read inside the editor's
+        ' change event: False there turns the option on, True turns it off.
         Dim ItemFixedGroup As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId, .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}}
         ItemFixedGroup.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ItemFixedGroup.Edit.EditValueChanged, Sub()
-                                                             If ItemFixedGroup.EditValue = False Then
+        AddHandler ItemFixedGroup.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                              Else
                                                                  GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -72,10 +72,10 @@ Public Class SalesManWiseReport
         rgClear.ItemLinks.AddRange(New BarItem() {bbiClearGroup, bbiClearSort, bbiClearFilter})
 
 #Region "Ribbon View Tab Functions"
-        Dim rbeShowFooter As BarEditItem = New BarEditItem With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Fixed Group Top", .AllowFocused = False}}
+        Dim rbeShowFooter As BarEditItem = New BarEditItem With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Fixed Group Top", .AllowFocused = False}}
         rbeShowFooter.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler rbeShowFooter.Edit.EditValueChanged, Sub()
-                                                             If rbeShowFooter.EditValue = False Then
+        AddHandler rbeShowFooter.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                             If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                  GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                              Else
                                                                  GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
@@ -168,8 +168,8 @@ Public Class SalesManWiseReport
     Private Sub Sales_ItemWise_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Task.Run only hands the work straight back through Invoke, so everything below runs
-            ' on the UI thread. The surrounding Try covers starting the task. Anything thrown
-            ' inside the lambda ends up on the task, not in this Catch.
+            ' on the UI thread. The surrounding Try covers starting the task. An exception inside
+            ' the lambda is caught by its own Try, not by this Catch.
             Task.Run(Sub()
                          Invoke(Sub()
                                     Try

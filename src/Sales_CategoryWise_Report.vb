@@ -122,16 +122,15 @@ Public Class Sales_CategoryWise_Report
         Additional.AllowTextClipping = False
         Additional.ItemLinks.AddRange(New BarItem() {ClearGroup, ClearSort, ClearFilter})
 
-        Dim editItem1 As New BarEditItem With {.EditValue = True, .EditWidth = 110}
+        Dim editItem1 As New BarEditItem With {.EditValue = False, .EditWidth = 110}
         editItem1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         editItem1.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         Dim fixedGroupTop As BarEditItem = editItem1
         fixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        ' The test is inverted: a False in fixedGroupTop.EditValue turns fixed groups on. No
-        ' handler runs at start, so the grid keeps its designer setting until the box is first
-        ' changed.
-        AddHandler fixedGroupTop.Edit.EditValueChanged, Sub()
-                                                            If fixedGroupTop.EditValue = False Then
+        ' Starts unticked, as the grid starts with fixed groups off. The handler maps the editor's
+        ' new value True to fixed groups on.
+        AddHandler fixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                             Else
                                                                 GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False

@@ -160,10 +160,10 @@ Public Class Sales_DateWise_Reprot
             .AllowTextClipping = False
         End With
 
-        ' Starts checked. The handler below turns AllowFixedGroups on only when the bar item's
-        ' stored value is False, so the start state and that mapping have to change together.
+        ' Starts unchecked, as the grid starts with fixed groups off. The handler below turns
+        ' AllowFixedGroups on when the editor's new value is True.
         Dim ShowVerticalLines As DevExpress.XtraBars.BarEditItem = New DevExpress.XtraBars.BarEditItem With {
-            .EditValue = True,
+            .EditValue = False,
             .EditWidth = 110
         }
         ShowVerticalLines.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -175,13 +175,8 @@ Public Class Sales_DateWise_Reprot
         ShowVerticalLines.Edit = CheckEdit1
 
         ShowVerticalLines.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler ShowVerticalLines.Edit.EditValueChanged, Sub()
-                                                                ' This is a late-bound comparison on an Object, and
-                                                                ' a Nothing value compares equal to False. Which
-                                                                ' branch runs depends on whether the bar item's
-                                                                ' EditValue already holds the new check state when
-                                                                ' the editor's event fires.
-                                                                If ShowVerticalLines.EditValue = False Then
+        AddHandler ShowVerticalLines.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -351,8 +346,6 @@ Public Class Sales_DateWise_Reprot
                 Select Case Mode
                     Case Global.JalteNix.Reporting.QUICKPRINT
                         Dim printTool As ReportPrintTool = New ReportPrintTool(Prints)
-                        ' The wait indicator is stopped before the print or preview dialog opens,
-                        ' so it is not left showing over the dialog.
                         printTool.Print()
                     Case Global.JalteNix.Reporting.PRINTSHOW
                         Dim printTool As ReportPrintTool = New ReportPrintTool(Prints)
@@ -431,8 +424,8 @@ Public Class Sales_DateWise_Reprot
         Try
 
             ' The task only delays the work until Load has returned. The body runs on the UI
-            ' thread through Invoke. An exception thrown inside it surfaces on the task's thread,
-            ' so the Catch below does not see it.
+            ' thread through Invoke. An exception thrown inside it is caught and logged by the
+            ' delegate's own Try, not by the Catch below.
             System.Threading.Tasks.Task.Run(Sub()
                                                 Invoke(Sub()
                                                            Try

@@ -139,7 +139,7 @@ Public Class Sales_ItemWise_Report
 
         Dim BEI3 As DevExpress.XtraBars.BarEditItem
         Dim FixedGroupTopD As New DevExpress.XtraBars.BarEditItem
-        FixedGroupTopD.EditValue = True
+        FixedGroupTopD.EditValue = False
         FixedGroupTopD.EditWidth = 110
         FixedGroupTopD.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         Dim FixedGroupTopNCD As DevExpress.XtraBars.BarEditItem = FixedGroupTopD
@@ -150,11 +150,10 @@ Public Class Sales_ItemWise_Report
         DirectCast(FixedGroupTopNCD, DevExpress.XtraBars.BarEditItem).Edit = btnFixedGroupTop
         BEI1 = FixedGroupTopD
         BEI1.Edit.Appearance.BackColor = Color.Transparent
-        ' The handler runs only when the value changes. The starting value True does not run it,
-        ' so the grid keeps its designer setting until the first toggle. The same holds for the
-        ' other two check items.
-        AddHandler BEI1.Edit.EditValueChanged, Sub()
-                                                   If BEI1.EditValue = False Then
+        ' Starts unticked, as the grid starts with fixed groups off; the editor's new value True
+        ' turns them on.
+        AddHandler BEI1.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                   If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                    Else
                                                        GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

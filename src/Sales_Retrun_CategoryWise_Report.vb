@@ -122,16 +122,15 @@ Public Class Sales_Retrun_CategoryWise_Report
         Additional.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ClearGroup, ClearSort, ClearFilter})
 
         'Start View Item
-        Dim chkMGroupTopItem = New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
+        Dim chkMGroupTopItem = New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
         chkMGroupTopItem.Edit = New RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         chkMGroupTopItem.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler chkMGroupTopItem.Edit.EditValueChanged, Sub()
-                                                               ' A False item value turns fixed groups on and True
-                                                               ' turns them off. The smooth-scrolling toggle
-                                                               ' uses the same inverted mapping, so change
-                                                               ' both together.
-                                                               If chkMGroupTopItem.EditValue = False Then
+        AddHandler chkMGroupTopItem.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                               ' The editor's new value True turns fixed groups on;
+                                                               ' the box starts unticked, as the grid starts with
+                                                               ' them off.
+                                                               If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                Else
                                                                    GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -375,7 +374,7 @@ Public Class Sales_Retrun_CategoryWise_Report
         Try
             ' The body runs through Invoke, so the controls and the ribbon are touched only on the
             ' UI thread. Task.Run just lets Load return first. An exception thrown inside the
-            ' posted work is raised in the task and never reaches this Catch.
+            ' posted work is caught by its own Try and never reaches this Catch.
             Task.Run(Sub()
                          Invoke(Sub()
                                     Try

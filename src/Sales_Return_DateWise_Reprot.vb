@@ -153,14 +153,14 @@ Public Class Sales_Return_DateWise_Reprot
         RibbonPageGroup4 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         RibbonPageGroup4.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ClearGroup, btnClearSort, ClearFilter})
 
-        Dim CheckBarItem_ColorPallet As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
+        Dim CheckBarItem_ColorPallet As New DevExpress.XtraBars.BarEditItem() With {.EditValue = False, .EditWidth = 110}
         CheckBarItem_ColorPallet.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         CheckBarItem_ColorPallet.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         CheckBarItem_ColorPallet.Edit.Appearance.BackColor = Color.Transparent
-        ' The grid option is set from the item's EditValue as read inside the editor's change
-        ' event. False turns fixed groups on, and any other value turns them off.
-        AddHandler CheckBarItem_ColorPallet.Edit.EditValueChanged, Sub()
-                                                                       If CheckBarItem_ColorPallet.EditValue = False Then
+        ' Starts unticked, as the grid starts with fixed groups off. The editor's new value True
+        ' turns them on.
+        AddHandler CheckBarItem_ColorPallet.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                       If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                        Else
                                                                            GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

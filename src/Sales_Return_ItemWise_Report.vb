@@ -131,10 +131,10 @@ Public Class Sales_Return_ItemWise_Report
         Dim grpview As New RibbonPageGroup("View")
         grpview.ShowCaptionButton = False
         grpview.AllowTextClipping = False
-        ' The box starts checked. Checked turns fixed groups off and unchecked turns them on, as
-        ' the handler below does.
+        ' The box starts unchecked, as the grid starts with fixed groups off. Checked turns them
+        ' on, as the handler below reads the editor's new value.
         Dim chkourpr As New BarEditItem With {
-            .EditValue = True,
+            .EditValue = False,
             .EditWidth = 110
         }
         chkourpr.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -144,10 +144,8 @@ Public Class Sales_Return_ItemWise_Report
             .AllowFocused = False
         }
         chkourpr.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler chkourpr.Edit.EditValueChanged, DirectCast(Sub()
-                                                                  ' EditValue is an Object, so this comparison is
-                                                                  ' late-bound.
-                                                                  If chkourpr.EditValue = False Then
+        AddHandler chkourpr.Edit.EditValueChanged, DirectCast(Sub(sender As Object, e As EventArgs)
+                                                                  If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                       GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                   Else
 

@@ -72,6 +72,7 @@ Public Class SpecificItemPurchaseMatrixcs
         btnExportExcel1.AddItems(New DevExpress.XtraBars.BarButtonItem() {btnPrintShow2})
 
         marsPopupMenu.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnQuickPrint1})
+        btnReport.DropDownControl = marsPopupMenu
         BtnPrint.AddItems(New DevExpress.XtraBars.BarButtonItem() {btnPrintShow})
 
         Dim GroupAction As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -115,12 +116,12 @@ Public Class SpecificItemPurchaseMatrixcs
 
         ' EditValueChanged fires only on a change. Until the first toggle, the grid keeps its own
         ' setting whatever the checkbox shows.
-        Dim FixedGroupTop As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110}
+        Dim FixedGroupTop As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110}
         FixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         FixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Fixed Group Top", .AllowFocused = False}
         FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler FixedGroupTop.Edit.EditValueChanged, Sub()
-                                                            If FixedGroupTop.EditValue = False Then
+        AddHandler FixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                 Me.GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
                                                             Else
                                                                 Me.GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False
@@ -294,14 +295,19 @@ Public Class SpecificItemPurchaseMatrixcs
             ' Invoke runs the whole body back on the UI thread, because it fills bound data and
             ' builds ribbon items. Task.Run only defers it until after Load returns.
             Task.Run(Sub() Invoke(Sub()
-                                      ' The lookup list is filled first, so cmdItem has items when
-                                      ' the ribbon appears. At this point no item is selected yet.
-                                      ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
-                                      ' The first array is caption then name for the ribbon
-                                      ' category. The second is caption then name for its page.
-                                      CreateOwnPage({"PurchaseItemMatrixReport", "ctrPurchaseMatrixReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Matrix Report", "pagesforPurchaseMatrixReport"})
-                                      refresh()
-                                      StopAnimation()
+                                      Try
+                                          ' The lookup list is filled first, so cmdItem has items when
+                                          ' the ribbon appears. At this point no item is selected yet.
+                                          ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
+                                          ' The first array is caption then name for the ribbon
+                                          ' category. The second is caption then name for its page.
+                                          CreateOwnPage({"PurchaseItemMatrixReport", "ctrPurchaseMatrixReport"}, Color.FromArgb(146, 200, 152), {"Purchase Item Matrix Report", "pagesforPurchaseMatrixReport"})
+                                          refresh()
+                                      Catch ex As Exception
+                                          File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE ITEM MATRIX REPORT LOAD" & Environment.NewLine & ex.ToString)
+                                      Finally
+                                          StopAnimation()
+                                      End Try
                                   End Sub))
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "PURCHASE ITEM MATRIX REPORT LOAD" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

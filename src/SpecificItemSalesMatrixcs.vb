@@ -17,12 +17,11 @@ Public Class SpecificItemSalesMatrixcs
         Dim page As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim subPage = New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         For Each cpage As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If cpage.Name Is page.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(page)
-                Startup.RibbonControl1.Pages.Remove(subPage)
+            If cpage.Name = page.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(cpage)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = subPage
         page.Pages.Add(subPage)
         Dim QuickPrint As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         ' Each bar item takes a fresh Id from the shared manager, so its items do not collide with
@@ -57,6 +56,7 @@ Public Class SpecificItemSalesMatrixcs
         exporttoPDF1.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
         SubExportTo1.AddItems({exporttoPDF1})
         popupreportDesigner.ItemLinks.AddRange(New BarItem() {QuickPrint1})
+        reportDesignerButton.DropDownControl = popupreportDesigner
         '' ADD TO SUB EXPORTTO
         SubExportTo.AddItems({exporttoPDF})
         Dim sub1 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
@@ -92,7 +92,7 @@ Public Class SpecificItemSalesMatrixcs
 
         ''''''''''''''view panel'''''''''''''
 
-        Dim barOptionsFixedGroupTop As New BarEditItem() With {.EditValue = True, .EditWidth = 110}
+        Dim barOptionsFixedGroupTop As New BarEditItem() With {.EditValue = False, .EditWidth = 110}
         barOptionsFixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId
 
         barOptionsFixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With { _
@@ -101,11 +101,10 @@ Public Class SpecificItemSalesMatrixcs
         barOptionsFixedGroupTop.Edit.AllowFocused = False
 
         barOptionsFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler barOptionsFixedGroupTop.Edit.EditValueChanged, Sub()
-                                                                     ' The box is read inverted: unchecked turns fixed
-                                                                     ' groups on. Its starting value of True therefore
-                                                                     ' leaves them off.
-                                                                     If barOptionsFixedGroupTop.EditValue = False Then
+        AddHandler barOptionsFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                     ' Checked turns fixed groups on. Its starting value
+                                                                     ' of False matches the grid, where they are off.
+                                                                     If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                          GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                                                                      Else
                                                                          GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
@@ -160,6 +159,7 @@ Public Class SpecificItemSalesMatrixcs
         subPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {sub1, Grp3, Grp4, Grp5, Grp6})
         ' The category is added last, after the page and all of its groups are built.
         Startup.RibbonControl1.PageCategories.Add(page)
+        Startup.RibbonControl1.SelectedPage = subPage
 
     End Sub
     ''' <summary>
@@ -279,15 +279,20 @@ Public Class SpecificItemSalesMatrixcs
             ' touches controls and the ribbon.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    ' The lookup list is loaded for the current company before the
-                                    ' page and query run. With ClearBeforeFill set, a reload
-                                    ' replaces the rows rather than appending them.
-                                    Me.ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
-                                    CreateOwnPage({"SaleItemMatrixReport", "ctrSalesMatrixReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Matrix Report", "pagesforSalesMatrixReport"})
-                                    ' On first load no item is chosen yet, so this first query
-                                    ' runs with cmdItem's empty value.
-                                    refresh()
-                                    StopAnimation()
+                                    Try
+                                        ' The lookup list is loaded for the current company before the
+                                        ' page and query run. With ClearBeforeFill set, a reload
+                                        ' replaces the rows rather than appending them.
+                                        Me.ItemTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Item, _CompanyCode)
+                                        CreateOwnPage({"SaleItemMatrixReport", "ctrSalesMatrixReport"}, Color.FromArgb(146, 200, 152), {"Sale Item Matrix Report", "pagesforSalesMatrixReport"})
+                                        ' On first load no item is chosen yet, so this first query
+                                        ' runs with cmdItem's empty value.
+                                        refresh()
+                                    Catch ex As Exception
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Item Matrix Report LOAD" & Environment.NewLine & ex.ToString)
+                                    Finally
+                                        StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception

@@ -150,8 +150,8 @@ Public Class StaffMaster_Report
         beiFixedGroupTop.Edit = ctrlFixedGroupTop
         beiFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
 
-        AddHandler beiFixedGroupTop.Edit.EditValueChanged, Sub()
-                                                                If beiFixedGroupTop.EditValue = False Then
+        AddHandler beiFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False

@@ -35,12 +35,11 @@ Public Class frmBank
         Dim customCategory As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim customPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
         For Each i As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If i.Name Is customCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(customCategory)
-                Startup.RibbonControl1.Pages.Remove(customPage)
+            If i.Name = customCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(i)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = customPage
 
         customCategory.Pages.Add(customPage)
 
@@ -194,14 +193,12 @@ Public Class frmBank
         BarCheckItemFixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
 
         BarCheckItemFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler BarCheckItemFixedGroupTop.Edit.EditValueChanged, Sub()
+        AddHandler BarCheckItemFixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
 
-                                                                        ' Unchecked (False) turns fixed groups on and
-                                                                        ' checked turns them off. The test reads the bar
-                                                                        ' item's EditValue, not the editor's new value, and
-                                                                        ' the scrolling toggle below follows the same inverted
-                                                                        ' pattern.
-                                                                        If BarCheckItemFixedGroupTop.EditValue = False Then
+                                                                        ' Checked turns fixed groups on; the test reads the
+                                                                        ' editor's new value. It starts checked, as
+                                                                        ' GridMajorProperty turns them on in Load.
+                                                                        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                             GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                         Else
                                                                             GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -308,6 +305,7 @@ Public Class frmBank
         customPage.Groups.AddRange({NewItemsPageGroup, DeleteItemsPageGroup, ActionPageGroup, refreshItemsPageGroup, GridViewOptionsPageGroup, AdditionalGridActionsGroup, nameViewSettingsPageGroup})
         ' Add the category to the RibbonControl.
         Startup.RibbonControl1.PageCategories.Add(customCategory)
+        Startup.RibbonControl1.SelectedPage = customPage
     End Sub
 
 

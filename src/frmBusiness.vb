@@ -72,14 +72,11 @@ Public Class frmBusiness
                               Dim category As New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                               Dim page As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
                               For Each cat As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                                  If cat.Name Is category.Name Then
-                                      Startup.RibbonControl1.PageCategories.Remove(category)
-                                      Startup.RibbonControl1.Pages.Remove(page)
+                                  If cat.Name = category.Name Then
+                                      Startup.RibbonControl1.PageCategories.Remove(cat)
+                                      Exit For
                                   End If
                               Next
-                              Me.Invoke(Sub()
-                                            Startup.RibbonControl1.SelectedPage = page
-                                        End Sub)
                               category.Pages.Add(page)
 
                               Dim btnx As New DevExpress.XtraBars.BarButtonItem
@@ -227,11 +224,11 @@ Public Class frmBusiness
                                   .Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
                                   With .Edit
                                       .Appearance.BackColor = Color.Transparent
-                                      AddHandler .EditValueChanged, Sub()
-                                                                        ' The test reads the item's stored value: False
-                                                                        ' turns fixed groups on and True turns them off.
-                                                                        ' This mapping must stay matched to the check box.
-                                                                        If BarEditItem4.EditValue = False Then
+                                      AddHandler .EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                        ' The test reads the editor's new value: True turns
+                                                                        ' fixed groups on, as GridMajorProperty does in Load
+                                                                        ' while the box starts ticked.
+                                                                        If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                             GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                         Else
                                                                             GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -362,6 +359,7 @@ Public Class frmBusiness
                                             ' The category is added last, only after all of its
                                             ' groups are filled.
                                             Startup.RibbonControl1.PageCategories.Add(category)
+                                            Startup.RibbonControl1.SelectedPage = page
                                         End Sub)
 
                           End Sub))

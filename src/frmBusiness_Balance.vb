@@ -27,12 +27,11 @@ Public Class frmBusiness_Balance
         Dim aPage As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         aPage.Name = PageCaptionAndName(1)
         For Each CSC As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If CSC.Name Is aCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(aCategory)
-                Startup.RibbonControl1.Pages.Remove(aPage)
+            If CSC.Name = aCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(CSC)
+                Exit For
             End If
         Next
-        Startup.RibbonControl1.SelectedPage = aPage
         aCategory.Pages.Add(aPage)
         '''''''''''''''''''''''''''''Page Creation Finish Here''''''''''''''''''''''''''
         '''''''''''Action Group1 Create
@@ -120,11 +119,11 @@ Public Class frmBusiness_Balance
         repoCheck1.Id = Startup.RibbonControl1.Manager.GetNewItemId
         repoCheck1.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
         repoCheck1.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler repoCheck1.Edit.EditValueChanged, Sub()
-                                                         ' The option is set to the opposite of the bar
-                                                         ' item's EditValue read here. Keep this mapping in
-                                                         ' step with the initial EditValue of True.
-                                                         If repoCheck1.EditValue = False Then
+        AddHandler repoCheck1.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                         ' The editor's new value True turns the option on.
+                                                         ' It starts True, as GridMajorProperty turns it on
+                                                         ' in Load.
+                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                              GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.[True]
                                                          Else
                                                              GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.[False]
@@ -195,6 +194,7 @@ Public Class frmBusiness_Balance
         aPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {page0group1_1, page0group1_2, page0group1_3, page0group1_4, page0group2, page0group1_5, page0group3})
         ' The category is added last, after all groups are attached to its page.
         Startup.RibbonControl1.PageCategories.Add(aCategory)
+        Startup.RibbonControl1.SelectedPage = aPage
     End Sub
     Public Function Reporting(ByVal Mode As Reporting) As Object
         Dim report As DevExpress.XtraReports.UI.XtraReport

@@ -213,15 +213,12 @@ Public Class frmExpanses
                 .Name = PageCaptionAndName(1)
            }
                      For Each x As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If x.Name Is MemoryCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(MemoryCategory)
-                             Startup.RibbonControl1.Pages.Remove(MemoryPage)
+                         If x.Name = MemoryCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(x)
+                             Exit For
                          End If
                      Next
 
-                     Invoke(Sub()
-                                Startup.RibbonControl1.SelectedPage = MemoryPage
-                            End Sub)
                      MemoryCategory.Pages.Add(MemoryPage)
 
                      'page groups
@@ -420,8 +417,8 @@ Public Class frmExpanses
                      Dim setfixedgrouptopvlaue = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
                      FixedGroupTop.Edit = setfixedgrouptopvlaue
                      FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-                     AddHandler FixedGroupTop.Edit.EditValueChanged, Sub()
-                                                                         If FixedGroupTop.EditValue = False Then
+                     AddHandler FixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                         If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                              GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
                                                                          Else
                                                                              GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
@@ -512,6 +509,7 @@ Public Class frmExpanses
                      ' shows up complete.
                      Invoke(Sub()
                                 Startup.RibbonControl1.PageCategories.Add(MemoryCategory)
+                                Startup.RibbonControl1.SelectedPage = MemoryPage
                             End Sub)
                  End Sub))
     End Sub

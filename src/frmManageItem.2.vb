@@ -150,7 +150,7 @@ Partial Public Class frmManageItem
         Dim opt As New PopupOptions(Nothing) With {.db = Me}
         Dim fgt As New DevExpress.XtraBars.BarEditItem
         fgt.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        fgt.EditValue = True
+        fgt.EditValue = False
         fgt.EditWidth = 110
         Dim repalfgt As New RepositoryItemCheckEdit()
         repalfgt.GlyphAlignment = HorzAlignment.Default

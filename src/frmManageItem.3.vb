@@ -180,10 +180,10 @@ Partial Public Class frmManageItem
             End If
         End Sub
 
-        Friend Sub WeightByDefault_EditValueChanged()
-            ' The mapping is inverted. An unchecked editor turns the grid option on, and a checked
-            ' one turns it off. DDetailsByPixel_EditValueChanged follows the same rule.
-            If WeightByDefault.EditValue = False Then
+        Friend Sub WeightByDefault_EditValueChanged(sender As Object, e As EventArgs)
+            ' Reads the editor's new value: ticked turns fixed groups on. It starts unticked, as Load
+            ' turns them off. DDetailsByPixel_EditValueChanged still reads its item's value inverted.
+            If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                 db.GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.True
             Else
                 db.GridView1.OptionsBehavior.AllowFixedGroups = DefaultBoolean.False

@@ -110,11 +110,6 @@ Public Class frm_Purchase_Invoice
                          End If
                      Next
 
-                     ' Invoke blocks this worker until the UI thread has run the delegate.
-                     Invoke(Sub()
-                                Startup.RibbonControl1.SelectedPage = rbpg
-                            End Sub)
-
                      RibbonPageCategory.Pages.Add(rbpg)
 
                      Dim itemnew As New DevExpress.XtraBars.BarButtonItem
@@ -297,15 +292,15 @@ Public Class frm_Purchase_Invoice
                      grppnladditionl.ItemLinks.AddRange({barbuttonclearGroup, barbuttonClearSort, barbuttonClearFilter})
 
                      Dim barEditRestrictDocking As DevExpress.XtraBars.BarEditItem
-                     ' The initial EditValue sets only the check box. The matching grid option
-                     ' keeps its designer value until the user first toggles the box.
+                     ' Starts checked, as GridMajorProperty turns the grid's fixed groups on in
+                     ' Load; the handler reads the editor's new value, checked = on.
                      barEditRestrictDocking = New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110}
                      barEditRestrictDocking.Id = Startup.RibbonControl1.Manager.GetNewItemId
                      barEditRestrictDocking.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.[Default], .Caption = "Fixed Group Top", .AllowFocused = False}
                      barEditRestrictDocking.Edit.Appearance.BackColor = Color.Transparent
                      AddHandler barEditRestrictDocking.Edit.EditValueChanged,
                        Sub(ByVal sender As Object, ByVal e As EventArgs)
-                           If barEditRestrictDocking.EditValue = False Then
+                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[True]
                            Else
                                GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.[False]
@@ -355,6 +350,7 @@ Public Class frm_Purchase_Invoice
                      ' in the ribbon already complete.
                      Invoke(Sub()
                                 Startup.RibbonControl1.PageCategories.Add(RibbonPageCategory)
+                                Startup.RibbonControl1.SelectedPage = rbpg
                             End Sub)
 
                  End Sub))

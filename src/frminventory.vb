@@ -36,10 +36,9 @@ Public Class frminventory
 
             ' Category names are compared to find a category left by an earlier load of this
             ' screen.
-            If v.Name Is OwnPageCategory.Name Then Startup.RibbonControl1.PageCategories.Remove(OwnPageCategory) : Startup.RibbonControl1.Pages.Remove(OwnPage)
+            If v.Name = OwnPageCategory.Name Then Startup.RibbonControl1.PageCategories.Remove(v) : Exit For
         Next
 
-        Startup.RibbonControl1.SelectedPage = OwnPage
         OwnPageCategory.Pages.Add(OwnPage)
 
 
@@ -244,6 +243,7 @@ Public Class frminventory
 
         ' The category is added to the ribbon only after its page and groups are populated.
         Startup.RibbonControl1.PageCategories.Add(OwnPageCategory)
+        Startup.RibbonControl1.SelectedPage = OwnPage
     End Sub
 
     Private Sub frminventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load

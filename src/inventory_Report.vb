@@ -125,16 +125,15 @@ Public Class inventory_Report
             additionalTgp.AllowTextClipping = False
             additionalTgp.ItemLinks.AddRange(New BarItem() {ClearGroup, ClearSort, ClearFilter})
 
-            ' The check starts ticked, but nothing applies that to the grid until it is toggled.
-            ' Until then the grid keeps its own AllowFixedGroups value.
-            Dim FixedGroupTop As New DevExpress.XtraBars.BarEditItem With {.EditValue = True, .EditWidth = 110}
+            ' The check starts unticked, as the grid starts with fixed groups off.
+            Dim FixedGroupTop As New DevExpress.XtraBars.BarEditItem With {.EditValue = False, .EditWidth = 110}
             FixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId()
             FixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
             FixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
-            AddHandler FixedGroupTop.Edit.EditValueChanged, Sub()
-                                                                ' EditValue is an Object, and comparing it to False
-                                                                ' relies on late binding with Option Strict Off.
-                                                                If FixedGroupTop.EditValue = False Then
+            AddHandler FixedGroupTop.Edit.EditValueChanged, Sub(sender As Object, e As EventArgs)
+                                                                ' Reads the editor's new value; the bar item still
+                                                                ' holds the old one here.
+                                                                If Not CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.False
                                                                 Else
                                                                     GridView1.OptionsBehavior.AllowFixedGroups = DevExpress.Utils.DefaultBoolean.True
