@@ -279,4 +279,17 @@ Public Class ReportsTests
         printed.FilterString = "Business=" & F.Customer
         Assert.Contains("Party Ledger", Csv(printed))
     End Sub
+
+    <Fact>
+    Public Sub ReportOpenedTwiceKeepsOneRibbonCategory()
+        For n = 1 To 2
+            Dim f As New Form
+            f.Controls.Add(New Sales_DateWise_Reprot With {.Dock = DockStyle.Fill})
+            f.Show()
+            SalesTests.Pump(800)
+            f.Dispose()
+        Next
+        Dim ribbon = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1
+        Assert.Equal(1, ribbon.PageCategories.Where(Function(c) c.Name = "ctrSalesDateReport").Count())
+    End Sub
 End Class
