@@ -292,4 +292,12 @@ Public Class ReportsTests
         Dim ribbon = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1
         Assert.Equal(1, ribbon.PageCategories.Where(Function(c) c.Name = "ctrSalesDateReport").Count())
     End Sub
+
+    <Fact>
+    Public Sub CancelledReportExportTakesDownTheWait()
+        Dim screen As New Sales_Return_ItemWise_Report
+        Search(screen)
+        SalesTests.Answering(DialogResult.Cancel, Sub() screen.Reporting(Global.JalteNix.Reporting.PDF))
+        Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
+    End Sub
 End Class
