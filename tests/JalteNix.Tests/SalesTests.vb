@@ -722,4 +722,29 @@ Public Class SalesTests
             Assert.Equal(180.0, CDbl(line.Taxable_Values), 2)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub InvoiceListShowsOnlyTheFocusedInvoicesItems()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        ' A line of a later invoice whose id starts with this one's digits, e.g. 120 after 12;
+        ' removed again so that invoice, once made, has only its own lines.
+        Dim other As New Sale_Invoice_Item_List With {.Invoice_Code = inv.id * 10, .Item = CStr(s.Item), .Quantity = 1, .Company_Code = s.Company}
+        Using db As New DataClasses1DataContext
+            db.Sale_Invoice_Item_Lists.InsertOnSubmit(other)
+            db.SubmitChanges()
+        End Using
+        Try
+            Dim w = Host(New Sale_InvoiceWindow)
+            Focus(w.GridView1, inv.id)
+            Pump(300)
+            Assert.Equal(1, w.GridView2.RowCount)
+            w.FindForm().Dispose()
+        Finally
+            Using db As New DataClasses1DataContext
+                db.Sale_Invoice_Item_Lists.DeleteAllOnSubmit(db.Sale_Invoice_Item_Lists.Where(Function(l) l.id = other.id))
+                db.SubmitChanges()
+            End Using
+        End Try
+    End Sub
 End Class
