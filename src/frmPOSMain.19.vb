@@ -153,9 +153,9 @@ Partial Public Class frmPOSMain
                     ' 1.18 = 95.7627.
                     bb = Convert.ToDouble((price - GetRowValue(Me.TileView6, Discount6))) / (1 + ((Convert.ToDouble(GetRowValue(TileView6, IGST6))) / 100))
 
-                    ' The discount times the quantity is added back to that base and rounded to
-                    ' two places. With quantity 2 the example becomes 5 * 2 + 95.7627 = 105.76.
-                    aa = Math.Round(Convert.ToDouble(((GetRowValue(Me.TileView6, Discount6)) * (Convert.ToDouble(GetRowValue(GridView5, colQuantity)))) + bb), 2)
+                    ' The discount is added back once to that base and rounded to two places,
+                    ' whatever the quantity: 5 + 95.7627 = 100.76.
+                    aa = Math.Round(Convert.ToDouble(GetRowValue(Me.TileView6, Discount6)) + bb, 2)
 
 
                     SetRowValue(GridView5, GridColumn2, aa.ToString)
