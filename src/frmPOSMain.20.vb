@@ -416,10 +416,10 @@ Partial Public Class frmPOSMain
                     ' IGST percentage, whichever of IGST or CGST/SGST is filled in below. Example:
                     ' price 118, discount 0, IGST 18 gives 118 / 1.18 = 100.
                     sprice3 = Convert.ToDouble(sprice - GetRowValue(TileView1, colDiscount)) / (1 + (Convert.ToDouble(GetRowValue(TileView1, colIGST1)) / 100))
-                    ' The discount is added back once per unit of the row's current quantity after
-                    ' tax is removed. Example: price 118, discount 10, IGST 18, quantity 2 gives
-                    ' 108 / 1.18 = 91.525 plus 20, rounded to 111.53.
-                    adkk = Math.Round(Convert.ToDouble((GetRowValue(TileView1, colDiscount) * Convert.ToDouble(GetRowValue(GridView5, colQuantity))) + sprice3), 2)
+                    ' The per-unit discount is added back once after tax is removed, whatever the
+                    ' quantity. Example: price 118, discount 10, IGST 18 gives
+                    ' 108 / 1.18 = 91.525 plus 10, rounded to 101.53.
+                    adkk = Math.Round(Convert.ToDouble(GetRowValue(TileView1, colDiscount)) + sprice3, 2)
                     SetRowValue(GridView5, GridColumn2, adkk.ToString())
                     SetRowValue(GridView5, stablerate, adkk.ToString())
                 Else
