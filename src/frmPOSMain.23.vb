@@ -342,12 +342,12 @@ Partial Public Class frmPOSMain
                     Dim z As Double = 0
                     Dim aq As Double = 0
                     ' Backs tax out of a tax-inclusive rate. TileViewColumn89 is taken off before
-                    ' dividing by 1 plus the TileViewColumn78 percentage, then added back once per
-                    ' unit of quantity. For example, rate 118, column89 0, column78 18 gives 100.
-                    ' Rate 118, column89 10, column78 18, quantity 2 gives 108 / 1.18 = 91.525…,
-                    ' plus 20, rounded to 111.53.
+                    ' dividing by 1 plus the TileViewColumn78 percentage, then added back once,
+                    ' whatever the quantity. For example, rate 118, column89 0, column78 18 gives
+                    ' 100. Rate 118, column89 10, column78 18 gives 108 / 1.18 = 91.525…, plus 10,
+                    ' rounded to 101.53.
                     aq = Convert.ToDouble(rate - GetRowValue(TileView5, TileViewColumn89)) / (1 + (Convert.ToDouble(GetRowValue(TileView5, TileViewColumn78)) / 100))
-                    z = Math.Round(Convert.ToDouble((GetRowValue(TileView5, TileViewColumn89) * Convert.ToDouble(GetRowValue(GridView5, colQuantity))) + aq), 2)
+                    z = Math.Round(Convert.ToDouble(GetRowValue(TileView5, TileViewColumn89)) + aq, 2)
                     SetRowValue(GridView5, GridColumn2, z.ToString)
                     SetRowValue(GridView5, stablerate, z.ToString)
                 Else
