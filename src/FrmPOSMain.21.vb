@@ -451,13 +451,12 @@ Partial Public Class frmPOSMain
                     Dim sellingpricewithoutgst As Double = 0
                     Dim gstamt As Double = 0
 
-                    ' With tax-inclusive prices, the tax is taken out of the margin over the
-                    ' purchase price, not out of the whole price. For example, price 118, purchase
-                    ' 100 and rate 18 give gstamt = 18 / 1.18 = 15.254. With quantity 1 the rate
-                    ' becomes round(100 * 1 + 15.254, 2) = 115.25. Quantity 2 gives 215.25,
-                    ' because only the purchase part scales with quantity.
+                    ' With tax-inclusive prices, the discount (TileViewColumn53) is taken off the
+                    ' price before the tax is divided out, then added back once, whatever the
+                    ' quantity. For example, price 118, discount 10 and rate 18 give
+                    ' gstamt = 108 / 1.18 = 91.525 and the rate round(10 + 91.525, 2) = 101.53.
                     gstamt = Convert.ToDouble(priceforclick - GetRowValue(Me.TileView4, Me.TileViewColumn53)) / (1 + Convert.ToDouble(GetRowValue(Me.TileView4, Me.TileViewColumn42)) / 100)
-                    sellingpricewithoutgst = Math.Round(Convert.ToDouble(GetRowValue(Me.TileView4, Me.TileViewColumn53) * Convert.ToDouble(GetRowValue(Me.GridView5, colQuantity)) + gstamt), 2)
+                    sellingpricewithoutgst = Math.Round(Convert.ToDouble(GetRowValue(Me.TileView4, Me.TileViewColumn53)) + gstamt, 2)
                     SetRowValue(GridView5, GridColumn2, sellingpricewithoutgst.ToString)
                     SetRowValue(GridView5, stablerate, sellingpricewithoutgst.ToString)
 

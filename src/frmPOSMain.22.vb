@@ -387,13 +387,11 @@ Partial Public Class frmPOSMain
                     Dim uprs, inm As Double
                     ' For tax-inclusive tiles, the amount in TileViewColumn17 is taken off the
                     ' price before the GST rate in TileViewColumn6 is divided out. That amount is
-                    ' then added back once per unit of quantity. Example: price 118,
-                    ' TileViewColumn17 10, rate 18, quantity 2 gives (118 - 10) / 1.18 = 91.525,
-                    ' plus 20, which rounds to 111.53.
+                    ' then added back once, whatever the quantity. Example: price 118,
+                    ' TileViewColumn17 10, rate 18 gives (118 - 10) / 1.18 = 91.525,
+                    ' plus 10, which rounds to 101.53.
                     inm = Convert.ToDouble(ppt - GetRowValue(TileView3, TileViewColumn17)) / (1 + (Convert.ToDouble(GetRowValue(TileView3, TileViewColumn6)) / 100))
-                    ' This reads colQuantity from the new row, so the quantity must already be set
-                    ' above. Otherwise the per-unit amount is multiplied by an empty value.
-                    uprs = Math.Round(Convert.ToDouble((GetRowValue(TileView3, TileViewColumn17) * Convert.ToDouble(GetRowValue(GridView5, colQuantity))) + inm), 2)
+                    uprs = Math.Round(Convert.ToDouble(GetRowValue(TileView3, TileViewColumn17)) + inm, 2)
                     SetRowValue(GridView5, GridColumn2, uprs.ToString())
                     SetRowValue(GridView5, stablerate, uprs.ToString())
                 Else
