@@ -674,4 +674,52 @@ Public Class PosTests
         Assert.Equal(Drawing.Color.Green, p.LabelControl10.ForeColor)
         Assert.Equal(Drawing.ContentAlignment.TopRight, p.LabelControl10.TextAlign)
     End Sub
+
+    ''' <summary>A bill paid part in cash and part by card: each payment is credited on the balance the one before it left.</summary>
+    <Fact>
+    Public Sub EveryPaymentOfASplitBillIsCreditedOnTheBalanceBeforeIt()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.ChkPayOption.Checked = True
+        Scan(p, "T" & c.Code)
+        p.SimpleButton2.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "30" : p.btn_ok.PerformClick()
+        p.btn_CreditCard.PerformClick() : p.txtAmount.Text = "22.5" : p.btn_ok.PerformClick()
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton15.PerformClick())
+        p.FindForm().Hide()
+        Using db As New DataClasses1DataContext
+            Dim rows = db.Business_Balance_Ledgers.Where(Function(l) l.Identy = c.Customer And l.Credit > 0 And l.Type = "Sale Item").OrderBy(Function(l) l.id).ToList()
+            Assert.Equal({477.5, 500.0}, rows.Select(Function(l) CDbl(l.Closing_Balance)).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>A second customer from the same state: the bill carries that customer's GST number.</summary>
+    <Fact>
+    Public Sub ASecondCustomerFromTheSameStateGivesTheBillHisGstNumber()
+        Dim c As New Counter()
+        Dim other As Integer
+        Using db As New DataClasses1DataContext
+            Dim b As New linqBusiness With {.Business_Name = "Trader " & c.Code, .User_Name = "Trader " & c.Code, .Company_Code = c.Company, .Role = "Business", .State = "Gujarat", .GST_Tin = "24AAAAA0000A1Z5"}
+            db.linqBusinesses.InsertOnSubmit(b)
+            db.SubmitChanges()
+            other = b.id
+        End Using
+        Dim p = Open(c)
+        p.LookUpEdit1.EditValue = other
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Assert.Equal("24AAAAA0000A1Z5", LastSale(c).GST_Tin)
+    End Sub
+
+    <Fact>
+    Public Sub ChosenItemLayoutIsTheOneShown()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.CmbLayout.SelectedIndex = 2
+        Dim third = p.GridControl7.Visible, first = p.GridControl1.Visible
+        p.FindForm().Hide()
+        Assert.True(third)
+        Assert.False(first)
+    End Sub
 End Class
