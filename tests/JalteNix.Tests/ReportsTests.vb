@@ -300,4 +300,39 @@ Public Class ReportsTests
         SalesTests.Answering(DialogResult.Cancel, Sub() screen.Reporting(Global.JalteNix.Reporting.PDF))
         Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
     End Sub
+
+    <Fact>
+    Public Sub Gstr1SummaryTakesAB2bInvoicesTaxOnceWhateverItsLineCount()
+        Using db As New DataClasses1DataContext()
+            db.ExecuteCommand("INSERT INTO Company (CompanyName, CompanyState) VALUES ({0}, 'Gujarat')", "B2B Shop")
+            GlobalModule._CompanyCode = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+            db.ExecuteCommand("INSERT INTO Business ([Business Name], Role, State, [GST Tin], [Company Code]) VALUES ({0}, 'Business', 'Gujarat', '24AAACR5055K1Z5', {1})", "Mehta Traders", GlobalModule._CompanyCode)
+            Dim buyer = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+            db.ExecuteCommand("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], Role, [Month], [Year], [Total Taxable], [Total Tax]) VALUES ('B1', {0}, {1}, {2}, 'Business', 'April', 2026, 300, 15)", New Date(2026, 4, 2), CStr(buyer), GlobalModule._CompanyCode)
+            Dim inv = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+            For Each taxable In {100.0, 200.0}
+                db.ExecuteCommand("INSERT INTO [Sale Invoice Item List] ([Taxable Values], [CGST Amt.], [SGST Amt.], [Invoice Code], [Company Code]) VALUES ({0}, {1}, {1}, {2}, {3})", taxable, taxable * 0.025, inv, GlobalModule._CompanyCode)
+            Next
+        End Using
+        Using summary As New frmGSTR_1_Summary("April", 2026)
+            Assert.Equal(1, summary.GridView1.RowCount)
+            Assert.Equal(15.0, CDbl(summary.GridView1.GetRowCellValue(0, "Sum_Total Tax")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StaffReportOpenedTwiceLeavesOneStaffCategoryOnTheRibbon()
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Assert.NotEqual(IntPtr.Zero, main.Handle)
+        For i = 1 To 2
+            main.BarButtonItem194.PerformClick()
+            Using f As New Form
+                f.Controls.Add(main.PanelControl1.Controls(0))
+                f.Show()
+                SalesTests.Pump()
+            End Using
+        Next
+        Assert.Single(main.RibbonControl1.PageCategories.Where(Function(c) c.Name = "ctrStaff"))
+        Assert.Equal("pagesforStaff", main.RibbonControl1.SelectedPage?.Name)
+    End Sub
 End Class
