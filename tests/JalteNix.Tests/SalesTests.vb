@@ -747,4 +747,14 @@ Public Class SalesTests
             End Using
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceSmsCarriesACompanyNameWithAnAmpersandWhole()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        _CompayName = "Shah & Sons"
+        Dim url = SentSms(New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing))
+        Dim msg = url.Substring(url.IndexOf("?"c) + 1).Split("&"c).First(Function(p) p.StartsWith("msg="))
+        Assert.EndsWith("- Shah & Sons", Uri.UnescapeDataString(msg.Substring(4)).Trim())
+    End Sub
 End Class
