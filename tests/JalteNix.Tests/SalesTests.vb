@@ -757,4 +757,23 @@ Public Class SalesTests
         Dim msg = url.Substring(url.IndexOf("?"c) + 1).Split("&"c).First(Function(p) p.StartsWith("msg="))
         Assert.EndsWith("- Shah & Sons", Uri.UnescapeDataString(msg.Substring(4)).Trim())
     End Sub
+
+    <Fact>
+    Public Sub FlatDiscountOnAWeighedInvoiceLineIsApplied()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 0.5)
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        f.Show() : Pump(200)
+        f.GridView1.FocusedRowHandle = 0
+        f.GridView1.FocusedColumn = f.GridView1.Columns("1/Discount")
+        f.TextEdit15.Text = "2"
+        f.GetType().GetMethod("WindowsUIButtonPanel7_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Using db As New DataClasses1DataContext
+            Dim line = db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id)
+            Assert.Equal(1.0, CDbl(line.Total_Discount), 2)
+        End Using
+    End Sub
 End Class
