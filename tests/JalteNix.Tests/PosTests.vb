@@ -722,4 +722,26 @@ Public Class PosTests
         Assert.True(third)
         Assert.False(first)
     End Sub
+
+    ''' <summary>A bill paid in two cash parts: the second register row carries on from the first.</summary>
+    <Fact>
+    Public Sub TwoCashPartsOfOneBillFollowEachOtherInTheRegister()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.ChkPayOption.Checked = True
+        Scan(p, "T" & c.Code)
+        p.SimpleButton2.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "30" : p.btn_ok.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "22.5" : p.btn_ok.PerformClick()
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton15.PerformClick())
+        p.FindForm().Hide()
+        Dim inv = LastSale(c)
+        Using db As New DataClasses1DataContext
+            Dim rows = db.Tbl_StaffMasters.Where(Function(s) s.Doc_No = inv.Invoice_ID).OrderBy(Function(s) s.ID).ToList()
+            Assert.Equal(2, rows.Count)
+            Assert.Equal(rows(0).Sr_No + 1, rows(1).Sr_No)
+            Assert.Equal(30.0, CDbl(rows(1).Opening_Amount), 2)
+            Assert.Equal(52.5, CDbl(rows(1).Closing_Amount), 2)
+        End Using
+    End Sub
 End Class
