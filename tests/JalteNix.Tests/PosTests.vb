@@ -744,4 +744,19 @@ Public Class PosTests
             Assert.Equal(52.5, CDbl(rows(1).Closing_Amount), 2)
         End Using
     End Sub
+
+    ''' <summary>Two of an item whose price includes GST and carries a discount per piece: the bill is the discounted price twice.</summary>
+    <Fact>
+    Public Sub TaxInclusiveItemWithAUnitDiscountBillsTheDiscountedPricePerPiece()
+        Dim c As New Counter()
+        Using db As New DataClasses1DataContext
+            db.linqItems.InsertOnSubmit(New linqItem With {.Item_Name = "Soap " & c.Code, .SKU_Barcode = "P" & c.Code, .Company_Code = c.Company, .Selling_Price = 118, .Discount = 10, .Sell_Include_Tax = True, .IGST = 18, .CGST = 9, .SGST = 9, .CESS = 0, .Type = "Goods", .Status = True, .Measure = "Pcs", .AskWeight = False})
+            db.SubmitChanges()
+        End Using
+        Dim p = Open(c)
+        Scan(p, "P" & c.Code & "*2")
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Assert.Equal(216.0, CDbl(LastSale(c).Grand_Total), 1)
+    End Sub
 End Class
