@@ -927,4 +927,18 @@ Public Class MastersTests
         Assert.Equal({CStr(CStr(c.id).Length)}, Enumerable.Range(0, list.GridView2.DataRowCount).Select(Function(i) CStr(list.GridView2.GetRowCellValue(i, "Expr"))).ToArray())
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub ContactListOpenedTwiceKeepsOneRibbonCategory()
+        UseCompany()
+        For n = 1 To 2
+            Dim f As New Form
+            f.Controls.Add(New frmBusiness With {.Dock = DockStyle.Fill})
+            f.Show()
+            SalesTests.Pump(800)
+            f.Dispose()
+        Next
+        Dim ribbon = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1
+        Assert.Equal(1, ribbon.PageCategories.Where(Function(c) c.Name = "rcbusiness").Count())
+    End Sub
 End Class
