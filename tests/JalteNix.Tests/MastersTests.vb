@@ -941,4 +941,40 @@ Public Class MastersTests
         Dim ribbon = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1
         Assert.Equal(1, ribbon.PageCategories.Where(Function(c) c.Name = "rcbusiness").Count())
     End Sub
+
+    <Fact>
+    Public Sub CompanySearchShowsOnlyTheAllowedCompanies()
+        UseCompany()
+        Dim allowed = UseCompany()
+        _availablecompany.Clear()
+        _availablecompany.Add(allowed)
+        Using s As New Select_Company
+            s.Show()
+            s.SearchControl3.EditValue = "Masters"
+            Assert.Equal({allowed}, Enumerable.Range(0, s.AdvBandedGridView1.RowCount).Select(Function(i) CInt(s.AdvBandedGridView1.GetRowCellValue(i, s.colid))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddingAnAllowedCompanyLeavesMarkedDeletionsForOk()
+        Dim first = UseCompany()
+        Dim second = UseCompany()
+        Dim clerk = NewLogin("x")
+        Using db As New DataClasses1DataContext
+            db.AllowUserForCompanies.InsertOnSubmit(New AllowUserForCompany With {.UserName = clerk, .Company = first})
+            db.SubmitChanges()
+        End Using
+        Dim companies = Function() Count("SELECT COUNT(*) FROM AllowUserForCompany WHERE UserName = {0} AND Company = {1}", clerk, first) & "," & Count("SELECT COUNT(*) FROM AllowUserForCompany WHERE UserName = {0} AND Company = {1}", clerk, second)
+        Using f As New frmAllowedCompany
+            f.Show()
+            f.LookUpEdit1.EditValue = clerk
+            f.GridView2.FocusedRowHandle = 0
+            f.SimpleButton2.PerformClick()
+            Focus(f.GridView1, "id", second)
+            f.SimpleButton1.PerformClick()
+            Assert.Equal("1,1", companies())
+            f.SimpleButton3.PerformClick()
+        End Using
+        Assert.Equal("0,1", companies())
+    End Sub
 End Class
