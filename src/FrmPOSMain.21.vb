@@ -92,41 +92,39 @@ Partial Public Class frmPOSMain
 
                                             Dim frm As New FrmPriceWiseWeight(GetRowValue(Me.TileView4, Me.TileViewColumn52), GetRowValue(Me.TileView4, Me.TileViewColumn50))
 
-                                            Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                            Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                            Flyout.ShowDialog()
+                                            Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                                Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                                Flyout.ShowDialog()
 
-                                            ' Leaving the weight box empty cancels the tap, and
-                                            ' the line stays as it was.
-                                            If frm.txtKg.Text.ToString = "" Then
-                                                Flyout.Dispose()
-                                                Return
-                                            End If
+                                                ' Leaving the weight box empty cancels the tap, and
+                                                ' the line stays as it was.
+                                                If frm.txtKg.Text.ToString = "" Then
+                                                    Return
+                                                End If
 
-                                            weight = Convert.ToDouble(frm.txtKg.Text)
-                                            Flyout.Dispose()
+                                                weight = Convert.ToDouble(frm.txtKg.Text)
+                                            End Using
                                         Else
                                             Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
 
-                                            Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                            Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                            Flyout.ShowDialog()
+                                            Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                                Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                                Flyout.ShowDialog()
 
-                                            Dim totalQty As Integer
-                                            If frm.ComboBoxEdit1.Text > 0 Then
-                                                totalQty = 1000 * frm.ComboBoxEdit1.Text
-                                            Else
-                                                totalQty = 0
-                                            End If
+                                                Dim totalQty As Integer
+                                                If frm.ComboBoxEdit1.Text > 0 Then
+                                                    totalQty = 1000 * frm.ComboBoxEdit1.Text
+                                                Else
+                                                    totalQty = 0
+                                                End If
 
-                                            totalQty = totalQty + frm.ComboBoxEdit2.Text
+                                                totalQty = totalQty + frm.ComboBoxEdit2.Text
 
-                                            If frm.TextEdit1.Text.ToString = "" Then
-                                                Flyout.Dispose()
-                                                Return
-                                            End If
-                                            weight = Convert.ToDouble(frm.TextEdit1.Text)
-                                            Flyout.Dispose()
+                                                If frm.TextEdit1.Text.ToString = "" Then
+                                                    Return
+                                                End If
+                                                weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                            End Using
                                         End If
 
                                         GridView5.SetRowCellValue(i, colQuantity, weight)
@@ -146,40 +144,38 @@ Partial Public Class frmPOSMain
 
                                         Dim frm As New FrmPriceWiseWeight(GetRowValue(Me.TileView4, Me.TileViewColumn52), GetRowValue(Me.TileView4, Me.TileViewColumn50))
 
-                                        Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                        Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                        Flyout.ShowDialog()
+                                        Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                            Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                            Flyout.ShowDialog()
 
-                                        If frm.txtKg.Text.ToString = "" Then
-                                            Flyout.Dispose()
-                                            Return
-                                        End If
+                                            If frm.txtKg.Text.ToString = "" Then
+                                                Return
+                                            End If
 
-                                        weight = Convert.ToDouble(frm.txtKg.Text)
-                                        Flyout.Dispose()
+                                            weight = Convert.ToDouble(frm.txtKg.Text)
+                                        End Using
                                     Else
 
                                         Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
 
-                                        Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                        Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                        Flyout.ShowDialog()
+                                        Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                            Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                            Flyout.ShowDialog()
 
-                                        Dim totalQty As Integer
-                                        If frm.ComboBoxEdit1.Text > 0 Then
-                                            totalQty = 1000 * frm.ComboBoxEdit1.Text
-                                        Else
-                                            totalQty = 0
-                                        End If
+                                            Dim totalQty As Integer
+                                            If frm.ComboBoxEdit1.Text > 0 Then
+                                                totalQty = 1000 * frm.ComboBoxEdit1.Text
+                                            Else
+                                                totalQty = 0
+                                            End If
 
-                                        totalQty = totalQty + frm.ComboBoxEdit2.Text
+                                            totalQty = totalQty + frm.ComboBoxEdit2.Text
 
-                                        If frm.TextEdit1.Text.ToString = "" Then
-                                            Flyout.Dispose()
-                                            Return
-                                        End If
-                                        weight = Convert.ToDouble(frm.TextEdit1.Text)
-                                        Flyout.Dispose()
+                                            If frm.TextEdit1.Text.ToString = "" Then
+                                                Return
+                                            End If
+                                            weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                        End Using
                                     End If
 
                                     GridView5.SetRowCellValue(i, colQuantity, weight)
@@ -272,22 +268,62 @@ Partial Public Class frmPOSMain
 
                                     Dim frm As New FrmPriceWiseWeight(GetRowValue(Me.TileView4, Me.TileViewColumn52), GetRowValue(Me.TileView4, Me.TileViewColumn50))
 
-                                    Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                    Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                    Flyout.ShowDialog()
+                                    Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                        Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                        Flyout.ShowDialog()
 
-                                    If frm.txtKg.Text.ToString = "" Then
-                                        Flyout.Dispose()
-                                        Return
-                                    End If
+                                        If frm.txtKg.Text.ToString = "" Then
+                                            Return
+                                        End If
 
-                                    weight = Convert.ToDouble(frm.txtKg.Text)
-                                    Flyout.Dispose()
+                                        weight = Convert.ToDouble(frm.txtKg.Text)
+                                    End Using
                                 Else
 
                                     Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
 
-                                    Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                    Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                        Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                        Flyout.ShowDialog()
+
+                                        Dim totalQty As Integer
+                                        If frm.ComboBoxEdit1.Text > 0 Then
+                                            totalQty = 1000 * frm.ComboBoxEdit1.Text
+                                        Else
+                                            totalQty = 0
+                                        End If
+
+                                        totalQty = totalQty + frm.ComboBoxEdit2.Text
+
+                                        If frm.TextEdit1.Text.ToString = "" Then
+                                            Return
+                                        End If
+
+                                        weight = Convert.ToDouble(frm.TextEdit1.Text)
+                                    End Using
+
+                                End If
+                            End If
+                        Else
+                            If Convert.ToString(GetRowValue(Me.TileView4, Me.TileViewColumn52)).ToUpper = "KG" Or Convert.ToString(GetRowValue(Me.TileView4, Me.TileViewColumn52)).ToUpper = "GRAM" Then
+
+
+                                Dim frm As New FrmPriceWiseWeight(GetRowValue(Me.TileView4, Me.TileViewColumn52), GetRowValue(Me.TileView4, Me.TileViewColumn50))
+
+                                Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                                    Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                                    Flyout.ShowDialog()
+
+                                    If frm.txtKg.Text.ToString = "" Then
+                                        Return
+                                    End If
+
+                                    weight = Convert.ToDouble(frm.txtKg.Text)
+                                End Using
+                            Else
+                                Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
+
+                                Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                                     Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                                     Flyout.ShowDialog()
 
@@ -301,54 +337,10 @@ Partial Public Class frmPOSMain
                                     totalQty = totalQty + frm.ComboBoxEdit2.Text
 
                                     If frm.TextEdit1.Text.ToString = "" Then
-                                        Flyout.Dispose()
                                         Return
                                     End If
-
                                     weight = Convert.ToDouble(frm.TextEdit1.Text)
-                                    Flyout.Dispose()
-
-                                End If
-                            End If
-                        Else
-                            If Convert.ToString(GetRowValue(Me.TileView4, Me.TileViewColumn52)).ToUpper = "KG" Or Convert.ToString(GetRowValue(Me.TileView4, Me.TileViewColumn52)).ToUpper = "GRAM" Then
-
-
-                                Dim frm As New FrmPriceWiseWeight(GetRowValue(Me.TileView4, Me.TileViewColumn52), GetRowValue(Me.TileView4, Me.TileViewColumn50))
-
-                                Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                Flyout.ShowDialog()
-
-                                If frm.txtKg.Text.ToString = "" Then
-                                    Flyout.Dispose()
-                                    Return
-                                End If
-
-                                weight = Convert.ToDouble(frm.txtKg.Text)
-                                Flyout.Dispose()
-                            Else
-                                Dim frm As New frmCustomWeightAsk(GetRowValue(Me.TileView4, Me.TileViewColumn52))
-
-                                Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                                Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                                Flyout.ShowDialog()
-
-                                Dim totalQty As Integer
-                                If frm.ComboBoxEdit1.Text > 0 Then
-                                    totalQty = 1000 * frm.ComboBoxEdit1.Text
-                                Else
-                                    totalQty = 0
-                                End If
-
-                                totalQty = totalQty + frm.ComboBoxEdit2.Text
-
-                                If frm.TextEdit1.Text.ToString = "" Then
-                                    Flyout.Dispose()
-                                    Return
-                                End If
-                                weight = Convert.ToDouble(frm.TextEdit1.Text)
-                                Flyout.Dispose()
+                                End Using
                             End If
                         End If
                     Catch ex1 As Exception
@@ -431,14 +423,14 @@ Partial Public Class frmPOSMain
                 Dim frm As New ItemQuantity
                 frm.TextEdit1.Text = priceforclick
                 frm.LabelControl3.Text = "Price"
-                Dim Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
-                Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                Flyout.ShowDialog()
-                Dim enteredPrice As Double
-                If Double.TryParse(frm.TextEdit1.Text, enteredPrice) Then
-                    priceforclick = enteredPrice
-                End If
-                Flyout.Dispose()
+                Using Flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
+                    Flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                    Flyout.ShowDialog()
+                    Dim enteredPrice As Double
+                    If Double.TryParse(frm.TextEdit1.Text, enteredPrice) Then
+                        priceforclick = enteredPrice
+                    End If
+                End Using
             End If
 
             ' Both rate columns start from the same price, entered or looked up, before any tax
