@@ -491,12 +491,7 @@ Module GlobalModule
     End Enum
 
     Function SetRowValue(ByVal Grid As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Column As DevExpress.XtraGrid.Columns.GridColumn, ByVal value As Object)
-        Try
-            Grid.SetFocusedRowCellValue(Column, value)
-
-        Catch ex As Exception
-            Throw
-        End Try
+        Grid.SetFocusedRowCellValue(Column, value)
     End Function
     ''' <summary>
     ''' Null display text is replaced by the field name with every "col" and "Col" removed. For
