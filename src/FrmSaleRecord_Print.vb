@@ -277,22 +277,14 @@ Public Class FrmSaleRecord_Print
                             ' in a different data context. A failed save stops the change and is
                             ' logged and reported.
                             _AAADelete(0).PayType = "WALLET"
-                            Try
-                                _dltt1.SubmitChanges()
-                            Catch ex As Exception
-                                Throw
-                            End Try
+                            _dltt1.SubmitChanges()
 
                             ' AsEnumerable loads every receipt into memory before filtering. Only
                             ' the last match in table order gets the new payment method.
                             Dim _dblaTbleReceipt = _dltt1.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
                             If _dblaTbleReceipt IsNot Nothing Then
                                 _dblaTbleReceipt.PaymentMethod = "WALLET"
-                                Try
-                                    _dltt1.SubmitChanges()
-                                Catch ex As Exception
-                                    Throw
-                                End Try
+                                _dltt1.SubmitChanges()
                             End If
                             XtraMessageBox.Show("Convert to Cash to Wallet", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -359,20 +351,12 @@ Public Class FrmSaleRecord_Print
                             Dim _dltt1 = New DataClasses1DataContext
                             Dim _AAADelete = _dltt1.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
                             _AAADelete(0).PayType = "CASH"
-                            Try
-                                _dltt1.SubmitChanges()
-                            Catch ex As Exception
-                                Throw
-                            End Try
+                            _dltt1.SubmitChanges()
 
                             Dim _dblaTbleReceipt = _dltt1.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
                             If _dblaTbleReceipt IsNot Nothing Then
                                 _dblaTbleReceipt.PaymentMethod = "CASH"
-                                Try
-                                    _dltt1.SubmitChanges()
-                                Catch ex As Exception
-                                    Throw
-                                End Try
+                                _dltt1.SubmitChanges()
                             End If
                             XtraMessageBox.Show("Convert to Wallet To Cash", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
