@@ -137,12 +137,12 @@ Partial Public Class frmPOSMain
             TileView3.ActiveFilterString = ""
             TileView4.ActiveFilterString = ""
             TileView5.ActiveFilterString = ""
-            If TextEdit1.Text = "" Then
-                TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-            End If
+            ' The name filter follows every change: names containing the text are shown, and an
+            ' empty box gives '%%', which matches every non-null name.
+            TileView1.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView3.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView4.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView5.Columns("Item Name").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS textEdit1.EditValueChanged" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -259,10 +259,10 @@ Partial Public Class frmPOSMain
             If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
                 Try
                     GridLookUpEdit4.Text = ""
-                    TileView1.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Tag] LIKE %''%")
-                    TileView3.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Tag] LIKE %''%")
-                    TileView4.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Tag] LIKE %''%")
-                    TileView5.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Tag] LIKE %''%")
+                    TileView1.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView3.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView4.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView5.Columns("Tag").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
                 Catch ex As Exception
                     System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS GridLookUpEdit4.EditValueChanged" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 End Try
@@ -283,10 +283,10 @@ Partial Public Class frmPOSMain
             If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
                 Try
                     GridLookUpEdit2.Text = ""
-                    TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView3.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView4.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView5.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
+                    TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView3.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView4.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView5.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
                 Catch ex As Exception
                     System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS GridLookUpEdit2..Properties.ButtonClick" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 End Try

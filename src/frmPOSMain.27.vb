@@ -13,17 +13,17 @@ Partial Public Class frmPOSMain
 
     Private Sub GridLookUpEdit3_Properties_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles GridLookUpEdit3.ButtonClick
         Try
-            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
                 Try
 
 
                     GridLookUpEdit3.Text = ""
                     ' All four tile views get the same Product Type filter reset. A view left out
                     ' would keep filtering on the cleared type.
-                    TileView1.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView3.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView4.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
-                    TileView5.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
+                    TileView1.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView3.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView4.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
+                    TileView5.Columns.Item("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo()
 
                 Catch ex As Exception
                     File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS GridLookUpEdit3..Properties.ButtonClick" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -60,10 +60,10 @@ Partial Public Class frmPOSMain1
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now)
             Dim db1 As New DataClasses1DataContext
             Dim p_s1 = db1.linqBusinesses
-            ' In VB, And binds tighter than Or. A row matches when User_Name is "Visitor" in any
-            ' company, or when Business_Name is "Visitor" within _CompanyCode.
+            ' In VB, And binds tighter than Or, so the Or is grouped. A row matches when User_Name
+            ' or Business_Name is "Visitor" within _CompanyCode.
             Dim p_o1 = From i In p_s1
-                       Where ((i.User_Name = "Visitor") Or (i.Business_Name = "Visitor") And (i.Company_Code = _CompanyCode))
+                       Where ((i.User_Name = "Visitor") Or (i.Business_Name = "Visitor")) And (i.Company_Code = _CompanyCode)
 
             ' FirstOrDefault yields 0 when no row matches, and the check below then leaves the
             ' customer lookup unchanged.
@@ -154,15 +154,12 @@ Partial Public Class frmPOSMain1
             TileView3.ActiveFilterString = ""
             TileView4.ActiveFilterString = ""
             TileView5.ActiveFilterString = ""
-            If (TextEdit1.Text = "") Then
-                ' This is reached only when the box is empty, so the pattern is '%%' and matches
-                ' every non-null name.
-                TileView1.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView3.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView4.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-                TileView5.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
-
-            End If
+            ' The name filter follows every change: names containing the text are shown, and an
+            ' empty box gives '%%', which matches every non-null name.
+            TileView1.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView3.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView4.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
+            TileView5.Columns("Item Name").FilterInfo = New ColumnFilterInfo("[Item Name] LIKE '%" & TextEdit1.Text & "%'")
         Catch ex As Exception
 
         End Try
@@ -278,8 +275,8 @@ Partial Public Class frmPOSMain1
     ''' an exception with message "No".
     ''' </summary>
     Private Function serialtohere()
+        Dim COM3 As System.IO.Ports.SerialPort = Nothing
         Try
-            Dim COM3 As System.IO.Ports.SerialPort = Nothing
             Dim pol(6) As Integer
             Dim con As Integer = -1
             COM3 = My.Computer.Ports.OpenSerialPort("COM5")
@@ -321,6 +318,10 @@ Partial Public Class frmPOSMain1
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Throw New Exception("No")
+        Finally
+            If COM3 IsNot Nothing Then
+                COM3.Close()
+            End If
         End Try
     End Function
 
@@ -357,10 +358,10 @@ Partial Public Class frmPOSMain1
         If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete) Then
             Try
                 GridLookUpEdit4.Text = ""
-                TileView1.Columns("Tag").FilterInfo = New ColumnFilterInfo("[Tag] LIKE %''%")
-                TileView3.Columns("Tag").FilterInfo = New ColumnFilterInfo("[Tag] LIKE %''%")
-                TileView4.Columns("Tag").FilterInfo = New ColumnFilterInfo("[Tag] LIKE %''%")
-                TileView5.Columns("Tag").FilterInfo = New ColumnFilterInfo("[Tag] LIKE %''%")
+                TileView1.Columns("Tag").FilterInfo = New ColumnFilterInfo()
+                TileView3.Columns("Tag").FilterInfo = New ColumnFilterInfo()
+                TileView4.Columns("Tag").FilterInfo = New ColumnFilterInfo()
+                TileView5.Columns("Tag").FilterInfo = New ColumnFilterInfo()
             Catch ex As Exception
 
             End Try
@@ -375,10 +376,10 @@ Partial Public Class frmPOSMain1
         If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete) Then
             Try
                 GridLookUpEdit2.Text = ""
-                TileView1.Columns("Brand").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView3.Columns("Brand").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView4.Columns("Brand").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView5.Columns("Brand").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
+                TileView1.Columns("Brand").FilterInfo = New ColumnFilterInfo()
+                TileView3.Columns("Brand").FilterInfo = New ColumnFilterInfo()
+                TileView4.Columns("Brand").FilterInfo = New ColumnFilterInfo()
+                TileView5.Columns("Brand").FilterInfo = New ColumnFilterInfo()
             Catch ex As Exception
 
             End Try
@@ -393,10 +394,10 @@ Partial Public Class frmPOSMain1
         If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete) Then
             Try
                 GridLookUpEdit3.Text = ""
-                TileView1.Columns("Product Type").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView3.Columns("Product Type").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView4.Columns("Product Type").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
-                TileView5.Columns("Product Type").FilterInfo = New ColumnFilterInfo("[Product Type] LIKE %''%")
+                TileView1.Columns("Product Type").FilterInfo = New ColumnFilterInfo()
+                TileView3.Columns("Product Type").FilterInfo = New ColumnFilterInfo()
+                TileView4.Columns("Product Type").FilterInfo = New ColumnFilterInfo()
+                TileView5.Columns("Product Type").FilterInfo = New ColumnFilterInfo()
             Catch ex As Exception
 
             End Try
