@@ -98,11 +98,13 @@ Partial Public Class frmPOSMain
             Catch ex As Exception
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "Pos Save Park 2" & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Throw
             End Try
         Catch ex As Exception
-            ' The outer handler only logs. It catches what escapes the inner handler, such as a
-            ' failure while logging or in ErrorMessage.
+            ' The outer handler logs and passes the error on, so the caller keeps the bill when
+            ' the park was not stored.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "Pos Save Park " & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
     End Sub
 

@@ -206,10 +206,12 @@ Partial Public Class frmPOSMain1
                 File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park 2" &
                                    Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Throw
             End Try
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Save Park " &
                                Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
 
     End Sub
@@ -228,8 +230,8 @@ Partial Public Class frmPOSMain1
             ' The dialog result is not checked; whatever is in TextEdit1, even empty text, becomes
             ' the customer name.
             Me.CustomerNm = Kim.TextEdit1.Text
-            ' save_Park handles its own exceptions, so the cart below is cleared whether or not
-            ' the park was stored.
+            ' save_Park passes its exceptions on, so the cart below is cleared only when the
+            ' park was stored.
             save_Park()
 
             globalchangenames = True
@@ -239,6 +241,7 @@ Partial Public Class frmPOSMain1
             ' Cleared so a later park does not reuse this name.
             Me.CustomerNm = ""
         Catch ex As Exception
+            globalchangenames = True
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Take Order" &
                                Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -350,6 +353,7 @@ Partial Public Class frmPOSMain1
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS Parkes btnUnpark" &
                    Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
 
