@@ -215,10 +215,10 @@ Partial Public Class frmPOSMain
             End If
             GridControl4.DataSource = dtDetail
 
-            ' The complete button is enabled only when the tendered sum equals the label value
-            ' exactly; the label text is converted to a number for the comparison. For example,
-            ' 500 + 750 matches "1250". Nothing here disables the button again.
-            If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) = LabelControl10.Text Then
+            ' The complete button is enabled only when the tendered sum equals the label value.
+            ' Both are compared as Decimal, so 50.1 + 2.2 + 0.2 matches "52.5" although their
+            ' Double sum is not exactly 52.5. Nothing here disables the button again.
+            If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) = Convert.ToDecimal(LabelControl10.Text) Then
                 SimpleButton15.Enabled = True
             End If
 
@@ -348,7 +348,7 @@ Partial Public Class frmPOSMain
                     dtDetail.Rows.Add(Convert.ToDouble(TextEdit7.Text), Convert.ToString(LabelControl60.Text), Convert.ToString(TextEdit6.Text), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
                 End If
                 GridControl4.DataSource = dtDetail
-                If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) = LabelControl10.Text Then
+                If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) = Convert.ToDecimal(LabelControl10.Text) Then
                     SimpleButton15.Enabled = True
                 End If
                 ' Resetting to 0 makes further clicks do nothing until SimpleButton30 is pressed

@@ -165,7 +165,7 @@ Partial Public Class frmPOSMain
             GridControl4.DataSource = dtDetail
             ' Saving is enabled only once the rows add up to the total; nothing here disables it
             ' again.
-            If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) = LabelControl10.Text Then
+            If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) = Convert.ToDecimal(LabelControl10.Text) Then
                 SimpleButton15.Enabled = True
 
             End If

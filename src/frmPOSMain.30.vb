@@ -32,9 +32,9 @@ Partial Public Class frmPOSMain
         Try
             If GridView5.DataRowCount = 0 Then Exit Sub
 
-            ' Compares the sum of the payment grid with the bill total shown on screen. Any
-            ' difference blocks the save, so payments must match the total exactly.
-            If Convert.ToDouble(GridView6.Columns("Amount").SummaryItem.SummaryValue) <> LabelControl10.Text Then
+            ' Compares the sum of the payment grid with the bill total shown on screen, both as
+            ' Decimal. Any difference blocks the save, so payments must match the total.
+            If Convert.ToDecimal(GridView6.Columns("Amount").SummaryItem.SummaryValue) <> Convert.ToDecimal(LabelControl10.Text) Then
                 MessageBox.Show("Amount Not Same")
                 Exit Sub
             End If

@@ -34,7 +34,7 @@ Partial Public Class frmPOSMain
             ' Once rows are deleted, if the remaining bill lines no longer add up to the total
             ' shown in LabelControl10, SimpleButton15 is disabled. If no rows remain, SUM returns
             ' DBNull, the conversion throws, and the catch logs it.
-            If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) <> CDbl(LabelControl10.Text) Then
+            If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) <> Convert.ToDecimal(LabelControl10.Text) Then
                 SimpleButton15.Enabled = False
             End If
         Catch ex As Exception

@@ -248,12 +248,12 @@ Partial Public Class frmPOSMain1
             ' Rebinding makes the grid and its Amount summary show the new payment row.
             GridControl4.DataSource = dtDetail
 
-            ' The exact Double comparison enables settlement only on a precise match, and nothing
+            ' The exact Decimal comparison enables settlement only on a precise match, and nothing
             ' here disables it again. With a bill of 1250.75, no discount and the suggested 1250
             ' entered, 1250 + 0 is not 1250.75, so the button stays off. If no row was added and
             ' the table is empty, Compute returns DBNull, the conversion throws, and the fields
             ' are kept.
-            If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) + Convert.ToDouble(lblDiscount.Text) = CDbl(LabelControl10.Text) Then
+            If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) + Convert.ToDecimal(lblDiscount.Text) = Convert.ToDecimal(LabelControl10.Text) Then
                 SimpleButton15.Enabled = True
             End If
             ' Fields are reset only after a successful add, so a failed entry stays on screen for

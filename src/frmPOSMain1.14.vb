@@ -16,7 +16,7 @@ Partial Public Class frmPOSMain1
             If GridView5.DataRowCount <> 0 Then
                 ' Submission goes ahead only when the payment rows plus the discount equal the
                 ' bill shown. An empty cart skips everything without a message.
-                If Convert.ToDouble(GridView6.Columns.Item("Amount").SummaryItem.SummaryValue) + Convert.ToDouble(lblDiscount.Text) = LabelControl10.Text Then
+                If Convert.ToDecimal(GridView6.Columns.Item("Amount").SummaryItem.SummaryValue) + Convert.ToDecimal(lblDiscount.Text) = Convert.ToDecimal(LabelControl10.Text) Then
                     globalchangenames = False
 
                     Dim dbb As New DataClasses1DataContext
