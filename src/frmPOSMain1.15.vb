@@ -67,6 +67,7 @@ Partial Public Class frmPOSMain1
                                      And i.UserName = _UserName _
                                      And i.Billing_Counter = GblCounterName _
                                      Order By i.ID Descending Select i).FirstOrDefault
+                If Maxdata Is Nothing Then Maxdata = New Tbl_StaffMaster
                 Dim obj1 = New Tbl_StaffMaster With {
                                             .Sr_No = If(Maxdata1 Is Nothing, 1, Maxdata1.Sr_No + 1),
                                             .P_Date = Date.Now,
