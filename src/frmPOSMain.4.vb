@@ -219,7 +219,10 @@ Partial Public Class frmPOSMain
             End Try
 
             printTool.ShowPreviewDialog()
+            printTool.Dispose()
+            report.Dispose()
         Catch ex As Exception
+            WaitStop()
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos  Reprot Kitchen1 Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 
         End Try
@@ -295,8 +298,10 @@ Partial Public Class frmPOSMain
 
                 End If
             End If
-
+            printTool.Dispose()
+            report.Dispose()
         Catch ex As Exception
+            WaitStop()
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos Reprot" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 

@@ -50,7 +50,7 @@ Partial Public Class frmPOSMain1
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", Date.Now.Year)
 
             ' Company, invoice header and items each have their own Try. A failure is logged and
-            ' shown, and the next step still runs.
+            ' shown, and the next step still runs, except that a header failure ends the save.
             Try
                 Validate()
                 Me.CompanyBindingSource.EndEdit()
@@ -70,6 +70,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
                 File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Save2" & Environment.NewLine + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 ErrorMessage(ex)
+                Exit Sub
             End Try
 
 
@@ -150,7 +151,10 @@ Partial Public Class frmPOSMain1
                     printTool.ShowPreviewDialog()
                 End If
             End If
+            printTool.Dispose()
+            report.Dispose()
         Catch ex As Exception
+            WaitStop()
             File.AppendAllText(System.Windows.Forms.Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Pos Reprot" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
 
@@ -165,13 +169,13 @@ Partial Public Class frmPOSMain1
 
         SetRowValue(GridView5, colwithoutGSTTotal, GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity) - GetRowValue(GridView5, colTotalDiscount))
 
-        SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
-
         ' SRate copies the MRP, so taxable = MRP × qty − total discount. Example: MRP 100, qty 2,
         ' discount 5 per unit gives 200 − 10 = 190.
         SetRowValue(GridView5, stablerate, GetRowValue(GridView5, colWithoutGSTRate_New))
 
         SetRowValue(GridView5, colTaxableValues, (GetRowValue(GridView5, stablerate) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTotalDiscount))
+
+        SetRowValue(GridView5, colWithoutGSTDiscount, (GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)) - GetRowValue(GridView5, colTaxableValues))
 
         Dim tax_rate = GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS)
 
