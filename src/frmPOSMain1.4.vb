@@ -60,6 +60,8 @@ Partial Public Class frmPOSMain1
                             qty = 0
                         End If
                         qty = qty + CDbl(frm.ComboBoxEdit2.Text)
+                        ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
+                        If frm.TextEdit1.Text = "" Then Exit Sub
                         wright = frm.TextEdit1.Text
 
                     End Try
@@ -176,6 +178,11 @@ Partial Public Class frmPOSMain1
                     qty = 0
                 End If
                 qty = qty + CDbl(frm.ComboBoxEdit2.Text)
+                If frm.TextEdit1.Text = "" Then
+                    ' An empty weight box (Close empties it) drops the row just added.
+                    GridView5.CancelUpdateCurrentRow()
+                    Exit Sub
+                End If
                 wright = frm.TextEdit1.Text
 
             End Try

@@ -65,6 +65,8 @@ Partial Public Class frmPOSMain1
                             qty = 0
                         End If
                         qty = qty + fd.ComboBoxEdit2.Text
+                        ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
+                        If fd.TextEdit1.Text = "" Then Exit Sub
                         qty1 = fd.TextEdit1.Text
                     End Try
 
@@ -148,6 +150,11 @@ Partial Public Class frmPOSMain1
                     qty1 = 0
                 End If
                 qty1 = qty1 + fd.ComboBoxEdit2.Text
+                If fd.TextEdit1.Text = "" Then
+                    ' An empty weight box (Close empties it) drops the row just added.
+                    GridView5.CancelUpdateCurrentRow()
+                    Exit Sub
+                End If
                 qty = fd.TextEdit1.Text
             End Try
 

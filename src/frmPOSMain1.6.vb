@@ -59,6 +59,8 @@ Partial Public Class frmPOSMain1
                             j = 0
                         End If
                         j += CDbl(ff.ComboBoxEdit2.Text)
+                        ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
+                        If ff.TextEdit1.Text = "" Then Exit Sub
                         i = CDbl(ff.TextEdit1.Text)
                     End Try
                     GridView5.SetRowCellValue(i_12, colQuantity, i)
@@ -143,6 +145,11 @@ Partial Public Class frmPOSMain1
                     j = 0
                 End If
                 j += CDbl(ff.ComboBoxEdit2.Text)
+                If ff.TextEdit1.Text = "" Then
+                    ' An empty weight box (Close empties it) drops the row just added.
+                    GridView5.CancelUpdateCurrentRow()
+                    Exit Sub
+                End If
                 i = CDbl(ff.TextEdit1.Text)
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, i)

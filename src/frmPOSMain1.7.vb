@@ -58,6 +58,8 @@ Partial Public Class frmPOSMain1
                             inc = 0
                         End If
                         inc = inc + frm.ComboBoxEdit2.Text
+                        ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
+                        If frm.TextEdit1.Text = "" Then Exit Sub
                         customsize = frm.TextEdit1.Text
                     End Try
                     GridView5.SetRowCellValue(a, colQuantity, customsize)
@@ -134,6 +136,11 @@ Partial Public Class frmPOSMain1
                     inc = 0
                 End If
                 inc = inc + frm.ComboBoxEdit2.Text
+                If frm.TextEdit1.Text = "" Then
+                    ' An empty weight box (Close empties it) drops the row just added.
+                    GridView5.CancelUpdateCurrentRow()
+                    Exit Sub
+                End If
                 customsize = frm.TextEdit1.Text
             End Try
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, customsize)
