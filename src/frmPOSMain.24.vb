@@ -126,6 +126,13 @@ Partial Public Class frmPOSMain
             End If
 
 
+        Catch ex As SqlClient.SqlException
+            ' A database error drops the price list, so the previous customer's list is not kept
+            ' for this one, and the cashier is told.
+            LookUpEdit2.EditValue = -1
+            CheckEdit1.Checked = False
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + " POS LookUpEdit1.EditValueChanged" + Environment.NewLine + ex.ToString)
+            MessageBox.Show("The price list for this customer could not be loaded." & Environment.NewLine & ex.Message)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine + " POS LookUpEdit1.EditValueChanged" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
 

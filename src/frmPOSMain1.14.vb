@@ -156,6 +156,7 @@ Partial Public Class frmPOSMain1
             End If
 
         Catch ex As Exception
+            globalchangenames = True
             MessageBox.Show("Sale could not be completed: " & ex.Message)
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "POS Submit" & Environment.NewLine & ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try

@@ -159,6 +159,11 @@ Partial Public Class frmPOSMain1
             End If
 
 
+        Catch ex As SqlException
+            LookUpEdit2.EditValue = -1
+            CheckEdit1.Checked = False
+            XtraMessageBox.Show("The price list for this customer could not be loaded." & Environment.NewLine & ex.Message)
+
         Catch ex As Exception
 
         End Try
@@ -177,7 +182,8 @@ Partial Public Class frmPOSMain1
 
             ' Each ledger row is committed before the next query. An item on two grid rows
             ' therefore deducts from the first row's new balance. If an exception occurs, rows
-            ' already saved stay saved and the remaining grid rows are skipped.
+            ' already saved stay saved, the remaining grid rows are skipped and the error is
+            ' passed to the caller.
             For rr As Integer = 0 To GridView5.DataRowCount - 1
 
                 Dim ItemID As Integer = GridView5.GetRowCellValue(rr, colItem)
@@ -306,6 +312,7 @@ Partial Public Class frmPOSMain1
         Catch ex As Exception
             ' The error is appended to Setting\log.txt under the startup folder.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine() + "Pos Save Inventory" + Environment.NewLine() + ex.Message.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
 
         End Try
 

@@ -181,8 +181,9 @@ Partial Public Class frmPOSMain1
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", CDbl(Invoice_ID.ToString) + 1)
                     SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
                 End If
-                ' Each Save_ method opens its own data context and catches its own errors. A
-                ' failure in one does not stop the ones after it, and nothing is rolled back.
+                ' Each Save_ method opens its own data context and nothing is rolled back. The
+                ' others catch their own errors, but a saveinventory failure skips the rest and
+                ' goes to the Catch below.
                 saveinventory()
                 Linq_Management_ForNew()
                 Save_StaffMaster()
@@ -206,6 +207,8 @@ Partial Public Class frmPOSMain1
 
 
         Catch ex As Exception
+            globalchangenames = True
+            MessageBox.Show("Sale could not be completed: " & ex.Message)
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "POS Take Order" + Environment.NewLine + ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
     End Sub
