@@ -44,6 +44,7 @@ Public Class frmProductType
             ' Close is reached only if Update succeeds, so a failed save leaves the form open.
             Me.Close()
         Catch ex As Exception
+            Msg(ex.Message)
         End Try
 
     End Sub
@@ -58,6 +59,7 @@ Public Class frmProductType
             Me.Product_TypeTableAdapter.Update(Me.DrateNex_OfficeDataSet.Product_Type)
             Me.Close()
         Catch ex As Exception
+            Msg(ex.Message)
         End Try
     End Sub
 
