@@ -3,6 +3,7 @@ Imports System.Net.Mail
 Imports System.Data
 Imports System.Data.SqlClient
 Imports System.Net
+Imports System.Threading
 Imports DevExpress.XtraEditors
 Public Class frmPurchaseCategorywiseReport
 
@@ -81,6 +82,7 @@ Public Class frmPurchaseCategorywiseReport
                  " group by [Group Name],CompanyName,Alert_Email) as Tblmain group by [Group Name],CompanyName,Alert_Email"
 
 
+        Try
         connection.Open()
         Dim com As New SqlCommand(Query, connection)
         com.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -91,6 +93,9 @@ Public Class frmPurchaseCategorywiseReport
 
             adapter.Fill(dt)
         End Using
+        Finally
+            connection.Dispose()
+        End Try
         Dim _qtyTotal As Double = 0.0
         Dim _costTotal As Double = 0.0
         Dim _costtotalTotal As Double = 0.0
@@ -144,10 +149,17 @@ Public Class frmPurchaseCategorywiseReport
     Dim publicmode As NotifyMode
     Private Sub frmExprensesNotify_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
         ' Sending runs on a worker thread so the form can paint its progress bar. It only works
-        ' because cross-thread checks are turned off in Load.
+        ' because cross-thread checks are turned off in Load. A failure is reported on the UI
+        ' thread and closes the form.
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
 
@@ -171,7 +183,7 @@ Public Class frmPurchaseCategorywiseReport
             Dim From As New Net.Mail.MailAddress(_From, _EmailDisplayName)
             CC = New Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
 
-            Dim msg As New Net.Mail.MailMessage(From, CC)
+            Using msg As New Net.Mail.MailMessage(From, CC)
 
             If _SendInvoiceCopyToMe = True Then msg.To.Add("copies@mail.example")
 
@@ -183,13 +195,15 @@ Public Class frmPurchaseCategorywiseReport
             ' Export reads the document as it stands, so all replacements must come first.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, msg)
             exporter.Export()
-            Dim client As New Net.Mail.SmtpClient(_EmailHost)
+            Using client As New Net.Mail.SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl upgrades the connection through STARTTLS.
             client.Port = 587
             Dim _Password As String = IIf(_EmailPassword = "123%Hidden%123", "SMTP_PASSWORD_PLACEHOLDER", _EmailPassword)
             client.Credentials = New System.Net.NetworkCredential(_From, _Password)
             client.EnableSsl = True
             client.Send(msg)
+            End Using
+            End Using
             ' The result is OK only after a successful send; the early exits leave it unset.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception

@@ -1,6 +1,7 @@
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 Imports System.Data.SqlClient
+Imports System.Threading
 Imports DevExpress.XtraPrinting
 
 Public Class frmPurchaseItemwiseReport
@@ -43,6 +44,7 @@ Public Class frmPurchaseItemwiseReport
         ' and Profit 30.
         Qry = "SELECT item.[id] as Item_Code,item.[Item Name],[Item Group].[Group Name], SUM([Purchase Invoice Item List].Quantity) AS Qty, isnull( Item.Cost,0) as Cost, (SUM([Purchase Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS TotCost, ROUND( SUM([Purchase Invoice Item List].[Taxable Values]),2) AS Sales , ROUND( SUM([Purchase Invoice Item List].[Taxable Values]),2)  - (SUM([Purchase Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS Profit, Company.CompanyName,Company.Alert_Email FROM  [dbo].[Purchase Invoice] left join [dbo].[Purchase Invoice Item List] ON [Purchase Invoice].id=[Purchase Invoice Item List].[Invoice Code] left join Company ON [Purchase Invoice].[Company Code]=Company.id left join Item ON [Purchase Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id WHERE [Purchase Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) GROUP BY item.[id],item.[Item Name] ,Item.Cost,[Item Group].[Group Name], Company.CompanyName,Company.Alert_Email"
 
+        Try
         DB.Open()
         CMD = New SqlCommand(Qry, DB)
         CMD.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -51,6 +53,10 @@ Public Class frmPurchaseItemwiseReport
         Using da As New SqlDataAdapter(CMD)
             da.Fill(dt)
         End Using
+        Finally
+            CMD.Dispose()
+            DB.Dispose()
+        End Try
 
         Dim Qty As Double = 0
         Dim Cost As Double = 0
@@ -109,11 +115,18 @@ Public Class frmPurchaseItemwiseReport
 
     Private Sub frmExprensesNotify_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Senditnow runs on a worker thread so the window can show its marquee while the message
-        ' is built and sent; it closes the form itself when finished.
+        ' is built and sent; it closes the form itself when finished. A failure is reported on the
+        ' UI thread and closes the form.
         Dim sendTask = Task.Run(Sub()
                                     Senditnow(publicmode)
 
-                                End Sub)
+                                End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = Windows.Forms.DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
     Sub FinalMAILSend()
 
@@ -136,7 +149,7 @@ Public Class frmPurchaseItemwiseReport
         Try
             Dim SenderEmailAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
             Dim ReceiverEmailAddress As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim Mail As New System.Net.Mail.MailMessage(SenderEmailAddress, ReceiverEmailAddress)
+            Using Mail As New System.Net.Mail.MailMessage(SenderEmailAddress, ReceiverEmailAddress)
             If _SendInvoiceCopyToMe = True Then
                 Mail.To.Add("reportcopy@mail.example")
             End If
@@ -147,7 +160,7 @@ Public Class frmPurchaseItemwiseReport
             Mail.Attachments.Add(at)
             Dim ex = New RichEditMailMessageExporter(richcontrol, Mail)
             ex.Export()
-            Dim SmtpServer As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using SmtpServer As New System.Net.Mail.SmtpClient(_EmailHost)
 
             ' Port 587 with EnableSsl uses STARTTLS.
             SmtpServer.Port = 587
@@ -156,6 +169,8 @@ Public Class frmPurchaseItemwiseReport
             SmtpServer.EnableSsl = True
 
             SmtpServer.Send(Mail)
+            End Using
+            End Using
 
 
             ' The dialog result is OK after a send and No after a failure.
