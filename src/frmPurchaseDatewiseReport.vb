@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.Net.Mail
+Imports System.Threading
 
 
 ''' <summary>
@@ -59,6 +60,7 @@ Public Class frmPurchaseDatewiseReport
                 "	FROM  [dbo].[Purchase Invoice] 	left join Company ON [Purchase Invoice].[Company Code]=Company.id left join [dbo].[Purchase Invoice Item List] ON [Purchase Invoice].id=[Purchase Invoice Item List].[Invoice Code] left join Item ON [Purchase Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Purchase Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	GROUP BY Company.CompanyName,Company.Alert_Email,[Invoice Date]  union All " &
                 "	select  [Invoice Date], 0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot,0 AS Cost,Sum(Cost) AS TotCost ,0 AS Sales ,CompanyName,Alert_Email FROM (SELECT  [Invoice Date],	0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot, " &
                 "		    isnull([Purchase Invoice Item List].Quantity,0) * isnull(Item.Cost,0) AS Cost, 0 AS Sales ,Company.CompanyName,Company.Alert_Email FROM  [dbo].[Purchase Invoice] 	left join Company ON [Purchase Invoice].[Company Code]=Company.id left join [dbo].[Purchase Invoice Item List] ON [Purchase Invoice].id=[Purchase Invoice Item List].[Invoice Code] left join Item ON [Purchase Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id   WHERE [Purchase Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) 	) As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
+        Using sqlConnection
         sqlConnection.Open()
         cmd = New SqlClient.SqlCommand(strSearch, sqlConnection)
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -69,6 +71,7 @@ Public Class frmPurchaseDatewiseReport
             ' dt is a form field, so calling this method a second time would add rows on top of
             ' the earlier ones.
             SDA.Fill(dt)
+        End Using
         End Using
         Dim Dateorder As String = ""
         Dim Qty As Double = 0
@@ -150,12 +153,19 @@ Public Class frmPurchaseDatewiseReport
 
     ''' <summary>
     ''' Running the send on a worker task keeps the UI thread free, so the marquee keeps moving
-    ''' while the query and the SMTP call run.
+    ''' while the query and the SMTP call run. A failure is reported on the UI thread and closes
+    ''' the form.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     ''' <summary>
@@ -174,7 +184,7 @@ Public Class frmPurchaseDatewiseReport
         Try
             Dim from_ As MailAddress = New MailAddress(_From, _EmailDisplayName)
             Dim to_ As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim mail As MailMessage = New MailMessage(from_, to_)
+            Using mail As MailMessage = New MailMessage(from_, to_)
             If _SendInvoiceCopyToMe = True Then
                 mail.To.Add("reportcopy@vendor.example")
             End If
@@ -188,13 +198,15 @@ Public Class frmPurchaseDatewiseReport
             mail.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, mail)
             exporter.Export()
-            Dim smtp As SmtpClient = New SmtpClient(_EmailHost)
+            Using smtp As SmtpClient = New SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl uses STARTTLS.
             smtp.Port = 587
             Dim Pwd As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)
             smtp.Credentials = New System.Net.NetworkCredential(_From, Pwd)
             smtp.EnableSsl = True
             smtp.Send(mail)
+            End Using
+            End Using
             DialogResult = DialogResult.OK
         Catch ex As Exception
             DialogResult = DialogResult.No
