@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Net.Mail
+Imports System.Threading
 Public Class frmSalesCategorywiseReport
 
     Dim dt As New DataTable
@@ -32,12 +33,19 @@ Public Class frmSalesCategorywiseReport
 
     ''' <summary>
     ''' Senditnow runs on a thread-pool task, so it uses richcontrol, the grid and Close from
-    ''' outside the UI thread. Load disables cross-thread checks before this.
+    ''' outside the UI thread. Load disables cross-thread checks before this. A failure is
+    ''' reported on the UI thread and closes the form.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         Dim MyAction As Action = Sub() Senditnow(publicmode)
-        Task.Run(MyAction)
+        Task.Run(MyAction).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
 
     End Sub
 
@@ -108,6 +116,7 @@ Public Class frmSalesCategorywiseReport
                                "  left join [Item Group] ON Item.[Group]=[Item Group].id" &
                     " WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) ) as tt group by [Group Name],CompanyName,Alert_Email) as Tblmain group by [Group Name],CompanyName,Alert_Email"
 
+        Try
         sqlConnection.Open()
 
 
@@ -120,6 +129,10 @@ Public Class frmSalesCategorywiseReport
         Using dp As New SqlDataAdapter(cmd)
             dp.Fill(dt)
         End Using
+        Finally
+            cmd.Dispose()
+            sqlConnection.Dispose()
+        End Try
 
 
         Dim Qty As Double = 0
@@ -175,7 +188,7 @@ Public Class frmSalesCategorywiseReport
         Try
             Dim FromMail As New MailAddress(_From, _EmailDisplayName)
             Dim ToMail As New MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim message As New MailMessage(FromMail, ToMail)
+            Using message As New MailMessage(FromMail, ToMail)
 
             If _SendInvoiceCopyToMe = True Then
                 message.To.Add("reports@vendor.example")
@@ -187,12 +200,14 @@ Public Class frmSalesCategorywiseReport
             Dim exporter As New RichEditMailMessageExporter(TryCast(richcontrol, DevExpress.XtraRichEdit.RichEditControl), message)
             exporter.Export()
             ' Port 587 with EnableSsl makes SmtpClient use STARTTLS.
-            Dim smtp As New SmtpClient(_EmailHost) With {.Port = 587}
+            Using smtp As New SmtpClient(_EmailHost) With {.Port = 587}
 
             smtp.Credentials = New Net.NetworkCredential(_From, CStr(IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)))
 
             smtp.EnableSsl = True
             smtp.Send(message)
+            End Using
+            End Using
             ' OK is set only after Send returns. Any exception sets No instead.
             Me.DialogResult = Windows.Forms.DialogResult.OK
 
