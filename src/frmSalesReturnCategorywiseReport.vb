@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Net.Mail
+Imports System.Threading
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
@@ -94,14 +95,18 @@ Public Class frmSalesReturnCategorywiseReport
         Str &= vbTab & "  ) as tt group by [Group Name],CompanyName,Alert_Email) as Tblmain group by [Group Name],CompanyName,Alert_Email "
 
         SQLconn.Open()
-        SQLcmd = New SqlCommand(Str, SQLconn)
-        SQLcmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-        ' BETWEEN includes both end dates.
-        SQLcmd.Parameters.AddWithValue("@Date1", Me.G_date1.ToString("yyyy-MM-dd"))
-        SQLcmd.Parameters.AddWithValue("@Date2", Me.G_date2.ToString("yyyy-MM-dd"))
-        Using da As New SqlDataAdapter(SQLcmd)
-            da.Fill(dt)
-        End Using
+        Try
+            SQLcmd = New SqlCommand(Str, SQLconn)
+            SQLcmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            ' BETWEEN includes both end dates.
+            SQLcmd.Parameters.AddWithValue("@Date1", Me.G_date1.ToString("yyyy-MM-dd"))
+            SQLcmd.Parameters.AddWithValue("@Date2", Me.G_date2.ToString("yyyy-MM-dd"))
+            Using da As New SqlDataAdapter(SQLcmd)
+                da.Fill(dt)
+            End Using
+        Finally
+            SQLconn.Dispose()
+        End Try
         Dim sum1 As Double = 0
         Dim sum2 As Double = 0
         Dim sum3 As Double = 0
@@ -148,10 +153,16 @@ Public Class frmSalesReturnCategorywiseReport
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps animating; Senditnow then closes the
-        ' form from that thread.
+        ' form from that thread. A failure is reported on the UI thread and closes the form.
         Task.Run(Sub()
                      Me.Senditnow(Me.publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = Windows.Forms.DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)
@@ -174,7 +185,7 @@ Public Class frmSalesReturnCategorywiseReport
             'To
             Dim toInfo As New MailAddress(GetRowValue(GridView1, colAlert_Email))
 
-            Dim mailMsg As New MailMessage(loginInfo, toInfo)
+            Using mailMsg As New MailMessage(loginInfo, toInfo)
 
             ' When _SendInvoiceCopyToMe is set, a second To recipient is added.
             If _SendInvoiceCopyToMe = True Then
@@ -192,12 +203,14 @@ Public Class frmSalesReturnCategorywiseReport
             Dim xx = New RichEditMailMessageExporter(Me.richcontrol, mailMsg)
             xx.Export()
 
-            Dim smtpClient As New SmtpClient(_EmailHost) With {.Port = 587}
+            Using smtpClient As New SmtpClient(_EmailHost) With {.Port = 587}
             Dim s As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
             smtpClient.Credentials = New System.Net.NetworkCredential(_From, s)
             ' With port 587, EnableSsl makes SmtpClient use STARTTLS.
             smtpClient.EnableSsl = True
             smtpClient.Send(mailMsg)
+            End Using
+            End Using
 
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As System.Exception
