@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Net
 Imports System.Net.Mail
+Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 
@@ -31,10 +32,17 @@ Public Class frmSalesReturnDatewiseReport
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
-        ' The send runs off the UI thread so the "Sending..." form keeps painting.
+        ' The send runs off the UI thread so the "Sending..." form keeps painting. A failure is
+        ' reported on the UI thread and closes the form.
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = Windows.Forms.DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
 
     End Sub
 
@@ -95,20 +103,25 @@ Public Class frmSalesReturnDatewiseReport
         ' TotCost 600 and Profite 400.
         strsql = "  select 	[Invoice Date],SUM(Qty) AS Qty ,SUM(TotDisount) AS TotDisount,SUM(TotTaxbleValue) as TotTaxbleValue,SUM(TotTax) as TotTax,SUM(TotIGST) as TotIGST ,SUM(TotSGST) as TotSGST,SUM(TotCGST)as TotCGST ,SUM(TotCESS) as TotCESS,     SUM(TotGrandTot) as TotGrandTot,SUM(Cost) as Cost,(SUM(TotCost)) As TotCost,SUM(Sales)Sales,SUM(Sales)-SUM(TotCost) as Profite,CompanyName,Alert_Email      FROM(SELECT  [Invoice Date],Sum([Sale_Invoice_ReturnList].Quantity) AS Qty,Sum([Sale_Invoice_ReturnList].[Total Discount]) AS  TotDisount,   		Sum([Sale_Invoice_ReturnList].[Taxable Values]) as TotTaxbleValue,   		Sum(ISNULL([Sale_Invoice_ReturnList].[IGST Amt.],0)+ISNULL([Sale_Invoice_ReturnList].[CGST Amt.],0)+ISNULL([Sale_Invoice_ReturnList].[SGST Amt.],0)+ISNULL([Sale_Invoice_ReturnList].[CESS Amt.],0)) AS TotTax,Sum([Sale_Invoice_ReturnList].[IGST Amt.]) AS TotIGST,Sum([Sale_Invoice_ReturnList].[SGST Amt.]) AS TotSGST,Sum([Sale_Invoice_ReturnList].[CGST Amt.]) AS TotCGST   		,Sum([Sale_Invoice_ReturnList].[CESS Amt.]) AS TotCESS,Sum([Sale_Invoice_ReturnList].[Total Amt.]) AS TotGrandTot,Sum(Cost) AS Cost,0 As TotCost, ROUND( SUM([Sale_Invoice_ReturnList].[Taxable Values]),2) AS Sales ,Company.CompanyName,Company.Alert_Email    	FROM  [dbo].[Sale_Invoice_Return]   	left join Company ON [Sale_Invoice_Return].[Company Code]=Company.id left join [dbo].[Sale_Invoice_ReturnList] ON [Sale_Invoice_Return].id=[Sale_Invoice_ReturnList].[Invoice Code] left join Item ON [Sale_Invoice_ReturnList].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id    WHERE [Sale_Invoice_Return].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2)    	GROUP BY Company.CompanyName,Company.Alert_Email,[Invoice Date]     union All   	select  [Invoice Date], 0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot,0 AS Cost,Sum(Cost) AS TotCost ,0 AS Sales ,CompanyName,Alert_Email FROM (SELECT  [Invoice Date],	0 AS Qty,0 AS  TotDisount,0 as TotTaxbleValue,0 AS TotTax,0 AS TotIGST,0 AS TotSGST,0 AS TotCGST,0 AS TotCESS,0 AS TotGrandTot,   		    isnull([Sale_Invoice_ReturnList].Quantity,0) * isnull(Item.Cost,0) AS Cost, 0 AS Sales ,Company.CompanyName,Company.Alert_Email FROM  [dbo].[Sale_Invoice_Return]   	left join Company ON [Sale_Invoice_Return].[Company Code]=Company.id left join [dbo].[Sale_Invoice_ReturnList] ON [Sale_Invoice_Return].id=[Sale_Invoice_ReturnList].[Invoice Code] left join Item ON [Sale_Invoice_ReturnList].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id    WHERE [Sale_Invoice_Return].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2)   	) As TblSub GROUP BY [Invoice Date],CompanyName,Alert_Email ) AS TblMain GROUP BY CompanyName,Alert_Email,[Invoice Date] "
 
-        con.Open()
+        Try
+            con.Open()
 
 
-        cmd = New SqlCommand(strsql, con)
-        cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-        ' The dates are sent as yyyy-MM-dd text, so any time part is dropped, and BETWEEN includes
-        ' both end dates.
-        cmd.Parameters.AddWithValue("@Date1", G_date1.ToString("yyyy-MM-dd"))
-        cmd.Parameters.AddWithValue("@Date2", G_date2.ToString("yyyy-MM-dd"))
+            cmd = New SqlCommand(strsql, con)
+            cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+            ' The dates are sent as yyyy-MM-dd text, so any time part is dropped, and BETWEEN includes
+            ' both end dates.
+            cmd.Parameters.AddWithValue("@Date1", G_date1.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@Date2", G_date2.ToString("yyyy-MM-dd"))
 
-        Using da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
+            Using da As New SqlDataAdapter(cmd)
+                da.Fill(dt)
 
-        End Using
+            End Using
+        Finally
+            cmd.Dispose()
+            con.Dispose()
+        End Try
 
         Dim Insp As String = ""
 
@@ -193,7 +206,7 @@ Public Class frmSalesReturnDatewiseReport
             Dim from As MailAddress = New MailAddress(_From, _EmailDisplayName)
             Dim [to] As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
 
-            Dim message As MailMessage = New MailMessage(from, [to])
+            Using message As MailMessage = New MailMessage(from, [to])
 
             If _SendInvoiceCopyToMe = True Then
                 message.To.Add("copy@mailbox.example")
@@ -212,7 +225,7 @@ Public Class frmSalesReturnDatewiseReport
 
             exporter.Export()
 
-            Dim smtp As SmtpClient = New SmtpClient(_EmailHost)
+            Using smtp As SmtpClient = New SmtpClient(_EmailHost)
 
             smtp.Port = 587
 
@@ -222,6 +235,8 @@ Public Class frmSalesReturnDatewiseReport
             smtp.EnableSsl = True
 
             smtp.Send(message)
+            End Using
+            End Using
 
             ' DialogResult is OK on success and No on failure. The early exits above leave it
             ' unset.
