@@ -9,6 +9,7 @@ Imports DevExpress.DataAccess
 Imports DevExpress.DataAccess.ConnectionParameters
 Imports DevExpress.DataAccess.Sql.DataApi
 Imports System.Data.SqlClient
+Imports System.Threading
 Imports DevExpress.XtraRichEdit.API.Native
 
 Public Class frmSalesReturnItemwiseReport
@@ -70,6 +71,7 @@ Public Class frmSalesReturnItemwiseReport
         strAC += " WHERE [Sale_Invoice_Return].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) "
         strAC += " GROUP BY item.[id],item.[Item Name] ,Item.Cost,[Item Group].[Group Name], Company.CompanyName,Company.Alert_Email "
 
+        Try
         mySQlConn.Open()
 
         cmd = New SqlCommand(strAC, mySQlConn)
@@ -80,6 +82,10 @@ Public Class frmSalesReturnItemwiseReport
         Using da As New SqlDataAdapter(cmd)
             da.Fill(dt)
         End Using
+        Finally
+            cmd.Dispose()
+            mySQlConn.Dispose()
+        End Try
 
         Dim G_Qty As Double = 0
         Dim G_Cost As Double = 0
@@ -142,10 +148,17 @@ Public Class frmSalesReturnItemwiseReport
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Runs after the window is shown, so the "Sending..." label and marquee are on screen
-        ' while the query and SMTP send run off the UI thread.
+        ' while the query and SMTP send run off the UI thread. A failure is reported on the UI
+        ' thread and closes the form.
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
 
     End Sub
     Sub FinalMAILSend()
@@ -166,7 +179,7 @@ Public Class frmSalesReturnItemwiseReport
 
             Dim Fromemail As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
             Dim Toemail As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
-            Dim Msg As New System.Net.Mail.MailMessage(Fromemail, Toemail)
+            Using Msg As New System.Net.Mail.MailMessage(Fromemail, Toemail)
             If _SendInvoiceCopyToMe = True Then
                 Msg.To.Add("sales.copy@example.com")
             End If
@@ -176,7 +189,7 @@ Public Class frmSalesReturnItemwiseReport
             Msg.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(DirectCast(richcontrol, DevExpress.XtraRichEdit.RichEditControl), Msg)
             exporter.Export()
-            Dim SMTP As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using SMTP As New System.Net.Mail.SmtpClient(_EmailHost)
             SMTP.Port = 587
             Dim strPWD As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)
 
@@ -184,6 +197,8 @@ Public Class frmSalesReturnItemwiseReport
             SMTP.EnableSsl = True
 
             SMTP.Send(Msg)
+            End Using
+            End Using
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             Me.DialogResult = DialogResult.No
