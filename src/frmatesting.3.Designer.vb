@@ -549,7 +549,7 @@ Partial Class frmatesting
         Me.SimpleButton26.Name = "SimpleButton26"
         Me.SimpleButton26.Size = New System.Drawing.Size(67, 43)
         Me.SimpleButton26.TabIndex = 64
-        Me.SimpleButton26.Text = "8"
+        Me.SimpleButton26.Text = "58"
         '
         'SimpleButton27
         '
