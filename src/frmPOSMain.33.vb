@@ -232,7 +232,7 @@ Partial Public Class frmPOSMain
                     Dim r As String = IIf(A = "", 0, A) * IIf(allItemDiscountPer.sdiscount.Text = "", 0, allItemDiscountPer.sdiscount.Text) / 100
                     Dim t As String = IIf(A = "", 0, A) - r
 
-                    Dim Tot As String = IIf(A = "", 0, A) - IIf(allItemDiscountPer.sdiscount.Text = "", 0, t)
+                    Dim Tot As String = IIf(A = "", 0, A) - t
 
                     ' GridColumn3 takes the per-unit discount, the same column a reloaded line
                     ' fills from _1_Discount, so the line total is divided back by its quantity.

@@ -29,24 +29,38 @@ Public Class frmdiscountbig
     End Sub
 
     Private Sub fresult_KeyUp(sender As Object, e As KeyEventArgs) Handles fresult.KeyUp
-        ' Empty boxes count as zero; non-numeric text makes the late-bound subtraction throw.
-        Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - IIf(fresult.Text = "", 0, fresult.Text)
-        fdiscount.Text = nvalue
-        LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
+        ' Empty boxes count as zero; non-numeric text (a letter, a lone minus) makes the late-bound
+        ' arithmetic throw, and the Catch then leaves the other figures as they were. The other
+        ' amount boxes below do the same.
+        Try
+            Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - IIf(fresult.Text = "", 0, fresult.Text)
+            fdiscount.Text = nvalue
+            LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
+        Catch ex As InvalidCastException
+        Catch ex As FormatException
+        End Try
     End Sub
     Private Sub fdiscount_KeyUp(sender As Object, e As KeyEventArgs) Handles fdiscount.KeyUp
-        Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fdiscount.Text = "", 0, fdiscount.Text))
-        fresult.Text = nvalue
-        LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
+        Try
+            Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fdiscount.Text = "", 0, fdiscount.Text))
+            fresult.Text = nvalue
+            LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
+        Catch ex As InvalidCastException
+        Catch ex As FormatException
+        End Try
     End Sub
     Private Sub stotal_KeyUp(sender As Object, e As KeyEventArgs) Handles stotal.KeyUp
     End Sub
     Private Sub sdiscount_KeyUp(sender As Object, e As KeyEventArgs) Handles sdiscount.KeyUp
         ' Example: total 200 at 10 percent gives t = 20 and a result of 180.
-        Dim t As Object = (IIf(stotal.Text = "", 0, stotal.Text) * IIf(sdiscount.Text = "", 0, sdiscount.Text)) / 100
-        Dim nvalue As Object = IIf(stotal.Text = "", 0, stotal.Text) - t
-        sresult.Text = nvalue
-        LabelControl9.Text = IIf(stotal.Text = "", 0, stotal.Text) - IIf(sdiscount.Text = "", 0, sresult.Text)
+        Try
+            Dim t As Object = (IIf(stotal.Text = "", 0, stotal.Text) * IIf(sdiscount.Text = "", 0, sdiscount.Text)) / 100
+            Dim nvalue As Object = IIf(stotal.Text = "", 0, stotal.Text) - t
+            sresult.Text = nvalue
+            LabelControl9.Text = IIf(stotal.Text = "", 0, stotal.Text) - IIf(sresult.Text = "", 0, sresult.Text)
+        Catch ex As InvalidCastException
+        Catch ex As FormatException
+        End Try
     End Sub
 
 
@@ -55,11 +69,15 @@ Public Class frmdiscountbig
         TextEdit1.Text = nvalue
         ' EditRecordInvoiceID holds the incoming multiplier until Apply overwrites it. Example:
         ' current MRP 100, new 90, multiplier 3 gives "30 : Include Quantity (3)".
-        LabelControl12.Text = ((IIf(TextEdit3.Text = "", 0, TextEdit3.Text) - IIf(TextEdit2.Text = "", 0, TextEdit2.Text)) * IIf(GlobalModule.EditRecordInvoiceID = "", 0, GlobalModule.EditRecordInvoiceID)).ToString + " : Include Quantity (" + GlobalModule.EditRecordInvoiceID.ToString + ")"
-        Dim LabelStr = LabelControl12.Text.ToString().Split(" ")
-        ' Only the text before the first space, the total difference, goes into the Tag that
-        ' SimpleButton3 returns.
-        LabelControl12.Tag = LabelStr(0)
+        Try
+            LabelControl12.Text = ((IIf(TextEdit3.Text = "", 0, TextEdit3.Text) - IIf(TextEdit2.Text = "", 0, TextEdit2.Text)) * IIf(GlobalModule.EditRecordInvoiceID = "", 0, GlobalModule.EditRecordInvoiceID)).ToString + " : Include Quantity (" + GlobalModule.EditRecordInvoiceID.ToString + ")"
+            Dim LabelStr = LabelControl12.Text.ToString().Split(" ")
+            ' Only the text before the first space, the total difference, goes into the Tag that
+            ' SimpleButton3 returns.
+            LabelControl12.Tag = LabelStr(0)
+        Catch ex As InvalidCastException
+        Catch ex As FormatException
+        End Try
     End Sub
 
     Private Sub TextEdit2_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit2.EditValueChanged
