@@ -192,7 +192,7 @@ Partial Class frminventory
         Me.TileViewColumn3.ColumnEdit = Me.RepositoryItemHyperLinkEdit1
         Me.TileViewColumn3.FieldName = "TileViewColumn3"
         Me.TileViewColumn3.Name = "TileViewColumn3"
-        Me.TileViewColumn3.UnboundExpression = "Iif([CreditDebit] < 0, 'ReOrder', '')"
+        Me.TileViewColumn3.UnboundExpression = "Iif([CreditDebit] <= 0, 'ReOrder', '')"
         Me.TileViewColumn3.UnboundType = DevExpress.Data.UnboundColumnType.[String]
         Me.TileViewColumn3.Visible = True
         Me.TileViewColumn3.VisibleIndex = 1
