@@ -303,7 +303,7 @@ Partial Class frmsaleinvoicenotify
         'colInvoiceDate
         '
         Me.colInvoiceDate.DisplayFormat.FormatString = "MMMM dd ,  yyyy"
-        Me.colInvoiceDate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colInvoiceDate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colInvoiceDate.FieldName = "Invoice Date"
         Me.colInvoiceDate.Name = "colInvoiceDate"
         Me.colInvoiceDate.Visible = True
