@@ -47,9 +47,9 @@ Partial Public Class frmPOSMain1
             ' logged.
             dtDetail.Rows.Add(Convert.ToDouble(Amt), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
             GridControl4.DataSource = dtDetail
-            ' Checkout is enabled only when the payments plus the discount exactly equal the
-            ' displayed total. It is never disabled here.
-            If Convert.ToDouble(dtDetail.Compute("SUM(Amount)", "")) + Convert.ToDouble(lblDiscount.Text) = LabelControl10.Text Then
+            ' Checkout is enabled only when the payments plus the discount equal the displayed
+            ' total, compared as Decimal. It is never disabled here.
+            If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) + Convert.ToDecimal(lblDiscount.Text) = Convert.ToDecimal(LabelControl10.Text) Then
                 SimpleButton15.Enabled = True
             End If
         Catch ex As Exception
