@@ -759,4 +759,51 @@ Public Class PosTests
         p.FindForm().Hide()
         Assert.Equal(216.0, CDbl(LastSale(c).Grand_Total), 1)
     End Sub
+
+    ''' <summary>Typing part of an item's name in the search box leaves only the tiles of the items so named.</summary>
+    <Fact>
+    Public Sub ItemSearchShowsOnlyTheItemsWhoseNameHoldsTheText()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Dim all = p.TileView1.DataRowCount
+        p.TextEdit1.Text = "Sugar " & c.Code
+        SalesTests.Pump(300)
+        Dim found = Enumerable.Range(0, p.TileView1.DataRowCount).Select(Function(h) CStr(p.TileView1.GetRowCellValue(h, "Item Name"))).ToArray()
+        p.FindForm().Hide()
+        Assert.True(all > 1)
+        Assert.Equal({"Sugar " & c.Code}, found)
+    End Sub
+
+    ''' <summary>A bill of 52.50 paid in three parts with paise (50.10, 2.20 and 0.20) is settled.</summary>
+    <Fact>
+    Public Sub ThreePaidPartsWithPaiseSettleTheBill()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        p.ChkPayOption.Checked = True
+        Scan(p, "T" & c.Code)
+        p.SimpleButton2.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "50.1" : p.btn_ok.PerformClick()
+        p.btn_CreditCard.PerformClick() : p.txtAmount.Text = "2.2" : p.btn_ok.PerformClick()
+        p.btn_Cash.PerformClick() : p.txtAmount.Text = "0.2" : p.btn_ok.PerformClick()
+        Dim settles = p.SimpleButton15.Enabled
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton15.PerformClick())
+        p.FindForm().Hide()
+        Assert.True(settles)
+        Using db As New DataClasses1DataContext
+            Dim inv = LastSale(c)
+            Assert.Equal(52.5, CDbl(inv.Grand_Total), 2)
+            Assert.Equal(3, db.tblPaymentOptions.Count(Function(o) o.Invoice_ID = inv.Invoice_ID))
+        End Using
+    End Sub
+
+    ''' <summary>A bill of 52.5 (one decimal digit) stores 50 paise as its round-up.</summary>
+    <Fact>
+    Public Sub ATotalWithOneDecimalDigitStoresItsRoundUp()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code)
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        p.FindForm().Hide()
+        Assert.Equal(50, CInt(LastSale(c).RoundUpValue))
+    End Sub
 End Class
