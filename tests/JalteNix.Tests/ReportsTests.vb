@@ -335,4 +335,17 @@ Public Class ReportsTests
         Assert.Single(main.RibbonControl1.PageCategories.Where(Function(c) c.Name = "ctrStaff"))
         Assert.Equal("pagesforStaff", main.RibbonControl1.SelectedPage?.Name)
     End Sub
+
+    <Fact>
+    Public Sub MailingAReportOfARangeWithoutPurchasesClosesItsDialogWithAnError()
+        AnswerDialogs()
+        Dim mail As New frmPurchaseCategorywiseReport(ReportsFixture.Company, New Date(2025, 1, 1), New Date(2025, 1, 31), NotifyMode.Email, New IO.MemoryStream)
+        mail.Show()
+        Dim closed = WaitFor(Function() mail.IsDisposed, 20)
+        StopAnswering()
+        mail.Dispose()
+        Assert.True(closed, "the sending dialog stayed open")
+        Assert.Equal(DialogResult.No, mail.DialogResult)
+        Assert.Contains(Messages, Function(m) m.StartsWith("Error"))
+    End Sub
 End Class
