@@ -3,6 +3,7 @@ Imports DevExpress.XtraRichEdit.API.Native
 Imports System.Net.Mail
 Imports System.Security.Cryptography.X509Certificates
 Imports System.Net.Security
+Imports System.Threading
 
 Public Class frmReceiptNotify
     Private richcontrol
@@ -66,9 +67,13 @@ Public Class frmReceiptNotify
     Private Sub frmExprensesNotify_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps moving while the network call
         ' blocks.
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub)
+        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Sub FinalMAILSend()
@@ -115,26 +120,28 @@ Public Class frmReceiptNotify
         Try
             Dim FromAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
             Dim _To As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-            Dim _Msg As New MailMessage(FromAddress, _To)
+            Using _Msg As New MailMessage(FromAddress, _To)
 
-            If _SendInvoiceCopyToMe Then _Msg.To.Add("sales@shop.example")
-            _Msg.Subject = "Receipt: " + GetRowValue(GridView1, colBusinessName)
+                If _SendInvoiceCopyToMe Then _Msg.To.Add("sales@shop.example")
+                _Msg.Subject = "Receipt: " + GetRowValue(GridView1, colBusinessName)
 
-            Dim Attachments As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)
-            _Msg.Attachments.Add(Attachments)
+                Dim Attachments As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)
+                _Msg.Attachments.Add(Attachments)
 
-            Dim html = New RichEditMailMessageExporter(richcontrol, _Msg)
-            html.Export()
+                Dim html = New RichEditMailMessageExporter(richcontrol, _Msg)
+                html.Export()
 
-            Dim smtp As New SmtpClient(_EmailHost)
-            smtp.Port = 587
-            Dim Pass As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
-            smtp.Credentials = New System.Net.NetworkCredential(_From, Pass)
-            smtp.EnableSsl = True
+                Using smtp As New SmtpClient(_EmailHost)
+                    smtp.Port = 587
+                    Dim Pass As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
+                    smtp.Credentials = New System.Net.NetworkCredential(_From, Pass)
+                    smtp.EnableSsl = True
 
-            smtp.Send(_Msg)
-            ' The result is OK only after Send returns and No on any exception. The SMS path never
-            ' sets it.
+                    smtp.Send(_Msg)
+                End Using
+            End Using
+            ' The result is OK only after Send returns and No on any exception. The SMS path sets it
+            ' only when Senditnow throws (No, from Shown).
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
             Me.DialogResult = Windows.Forms.DialogResult.No
