@@ -94,7 +94,7 @@ Public Class frmExprensesNotify
                 If _SendInvoiceCopyToMe = True Then
                     mail.To.Add("sales.copy@vendor.example")
                 End If
-                mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
+                mail.Subject = "Expenses: " + GetRowValue(GridView1, colBusinessName)
                 Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
                 mail.Attachments.Add(att)
 

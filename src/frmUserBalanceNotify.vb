@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Net.Mail
 Imports System.Net
+Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraEditors
 Public Class frmUserBalanceNotify
@@ -90,9 +91,13 @@ Public Class frmUserBalanceNotify
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Sending runs off the UI thread so the marquee keeps moving.
-        System.Threading.Tasks.Task.Run(Sub()
-                                            Senditnow(publicmode)
-                                        End Sub)
+        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
 
 
     End Sub
@@ -136,23 +141,25 @@ Public Class frmUserBalanceNotify
         Try
             Dim from As MailAddress = New MailAddress(_From, _EmailDisplayName)
             Dim _to As MailAddress = New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-            Dim mail As MailMessage = New MailMessage(from, _to)
-            If _SendInvoiceCopyToMe = True Then
-                mail.To.Add("sales@vendor.example")
-            End If
+            Using mail As MailMessage = New MailMessage(from, _to)
+                If _SendInvoiceCopyToMe = True Then
+                    mail.To.Add("sales@vendor.example")
+                End If
 
-            mail.Subject = "Expenses: " + GetRowValue(GridView1, colBusinessName)
-            Dim att = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
-            mail.Attachments.Add(att)
-            Dim exp As New RichEditMailMessageExporter(richcontrol, mail)
-            exp.Export()
-            Dim client As SmtpClient = New SmtpClient(_EmailHost) With {
-                    .Port = 587
-                }
-            Dim _P As String = IIf(_EmailPassword = "123%Hidden%123", "<DEFAULT_SMTP_PASSWORD>", _EmailPassword)
-            client.Credentials = New NetworkCredential(_From, _P)
-            client.EnableSsl = True
-            client.Send(mail)
+                mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
+                Dim att = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
+                mail.Attachments.Add(att)
+                Dim exp As New RichEditMailMessageExporter(richcontrol, mail)
+                exp.Export()
+                Using client As SmtpClient = New SmtpClient(_EmailHost) With {
+                        .Port = 587
+                    }
+                    Dim _P As String = IIf(_EmailPassword = "123%Hidden%123", "<DEFAULT_SMTP_PASSWORD>", _EmailPassword)
+                    client.Credentials = New NetworkCredential(_From, _P)
+                    client.EnableSsl = True
+                    client.Send(mail)
+                End Using
+            End Using
             ' The result is OK on success and No if building or sending the mail fails.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
