@@ -16,46 +16,43 @@ Public Class frmsaleinvoicenotify
     End Sub
 
     Sub Senditnow(ByVal Mode As NotifyMode)
-        Try
-            If Mode = NotifyMode.Email Then
-                ' "Only Receipt" sends the PDF with no mail-merge message.
-                If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
-                richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)
+        If Mode = NotifyMode.Email Then
+            ' "Only Receipt" sends the PDF with no mail-merge message.
+            If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)
 
-            Else
-                threading.Thread.Sleep(500)
-                richcontrol.LoadDocument("SMS\SMS Sale Invoice.rtf")
-                richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf)
-
-
-            End If
-
-            Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
-            Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
-            Replace("Next Day", Date.Now.AddDays(1).ToString("dd MMM yyyy"))
+        Else
+            threading.Thread.Sleep(500)
+            richcontrol.LoadDocument("SMS\SMS Sale Invoice.rtf")
+            richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf)
 
 
-            Replace("Company Name", _CompayName)
-            Replace("Company State", _CompanyState)
-            Replace("Company Address", _CompanyAddress)
+        End If
 
-            For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-                ' A display text of "0" counts as empty, so the tag becomes "[Advance Empty]"
-                ' instead of "0".
-                Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" + col.FieldName.ToString + " Empty]"))
-            Next
+        Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
+        Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
+        Replace("Next Day", Date.Now.AddDays(1).ToString("dd MMM yyyy"))
 
-            Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
 
-            If Mode = NotifyMode.SMS Then
-                FinalSMSSend()
-            Else
-                FinalEMAILSend(PublicMEM)
-            End If
-            ' The form closes even when a send method exits early.
-            Me.Close()
-        Catch ex As Exception
-        End Try
+        Replace("Company Name", _CompayName)
+        Replace("Company State", _CompanyState)
+        Replace("Company Address", _CompanyAddress)
+
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+            ' A display text of "0" counts as empty, so the tag becomes "[Advance Empty]"
+            ' instead of "0".
+            Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" + col.FieldName.ToString + " Empty]"))
+        Next
+
+        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+
+        If Mode = NotifyMode.SMS Then
+            FinalSMSSend()
+        Else
+            FinalEMAILSend(PublicMEM)
+        End If
+        ' The form closes even when a send method exits early.
+        Me.Close()
     End Sub
 
     Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream, Optional document As String = "Sale Invoice", Optional onlyReceipt As Boolean = False)
@@ -90,10 +87,13 @@ Public Class frmsaleinvoicenotify
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The send runs off the UI thread so the marquee keeps moving while the template is filled
         ' and the gateway or SMTP server is called.
-        Task.Run(
-            Sub()
-                Senditnow(publicmode)
-            End Sub)
+        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Private Sub FinalSMSSend()
@@ -143,33 +143,33 @@ Public Class frmsaleinvoicenotify
         End If
 
         Try
-            Dim mailMsg As MailMessage
             Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
             Dim toAddress As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
 
-            mailMsg = New MailMessage(fromAddress, toAddress)
+            Using mailMsg As New MailMessage(fromAddress, toAddress)
 
-            If _SendInvoiceCopyToMe = True Then
-                mailMsg.[To].Add("sales@vendor.example")
-            End If
+                If _SendInvoiceCopyToMe = True Then
+                    mailMsg.[To].Add("sales@vendor.example")
+                End If
 
-            mailMsg.Subject = Subject & ": " & _CompayName
-            ' The PDF is named from today's date in "dd MMM yy" form.
-            Dim newAttachment As Attachment = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
-            mailMsg.Attachments.Add(newAttachment)
+                mailMsg.Subject = Subject & ": " & _CompayName
+                ' The PDF is named from today's date in "dd MMM yy" form.
+                Dim newAttachment As Attachment = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
+                mailMsg.Attachments.Add(newAttachment)
 
-            Dim sr As New RichEditMailMessageExporter(richcontrol, mailMsg)
-            sr.Export()
+                Dim sr As New RichEditMailMessageExporter(richcontrol, mailMsg)
+                sr.Export()
 
-            Dim mailSender As SmtpClient
-
-            mailSender = New SmtpClient(_EmailHost)
-            mailSender.Port = 587
-            Dim pwd As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
-            mailSender.Credentials = New System.Net.NetworkCredential(_From, pwd)
-            mailSender.EnableSsl = True
-            mailSender.Send(mailMsg)
-            ' OK is set only after a successful email, and the SMS path never sets a result.
+                Using mailSender As New SmtpClient(_EmailHost)
+                    mailSender.Port = 587
+                    Dim pwd As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
+                    mailSender.Credentials = New System.Net.NetworkCredential(_From, pwd)
+                    mailSender.EnableSsl = True
+                    mailSender.Send(mailMsg)
+                End Using
+            End Using
+            ' OK is set only after a successful email. The SMS path sets a result only when Senditnow
+            ' throws (No, from Shown).
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
             Me.DialogResult = Windows.Forms.DialogResult.No
