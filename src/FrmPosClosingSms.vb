@@ -253,15 +253,15 @@ Public Class FrmPosClosingSms
             Dim toAddress As New MailAddress(GetRowValue(GridView1, colAlert_Email), GetRowValue(GridView1, colCompanyName))
 
             'create message
-            Dim message As New MailMessage(fromAddress, toAddress)
+            Using message As New MailMessage(fromAddress, toAddress)
             If _SendInvoiceCopyToMe = True Then
-                message.[To].Add("sales@vendor.example")
+                message.[To].Add(_From)
             End If
             message.Subject = "Closing Balance: " & _CompayName
             ' Turns the rich text document into the mail body.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, message)
             exporter.Export()
-            Dim SmtpMail As New SmtpClient(_EmailHost)
+            Using SmtpMail As New SmtpClient(_EmailHost)
 
             ' Port 587 with EnableSsl upgrades the connection with STARTTLS.
             SmtpMail.Port = 587
@@ -269,6 +269,8 @@ Public Class FrmPosClosingSms
             SmtpMail.Credentials = New System.Net.NetworkCredential(_From, Encpass)
             SmtpMail.EnableSsl = True
             SmtpMail.Send(message)
+            End Using
+            End Using
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             Me.DialogResult = DialogResult.No

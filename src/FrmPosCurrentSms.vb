@@ -261,7 +261,7 @@ Public Class FrmPosCurrentSms
             Dim _to As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colCompanyName))))
             Using _message As New MailMessage(_fromAddress, _to)
                 If _SendInvoiceCopyToMe = True Then
-                    _message.To.Add("sales@mailhost.example")
+                    _message.To.Add(_From)
                 End If
                 _message.Subject = "Current Balance: " + _CompayName
 

@@ -1,6 +1,7 @@
 Imports System.Net.Mail
 Imports System.IO
 Imports System.Net
+Imports System.Threading
 
 Public Class frmExprensesNotify
     Dim richcontrol
@@ -59,10 +60,16 @@ Public Class frmExprensesNotify
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The send runs off the UI thread so the marquee bar keeps moving; Senditnow closes the
-        ' form when it finishes.
+        ' form when it finishes. A failure is reported on the UI thread and closes the form.
         Task.Run(Sub()
                      Senditnow(publicmode)
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = System.Windows.Forms.DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Public Sub FinalMAILSend()
@@ -92,7 +99,7 @@ Public Class frmExprensesNotify
             Dim sendto As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
             Using mail As New MailMessage(sendfrom, sendto)
                 If _SendInvoiceCopyToMe = True Then
-                    mail.To.Add("sales.copy@vendor.example")
+                    mail.To.Add(_From)
                 End If
                 mail.Subject = "Expenses: " + GetRowValue(GridView1, colBusinessName)
                 Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")

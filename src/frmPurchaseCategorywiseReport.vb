@@ -185,7 +185,7 @@ Public Class frmPurchaseCategorywiseReport
 
             Using msg As New Net.Mail.MailMessage(From, CC)
 
-            If _SendInvoiceCopyToMe = True Then msg.To.Add("copies@mail.example")
+            If _SendInvoiceCopyToMe = True Then msg.To.Add(_From)
 
             msg.Subject = "Purchase Category Wise Report: " & _CompayName
 

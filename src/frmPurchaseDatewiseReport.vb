@@ -186,7 +186,7 @@ Public Class frmPurchaseDatewiseReport
             Dim to_ As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
             Using mail As MailMessage = New MailMessage(from_, to_)
             If _SendInvoiceCopyToMe = True Then
-                mail.To.Add("reportcopy@vendor.example")
+                mail.To.Add(_From)
             End If
             mail.Subject = "Purchase Date Wise Report: " & _CompayName
 

@@ -151,7 +151,7 @@ Public Class frmPurchaseItemwiseReport
             Dim ReceiverEmailAddress As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
             Using Mail As New System.Net.Mail.MailMessage(SenderEmailAddress, ReceiverEmailAddress)
             If _SendInvoiceCopyToMe = True Then
-                Mail.To.Add("reportcopy@mail.example")
+                Mail.To.Add(_From)
             End If
             Mail.Subject = "Purchase Item Wise Report: " & _CompayName
             Dim ms As System.IO.Stream = MEM

@@ -122,7 +122,7 @@ Public Class frmReceiptNotify
             Dim _To As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
             Using _Msg As New MailMessage(FromAddress, _To)
 
-                If _SendInvoiceCopyToMe Then _Msg.To.Add("sales@shop.example")
+                If _SendInvoiceCopyToMe Then _Msg.To.Add(_From)
                 _Msg.Subject = "Receipt: " + GetRowValue(GridView1, colBusinessName)
 
                 Dim Attachments As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)

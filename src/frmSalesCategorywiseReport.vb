@@ -191,7 +191,7 @@ Public Class frmSalesCategorywiseReport
             Using message As New MailMessage(FromMail, ToMail)
 
             If _SendInvoiceCopyToMe = True Then
-                message.To.Add("reports@vendor.example")
+                message.To.Add(_From)
             End If
 
             message.Subject = "Sales Category Wise Report: " & _CompayName

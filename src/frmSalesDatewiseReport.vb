@@ -5,6 +5,7 @@ Imports System.IO
 Imports System.Data.SqlClient
 
 Imports System.Linq
+Imports System.Threading
 Imports System.Threading.Tasks
 Imports DevExpress.Utils
 Imports DevExpress.XtraBars
@@ -99,6 +100,7 @@ Public Class frmSalesDatewiseReport
 & " ) AS TblMain " _
 & "GROUP BY CompanyName,Alert_Email,[Invoice Date] "
 
+        Try
         cnPOS.Open()
         cmd = New SqlCommand(sSQl, cnPOS)
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -109,6 +111,10 @@ Public Class frmSalesDatewiseReport
         Using da As New SqlDataAdapter(cmd)
             da.Fill(dt)
         End Using
+        Finally
+            cmd.Dispose()
+            cnPOS.Dispose()
+        End Try
         Dim SubHead As String = ""
         Dim TotQty As Double = 0
         Dim TotTax As Double = 0
@@ -198,7 +204,7 @@ Public Class frmSalesDatewiseReport
     End Sub
     ''' <summary>
     ''' Sending runs on a pool thread so the "Sending..." marquee keeps moving while the form is
-    ''' open.
+    ''' open. A failure is reported on the UI thread and closes the form.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
@@ -206,7 +212,13 @@ Public Class frmSalesDatewiseReport
 
                      Senditnow(publicmode)
 
-                 End Sub)
+                 End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = Windows.Forms.DialogResult.No
+                Me.Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
     Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
 
@@ -228,10 +240,10 @@ Public Class frmSalesDatewiseReport
             Dim fromAddress As MailAddress = New MailAddress(_From, _EmailDisplayName)
             Dim ToAddress As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
 
-            Dim message As MailMessage = New MailMessage(fromAddress, ToAddress)
+            Using message As MailMessage = New MailMessage(fromAddress, ToAddress)
 
             If _SendInvoiceCopyToMe = True Then
-                message.To.Add("owner@mailhost.example")
+                message.To.Add(_From)
             End If
             message.Subject = "Sales Date Wise Report: " & _CompayName
 
@@ -248,7 +260,7 @@ Public Class frmSalesDatewiseReport
 
             exporter.Export()
 
-            Dim smtpClient As SmtpClient = New SmtpClient(_EmailHost)
+            Using smtpClient As SmtpClient = New SmtpClient(_EmailHost)
             ' Port 587 is used together with EnableSsl.
             smtpClient.Port = 587
             Dim password As String
@@ -261,6 +273,8 @@ Public Class frmSalesDatewiseReport
             smtpClient.Credentials = New System.Net.NetworkCredential(_From, password)
             smtpClient.EnableSsl = True
             smtpClient.Send(message)
+            End Using
+            End Using
             ' DialogResult is OK only after Send returns, and No when any step throws.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception

@@ -1,4 +1,5 @@
 Imports System.Net.Mail
+Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 Imports DevExpress.XtraSpellChecker
@@ -45,6 +46,7 @@ Public Class frmSalesItemwiseReport
         ' taxable give TotCost 120 and Profit 30.
         S_SQL = "SELECT item.[id] as Item_Code,item.[Item Name],[Item Group].[Group Name], SUM([Sale Invoice Item List].Quantity) AS Qty, isnull( Item.Cost,0) as Cost, (SUM([Sale Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS TotCost, ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2) AS Sales , ROUND( SUM([Sale Invoice Item List].[Taxable Values]),2)  - (SUM([Sale Invoice Item List].Quantity) *  isnull( Item.Cost,0)) AS Profit, Company.CompanyName,Company.Alert_Email FROM  [dbo].[Sale Invoice] left join [dbo].[Sale Invoice Item List] ON [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] left join Company ON [Sale Invoice].[Company Code]=Company.id left join Item ON [Sale Invoice Item List].Item=Item.id left join [Item Group] ON Item.[Group]=[Item Group].id WHERE [Sale Invoice].[Company Code]=@CompanyCode and ([Invoice Date] between @Date1 and @Date2) GROUP BY item.[id],item.[Item Name] ,Item.Cost,[Item Group].[Group Name], Company.CompanyName,Company.Alert_Email"
 
+        Try
         cn.Open()
         cmd = New SqlClient.SqlCommand(S_SQL, cn)
         cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
@@ -55,6 +57,10 @@ Public Class frmSalesItemwiseReport
         Using DA As New SqlClient.SqlDataAdapter(cmd)
             DA.Fill(dt)
         End Using
+        Finally
+            cmd.Dispose()
+            cn.Dispose()
+        End Try
 
 
         Dim G_Qty As Double = 0
@@ -115,10 +121,17 @@ Public Class frmSalesItemwiseReport
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' The send runs on a pool thread so the marquee keeps animating while SMTP works.
+        ' The send runs on a pool thread so the marquee keeps animating while SMTP works. A
+        ' failure is reported on the UI thread and closes the form.
         Dim ou = Threading.Tasks.Task.Run(Sub()
                                               Senditnow(publicmode)
-                                          End Sub)
+                                          End Sub).ContinueWith(
+            Sub(t)
+                If IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                Me.DialogResult = System.Windows.Forms.DialogResult.No
+                Close()
+            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Public Sub FinalMAILSend()
@@ -137,9 +150,9 @@ Public Class frmSalesItemwiseReport
             Try
                 Dim source As New MailAddress(_From, _EmailDisplayName)
                 Dim destination As New MailAddress(GetRowValue(GridView1, colAlert_Email))
-                Dim message As New MailMessage(source, destination)
+                Using message As New MailMessage(source, destination)
                 If _SendInvoiceCopyToMe = True Then
-                    message.To.Add("sales@retailer.example")
+                    message.To.Add(_From)
                 End If
                 message.Subject = "Sales Item Wise Report: " & _CompayName
                 Dim att As New Attachment(MEM, DateTime.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
@@ -150,12 +163,14 @@ Public Class frmSalesItemwiseReport
                 exporter.Export()
 
                 'Sends the email
-                Dim smtp As New SmtpClient(_EmailHost)
+                Using smtp As New SmtpClient(_EmailHost)
                 smtp.Port = 587
                 Dim pass As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)
                 smtp.Credentials = New System.Net.NetworkCredential(_From, pass)
                 smtp.EnableSsl = True
                 smtp.Send(message)
+                End Using
+                End Using
                 ' The result is OK only after Send returns. Any exception sets No instead.
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Catch ex As Exception

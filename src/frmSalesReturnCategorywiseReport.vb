@@ -189,7 +189,7 @@ Public Class frmSalesReturnCategorywiseReport
 
             ' When _SendInvoiceCopyToMe is set, a second To recipient is added.
             If _SendInvoiceCopyToMe = True Then
-                mailMsg.To.Add("sales@shop.example")
+                mailMsg.To.Add(_From)
             End If
 
             mailMsg.Subject = "Sale Return Category Wise Report: " & _CompayName

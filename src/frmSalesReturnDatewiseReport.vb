@@ -209,7 +209,7 @@ Public Class frmSalesReturnDatewiseReport
             Using message As MailMessage = New MailMessage(from, [to])
 
             If _SendInvoiceCopyToMe = True Then
-                message.To.Add("copy@mailbox.example")
+                message.To.Add(_From)
             End If
 
             message.Subject = "Sale Return Date Wise Report: " & _CompayName

@@ -181,7 +181,7 @@ Public Class frmSalesReturnItemwiseReport
             Dim Toemail As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
             Using Msg As New System.Net.Mail.MailMessage(Fromemail, Toemail)
             If _SendInvoiceCopyToMe = True Then
-                Msg.To.Add("sales.copy@example.com")
+                Msg.To.Add(_From)
             End If
             Msg.Subject = "Sale Return Item Wise Report: " + _CompayName
             Dim attachment As System.Net.Mail.Attachment

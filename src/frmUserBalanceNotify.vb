@@ -143,7 +143,7 @@ Public Class frmUserBalanceNotify
             Dim _to As MailAddress = New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
             Using mail As MailMessage = New MailMessage(from, _to)
                 If _SendInvoiceCopyToMe = True Then
-                    mail.To.Add("sales@vendor.example")
+                    mail.To.Add(_From)
                 End If
 
                 mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)

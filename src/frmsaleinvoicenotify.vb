@@ -149,7 +149,7 @@ Public Class frmsaleinvoicenotify
             Using mailMsg As New MailMessage(fromAddress, toAddress)
 
                 If _SendInvoiceCopyToMe = True Then
-                    mailMsg.[To].Add("sales@vendor.example")
+                    mailMsg.[To].Add(_From)
                 End If
 
                 mailMsg.Subject = Subject & ": " & _CompayName
