@@ -776,4 +776,26 @@ Public Class SalesTests
             Assert.Equal(1.0, CDbl(line.Total_Discount), 2)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceSmsWithoutItsTemplateClosesWithNo()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        IO.File.Move("SMS\SMS Sale Invoice.rtf", "SMS\SMS Sale Invoice.rtf.away")
+        Try
+            Dim f As New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing)
+            Answering(DialogResult.Cancel, Sub()
+                                               f.Show()
+                                               Dim until = Now.AddSeconds(10)
+                                               While f.Visible AndAlso Now < until
+                                                   Pump(50)
+                                               End While
+                                           End Sub)
+            Assert.False(f.Visible)
+            Assert.Equal(DialogResult.No, f.DialogResult)
+            f.Dispose()
+        Finally
+            IO.File.Move("SMS\SMS Sale Invoice.rtf.away", "SMS\SMS Sale Invoice.rtf")
+        End Try
+    End Sub
 End Class
