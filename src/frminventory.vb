@@ -267,7 +267,11 @@ Public Class frminventory
                          ' marshalled back to the UI thread. ClearBeforeFill is True, so the
                          ' previous item's ledger rows are replaced, not appended.
                          Invoke(Sub()
-                                    TblinventoryledgerTableAdapter.Fill(DrateNex_OfficeDataSet.tblinventoryledger, GetRowValue(TileView1, colItemID))
+                                    Try
+                                        TblinventoryledgerTableAdapter.Fill(DrateNex_OfficeDataSet.tblinventoryledger, GetRowValue(TileView1, colItemID))
+                                    Catch ex As Exception
+                                        Msg("ERR")
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
@@ -389,7 +393,7 @@ Public Class frminventory
                 ' AsEnumerable makes the Item filter run in memory over every ledger row fetched
                 ' from the table, not in SQL.
                 Dim ProductQuery As IEnumerable(Of tblinventoryledger) = From i In db.tblinventoryledgers.AsEnumerable() Where i.Item = Val(currentItemId)
-                Dim ledgerlist As IEnumerable(Of tblinventoryledger) = From i In ProductQuery Select i
+                Dim ledgerlist As IEnumerable(Of tblinventoryledger) = (From i In ProductQuery Select i).ToList()
                 If ledgerlist IsNot Nothing Then
                     For Each ledger In ledgerlist
                         db.tblinventoryledgers.DeleteOnSubmit(ledger)
