@@ -65,8 +65,14 @@ Public Class inventory_Report
             PDF.Id = Startup.RibbonControl1.Manager.GetNewItemId()
             PDF.AllowStubGlyph = False
             ExportTo.AddItems(PDF)
+            AddHandler PDF.ItemClick, Sub()
+                                          SaveFileDialog1.Filter = "PDF File|*.pdf"
+                                          SaveFileDialog1.FileName = "ExportToInventoryRpt" & DateTime.Now.ToString("dd_MM_yyyyhh_mm")
+                                          If SaveFileDialog1.ShowDialog() = DialogResult.OK Then GridView1.ExportToPdf(SaveFileDialog1.FileName)
+                                      End Sub
 
-            ReportPopup.ItemLinks.AddRange(New BarItem() {pop1})
+            ReportPopup.ItemLinks.AddRange(New BarItem() {pop1, ExportTo})
+            CreateReportToolbar.DropDownControl = ReportPopup
             ''End Reports PopUpmenu
 
             ''BEGIN GROUP
@@ -227,12 +233,18 @@ Public Class inventory_Report
         Try
             ' The work runs after Load has returned but is marshalled back onto the UI thread,
             ' because the ribbon and grid may only be touched there. Exceptions raised inside it
-            ' never reach this Catch; CreateOwnPage logs its own.
+            ' never reach this Catch: CreateOwnPage logs its own, a failed query is logged inside,
+            ' and the animation is stopped either way.
             Task.Run(Sub()
                          Invoke(Sub()
-                                    CreateOwnPage({"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), {"Inventory Report", "pagesforInventoryReport"})
-                                    refresh()
-                                    GlobalModule.StopAnimation()
+                                    Try
+                                        CreateOwnPage({"InventoryReport", "ctrInventoryReport"}, Color.FromArgb(146, 200, 152), {"Inventory Report", "pagesforInventoryReport"})
+                                        refresh()
+                                    Catch ex As Exception
+                                        File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", [Environment].NewLine & "INVENTORY REPORT LOAD" & [Environment].NewLine & ex.ToString())
+                                    Finally
+                                        GlobalModule.StopAnimation()
+                                    End Try
                                 End Sub)
                      End Sub)
         Catch ex As Exception
