@@ -806,4 +806,17 @@ Public Class PosTests
         p.FindForm().Hide()
         Assert.Equal(50, CInt(LastSale(c).RoundUpValue))
     End Sub
+
+    ''' <summary>The item discount dialog's percent line: a letter typed there leaves it working, and a percent typed then cleared gives no discount.</summary>
+    <Fact>
+    Public Sub DiscountPercentTakesALetterAndAClearedPercentGivesNoDiscount()
+        Using d As New frmdiscountbig
+            d.stotal.Text = "150"
+            d.sdiscount.Text = "1x"
+            Press(d, "sdiscount_KeyUp", Nothing, New KeyEventArgs(Keys.X))
+            d.sdiscount.Text = ""
+            Press(d, "sdiscount_KeyUp", Nothing, New KeyEventArgs(Keys.Back))
+            Assert.Equal("0", d.LabelControl9.Text)
+        End Using
+    End Sub
 End Class
