@@ -819,4 +819,16 @@ Public Class PosTests
             Assert.Equal("0", d.LabelControl9.Text)
         End Using
     End Sub
+
+    ''' <summary>The all-items discount applied with its percent box left empty leaves the bill at full price.</summary>
+    <Fact>
+    Public Sub AllItemsDiscountWithAnEmptyPercentLeavesTheBillAtFullPrice()
+        Dim c As New Counter()
+        Dim p = Open(c)
+        Scan(p, "T" & c.Code & "*2")
+        Answer(Of FrmDiscountAllItemWisePer)(Sub(d) d.SimpleButton2.PerformClick(), Sub() p.SimpleButton17.PerformClick())
+        Dim discount = CDbl(p.GridView5.GetRowCellValue(0, p.GridColumn3))
+        p.FindForm().Hide()
+        Assert.Equal(0.0, discount, 2)
+    End Sub
 End Class
