@@ -2,7 +2,6 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net.Mail
 Imports System.Net
-Imports System.Threading
 Imports System.Runtime.InteropServices
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
@@ -157,13 +156,7 @@ Public Class FrmPosClosingSms
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Runs off the UI thread so the marquee keeps moving during the query and the send.
-        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
 

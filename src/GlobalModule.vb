@@ -416,6 +416,21 @@ Module GlobalModule
         End If
     End Sub
 
+    ''' <summary>
+    ''' The send forms run their work on a worker task from Shown, so their "Sending..." marquee
+    ''' keeps moving. A failure is reported back on the UI thread: the error is shown, the
+    ''' result is No and the form closes. Called on the UI thread.
+    ''' </summary>
+    Sub SendInBackground(form As Form, send As Action)
+        Task.Run(send).ContinueWith(
+            Sub(t)
+                If form.IsDisposed Then Return
+                ErrorMessage(t.Exception.GetBaseException())
+                form.DialogResult = DialogResult.No
+                form.Close()
+            End Sub, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+    End Sub
+
 
     ''' <summary>
     ''' WaitStart shows the wait form. The Shown handler closes it once the dialog is visible. If

@@ -1,7 +1,6 @@
 Imports System.Net.Mail
 Imports System.IO
 Imports System.Net
-Imports System.Threading
 
 Public Class frmExprensesNotify
     Dim richcontrol
@@ -61,15 +60,7 @@ Public Class frmExprensesNotify
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The send runs off the UI thread so the marquee bar keeps moving; Senditnow closes the
         ' form when it finishes. A failure is reported on the UI thread and closes the form.
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = System.Windows.Forms.DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
     Public Sub FinalMAILSend()

@@ -3,7 +3,6 @@ Imports System.Net.Mail
 Imports System.Data
 Imports System.Data.SqlClient
 Imports System.Net
-Imports System.Threading
 Imports DevExpress.XtraEditors
 Public Class frmPurchaseCategorywiseReport
 
@@ -151,15 +150,7 @@ Public Class frmPurchaseCategorywiseReport
         ' Sending runs on a worker thread so the form can paint its progress bar. It only works
         ' because cross-thread checks are turned off in Load. A failure is reported on the UI
         ' thread and closes the form.
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
 

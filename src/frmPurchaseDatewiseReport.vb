@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Net.Mail
-Imports System.Threading
 
 
 ''' <summary>
@@ -157,15 +156,7 @@ Public Class frmPurchaseDatewiseReport
     ''' the form.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
     ''' <summary>

@@ -1,7 +1,6 @@
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports DevExpress.XtraPrinting
 
 Public Class frmPurchaseItemwiseReport
@@ -117,16 +116,7 @@ Public Class frmPurchaseItemwiseReport
         ' Senditnow runs on a worker thread so the window can show its marquee while the message
         ' is built and sent; it closes the form itself when finished. A failure is reported on the
         ' UI thread and closes the form.
-        Dim sendTask = Task.Run(Sub()
-                                    Senditnow(publicmode)
-
-                                End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = Windows.Forms.DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
     Sub FinalMAILSend()
 

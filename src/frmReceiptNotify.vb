@@ -3,7 +3,6 @@ Imports DevExpress.XtraRichEdit.API.Native
 Imports System.Net.Mail
 Imports System.Security.Cryptography.X509Certificates
 Imports System.Net.Security
-Imports System.Threading
 
 Public Class frmReceiptNotify
     Private richcontrol
@@ -67,13 +66,7 @@ Public Class frmReceiptNotify
     Private Sub frmExprensesNotify_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps moving while the network call
         ' blocks.
-        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
     Sub FinalMAILSend()

@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Net.Mail
-Imports System.Threading
 Public Class frmSalesCategorywiseReport
 
     Dim dt As New DataTable
@@ -39,13 +38,7 @@ Public Class frmSalesCategorywiseReport
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         Dim MyAction As Action = Sub() Senditnow(publicmode)
-        Task.Run(MyAction).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, MyAction)
 
     End Sub
 

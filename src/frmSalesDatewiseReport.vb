@@ -5,7 +5,6 @@ Imports System.IO
 Imports System.Data.SqlClient
 
 Imports System.Linq
-Imports System.Threading
 Imports System.Threading.Tasks
 Imports DevExpress.Utils
 Imports DevExpress.XtraBars
@@ -208,17 +207,7 @@ Public Class frmSalesDatewiseReport
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
-        Task.Run(Sub()
-
-                     Senditnow(publicmode)
-
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = Windows.Forms.DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
     Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
 

@@ -1,5 +1,4 @@
 Imports System.Net.Mail
-Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 Imports DevExpress.XtraSpellChecker
@@ -123,15 +122,7 @@ Public Class frmSalesItemwiseReport
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The send runs on a pool thread so the marquee keeps animating while SMTP works. A
         ' failure is reported on the UI thread and closes the form.
-        Dim ou = Threading.Tasks.Task.Run(Sub()
-                                              Senditnow(publicmode)
-                                          End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = System.Windows.Forms.DialogResult.No
-                Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
     Public Sub FinalMAILSend()

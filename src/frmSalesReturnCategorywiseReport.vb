@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Net.Mail
-Imports System.Threading
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
@@ -154,15 +153,7 @@ Public Class frmSalesReturnCategorywiseReport
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps animating; Senditnow then closes the
         ' form from that thread. A failure is reported on the UI thread and closes the form.
-        Task.Run(Sub()
-                     Me.Senditnow(Me.publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = Windows.Forms.DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Me.Senditnow(Me.publicmode))
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)

@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Net
 Imports System.Net.Mail
-Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraRichEdit.API.Native
 
@@ -34,15 +33,7 @@ Public Class frmSalesReturnDatewiseReport
 
         ' The send runs off the UI thread so the "Sending..." form keeps painting. A failure is
         ' reported on the UI thread and closes the form.
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = Windows.Forms.DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
 
     End Sub
 

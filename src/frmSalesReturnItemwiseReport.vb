@@ -9,7 +9,6 @@ Imports DevExpress.DataAccess
 Imports DevExpress.DataAccess.ConnectionParameters
 Imports DevExpress.DataAccess.Sql.DataApi
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports DevExpress.XtraRichEdit.API.Native
 
 Public Class frmSalesReturnItemwiseReport
@@ -150,15 +149,7 @@ Public Class frmSalesReturnItemwiseReport
         ' Runs after the window is shown, so the "Sending..." label and marquee are on screen
         ' while the query and SMTP send run off the UI thread. A failure is reported on the UI
         ' thread and closes the form.
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
 
     End Sub
     Sub FinalMAILSend()

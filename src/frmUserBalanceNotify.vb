@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Net.Mail
 Imports System.Net
-Imports System.Threading
 Imports DevExpress.XtraRichEdit
 Imports DevExpress.XtraEditors
 Public Class frmUserBalanceNotify
@@ -91,13 +90,7 @@ Public Class frmUserBalanceNotify
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Sending runs off the UI thread so the marquee keeps moving.
-        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
 
 
     End Sub

@@ -87,13 +87,7 @@ Public Class frmsaleinvoicenotify
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The send runs off the UI thread so the marquee keeps moving while the template is filled
         ' and the gateway or SMTP server is called.
-        Task.Run(Sub() Senditnow(publicmode)).ContinueWith(
-            Sub(t)
-                If IsDisposed Then Return
-                ErrorMessage(t.Exception.GetBaseException())
-                Me.DialogResult = DialogResult.No
-                Me.Close()
-            End Sub, CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
     Private Sub FinalSMSSend()
