@@ -3,7 +3,7 @@ Imports JalteNix.DrateNex_OfficeDataSetTableAdapters
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Masters (issue 16): items, stock, parties, banks, companies and users. Each test opens the form the
+''' Masters: items, stock, parties, banks, companies and users. Each test opens the form the
 ''' program opens, fills it as a user would, presses its button and reads the result back from the database.
 ''' </summary>
 Public Class MastersTests

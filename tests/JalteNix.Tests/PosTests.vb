@@ -2,7 +2,7 @@ Imports JalteNix
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Point of sale (issue 13): each test opens the counter as frmHandler does, works it as a cashier would
+''' Point of sale: each test opens the counter as frmHandler does, works it as a cashier would
 ''' and reads the result back from the database.
 ''' </summary>
 Public Class PosTests

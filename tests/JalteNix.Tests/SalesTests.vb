@@ -3,7 +3,7 @@ Imports JalteNix.DrateNex_OfficeDataSetTableAdapters
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Sales documents (issue 14): each test opens the form the program opens, fills it as a user would,
+''' Sales documents: each test opens the form the program opens, fills it as a user would,
 ''' presses its button and reads the result back from the database.
 ''' </summary>
 Public Class SalesTests
