@@ -16,7 +16,7 @@ Public Enum Mode
     Add = EditRow
 End Enum
 
-''' <summary>How a notify form sends its message. frmUserBalanceNotify tests SMS as 0 and Email as 1.</summary>
+''' <summary>How a notify form sends its message.</summary>
 Public Enum NotifyMode
     SMS = 0
     Email = 1

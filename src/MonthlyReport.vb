@@ -145,11 +145,11 @@ Public Class MonthlyReport
         bi_json.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 
         ' CR+LF splits the caption across two lines of the large button.
-        Dim bi_crossCheck_gstr1 As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Cross" & Chr(13) & Chr(10) & "Check", .LargeGlyph = New Bitmap("Images\CrossReferenceInsert.png"), .ImageIndex = 0}
+        Dim bi_crossCheck_gstr1 As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Cross" & vbCrLf & "Check", .LargeGlyph = New Bitmap("Images\CrossReferenceInsert.png"), .ImageIndex = 0}
         bi_crossCheck_gstr1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
         bi_crossCheck_gstr1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 
-        Dim bi_crossCheck_gstr2 As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Cross" & Chr(13) & Chr(10) & "Check", .LargeGlyph = New Bitmap("Images\SubformMenu.png"), .ImageIndex = 0}
+        Dim bi_crossCheck_gstr2 As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Cross" & vbCrLf & "Check", .LargeGlyph = New Bitmap("Images\SubformMenu.png"), .ImageIndex = 0}
         bi_crossCheck_gstr2.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
         bi_crossCheck_gstr2.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 

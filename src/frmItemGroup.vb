@@ -45,20 +45,19 @@ Public Class frmItemGroup
    
  
     ''' <summary>
-    ''' KeyPreview lets Ctrl shortcuts reach this handler even while the grid has focus. Codes 83,
-    ''' 88, 65, 69, 68 are Keys.S, X, A, E, D.
+    ''' KeyPreview lets Ctrl shortcuts reach this handler even while the grid has focus.
     ''' </summary>
     Private Sub frmItemGroup_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Try
-            If e.Control = True AndAlso e.KeyCode = 83 Then ' Save
+            If e.Control = True AndAlso e.KeyCode = Keys.S Then ' Save
                 SimpleButton4_Click(Nothing, Nothing)
-            ElseIf e.Control = True AndAlso e.KeyCode = 88 Then ' Exit
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.X Then ' Exit
                 Me.Close()
-            ElseIf e.Control = True AndAlso e.KeyCode = 65 Then ' Add
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.A Then ' Add
                 SimpleButton1_Click(Nothing, Nothing)
-            ElseIf e.Control = True AndAlso e.KeyCode = 69 Then ' Edit
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.E Then ' Edit
                 SimpleButton3_Click(Nothing, Nothing)
-            ElseIf e.Control = True AndAlso e.KeyCode = 68 Then ' Delete
+            ElseIf e.Control = True AndAlso e.KeyCode = Keys.D Then ' Delete
                 SimpleButton2_Click(Nothing, Nothing)
             End If
 

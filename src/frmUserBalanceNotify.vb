@@ -13,7 +13,7 @@ Public Class frmUserBalanceNotify
     Dim globalid As Integer
     Dim OnlyReceipt As Boolean
     Public Sub Senditnow(ByVal Mode As NotifyMode)
-        If Mode = 1 Then
+        If Mode = NotifyMode.Email Then
             ' "Only Receipt" sends the PDF with no mail-merge message.
             If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Business Balance.rtf")
             richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)
@@ -60,7 +60,7 @@ Public Class frmUserBalanceNotify
             Replace("To", "Unknow")
         End Try
         Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
-        If Mode = 0 Then
+        If Mode = NotifyMode.SMS Then
             FinalSMSSend()
 
         Else
