@@ -697,7 +697,7 @@ Public Class AplUpdate
                             .CESS_Amt_ = Convert.ToDouble(item.CESS_Amt_)
                             .Total_Amt_ = Convert.ToDouble(item.Total_Amt_)
                             .Quantity = Convert.ToInt32(item.Quantity)
-                            .Company_Code = Convert.ToInt32(_CompanyCode)
+                            .Company_Code = _CompanyCode
                             .Last_Quantity = Convert.ToInt32(item.Quantity)
                             .Invoice_Code = pub
                         End With

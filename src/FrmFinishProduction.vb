@@ -396,7 +396,7 @@ Public Class FrmFinishProduction
                     ' The date goes in as an MM/dd/yyyy string literal, which SQL Server reads
                     ' under its own date format settings. Convert.ToInt32 needs a whole number in
                     ' txtUnititem.
-                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & Convert.ToInt32(_CompanyCode) & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID)", SqlCon)
+                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & _CompanyCode & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID)", SqlCon)
                     sqlcmdM.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString)
                     sqlcmdM.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                     sqlcmdM.Parameters.AddWithValue("@User_ID", _UserName)

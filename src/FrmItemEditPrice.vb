@@ -51,7 +51,7 @@ Public Class FrmItemEditPrice
                 For Each u In result
                     db = New DataClasses1DataContext
 
-                    dtDetail.Rows.Add(Convert.ToInt32(u.id), Convert.ToString(u.Item_Name), Convert.ToString(u.Selling_Price), Convert.ToInt32(_CompanyCode))
+                    dtDetail.Rows.Add(Convert.ToInt32(u.id), Convert.ToString(u.Item_Name), Convert.ToString(u.Selling_Price), _CompanyCode)
                 Next
 
                 GridControl1.DataSource = dtDetail

@@ -138,11 +138,11 @@ Public Class FrmMultiPrice_Set
                     If Convert.ToDouble(expnce.Selling_Price) Then
                         per = ((itemm8.Price / expnce.Selling_Price) * 100)
                     End If
-                    dtDetail.Rows.Add(New Object() {itemm8.ID, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(itemm8.Price), Convert.ToInt32(_CompanyCode), Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price - itemm8.Price), Convert.ToDouble(per)})
+                    dtDetail.Rows.Add(New Object() {itemm8.ID, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(itemm8.Price), _CompanyCode, Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price - itemm8.Price), Convert.ToDouble(per)})
                 Else
                     ' Unpriced items get ID 0, Price 0 and Different equal to the full selling
                     ' price. ID 0 is what Save uses to pick inserts.
-                    dtDetail.Rows.Add(New Object() {0, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(0.00), Convert.ToInt32(_CompanyCode), Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price), Convert.ToDouble(0.00)})
+                    dtDetail.Rows.Add(New Object() {0, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(0.00), _CompanyCode, Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price), Convert.ToDouble(0.00)})
                 End If
                 GridControl1.DataSource = dtDetail
             Next

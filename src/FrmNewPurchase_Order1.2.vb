@@ -130,7 +130,7 @@ Partial Public Class FrmNewPurchase_Order1
                 iDetails.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(iRow, colTotalAmt_))
                 ' The id comes from lMasterID, not from the grid's order id cell.
                 iDetails.Order_Id = Convert.ToInt32(lMasterID)
-                iDetails.Company_Code = Convert.ToInt32(_CompanyCode)
+                iDetails.Company_Code = _CompanyCode
                 iDetails.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(iRow, colLastQuantity))
                 [lib].Purchase_Invoice_Order_Lists.InsertOnSubmit(iDetails)
                 ' Each line is submitted on its own, so if one fails, the earlier lines stay

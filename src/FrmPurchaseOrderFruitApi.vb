@@ -144,10 +144,10 @@ Public Class FrmPurchaseOrderFruitApi
                     If Dttbl.Rows.Count > 0 Then
                         ' ID 0 marks a row as not yet saved; Insertdata picks up only these rows.
                         ' Price holds the order quantity and starts at 0.
-                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(0), Convert.ToInt32(_CompanyCode))
+                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(0), _CompanyCode)
                     Else
                         ' No sales today and no inventory rows: both figures show as 0.
-                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToInt32(_CompanyCode))
+                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(0), _CompanyCode)
                     End If
 
 
@@ -197,9 +197,9 @@ Public Class FrmPurchaseOrderFruitApi
                             ' The first value is the saved list row id, which is non-zero.
                             ' UpdateData filters on this. The item must still exist for this
                             ' company, because dsadas is dereferenced.
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(xs.Quantity), Convert.ToInt32(_CompanyCode))
+                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(xs.Quantity), _CompanyCode)
                         Else
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(xs.Quantity), Convert.ToInt32(_CompanyCode))
+                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(xs.Quantity), _CompanyCode)
                         End If
 
 

@@ -81,7 +81,7 @@ Partial Public Class FrmSaleInvoice_Return
    .CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_)),
    .Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_)),
    .Invoice_Code = Convert.ToInt32(_Id),
-   .Company_Code = Convert.ToInt32(_CompanyCode),
+   .Company_Code = _CompanyCode,
    .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
   }
             db1.Sale_Invoice_ReturnLists.InsertOnSubmit(n)

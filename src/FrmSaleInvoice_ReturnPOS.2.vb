@@ -42,7 +42,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         Dim V As Integer = CInt(Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last")))
         ' At Integer.MaxValue the addition overflows and throws.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last", V + 1)
-        GETCODE = _NewCN_Prefix + String.Format(CStr(V + 1))
+        GETCODE = _NewCN_Prefix + CStr(V + 1)
     End Function
     ''' <summary>
     ''' Reads only the first summary item of the column. A column with no summary items fails on the

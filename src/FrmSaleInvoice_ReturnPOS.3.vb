@@ -122,7 +122,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 newdetail.Total_Amt_ = Convert.ToDouble((GridView1.GetRowCellValue(i, colTotalAmt_)))
 
                 newdetail.Invoice_Code = Convert.ToInt32(MaxId)
-                newdetail.Company_Code = Convert.ToInt32(_CompanyCode)
+                newdetail.Company_Code = _CompanyCode
                 newdetail.Last_Quantity = Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)))
 
                 ' Each line is submitted on its own, so if one fails, the lines before it stay

@@ -94,7 +94,7 @@ Partial Public Class Frm_DeliveryChallan
                     ' The text after the prefix must be digits that fit an Integer, or Parse
                     ' throws. With prefix "DC" and last ID "DC0041", this gives 41, and the new ID
                     ' becomes "DC0042".
-                    Invoice_ID = Integer.Parse(num.Substring(Convert.ToInt32(_DeliveryChallanPrefix.Length)))
+                    Invoice_ID = Integer.Parse(num.Substring(_DeliveryChallanPrefix.Length))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", Double.Parse(Invoice_ID.ToString) + 1)
                     SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Challan ID", _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", (Double.Parse(Invoice_ID.ToString) + 1)))
                 End If

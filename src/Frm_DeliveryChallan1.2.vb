@@ -192,7 +192,7 @@ Partial Public Class Frm_DeliveryChallan1
                 ' Challan_ID comes from the header's id, not from the Challan ID text built by
                 ' GETCODE.
                 challnlist.Challan_ID = Convert.ToInt32(id)
-                challnlist.Company_Code = Convert.ToInt32(_CompanyCode)
+                challnlist.Company_Code = _CompanyCode
                 challnlist.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colLastQuantity))
 
                 db.Delivery_Challan_Lists.InsertOnSubmit(challnlist)

@@ -166,7 +166,7 @@ Partial Public Class Frm_DeliveryChallan1
                     ' The last challan is the one with the highest id for this company, not the
                     ' highest number. Its Challan_ID must be the current prefix followed by digits
                     ' only, or CInt throws.
-                    Me.Invoice_ID = CInt(oInvoiceNumber.Substring(Convert.ToInt32(_DeliveryChallanPrefix.Length)))
+                    Me.Invoice_ID = CInt(oInvoiceNumber.Substring(_DeliveryChallanPrefix.Length))
                     ' With a string on the left, + adds numerically, so "41" + 1 gives 42, not
                     ' "411".
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", Invoice_ID.ToString + 1)

@@ -379,7 +379,7 @@ Public Class Frm_Production
                         If var = 0 Then
                             Dim cmd1 As New SqlCommand("INSERT INTO [dbo].[Producttion_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,Counter_Name,User_ID) VALUES (@P_ItemID,@Company_ID,@Unit,@Unit_Measurement,@Counter_Name,@User_ID)", cn)
                             cmd1.Parameters.AddWithValue("@P_ItemID", Convert.ToInt32(cmdPItem.EditValue))
-                            cmd1.Parameters.AddWithValue("@Company_ID", Convert.ToInt32(_CompanyCode))
+                            cmd1.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                             cmd1.Parameters.AddWithValue("@Unit", Convert.ToInt32(txtUnititem.Text))
                             cmd1.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString())
                             cmd1.Parameters.AddWithValue("@Counter_Name", GblCounterName)
@@ -390,7 +390,7 @@ Public Class Frm_Production
                                 ' ID for this item and company. All detail rows for this save are keyed to it.
                                 Dim cmd0 As New SqlCommand("SELECT MAX(ID) FROM [dbo].[Producttion_Master] WHERE P_ItemID = @P_ItemID AND Company_ID = @Company_ID", cn)
                                 cmd0.Parameters.AddWithValue("@P_ItemID", Convert.ToInt32(cmdPItem.EditValue))
-                                cmd0.Parameters.AddWithValue("@Company_ID", Convert.ToInt32(_CompanyCode))
+                                cmd0.Parameters.AddWithValue("@Company_ID", _CompanyCode)
                                 Using sda0 As New SqlDataAdapter(cmd0)
                                     Dim dt0 As New DataTable
                                     sda0.Fill(dt0)

@@ -178,7 +178,7 @@ Partial Public Class Frm_Quotation1
                 Qt.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
                 Qt.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
                 Qt.Quotation_ID = Convert.ToInt32(_CustomerID)
-                Qt.Company_Code = Convert.ToInt32(_CompanyCode)
+                Qt.Company_Code = _CompanyCode
                 Qt.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
 
 

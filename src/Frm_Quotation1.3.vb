@@ -156,7 +156,7 @@ Partial Public Class Frm_Quotation1
                     Dim Inv_last = brg.Quotation_ID
                     ' The prefix is stripped by its length, e.g. "QT0041" with prefix "QT" leaves
                     ' 41.
-                    Invoice_ID = Inv_last.Substring(Convert.ToInt32(_QTPrefix.Length))
+                    Invoice_ID = Inv_last.Substring(_QTPrefix.Length)
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
                     ' Continuing the example, 41 + 1 formatted with "0000" gives "QT0042", and
                     ' Qt_Last becomes 42.

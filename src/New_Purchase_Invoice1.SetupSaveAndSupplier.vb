@@ -120,7 +120,7 @@ Partial Public Class New_Purchase_Invoice1
                 pi.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
                 pi.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
                 pi.Invoice_Code = Convert.ToString(id)
-                pi.Company_Code = Convert.ToInt32(_CompanyCode)
+                pi.Company_Code = _CompanyCode
                 pi.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
                 _DataContextDataContext.Purchase_Invoice_Item_Lists.InsertOnSubmit(pi)
                 ' Each line is submitted on its own. If row n fails, the header and the rows

@@ -43,7 +43,7 @@ Partial Public Class New_Sale_Invoice
                     ' This assumes the last ID starts with the current prefix and the rest is all
                     ' digits. If the prefix length changes, or other characters remain, the
                     ' assignment to the Integer Invoice_ID throws.
-                    Dim f As String = lastSale.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                    Dim f As String = lastSale.Substring(_NewSalePrefix.Length)
                     Invoice_ID = f
 
                     ' Invoice_ID.ToString + 1 adds numerically rather than concatenating, because

@@ -245,7 +245,7 @@ Partial Public Class New_Sale_Invoice1
 
                     ' Takes the numeric part after the prefix, so a two-character prefix followed
                     ' by "00041" gives 41. CInt throws if that remainder is not a number.
-                    Invoice_ID = CInt(R.Substring(Convert.ToInt32(_NewSalePrefix.Length)))
+                    Invoice_ID = CInt(R.Substring(_NewSalePrefix.Length))
 
                     ' The company's last-used counter and the invoice ID both get Invoice_ID + 1,
                     ' which keeps them in step.

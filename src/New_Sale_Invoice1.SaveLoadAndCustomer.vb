@@ -96,7 +96,7 @@ Partial Public Class New_Sale_Invoice1
                 drf.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
                 drf.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
                 drf.Invoice_Code = Convert.ToInt32(Vid)
-                drf.Company_Code = Convert.ToInt32(_CompanyCode)
+                drf.Company_Code = _CompanyCode
                 drf.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
                 If Not IsDBNull(GridView1.GetRowCellValue(i, ColSalesman_ID)) Then drf.Salesman_ID = Convert.ToInt32(GridView1.GetRowCellValue(i, ColSalesman_ID))
                 dal.Sale_Invoice_Item_Lists.InsertOnSubmit(drf)

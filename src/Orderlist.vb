@@ -71,7 +71,7 @@ Public Class Orderlist
             If TableName IsNot Nothing Then
                 ' The previous Invoice_ID must start with the current _NewSalePrefix, or the
                 ' suffix will not parse as a number.
-                Invoicepostfix = TableName.Invoice_ID.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                Invoicepostfix = TableName.Invoice_ID.Substring(_NewSalePrefix.Length)
                 SaveInvoice = _NewSalePrefix & String.Format("{0:" & sb.ToString() & "}", CDbl(Invoicepostfix.ToString) + 1)
             End If
             'Business

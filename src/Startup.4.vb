@@ -178,7 +178,7 @@ Partial Public Class Startup
                     Dim allowusercompany As New AllowUserForCompany
                     ' _UserName must hold a numeric id. If no permission row or company is found,
                     ' the company globals keep their previous values.
-                    allowusercompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = Convert.ToInt32(_UserName)).FirstOrDefault()
+                    allowusercompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = _UserName).FirstOrDefault()
                     Dim cmp As New Company
                     If allowusercompany IsNot Nothing Then
                         cmp = db.Companies.Where(Function(i) i.id = CInt(allowusercompany.Company.Value)).FirstOrDefault()
@@ -270,7 +270,7 @@ Partial Public Class Startup
                 Dim db As New DataClasses1DataContext
                 If CompanyCount = 1 Then
                     Dim allowusercompany As New AllowUserForCompany
-                    allowusercompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = Convert.ToInt32(_UserName)).FirstOrDefault()
+                    allowusercompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = _UserName).FirstOrDefault()
                     Dim cmp As New Company
                     If allowusercompany IsNot Nothing Then
                         cmp = db.Companies.Where(Function(i) i.id = Val(allowusercompany.Company.Value)).FirstOrDefault()

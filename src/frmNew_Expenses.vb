@@ -209,7 +209,7 @@ Public Class frmNew_Expenses
             ' The number is whatever follows the prefix in the company's latest saved ID. For
             ' example, prefix "EXP" and "EXP0042" give 42. A non-numeric tail throws here, outside
             ' the Try below.
-            Invoice_ID = (Invoice.Substring(Convert.ToInt32(_NewExpensePrefix.Length)))
+            Invoice_ID = (Invoice.Substring(_NewExpensePrefix.Length))
             ' With a String and a number, VB's + adds numerically, so "42" + 1 stores 43 as the
             ' company's last expense number.
             SetCurrentRowValueViaBinding(Me.CompanyBindingSource, "New Expense Last", Invoice_ID.ToString + 1)

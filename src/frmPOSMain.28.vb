@@ -108,7 +108,7 @@ Partial Public Class frmPOSMain
             ' Here the header is deleted before its lines, which is the reverse of the unpark
             ' path.
             Dim s = (From i In db.Parks
-                     Where i.Invoice_ID = Convert.ToString(ID.ToString) And i.Company_Code = _CompanyCode
+                     Where i.Invoice_ID = ID.ToString And i.Company_Code = _CompanyCode
                      Select i).FirstOrDefault
             db.Parks.DeleteOnSubmit(s)
             db.SubmitChanges()
@@ -201,17 +201,17 @@ Partial Public Class frmPOSMain
                     ' Column order is Amount, type, detail, transaction ID, user, company. The
                     ' detail value comes from txtDetail, cmbBank or CmbWallet depending on the
                     ' type.
-                    dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                    dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
                 End If
             End If
             If lbltype.Text = "CASH" Or lbltype.Text = "ONAC" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
             End If
             If lbltype.Text = "CHEQUE" Or lbltype.Text = "CREDIT CARD" Or lbltype.Text = "DEBIT CARD" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(cmbBank.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(cmbBank.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
             End If
             If lbltype.Text = "WALLET" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(CmbWallet.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(CmbWallet.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
             End If
             GridControl4.DataSource = dtDetail
 
@@ -345,7 +345,7 @@ Partial Public Class frmPOSMain
                 ' The prepaid amount is recorded only when the card balance in LabelControl59
                 ' covers it. The transaction ID column is left empty.
                 If Convert.ToInt32(LabelControl59.Text) >= Convert.ToInt32(TextEdit7.Text) Then
-                    dtDetail.Rows.Add(Convert.ToDouble(TextEdit7.Text), Convert.ToString(LabelControl60.Text), Convert.ToString(TextEdit6.Text), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                    dtDetail.Rows.Add(Convert.ToDouble(TextEdit7.Text), LabelControl60.Text, TextEdit6.Text, "", _UserName, _CompanyCode)
                 End If
                 GridControl4.DataSource = dtDetail
                 If Convert.ToDecimal(dtDetail.Compute("SUM(Amount)", "")) = Convert.ToDecimal(LabelControl10.Text) Then

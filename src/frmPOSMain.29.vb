@@ -161,7 +161,7 @@ Partial Public Class frmPOSMain
             ' 500 - 320 = 180.
             Dim rest As Double = Convert.ToDouble(LabelControl10.Text) - Convert.ToDouble(obj)
 
-            dtDetail.Rows.Add(Convert.ToDouble(rest), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+            dtDetail.Rows.Add(Convert.ToDouble(rest), "LAY OFF", "", "", _UserName, _CompanyCode)
             GridControl4.DataSource = dtDetail
             ' Saving is enabled only once the rows add up to the total; nothing here disables it
             ' again.

@@ -99,7 +99,7 @@ Partial Public Class frmPOSMain1
             Dim IId = CInt(GetRowValue(GridView4, colInvoiceID))
             ' This filters by Invoice_ID as a string and by company. The item query below matches
             ' only the numeric Invoice_ID. The header is committed before the items are read.
-            Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = Convert.ToString(IId.ToString) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+            Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = IId.ToString And i.Company_Code = _CompanyCode Select i).FirstOrDefault
             ' The header is deleted before the items. If no header matches, the exception stops
             ' the handler before any items are removed.
             dbDataContext.Parks.DeleteOnSubmit(datasource4)
@@ -230,18 +230,18 @@ Partial Public Class frmPOSMain1
             If lbltype.Text = "CASH" Or lbltype.Text = "ONAC" Then
                 ' User_ID and Company_Code must be numeric text. Empty or non-numeric amount text
                 ' throws here, so no row is added and the entry fields are kept.
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(txtDetail.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
 
             End If
             ' For cheque and card, the Detail column holds the selected bank name instead of the
             ' free-text detail.
             If lbltype.Text = "CHEQUE" Or lbltype.Text = "CREDIT CARD" Or lbltype.Text = "DEBIT CARD" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(cmbBank.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(cmbBank.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
 
             End If
             ' For a wallet payment, the Detail column holds the chosen wallet.
             If lbltype.Text = "WALLET" Then
-                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(CmbWallet.Text), Convert.ToString(txtTraID.Text), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+                dtDetail.Rows.Add(Convert.ToDouble(txtAmount.Text), Convert.ToString(lbltype.Text), Convert.ToString(CmbWallet.Text), Convert.ToString(txtTraID.Text), _UserName, _CompanyCode)
 
             End If
 

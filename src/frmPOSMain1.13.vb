@@ -45,7 +45,7 @@ Partial Public Class frmPOSMain1
             ' The column order must match dtDetail: amount, pay type, two blanks, user, company.
             ' _UserName must be numeric text, or the row is not added and the error is only
             ' logged.
-            dtDetail.Rows.Add(Convert.ToDouble(Amt), Convert.ToString("LAY OFF"), Convert.ToString(""), Convert.ToString(""), Convert.ToInt32(_UserName), Convert.ToInt32(_CompanyCode))
+            dtDetail.Rows.Add(Convert.ToDouble(Amt), "LAY OFF", "", "", _UserName, _CompanyCode)
             GridControl4.DataSource = dtDetail
             ' Checkout is enabled only when the payments plus the discount equal the displayed
             ' total, compared as Decimal. It is never disabled here.

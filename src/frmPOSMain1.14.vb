@@ -33,7 +33,7 @@ Partial Public Class frmPOSMain1
                         Dim c As String = iinvoice.Invoice_ID
                         ' Strips the prefix to leave the numeric part of the latest invoice
                         ' number. With prefix "S" and last ID "S00041", this gives "00041".
-                        Invoice_ID = c.Substring(Convert.ToInt32(_NewSalePrefix.Length))
+                        Invoice_ID = c.Substring(_NewSalePrefix.Length)
                         ' Adding 1 to the string converts it to a number, so "00041" + 1 gives 42.
                         ' The same value is stored as the company's last sale number.
                         Dim BalancePurchase As Object = Invoice_ID.ToString + 1
@@ -331,14 +331,14 @@ Partial Public Class frmPOSMain1
 
 
             If ComboBoxEdit1.Text = "" Then
-                error_string = error_string & "Please Select Type." & Chr(13) & Chr(10)
+                error_string = error_string & "Please Select Type." & vbCrLf
                 ComboBoxEdit1.Focus()
                 isValid = False
             End If
             ' Only an empty amount or the exact text "0" is rejected here. Text such as "0.00"
             ' passes.
             If (TextEdit3.Text = "") Or (TextEdit3.Text = "0") Then
-                error_string = error_string & "Please Enter Amount." & Chr(13) & Chr(10)
+                error_string = error_string & "Please Enter Amount." & vbCrLf
                 ' All problems are collected into one message, and focus goes to the first invalid
                 ' field only.
                 If isValid = True Then

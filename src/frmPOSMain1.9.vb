@@ -177,7 +177,7 @@ Partial Public Class frmPOSMain1
                     ' The prefix is cut off the newest invoice ID and the rest read as a number.
                     ' With a prefix "S" and ID "S00042", Invoice_ID is 42, and the new sale gets
                     ' 43 formatted with s, giving "S00043".
-                    Invoice_ID = CInt(strHaystack.Substring(Convert.ToInt32(_NewSalePrefix.Length)))
+                    Invoice_ID = CInt(strHaystack.Substring(_NewSalePrefix.Length))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", CDbl(Invoice_ID.ToString) + 1)
                     SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
                 End If
