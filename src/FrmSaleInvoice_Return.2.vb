@@ -37,8 +37,7 @@ Partial Public Class FrmSaleInvoice_Return
     Public Function GETCODE()
         Dim c = CInt(Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last")))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last", c + 1)
-        Dim invoiceid = _NewCN_Prefix & CStr(c + 1)
-        GETCODE = invoiceid
+        GETCODE = _NewCN_Prefix & CStr(c + 1)
     End Function
 #Region ""
 #End Region

@@ -190,8 +190,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' </summary>
     Public Function GetFromSearchLookup(ByVal s As Object, ByVal col As String) As Object
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        Dim row As Object = view.GetRowCellValue(view.FocusedRowHandle, col)
-        Return row
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate = True Then

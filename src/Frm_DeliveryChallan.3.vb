@@ -236,8 +236,7 @@ Partial Public Class Frm_DeliveryChallan
     Public Function GetFromSearchLookup(s As Object, col As String) As Object
         Dim SearchLookupEditView As GridView = s.Properties.View
         Dim view As DevExpress.XtraGrid.Views.Base.ColumnView = SearchLookupEditView
-        Dim val As Object = SearchLookupEditView.GetRowCellValue(view.FocusedRowHandle, col)
-        Return val
+        Return SearchLookupEditView.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged

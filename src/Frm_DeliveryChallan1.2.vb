@@ -74,8 +74,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' defined, or this throws.
     ''' </summary>
     Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
-        Dim value = CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
-        Return value
+        Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
     End Function
 
     ''' <summary>

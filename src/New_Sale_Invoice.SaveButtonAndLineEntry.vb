@@ -43,8 +43,7 @@ Partial Public Class New_Sale_Invoice
                     ' This assumes the last ID starts with the current prefix and the rest is all
                     ' digits. If the prefix length changes, or other characters remain, the
                     ' assignment to the Integer Invoice_ID throws.
-                    Dim f As String = lastSale.Substring(_NewSalePrefix.Length)
-                    Invoice_ID = f
+                    Invoice_ID = lastSale.Substring(_NewSalePrefix.Length)
 
                     ' Invoice_ID.ToString + 1 adds numerically rather than concatenating, because
                     ' VB turns the numeric string into a Double. So "41" + 1 gives 42, and "New

@@ -105,8 +105,7 @@ Partial Public Class frmPOSMain
                     ' balance shows 0.
                     Dim ledger = (From i In dc.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
                     If ledger IsNot Nothing Then
-                        Dim Balnce As String = Convert.ToDouble(ledger.Closing_Balance)
-                        lblBalance.Text = Balnce
+                        lblBalance.Text = Convert.ToDouble(ledger.Closing_Balance)
 
 
                     Else
@@ -115,8 +114,7 @@ Partial Public Class frmPOSMain
                     ' Gift balance follows the same rule: the newest row's closing balance, or 0.
                     Dim gift_ledger = (From i In dc.GiftLedgerDetails Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
                     If gift_ledger IsNot Nothing Then
-                        Dim Balnce As String = Convert.ToDouble(gift_ledger.Closing_Balance)
-                        lbl_GiftValue.Text = Balnce
+                        lbl_GiftValue.Text = Convert.ToDouble(gift_ledger.Closing_Balance)
 
                     Else
                         lbl_GiftValue.Text = 0

@@ -33,8 +33,7 @@ Public Class frmdiscountbig
         ' arithmetic throw, and the Catch then leaves the other figures as they were. The other
         ' amount boxes below do the same.
         Try
-            Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - IIf(fresult.Text = "", 0, fresult.Text)
-            fdiscount.Text = nvalue
+            fdiscount.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - IIf(fresult.Text = "", 0, fresult.Text)
             LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
         Catch ex As InvalidCastException
         Catch ex As FormatException
@@ -42,8 +41,7 @@ Public Class frmdiscountbig
     End Sub
     Private Sub fdiscount_KeyUp(sender As Object, e As KeyEventArgs) Handles fdiscount.KeyUp
         Try
-            Dim nvalue As Object = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fdiscount.Text = "", 0, fdiscount.Text))
-            fresult.Text = nvalue
+            fresult.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fdiscount.Text = "", 0, fdiscount.Text))
             LabelControl10.Text = IIf(ftotal.Text = "", 0, ftotal.Text) - Convert.ToDouble(IIf(fresult.Text = "", 0, fresult.Text))
         Catch ex As InvalidCastException
         Catch ex As FormatException
@@ -55,8 +53,7 @@ Public Class frmdiscountbig
         ' Example: total 200 at 10 percent gives t = 20 and a result of 180.
         Try
             Dim t As Object = (IIf(stotal.Text = "", 0, stotal.Text) * IIf(sdiscount.Text = "", 0, sdiscount.Text)) / 100
-            Dim nvalue As Object = IIf(stotal.Text = "", 0, stotal.Text) - t
-            sresult.Text = nvalue
+            sresult.Text = IIf(stotal.Text = "", 0, stotal.Text) - t
             LabelControl9.Text = IIf(stotal.Text = "", 0, stotal.Text) - IIf(sresult.Text = "", 0, sresult.Text)
         Catch ex As InvalidCastException
         Catch ex As FormatException
@@ -65,8 +62,7 @@ Public Class frmdiscountbig
 
 
     Private Sub TextEdit2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextEdit2.KeyUp
-        Dim nvalue As Object = IIf(TextEdit2.Text = "", 0, TextEdit2.Text)
-        TextEdit1.Text = nvalue
+        TextEdit1.Text = IIf(TextEdit2.Text = "", 0, TextEdit2.Text)
         ' EditRecordInvoiceID holds the incoming multiplier until Apply overwrites it. Example:
         ' current MRP 100, new 90, multiplier 3 gives "30 : Include Quantity (3)".
         Try
