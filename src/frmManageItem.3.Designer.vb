@@ -1,4 +1,0 @@
-Partial Class frmManageItem
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

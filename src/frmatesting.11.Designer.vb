@@ -1,4 +1,0 @@
-Partial Class frmatesting
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class
