@@ -104,15 +104,15 @@ Public Class Acount
                     System.IO.Path.GetTempPath & "\" & "v123" & ".batch",
                     "<FTP_USER>",
                     "<FTP_PASSWORD>", False, 60000, True)
-            Dim a4 = File.ReadLines(Path.GetTempPath & "\" & "v123" & ".batch")(0)
-            If a4 = _verson Then
+            Dim latestVersion = File.ReadLines(Path.GetTempPath & "\" & "v123" & ".batch")(0)
+            If latestVersion = _verson Then
 
 
                 Msg("Product is Up-to-date")
 
             Else
                 If Question(String.Format("You have new {0} Version available to update this product." & vbNewLine &
-                                              "Do you want to close application and update", a4)) = True Then
+                                              "Do you want to close application and update", latestVersion)) = True Then
 
                     If Not File.Exists("Update.exe") Then
                         Msg("We've no resource path to update version, Please reinstall software again")
