@@ -502,12 +502,12 @@ Public Class DeliveryChallan
                         tool.ShowPreviewDialog()
 
                     Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
-                        Dim x1 As New MemoryStream
-                        x.ExportToPdf(x1)
+                        Dim pdfStream As New MemoryStream
+                        x.ExportToPdf(pdfStream)
                         ' The stream is rewound so the notify form reads the PDF from its first
                         ' byte. Without this its position would be at the end of the written data.
-                        x1.Seek(0, SeekOrigin.Begin)
-                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, x1, "Delivery_Challan", Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
+                        pdfStream.Seek(0, SeekOrigin.Begin)
+                        Child(New frmsaleinvoicenotify(id, NotifyMode.Email, pdfStream, "Delivery_Challan", Mode = JalteNix.Reporting.MAIL_RECEIPT), False)
 
                     Case JalteNix.Reporting.SMS
                         Child(New frmsaleinvoicenotify(id, NotifyMode.SMS, Nothing, "Delivery_Challan"), False)
