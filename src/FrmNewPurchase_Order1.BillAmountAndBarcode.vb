@@ -31,12 +31,12 @@ Partial Public Class FrmNewPurchase_Order1
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
 
-                    Dim x1 As Double = 0
+                    Dim taxableValue As Double = 0
                     ' Taxable value = bill / (1 + sum of all four tax rates / 100). For example, a
                     ' bill of 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. The result is
                     ' stored with two decimals ("F").
-                    x1 = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(x1).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
 
                     ' This reads back the rate and taxable value just written, so both must be set

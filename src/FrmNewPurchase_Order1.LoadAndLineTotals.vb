@@ -54,31 +54,31 @@ Partial Public Class FrmNewPurchase_Order1
             ' Starts a new order from the purchase invoice EditRecordID: dates reset to now, its
             ' items are copied, and the vendor is looked up by the id held in Vendor_Name.
             If globamode = Mode.ChangeAttenstion Then
-                Dim ma As New DataClasses1DataContext
-                Dim da = (From i In ma.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault()
-                If da IsNot Nothing Then
+                Dim db As New DataClasses1DataContext
+                Dim sourceInvoice = (From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault()
+                If sourceInvoice IsNot Nothing Then
                     DateEdit1.DateTime = Now
                     DateEdit2.DateTime = Now
-                    Dim ss = (From i In ma.linqBusinesses Where (i.id = Val(da.Vendor_Name)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
-                    If ss IsNot Nothing Then
-                        TextEdit2.EditValue = ss.id
+                    Dim vendor = (From i In db.linqBusinesses Where (i.id = Val(sourceInvoice.Vendor_Name)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+                    If vendor IsNot Nothing Then
+                        TextEdit2.EditValue = vendor.id
                     End If
-                    TextEdit1.Text = da.Invoice_ID
-                    ReferenceTextEdit.Text = da.Reference
-                    AdvanceTextEdit.EditValue = da.Advance
+                    TextEdit1.Text = sourceInvoice.Invoice_ID
+                    ReferenceTextEdit.Text = sourceInvoice.Reference
+                    AdvanceTextEdit.EditValue = sourceInvoice.Advance
                     Me.Purchase_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Purchase_Invoice_Item_List, _CompanyCode, EditRecordID)
-                    txtGrandtot.EditValue = da.Grand_Total
+                    txtGrandtot.EditValue = sourceInvoice.Grand_Total
                     ' Lets the first column change show the invoice's stored grand total instead
                     ' of the recomputed one.
                     flag = True
                 End If
             End If
 
-        Catch dt As Exception
+        Catch ex As Exception
             ' Errors are appended to Setting\log.txt under the startup folder and also shown to
             ' the user.
-            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1 Load Event" & Environment.NewLine & dt.ToString & dt.StackTrace.Substring(dt.StackTrace.LastIndexOf("c")))
-            Msg(dt.ToString)
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1 Load Event" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Msg(ex.ToString)
         End Try
     End Sub
     Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
@@ -161,16 +161,16 @@ Partial Public Class FrmNewPurchase_Order1
                 ' Runs once only; clearing the flag hands later totals back to the row
                 ' calculation.
                 If flag = True Then
-                    Dim mk As New DataClasses1DataContext
-                    Dim da = (From i In mk.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault()
-                    If da IsNot Nothing Then
-                        txtGrandtot.Text = da.Grand_Total
+                    Dim db As New DataClasses1DataContext
+                    Dim sourceInvoice = (From i In db.Purchase_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault()
+                    If sourceInvoice IsNot Nothing Then
+                        txtGrandtot.Text = sourceInvoice.Grand_Total
                     End If
                     flag = False
                 End If
             End If
-        Catch dt As Exception
-            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1 GridView1.FocusedColumnChanged" & Environment.NewLine & dt.ToString & dt.StackTrace.Substring(dt.StackTrace.LastIndexOf("c")))
+        Catch ex As Exception
+            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "NewPurchase_Order1 GridView1.FocusedColumnChanged" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ' Any failure in the row calculation is reported as a missing item.
             Msg("Item Not Found")
         End Try
