@@ -52,8 +52,8 @@ Partial Public Class frmPOSMain
 
                             ' The log entry records where the error came from, then the full
                             ' exception, then the tail of the stack trace from its last "c".
-                            Dim abc As String = Environment.NewLine & "Pos MultiplePrice Tileview4" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
-                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", abc)
+                            Dim logEntry As String = Environment.NewLine & "Pos MultiplePrice Tileview4" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
+                            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", logEntry)
 
                         End Try
 
@@ -243,8 +243,8 @@ Partial Public Class frmPOSMain
                 Catch ex As Exception
                     ' A failed category lookup is logged, and the tile price is kept for the new
                     ' line.
-                    Dim abc As String = Environment.NewLine & "Pos MultiplePrice Tileview4" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
-                    File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", abc)
+                    Dim logEntry As String = Environment.NewLine & "Pos MultiplePrice Tileview4" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
+                    File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", logEntry)
                 End Try
             Else
                 priceforclick = GetRowValue(Me.TileView4, Me.TileViewColumn50)
@@ -496,8 +496,8 @@ Partial Public Class frmPOSMain
         Catch ex As Exception
             ' This handler logs only the message, not the full exception text. Any row already
             ' added stays in the grid.
-            Dim abc As String = Environment.NewLine & "POS TILEVIEW4_ITEMCLICK" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
-            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", abc)
+            Dim logEntry As String = Environment.NewLine & "POS TILEVIEW4_ITEMCLICK" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c"))
+            File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", logEntry)
 
         End Try
 
