@@ -69,11 +69,11 @@ Public Class FrmPosClosingSms
         'INTIALIZE SQL CONNECTION
         Dim con As New SqlConnection
         Dim cmd As New SqlCommand
-        Dim abc As String
+        Dim appPath As String
 
         Dim filepath1 As String
-        abc = Application.StartupPath()
-        filepath1 = abc.Replace("\bin\x86\Release", "")
+        appPath = Application.StartupPath()
+        filepath1 = appPath.Replace("\bin\x86\Release", "")
         Connection = GblConectionString
         con = New SqlConnection(Connection)
 
@@ -126,18 +126,18 @@ Public Class FrmPosClosingSms
         tot = "Counter Cash = " & CounterCash.ToString & vbCrLf
         ' Each row adds a line such as "CARD = 800/- ". The repeated columns carry the same value
         ' on every row, so the last row's value is kept.
-        For Each rr3 As System.Data.DataRow In dt.Rows
-            tot = tot & rr3("Paytype") & " = " & rr3("Amount") & "/- " & vbCrLf
-            InvoiceDate = rr3("Invoice Date").ToString
-            Countinvoice = rr3("CountInvoice").ToString
-            If Not IsDBNull(rr3("CounterCash")) Then CounterCash = rr3("CounterCash").ToString
-            TotInvoice = rr3("totinvoice").ToString
+        For Each row As System.Data.DataRow In dt.Rows
+            tot = tot & row("Paytype") & " = " & row("Amount") & "/- " & vbCrLf
+            InvoiceDate = row("Invoice Date").ToString
+            Countinvoice = row("CountInvoice").ToString
+            If Not IsDBNull(row("CounterCash")) Then CounterCash = row("CounterCash").ToString
+            TotInvoice = row("totinvoice").ToString
         Next
         ' Sums the per-type lines, for example CASH 1200 + CARD 800 gives Grand Tot 2000. Tot Amt
         ' is the rounded Grand Total from the query.
         Dim sumAmount As Object = dt.Compute("SUM(Amount)", "")
-        Dim Tot2 As Double = If(IsDBNull(sumAmount), 0, Convert.ToDouble(sumAmount))
-        tot = tot & "Grand Tot = " & Tot2 & vbCrLf & "Tot Invoice = " & Countinvoice & vbCrLf & "Tot Amt =" & TotInvoice
+        Dim grandTotal As Double = If(IsDBNull(sumAmount), 0, Convert.ToDouble(sumAmount))
+        tot = tot & "Grand Tot = " & grandTotal & vbCrLf & "Tot Invoice = " & Countinvoice & vbCrLf & "Tot Amt =" & TotInvoice
 
         Replace("Paytype", IIf(tot.ToString() <> "0", tot, "[" + "Paytype".ToString() + " Empty]"))
 
@@ -190,14 +190,14 @@ Public Class FrmPosClosingSms
     ''' The URL template takes &lt;MOBNO&gt; and &lt;MSG&gt;, and only the message is URL-encoded.
     ''' Failures come back as the returned text instead of being thrown.
     ''' </summary>
-    Function MakeWebRequest(mobileno As String, message As String, URL1 As String) As String
+    Function MakeWebRequest(mobileno As String, message As String, urlTemplate As String) As String
         Dim response As String
         Dim sMobileNo As String = mobileno
-        Dim sThat As String = message
-        Dim txt As String = URL1
+        Dim sMessage As String = message
+        Dim txt As String = urlTemplate
 
         txt = txt.Replace("<MOBNO>", sMobileNo)
-        txt = txt.Replace("<MSG>", HttpUtility.UrlEncode(sThat))
+        txt = txt.Replace("<MSG>", HttpUtility.UrlEncode(sMessage))
 
         Try
             Dim objWebRequest As HttpWebRequest

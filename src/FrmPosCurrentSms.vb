@@ -209,8 +209,8 @@ Public Class FrmPosCurrentSms
         End Try
     End Sub
 
-    Public Function MakeWebRequest(ByVal mobileno As String, ByVal message As String, URL1 As String) As String
-        Dim apiUrl As String = URL1
+    Public Function MakeWebRequest(ByVal mobileno As String, ByVal message As String, urlTemplate As String) As String
+        Dim apiUrl As String = urlTemplate
         ' _SMSAPI must contain <MOBNO> and <MSG>; only the message is URL-encoded.
         apiUrl = apiUrl.Replace("<MOBNO>", mobileno) 'Add mobile number here
         apiUrl = apiUrl.Replace("<MSG>", HttpUtility.UrlEncode(message)) 'add message here
