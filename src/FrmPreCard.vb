@@ -195,7 +195,7 @@ Public Class FrmPreCard
 
                                                          End Sub
 
-        Dim b1 As New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Send" & vbCrLf & "Message", .LargeGlyph = New Bitmap("Images\custom mail 2.png")}
+        Dim sendMessageButton As New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Send" & vbCrLf & "Message", .LargeGlyph = New Bitmap("Images\custom mail 2.png")}
 
         Dim RecentMessage As New BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images\CheckNames.png")}
 
@@ -206,7 +206,7 @@ Public Class FrmPreCard
         RecentMessage.AddItem(BarMenu)
         RecentMessage.AddItem(BarMenu0)
 
-        SMSEmailPageGroup.ItemLinks.AddRange(New XtraBars.BarItem() {b1, RecentMessage})
+        SMSEmailPageGroup.ItemLinks.AddRange(New XtraBars.BarItem() {sendMessageButton, RecentMessage})
         RibbonPage.Groups.Add(SMSEmailPageGroup)
 
         ' The category is added to the ribbon only after its page and all its groups are built.
