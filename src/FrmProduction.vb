@@ -36,8 +36,8 @@ Public Class FrmProduction
         End If
     End Sub
     Sub NewRecord()
-        Dim fh As Integer
-        fh = GridView1.FocusedRowHandle
+        Dim focusedRow As Integer
+        focusedRow = GridView1.FocusedRowHandle
         Child(New Frm_Production(Mode.NewRow), False)
         refresh()
     End Sub
@@ -47,26 +47,26 @@ Public Class FrmProduction
     ''' </summary>
     Public Sub CreateOwnPage(CategoryCaptionAndName As String(), CategoryColor As Color, PageCaptionAndName As String())
         HideAllHeader()
-        Dim cnaav As RibbonPageCategory
-        cnaav = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
+        Dim category As RibbonPageCategory
+        category = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
                 .AutoStretchPageHeaders = True,
                 .Name = CategoryCaptionAndName(1)
             }
 
-        Dim cabc As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {
+        Dim ownPage As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {
                 .Name = PageCaptionAndName(1)
             }
 
-        For Each rvx As RibbonPageCategory In My.Forms.Startup.RibbonControl1.TotalPageCategory.Collection
-            If rvx.Name = cnaav.Name Then
-                My.Forms.Startup.RibbonControl1.PageCategories.Remove(rvx)
-                My.Forms.Startup.RibbonControl1.Pages.Remove(cabc)
+        For Each existingCategory As RibbonPageCategory In My.Forms.Startup.RibbonControl1.TotalPageCategory.Collection
+            If existingCategory.Name = category.Name Then
+                My.Forms.Startup.RibbonControl1.PageCategories.Remove(existingCategory)
+                My.Forms.Startup.RibbonControl1.Pages.Remove(ownPage)
                 Exit For
             End If
         Next
 
-        My.Forms.Startup.RibbonControl1.SelectedPage = cabc
-        cnaav.Pages.Add(cabc)
+        My.Forms.Startup.RibbonControl1.SelectedPage = ownPage
+        category.Pages.Add(ownPage)
 
         Dim BarButtonItem12 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem
         ' Every item takes a fresh Id from the main ribbon's bar manager, so it cannot share an Id
@@ -80,18 +80,18 @@ Public Class FrmProduction
         AddHandler BarButtonItem12.ItemClick, Sub(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
                                                   NewRecord()
                                               End Sub
-        Dim aak1 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        aak1.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem12})
+        Dim newGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        newGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem12})
 
-        Dim fgh As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem With
+        Dim removeButton As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem With
                 {
                 .Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId(),
                 .Caption = "Remove",
                 .LargeGlyph = New Bitmap("Images\Delete_32x32.png")}
 
-        AddHandler fgh.ItemClick, AddressOf DeleteRecord
-        Dim fu As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        fu.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {fgh})
+        AddHandler removeButton.ItemClick, AddressOf DeleteRecord
+        Dim deleteGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        deleteGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {removeButton})
 
         Dim BarButtonItem16 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem With
                     {
@@ -132,16 +132,16 @@ Public Class FrmProduction
         DropDownFilterDate.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItemd28})
         BarButtonItem46.DropDownControl = DropDownFilterDate
 
-        Dim asa As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        asa.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem16, BarButtonItem46})
+        Dim actionGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        actionGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem16, BarButtonItem46})
 
         Dim BarButtonItem35 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
         BarButtonItem35.Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId()
         BarButtonItem35.Caption = "Refresh"
         BarButtonItem35.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
 
-        Dim sdde As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        sdde.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem35})
+        Dim refreshGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        refreshGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem35})
 
         AddHandler BarButtonItem35.ItemClick, AddressOf RefreshAlt
 
@@ -160,8 +160,8 @@ Public Class FrmProduction
         BarButtonItem38.Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId()
 
         AddHandler BarButtonItem38.ItemClick, AddressOf ClearFilter
-        Dim asaass As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        asaass.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem37, BarButtonItem36, BarButtonItem38})
+        Dim additionalGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        additionalGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem37, BarButtonItem36, BarButtonItem38})
 
         Dim tabView As New DevExpress.XtraBars.BarEditItem() With {.EditValue = CBool(True), .EditWidth = 110}
         tabView.Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId()
@@ -211,8 +211,8 @@ Public Class FrmProduction
                                                                   End If
                                                               End Sub
 
-        Dim hjkl As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        hjkl.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {tabFooter, tabView, tabInertiaScrolling})
+        Dim viewGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        viewGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {tabFooter, tabView, tabInertiaScrolling})
 
         Dim BarSubItem8 As DevExpress.XtraBars.BarSubItem = New DevExpress.XtraBars.BarSubItem()
         BarSubItem8.Id = My.Forms.Startup.RibbonControl1.Manager.GetNewItemId()
@@ -228,7 +228,7 @@ Public Class FrmProduction
         BarButtonItem14.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         ' Only this group shows a caption button. One popup with the Mail and SMS setting items is
         ' built here and shown at the mouse position on every click.
-        Dim rtg As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        Dim notifyGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
         Dim settingsMenu As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(My.Forms.Startup.RibbonControl1.Manager)
 
         Dim BarButtonItemd23 As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
@@ -250,16 +250,16 @@ Public Class FrmProduction
 
         settingsMenu.AddItem(BarButtonItemd23)
         settingsMenu.AddItem(BarButtonItemd228)
-        AddHandler rtg.CaptionButtonClick, Sub(sender__1, e__2)
+        AddHandler notifyGroup.CaptionButtonClick, Sub(sender__1, e__2)
                                                settingsMenu.ShowPopup(MousePosition)
                                            End Sub
-        rtg.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem14})
+        notifyGroup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem14})
 
         ' This array order is the left-to-right order of the groups on the page.
-        cabc.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {aak1, fu, asa, sdde, hjkl, asaass, rtg})
+        ownPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {newGroup, deleteGroup, actionGroup, refreshGroup, viewGroup, additionalGroup, notifyGroup})
 
         ' The category is added to the ribbon only after its page and groups are fully built.
-        My.Forms.Startup.RibbonControl1.PageCategories.Add(cnaav)
+        My.Forms.Startup.RibbonControl1.PageCategories.Add(category)
     End Sub
     ''' <summary>
     ''' The "XpoProvider=MSSqlServer;" prefix tells DevExpress data access which provider to use.
@@ -372,22 +372,22 @@ Public Class FrmProduction
             If Question("Are you Sure To Delete This Production Item ?") = True Then
                 Dim kid As String = GetRowValue(GridView1, colID).ToString()
                 Dim mkc As New DataClasses1DataContext
-                Dim kiiid As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
+                Dim productionId As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
                 Dim CN As New SqlClient.SqlConnection(con)
                 CN.Open()
                 Try
                 ' The ID and company values are passed as parameters, not joined into the SQL
                 ' text.
-                Dim cm As New SqlClient.SqlCommand("Delete From Producttion_Master where ID = @ID and Company_ID = @CompanyID", CN)
-                cm.Parameters.AddWithValue("@ID", kiiid)
-                cm.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                Dim rw As Integer = cm.ExecuteNonQuery
-                If rw > 0 Then
-                    Dim cm2 As New SqlClient.SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", CN)
-                    cm2.Parameters.AddWithValue("@ID", kiiid)
-                    cm2.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                    Dim rw2 As Integer = cm2.ExecuteNonQuery
-                    If rw2 > 0 Then
+                Dim deleteMaster As New SqlClient.SqlCommand("Delete From Producttion_Master where ID = @ID and Company_ID = @CompanyID", CN)
+                deleteMaster.Parameters.AddWithValue("@ID", productionId)
+                deleteMaster.Parameters.AddWithValue("@CompanyID", _CompanyCode)
+                Dim masterRowsDeleted As Integer = deleteMaster.ExecuteNonQuery
+                If masterRowsDeleted > 0 Then
+                    Dim deleteDetails As New SqlClient.SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", CN)
+                    deleteDetails.Parameters.AddWithValue("@ID", productionId)
+                    deleteDetails.Parameters.AddWithValue("@CompanyID", _CompanyCode)
+                    Dim detailRowsDeleted As Integer = deleteDetails.ExecuteNonQuery
+                    If detailRowsDeleted > 0 Then
                         MessageBox.Show("Delete Record Successfull.....")
                         refresh()
                     End If
