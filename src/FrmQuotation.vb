@@ -83,45 +83,45 @@ Partial Public Class FrmQuotation
         ' Each ribbon item takes its Id from the ribbon manager so ids stay unique. The relative
         ' Images path is resolved against the current working directory, and a missing file makes
         ' the Bitmap constructor throw.
-        Dim btnMacro As New DevExpress.XtraBars.BarButtonItem With {
+        Dim newButton As New DevExpress.XtraBars.BarButtonItem With {
             .Id = startup.RibbonControl1.Manager.GetNewItemId,
             .Caption = "New",
             .LargeGlyph = New Bitmap("Images\Version_32x32.png")
         }
 
-        AddHandler btnMacro.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler newButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
                                            NewRecord()
 
                                        End Sub
 
-        Dim pgg5 As New RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        pgg5.ItemLinks.AddRange(New BarItem() {btnMacro})
+        Dim newGroup As New RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        newGroup.ItemLinks.AddRange(New BarItem() {newButton})
 
 
 
 
-        Dim btnMacr3 As New DevExpress.XtraBars.BarButtonItem With {
+        Dim removeButton As New DevExpress.XtraBars.BarButtonItem With {
             .Id = startup.RibbonControl1.Manager.GetNewItemId,
             .Caption = "Remove",
             .LargeGlyph = New Bitmap("Images\Delete_32x32.png")
        }
 
-        AddHandler btnMacr3.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler removeButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
                                            RemoveRecord()
                                        End Sub
-        Dim pgg As New RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        pgg.ItemLinks.AddRange(New BarItem() {btnMacr3})
+        Dim deleteGroup As New RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        deleteGroup.ItemLinks.AddRange(New BarItem() {removeButton})
 
 
-        Dim btnMacr4 As New DevExpress.XtraBars.BarButtonItem With {
+        Dim editButton As New DevExpress.XtraBars.BarButtonItem With {
             .Id = startup.RibbonControl1.Manager.GetNewItemId,
             .Caption = "Edit",
             .LargeGlyph = New Bitmap("Images\Edit_32x32.png")
         }
 
-        AddHandler btnMacr4.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler editButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
 
                                            Edit()
@@ -129,161 +129,161 @@ Partial Public Class FrmQuotation
                                        End Sub
 
 
-        Dim btnMacr4n1 As New DevExpress.XtraBars.BarButtonItem With {
+        Dim toInvoiceButton As New DevExpress.XtraBars.BarButtonItem With {
             .Id = startup.RibbonControl1.Manager.GetNewItemId,
             .Caption = "Quotation To Invoice",
             .LargeGlyph = New Bitmap("Images\invoice.png")
         }
 
-        AddHandler btnMacr4n1.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler toInvoiceButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
 
                                              Change_Attenstion()
 
                                          End Sub
 
-        Dim btnMacca As New DevExpress.XtraBars.BarButtonItem With {
+        Dim invoiceButton As New DevExpress.XtraBars.BarButtonItem With {
               .Caption = "Invoice"}
-        btnMacca.Id = startup.RibbonControl1.Manager.GetNewItemId
-        btnMacca.LargeGlyph = ImageCollection2.Images("FileInternetFax.png")
+        invoiceButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        invoiceButton.LargeGlyph = ImageCollection2.Images("FileInternetFax.png")
         ' With ActAsDropDown False, a click on the button itself raises ItemClick and opens the
         ' preview, while the arrow opens popupMenu3.
-        btnMacca.ButtonStyle = BarButtonStyle.DropDown
-        btnMacca.ActAsDropDown = False
-        btnMacca.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
-        AddHandler btnMacca.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        invoiceButton.ButtonStyle = BarButtonStyle.DropDown
+        invoiceButton.ActAsDropDown = False
+        invoiceButton.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        AddHandler invoiceButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                            Change_Invoice_Group()
                                        End Sub
 
         Dim popupMenu3 As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(startup.RibbonControl1.Manager)
 
 
-        Dim btnMa3 As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
-        btnMa3.Id = startup.RibbonControl1.Manager.GetNewItemId
-        btnMa3.Glyph = New Bitmap("Images\PrintListRange (2).png")
-        AddHandler btnMa3.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Dim quickPrintButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
+        quickPrintButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        quickPrintButton.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        AddHandler quickPrintButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                          QuickPrint()
                                      End Sub
 
-        Dim btnMacrT As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
-        btnMacrT.Glyph = New Bitmap("Images\SaveHollow.png")
+        Dim exportToItem As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
+        exportToItem.Glyph = New Bitmap("Images\SaveHollow.png")
 
-        Dim btnMacrQ As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "PDF") With {
+        Dim pdfButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "PDF") With {
             .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True,
             .Id = startup.RibbonControl1.Manager.GetNewItemId
         }
-        AddHandler btnMacrQ.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler pdfButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                            ExportPDF()
                                        End Sub
 
-        Dim btnMacr4X As New DevExpress.XtraBars.BarButtonItem With {
+        Dim reportButton As New DevExpress.XtraBars.BarButtonItem With {
             .Caption = "Report"}
-        btnMacr4X.Id = startup.RibbonControl1.Manager.GetNewItemId
-        btnMacr4X.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+        reportButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        reportButton.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
         ' As with the Invoice button, the main part prints a preview of the grid and the arrow
         ' opens popupMenu4.
-        btnMacr4X.ButtonStyle = BarButtonStyle.DropDown
-        btnMacr4X.ActAsDropDown = False
-        AddHandler btnMacr4X.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        reportButton.ButtonStyle = BarButtonStyle.DropDown
+        reportButton.ActAsDropDown = False
+        AddHandler reportButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
                                             ReportXX()
 
                                         End Sub
         Dim popupMenu4 As DevExpress.XtraBars.PopupMenu = New DevExpress.XtraBars.PopupMenu(startup.RibbonControl1.Manager)
-        Dim btnMacr5Q As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
+        Dim reportQuickPrintButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Quick Print")
 
-        btnMacr5Q.Id = startup.RibbonControl1.Manager.GetNewItemId
-        btnMacr5Q.Glyph = New Bitmap("Images\PrintListRange (2).png")
-        AddHandler btnMacr5Q.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        reportQuickPrintButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        reportQuickPrintButton.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        AddHandler reportQuickPrintButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                             QuickPrintx()
                                         End Sub
 
-        Dim btnMacr4Y As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
-        btnMacr4Y.Glyph = New Bitmap("Images\SaveHollow.png")
+        Dim reportExportToItem As New DevExpress.XtraBars.BarSubItem(startup.RibbonControl1.Manager, "Export To")
+        reportExportToItem.Glyph = New Bitmap("Images\SaveHollow.png")
 
-        Dim btnMacr5n As New DevExpress.XtraBars.BarButtonItem With {
+        Dim reportPdfButton As New DevExpress.XtraBars.BarButtonItem With {
             .Caption = "PDF"}
-        btnMacr5n.Id = startup.RibbonControl1.Manager.GetNewItemId
-        btnMacr5n.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
-        btnMacr4Y.AddItems({btnMacr5n})
+        reportPdfButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        reportPdfButton.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
+        reportExportToItem.AddItems({reportPdfButton})
 
-        popupMenu4.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnMacr5Q})
+        popupMenu4.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {reportQuickPrintButton})
 
-        btnMacrT.AddItems({btnMacrQ})
+        exportToItem.AddItems({pdfButton})
 
-        popupMenu3.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnMa3, btnMacrT})
+        popupMenu3.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {quickPrintButton, exportToItem})
 
-        btnMacr4X.DropDownControl = popupMenu4
-        btnMacca.DropDownControl = popupMenu3
+        reportButton.DropDownControl = popupMenu4
+        invoiceButton.DropDownControl = popupMenu3
 
-        Dim pgg3 As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        Dim actionGroup As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
 
-        pgg3.ItemLinks.AddRange(New BarItem() {btnMacr4, btnMacr4n1, btnMacca, btnMacr4X})
-
-
+        actionGroup.ItemLinks.AddRange(New BarItem() {editButton, toInvoiceButton, invoiceButton, reportButton})
 
 
-        Dim btnMacr5 As New DevExpress.XtraBars.BarButtonItem With {
+
+
+        Dim refreshButton As New DevExpress.XtraBars.BarButtonItem With {
  .Id = startup.RibbonControl1.Manager.GetNewItemId,
  .Caption = "Refresh",
  .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
 }
 
-        Dim pgg4 As New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        pgg4.ItemLinks.AddRange(New BarItem() {btnMacr5})
+        Dim refreshGroup As New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        refreshGroup.ItemLinks.AddRange(New BarItem() {refreshButton})
 
-        AddHandler btnMacr5.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler refreshButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
                                            RefreshRecord()
 
 
                                        End Sub
-        Dim btnMacrsort As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Sort")
-        btnMacrsort.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
-        btnMacrsort.Id = startup.RibbonControl1.Manager.GetNewItemId
+        Dim clearSortButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Sort")
+        clearSortButton.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
+        clearSortButton.Id = startup.RibbonControl1.Manager.GetNewItemId
 
-        AddHandler btnMacrsort.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler clearSortButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
 
                                               ClearSort()
 
                                           End Sub
 
-        Dim btnMacrGroup As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Group")
-        btnMacrGroup.Glyph = ImageCollection1.Images("GroupItems.png")
-        btnMacrGroup.Id = startup.RibbonControl1.Manager.GetNewItemId
-        AddHandler btnMacrGroup.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Dim clearGroupButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Group")
+        clearGroupButton.Glyph = ImageCollection1.Images("GroupItems.png")
+        clearGroupButton.Id = startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler clearGroupButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
 
                                                ClearGroup()
 
                                            End Sub
-        Dim btnMacrFilter As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Filter")
-        btnMacrFilter.Glyph = ImageCollection1.Images("FilterClear.png")
-        btnMacrFilter.Id = startup.RibbonControl1.Manager.GetNewItemId
+        Dim clearFilterButton As New DevExpress.XtraBars.BarButtonItem(startup.RibbonControl1.Manager, "Clear Filter")
+        clearFilterButton.Glyph = ImageCollection1.Images("FilterClear.png")
+        clearFilterButton.Id = startup.RibbonControl1.Manager.GetNewItemId
 
-        AddHandler btnMacrFilter.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler clearFilterButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                                 ClearFilter()
                                             End Sub
 
 
-        Dim pgg9 As New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        pgg9.ItemLinks.AddRange(New BarItem() {btnMacrGroup, btnMacrsort, btnMacrFilter})
+        Dim additionalGroup As New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        additionalGroup.ItemLinks.AddRange(New BarItem() {clearGroupButton, clearSortButton, clearFilterButton})
 
-        Dim barEditItem3 As BarEditItem = New BarEditItem With {
+        Dim fixedGroupTopItem As BarEditItem = New BarEditItem With {
                        .EditValue = True,
                        .EditWidth = 110,
                        .Id = startup.RibbonControl1.Manager.GetNewItemId
                    }
 
 
-        barEditItem3.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+        fixedGroupTopItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
     .AllowFocused = False,
     .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
     .Caption = "Fixed Group Top"
     }
-        barEditItem3.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler barEditItem3.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+        fixedGroupTopItem.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler fixedGroupTopItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
                                                            ' The editor's new value True turns the option on.
                                                            ' The box starts ticked, as GridMajorProperty
                                                            ' turns it on in Load.
@@ -295,7 +295,7 @@ Partial Public Class FrmQuotation
                                                        End Sub
 
 
-        Dim barEditItem As BarEditItem = New BarEditItem With {
+        Dim showFooterItem As BarEditItem = New BarEditItem With {
                         .Id = startup.RibbonControl1.Manager.GetNewItemId,
                         .EditValue = False,
                         .EditWidth = 110
@@ -303,12 +303,12 @@ Partial Public Class FrmQuotation
 
 
         ' Assigns a Check Edit Repository Item to the Bar Edit Item's Edit property.
-        barEditItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+        showFooterItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
                .AllowFocused = False,
                .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
                .Caption = "Show Footer"}
-        barEditItem.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler barEditItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+        showFooterItem.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler showFooterItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
                                                           If CBool(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue) Then
                                                               GridView1.OptionsView.ShowFooter = True
                                                           Else
@@ -316,38 +316,38 @@ Partial Public Class FrmQuotation
                                                           End If
                                                       End Sub
 
-        Dim barEditItem55 As BarEditItem = New BarEditItem With {
+        Dim smoothScrollingItem As BarEditItem = New BarEditItem With {
                     .Id = startup.RibbonControl1.Manager.GetNewItemId,
                     .EditValue = True,
                     .EditWidth = 110
                 }
 
 
-        barEditItem55.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
+        smoothScrollingItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit With {
         .AllowFocused = False,
         .GlyphAlignment = DevExpress.Utils.HorzAlignment.Default,
         .Caption = "Smooth Scrolling"}
 
-        barEditItem55.Edit.Appearance.BackColor = Color.Transparent
-        AddHandler barEditItem55.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
-                                                            If barEditItem55.EditValue = False Then
+        smoothScrollingItem.Edit.Appearance.BackColor = Color.Transparent
+        AddHandler smoothScrollingItem.Edit.EditValueChanged, Sub(ByVal sender As Object, ByVal e As EventArgs)
+                                                            If smoothScrollingItem.EditValue = False Then
                                                                 GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.True
                                                             Else
                                                                 GridView1.OptionsBehavior.AllowPixelScrolling = DevExpress.Utils.DefaultBoolean.False
                                                             End If
                                                         End Sub
 
-        Dim pgg8 As New RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        Dim viewGroup As New RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
 
-        pgg8.ItemLinks.AddRange(New BarItem() {barEditItem, barEditItem3, barEditItem55})
+        viewGroup.ItemLinks.AddRange(New BarItem() {showFooterItem, fixedGroupTopItem, smoothScrollingItem})
 
 
-        Dim btnMacr8 As New DevExpress.XtraBars.BarButtonItem With {
+        Dim sendMessageButton As New DevExpress.XtraBars.BarButtonItem With {
                .Id = startup.RibbonControl1.Manager.GetNewItemId,
                .Caption = "Send" & vbNewLine & "Message",
                .LargeGlyph = New Bitmap("Images\custom mail 2.png")
            }
-        AddHandler btnMacr8.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        AddHandler sendMessageButton.ItemClick, Sub(ByVal sender As Object, ByVal e As ItemClickEventArgs)
                                            SMS_Sending()
 
                                        End Sub
@@ -373,8 +373,8 @@ Partial Public Class FrmQuotation
 
         subSubItem2a.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         subSubItem2b.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-        Dim pgg1 As New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
-        AddHandler pgg1.CaptionButtonClick, Sub(ByVal sender As Object, ByVal e As RibbonPageGroupEventArgs)
+        Dim notifyGroup As New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        AddHandler notifyGroup.CaptionButtonClick, Sub(ByVal sender As Object, ByVal e As RibbonPageGroupEventArgs)
 
                                                 ' The menu and its two items are created anew on
                                                 ' every caption button click and shown at the mouse
@@ -407,9 +407,9 @@ Partial Public Class FrmQuotation
                                             End Sub
 
         BarSubItem2.AddItems({subSubItem2a, subSubItem2b})
-        pgg1.ItemLinks.AddRange(New BarItem() {btnMacr8, BarSubItem2})
+        notifyGroup.ItemLinks.AddRange(New BarItem() {sendMessageButton, BarSubItem2})
 
-        page.Groups.AddRange(New RibbonPageGroup() {pgg5, pgg, pgg3, pgg4, pgg8, pgg9, pgg1})
+        page.Groups.AddRange(New RibbonPageGroup() {newGroup, deleteGroup, actionGroup, refreshGroup, viewGroup, additionalGroup, notifyGroup})
 
         ' The category is attached to the ribbon only after every group has been built and added
         ' to the page.
