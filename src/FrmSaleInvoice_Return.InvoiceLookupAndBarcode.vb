@@ -111,8 +111,8 @@ Partial Public Class FrmSaleInvoice_Return
                             j = Math.Round(Convert.ToDouble(((GetRowValue(GridView1, col1discount)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (k))), 2)
                             SetRowValue(GridView1, col1rate, j)
 
-                            Dim aa As String = j.ToString
-                            alert(Me, "Sale value included", "This item current prise is" + i.Selling_Price.ToString + ". But now it is " + aa)
+                            Dim rateText As String = j.ToString
+                            alert(Me, "Sale value included", "This item current prise is" + i.Selling_Price.ToString + ". But now it is " + rateText)
                         Else
                             SetRowValue(GridView1, col1rate, i.Selling_Price)
                         End If

@@ -109,18 +109,18 @@ Partial Public Class FrmSaleInvoice_Return
             If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
                 ' Gross before discount at the unchanged rate, e.g. quantity 10 at rate 105 gives
                 ' 1050.
-                Dim tval As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
-                Dim val1 As Double = 0
+                Dim taxableValue As Double = 0
                 ' Same tax strip as the total-only path, but rounded to two decimals before use.
-                val1 = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
 
 
-                SetRowValue(GridView1, colTaxableValues, val1.ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
                 ' Unit discount is (gross − taxable) ÷ quantity, e.g. (1050 − 1000) / 10 = 5. A
                 ' taxable value above the gross gives a negative discount.
-                SetRowValue(GridView1, col1discount, Math.Round((tval - val1) / (Convert.ToDouble(TextEdit9.Text.ToString())), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableValue) / (Convert.ToDouble(TextEdit9.Text.ToString())), 2))
 
 
                 ' Reads quantity and unit discount back from the row, so both must be written

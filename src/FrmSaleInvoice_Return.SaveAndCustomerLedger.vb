@@ -125,10 +125,10 @@ Partial Public Class FrmSaleInvoice_Return
          ' closing balance.
          Dim records = From i In db.Business_Balance_Ledgers Where ((i.Identy) = Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode Order By i.id Descending
 
-         Dim abcd = records.FirstOrDefault
+         Dim lastEntry = records.FirstOrDefault
          ' With no prior entry, a balance row and a zero Opening entry are created first; if the
          ' balance row cannot be saved, nothing is posted.
-         If abcd Is Nothing Then
+         If lastEntry Is Nothing Then
             Dim db1 As New DataClasses1DataContext
             BusinessBalanceBindingSource.AddNew()
             SetCurrentRowValueViaBinding(BusinessBalanceBindingSource, "Company Code", _CompanyCode)
@@ -192,22 +192,22 @@ Partial Public Class FrmSaleInvoice_Return
             If globamode = Mode.NewRow Then
                .Credit = GetTotal(colTotalAmt_)
             End If
-            ' abcd was read before any Opening entry was added, so a first posting's closing
+            ' lastEntry was read before any Opening entry was added, so a first posting's closing
             ' balance is just the total; otherwise, e.g., prior 1000 + return 250 = 1250.
-            If abcd Is Nothing Then
+            If lastEntry Is Nothing Then
                .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_))
             Else
-               .Closing_Balance = Convert.ToDouble(abcd.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
+               .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
             End If
             ' In edit mode this overwrites the closing balance computed just above, using the
             ' previous closing balance plus or minus the difference.
             If globamode = Mode.EditRow Then
                If OldValue > GetTotal(colTotalAmt_) Then
                   Dim Va = OldValue - GetTotal(colTotalAmt_)
-                  .Closing_Balance = abcd.Closing_Balance + Va
+                  .Closing_Balance = lastEntry.Closing_Balance + Va
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
                   Dim Va = GetTotal(colTotalAmt_) - OldValue
-                  .Closing_Balance = abcd.Closing_Balance + (-Va)
+                  .Closing_Balance = lastEntry.Closing_Balance + (-Va)
                End If
             End If
 

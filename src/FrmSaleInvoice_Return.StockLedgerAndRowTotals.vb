@@ -23,22 +23,22 @@ Partial Public Class FrmSaleInvoice_Return
         Dim DB As New NewsDBMLDataContext
         ' These are rows removed from the return during the edit. Each one takes its quantity back
         ' out of stock. An item with no ledger row yet gets no entry.
-        For Each a1 As DeletedList In iDeletedDictionary
-            Dim ii = a1.ItemID
-            Dim qq As Double = a1.ItemQuantity
-            Dim datas = (From i In DB.tblinventoryledgers Where i.Item = Val(ii) Order By i.id Descending Select i).FirstOrDefault
-            If datas IsNot Nothing Then
-                Dim lastavailable = datas.Available
+        For Each removedRow As DeletedList In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim quantity As Double = removedRow.ItemQuantity
+            Dim lastEntry = (From i In DB.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim lastavailable = lastEntry.Available
                 Dim data1 As New tblinventoryledger With {
                     .Date = Now,
                     .Doc_No = TextEdit10.Text,
-                    .Item = Val(ii),
-                      .Available = Convert.ToDouble(lastavailable) - qq,
+                    .Item = Val(itemId),
+                      .Available = Convert.ToDouble(lastavailable) - quantity,
                     .Type = "Sale Item Return Deleted",
-                    .Note = "<color=red>" & qq.ToString & " Item Returned",
+                    .Note = "<color=red>" & quantity.ToString & " Item Returned",
                   .Counter_Name = GblCounterName,
                   .User_ID = _UserName,
-                    .Sold = qq
+                    .Sold = quantity
             }
                 DB.tblinventoryledgers.InsertOnSubmit(data1)
                 ' Submitting each row before the next lookup lets a repeated item build on the
@@ -48,9 +48,9 @@ Partial Public Class FrmSaleInvoice_Return
 
         Next
         For i = 0 To GridView1.DataRowCount - 1
-            Dim ii As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim qq As Double = GridView1.GetRowCellValue(i, colQuantity)
-            Dim getexixtinginvoice = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(ii) Order By i1.id Descending Select i1).FirstOrDefault
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Double = GridView1.GetRowCellValue(i, colQuantity)
+            Dim getexixtinginvoice = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(itemId) Order By i1.id Descending Select i1).FirstOrDefault
             ' A blank last quantity counts as -1, so a newly added row always passes. A row whose
             ' quantity did not change writes nothing.
             If getexixtinginvoice IsNot Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
@@ -59,7 +59,7 @@ Partial Public Class FrmSaleInvoice_Return
                 If (IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity))) Then
                     data.Date = Now
                     data.Doc_No = TextEdit10.Text
-                    data.Item = Val(ii)
+                    data.Item = Val(itemId)
                     data.Type = "Sale Item Return Again"
                     data.Available = Convert.ToDouble(lastavailable) + Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
                     data.Type = "Sale Item Return"
@@ -71,7 +71,7 @@ Partial Public Class FrmSaleInvoice_Return
                     With data
                         .Date = Now
                         .Doc_No = TextEdit10.Text
-                        .Item = Val(ii)
+                        .Item = Val(itemId)
                         If (GridView1.GetRowCellValue(i, colQuantity) < GridView1.GetRowCellValue(i, colLastQuantity)) Then
                             .Type = "Sale Item Return"
 
@@ -105,22 +105,22 @@ Partial Public Class FrmSaleInvoice_Return
     Public Sub saveinventory()
         Dim DB As New NewsDBMLDataContext
         For i = 0 To GridView1.DataRowCount - 1
-            Dim ii As Integer = GridView1.GetRowCellValue(i, colItem)
-            Dim qq As Double = GridView1.GetRowCellValue(i, colQuantity)
-            Dim ch = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(ii) Order By i1.id Descending Select i1).FirstOrDefault
-            If ch IsNot Nothing Then
-                Dim lastavailable = ch.Available
+            Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
+            Dim quantity As Double = GridView1.GetRowCellValue(i, colQuantity)
+            Dim lastEntry = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(itemId) Order By i1.id Descending Select i1).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim lastavailable = lastEntry.Available
 
                 Dim data1 As New tblinventoryledger With {
                    .Type = "Sale Return",
                     .Counter_Name = GblCounterName,
                     .User_ID = _UserName,
-                  .Sold = -CDbl(qq),
-                    .Available = Convert.ToDouble(lastavailable) + CDbl(qq),
+                  .Sold = -CDbl(quantity),
+                    .Available = Convert.ToDouble(lastavailable) + CDbl(quantity),
                     .Date = Now,
                     .Doc_No = TextEdit10.Text,
-                    .Note = "<color=Red>" & CDbl(qq).ToString & " Item Sold",
-                    .Item = Val(ii)
+                    .Note = "<color=Red>" & CDbl(quantity).ToString & " Item Sold",
+                    .Item = Val(itemId)
             }
                 DB.tblinventoryledgers.InsertOnSubmit(data1)
                 ' Submitted per row so a second row for the same item builds on the first row's
@@ -170,22 +170,22 @@ Partial Public Class FrmSaleInvoice_Return
             iDeletedDictionary.Add(d)
         Next
         Dim DB As New NewsDBMLDataContext
-        For Each a1 As DeletedList In iDeletedDictionary
-            Dim ii = a1.ItemID
-            Dim qq As Double = a1.ItemQuantity
-            Dim datas = (From i In DB.tblinventoryledgers Where i.Item = Val(ii) Order By i.id Descending Select i).FirstOrDefault
-            If datas IsNot Nothing Then
-                Dim lastavailable = datas.Available
+        For Each removedRow As DeletedList In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim quantity As Double = removedRow.ItemQuantity
+            Dim lastEntry = (From i In DB.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim lastavailable = lastEntry.Available
                 Dim data1 As New tblinventoryledger With {
                     .Date = Now,
                     .Doc_No = TextEdit10.Text,
-                    .Item = Val(ii),
-                    .Available = Convert.ToDouble(lastavailable) - qq,
+                    .Item = Val(itemId),
+                    .Available = Convert.ToDouble(lastavailable) - quantity,
                      .Type = "Sale Item Return",
-                    .Note = "<color=red>" & qq.ToString & " Return (Delete Sale Invoice)",
+                    .Note = "<color=red>" & quantity.ToString & " Return (Delete Sale Invoice)",
                   .Counter_Name = GblCounterName,
                   .User_ID = _UserName,
-                    .Sold = qq
+                    .Sold = quantity
             }
                 DB.tblinventoryledgers.InsertOnSubmit(data1)
                 DB.SubmitChanges()
