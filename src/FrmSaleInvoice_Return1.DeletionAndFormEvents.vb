@@ -25,16 +25,16 @@ Partial Public Class FrmSaleInvoice_Return1
 
         Next
         Dim db As New NewsDBMLDataContext
-        For Each n As DeletedList In iDeletedDictionary
-            Dim bre = n.ItemID
-            Dim qty As Double = n.ItemQuantity
+        For Each removedRow As DeletedList In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim qty As Double = removedRow.ItemQuantity
             ' Takes the newest ledger row for the item, by highest id, as its current stock. The
             ' new row carries that stock forward plus the returned quantity: 10 on hand plus 3
             ' returned gives 13. An item with no ledger row at all gets no entry.
-            Dim bb = (From i In db.tblinventoryledgers Where i.Item = Val(bre) Order By i.id Descending Select i).FirstOrDefault
-            If Not bb Is Nothing Then
-                Dim available = bb.Available
-                Dim newitem As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(bre), .Available = Convert.ToDouble(available) + (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
+            If Not lastEntry Is Nothing Then
+                Dim available = lastEntry.Available
+                Dim newitem As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(itemId), .Available = Convert.ToDouble(available) + (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
                 db.tblinventoryledgers.InsertOnSubmit(newitem)
                 ' Submitting inside the loop means that if one item appears twice, its second
                 ' lookup reads the row just inserted and adds to it, not to the older figure.
@@ -59,12 +59,12 @@ Partial Public Class FrmSaleInvoice_Return1
     End Sub
     Private Sub deletingbusinessbalance()
         Dim db As New DataClasses1DataContext
-        Dim bb = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If Not bb Is Nothing Then
+        Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If Not lastEntry Is Nothing Then
             ' The new closing balance is the latest closing balance plus the grid total: 500 + 120
             ' gives 620. Nothing is written if the customer has no ledger row yet.
-            Dim [New] As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Sale Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString + " Credit added via deleted invoice", .Credit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = Convert.ToDouble(bb.Closing_Balance) + GetTotal(colTotalAmt_)}
-            db.Business_Balance_Ledgers.InsertOnSubmit([New])
+            Dim ledgerEntry As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Sale Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString + " Credit added via deleted invoice", .Credit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + GetTotal(colTotalAmt_)}
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
             db.SubmitChanges()
         End If
     End Sub
@@ -149,11 +149,11 @@ Partial Public Class FrmSaleInvoice_Return1
             Dim db As New DataClasses1DataContext
             ' The balance due is the Closing_Balance of the customer's newest ledger row for this
             ' company. With no rows, it shows 0.00.
-            Dim bb = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If bb Is Nothing Then
+            Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(bb.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
             End If
         End If
         ' The button panel is usable only while a customer is chosen.

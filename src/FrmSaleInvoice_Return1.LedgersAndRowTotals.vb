@@ -11,9 +11,9 @@ Partial Public Class FrmSaleInvoice_Return1
             If Not lastdata Is Nothing Then
 
 
-                Dim iadd2 = New Business_Balance_Ledger
+                Dim ledgerEntry = New Business_Balance_Ledger
 
-                With iadd2
+                With ledgerEntry
 
                     .Date = Me.DateEdit1.DateTime
                     .Type = "Sale Item Return"
@@ -46,7 +46,7 @@ Partial Public Class FrmSaleInvoice_Return1
                         End If
                     End If
                 End With
-                db.Business_Balance_Ledgers.InsertOnSubmit(iadd2)
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 db.SubmitChanges()
             End If
 
