@@ -24,27 +24,27 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             Using db As New DataClasses1DataContext
                 ' Several invoices can share an Invoice_ID within a company; the one with the
                 ' highest id is taken.
-                Dim qq As Sale_Invoice = (From i In db.Sale_Invoices
+                Dim invoice As Sale_Invoice = (From i In db.Sale_Invoices
                                           Where i.Invoice_ID = TextEdit1.Text And i.Company_Code = _CompanyCode
                                           Order By i.id Descending
                                           Select i).FirstOrDefault
-                If Not qq Is Nothing Then
+                If Not invoice Is Nothing Then
                     ' The return date is set to today, not the invoice date.
                     DateEdit1.DateTime = Now
-                    Dim qqq As linqBusiness = (From i In db.linqBusinesses
-                                               Where i.id = Val(qq.Business_Name) And i.Company_Code = _CompanyCode
+                    Dim business As linqBusiness = (From i In db.linqBusinesses
+                                               Where i.id = Val(invoice.Business_Name) And i.Company_Code = _CompanyCode
                                                Order By i.id Descending
                                                Select i).FirstOrDefault
-                    If Not qqq Is Nothing Then
-                        TextEdit2.Text = qqq.Business_Name
+                    If Not business Is Nothing Then
+                        TextEdit2.Text = business.Business_Name
                     End If
-                    Me.ReferenceTextEdit.Text = qq.Reference
-                    Me.AdvanceTextEdit.EditValue = qq.Advance
-                    CType(Me.TextEdit4, DevExpress.XtraEditors.TextEdit).Text = qq.Shipping_Address
-                    CType(Me.TextEdit3, DevExpress.XtraEditors.TextEdit).Text = qq.Billing_Address
+                    Me.ReferenceTextEdit.Text = invoice.Reference
+                    Me.AdvanceTextEdit.EditValue = invoice.Advance
+                    CType(Me.TextEdit4, DevExpress.XtraEditors.TextEdit).Text = invoice.Shipping_Address
+                    CType(Me.TextEdit3, DevExpress.XtraEditors.TextEdit).Text = invoice.Billing_Address
                     ' Lines are loaded by the invoice's internal id, not by the Invoice_ID typed
                     ' in.
-                    Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, qq.id)
+                    Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, invoice.id)
 
                 End If
 
@@ -62,8 +62,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
             ' Validation runs before the Enter check, so the "Business Name" message can appear on
             ' any key press, not only Enter.
-            Dim rr As Boolean = DxValidationProvider1.Validate()
-            If (rr) Then
+            Dim isValid As Boolean = DxValidationProvider1.Validate()
+            If (isValid) Then
 
                 If (e.KeyCode = Keys.Enter) Then
                     Using db As New NewsDBMLDataContext
@@ -109,17 +109,17 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                         Try
                             If (q.Sell_Include_Tax = True) Then
                                 Dim t As Double = 0.0
-                                Dim nf As Double = 0.0
+                                Dim newRate As Double = 0.0
                                 ' A price that includes tax is turned into a pre-tax rate using
                                 ' IGST only, even when CGST/SGST are the active columns. The
                                 ' discount is then added back, times the quantity, which is 1
                                 ' here. Example: price 118, discount 10, IGST 18 gives t = 108 /
                                 ' 1.18 = 91.5254, so the rate is 10 + 91.5254 = 101.53.
                                 t = Convert.ToDouble(q.Selling_Price - GetRowValue(Me.GridView1, col1discount)) / (1 + (Convert.ToDouble(q.IGST) / 100))
-                                nf = Math.Round(Convert.ToDouble(GetRowValue(Me.GridView1, col1discount) * Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) + t), 2)
-                                SetRowValue(Me.GridView1, col1rate, nf)
-                                Dim se As String = nf.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & q.Selling_Price.ToString & ". But now it is " & se)
+                                newRate = Math.Round(Convert.ToDouble(GetRowValue(Me.GridView1, col1discount) * Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) + t), 2)
+                                SetRowValue(Me.GridView1, col1rate, newRate)
+                                Dim rateText As String = newRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & q.Selling_Price.ToString & ". But now it is " & rateText)
 
                             Else
                                 SetRowValue(Me.GridView1, col1rate, q.Selling_Price)

@@ -14,21 +14,21 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     ' replaces it below, and this figure stays only if that summing step fails.
                     Call SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
                     Call SetRowValue(GridView1, colQuantity, "1")
-                    Dim res As Double = 0
+                    Dim taxableValue As Double = 0
                     ' Back-calculates the pre-tax value from the tax-inclusive bill amount:
                     ' taxable = bill / (1 + (CESS + IGST + SGST + CGST) / 100). For example, a
                     ' bill of 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100.00.
-                    res = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    Call SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(res).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    Call SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
 
                     Call SetRowValue(GridView1, col1rate, enteredRate)
                     ' This reads "1/Rate" back from the grid, so it must run after the rate is
                     ' written above. Rate 120 against taxable 100 gives a per-unit discount of
                     ' 20.00.
-                    Dim res2 As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    Call SetRowValue(GridView1, col1discount, res2)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    Call SetRowValue(GridView1, col1discount, unitDiscount)
 
-                    Call SetRowValue(GridView1, colTotalDiscount, res2)
+                    Call SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
                     Try
                         ' A zero rate skips the write, so any IGST amount already on the row is
@@ -185,10 +185,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     ' quantity 3, the taxable value is 600 − 60 = 540.00.
                     dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     Call SetRowValue(GridView1, col1discount, dis.ToString())
-                    Dim res As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - (dis * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    Call SetRowValue(GridView1, colTaxableValues, res)
-                    Dim res2 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    Call SetRowValue(GridView1, colTotalDiscount, res2)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - (dis * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    Call SetRowValue(GridView1, colTaxableValues, taxableValue)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    Call SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 End If
 
@@ -203,11 +203,11 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     Call SetRowValue(GridView1, colTotalDiscount, dis.ToString())
 
-                    Dim res As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - dis, 2)
-                    Call SetRowValue(GridView1, colTaxableValues, res)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - dis, 2)
+                    Call SetRowValue(GridView1, colTaxableValues, taxableValue)
 
-                    Dim res2 As Double = Math.Round(dis / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    Call SetRowValue(GridView1, col1discount, res2)
+                    Dim unitDiscount As Double = Math.Round(dis / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Call SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
 

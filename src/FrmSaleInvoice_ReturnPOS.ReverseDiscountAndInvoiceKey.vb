@@ -24,32 +24,32 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 ' A zero quantity skips the discount step. This guards every later
                 ' division by quantity, but the tax and total steps below still run.
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim t1 As Double = 0.0
+                    Dim baseValue As Double = 0.0
                     ' Treats the taxable value as already including the percentage and backs it
-                    ' out. For example, taxable 1100 at 10% gives t1 = 1000, so the discount is
+                    ' out. For example, taxable 1100 at 10% gives baseValue = 1000, so the discount is
                     ' 100.
-                    t1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - t1) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
-                    Dim ts As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, ts)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - baseValue) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     ' Continuing the example with quantity 2: per-unit discount 50, total discount
                     ' 100, rate (1100 - 1000 + 1100) / 2 = 600.
-                    Dim t2 As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - t1 + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, t2)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - baseValue + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim t As Double = 0.0
+                    Dim baseValue As Double = 0.0
                     ' Same back-out as the per-unit branch. The total discount is stored first,
                     ' and the per-unit discount and rate are then derived from it. For example,
                     ' taxable 1100 at 10% with quantity 2 gives total 100, per unit 50 and rate
                     ' (1100 + 100) / 2 = 600.
-                    t = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - t).ToString)
-                    Dim d As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, col1discount, d)
-                    Dim t2 As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, t2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - baseValue).ToString)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
                 End If
             End If
 

@@ -11,10 +11,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' </summary>
     Public Sub Saveinventoryfor_edit_time()
         Dim db As New NewsDBMLDataContext
-        Dim dt As DeletedList
-        For Each dt In Me.iDeletedDictionary
-            Dim ItemID = dt.ItemID
-            Dim ItemQuatity = dt.ItemQuantity
+        Dim removedRow As DeletedList
+        For Each removedRow In Me.iDeletedDictionary
+            Dim ItemID = removedRow.ItemID
+            Dim ItemQuatity = removedRow.ItemQuantity
             ' The ledger keeps a running balance, so the item's newest row (highest id) supplies
             ' the Available figure to build on. An item with no ledger row gets no entry.
             Dim i = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
@@ -41,11 +41,11 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         For i As Integer = 0 To GridView1.DataRowCount - 1
             Dim ItemID As Integer = GridView1.GetRowCellValue(i, Me.colItem)
             Dim ItemQuantity As Double = GridView1.GetRowCellValue(i, Me.colQuantity)
-            Dim i1 = (From i2 In db.tblinventoryledgers Where i2.Item = Val(ItemID) Order By i2.id Descending Select i2).FirstOrDefault
+            Dim lastEntry = (From i2 In db.tblinventoryledgers Where i2.Item = Val(ItemID) Order By i2.id Descending Select i2).FirstOrDefault
             ' A DBNull LastQuantity counts as -1, so a row not saved before always passes. A row
             ' whose quantity is unchanged writes nothing.
-            If i1 IsNot Nothing And GridView1.GetRowCellValue(i, Me.colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, Me.colLastQuantity)), -1, GridView1.GetRowCellValue(i, Me.colLastQuantity)) Then
-                Dim AvaStock = i1.Available
+            If lastEntry IsNot Nothing And GridView1.GetRowCellValue(i, Me.colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, Me.colLastQuantity)), -1, GridView1.GetRowCellValue(i, Me.colLastQuantity)) Then
+                Dim AvaStock = lastEntry.Available
                 Dim tbil As New tblinventoryledger
                 ' New row: its whole quantity goes back into stock.
                 If IsDBNull(GridView1.GetRowCellValue(i, Me.colLastQuantity)) Then
@@ -102,9 +102,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         For i As Integer = 0 To GridView1.DataRowCount - 1
             Dim ItemID As Integer = GridView1.GetRowCellValue(i, Me.colItem)
             Dim ItemQuatity As Double = GridView1.GetRowCellValue(i, Me.colQuantity)
-            Dim i1 = (From i2 In db.tblinventoryledgers Where i2.Item = Val(ItemID) Order By i2.id Descending Select i2).FirstOrDefault
-            If i1 IsNot Nothing Then
-                Dim Ava As Double? = i1.Available
+            Dim lastEntry = (From i2 In db.tblinventoryledgers Where i2.Item = Val(ItemID) Order By i2.id Descending Select i2).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim Ava As Double? = lastEntry.Available
                 Dim tbil As New tblinventoryledger
                 tbil.Sold = -ItemQuatity
                 tbil.Available = Ava + ItemQuatity
@@ -158,17 +158,17 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     Public Sub deletinginventoryoperation()
         Dim db As NewsDBMLDataContext
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim dt As New DeletedList With {
+            Dim queuedRow As New DeletedList With {
                     .ItemID = GridView1.GetRowCellValue(i, Me.colItem),
                     .ItemQuantity = GridView1.GetRowCellValue(i, Me.colQuantity)
                 }
-            iDeletedDictionary.Add(dt)
+            iDeletedDictionary.Add(queuedRow)
         Next
         db = New NewsDBMLDataContext
-        Dim dt1 As DeletedList
-        For Each dt1 In Me.iDeletedDictionary
-            Dim ItemID = dt1.ItemID
-            Dim ItemQuatity = dt1.ItemQuantity
+        Dim removedRow As DeletedList
+        For Each removedRow In Me.iDeletedDictionary
+            Dim ItemID = removedRow.ItemID
+            Dim ItemQuatity = removedRow.ItemQuantity
             Dim i = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
             If i IsNot Nothing Then
                 Dim Available As Double? = i.Available
