@@ -90,8 +90,8 @@ Public Class FrmSaleRecord_Print
                 XtraMessageBox.Show("Please select an invoice to print.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            Dim aa As Integer = idValue
-            Reporting(aa)
+            Dim invoiceId As Integer = idValue
+            Reporting(invoiceId)
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "FrmSaleRecord_Print Print" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             XtraMessageBox.Show("Unable to print the selected invoice.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -186,13 +186,13 @@ Public Class FrmSaleRecord_Print
         Try
 
 
-            Dim _dltt = New DataClasses1DataContext
+            Dim db = New DataClasses1DataContext
             ' Matches on the visible Invoice ID text, not the hidden id column. The conversion
             ' only runs when exactly one payment row exists. Zero rows also reaches the
             ' multiple-entry warning.
-            Dim _lst = _dltt.tblPaymentOptions.Where(Function(i) i.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).Select(Function(i) i).ToList
+            Dim paymentOptions = db.tblPaymentOptions.Where(Function(i) i.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).Select(Function(i) i).ToList
             Dim list As New ArrayList()
-            For Each obj In _lst
+            For Each obj In paymentOptions
                 list.Add(obj.PayType)
             Next
             If list.Count = 1 Then
@@ -207,23 +207,23 @@ Public Class FrmSaleRecord_Print
                     If Type.ToUpper = "CASH" Then
                         Try
 
-                            Dim _dlt = New DataClasses1DataContext
+                            Dim staffDb = New DataClasses1DataContext
                             ' The opening balance comes from this user's latest ledger row for the
                             ' company and counter. If there is none, the lines below throw and the
                             ' error is logged. The payment type change further down is then
                             ' skipped.
-                            Dim _aaa = _dlt.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+                            Dim lastUserEntry = staffDb.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
-                            Dim pathh As String
-                            pathh = Application.StartupPath
+                            Dim appPath As String
+                            appPath = Application.StartupPath
                             ' Removes the build output folder from the path, so a run from
                             ' bin\x86\Release reads BillingCounter.txt from the folder above it.
                             ' Only the first line is read. A missing file leaves the counter
                             ' empty.
-                            Dim aaa = pathh.Replace("\bin\x86\Release", "")
-                            Dim path As String = aaa & "\BillingCounter.txt"
+                            Dim appFolder = appPath.Replace("\bin\x86\Release", "")
+                            Dim path As String = appFolder & "\BillingCounter.txt"
                             Dim BillingCounter As String = ""
-                            If File.Exists(aaa & "\BillingCounter.txt") Then
+                            If File.Exists(appFolder & "\BillingCounter.txt") Then
                                 Using reader As TextReader = New StreamReader(path)
                                     BillingCounter = reader.ReadLine
                                 End Using
@@ -232,12 +232,12 @@ Public Class FrmSaleRecord_Print
                             ' The serial number follows the latest row for the counter across all
                             ' users. If the last Sr_No is 41, the new row gets 42; with no rows it
                             ' starts at 1.
-                            Dim a = _dlt.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
-                            Dim b As New Tbl_StaffMaster
-                            With b
+                            Dim lastCounterEntry = staffDb.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+                            Dim newEntry As New Tbl_StaffMaster
+                            With newEntry
 
-                                If a IsNot Nothing Then
-                                    .Sr_No = a.Sr_No + 1
+                                If lastCounterEntry IsNot Nothing Then
+                                    .Sr_No = lastCounterEntry.Sr_No + 1
                                 Else
                                     .Sr_No = 1
                                 End If
@@ -251,17 +251,17 @@ Public Class FrmSaleRecord_Print
                                 .Type = "Adjust"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "DR"
-                                .Opening_Amount = Convert.ToDouble(_aaa.Closing_Amount)
+                                .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
                                 ' Cash to wallet is a debit. A closing amount of 5000 and a grand
                                 ' total of 1200 give a new closing amount of 3800.
-                                .Closing_Amount = Convert.ToDouble(_aaa.Closing_Amount) - Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
-                                .Sift_No = _aaa.Sift_No
+                                .Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) - Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Sift_No = lastUserEntry.Sift_No
                                 .Remark = "Cash To Wallet"
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
                                 .Company_Code = _CompanyCode
                             End With
-                            _dlt.Tbl_StaffMasters.InsertOnSubmit(b)
-                            _dlt.SubmitChanges()
+                            staffDb.Tbl_StaffMasters.InsertOnSubmit(newEntry)
+                            staffDb.SubmitChanges()
                         Catch ex As Exception
                             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Cash to Wallet---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                             XtraMessageBox.Show("Unable to record the ledger entry. Payment type not changed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -271,20 +271,20 @@ Public Class FrmSaleRecord_Print
 
                         Try
 
-                            Dim _dltt1 = New DataClasses1DataContext
-                            Dim _AAADelete = _dltt1.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
+                            Dim paymentDb = New DataClasses1DataContext
+                            Dim paymentRows = paymentDb.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
                             ' Only the first row is changed. The one-row check was made earlier,
                             ' in a different data context. A failed save stops the change and is
                             ' logged and reported.
-                            _AAADelete(0).PayType = "WALLET"
-                            _dltt1.SubmitChanges()
+                            paymentRows(0).PayType = "WALLET"
+                            paymentDb.SubmitChanges()
 
                             ' AsEnumerable loads every receipt into memory before filtering. Only
                             ' the last match in table order gets the new payment method.
-                            Dim _dblaTbleReceipt = _dltt1.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
-                            If _dblaTbleReceipt IsNot Nothing Then
-                                _dblaTbleReceipt.PaymentMethod = "WALLET"
-                                _dltt1.SubmitChanges()
+                            Dim receipt = paymentDb.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
+                            If receipt IsNot Nothing Then
+                                receipt.PaymentMethod = "WALLET"
+                                paymentDb.SubmitChanges()
                             End If
                             XtraMessageBox.Show("Convert to Cash to Wallet", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -301,25 +301,25 @@ Public Class FrmSaleRecord_Print
                     If Type.ToUpper = "WALLET" Then
                         Try
 
-                            Dim _dlt = New DataClasses1DataContext
-                            Dim _aaa = _dlt.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+                            Dim staffDb = New DataClasses1DataContext
+                            Dim lastUserEntry = staffDb.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
 
-                            Dim pathh As String
-                            pathh = Application.StartupPath
-                            Dim aaa = pathh.Replace("\bin\x86\Release", "")
-                            Dim path As String = aaa & "\BillingCounter.txt"
+                            Dim appPath As String
+                            appPath = Application.StartupPath
+                            Dim appFolder = appPath.Replace("\bin\x86\Release", "")
+                            Dim path As String = appFolder & "\BillingCounter.txt"
                             Dim BillingCounter As String = ""
-                            If File.Exists(aaa & "\BillingCounter.txt") Then
+                            If File.Exists(appFolder & "\BillingCounter.txt") Then
                                 Using reader As TextReader = New StreamReader(path)
                                     BillingCounter = reader.ReadLine
                                 End Using
                             End If
 
-                            Dim a = _dlt.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
-                            Dim b As New Tbl_StaffMaster
-                            With b
-                                If a IsNot Nothing Then
-                                    .Sr_No = a.Sr_No + 1
+                            Dim lastCounterEntry = staffDb.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+                            Dim newEntry As New Tbl_StaffMaster
+                            With newEntry
+                                If lastCounterEntry IsNot Nothing Then
+                                    .Sr_No = lastCounterEntry.Sr_No + 1
                                 Else
                                     .Sr_No = 1
                                 End If
@@ -329,17 +329,17 @@ Public Class FrmSaleRecord_Print
                                 .Type = "BUY"
                                 .Amount = Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
                                 .Cr_Dr = "CR"
-                                .Opening_Amount = Convert.ToDouble(_aaa.Closing_Amount)
+                                .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
                                 ' Wallet to cash is a credit. A closing amount of 5000 and a grand
                                 ' total of 1200 give a new closing amount of 6200.
-                                .Closing_Amount = Convert.ToDouble(_aaa.Closing_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
-                                .Sift_No = _aaa.Sift_No
+                                .Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) + Convert.ToDouble(GetRowValue(GridView1, colGrandTotal))
+                                .Sift_No = lastUserEntry.Sift_No
                                 .Remark = "Wallet To Cash"
                                 .Doc_No = GetRowValue(GridView1, colInvoiceID)
                                 .Company_Code = _CompanyCode
                             End With
-                            _dlt.Tbl_StaffMasters.InsertOnSubmit(b)
-                            _dlt.SubmitChanges()
+                            staffDb.Tbl_StaffMasters.InsertOnSubmit(newEntry)
+                            staffDb.SubmitChanges()
 
                         Catch ex As Exception
                             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "---FrmSaleRecord_Print Wallet to Cash---" & System.Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -348,15 +348,15 @@ Public Class FrmSaleRecord_Print
                         End Try
 
                         Try
-                            Dim _dltt1 = New DataClasses1DataContext
-                            Dim _AAADelete = _dltt1.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
-                            _AAADelete(0).PayType = "CASH"
-                            _dltt1.SubmitChanges()
+                            Dim paymentDb = New DataClasses1DataContext
+                            Dim paymentRows = paymentDb.tblPaymentOptions.Where(Function(cust) cust.Invoice_ID = GetRowValue(GridView1, colInvoiceID).ToString).ToList
+                            paymentRows(0).PayType = "CASH"
+                            paymentDb.SubmitChanges()
 
-                            Dim _dblaTbleReceipt = _dltt1.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
-                            If _dblaTbleReceipt IsNot Nothing Then
-                                _dblaTbleReceipt.PaymentMethod = "CASH"
-                                _dltt1.SubmitChanges()
+                            Dim receipt = paymentDb.tblReceipts.AsEnumerable.Where(Function(i) i.Invoice_No = GetRowValue(GridView1, colInvoiceID).ToString).LastOrDefault
+                            If receipt IsNot Nothing Then
+                                receipt.PaymentMethod = "CASH"
+                                paymentDb.SubmitChanges()
                             End If
                             XtraMessageBox.Show("Convert to Wallet To Cash", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -447,8 +447,8 @@ Public Class FrmSaleRecord_Print
 
 
         Try
-            Dim aa As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, colid)
-            ReportingShow(aa)
+            Dim invoiceId As Integer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, colid)
+            ReportingShow(invoiceId)
         Catch ex As Exception
 
         End Try
