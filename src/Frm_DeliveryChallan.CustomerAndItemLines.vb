@@ -192,17 +192,17 @@ Partial Public Class Frm_DeliveryChallan
         Else
             ' A row with no invoice code has not been saved, so it is removed from the grid
             ' without being queued.
-            Dim ss As Integer
+            Dim challanId As Integer
 
             If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
-                ss = 0
+                challanId = 0
             Else
-                ss = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
+                challanId = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
             End If
             Dim iDelete As New DeletedList
             iDelete.ItemID = GetRowValue(GridView1, colItem)
             iDelete.ItemQuantity = GetRowValue(GridView1, colQuantity)
-            iDelete.ChallanID = ss
+            iDelete.ChallanID = challanId
 
             If iDelete.ChallanID <> 0 Then
                 ' Saved rows are queued with their item and quantity.
