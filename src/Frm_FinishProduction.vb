@@ -174,7 +174,7 @@ Public Class Frm_FinishProduction
         Dim pgMail As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
         ' One popup with the mail and SMS setting commands is built here and shown at the cursor
         ' on every click. MousePosition is in screen coordinates, which ShowPopup expects.
-        Dim rm1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        Dim settingsMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
         Dim btnMailSetting As New DevExpress.XtraBars.BarButtonItem
         btnMailSetting.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
         btnMailSetting.Caption = "Mail Setting"
@@ -185,11 +185,11 @@ Public Class Frm_FinishProduction
         AddHandler smsItem.ItemClick, Sub() RibbonClass.SMSMMANAGER()
         Dim mailItem As DevExpress.XtraBars.BarButtonItem = btnMailSetting
         AddHandler mailItem.ItemClick, Sub() Child(My.Forms.Email_Manager, False)
-        rm1.AddItem(btnMailSetting)
-        rm1.AddItem(btnSmsSetting)
+        settingsMenu.AddItem(btnMailSetting)
+        settingsMenu.AddItem(btnSmsSetting)
         AddHandler pgMail.CaptionButtonClick,
             Sub(s, e)
-                rm1.ShowPopup(MousePosition)
+                settingsMenu.ShowPopup(MousePosition)
             End Sub
 
         ' The order of this array is the left-to-right order of the groups on the page.
