@@ -25,10 +25,10 @@ Public Class Frm_FtpBackup
     Public Sub FillUrl()
         Try
             Dim dt As New DataTable()
-            Dim cnss As New SqlConnection(con)
-            cnss.Open()
+            Dim cn As New SqlConnection(con)
+            cn.Open()
 
-            Dim cmd As New SqlCommand("SELECT [FId],[FTP_Url] FROM [dbo].[FTP]", cnss)
+            Dim cmd As New SqlCommand("SELECT [FId],[FTP_Url] FROM [dbo].[FTP]", cn)
             Using sda As New SqlDataAdapter(cmd)
 
                 sda.Fill(dt)
@@ -38,7 +38,7 @@ Public Class Frm_FtpBackup
 
                 cmbFtp_URL.Properties.Items.Add(row.Item(1))
             Next
-            cnss.Close()
+            cn.Close()
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Ftp Backup FillUrl Function" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -124,8 +124,8 @@ Public Class Frm_FtpBackup
                         cnn.Open()
 
                         Dim tbl As New DataTable
-                        Dim cmgu As New SqlCommand("SELECT [FId],[FTP_Url],[FTP_User_name],[FTP_Password],[IS_Allow],[IS_Cref] FROM [dbo].[FTP]", cnn)
-                        Using sda As New SqlDataAdapter(cmgu)
+                        Dim selectCmd As New SqlCommand("SELECT [FId],[FTP_Url],[FTP_User_name],[FTP_Password],[IS_Allow],[IS_Cref] FROM [dbo].[FTP]", cnn)
+                        Using sda As New SqlDataAdapter(selectCmd)
                             sda.Fill(tbl)
 
                         End Using
@@ -161,25 +161,25 @@ Public Class Frm_FtpBackup
 
                 Dim cnn As New SqlConnection(con)
                 cnn.Open()
-                Dim Dt3 As New DataTable
-                Dim cmg As New SqlCommand("SELECT [FId],[FTP_Url],[FTP_User_name],[FTP_Password],[IS_Allow],[IS_Cref] FROM [dbo].[FTP] WHERE FTP_Url=@url ", cnn)
-                cmg.Parameters.AddWithValue("@url", cmbFtp_URL.Text)
-                Using sdaaa As New SqlDataAdapter(cmg)
-                    sdaaa.Fill(Dt3)
+                Dim dt As New DataTable
+                Dim cmd As New SqlCommand("SELECT [FId],[FTP_Url],[FTP_User_name],[FTP_Password],[IS_Allow],[IS_Cref] FROM [dbo].[FTP] WHERE FTP_Url=@url ", cnn)
+                cmd.Parameters.AddWithValue("@url", cmbFtp_URL.Text)
+                Using sda As New SqlDataAdapter(cmd)
+                    sda.Fill(dt)
 
                 End Using
 
-                If Dt3.Rows.Count = 1 Then
+                If dt.Rows.Count = 1 Then
 
-                    txt_Password.Text = Convert.ToString(Dt3.Rows(0).Item(3))
-                    txt_Username.Text = Convert.ToString(Dt3.Rows(0).Item(2))
+                    txt_Password.Text = Convert.ToString(dt.Rows(0).Item(3))
+                    txt_Username.Text = Convert.ToString(dt.Rows(0).Item(2))
                   
-                    If Convert.ToBoolean(Dt3.Rows(0).Item(4)) = True Then
+                    If Convert.ToBoolean(dt.Rows(0).Item(4)) = True Then
                         chkSaveInfo.Checked = True
                     Else
                         chkSaveInfo.Checked = False
                     End If
-                    G_URL = CInt(Convert.ToString(Dt3.Rows(0).Item(0)))
+                    G_URL = CInt(Convert.ToString(dt.Rows(0).Item(0)))
                 
                 End If
                 cnn.Close()
