@@ -17,38 +17,38 @@ Partial Public Class Frm_Quotation
                 ' the tax and total steps below still run.
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                    Dim a1 As Double = 0
+                    Dim baseValue As Double = 0
                     ' The entered percentage is taken out of the taxable value as if it were
                     ' already included, not multiplied on. Example: taxable 118 at 18 gives 100,
                     ' so 18 is the discount.
-                    a1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - a1) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                    Dim a2 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, a2)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     ' The rate adds the removed part back on top of the taxable value before
                     ' dividing by quantity. With quantity 2 that is (18 + 118) / 2 = 68, and the
                     ' per-unit discount is 9.
-                    Dim a3 As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - a1) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, a3)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
 
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
 
-                    Dim a1 As Double = 0
+                    Dim baseValue As Double = 0
                     ' This is the same split as the per-unit branch, but the removed part is
                     ' stored as the line total first, and the per-unit value is derived from it.
-                    a1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - a1).ToString)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
 
-                    Dim a2 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, a2)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
-                    Dim a3 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, a3)
+                    Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
 
                 End If
             End If
@@ -89,8 +89,8 @@ Partial Public Class Frm_Quotation
             Try
                 ' The total is the taxable value plus all four tax amounts, rounded to two places:
                 ' 100 + 9 + 9 + 0 + 0 = 118.
-                Dim a1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, a1)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
@@ -120,11 +120,11 @@ Partial Public Class Frm_Quotation
                     ' The rate is taxable value per unit plus the entered amount, not rounded.
                     ' Example: taxable 200, quantity 2 and amount 5 give 105, and a total discount
                     ' of 10.
-                    Dim a3 As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                    SetRowValue(GridView1, col1rate, a3)
+                    Dim unitRate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    SetRowValue(GridView1, col1rate, unitRate)
 
-                    Dim a4 As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, a4)
+                    Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
@@ -134,11 +134,11 @@ Partial Public Class Frm_Quotation
 
                     ' The rate is worked before the per-unit discount, from the same total.
                     ' Example: taxable 200, quantity 2 and total 10 give rate 105 and 5 per unit.
-                    Dim a2 As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, a2)
+                    Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
 
-                    Dim a1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, a1)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
             End If
@@ -174,8 +174,8 @@ Partial Public Class Frm_Quotation
                 TextEdit15.Text = ""
             End Try
             Try
-                Dim a1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, a1)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
@@ -236,18 +236,18 @@ Partial Public Class Frm_Quotation
 
                         Try
                             If itemDetail.Sell_Include_Tax = True Then
-                                Dim a5 As Double = 0
+                                Dim newRate As Double = 0
                                 Dim excludeValue As Double = 0
                                 ' For prices that include tax, the tax is backed out with the
                                 ' item's IGST rate. Example: price 118, discount 0 and IGST 18
                                 ' give 100. Quantity is 1 here, so the discount is added back
                                 ' once.
                                 excludeValue = Convert.ToDouble(itemDetail.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(itemDetail.IGST) / 100))
-                                a5 = ((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + excludeValue))
-                                a5 = Math.Round(a5, 2)
-                                SetRowValue(GridView1, col1rate, a5)
-                                Dim b1 As String = a5.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & itemDetail.Selling_Price.ToString & ". But now it is " & b1)
+                                newRate = ((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + excludeValue))
+                                newRate = Math.Round(newRate, 2)
+                                SetRowValue(GridView1, col1rate, newRate)
+                                Dim rateText As String = newRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & itemDetail.Selling_Price.ToString & ". But now it is " & rateText)
                             Else
 
                                 SetRowValue(GridView1, col1rate, itemDetail.Selling_Price)

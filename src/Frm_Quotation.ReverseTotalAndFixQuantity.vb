@@ -18,8 +18,8 @@ Partial Public Class Frm_Quotation
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
 
         If TextEdit7.Text.ToString().Trim() <> "" Then
-            Dim Aa As GridView = CType(GridControl1.FocusedView, GridView)
-            Dim Quantity As DataRowView = CType(Aa.GetRow(Aa.FocusedRowHandle), DataRowView)
+            Dim view As GridView = CType(GridControl1.FocusedView, GridView)
+            Dim focusedRow As DataRowView = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
             Dim Quantity1 As Double = (GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))
             Dim Quantity2 As Double = "0"
             ' A zero quantity skips the update with no message, which also keeps the rate from

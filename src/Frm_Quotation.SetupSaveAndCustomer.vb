@@ -197,8 +197,8 @@ Partial Public Class Frm_Quotation
     Public Function LookUpColumn(ByVal sender As Object, Field As String) As String
         Dim Result As String
         Try
-            Dim xx As LookUpEdit = CType(sender, LookUpEdit)
-            Result = CType(xx.Properties.GetDataSourceRowByKeyValue(xx.EditValue), DataRowView)(Field)
+            Dim lookUp As LookUpEdit = CType(sender, LookUpEdit)
+            Result = CType(lookUp.Properties.GetDataSourceRowByKeyValue(lookUp.EditValue), DataRowView)(Field)
         Catch ex As Exception
             Result = ""
         End Try
