@@ -68,9 +68,9 @@ Partial Public Class Frm_Quotation1
 
                                 SetRowValue(GridView1, col1rate, final)
 
-                                Dim b2 = final.ToString
+                                Dim rateText = final.ToString
 
-                                alert(Me, "Sale value included", "This item current prise is" + _Item.Selling_Price.ToString + ". But now it is " + b2)
+                                alert(Me, "Sale value included", "This item current prise is" + _Item.Selling_Price.ToString + ". But now it is " + rateText)
                             Else
                                 SetRowValue(GridView1, col1rate, _Item.Selling_Price)
                             End If

@@ -34,27 +34,27 @@ Partial Public Class Frm_Quotation1
         RepositoryItemSearchLookUpEdit1.View.OptionsBehavior.AutoExpandAllGroups = True
 
         If globamode = Mode.ChangeAttenstion Then
-            Dim dt As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' In this mode the fields are filled from the Sale_Invoices record chosen by
             ' EditRecordID.
-            Dim brg = (From i In dt.Sale_Invoices Where i.id = GlobalModule.EditRecordID Order By i.id Descending Select i).FirstOrDefault
-            If brg IsNot Nothing Then
+            Dim sourceInvoice = (From i In db.Sale_Invoices Where i.id = GlobalModule.EditRecordID Order By i.id Descending Select i).FirstOrDefault
+            If sourceInvoice IsNot Nothing Then
                 ' Both dates are set to the current time, not to the stored record's dates.
                 DateEdit1.DateTime = Now
                 DateEdit2.DateTime = Now
                 ' Business_Name holds the business id, parsed with Val and limited to the current
                 ' company.
-                Dim bc = (From i In dt.linqBusinesses Where i.id = Val(brg.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                Dim business = (From i In db.linqBusinesses Where i.id = Val(sourceInvoice.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
-                If bc IsNot Nothing Then
-                    TextEdit2.Text = bc.Business_Name
+                If business IsNot Nothing Then
+                    TextEdit2.Text = business.Business_Name
                 End If
-                ReferenceTextEdit.Text = brg.Reference
-                AdvanceTextEdit.EditValue = brg.Advance
-                TextEdit6.Text = brg.Eco__Merchant_Id
-                TextEdit5.Text = brg.Eco__Ope__GSTTin
-                TextEdit4.Text = brg.Shipping_Address
-                TextEdit3.Text = brg.Billing_Address
+                ReferenceTextEdit.Text = sourceInvoice.Reference
+                AdvanceTextEdit.EditValue = sourceInvoice.Advance
+                TextEdit6.Text = sourceInvoice.Eco__Merchant_Id
+                TextEdit5.Text = sourceInvoice.Eco__Ope__GSTTin
+                TextEdit4.Text = sourceInvoice.Shipping_Address
+                TextEdit3.Text = sourceInvoice.Billing_Address
                 Me.Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, EditRecordID)
             End If
         End If
@@ -210,10 +210,10 @@ Partial Public Class Frm_Quotation1
         SetRowValue(GridView1, colCESSAmt_, GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS) / 100)
         Val(GetRowValue(GridView1, colTaxableValues))
         Val(GetRowValue(GridView1, colTotalDiscount))
-        Dim abc As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim taxTotal As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         ' The total is the taxable value plus all tax and cess amounts, e.g. 950 + 85.5 + 85.5 +
         ' 9.5 (1% cess) = 1130.5.
-        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + abc)
+        SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + taxTotal)
     End Sub
     Private Sub GridView1_BeforeLeaveRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs) Handles GridView1.BeforeLeaveRow
         ' The row is recalculated before focus leaves it, so its totals are stored with it.

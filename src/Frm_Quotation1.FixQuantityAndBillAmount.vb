@@ -85,10 +85,10 @@ Partial Public Class Frm_Quotation1
                 Try
                     ' The rebuilt total can differ from the typed amount by a paisa because each
                     ' part is rounded separately. For example, 1000 + 90 + 90 = 1180.00.
-                    Dim pp As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + _
+                    Dim totalAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + _
                                                                                                                       Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
 
-                    SetRowValue(GridView1, colTotalAmt_, pp)
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
                 Catch ex As Exception
                     TextEdit8.Text = ""
                     TextEdit9.Text = ""

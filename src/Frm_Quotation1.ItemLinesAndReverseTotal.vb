@@ -282,14 +282,14 @@ Partial Public Class Frm_Quotation1
 
             Dim dataRow As DataRowView = CType(View.GetRow(View.FocusedRowHandle), DataRowView)
 
-            Dim val1 As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
+            Dim quantity As Double = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")
 
 
             ' A zero quantity skips everything, which also avoids dividing by zero in the rate
             ' step.
-            If val1 <> "0" Then
+            If quantity <> "0" Then
 
-                Dim cc = GridView1.GetRowHandle(GridView1.DataRowCount)
+                Dim newRowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
                 Dim TaxableValue As Double = 0.0
                 Dim RateWithDiscount As Double = 0.0
 
