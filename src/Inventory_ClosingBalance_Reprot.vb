@@ -20,8 +20,8 @@ Public Class Inventory_ClosingBalance_Reprot
         Dim rpcOWNPAGE As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True}
         rpcOWNPAGE.Name = CategoryCaptionAndName(1)
 
-        Dim rp1 As New RibbonPage(PageCaptionAndName(0))
-        rp1.Name = PageCaptionAndName(1)
+        Dim ownPage As New RibbonPage(PageCaptionAndName(0))
+        ownPage.Name = PageCaptionAndName(1)
 
 
 
@@ -33,12 +33,12 @@ Public Class Inventory_ClosingBalance_Reprot
 
 
 
-        rpcOWNPAGE.Pages.Add(rp1)
+        rpcOWNPAGE.Pages.Add(ownPage)
 
 
         '         ---------GROUP 1----------
 
-        Dim rp1_1 As RibbonPageGroup
+        Dim rpg_Action As RibbonPageGroup
         Dim bt_Report As New BarButtonItem()
         bt_Report.Caption = "Report"
         ' Every bar item takes a fresh id from the shared ribbon manager, so it cannot clash with
@@ -83,8 +83,8 @@ Public Class Inventory_ClosingBalance_Reprot
         bt_Report.DropDownControl = pm
 
 
-        rp1_1 = New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        rp1_1.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {bt_Design})
+        rpg_Action = New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        rpg_Action.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {bt_Design})
 
         Dim rpg_Refresh As RibbonPageGroup
         Dim bt_Refresh As New BarButtonItem
@@ -140,35 +140,35 @@ Public Class Inventory_ClosingBalance_Reprot
         rpg_Additional = New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         rpg_Additional.ItemLinks.AddRange(New BarItem() {bt_ClearGroup, bt_Clear_Sort, bt_ClearFiltAndGroup})
 
-        Dim bei1 As New BarEditItem
+        Dim bei_FixedGroupTop As New BarEditItem
         ' Initial check states: Fixed Group Top starts unchecked (the grid's fixed groups are off),
         ' Show Footer checked and Smooth Scrolling checked.
-        bei1.EditValue = False
-        bei1.EditWidth = 110
-        bei1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        bei1.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
-        chkFixedGroupTop = bei1
+        bei_FixedGroupTop.EditValue = False
+        bei_FixedGroupTop.EditWidth = 110
+        bei_FixedGroupTop.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        bei_FixedGroupTop.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Fixed Group Top", .AllowFocused = False}
+        chkFixedGroupTop = bei_FixedGroupTop
         Me.chkFixedGroupTop.Edit.Appearance.BackColor = Color.Transparent
         AddHandler Me.chkFixedGroupTop.Edit.EditValueChanged, AddressOf Me.FixedGroupTop_EditValueChanged
 
-        Dim bei5 As New BarEditItem
-        bei5.EditValue = True
-        bei5.EditWidth = 110
-        bei5.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        bei5.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
+        Dim bei_ShowFooter As New BarEditItem
+        bei_ShowFooter.EditValue = True
+        bei_ShowFooter.EditWidth = 110
+        bei_ShowFooter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        bei_ShowFooter.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Show Footer", .AllowFocused = False}
         ' Assigned before AddHandler, which attaches through this field.
-        Me.chkShowFooter = bei5
+        Me.chkShowFooter = bei_ShowFooter
         Me.chkShowFooter.Edit.Appearance.BackColor = Color.Transparent
         AddHandler Me.chkShowFooter.Edit.EditValueChanged, AddressOf Me.ShowFooter_EditValueChanged
 
 
-        Dim bei6 As New BarEditItem
-        bei6.EditValue = True
-        bei6.EditWidth = 110
-        bei6.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        bei6.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Smooth Scrolling", .AllowFocused = False}
+        Dim bei_SmoothScrolling As New BarEditItem
+        bei_SmoothScrolling.EditValue = True
+        bei_SmoothScrolling.EditWidth = 110
+        bei_SmoothScrolling.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        bei_SmoothScrolling.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit() With {.GlyphAlignment = DevExpress.Utils.HorzAlignment.Default, .Caption = "Smooth Scrolling", .AllowFocused = False}
         ' Assigned before AddHandler because ApplySmoothScrolling reads this field.
-        Me.chkSmoothScrolling = bei6
+        Me.chkSmoothScrolling = bei_SmoothScrolling
         Me.chkSmoothScrolling.Edit.Appearance.BackColor = Color.Transparent
         AddHandler Me.chkSmoothScrolling.Edit.EditValueChanged, AddressOf Me.SmoothScrolling_EditValueChanged
 
@@ -177,10 +177,10 @@ Public Class Inventory_ClosingBalance_Reprot
         rpg_View.ItemLinks.AddRange(New BarItem() {Me.chkShowFooter, Me.chkFixedGroupTop, Me.chkSmoothScrolling})
 
         ' The array order sets the left-to-right order of the groups on the page.
-        rp1.Groups.AddRange(New RibbonPageGroup() {rp1_1, rpg_Refresh, rpg_Export_To_Excel, rpg_View, rpg_Additional})
+        ownPage.Groups.AddRange(New RibbonPageGroup() {rpg_Action, rpg_Refresh, rpg_Export_To_Excel, rpg_View, rpg_Additional})
         ' The category is added only after its page and every group are built.
         Startup.RibbonControl1.PageCategories.Add(rpcOWNPAGE)
-        Startup.RibbonControl1.SelectedPage = rp1
+        Startup.RibbonControl1.SelectedPage = ownPage
 
     End Sub
     ''' <summary>
