@@ -41,16 +41,16 @@ Public Class ManageCompany
         Dim SortZtoA As DevExpress.XtraNavBar.NavBarGroup = NavBarControl1.Groups.Add
         SortZtoA.Caption = "Sort (Z-A)"
         SortZtoA.LargeImage = SharedImageCollection1.ImageSource.Images("SortDown.png")
-        For Each aa As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+        For Each column As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
             Dim item As DevExpress.XtraNavBar.NavBarItem = NavBarControl1.Items.Add
             ' The caption must stay the column FieldName, because NavBarControl1_LinkClicked looks
             ' the column up with GridView1.Columns(e.Link.Caption).
-            item.Caption = aa.FieldName
-            If aa.ColumnType.ToString = "System.DateTime" Then
+            item.Caption = column.FieldName
+            If column.ColumnType.ToString = "System.DateTime" Then
                 item.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
             End If
             ' The id column gets an item but is not offered for sorting or grouping.
-            Select Case aa.FieldName.ToLower
+            Select Case column.FieldName.ToLower
                 Case "id", "Company Code"
                 'do nothing
                 Case Else
