@@ -19,7 +19,7 @@ Partial Public Class NewCompany
     Friend WithEvents DrateNex_OfficeDataSet12 As JalteNix.DrateNex_OfficeDataSet
     Friend WithEvents DrateNex_OfficeDataSet13 As JalteNix.DrateNex_OfficeDataSet
 
-    Dim mm As Mode = Mode.NewRow
+    Dim currentMode As Mode = Mode.NewRow
 
     Private Sub NewCompany_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Dim ctx As New DataClasses1DataContext
@@ -35,7 +35,7 @@ Partial Public Class NewCompany
     End Sub
 
     Private Sub CompanyNameTextEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CompanyNameTextEdit.EditValueChanged
-        If mm = Mode.NewRow Then
+        If currentMode = Mode.NewRow Then
             Try
                 ' Runs only for a new company, so renaming an existing company keeps its saved
                 ' prefixes. Each keystroke re-derives every prefix from the first three
@@ -54,7 +54,7 @@ Partial Public Class NewCompany
     End Sub
     Sub New(ByVal Mode As Mode)
         InitializeComponent()
-        mm = Mode
+        currentMode = Mode
         Select Case Mode
             Case Mode.NewRow
                 ' AddNew must come first so the default values below land on the new row rather
@@ -130,7 +130,7 @@ Partial Public Class NewCompany
                 CompanyTableAdapter.Update(DrateNex_OfficeDataSet.Company)
                 ' The company row is already saved at this point. If the Visitor insert fails, the
                 ' catch logs it, but the company stays without its walk-in customer.
-                If mm = Mode.NewRow Then
+                If currentMode = Mode.NewRow Then
                     Dim ctx As New DataClasses1DataContext
                     Dim li As New linqBusiness
                     li.Business_Name = "Visitor"
@@ -148,7 +148,7 @@ Partial Public Class NewCompany
                 Me.Close()
                 ' Editing the company that is currently selected forces a reselect, so the rest of
                 ' the app does not keep using the old values.
-                If mm = Mode.EditRow And _CompanyCode = EditRecordID Then
+                If currentMode = Mode.EditRow And _CompanyCode = EditRecordID Then
                     Msg("We notice that you have edit current company, So you have to reselect the company, Thanks")
                     Child(New Select_Company, False)
                 End If
