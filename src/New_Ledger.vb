@@ -17,12 +17,12 @@ Public Class New_Ledger
         Dim db As New DataClasses1DataContext
         ' The latest entry is the one with the highest id, and its closing balance is the base for
         ' the adjustment.
-        Dim kk As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = id And
+        Dim lastEntry As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where i.Identy = id And
                                                  i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
         ' With no earlier entry for this account, nothing is posted and the dialog stays open.
-        If kk IsNot Nothing Then
-            Dim j As New Business_Balance_Ledger
-            With j
+        If lastEntry IsNot Nothing Then
+            Dim ledgerEntry As New Business_Balance_Ledger
+            With ledgerEntry
                 .Date = Now
                 .Type = "Adjust"
                 .Doc_No = "Not Available"
@@ -36,9 +36,9 @@ Public Class New_Ledger
                 End If
                 ' Credit adds and debit subtracts, e.g. last closing 500 with a 200 DR adjustment
                 ' gives 300.
-                .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(kk.Closing_Balance + CDbl(SpinEdit1.Text)), Val(kk.Closing_Balance + -CDbl(SpinEdit1.Text)))
+                .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(lastEntry.Closing_Balance + CDbl(SpinEdit1.Text)), Val(lastEntry.Closing_Balance + -CDbl(SpinEdit1.Text)))
             End With
-            db.Business_Balance_Ledgers.InsertOnSubmit(j)
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
             db.SubmitChanges()
             Me.Close()
         End If
