@@ -13,19 +13,19 @@ Partial Public Class New_Purchase_Invoice
                     ' the line totals.
                     SetRowValue(GridView1, colQuantity, "1")
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
-                    Dim aaa As Double = 0
+                    Dim taxableValue As Double = 0
                     ' Works back from the tax-inclusive bill amount to the taxable value by
                     ' dividing by dratenex the summed rates. A bill of 118 with CGST 9 and SGST 9
                     ' (IGST 0, CESS 0) gives 118 / 1.18 = 100.
-                    aaa = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(aaa).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                     ''Rate
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
                     ''txtdiscount
-                    Dim qqq As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, qqq)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                     ' This is the same value as the unit discount because quantity is 1.
-                    SetRowValue(GridView1, colTotalDiscount, qqq)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
                     ' Each tax amount has its own Try, so a failure in one clears the inputs but
                     ' the remaining amounts are still computed. Exit Try leaves only that block.
                     Try
@@ -79,8 +79,8 @@ Partial Public Class New_Purchase_Invoice
                         ' The line total is rebuilt from the taxable value plus the four tax
                         ' amounts. It replaces the bill amount written earlier, so rounding can
                         ' move it off the typed figure by a paisa.
-                        Dim qqqq As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, qqqq)
+                        Dim totalAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, totalAmount)
                     Catch ex As Exception
                         txtBillAmt.Text = ""
                         txtRate.Text = ""
@@ -155,17 +155,17 @@ Partial Public Class New_Purchase_Invoice
                         Try
                             If Data.Purchase_Include_Tax = True Then
                                 Dim Case1_itemrate As Double = 0
-                                Dim ss As Double = 0
+                                Dim newRate As Double = 0
                                 ' Only IGST is divided out of a tax-inclusive purchase price. A
                                 ' price of 112 with IGST 12 gives 100.
                                 Case1_itemrate = Convert.ToDouble(Data.Purchase_Price) / (1 + Convert.ToDouble(Data.IGST) / 100)
 
                                 ' The discount times quantity is added back onto the tax-free
                                 ' rate. A discount of 5, quantity 1 and rate 100 give 105.
-                                ss = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Case1_itemrate), 2)
+                                newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Case1_itemrate), 2)
 
-                                SetRowValue(GridView1, col1rate, ss.ToString)
-                                alert(Me, "Purchase value included", "This item current price is " & Data.Purchase_Price.ToString & ". But now it is " & ss.ToString)
+                                SetRowValue(GridView1, col1rate, newRate.ToString)
+                                alert(Me, "Purchase value included", "This item current price is " & Data.Purchase_Price.ToString & ". But now it is " & newRate.ToString)
                             Else
                                 If Convert.ToString(Data.Purchase_Price) = "" Then
                                     SetRowValue(GridView1, col1rate, 0.0)

@@ -126,12 +126,12 @@ Partial Public Class New_Purchase_Invoice
             If TextEdit13.Text.ToString().Trim() <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim dis1 As Double = 0
+                        Dim unitDiscount As Double = 0
                         ' Rate 100 at 10% gives 10 per unit. With quantity 10 the taxable value
                         ' becomes 1000 - 100 = 900 and the total discount 100.
-                        dis1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
-                        SetRowValue(GridView1, col1discount, dis1.ToString())
-                        Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - dis1 * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
+                        SetRowValue(GridView1, col1discount, unitDiscount.ToString())
+                        Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, colTaxableValues, tot)
 
                         Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
@@ -235,12 +235,12 @@ Partial Public Class New_Purchase_Invoice
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim tpta As Double = 0
+                        Dim baseValue As Double = 0
                         ' This is the same split as the other branch, stored directly as the
-                        ' total. 1100 at 10% gives tpta 1000 and a total discount of 100, then 10
+                        ' total. 1100 at 10% gives baseValue 1000 and a total discount of 100, then 10
                         ' per unit and rate 120.
-                        tpta = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - tpta).ToString())
+                        baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
 
                         Dim discount1 As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, col1discount, discount1)

@@ -53,24 +53,24 @@ Partial Public Class New_Purchase_Invoice
         Else
 
 
-            Dim ii As Integer
+            Dim invoiceCode As Integer
 
             If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
-                ii = 0
+                invoiceCode = 0
             Else
-                ii = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                invoiceCode = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
 
-            Dim ss As New DeletedList
+            Dim removedRow As New DeletedList
 
-            ss.ItemID = GridView1.GetFocusedRowCellValue(colItem)
-            ss.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
-            ss.InvoicrID = ii
+            removedRow.ItemID = GridView1.GetFocusedRowCellValue(colItem)
+            removedRow.ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity)
+            removedRow.InvoicrID = invoiceCode
 
             ' Only lines with an invoice code are recorded, so lines added in this session and
             ' never saved do not reduce stock on delete.
-            If ss.InvoicrID <> 0 Then
-                iDeletedDictionary.Add(ss)
+            If removedRow.InvoicrID <> 0 Then
+                iDeletedDictionary.Add(removedRow)
             End If
 
             GridView1.DeleteSelectedRows()
@@ -138,35 +138,35 @@ Partial Public Class New_Purchase_Invoice
         ' Every line still in the grid is added to the lines removed earlier with the delete
         ' button, so both are taken back out of stock.
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim ss As New DeletedList
-            ss.ItemID = GridView1.GetRowCellValue(i, colItem)
-            ss.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
-            iDeletedDictionary.Add(ss)
+            Dim queuedRow As New DeletedList
+            queuedRow.ItemID = GridView1.GetRowCellValue(i, colItem)
+            queuedRow.ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
+            iDeletedDictionary.Add(queuedRow)
         Next
 
-        Dim rt As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
         ' Each entry reads the item's newest ledger row again and saves at once, so repeated
         ' entries for one item chain: Available 50 with two entries of 8 gives rows of 42, then
         ' 34. An item with no ledger row gets no return entry.
-        For Each h As DeletedList In iDeletedDictionary
-            Dim id1 As Integer = h.ItemID
-            Dim qty As Double = h.ItemQuantity
-            Dim l1 As tblinventoryledger = (From i As tblinventoryledger In rt.tblinventoryledgers Where i.Item = Val(id1) Order By i.id Descending Select i).FirstOrDefault
-            If l1 IsNot Nothing Then
-                Dim total As Nullable(Of Double) = (l1.Available)
-                Dim l As New tblinventoryledger
-                l.Date = Now
-                l.Doc_No = TextEdit1.Text
-                l.Item = Val(id1)
+        For Each removedRow As DeletedList In iDeletedDictionary
+            Dim itemId As Integer = removedRow.ItemID
+            Dim qty As Double = removedRow.ItemQuantity
+            Dim lastEntry As tblinventoryledger = (From i As tblinventoryledger In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim total As Nullable(Of Double) = (lastEntry.Available)
+                Dim ledgerEntry As New tblinventoryledger
+                ledgerEntry.Date = Now
+                ledgerEntry.Doc_No = TextEdit1.Text
+                ledgerEntry.Item = Val(itemId)
                 ' The new row carries the running stock down by the returned quantity, e.g.
                 ' Available 50 and quantity 8 give 42.
-                l.Available = Convert.ToDouble(total) - qty
-                l.Type = "Purchase Item Return"
-                l.Note = "<color=red>" & qty.ToString & " Return (Delete Purchase Invoice)"
-                l.Counter_Name = GlobalModule.GblCounterName
-                l.User_ID = GlobalModule._UserName
-                rt.tblinventoryledgers.InsertOnSubmit(l)
-                rt.SubmitChanges()
+                ledgerEntry.Available = Convert.ToDouble(total) - qty
+                ledgerEntry.Type = "Purchase Item Return"
+                ledgerEntry.Note = "<color=red>" & qty.ToString & " Return (Delete Purchase Invoice)"
+                ledgerEntry.Counter_Name = GlobalModule.GblCounterName
+                ledgerEntry.User_ID = GlobalModule._UserName
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
+                db.SubmitChanges()
             End If
         Next
 
@@ -175,22 +175,22 @@ Partial Public Class New_Purchase_Invoice
 
 
     Private Sub deletingbusinessbalance()
-        Dim dn As New DataClasses1DataContext
-        Dim obt As Business_Balance_Ledger = (From i As Business_Balance_Ledger In dn.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If obt IsNot Nothing Then
-            Dim ds As New Business_Balance_Ledger
-            ds.Date = DateEdit1.DateTime
-            ds.Type = "Purchase Invoice Deleted"
-            ds.Note = GetTotal(colTotalAmt_).ToString & " Debit added via deleted invoice"
-            ds.Debit = GetTotal(colTotalAmt_)
-            ds.Doc_No = TextEdit1.Text
-            ds.Company_Code = GlobalModule._CompanyCode
-            ds.Identy = Val(TextEdit2.EditValue)
+        Dim db As New DataClasses1DataContext
+        Dim lastEntry As Business_Balance_Ledger = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If lastEntry IsNot Nothing Then
+            Dim ledgerEntry As New Business_Balance_Ledger
+            ledgerEntry.Date = DateEdit1.DateTime
+            ledgerEntry.Type = "Purchase Invoice Deleted"
+            ledgerEntry.Note = GetTotal(colTotalAmt_).ToString & " Debit added via deleted invoice"
+            ledgerEntry.Debit = GetTotal(colTotalAmt_)
+            ledgerEntry.Doc_No = TextEdit1.Text
+            ledgerEntry.Company_Code = GlobalModule._CompanyCode
+            ledgerEntry.Identy = Val(TextEdit2.EditValue)
             ' The closing balance drops by the invoice total, e.g. 10,000 with a total of 2,500
             ' gives 7,500. A supplier with no earlier balance row in this company gets no entry.
-            ds.Closing_Balance = Convert.ToDouble(obt.Closing_Balance) + (-GetTotal(colTotalAmt_))
-            dn.Business_Balance_Ledgers.InsertOnSubmit(ds)
-            dn.SubmitChanges()
+            ledgerEntry.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + (-GetTotal(colTotalAmt_))
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+            db.SubmitChanges()
         End If
     End Sub
 
@@ -204,23 +204,23 @@ Partial Public Class New_Purchase_Invoice
             deletinginventoryoperation()
             deletingbusinessbalance()
             If GlobalModule.Question("Dear sir, If you're sure this person had given you money, then may i add debit to him?") = True Then
-                Dim dn As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' This reads the newest balance row again, which is the one deletingbusinessbalance
                 ' has just written, so the refund lowers the balance a second time: 7,500 minus a
                 ' refund of 2,500 gives 5,000.
-                Dim obt As Business_Balance_Ledger = (From i As Business_Balance_Ledger In dn.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If obt IsNot Nothing Then
-                    Dim ds As New Business_Balance_Ledger
-                    ds.Date = DateEdit1.DateTime
-                    ds.Type = "Payment Get Back"
-                    ds.Note = totalamount.ToString & " Rupees get back"
-                    ds.Debit = totalamount
-                    ds.Doc_No = TextEdit1.Text
-                    ds.Company_Code = GlobalModule._CompanyCode
-                    ds.Identy = Val(TextEdit2.EditValue)
-                    ds.Closing_Balance = Convert.ToDouble(obt.Closing_Balance) + -totalamount
-                    dn.Business_Balance_Ledgers.InsertOnSubmit(ds)
-                    dn.SubmitChanges()
+                Dim lastEntry As Business_Balance_Ledger = (From i As Business_Balance_Ledger In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = GlobalModule._CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If lastEntry IsNot Nothing Then
+                    Dim ledgerEntry As New Business_Balance_Ledger
+                    ledgerEntry.Date = DateEdit1.DateTime
+                    ledgerEntry.Type = "Payment Get Back"
+                    ledgerEntry.Note = totalamount.ToString & " Rupees get back"
+                    ledgerEntry.Debit = totalamount
+                    ledgerEntry.Doc_No = TextEdit1.Text
+                    ledgerEntry.Company_Code = GlobalModule._CompanyCode
+                    ledgerEntry.Identy = Val(TextEdit2.EditValue)
+                    ledgerEntry.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + -totalamount
+                    db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+                    db.SubmitChanges()
                 End If
             End If
             ' Each Update has its own Try, so a failure saving the invoice header still lets the item

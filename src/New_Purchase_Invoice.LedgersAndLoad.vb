@@ -69,18 +69,18 @@ Partial Public Class New_Purchase_Invoice
     Sub Saveinventoryfor_edit_time()
         Dim vContext = New NewsDBMLDataContext
         For Each iDeletedRow As DeletedList In iDeletedDictionary
-            Dim box As Integer = iDeletedRow.ItemID
+            Dim itemId As Integer = iDeletedRow.ItemID
             Dim qty As Double = iDeletedRow.ItemQuantity
             ' Items with no stock ledger row are skipped, since there is no Available value to
             ' build on.
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(box) Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             If Not vtblinventoryledger Is Nothing Then
                 Dim Available As Double = vtblinventoryledger.Available
                 Dim newtblinventoryledger As tblinventoryledger = New tblinventoryledger()
                 With newtblinventoryledger
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(box)
+                    .Item = Val(itemId)
                     ' For example, Available 20 with 5 deleted gives Available 15 and Purchased
                     ' -5.
                     .Available = Available - qty
@@ -95,9 +95,9 @@ Partial Public Class New_Purchase_Invoice
             End If
         Next
         For intRow As Integer = 0 To GridView1.DataRowCount - 1 Step 1
-            Dim boy As Integer = GridView1.GetRowCellValue(intRow, colItem)
+            Dim itemId As Integer = GridView1.GetRowCellValue(intRow, colItem)
             Dim qty As Double = GridView1.GetRowCellValue(intRow, colQuantity)
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boy) Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             ' A DBNull LastQuantity is compared as -1, so rows added during editing always post.
             ' Rows whose quantity is unchanged post nothing.
             If Not vtblinventoryledger Is Nothing And GridView1.GetRowCellValue(intRow, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(intRow, colLastQuantity)), -1, GridView1.GetRowCellValue(intRow, colLastQuantity)) Then
@@ -108,7 +108,7 @@ Partial Public Class New_Purchase_Invoice
                 If IsDBNull(GridView1.GetRowCellValue(intRow, colLastQuantity)) Then
                     newtblinventoryledger.Date = Now
                     newtblinventoryledger.Doc_No = TextEdit1.Text
-                    newtblinventoryledger.Item = Val(boy)
+                    newtblinventoryledger.Item = Val(itemId)
                     newtblinventoryledger.Type = "Purchase Item Again"
                     newtblinventoryledger.Available = Available + GridView1.GetRowCellValue(intRow, colQuantity)
                     newtblinventoryledger.Type = "Purchase Item"
@@ -122,7 +122,7 @@ Partial Public Class New_Purchase_Invoice
                     With newtblinventoryledger
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(boy)
+                        .Item = Val(itemId)
                         ' For example, LastQuantity 10 and Quantity 7 give Purchased -3, and
                         ' Available drops by 3.
                         If GridView1.GetRowCellValue(intRow, colQuantity) < GridView1.GetRowCellValue(intRow, colLastQuantity) Then
@@ -154,9 +154,9 @@ Partial Public Class New_Purchase_Invoice
     Sub saveinventory()
         Dim vContext = New NewsDBMLDataContext
         For intRow As Integer = 0 To GridView1.DataRowCount - 1 Step 1
-            Dim boz As Integer = GridView1.GetRowCellValue(intRow, colItem)
+            Dim itemId As Integer = GridView1.GetRowCellValue(intRow, colItem)
             Dim qty As Double = GridView1.GetRowCellValue(intRow, colQuantity)
-            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(boz) Order By i.id Descending Select i).FirstOrDefault
+            Dim vtblinventoryledger = (From i In vContext.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             If Not vtblinventoryledger Is Nothing Then
                 Dim Available As Double = vtblinventoryledger.Available
                 Dim newtblinventoryledger As tblinventoryledger = New tblinventoryledger()
@@ -167,7 +167,7 @@ Partial Public Class New_Purchase_Invoice
                     .Note = "<color=gray>" & Val(qty).ToString & " Item Purchased"
                     .Type = "Purchase"
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(boz)
+                    .Item = Val(itemId)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With

@@ -129,9 +129,9 @@ Partial Public Class New_Purchase_Invoice
         End Try
         ' The id is read only after the header update and stamped on every line, so the lines must
         ' be updated after the header and never before it.
-        Dim idd As Object = GetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "id")
+        Dim invoiceId As Object = GetCurrentRowValueViaBinding(PurchaseInvoiceBindingSource, "id")
         For i = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, idd)
+            GridView1.SetRowCellValue(i, colInvoiceCode, invoiceId)
         Next
 
         Try
