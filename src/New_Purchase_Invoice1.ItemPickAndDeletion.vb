@@ -149,15 +149,15 @@ Partial Public Class New_Purchase_Invoice1
             Me.GridView1.ShowEditor()
             Exit Sub
         End If
-        Dim BB As Integer
+        Dim invoiceCode As Integer
 
         ' A row with no invoice code gets 0. It is not queued, because only rows already on a
         ' saved invoice need a stock reversal.
         If (GridView1.GetFocusedRowCellValue(colInvoiceCode)) = Nothing Then
-            BB = 0
-        Else : BB = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
+            invoiceCode = 0
+        Else : invoiceCode = (GridView1.GetFocusedRowCellValue(colInvoiceCode))
         End If
-        Dim del As New DeletedList() With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = BB}
+        Dim del As New DeletedList() With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = CInt(GridView1.GetFocusedRowCellValue(colQuantity)), .InvoicrID = invoiceCode}
         If del.InvoicrID <> Nothing Then
 
             iDeletedDictionary.Add(del)
@@ -235,11 +235,11 @@ Partial Public Class New_Purchase_Invoice1
         Next
         Dim DB As New NewsDBMLDataContext
         For Each item In iDeletedDictionary
-            Dim bow = item.ItemID
-            Dim dim_bodd As Double = item.ItemQuantity
+            Dim itemId = item.ItemID
+            Dim quantity As Double = item.ItemQuantity
             ' The latest ledger entry for the item is the one with the highest id. An item with no
             ' ledger history is skipped.
-            Dim getLast = (From i In DB.tblinventoryledgers Order By i.id Descending Where i.Item = Val(bow) Select i).FirstOrDefault
+            Dim getLast = (From i In DB.tblinventoryledgers Order By i.id Descending Where i.Item = Val(itemId) Select i).FirstOrDefault
             If getLast IsNot Nothing Then
                 Dim prev_qty = getLast.Available
                 Dim newinvofitem As New tblinventoryledger
@@ -247,12 +247,12 @@ Partial Public Class New_Purchase_Invoice1
 
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(bow)
+                    .Item = Val(itemId)
                     ' The new stock is the last available amount minus the returned quantity. For
                     ' example, 50 minus 3 gives 47.
-                    .Available = Convert.ToDouble(prev_qty) - dim_bodd
+                    .Available = Convert.ToDouble(prev_qty) - quantity
                     .Type = "Purchase Item Return"
-                    .Note = "<color=red>" & dim_bodd.ToString() & " Return (Delete Purchase Invoice)"
+                    .Note = "<color=red>" & quantity.ToString() & " Return (Delete Purchase Invoice)"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                     DB.tblinventoryledgers.InsertOnSubmit(newinvofitem)

@@ -10,16 +10,16 @@ Partial Public Class New_Purchase_Invoice1
         ' A ledger row is written only when the grid total differs from OldValue, so re-saving an
         ' unchanged invoice adds nothing to the supplier balance.
         If GetTotal(colTotalAmt_) <> OldValue Then
-            Dim Bb = (From i In dc.Business_Balance_Ledgers
+            Dim lastEntry = (From i In dc.Business_Balance_Ledgers
                     Where i.Identy = Val(TextEdit2.EditValue) _
                     And i.Company_Code = _CompanyCode
                     Order By i.id Descending
                     Select i).FirstOrDefault()
             ' Without an earlier ledger row for this supplier and company there is no closing
             ' balance to carry forward, and nothing is written.
-            If Not Bb Is Nothing Then
-                Dim tb As New Business_Balance_Ledger()
-                With tb
+            If Not lastEntry Is Nothing Then
+                Dim ledgerEntry As New Business_Balance_Ledger()
+                With ledgerEntry
                     .[Date] = DateEdit1.DateTime
                     .Type = "Purchase Item"
                     .Note = GetTotal(colTotalAmt_).ToString & " Ruppes credit added"
@@ -55,21 +55,21 @@ Partial Public Class New_Purchase_Invoice1
                     ' This default carries the full total forward. Edit mode replaces it below
                     ' with the difference, e.g. previous closing 1000, old 500, new 300 gives
                     ' debit 200 and closing 800.
-                    .Closing_Balance = Convert.ToDouble(Bb.Closing_Balance) + GetTotal(colTotalAmt_)
+                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + GetTotal(colTotalAmt_)
                     If globamode = Mode.ChangeAttenstion Then
                         If OldValue > GetTotal(colTotalAmt_) Then
                             Dim Difference = OldValue - GetTotal(colTotalAmt_)
-                            .Closing_Balance = Bb.Closing_Balance + (-Difference)
+                            .Closing_Balance = lastEntry.Closing_Balance + (-Difference)
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
                             Dim Difference = GetTotal(colTotalAmt_) - OldValue
-                            .Closing_Balance = Bb.Closing_Balance + Difference
+                            .Closing_Balance = lastEntry.Closing_Balance + Difference
                         End If
                     End If
 
 
                 End With
 
-                dc.Business_Balance_Ledgers.InsertOnSubmit(tb)
+                dc.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 dc.SubmitChanges()
             End If
         End If
@@ -90,22 +90,22 @@ Partial Public Class New_Purchase_Invoice1
 
             ' Each row is submitted before the next query, so a repeated item in the grid builds
             ' on the row just inserted.
-            Dim blw = (From j In dc.tblinventoryledgers _
+            Dim lastEntry = (From j In dc.tblinventoryledgers _
                      Where j.Item = Val(ItemId) _
                      Order By j.id Descending
                      Select j).FirstOrDefault()
             ' Items with no earlier stock ledger row get no purchase entry.
-            If Not blw Is Nothing Then
-                Dim Avaiable = blw.Available
+            If Not lastEntry Is Nothing Then
+                Dim Avaiable = lastEntry.Available
 
 
-                Dim nw As New tblinventoryledger()
+                Dim ledgerEntry As New tblinventoryledger()
 
-                nw.Purchased = Convert.ToDouble(ItemQty)
+                ledgerEntry.Purchased = Convert.ToDouble(ItemQty)
 
-                nw.Available = Convert.ToDouble(Avaiable) + Convert.ToDouble(ItemQty)
-                nw.Date = Now
-                With nw
+                ledgerEntry.Available = Convert.ToDouble(Avaiable) + Convert.ToDouble(ItemQty)
+                ledgerEntry.Date = Now
+                With ledgerEntry
                     ' The leading tag is stored as part of the note text.
                     .Note = "<color=gray>" + Convert.ToDouble(ItemQty).ToString + " Item Purchased"
                     .Type = "Purchase"
@@ -116,7 +116,7 @@ Partial Public Class New_Purchase_Invoice1
 
                 End With
 
-                dc.tblinventoryledgers.InsertOnSubmit(nw)
+                dc.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Rows are committed one at a time, so a failure partway leaves the earlier rows
                 ' saved.
                 dc.SubmitChanges()
@@ -146,10 +146,10 @@ Partial Public Class New_Purchase_Invoice1
         Try
 
 
-            Dim dx() As DevExpress.XtraGrid.Columns.GridColumn = New DevExpress.XtraGrid.Columns.GridColumn() {colTotalDiscount, _
+            Dim computedColumns() As DevExpress.XtraGrid.Columns.GridColumn = New DevExpress.XtraGrid.Columns.GridColumn() {colTotalDiscount, _
             colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colIGSTAmt_, colType, colCESSAmt_, colTotalAmt_}
 
-            For Each col As GridColumn In dx
+            For Each col As GridColumn In computedColumns
                 col.AppearanceCell.ForeColor = Color.DarkGray
                 col.Image = My.Resources.BuildingBlocksSaveHeader
                 ' Field names become captions with underscores turned into dots, e.g. CGSTAmt_
@@ -177,34 +177,34 @@ Partial Public Class New_Purchase_Invoice1
 
             ' Edit mode fills the form from the order with id EditRecordID.
             If globamode = Mode.ChangeAttenstion Then
-                Dim dd As Purchase_Invoice_Order
+                Dim sourceOrder As Purchase_Invoice_Order
                 Dim dc As New DataClasses1DataContext()
 
-                dd = (From i In dc.Purchase_Invoice_Orders
+                sourceOrder = (From i In dc.Purchase_Invoice_Orders
                        Where i.id = EditRecordID
                        Order By i.id Descending
                       Select i).FirstOrDefault()
-                If Not dd Is Nothing Then
+                If Not sourceOrder Is Nothing Then
 
                     ' Both dates are set to the current time, not read from the stored order.
                     DateEdit1.DateTime = Now
                     DateEdit2.DateTime = Now
 
-                    Dim vndr As linqBusiness = (From i In dc.linqBusinesses
-                              Where i.id = Val(dd.Vendor_Name) And i.Company_Code = _CompanyCode
+                    Dim vendor As linqBusiness = (From i In dc.linqBusinesses
+                              Where i.id = Val(sourceOrder.Vendor_Name) And i.Company_Code = _CompanyCode
                               Order By i.id Descending
                               Select i).FirstOrDefault
 
-                    If Not vndr Is Nothing Then
+                    If Not vendor Is Nothing Then
                         ' The vendor is chosen by its id (the lookup shows its name), and stays empty if it
                         ' is not found.
-                        TextEdit2.EditValue = vndr.id
+                        TextEdit2.EditValue = vendor.id
                     End If
-                    TextEdit1.Text = dd.Order_ID
-                    ReferenceTextEdit.Text = dd.Reference
-                    AdvanceTextEdit.EditValue = dd.Advance
+                    TextEdit1.Text = sourceOrder.Order_ID
+                    ReferenceTextEdit.Text = sourceOrder.Reference
+                    AdvanceTextEdit.EditValue = sourceOrder.Advance
                     Purchase_Invoice_Order_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Purchase_Invoice_Order_List, _CompanyCode, EditRecordID)
-                    txtGrandtot.EditValue = dd.Grand_Total
+                    txtGrandtot.EditValue = sourceOrder.Grand_Total
 
                     ' flag is set only when the order was found and loaded.
                     flag = True
