@@ -50,22 +50,22 @@ Partial Public Class New_Sale_Invoice
                             ' Relies on discount and quantity already being in the row, so those
                             ' must be set before this block.
                             If obj.Sell_Include_Tax = True Then
-                                Dim aa1 As Double = 0
-                                Dim II As Double = 0
+                                Dim newRate As Double = 0
+                                Dim preTaxPrice As Double = 0
 
 
                                 ' Tax-inclusive price is reduced to its pre-tax value using the
                                 ' IGST rate. Example: price 118, discount 0, IGST 18 gives 118 /
                                 ' 1.18 = 100.
-                                II = Convert.ToDouble(obj.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(obj.IGST) / 100)
+                                preTaxPrice = Convert.ToDouble(obj.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(obj.IGST) / 100)
                                 ' Adds discount times quantity back onto the pre-tax value.
                                 ' Quantity is always 1 here, so with price 118, discount 10 and
                                 ' IGST 18 the rate is 10 + 91.525 = 101.53.
-                                aa1 = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + II), 2)
+                                newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
 
 
-                                SetRowValue(GridView1, col1rate, aa1)
-                                Dim ItemRate As String = aa1.ToString
+                                SetRowValue(GridView1, col1rate, newRate)
+                                Dim ItemRate As String = newRate.ToString
                                 alert(Me, "Sale value included", "This item current prise is" & obj.Selling_Price.ToString & ". But now it is " & ItemRate)
                             Else
                                 SetRowValue(GridView1, col1rate, obj.Selling_Price)

@@ -36,12 +36,12 @@ Partial Public Class New_Sale_Invoice
         ' SubmitChanges runs inside the loop, so when the same item is on two lines the second
         ' lookup already sees the row written for the first, and the returns add up.
         For Each iDeletedObject In iDeletedDictionary
-            Dim bsm As Double = iDeletedObject.ItemID
+            Dim itemId As Double = iDeletedObject.ItemID
             Dim ItemQuantity As Double = iDeletedObject.ItemQuantity
             ' The row with the highest id holds the item's current stock; an item with no ledger
             ' row yet gets no return entry.
             Dim iOldTransactions As tblinventoryledger = (From i In db.tblinventoryledgers
-                                                         Where i.Item = Val(bsm)
+                                                         Where i.Item = Val(itemId)
                                                          Select i Order By i.id Descending
                                                         ).FirstOrDefault()
             'Last transcation was found
@@ -55,7 +55,7 @@ Partial Public Class New_Sale_Invoice
 
                 iNewTrans.Date = Now
                 iNewTrans.Doc_No = TextEdit1.Text                           'BillNo
-                iNewTrans.Item = Val(bsm)                            'ItemID
+                iNewTrans.Item = Val(itemId)                            'ItemID
                 ' A null Available converts to 0, so a null balance with 3 returned gives 3.
                 iNewTrans.Available = Convert.ToDouble(TransactionValue) + ItemQuantity               'Quantity Return
                 iNewTrans.Type = "Sale Item Return"
@@ -177,7 +177,7 @@ Partial Public Class New_Sale_Invoice
             ' row unchanged.
             If (CType(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"), Integer) <> "0") Then
 
-                Dim hnd As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
+                Dim newRowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                 ' Written first so the typed total stays in place if the recomputed total below
                 ' throws.

@@ -16,53 +16,53 @@ Partial Public Class New_Sale_Invoice
     Private Sub Edit_Production()
         Try
             Dim NewsDB As New NewsDBMLDataContext
-            For i2 = 0 To GridView1.DataRowCount - 1
-                Dim item_id = CType(GridView1.GetRowCellValue(i2, colItem), Integer)
-                Dim _Quantity = CType(GridView1.GetRowCellValue(i2, colQuantity), Double)
+            For rowIndex = 0 To GridView1.DataRowCount - 1
+                Dim item_id = CType(GridView1.GetRowCellValue(rowIndex, colItem), Integer)
+                Dim _Quantity = CType(GridView1.GetRowCellValue(rowIndex, colQuantity), Double)
                 Dim DB As New DataClasses1DataContext
                 ' The recipe used is the one with the highest ID for this item in the current
                 ' company. Items with no recipe are skipped.
                 Dim RowMasterD = DB.Production_Masters.Where(Function(i) i.P_ItemID = Val(item_id) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
                 If RowMasterD IsNot Nothing Then
-                    Dim RowD = From p In DB.Production_Row_Details Where p.P_Master_ID = RowMasterD.ID Select p
-                    If RowD IsNot Nothing Then
-                        For Each non In RowD
+                    Dim componentRows = From p In DB.Production_Row_Details Where p.P_Master_ID = RowMasterD.ID Select p
+                    If componentRows IsNot Nothing Then
+                        For Each component In componentRows
                             ' Current stock is the Available value on the component's newest
                             ' ledger entry. A component with no entry yet gets no new entry.
-                            Dim Led = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(non.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                            Dim lastEntry = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(component.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
                             ' A null last quantity is compared as -1, so a newly added row counts
                             ' as changed unless its quantity is -1.
-                            If Led IsNot Nothing AndAlso GridView1.GetRowCellValue(i2, colQuantity) <> If(IsDBNull(GridView1.GetRowCellValue(i2, colLastQuantity)), -1, GridView1.GetRowCellValue(i2, colLastQuantity)) Then
-                                Dim Av = Led.Available
+                            If lastEntry IsNot Nothing AndAlso GridView1.GetRowCellValue(rowIndex, colQuantity) <> If(IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)), -1, GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
+                                Dim lastAvailable = lastEntry.Available
 
-                                Dim t As New tblinventoryledger
-                                If IsDBNull(GridView1.GetRowCellValue(i2, colLastQuantity)) Then
+                                Dim ledgerEntry As New tblinventoryledger
+                                If IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
 
-                                    t.Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
-                                    t.Available = Convert.ToDouble(Av) - Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)
+                                    ledgerEntry.Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)
+                                    ledgerEntry.Available = Convert.ToDouble(lastAvailable) - Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)
 
-                                    t.Date = Now
-                                    t.Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(non.Unit)).ToString & " Item Sold"
-                                    t.Type = "Sale"
-                                    t.Doc_No = TextEdit1.Text
-                                    t.Item = Val(non.P_Row_ID)
+                                    ledgerEntry.Date = Now
+                                    ledgerEntry.Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)).ToString & " Item Sold"
+                                    ledgerEntry.Type = "Sale"
+                                    ledgerEntry.Doc_No = TextEdit1.Text
+                                    ledgerEntry.Item = Val(component.P_Row_ID)
 
                                 Else
 
-                                    With t
-                                        .Item = Val(non.P_Row_ID)
+                                    With ledgerEntry
+                                        .Item = Val(component.P_Row_ID)
                                         .Date = Now
                                         .Doc_No = TextEdit1.Text
                                         ' When the quantity went down, the difference times Unit
                                         ' goes back to stock. For example, last 5, now 3 and Unit
                                         ' 2 gives Sold -4 and Available +4.
-                                        If GridView1.GetRowCellValue(i2, colQuantity) < GridView1.GetRowCellValue(i2, colLastQuantity) Then
+                                        If GridView1.GetRowCellValue(rowIndex, colQuantity) < GridView1.GetRowCellValue(rowIndex, colLastQuantity) Then
                                             .Type = "Sale Item Edit "
-                                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(i2, colQuantity)) * Convert.ToDouble(non.Unit))).ToString & "Sale Item From Edit"
-                                            .Available = Convert.ToDouble(Av) + Convert.ToDouble((GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (GridView1.GetRowCellValue(i2, colQuantity) * Convert.ToDouble(non.Unit)))
+                                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) * Convert.ToDouble(component.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) * Convert.ToDouble(component.Unit))).ToString & "Sale Item From Edit"
+                                            .Available = Convert.ToDouble(lastAvailable) + Convert.ToDouble((GridView1.GetRowCellValue(rowIndex, colLastQuantity) * Convert.ToDouble(component.Unit)) - (GridView1.GetRowCellValue(rowIndex, colQuantity) * Convert.ToDouble(component.Unit)))
                                             .Counter_Name = GblCounterName
                                             .User_ID = _UserName
-                                            .Sold = -Convert.ToDouble(((GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)) - (GridView1.GetRowCellValue(i2, colQuantity) * Convert.ToDouble(non.Unit))))
+                                            .Sold = -Convert.ToDouble(((GridView1.GetRowCellValue(rowIndex, colLastQuantity) * Convert.ToDouble(component.Unit)) - (GridView1.GetRowCellValue(rowIndex, colQuantity) * Convert.ToDouble(component.Unit))))
 
 
                                         Else
@@ -71,11 +71,11 @@ Partial Public Class New_Sale_Invoice
                                             ' taken from stock. For example, last 3, now 5 and
                                             ' Unit 2 gives Sold 4 and Available -4.
                                             .Type = "Sale Item  Edit"
-                                            .Sold = (Convert.ToDouble(GridView1.GetRowCellValue(i2, colQuantity)) * Convert.ToDouble(non.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(i2, colLastQuantity) * Convert.ToDouble(non.Unit)))
+                                            .Sold = (Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) * Convert.ToDouble(component.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) * Convert.ToDouble(component.Unit)))
                                             ' Note and Available both read t.Sold, so Sold must be
                                             ' assigned first.
-                                            .Note = "<color=gray>" & t.Sold.ToString & " Item Sale From Edit"
-                                            .Available = Convert.ToDouble(Av) - Convert.ToDouble(t.Sold)
+                                            .Note = "<color=gray>" & ledgerEntry.Sold.ToString & " Item Sale From Edit"
+                                            .Available = Convert.ToDouble(lastAvailable) - Convert.ToDouble(ledgerEntry.Sold)
                                             .Counter_Name = GblCounterName
                                             .User_ID = _UserName
 
@@ -85,7 +85,7 @@ Partial Public Class New_Sale_Invoice
 
                                 End If
 
-                                NewsDB.tblinventoryledgers.InsertOnSubmit(t)
+                                NewsDB.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                                 ' Each entry is submitted on its own, so a later row sharing this
                                 ' component reads this entry's Available as its starting stock.
                                 NewsDB.SubmitChanges()
@@ -108,9 +108,9 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Sub saveinventory()
         Dim NewsDB As New NewsDBMLDataContext
-        For i2 = 0 To GridView1.DataRowCount - 1
-            Dim item_id = CType(GridView1.GetRowCellValue(i2, colItem), Integer)
-            Dim _Quantity = CType(GridView1.GetRowCellValue(i2, colQuantity), Double)
+        For rowIndex = 0 To GridView1.DataRowCount - 1
+            Dim item_id = CType(GridView1.GetRowCellValue(rowIndex, colItem), Integer)
+            Dim _Quantity = CType(GridView1.GetRowCellValue(rowIndex, colQuantity), Double)
             ' An item with no previous ledger entry gets no item entry, but its recipe components
             ' are still processed.
             Dim inventory1 = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(item_id)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
@@ -143,10 +143,10 @@ Partial Public Class New_Sale_Invoice
             Dim DB1 As New DataClasses1DataContext
             Dim RowMasterD1 = DB1.Production_Masters.Where(Function(i) i.P_ItemID = Val(item_id) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
             If RowMasterD1 IsNot Nothing Then
-                Dim RowD1 = From p In DB1.Production_Row_Details Where p.P_Master_ID = RowMasterD1.ID Select p
-                If RowD1 IsNot Nothing Then
-                    For Each _non In RowD1
-                        Dim inventory = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(_non.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                Dim componentRows = From p In DB1.Production_Row_Details Where p.P_Master_ID = RowMasterD1.ID Select p
+                If componentRows IsNot Nothing Then
+                    For Each component In componentRows
+                        Dim inventory = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(component.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
                         If inventory IsNot Nothing Then
                             Dim Available = inventory.Available
 
@@ -154,17 +154,17 @@ Partial Public Class New_Sale_Invoice
                             With p
                                 ' Component usage is the sold quantity times the recipe Unit. For
                                 ' example, 3 sold with Unit 0.5 gives 1.5.
-                                .Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)
-                                .Available = Convert.ToDouble(Available) - Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)
+                                .Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)
+                                .Available = Convert.ToDouble(Available) - Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)
                                 .Date = Now
-                                .Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(_non.Unit)).ToString & " Item Sold"
+                                .Note = "<color=gray>" & (Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)).ToString & " Item Sold"
                                 .Type = "Sale"
                                 If Invoice_ID.ToString = "" Then
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
 
                                 Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
                                 End If
-                                .Item = Val(_non.P_Row_ID)
+                                .Item = Val(component.P_Row_ID)
 
                             End With
                             NewsDB.tblinventoryledgers.InsertOnSubmit(p)

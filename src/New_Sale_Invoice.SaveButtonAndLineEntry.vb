@@ -253,9 +253,9 @@ Partial Public Class New_Sale_Invoice
                     billrate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + productvalue), 2)
 
                     SetRowValue(GridView1, col1rate, billrate)
-                    Dim joy = billrate.ToString
+                    Dim rateText = billrate.ToString
 
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & joy)
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
 
                 Else
 

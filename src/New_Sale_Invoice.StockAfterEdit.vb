@@ -28,74 +28,74 @@ Partial Public Class New_Sale_Invoice
     ''' runs last.
     ''' </summary>
     Public Sub Saveinventoryfor_edit_time()
-        Dim cd3 As New NewsDBMLDataContext
+        Dim db As New NewsDBMLDataContext
 
         For Each iDeleted As DeletedList In iDeletedDictionary
 
-            Dim x = iDeleted.ItemID
-            Dim y = iDeleted.ItemQuantity
+            Dim itemId = iDeleted.ItemID
+            Dim quantity = iDeleted.ItemQuantity
             ' The newest ledger row for an item (highest id) holds its current Available, and each
             ' new entry builds on it. An item with no ledger row gets no entry.
-            Dim dr = cd3.tblinventoryledgers.Where(Function(i) i.Item = Val(x)).OrderByDescending(Function(i) i.id).FirstOrDefault
+            Dim lastEntry = db.tblinventoryledgers.Where(Function(i) i.Item = Val(itemId)).OrderByDescending(Function(i) i.id).FirstOrDefault
 
-            If Not dr Is Nothing Then
-                Dim a = dr.Available
-                Dim Obj5 As New tblinventoryledger
-                With Obj5
+            If Not lastEntry Is Nothing Then
+                Dim lastAvailable = lastEntry.Available
+                Dim ledgerEntry As New tblinventoryledger
+                With ledgerEntry
 
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(x)
+                    .Item = Val(itemId)
                     ' A deleted line goes back to stock. For example, Available 10 with 3 deleted
                     ' gives Available 13 and Sold -3.
-                    .Available = Convert.ToDouble(a) + y
+                    .Available = Convert.ToDouble(lastAvailable) + quantity
                     .Type = "Sale Item Deleted"
-                    .Note = "<color=red>" & y.ToString & " Item Deleted"
+                    .Note = "<color=red>" & quantity.ToString & " Item Deleted"
 
 
                     .Counter_Name = GblCounterName
 
                     .User_ID = _UserName
-                    .Sold = -y
+                    .Sold = -quantity
 
 
                 End With
-                cd3.tblinventoryledgers.InsertOnSubmit(Obj5)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Each entry is submitted at once, so the next latest-row lookup for the same item
                 ' reads it.
-                cd3.SubmitChanges()
+                db.SubmitChanges()
             End If
             Dim ctx As New DataClasses1DataContext
 
 
-            Dim cmp = (From i As Production_Master In ctx.Production_Masters
-        Where i.P_ItemID = Val(x) And i.Company_ID = _CompanyCode
+            Dim production = (From i As Production_Master In ctx.Production_Masters
+        Where i.P_ItemID = Val(itemId) And i.Company_ID = _CompanyCode
         Order By i.ID Descending).FirstOrDefault
 
 
-            If Not cmp Is Nothing Then
+            If Not production Is Nothing Then
 
                 ' Component rows are matched on P_Row_ID against the deleted item's ID.
-                Dim rr = (From i As Production_Row_Detail In ctx.Production_Row_Details.AsEnumerable
-                            Where i.P_Row_ID = x).Select(Function(i) i)
+                Dim componentRows = (From i As Production_Row_Detail In ctx.Production_Row_Details.AsEnumerable
+                            Where i.P_Row_ID = itemId).Select(Function(i) i)
 
 
-                If Not rr Is Nothing Then
+                If Not componentRows Is Nothing Then
 
-                    For Each it As Production_Row_Detail In rr
+                    For Each component As Production_Row_Detail In componentRows
 
-                        Dim dr2 = cd3.tblinventoryledgers.Where(Function(i) i.Item = Val(it.P_Row_ID)).OrderByDescending(Function(i) i.id).FirstOrDefault
-                        If Not dr2 Is Nothing Then
-                            Dim Available = dr2.Available
-                            Dim Obj6 As New tblinventoryledger
+                        Dim componentLastEntry = db.tblinventoryledgers.Where(Function(i) i.Item = Val(component.P_Row_ID)).OrderByDescending(Function(i) i.id).FirstOrDefault
+                        If Not componentLastEntry Is Nothing Then
+                            Dim Available = componentLastEntry.Available
+                            Dim componentEntry As New tblinventoryledger
 
-                            With Obj6
+                            With componentEntry
                                 ' Component quantity is the deleted quantity times Unit. For
                                 ' example, 3 deleted with Unit 2 gives Sold -6 and Available +6.
-                                .Sold = -(Convert.ToDouble(y) * Convert.ToDouble(it.Unit))
-                                .Available = (Convert.ToDouble(Available) + (Convert.ToDouble(y) * Convert.ToDouble(it.Unit)))
+                                .Sold = -(Convert.ToDouble(quantity) * Convert.ToDouble(component.Unit))
+                                .Available = (Convert.ToDouble(Available) + (Convert.ToDouble(quantity) * Convert.ToDouble(component.Unit)))
                                 .Date = Now
-                                .Note = "<color=gray>" & (Convert.ToDouble(y) * Convert.ToDouble(it.Unit)).ToString & " Item Sold"
+                                .Note = "<color=gray>" & (Convert.ToDouble(quantity) * Convert.ToDouble(component.Unit)).ToString & " Item Sold"
                                 .Type = "Sale"
                                 If Invoice_ID.ToString = "" Then
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
@@ -105,12 +105,12 @@ Partial Public Class New_Sale_Invoice
                                     .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
                                 End If
 
-                                .Item = Val(it.P_Row_ID)
+                                .Item = Val(component.P_Row_ID)
 
 
                             End With
-                            cd3.tblinventoryledgers.InsertOnSubmit(Obj6)
-                            cd3.SubmitChanges()
+                            db.tblinventoryledgers.InsertOnSubmit(componentEntry)
+                            db.SubmitChanges()
 
 
                         End If
@@ -125,54 +125,54 @@ Partial Public Class New_Sale_Invoice
 
 
 
-        For gd As Integer = 0 To GridView1.DataRowCount - 1
+        For rowIndex As Integer = 0 To GridView1.DataRowCount - 1
 
-            Dim d As Integer = GridView1.GetRowCellValue(gd, colItem)
-            Dim z As Double = GridView1.GetRowCellValue(gd, colQuantity)
-            Dim dr = cd3.tblinventoryledgers.Where(Function(i) i.Item = Val(d)).OrderByDescending(Function(i) i.id).FirstOrDefault
+            Dim itemId As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
+            Dim quantity As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim lastEntry = db.tblinventoryledgers.Where(Function(i) i.Item = Val(itemId)).OrderByDescending(Function(i) i.id).FirstOrDefault
             ' A missing last quantity counts as -1, so newly added rows are posted. Rows whose
             ' quantity is unchanged, or whose item has no ledger history, are skipped.
-            If dr IsNot Nothing And GridView1.GetRowCellValue(gd, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(gd, colLastQuantity)) = True, -1, GridView1.GetRowCellValue(gd, colLastQuantity)) Then
-                Dim a = dr.Available
-                Dim Obj5 As New tblinventoryledger
-                With Obj5
+            If lastEntry IsNot Nothing And GridView1.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
+                Dim lastAvailable = lastEntry.Available
+                Dim ledgerEntry As New tblinventoryledger
+                With ledgerEntry
                     ' No last quantity means the line was added during this edit, so its full
                     ' quantity is sold.
-                    If IsDBNull(GridView1.GetRowCellValue(gd, colLastQuantity)) Then
+                    If IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(d)
+                        .Item = Val(itemId)
                         .Type = "Sale Item  Again"
-                        .Available = Convert.ToDouble(a) - Convert.ToDouble(GridView1.GetRowCellValue(gd, colQuantity))
+                        .Available = Convert.ToDouble(lastAvailable) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
 
                         .Type = "Sale Item "
-                        .Sold = Convert.ToDouble(GridView1.GetRowCellValue(gd, colQuantity))
+                        .Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
 
-                        .Note = "<color=gray>" & GridView1.GetRowCellValue(gd, colQuantity).ToString & " Item Sale From Edit Invoice"
+                        .Note = "<color=gray>" & GridView1.GetRowCellValue(rowIndex, colQuantity).ToString & " Item Sale From Edit Invoice"
                         .Counter_Name = GblCounterName
 
                         .User_ID = _UserName
                     Else
                         .Date = Now
                         .Doc_No = TextEdit1.Text
-                        .Item = Val(d)
+                        .Item = Val(itemId)
                         ' When the quantity went down, the difference returns to stock. For
                         ' example, last 5 and now 3 gives Available +2 and Sold -2.
-                        If GridView1.GetRowCellValue(gd, colQuantity) < GridView1.GetRowCellValue(gd, colLastQuantity) Then
+                        If GridView1.GetRowCellValue(rowIndex, colQuantity) < GridView1.GetRowCellValue(rowIndex, colLastQuantity) Then
                             .Type = "Sale Item Edit "
-                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(gd, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(gd, colQuantity)))).ToString & "Sale Item From Edit"
-                            .Available = Convert.ToDouble(a) + Convert.ToDouble(GridView1.GetRowCellValue(gd, colLastQuantity) - GridView1.GetRowCellValue(gd, colQuantity))
+                            .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)))).ToString & "Sale Item From Edit"
+                            .Available = Convert.ToDouble(lastAvailable) + Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
                             .Counter_Name = GblCounterName
 
                             .User_ID = _UserName
-                            .Sold = -Convert.ToDouble(GridView1.GetRowCellValue(gd, colLastQuantity) - GridView1.GetRowCellValue(gd, colQuantity))
+                            .Sold = -Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - GridView1.GetRowCellValue(rowIndex, colQuantity))
                         Else
                             .Type = "Sale Item  Edit"
                             ' Sold must be set first, because the note and Available below read
                             ' it. For example, last 3 and now 5 gives Sold 2 and Available -2.
-                            .Sold = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(gd, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(gd, colLastQuantity)))
-                            .Note = "<color=gray>" & Obj5.Sold.ToString & " Item Sale From Edit"
-                            .Available = Convert.ToDouble(a) - Convert.ToDouble(Obj5.Sold)
+                            .Sold = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity)))
+                            .Note = "<color=gray>" & ledgerEntry.Sold.ToString & " Item Sale From Edit"
+                            .Available = Convert.ToDouble(lastAvailable) - Convert.ToDouble(ledgerEntry.Sold)
                             .Counter_Name = GblCounterName
 
                             .User_ID = _UserName
@@ -183,10 +183,10 @@ Partial Public Class New_Sale_Invoice
 
 
                 End With
-                cd3.tblinventoryledgers.InsertOnSubmit(Obj5)
-                cd3.SubmitChanges()
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
+                db.SubmitChanges()
             End If
-        Next gd
+        Next rowIndex
         Edit_Production()
     End Sub
 End Class
