@@ -8,24 +8,24 @@ Partial Public Class New_Sale_Invoice1
     ''' </summary>
     Private Sub deletingbusinessbalance()
         Dim DB As New DataClasses1DataContext
-        Dim b = (From i In DB.Business_Balance_Ledgers Where i.Identy = (Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-        If (b IsNot Nothing) Then
+        Dim lastEntry = (From i In DB.Business_Balance_Ledgers Where i.Identy = (Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        If (lastEntry IsNot Nothing) Then
 
-            Dim nb As New Business_Balance_Ledger()
-            nb.Date = DateEdit1.DateTime
-            nb.Type = "Sale Invoice Deleted"
+            Dim ledgerEntry As New Business_Balance_Ledger()
+            ledgerEntry.Date = DateEdit1.DateTime
+            ledgerEntry.Type = "Sale Invoice Deleted"
             ' The credit is the sum of the grid's total column when this runs, so the invoice
             ' lines must still be in the grid.
-            nb.Note = GetTotal(colTotalAmt_).ToString() & " Credit added via deleted invoice"
-            nb.Credit = GetTotal(colTotalAmt_)
-            nb.Doc_No = TextEdit1.Text
-            nb.Company_Code = _CompanyCode
-            nb.Identy = Val(TextEdit2.EditValue)
+            ledgerEntry.Note = GetTotal(colTotalAmt_).ToString() & " Credit added via deleted invoice"
+            ledgerEntry.Credit = GetTotal(colTotalAmt_)
+            ledgerEntry.Doc_No = TextEdit1.Text
+            ledgerEntry.Company_Code = _CompanyCode
+            ledgerEntry.Identy = Val(TextEdit2.EditValue)
 
             ' The new closing balance builds on the row with the highest id for this Identy and
             ' company. If no earlier row exists, no credit row is written at all.
-            nb.Closing_Balance = Convert.ToDouble(b.Closing_Balance) + GetTotal(colTotalAmt_)
-            DB.Business_Balance_Ledgers.InsertOnSubmit(nb)
+            ledgerEntry.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + GetTotal(colTotalAmt_)
+            DB.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
             DB.SubmitChanges()
 
         End If
@@ -55,15 +55,15 @@ Partial Public Class New_Sale_Invoice1
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
                 Dim tv As Double = 0.0
-                Dim discount_on_tv As Double = 0.0
+                Dim unitRate As Double = 0.0
                 ' Takes the tax out of the gross amount using the combined rate. Example: 1180
                 ' with CGST 9 and SGST 9 gives 1180 / 1.18 = 1000.
                 tv = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                 ' The per-unit rate before discount is (discount per unit × quantity + taxable
                 ' value) / quantity. Example: (5 × 10 + 1000) / 10 = 105.
-                discount_on_tv = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + tv) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
+                unitRate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + tv) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(tv).ToString("F"))
-                SetRowValue(GridView1, col1rate, discount_on_tv.ToString())
+                SetRowValue(GridView1, col1rate, unitRate.ToString())
 
 
                 Dim totaldiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount"))), 2)

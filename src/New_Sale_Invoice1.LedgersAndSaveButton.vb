@@ -22,8 +22,8 @@ Partial Public Class New_Sale_Invoice1
             ' earlier row, nothing is posted.
             Dim lastPOHOpeningBalanceLedgerrecord As Business_Balance_Ledger = (From i In context.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
             If lastPOHOpeningBalanceLedgerrecord IsNot Nothing Then
-                Dim BL As New Business_Balance_Ledger
-                With BL
+                Dim ledgerEntry As New Business_Balance_Ledger
+                With ledgerEntry
                     .Date = DateEdit1.DateTime
                     .Type = "Sale Item "
                     .Note = GetTotal(colTotalAmt_).ToString + " Ruppes debit added"
@@ -70,7 +70,7 @@ Partial Public Class New_Sale_Invoice1
 
                 End With
 
-                context.Business_Balance_Ledgers.InsertOnSubmit(BL)
+                context.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 context.SubmitChanges()
 
             Else
@@ -241,11 +241,11 @@ Partial Public Class New_Sale_Invoice1
                 If lastInvoicerecord IsNot Nothing Then
                     '''''''''''''---------------- for unique Invoice No
 
-                    Dim R = lastInvoicerecord.Invoice_ID
+                    Dim lastInvoiceId = lastInvoicerecord.Invoice_ID
 
                     ' Takes the numeric part after the prefix, so a two-character prefix followed
                     ' by "00041" gives 41. CInt throws if that remainder is not a number.
-                    Invoice_ID = CInt(R.Substring(_NewSalePrefix.Length))
+                    Invoice_ID = CInt(lastInvoiceId.Substring(_NewSalePrefix.Length))
 
                     ' The company's last-used counter and the invoice ID both get Invoice_ID + 1,
                     ' which keeps them in step.

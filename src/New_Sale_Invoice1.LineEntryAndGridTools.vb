@@ -277,10 +277,10 @@ Partial Public Class New_Sale_Invoice1
         Next
         Dim db As New NewsDBMLDataContext
         For Each item As DeletedList In iDeletedDictionary
-            Dim brr = item.ItemID
+            Dim itemId = item.ItemID
             Dim qty As Double = item.ItemQuantity
             ' The newest ledger row by id holds the current available quantity.
-            Dim availableItem = (From i In db.tblinventoryledgers Where i.Item = Val(brr) Order By i.id Descending Select i).FirstOrDefault()
+            Dim availableItem = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault()
             ' Items with no ledger history are skipped, so no return is recorded for them.
             If availableItem IsNot Nothing Then
                 Dim AvailableQty = availableItem.Available
@@ -288,7 +288,7 @@ Partial Public Class New_Sale_Invoice1
                 With itemFromLedger
                     .Date = Now
                     .Doc_No = TextEdit1.Text
-                    .Item = Val(brr)
+                    .Item = Val(itemId)
                     ' Example: last available 10, returned 3, posted 13.
                     .Available = Convert.ToDouble(AvailableQty) + qty
                     .Type = "Sale Item Return"

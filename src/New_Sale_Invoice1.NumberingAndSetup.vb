@@ -5,20 +5,20 @@ Partial Public Class New_Sale_Invoice1
     ''' Returns the next invoice code and advances the counter held on the current company row.
     ''' </summary>
     Public Function GETCODE()
-        Dim ST As New System.Text.StringBuilder
+        Dim zeroPattern As New System.Text.StringBuilder
         For i As Integer = 1 To _InvoiceLength
-            ST.Append("0")
+            zeroPattern.Append("0")
         Next
 
         ' Val yields 0 for a blank or non-numeric counter, so the first invoice gets number 1.
-        Dim XI As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
+        Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
         ' The stored counter moves forward on every call, so each call uses up one number even if
         ' the invoice is never saved.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", XI + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
         ' The zeros form a custom numeric format. With length 5 and a last number of 41, this
         ' returns the prefix plus "00042". A number longer than the pad is printed in full, not
         ' cut.
-        Return _NewSalePrefix & String.Format("{0:" & ST.ToString & "}", XI + 1)
+        Return _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", lastNumber + 1)
     End Function
 
     Dim characters As New System.Text.StringBuilder

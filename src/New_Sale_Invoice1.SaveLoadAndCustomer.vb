@@ -65,42 +65,42 @@ Partial Public Class New_Sale_Invoice1
         End Try
         ' Read after the header update; every item row below is tied to this value as its invoice
         ' code.
-        Dim Vid = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
+        Dim invoiceId = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id")
 
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, Vid)
+            GridView1.SetRowCellValue(i, colInvoiceCode, invoiceId)
         Next
         Try
             Validate() ' It's for adding row with current value
             ' Each item is submitted on its own. If a row fails, the rows before it stay stored,
             ' the rest are skipped, and the form stays open.
-            Dim dal As New DataClasses1DataContext()
+            Dim db As New DataClasses1DataContext()
             For i As Integer = 0 To GridView1.DataRowCount - 1
-                Dim drf As New Sale_Invoice_Item_List
-                drf.Item = CStr(GridView1.GetRowCellValue(i, colItem))
-                drf.Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
-                drf.Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
-                drf.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
-                drf.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
-                drf._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
-                drf._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
-                drf.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
-                drf.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(i, colTaxableValues))
-                drf.CGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGST))
-                drf.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGSTAmt_))
-                drf.SGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGST))
-                drf.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGSTAmt_))
-                drf.IGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGST))
-                drf.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGSTAmt_))
-                drf.CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
-                drf.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
-                drf.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
-                drf.Invoice_Code = Convert.ToInt32(Vid)
-                drf.Company_Code = _CompanyCode
-                drf.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
-                If Not IsDBNull(GridView1.GetRowCellValue(i, ColSalesman_ID)) Then drf.Salesman_ID = Convert.ToInt32(GridView1.GetRowCellValue(i, ColSalesman_ID))
-                dal.Sale_Invoice_Item_Lists.InsertOnSubmit(drf)
-                dal.SubmitChanges()
+                Dim itemRow As New Sale_Invoice_Item_List
+                itemRow.Item = CStr(GridView1.GetRowCellValue(i, colItem))
+                itemRow.Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
+                itemRow.Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
+                itemRow.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
+                itemRow.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
+                itemRow._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
+                itemRow._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
+                itemRow.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
+                itemRow.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(i, colTaxableValues))
+                itemRow.CGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGST))
+                itemRow.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGSTAmt_))
+                itemRow.SGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGST))
+                itemRow.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGSTAmt_))
+                itemRow.IGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGST))
+                itemRow.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGSTAmt_))
+                itemRow.CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
+                itemRow.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
+                itemRow.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
+                itemRow.Invoice_Code = Convert.ToInt32(invoiceId)
+                itemRow.Company_Code = _CompanyCode
+                itemRow.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
+                If Not IsDBNull(GridView1.GetRowCellValue(i, ColSalesman_ID)) Then itemRow.Salesman_ID = Convert.ToInt32(GridView1.GetRowCellValue(i, ColSalesman_ID))
+                db.Sale_Invoice_Item_Lists.InsertOnSubmit(itemRow)
+                db.SubmitChanges()
 
             Next
             ' Reached only after every item row has been submitted.
@@ -138,27 +138,27 @@ Partial Public Class New_Sale_Invoice1
         ' Only in this mode is EditRecordID treated as a quotation id to copy into the new
         ' invoice.
         If globamode = Mode.ChangeAttenstion Then
-            Dim dx As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' With no match, the form stays blank and no quotation lines are loaded.
-            Dim brn = (From i In dx.Quotations Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-            If brn IsNot Nothing Then
+            Dim sourceQuotation = (From i In db.Quotations Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+            If sourceQuotation IsNot Nothing Then
                 ' The new invoice takes today's date, not the quotation's dates.
                 DateEdit1.DateTime = Now
                 DateEdit2.DateTime = Now
                 ' The quotation stores the business id as text. Val turns non-numeric text into 0,
                 ' and the match is limited to the current company.
-                Dim bsnm = (From i In dx.linqBusinesses Where CDbl(i.id) = Val(brn.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If bsnm IsNot Nothing Then
-                    TextEdit2.Text = bsnm.Business_Name
+                Dim business = (From i In db.linqBusinesses Where CDbl(i.id) = Val(sourceQuotation.Business_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If business IsNot Nothing Then
+                    TextEdit2.Text = business.Business_Name
 
                 End If
 
-                ReferenceTextEdit.Text = brn.Reference
-                AdvanceTextEdit.EditValue = brn.Advance
-                TextEdit6.Text = brn.Eco__Merchant_Id
-                TextEdit5.Text = brn.Eco__Ope__GSTTin
-                TextEdit4.Text = brn.Shipping_Address
-                TextEdit3.Text = brn.Billing_Address
+                ReferenceTextEdit.Text = sourceQuotation.Reference
+                AdvanceTextEdit.EditValue = sourceQuotation.Advance
+                TextEdit6.Text = sourceQuotation.Eco__Merchant_Id
+                TextEdit5.Text = sourceQuotation.Eco__Ope__GSTTin
+                TextEdit4.Text = sourceQuotation.Shipping_Address
+                TextEdit3.Text = sourceQuotation.Billing_Address
 
                 ' Loads the quotation's line items for this company into the grid's data set.
                 Me.Quotation_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Quotation_List, _CompanyCode, EditRecordID)
