@@ -310,19 +310,19 @@ Public Class DayEndProcessReport
         Try
             refresh()
             Dim PredefFormat As New GridFormatRule()
-            Dim Des As New FormatConditionRuleExpression()
+            Dim negativeRule As New FormatConditionRuleExpression()
             PredefFormat.Column = colDiff_Amount
-            Des.PredefinedName = "Red Bold Text"
-            Des.Expression = "[Diff_Amount] < 0"
-            PredefFormat.Rule = Des
+            negativeRule.PredefinedName = "Red Bold Text"
+            negativeRule.Expression = "[Diff_Amount] < 0"
+            PredefFormat.Rule = negativeRule
             GridView1.FormatRules.Add(PredefFormat)
 
             Dim PredefFormat2 As New GridFormatRule()
-            Dim Des2 As New FormatConditionRuleExpression()
+            Dim positiveRule As New FormatConditionRuleExpression()
             PredefFormat2.Column = colDiff_Amount
-            Des2.PredefinedName = "Green Bold Text"
-            Des2.Expression = "[Diff_Amount] > 0 "
-            PredefFormat2.Rule = Des2
+            positiveRule.PredefinedName = "Green Bold Text"
+            positiveRule.Expression = "[Diff_Amount] > 0 "
+            PredefFormat2.Rule = positiveRule
             GridView1.FormatRules.Add(PredefFormat2)
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & " DAY END PROCESS REPORT SEARCH" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
