@@ -21,10 +21,10 @@ Public Class FrmDayEndProcess
             ' folder.
             Dim StartupPath As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 
-            Dim pth1 As String = StartupPath & "\BillingCounter.txt"
+            Dim counterFile As String = StartupPath & "\BillingCounter.txt"
             Dim CounterName As String = ""
             If File.Exists(StartupPath & "\BillingCounter.txt") Then
-                Using reader As TextReader = New StreamReader(pth1)
+                Using reader As TextReader = New StreamReader(counterFile)
                     CounterName = reader.ReadLine()
                 End Using
             End If
