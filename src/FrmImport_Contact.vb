@@ -150,18 +150,18 @@ Public Class FrmImport_Contact
                     ' Groups are matched by name within _CompanyCode. A missing group is inserted
                     ' and submitted first so its id exists, and later rows with the same name then
                     ' find it.
-                    Dim obj = (From i In (New DataClasses1DataContext).Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
-                    If obj Is Nothing Then
+                    Dim existingGroup = (From i In (New DataClasses1DataContext).Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
+                    If existingGroup Is Nothing Then
                         Dim objgroup As New Tbl_BusinessGroup
                         objgroup.GroupName = Convert.ToString(dr("Group")).ToString
                         objgroup.CompanyCode = _CompanyCode
                         objdatabaseContact.Tbl_BusinessGroups.InsertOnSubmit(objgroup)
                         objdatabaseContact.SubmitChanges()
-                        Dim obj1 = (From i In objdatabaseContact.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
+                        Dim newGroup = (From i In objdatabaseContact.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
                         ' The contact's Group holds the group id as text, not the group name.
-                        .Group = obj1.id.ToString
+                        .Group = newGroup.id.ToString
                     Else
-                        .Group = obj.id.ToString
+                        .Group = existingGroup.id.ToString
                     End If
                     objdatabaseContact.linqBusinesses.InsertOnSubmit(objConatct)
                     objdatabaseContact.SubmitChanges()
