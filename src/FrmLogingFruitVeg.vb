@@ -28,18 +28,18 @@ Public Class FrmLogingFruitVeg
     Private Sub BtnLogin_Click(sender As Object, e As EventArgs) Handles BtnLogin.Click
         Try
 
-            Dim lapi As New AplUpdate
-            Dim outputka As String = ""
+            Dim api As New AplUpdate
+            Dim response As String = ""
 
-            outputka = lapi.GetApi(txturl.Text & "/counterlogin?email=" & Uri.EscapeDataString(txtUserName.Text) & "&password=" & Uri.EscapeDataString(txtPassword.Text))
-            Dim vv As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(outputka)
-            For Each dd As LoginCounter In vv
-                If CBool(dd.Login) Then
+            response = api.GetApi(txturl.Text & "/counterlogin?email=" & Uri.EscapeDataString(txtUserName.Text) & "&password=" & Uri.EscapeDataString(txtPassword.Text))
+            Dim counters As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(response)
+            For Each counter As LoginCounter In counters
+                If CBool(counter.Login) Then
                     setreg(_ProductName, "regFruitUsername", txtUserName.Text)
                     setreg(_ProductName, "regFruitPasswd", txtPassword.Text)
-                    setreg(_ProductName, "regFruitCounterid", dd.counter_id)
-                    setreg(_ProductName, "regFruitCompanyID", dd.company_id)
-                    setreg(_ProductName, "regFruitCompanyName", dd.companyname)
+                    setreg(_ProductName, "regFruitCounterid", counter.counter_id)
+                    setreg(_ProductName, "regFruitCompanyID", counter.company_id)
+                    setreg(_ProductName, "regFruitCompanyName", counter.companyname)
                     setreg(_ProductName, "regFruitUploadInvoice", CkhUploadInvoice.Checked)
                     setreg(_ProductName, "regFruitUploadInventory", ChkInventory.Checked)
                     setreg(_ProductName, "regFruitUrl", txturl.Text)

@@ -14,13 +14,13 @@ Public Class FrmLogingZomato
 
     Private Sub BtnLogin_Click(sender As Object, e As EventArgs) Handles BtnLogin.Click
         Try
-            Dim outputka As String = New AplUpdate().GetApi(txturl.Text & "/counterlogin?email=" & Uri.EscapeDataString(txtUserName.Text) & "&password=" & Uri.EscapeDataString(txtPassword.Text))
-            Dim vv As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(outputka)
-            If vv IsNot Nothing AndAlso vv.Length > 0 AndAlso CBool(vv(0).Login) Then
+            Dim response As String = New AplUpdate().GetApi(txturl.Text & "/counterlogin?email=" & Uri.EscapeDataString(txtUserName.Text) & "&password=" & Uri.EscapeDataString(txtPassword.Text))
+            Dim counters As LoginCounter() = JsonConvert.DeserializeObject(Of LoginCounter())(response)
+            If counters IsNot Nothing AndAlso counters.Length > 0 AndAlso CBool(counters(0).Login) Then
                 setreg(_ProductName, "regZomatoUsername", txtUserName.Text)
                 setreg(_ProductName, "regZomatoPasswd", txtPassword.Text)
                 setreg(_ProductName, "regZomatoUrl", txturl.Text)
-                setreg(_ProductName, "regZomatoCompanyID", vv(0).company_id)
+                setreg(_ProductName, "regZomatoCompanyID", counters(0).company_id)
                 XtraMessageBox.Show("SuccessFully login", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 XtraMessageBox.Show("Fail login", "Login", MessageBoxButtons.OK, MessageBoxIcon.Warning)
