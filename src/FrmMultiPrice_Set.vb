@@ -122,27 +122,27 @@ Public Class FrmMultiPrice_Set
 
             ' One grid row per item of the current company, whether or not it already has a price
             ' in this category.
-            Dim expenses999__ = (From i In (New DataClasses1DataContext).linqItems.AsEnumerable Where i.Company_Code = _CompanyCode Select i)
-            For Each expnce In expenses999__
-                Dim qqq As DataClasses1DataContext = New DataClasses1DataContext
+            Dim items = (From i In (New DataClasses1DataContext).linqItems.AsEnumerable Where i.Company_Code = _CompanyCode Select i)
+            For Each item In items
+                Dim db As DataClasses1DataContext = New DataClasses1DataContext
                 ' If no Master_Category has this id, Category is Nothing. Reading Category.id then
                 ' throws, and the catch logs and shows it, leaving the grid partly filled.
-                Dim Category As Master_Category = (From i In qqq.Master_Categories Where i.id = Val(G_CID) Order By i.id Descending Select i).FirstOrDefault
+                Dim Category As Master_Category = (From i In db.Master_Categories Where i.id = Val(G_CID) Order By i.id Descending Select i).FirstOrDefault
                 ' If an item has several prices for this category, only the highest ID is shown
                 ' and later updated.
-                Dim itemm8 As Multi_PriceMaster = (From i In qqq.Multi_PriceMasters Where i.Item = Val(expnce.id) And i.Company_Code = _CompanyCode And i.Category_ID = Val(G_CID) Order By i.ID Descending Select i).FirstOrDefault
-                If itemm8 IsNot Nothing Then
+                Dim categoryPrice As Multi_PriceMaster = (From i In db.Multi_PriceMasters Where i.Item = Val(item.id) And i.Company_Code = _CompanyCode And i.Category_ID = Val(G_CID) Order By i.ID Descending Select i).FirstOrDefault
+                If categoryPrice IsNot Nothing Then
                     Dim per As Double = 0
                     ' A nonzero selling price converts to True. This skips the division when the
                     ' selling price is 0, and Per stays 0.
-                    If Convert.ToDouble(expnce.Selling_Price) Then
-                        per = ((itemm8.Price / expnce.Selling_Price) * 100)
+                    If Convert.ToDouble(item.Selling_Price) Then
+                        per = ((categoryPrice.Price / item.Selling_Price) * 100)
                     End If
-                    dtDetail.Rows.Add(New Object() {itemm8.ID, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(itemm8.Price), _CompanyCode, Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price - itemm8.Price), Convert.ToDouble(per)})
+                    dtDetail.Rows.Add(New Object() {categoryPrice.ID, Convert.ToInt32(item.id), Convert.ToString(item.Description), Convert.ToString(item.Type), Convert.ToString(item.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(categoryPrice.Price), _CompanyCode, Convert.ToDouble(item.Selling_Price), Convert.ToBoolean(item.Sell_Include_Tax), Convert.ToDouble(item.Selling_Price - categoryPrice.Price), Convert.ToDouble(per)})
                 Else
                     ' Unpriced items get ID 0, Price 0 and Different equal to the full selling
                     ' price. ID 0 is what Save uses to pick inserts.
-                    dtDetail.Rows.Add(New Object() {0, Convert.ToInt32(expnce.id), Convert.ToString(expnce.Description), Convert.ToString(expnce.Type), Convert.ToString(expnce.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(0.00), _CompanyCode, Convert.ToDouble(expnce.Selling_Price), Convert.ToBoolean(expnce.Sell_Include_Tax), Convert.ToDouble(expnce.Selling_Price), Convert.ToDouble(0.00)})
+                    dtDetail.Rows.Add(New Object() {0, Convert.ToInt32(item.id), Convert.ToString(item.Description), Convert.ToString(item.Type), Convert.ToString(item.HSN_SAC), Convert.ToInt32(Category.id), Convert.ToString(Category.dli), Convert.ToDouble(0.00), _CompanyCode, Convert.ToDouble(item.Selling_Price), Convert.ToBoolean(item.Sell_Include_Tax), Convert.ToDouble(item.Selling_Price), Convert.ToDouble(0.00)})
                 End If
                 GridControl1.DataSource = dtDetail
             Next
@@ -181,11 +181,11 @@ Public Class FrmMultiPrice_Set
             ' price are updated by ID even when Price is now 0.
             dtUpdate.DefaultView.RowFilter = "ID <> 0"
             dtUpdate = dtUpdate.DefaultView.ToTable
-            Dim qqq As DataClasses1DataContext = New DataClasses1DataContext
-            For Each rr As DataRow In dtUpdate.Rows
+            Dim db As DataClasses1DataContext = New DataClasses1DataContext
+            For Each row As DataRow In dtUpdate.Rows
                 Dim value As Integer
                 ' The flag is sent to SQL as 1 or 0.
-                If CBool(rr.Item("Sell Include Tax").ToString) Then
+                If CBool(row.Item("Sell Include Tax").ToString) Then
                     value = 1
                 Else
                     value = 0
@@ -193,12 +193,12 @@ Public Class FrmMultiPrice_Set
                 Using conn As New SqlConnection(con)
                 conn.Open()
                 Using query As SqlCommand = New SqlCommand("UPDATE [dbo].[Multi_PriceMaster] SET [Selling Price] = @SellingPrice,[Sell Include Tax] =@SellIncludeTax,[Price] =@Price, [Different] = @Different,[Per] =@Per WHERE [ID] = @ID", conn)
-                query.Parameters.AddWithValue("@SellingPrice", rr.Item("Selling Price"))
+                query.Parameters.AddWithValue("@SellingPrice", row.Item("Selling Price"))
                 query.Parameters.AddWithValue("@SellIncludeTax", value)
-                query.Parameters.AddWithValue("@Price", rr.Item("Price"))
-                query.Parameters.AddWithValue("@Different", rr.Item("Different"))
-                query.Parameters.AddWithValue("@Per", rr.Item("Per"))
-                query.Parameters.AddWithValue("@ID", Convert.ToInt32(rr.Item("ID").ToString))
+                query.Parameters.AddWithValue("@Price", row.Item("Price"))
+                query.Parameters.AddWithValue("@Different", row.Item("Different"))
+                query.Parameters.AddWithValue("@Per", row.Item("Per"))
+                query.Parameters.AddWithValue("@ID", Convert.ToInt32(row.Item("ID").ToString))
                 query.ExecuteNonQuery()
                 conn.Close()
                 End Using
@@ -210,25 +210,25 @@ Public Class FrmMultiPrice_Set
             ' Price 0 are skipped.
             dtInsert.DefaultView.RowFilter = "ID = 0 and Price <>0"
             dtInsert = dtInsert.DefaultView.ToTable
-            For Each rr As DataRow In dtInsert.Rows
+            For Each row As DataRow In dtInsert.Rows
                 Dim obj As Multi_PriceMaster = New Multi_PriceMaster
-                obj.Item = CInt(rr.Item("Item_ID").ToString)
-                obj.Description = CStr(rr.Item("Description").ToString)
-                obj.Type = CStr(rr.Item("Type").ToString)
-                obj.HSN_SAC = CStr(rr.Item("HSN/SAC").ToString)
-                obj.Category_ID = CInt(rr.Item("Category_ID").ToString)
-                obj.Category_Name = CStr(rr.Item("Category_Name").ToString)
-                obj.Company_Code = CInt(rr.Item("Compny_ID").ToString)
-                obj.SellIncludeTax = CBool(rr.Item("Sell Include Tax").ToString)
-                obj.SellingPrice = CDbl(rr.Item("Selling Price").ToString)
-                obj.Price = CDbl(rr.Item("Price").ToString)
-                obj.Different = CDbl(rr.Item("Different").ToString)
-                obj.Per = CDbl(rr.Item("Per").ToString)
-                qqq.Multi_PriceMasters.InsertOnSubmit(obj)
+                obj.Item = CInt(row.Item("Item_ID").ToString)
+                obj.Description = CStr(row.Item("Description").ToString)
+                obj.Type = CStr(row.Item("Type").ToString)
+                obj.HSN_SAC = CStr(row.Item("HSN/SAC").ToString)
+                obj.Category_ID = CInt(row.Item("Category_ID").ToString)
+                obj.Category_Name = CStr(row.Item("Category_Name").ToString)
+                obj.Company_Code = CInt(row.Item("Compny_ID").ToString)
+                obj.SellIncludeTax = CBool(row.Item("Sell Include Tax").ToString)
+                obj.SellingPrice = CDbl(row.Item("Selling Price").ToString)
+                obj.Price = CDbl(row.Item("Price").ToString)
+                obj.Different = CDbl(row.Item("Different").ToString)
+                obj.Per = CDbl(row.Item("Per").ToString)
+                db.Multi_PriceMasters.InsertOnSubmit(obj)
                 ' Each insert is committed on its own. If a later row fails, earlier rows stay
                 ' saved, the error is logged and shown, and the form stays open.
-                qqq.SubmitChanges()
-                For Each d As DataRow In Me.dtDetail.Select("ID = 0 AND Item_ID = " & rr.Item("Item_ID").ToString)
+                db.SubmitChanges()
+                For Each d As DataRow In Me.dtDetail.Select("ID = 0 AND Item_ID = " & row.Item("Item_ID").ToString)
                     d.Item("ID") = obj.ID
                 Next
             Next
