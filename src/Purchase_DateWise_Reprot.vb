@@ -232,18 +232,18 @@ Public Class Purchase_DateWise_Reprot
                                                             Dim btnEmailSetting As New BarButtonItem()
                                                             btnEmailSetting.AllowStubGlyph = DefaultBoolean.True
                                                             btnEmailSetting.Caption = "Mail Setting"
-                                                            Dim btnEmailSettings As New BarButtonItem
-                                                            btnEmailSettings.AllowStubGlyph = DefaultBoolean.True
-                                                            btnEmailSettings.Caption = "SMS Setting"
-                                                            Dim aa = btnEmailSettings
-                                                            AddHandler aa.ItemClick, Sub(ss, arg)
+                                                            Dim btnSmsSetting As New BarButtonItem
+                                                            btnSmsSetting.AllowStubGlyph = DefaultBoolean.True
+                                                            btnSmsSetting.Caption = "SMS Setting"
+                                                            Dim smsItem = btnSmsSetting
+                                                            AddHandler smsItem.ItemClick, Sub(ss, arg)
                                                                                          RibbonClass.SMSMMANAGER()
                                                                                      End Sub
                                                             AddHandler btnEmailSetting.ItemClick, Sub(ss, arg)
                                                                                                       Child(Email_Manager, False)
                                                                                                   End Sub
                                                             popupMenu1.AddItem(btnEmailSetting)
-                                                            popupMenu1.AddItem(btnEmailSettings)
+                                                            popupMenu1.AddItem(btnSmsSetting)
                                                             popupMenu1.ShowPopup(Control.MousePosition)
                                                         End Sub
 
