@@ -126,41 +126,41 @@ Public Class Receipt
                                                ' The suggested file name is the short date text
                                                ' followed by the mode name, e.g. the date then
                                                ' "CSV". The date text follows the current culture.
-                                               Dim OGT = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
-                                               Report.ExportToCsv(OGT)
+                                               Dim savedPath = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
+                                               Report.ExportToCsv(savedPath)
                                                GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
 
                                                ' Process.Start with a folder as the file name opens
                                                ' that folder in the shell, and the file name is
                                                ' passed to it as the argument.
-                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(OGT), Path.GetFileName(OGT))
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(savedPath), Path.GetFileName(savedPath))
 
                                            Case JalteNix.Reporting.IMAGE
-                                               Dim OGT = SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
-                                               Report.ExportToImage(OGT)
+                                               Dim savedPath = SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
+                                               Report.ExportToImage(savedPath)
                                                GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
 
-                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(OGT), Path.GetFileName(OGT))
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(savedPath), Path.GetFileName(savedPath))
 
 
                                            Case JalteNix.Reporting.PDF
-                                               Dim OGT = SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
-                                               Report.ExportToPdf(OGT)
+                                               Dim savedPath = SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
+                                               Report.ExportToPdf(savedPath)
                                                GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
 
-                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(OGT), Path.GetFileName(OGT))
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then Process.Start(Path.GetDirectoryName(savedPath), Path.GetFileName(savedPath))
 
                                            Case JalteNix.Reporting.WEBPAGE
-                                               Dim OGT = SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
-                                               Report.ExportToHtml(OGT)
+                                               Dim savedPath = SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
+                                               Report.ExportToHtml(savedPath)
                                                GlobalModule.alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
 
                                                If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
-                                                   Process.Start(Path.GetDirectoryName(OGT), Path.GetFileName(OGT))
+                                                   Process.Start(Path.GetDirectoryName(savedPath), Path.GetFileName(savedPath))
                                                End If
                                        End Select
 
@@ -194,11 +194,11 @@ Public Class Receipt
         ZASort.LargeImage = SharedImageCollection1.ImageSource.Images("SortDown.png")
 
         For Each item As GridColumn In GridView1.Columns
-            Dim Barrr As NavBarItem = NavBarControl1.Items.Add
+            Dim navItem As NavBarItem = NavBarControl1.Items.Add
 
-            Barrr.Caption = item.FieldName
+            navItem.Caption = item.FieldName
             ' Date columns are marked with a small clock image so they stand out in the lists.
-            If item.ColumnType.ToString = "System.DateTime" Then Barrr.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
+            If item.ColumnType.ToString = "System.DateTime" Then navItem.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
             ' The field name is lowercased before matching, so the "id" and "company code" columns
             ' are left out of all three groups.
             Select Case item.FieldName.ToLower
@@ -207,9 +207,9 @@ Public Class Receipt
                 Case Else
 
 
-                    AZSort.ItemLinks.Add(Barrr)
-                    ZASort.ItemLinks.Add(Barrr)
-                    Group.ItemLinks.Add(Barrr)
+                    AZSort.ItemLinks.Add(navItem)
+                    ZASort.ItemLinks.Add(navItem)
+                    Group.ItemLinks.Add(navItem)
             End Select
         Next
 
@@ -281,7 +281,7 @@ Public Class Receipt
 
                      ' The Report drop-down lists only Quick Print. The PDF item built next is not
                      ' added to this menu.
-                     Dim ss1 As New PopupMenu(Startup.RibbonControl1.Manager)
+                     Dim reportMenu As New PopupMenu(Startup.RibbonControl1.Manager)
 
                      Dim BarReportQPrint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Glyph = New Bitmap("Images\PrintListRange (2).png")}
 
@@ -293,8 +293,8 @@ Public Class Receipt
 
                      Dim BarReportPDF As New DevExpress.XtraBars.BarButtonItem With {.Caption = "PDF", .Id = Startup.RibbonControl1.Manager.GetNewItemId, .AllowStubGlyph = DefaultBoolean.True}
                      BarReportExport.AddItems({BarReportPDF})
-                     ss1.ItemLinks.AddRange({BarReportQPrint})
-                     BarReportORPrintORExport.DropDownControl = ss1
+                     reportMenu.ItemLinks.AddRange({BarReportQPrint})
+                     BarReportORPrintORExport.DropDownControl = reportMenu
                      Dim BarReportORPrintORExportRECEIPT As New DevExpress.XtraBars.BarButtonItem With {.Caption = "Receipt", .Id = Startup.RibbonControl1.Manager.GetNewItemId, .LargeGlyph = SharedImageCollection1.ImageSource.Images("FileInternetFax.png"), .ButtonStyle = BarButtonStyle.DropDown, .ActAsDropDown = False, .RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large}
 
                      AddHandler BarReportORPrintORExportRECEIPT.ItemClick, Sub()
@@ -302,7 +302,7 @@ Public Class Receipt
                                                                            End Sub
 
 
-                     Dim ss As New PopupMenu(Startup.RibbonControl1.Manager)
+                     Dim receiptMenu As New PopupMenu(Startup.RibbonControl1.Manager)
 
                      Dim BarReportQPrint1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Glyph = New Bitmap("Images\PrintListRange (2).png")}
 
@@ -317,8 +317,8 @@ Public Class Receipt
                                                              Me.ExportReceiptPdf()
                                                          End Sub
                      BarReportExport1.AddItems({BarReportPDF1})
-                     ss.ItemLinks.AddRange({BarReportQPrint1, BarReportExport1})
-                     BarReportORPrintORExportRECEIPT.DropDownControl = ss
+                     receiptMenu.ItemLinks.AddRange({BarReportQPrint1, BarReportExport1})
+                     BarReportORPrintORExportRECEIPT.DropDownControl = receiptMenu
 
                      Dim ActionGroup1 As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                      ActionGroup1.ItemLinks.AddRange({BarEdit, BarReportORPrintORExport, BarReportORPrintORExportRECEIPT})
@@ -391,7 +391,7 @@ Public Class Receipt
                                                           Me.SendReceiptSms()
                                                       End Sub
 
-                     Dim SS2 As New DevExpress.XtraBars.BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images\CheckNames.png")}
+                     Dim BarMail As New DevExpress.XtraBars.BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images\CheckNames.png")}
                      Dim BarMailReceiptOnly As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Only Receipt</size><br><color=gray>Send only report/receipt to business") With {.AllowHtmlText = DefaultBoolean.True, .Glyph = New Bitmap("Images\MailMergeStartEnvelopes.png")}
                      AddHandler BarMailReceiptOnly.ItemClick, Sub()
                                                                   Me.MailReceiptOnly()
@@ -410,7 +410,7 @@ Public Class Receipt
                      ' A new popup is built on every caption-button click and shown at the mouse
                      ' position.
                      AddHandler NotifyGroup.CaptionButtonClick, Sub()
-                                                                    Dim mm As New PopupMenu(Startup.RibbonControl1.Manager)
+                                                                    Dim settingsMenu As New PopupMenu(Startup.RibbonControl1.Manager)
 
                                                                     Dim MailManager As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "Mail Setting"}
                                                                     Dim SMSManager As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "SMS Setting"}
@@ -422,13 +422,13 @@ Public Class Receipt
                                                                     AddHandler MailManager.ItemClick, Sub()
                                                                                                           GlobalModule.Child(Email_Manager)
                                                                                                       End Sub
-                                                                    mm.AddItem(MailManager)
-                                                                    mm.AddItem(SMSManager)
-                                                                    mm.ShowPopup(System.Windows.Forms.Control.MousePosition)
+                                                                    settingsMenu.AddItem(MailManager)
+                                                                    settingsMenu.AddItem(SMSManager)
+                                                                    settingsMenu.ShowPopup(System.Windows.Forms.Control.MousePosition)
                                                                 End Sub
 
-                     SS2.AddItems({BarMailReceiptOnly, BarMailReceiptwithMEssage})
-                     NotifyGroup.ItemLinks.AddRange({BarMessage, SS2})
+                     BarMail.AddItems({BarMailReceiptOnly, BarMailReceiptwithMEssage})
+                     NotifyGroup.ItemLinks.AddRange({BarMessage, BarMail})
                      ' Group order here is the left-to-right order on the ribbon page.
                      myPage.Groups.AddRange({NewGroup, DeleteGroup, ActionGroup1, RefreshGroup, ViewGroup, AdditionalToolsGroup, NotifyGroup})
                      Me.Invoke(Sub()
