@@ -56,8 +56,8 @@ Public Class Send_Email
         ' Double values go through CInt, which rounds half to even. For example, 2.5 becomes 2 and
         ' 3.5 becomes 4.
         If TypeName(dictionery(nameandtagfordictionery)).ToString = "Double" Then
-            Dim dd As Integer = dictionery(nameandtagfordictionery)
-            replace("[" + nameandtagfordictionery + "]", dd)
+            Dim roundedValue As Integer = dictionery(nameandtagfordictionery)
+            replace("[" + nameandtagfordictionery + "]", roundedValue)
             Exit Sub
         End If
         ' A value that cannot be converted to String leaves its tag unchanged, and loading carries
