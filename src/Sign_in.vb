@@ -4,17 +4,17 @@ Imports DevExpress.XtraBars.Docking2010.Customization
 Public Class Sign_in
 
     Private Sub Sign_in_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim jk As Object = getreg(_ProductName, "usname")
-        If ((jk <> Nothing) Or (jk <> "")) Then
-            TextEdit1.Text = DecryptString(jk, "YOUR_ENCRYPTION_KEY")
+        Dim savedUserName As Object = getreg(_ProductName, "usname")
+        If ((savedUserName <> Nothing) Or (savedUserName <> "")) Then
+            TextEdit1.Text = DecryptString(savedUserName, "YOUR_ENCRYPTION_KEY")
             If Not TextEdit1.Text = "" Then
                 CheckEdit1.Checked = True
             End If
         End If
 
-        Dim jk2 As Object = getreg(_ProductName, "upass")
-        If ((jk2 <> Nothing) Or (jk2 <> "")) Then
-            TextEdit2.Text = DecryptString(jk2, "YOUR_ENCRYPTION_KEY")
+        Dim savedPassword As Object = getreg(_ProductName, "upass")
+        If ((savedPassword <> Nothing) Or (savedPassword <> "")) Then
+            TextEdit2.Text = DecryptString(savedPassword, "YOUR_ENCRYPTION_KEY")
         End If
 
         Dim currentBackColor As Color = Me.BackColor
