@@ -17,11 +17,11 @@ Partial Public Class Startup
         Dim alertCount As Integer = 0
         '=====================================================
         Using db = New NewsDBMLDataContext
-            Dim lp1 = From i In db.tblInventories
+            Dim lowStock = From i In db.tblInventories
             Join O In db.Itemslinqtables On i.Item Equals O.id
             Where i.CreditDebit <= i.Warn_Quantity And i.Company_Code = _CompanyCode
             Select tblInventories = i, Itemslinqtables = O
-            For Each l In lp1
+            For Each l In lowStock
                 alertCount = alertCount + 1
                 ' Substring(0, 1) requires Type to have at least one character; an empty Type
                 ' throws here.
@@ -31,8 +31,8 @@ Partial Public Class Startup
         End Using
         '===================================================================================
         Using db = New NewsDBMLDataContext
-            Dim cc = From i In db.Itemslinqtables Where i.ExpireDate = Now Or i.ExpireDate = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select i
-            For Each l In cc
+            Dim expiringItems = From i In db.Itemslinqtables Where i.ExpireDate = Now Or i.ExpireDate = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select i
+            For Each l In expiringItems
                 alertCount = alertCount + 1
                 ListBoxControl1.Items.Add(String.Format("<size=11>  <image=#Exclamation_Mark_11px> <color=68,68,68>{0}</color></size><br><size=9>  <color=gray>      Item expired On <color=gray><size=8>{1} Reorder</size></color></size>", l.Item_Name, Convert.ToDateTime(l.ExpireDate).ToString("dd MMM yy")))
             Next
@@ -42,8 +42,8 @@ Partial Public Class Startup
         Using db = New DataClasses1DataContext
             ' The inner join leaves out sale invoices whose Business_Name id has no matching
             ' linqBusinesses row.
-            Dim cc = From i In db.Sale_Invoices Join O In db.linqBusinesses On i.Business_Name Equals O.id Where i.Due_Date = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select Sale_Invoices = i, linqBusinesses = O
-            For Each l In cc
+            Dim dueSales = From i In db.Sale_Invoices Join O In db.linqBusinesses On i.Business_Name Equals O.id Where i.Due_Date = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select Sale_Invoices = i, linqBusinesses = O
+            For Each l In dueSales
                 alertCount = alertCount + 1
                 ListBoxControl1.Items.Add(String.Format("<size=11>  <image=#ContactPictureMenu1> <color=68,68,68>{0}</color><color=gray> (Due Sale)</color></size><br><size=9>  <color=gray>        " & _
                                                         "{1}<color=black><size=8></size></color></size>", l.linqBusinesses.Business_Name, Convert.ToDateTime(l.Sale_Invoices.Due_Date).ToString("dddd, dd MMM yy")))
@@ -53,8 +53,8 @@ Partial Public Class Startup
         Using db = New DataClasses1DataContext
             ' The inner join leaves out purchase invoices whose Vendor_Name id has no matching
             ' linqBusinesses row.
-            Dim cc = From i In db.Purchase_Invoices Join O In db.linqBusinesses On i.Vendor_Name Equals O.id Where i.Due_Date = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select Purchase_Invoice = i, linqBusinesses = O
-            For Each l In cc
+            Dim duePurchases = From i In db.Purchase_Invoices Join O In db.linqBusinesses On i.Vendor_Name Equals O.id Where i.Due_Date = Now.AddDays(-1) And i.Company_Code = _CompanyCode Select Purchase_Invoice = i, linqBusinesses = O
+            For Each l In duePurchases
                 alertCount = alertCount + 1
                 ListBoxControl1.Items.Add(String.Format("<size=11>  <image=#ContactPictureMenu1> <color=68,68,68>{0}</color><color=gray> (Due Purchase)</color></size><br><size=9>  <color=gray>      " & _
                                                         "  {1}<color=black><size=8></size></color></size>", l.linqBusinesses.Business_Name, Convert.ToDateTime(l.Purchase_Invoice.Due_Date).ToString("dddd. dd MMM yyyy")))

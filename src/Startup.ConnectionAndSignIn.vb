@@ -319,11 +319,11 @@ Partial Public Class Startup
 
                 End Try
 
-                Dim dbc As New DataClasses1DataContext
-                Dim lt As New Logintable
+                Dim loginDb As New DataClasses1DataContext
+                Dim posLogin As New Logintable
                 ' The POS group stays visible only for a login row with IsPOS set to True.
-                lt = dbc.Logintables.Where(Function(i) i.id = CInt(_UserName) And i.IsPOS = True).FirstOrDefault()
-                If lt Is Nothing Then
+                posLogin = loginDb.Logintables.Where(Function(i) i.id = CInt(_UserName) And i.IsPOS = True).FirstOrDefault()
+                If posLogin Is Nothing Then
                     RibbonPageGroup5.Visible = False
                 End If
 
@@ -343,7 +343,7 @@ Partial Public Class Startup
                          If getreg(_ProductName, "posatmenuright") = "True" Then
                              Me.Invoke(Sub() BarButtonItem177.Visibility = BarItemVisibility.Always)
                          End If
-                         Dim rrrrr As New Shiva_ArchiveExpress.Zip
+                         Dim backupZip As New Shiva_ArchiveExpress.Zip
                          Try
                              ' CreateDirectory does nothing if the folder already exists.
                              Dim myfolder = IO.Directory.CreateDirectory(Path.GetTempPath & "\Brasatix Pos And Acounting Software Auto Backup")

@@ -109,7 +109,7 @@ Partial Public Class Startup
 
                         Dim datacontext As New DataClasses1DataContext
                         Dim tblItems = (From i In datacontext.Sale_Invoices.AsEnumerable() Where i.Company_Code = _CompanyCode And i.IsUpload = False Select i)
-                        For Each md In tblItems
+                        For Each invoice In tblItems
                             Dim conn As SqlConnection = New SqlConnection()
                             Try
                                 Dim cmd As SqlCommand = New SqlCommand()
@@ -119,61 +119,61 @@ Partial Public Class Startup
                                 conn.Open()
                                 cmd = New SqlCommand("SELECT convert(varchar(MAX),ISNULL( SaleList.[Item],'')) as item,convert(varchar(MAX),ISNULL(dbo.Item.[SKU/Barcode],0)) as itemcode, convert(varchar(MAX),ISNULL( SaleList.[Description],'')) as description,convert(varchar(MAX),SaleList.[Type]) as type,convert(varchar(MAX),SaleList.[HSN/SAC]) as hsn_sac,convert(varchar(MAX),SaleList.[Quantity]) as quantity,convert(varchar(MAX),SaleList.[1/Rate]) as rate ,convert(varchar(MAX),SaleList.[1/Discount]) as discount, convert(varchar(MAX),SaleList.[Total Discount]) as totaldiscount,convert(varchar(MAX),SaleList.[Taxable Values]) as taxablevalue,convert(varchar(MAX),SaleList.[CGST]) as cgst,convert(varchar(MAX),SaleList.[CGST Amt.]) as cgst_amt,convert(varchar(MAX),SaleList.[SGST]) as sgst,convert(varchar(MAX),SaleList.[SGST Amt.]) as sgst_amt,convert(varchar(MAX),SaleList.[IGST]) as igst ,convert(varchar(MAX),SaleList.[IGST Amt.]) as igst_amt ,convert(varchar(MAX),SaleList.[CESS]) as cess,convert(varchar(MAX),SaleList.[CESS Amt.]) as cess_amt ,convert(varchar(MAX),SaleList.[Total Amt.]) as total_amt,convert(varchar(MAX),ISNULL(SaleList.[Last Quantity],'')) as  lastquantity,convert(varchar(MAX),ISNULL( SaleList.[weightfrommachine],'')) as weightfrommachine,convert(varchar(MAX),ISNULL( SaleList.[stablerate],'')) as stablerate,convert(varchar(MAX),ISNULL( SaleList.[posweight],'')) as posweight,convert(varchar(MAX),ISNULL( SaleList.[mesure],'')) as measure,convert(varchar(MAX),ISNULL( SaleList.[saving],'')) as saving,convert(varchar(MAX),ISNULL( SaleList.[GSTDiscount],'')) as gstdiscount,convert(varchar(MAX),ISNULL( SaleList.[WithoutGSTRate_New],'')) as without_gstrate_new,convert(varchar(MAX),ISNULL( SaleList.[withoutGSTTotal],'')) as withoutgst_total,convert(varchar(MAX),ISNULL( SaleList.[B2cTaxable],'')) as b2ctaxable FROM [Sale Invoice Item List] as SaleList left join dbo.Item  on Item.id=SaleList.Item  where SaleList.[Company Code]=@CompanyCode and SaleList.[Invoice Code] =@InvoiceCode", conn)
                                 cmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-                                cmd.Parameters.AddWithValue("@InvoiceCode", md.id)
+                                cmd.Parameters.AddWithValue("@InvoiceCode", invoice.id)
 
-                                Using s1 As New SqlDataAdapter(cmd)
-                                    s1.Fill(details)
+                                Using sda As New SqlDataAdapter(cmd)
+                                    sda.Fill(details)
                                 End Using
 
                                 Dim invSale As New InvoiceSale
 
                                 Dim apifunc As New AplUpdate
-                                invSale.invoice_id = md.Invoice_ID.ToString
-                                invSale.invoicedate = Convert.ToDateTime(md.Invoice_Date).ToString("yyyy-MM-dd")
-                                invSale.reference = IIf(md.Reference = Nothing, "", md.Reference)
-                                invSale.due_date = Convert.ToDateTime(md.Due_Date).ToString("yyyy-MM-dd")
-                                invSale.business_name = IIf(md.Business_Name = Nothing, "", md.Business_Name)
-                                invSale.billing_address = IIf(md.Billing_Address = Nothing, "", md.Billing_Address)
-                                invSale.shipping_address = IIf(md.Shipping_Address = Nothing, "", md.Shipping_Address)
+                                invSale.invoice_id = invoice.Invoice_ID.ToString
+                                invSale.invoicedate = Convert.ToDateTime(invoice.Invoice_Date).ToString("yyyy-MM-dd")
+                                invSale.reference = IIf(invoice.Reference = Nothing, "", invoice.Reference)
+                                invSale.due_date = Convert.ToDateTime(invoice.Due_Date).ToString("yyyy-MM-dd")
+                                invSale.business_name = IIf(invoice.Business_Name = Nothing, "", invoice.Business_Name)
+                                invSale.billing_address = IIf(invoice.Billing_Address = Nothing, "", invoice.Billing_Address)
+                                invSale.shipping_address = IIf(invoice.Shipping_Address = Nothing, "", invoice.Shipping_Address)
                                 invSale.company_code = getreg(_ProductName, "regFruitCompanyID")
                                 invSale.counter_id = getreg(_ProductName, "regFruitCounterid")
                                 invSale.invoice_file = ""
-                                invSale.advance = IIf(md.Advance = Nothing, "", md.Advance)
-                                invSale.eco_ope_gsttin = IIf(md.Eco__Ope__GSTTin = Nothing, "", md.Eco__Ope__GSTTin)
-                                invSale.eco_ope_merchantid = IIf(md.Eco__Merchant_Id = Nothing, "", md.Eco__Merchant_Id)
-                                invSale.total_discount = md.Total_Discount.ToString
-                                invSale.total_taxable = md.Total_Taxable.ToString
-                                invSale.total_tax = md.Total_Tax.ToString
-                                invSale.total_igst = md.Total_IGST.ToString
-                                invSale.total_sgst = md.Total_SGST.ToString
-                                invSale.total_cgst = md.Total_CGST.ToString
-                                invSale.total_cess = md.Total_CESS.ToString
-                                invSale.grand_total = md.Grand_Total.ToString
-                                invSale.gstin = IIf(md.GST_Tin = Nothing, 0, md.GST_Tin)
-                                invSale.role = IIf(md.Role = Nothing, 0, md.Role)
-                                invSale.total_invoice = md.Total_Invoice.ToString
-                                invSale.group = IIf(md.Group.ToString <> "", md.Group.ToString, 0)
-                                invSale.month = md.Month.ToString
-                                invSale.year = md.Year.ToString
-                                invSale.overalldiscount = IIf(md.OverAllDiscount.ToString <> "", md.OverAllDiscount.ToString, 0)
-                                invSale.posoveralldiscount = IIf(md.POSOverAllDiscounnt.ToString <> "", md.POSOverAllDiscounnt.ToString, 0)
-                                invSale.posfinalpayment = md.POSfinalpayment.ToString
-                                invSale.roundupvalue = IIf(md.RoundUpValue.ToString <> "", md.RoundUpValue.ToString, 0)
-                                invSale.gstrate = IIf(md.GSTRATE.ToString <> "", md.GSTRATE.ToString, 0)
-                                invSale.gstdiscount = IIf(md.GSTDISCOUNT.ToString <> "", md.GSTDISCOUNT.ToString, 0)
-                                invSale.counter_name = md.Counter_Name
-                                invSale.user_id = md.User_ID.ToString
-                                invSale.sales_id = md.Salesman_ID.ToString
+                                invSale.advance = IIf(invoice.Advance = Nothing, "", invoice.Advance)
+                                invSale.eco_ope_gsttin = IIf(invoice.Eco__Ope__GSTTin = Nothing, "", invoice.Eco__Ope__GSTTin)
+                                invSale.eco_ope_merchantid = IIf(invoice.Eco__Merchant_Id = Nothing, "", invoice.Eco__Merchant_Id)
+                                invSale.total_discount = invoice.Total_Discount.ToString
+                                invSale.total_taxable = invoice.Total_Taxable.ToString
+                                invSale.total_tax = invoice.Total_Tax.ToString
+                                invSale.total_igst = invoice.Total_IGST.ToString
+                                invSale.total_sgst = invoice.Total_SGST.ToString
+                                invSale.total_cgst = invoice.Total_CGST.ToString
+                                invSale.total_cess = invoice.Total_CESS.ToString
+                                invSale.grand_total = invoice.Grand_Total.ToString
+                                invSale.gstin = IIf(invoice.GST_Tin = Nothing, 0, invoice.GST_Tin)
+                                invSale.role = IIf(invoice.Role = Nothing, 0, invoice.Role)
+                                invSale.total_invoice = invoice.Total_Invoice.ToString
+                                invSale.group = IIf(invoice.Group.ToString <> "", invoice.Group.ToString, 0)
+                                invSale.month = invoice.Month.ToString
+                                invSale.year = invoice.Year.ToString
+                                invSale.overalldiscount = IIf(invoice.OverAllDiscount.ToString <> "", invoice.OverAllDiscount.ToString, 0)
+                                invSale.posoveralldiscount = IIf(invoice.POSOverAllDiscounnt.ToString <> "", invoice.POSOverAllDiscounnt.ToString, 0)
+                                invSale.posfinalpayment = invoice.POSfinalpayment.ToString
+                                invSale.roundupvalue = IIf(invoice.RoundUpValue.ToString <> "", invoice.RoundUpValue.ToString, 0)
+                                invSale.gstrate = IIf(invoice.GSTRATE.ToString <> "", invoice.GSTRATE.ToString, 0)
+                                invSale.gstdiscount = IIf(invoice.GSTDISCOUNT.ToString <> "", invoice.GSTDISCOUNT.ToString, 0)
+                                invSale.counter_name = invoice.Counter_Name
+                                invSale.user_id = invoice.User_ID.ToString
+                                invSale.sales_id = invoice.Salesman_ID.ToString
                                 invSale.isupload = 1
-                                invSale.CashAmount = md.CashAmount.GetValueOrDefault()
-                                invSale.ChangeAmount = md.ChangeAmount.GetValueOrDefault()
+                                invSale.CashAmount = invoice.CashAmount.GetValueOrDefault()
+                                invSale.ChangeAmount = invoice.ChangeAmount.GetValueOrDefault()
                                 invSale.items = details
                                 Dim jsoninv = Newtonsoft.Json.JsonConvert.SerializeObject(invSale)
                                 Dim bl As String = apifunc.PostApI(getreg(_ProductName, "regFruitUrl") & "/salesinvoice", Newtonsoft.Json.JsonConvert.SerializeObject(invSale))
 
                                 Dim datacontext12 As New DataClasses1DataContext
 
-                                datacontext12.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode And i.id = md.id).ToList()(0).IsUpload = 1
+                                datacontext12.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode And i.id = invoice.id).ToList()(0).IsUpload = 1
 
                                 Try
                                     datacontext12.SubmitChanges()

@@ -35,7 +35,7 @@ Partial Public Class Startup
 
             ' Latest counter-register row for this user, counter and company. Its closing amount
             ' becomes the opening amount of the new row; with no earlier row the opening amount is zero.
-            Dim wah = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = company_ID And i.Billing_Counter = GblCounterName Order By i.ID Descending).FirstOrDefault
+            Dim lastEntry = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = company_ID And i.Billing_Counter = GblCounterName Order By i.ID Descending).FirstOrDefault
 
             ' Strips the Release build folder so the counter file is found beside the project when
             ' run from there.
@@ -72,11 +72,11 @@ Partial Public Class Startup
                 .Amount = Convert.ToDouble(TotalAmt)
 
                 .Cr_Dr = "CR"
-                .Opening_Amount = If(wah IsNot Nothing, Convert.ToDouble(wah.Closing_Amount), 0)
+                .Opening_Amount = If(lastEntry IsNot Nothing, Convert.ToDouble(lastEntry.Closing_Amount), 0)
                 ' Running total, e.g. earlier closing 500 plus a sale of 120 gives 620.
-                .Closing_Amount = If(wah IsNot Nothing, Convert.ToDouble(wah.Closing_Amount), 0) + Convert.ToDouble(TotalAmt)
-                If wah IsNot Nothing Then
-                    .Sift_No = wah.Sift_No
+                .Closing_Amount = If(lastEntry IsNot Nothing, Convert.ToDouble(lastEntry.Closing_Amount), 0) + Convert.ToDouble(TotalAmt)
+                If lastEntry IsNot Nothing Then
+                    .Sift_No = lastEntry.Sift_No
                 End If
                 .Remark = ""
                 .Doc_No = Invoice_ID.ToString()
@@ -115,9 +115,9 @@ Partial Public Class Startup
 
                 ' The credit is posted only when the business already has a ledger row to carry
                 ' its closing balance forward.
-                Dim wah = (From i In db.Business_Balance_Ledgers Where i.Identy = BusinessId And i.Company_Code = company_ID Order By i.id Descending).FirstOrDefault
+                Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = BusinessId And i.Company_Code = company_ID Order By i.id Descending).FirstOrDefault
 
-                If wah IsNot Nothing Then
+                If lastEntry IsNot Nothing Then
                     Dim objBussledger = New Business_Balance_Ledger()
 
                     objBussledger.Date = Date.Now()
@@ -128,22 +128,22 @@ Partial Public Class Startup
                     objBussledger.Identy = BusinessId
                     objBussledger.Credit = Convert.ToDouble(TotalAmt)
                     ' Credit raises the balance, e.g. 1000 + 250 = 1250.
-                    objBussledger.Closing_Balance = Convert.ToDouble(wah.Closing_Balance) + Convert.ToDouble(Convert.ToDouble(TotalAmt))
+                    objBussledger.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(Convert.ToDouble(TotalAmt))
                     db.Business_Balance_Ledgers.InsertOnSubmit(objBussledger)
                     db.SubmitChanges()
                 End If
 
                 Dim newRec As New tblReceipt()
-                Dim Str4 As New StringBuilder()
+                Dim zeroPattern As New StringBuilder()
                 ' Builds a zero mask as long as the invoice length, used to pad the receipt
                 ' number.
                 For i As Integer = 1 To _InvoiceLength
-                    Str4.Append("0")
+                    zeroPattern.Append("0")
                 Next
-                Dim x1 = (From i In (New DataClasses1DataContext()).Companies Where i.id = Val(company_ID) Select i.New_ceiptLasRet).FirstOrDefault
+                Dim lastReceiptNumber = (From i In (New DataClasses1DataContext()).Companies Where i.id = Val(company_ID) Select i.New_ceiptLasRet).FirstOrDefault
                 ' The next number follows the company's stored last receipt number, e.g. length 4
                 ' and last 41 give the prefix plus "0042".
-                Dim Receipt_ID As String = _NewReceiptPrefix + String.Format("{0:" + Str4.ToString() & "}", x1 + 1)
+                Dim Receipt_ID As String = _NewReceiptPrefix + String.Format("{0:" + zeroPattern.ToString() & "}", lastReceiptNumber + 1)
                 newRec.BusinessName = BusinessId
                 newRec.Date = Date.Now()
                 newRec.Amount = Convert.ToDouble(TotalAmt)
@@ -167,10 +167,10 @@ Partial Public Class Startup
     Public Sub Linq_Management_ForNew(ByVal TotalAmt As Double, ByVal BusinessID As Integer, ByVal Invoice_ID As String, ByVal company_ID As Integer)
         Try
             Dim db As New DataClasses1DataContext()
-            Dim wah = (From i In db.Business_Balance_Ledgers Where i.Identy = Convert.ToInt32(BusinessID) And i.Company_Code = company_ID Order By i.id Descending).FirstOrDefault
+            Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Convert.ToInt32(BusinessID) And i.Company_Code = company_ID Order By i.id Descending).FirstOrDefault
 
             ' With no earlier ledger row for this business and company, no debit is posted.
-            If wah Is Nothing Then
+            If lastEntry Is Nothing Then
                 Exit Sub
             Else
                 Dim objBussledger = New Business_Balance_Ledger()
@@ -183,7 +183,7 @@ Partial Public Class Startup
                 objBussledger.Identy = BusinessID
                 objBussledger.Debit = TotalAmt
                 ' Debit lowers the running balance, e.g. 1000 - 250 = 750.
-                objBussledger.Closing_Balance = Convert.ToDouble(wah.Closing_Balance) + (-TotalAmt)
+                objBussledger.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + (-TotalAmt)
                 db.Business_Balance_Ledgers.InsertOnSubmit(objBussledger)
                 db.SubmitChanges()
             End If

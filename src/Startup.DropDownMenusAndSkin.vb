@@ -14,72 +14,72 @@ Partial Public Class Startup
             ' that follow start without waiting for it.
             BeginInvoke(New Action(Sub()
 
-                         Dim Bw As New PopupMenu(RibbonControl1.Manager)
-                         Dim B1 As New BarButtonItem(RibbonControl1.Manager, "New Invoice")
+                         Dim newInvoiceMenu As New PopupMenu(RibbonControl1.Manager)
+                         Dim newInvoiceItem As New BarButtonItem(RibbonControl1.Manager, "New Invoice")
                          ' GetNewItemId gives each runtime-created item an Id that is unique
                          ' within the manager.
-                         B1.Id = RibbonControl1.Manager.GetNewItemId()
+                         newInvoiceItem.Id = RibbonControl1.Manager.GetNewItemId()
                          ' The image path is relative to the current working directory, not the
                          ' program folder. A missing file throws here.
-                         B1.Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")
-                         Bw.ItemLinks.Add(B1)
-                         AddHandler B1.ItemClick, Sub()
+                         newInvoiceItem.Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")
+                         newInvoiceMenu.ItemLinks.Add(newInvoiceItem)
+                         AddHandler newInvoiceItem.ItemClick, Sub()
                                                       Child(New New_Sale_Invoice(Mode.NewRow), False)
                                                   End Sub
-                         BarButtonItem133.DropDownControl = Bw
+                         BarButtonItem133.DropDownControl = newInvoiceMenu
 
 
-                         Dim Gw As New PopupMenu(RibbonControl1.Manager)
-                         Dim Gx As New BarButtonItem(RibbonControl1.Manager, "Service")
-                         Gx.Id = RibbonControl1.Manager.GetNewItemId()
-                         Gx.Glyph = New Bitmap("Images\S.png")
-                         AddHandler Gx.ItemClick, Sub()
+                         Dim newItemMenu As New PopupMenu(RibbonControl1.Manager)
+                         Dim serviceItem As New BarButtonItem(RibbonControl1.Manager, "Service")
+                         serviceItem.Id = RibbonControl1.Manager.GetNewItemId()
+                         serviceItem.Glyph = New Bitmap("Images\S.png")
+                         AddHandler serviceItem.ItemClick, Sub()
                                                       ' The second argument is 1 for Service and 0 for
                                                       ' Goods.
                                                       Child(New Add_New_Item(Mode.NewRow, 1), False)
                                                   End Sub
-                         Dim Gy As New BarButtonItem(RibbonControl1.Manager, "Goods")
-                         Gy.Id = RibbonControl1.Manager.GetNewItemId()
-                         Gy.Glyph = New Bitmap("Images\G.png")
-                         Gw.ItemLinks.Add(Gx)
-                         Gw.ItemLinks.Add(Gy)
-                         AddHandler Gy.ItemClick, Sub()
+                         Dim goodsItem As New BarButtonItem(RibbonControl1.Manager, "Goods")
+                         goodsItem.Id = RibbonControl1.Manager.GetNewItemId()
+                         goodsItem.Glyph = New Bitmap("Images\G.png")
+                         newItemMenu.ItemLinks.Add(serviceItem)
+                         newItemMenu.ItemLinks.Add(goodsItem)
+                         AddHandler goodsItem.ItemClick, Sub()
                                                       Child(New Add_New_Item(Mode.NewRow, 0), False)
                                                   End Sub
 
-                         BarButtonItem100.DropDownControl = Gw
+                         BarButtonItem100.DropDownControl = newItemMenu
 
-                         Dim arr As New PopupMenu(RibbonControl1.Manager)
-                         Dim bf1 As New BarButtonItem(RibbonControl1.Manager, "New Purchase")
-                         bf1.Id = RibbonControl1.Manager.GetNewItemId()
-                         bf1.Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")
-                         arr.ItemLinks.AddRange(New BarButtonItem() {bf1})
-                         AddHandler bf1.ItemClick, Sub()
+                         Dim newPurchaseMenu As New PopupMenu(RibbonControl1.Manager)
+                         Dim newPurchaseItem As New BarButtonItem(RibbonControl1.Manager, "New Purchase")
+                         newPurchaseItem.Id = RibbonControl1.Manager.GetNewItemId()
+                         newPurchaseItem.Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")
+                         newPurchaseMenu.ItemLinks.AddRange(New BarButtonItem() {newPurchaseItem})
+                         AddHandler newPurchaseItem.ItemClick, Sub()
                                                        Child(New New_Purchase_Invoice(Mode.NewRow), True)
                                                    End Sub
-                         BarButtonItem16.DropDownControl = arr
+                         BarButtonItem16.DropDownControl = newPurchaseMenu
 
 
-                         Dim B2B As New PopupMenu(RibbonControl1.Manager)
-                         Dim B2 As New BarButtonItem(RibbonControl1.Manager, "Business (B2B)")
-                         B2.Id = RibbonControl1.Manager.GetNewItemId()
-                         B2.RibbonStyle = RibbonItemStyles.Large
-                         B2.AllowStubGlyph = DefaultBoolean.False
-                         AddHandler B2.ItemClick, Sub()
+                         Dim customerTypeMenu As New PopupMenu(RibbonControl1.Manager)
+                         Dim businessItem As New BarButtonItem(RibbonControl1.Manager, "Business (B2B)")
+                         businessItem.Id = RibbonControl1.Manager.GetNewItemId()
+                         businessItem.RibbonStyle = RibbonItemStyles.Large
+                         businessItem.AllowStubGlyph = DefaultBoolean.False
+                         AddHandler businessItem.ItemClick, Sub()
                                                       b2bclick()
                                                   End Sub
-                         Dim B3 As New BarButtonItem(RibbonControl1.Manager, "Individual (B2C)")
-                         B3.Id = RibbonControl1.Manager.GetNewItemId()
-                         B3.RibbonStyle = RibbonItemStyles.Large
-                         B3.AllowStubGlyph = DefaultBoolean.False
+                         Dim individualItem As New BarButtonItem(RibbonControl1.Manager, "Individual (B2C)")
+                         individualItem.Id = RibbonControl1.Manager.GetNewItemId()
+                         individualItem.RibbonStyle = RibbonItemStyles.Large
+                         individualItem.AllowStubGlyph = DefaultBoolean.False
 
-                         B2B.ItemLinks.AddRange(New BarButtonItem() {B2, B3})
+                         customerTypeMenu.ItemLinks.AddRange(New BarButtonItem() {businessItem, individualItem})
 
-                         AddHandler B3.ItemClick, Sub()
+                         AddHandler individualItem.ItemClick, Sub()
                                                       b2cclick()
                                                   End Sub
 
-                         BarButtonItem8.DropDownControl = B2B
+                         BarButtonItem8.DropDownControl = customerTypeMenu
                          ' Adding the tile dashboard to the panel goes through Invoke so the
                          ' control is created and attached on the form's UI thread.
                          Invoke(New Action(Sub()
@@ -93,13 +93,13 @@ Partial Public Class Startup
             DevExpress.Skins.SkinManager.EnableFormSkins()
             DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle("Money Twins")
 
-            th = Nothing
+            apiThread = Nothing
             ' A background thread, so the endless SavingData_Api loop does not keep the process
             ' alive once the main window closes.
-            th = New Thread(New ThreadStart(Sub()
+            apiThread = New Thread(New ThreadStart(Sub()
                                                 SavingData_Api()
                                             End Sub)) With {.IsBackground = True}
-            th.Start()
+            apiThread.Start()
 
         Catch ex As Exception
             ' The Setting folder must already exist under the startup path, or AppendAllText

@@ -19,66 +19,66 @@ Partial Public Class Startup
     ''' </summary>
     Public Sub saveinventory(dt As DataTable, Invoice_ID As String, company_ID As Integer)
         Try
-            Using con As New NewsDBMLDataContext
+            Using db As New NewsDBMLDataContext
                 For Each row As DataRow In dt.Rows
-                    Dim D As tblinventoryledger
-                    Dim p As Double
+                    Dim lastEntry As tblinventoryledger
+                    Dim quantity As Double
                     Dim _item As Integer = row("Item")
-                    p = row("Quantity")
+                    quantity = row("Quantity")
 
                     ' The newest ledger row for the item, by highest id, holds its running
                     ' balance. Each sale appends a new row rather than editing that one. If the
                     ' item has no ledger row yet, no sale is booked for it.
-                    D = con.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(_item)).FirstOrDefault()
-                    If D IsNot Nothing Then
-                        Dim avalble As Double? = D.Available
-                        Dim dd As tblinventoryledger
-                        dd = New tblinventoryledger
-                        dd.Sold = p
+                    lastEntry = db.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(_item)).FirstOrDefault()
+                    If lastEntry IsNot Nothing Then
+                        Dim lastAvailable As Double? = lastEntry.Available
+                        Dim ledgerEntry As tblinventoryledger
+                        ledgerEntry = New tblinventoryledger
+                        ledgerEntry.Sold = quantity
                         ' Worked example: a previous Available of 10 and a Quantity of 3 give Sold
                         ' 3 and Available 7. An empty Available counts as 0, so the result becomes
                         ' -3.
-                        dd.Available = Convert.ToDouble(avalble) - p
-                        dd.Date = Now
-                        dd.Note = "<color=gray>" & p.ToString & " Item Sold"
-                        dd.Type = "Sale"
-                        dd.Doc_No = Invoice_ID.ToString
-                        dd.Item = Val(_item)
-                        dd.Counter_Name = GblCounterName
-                        dd.User_ID = _UserName
-                        con.tblinventoryledgers.InsertOnSubmit(dd)
+                        ledgerEntry.Available = Convert.ToDouble(lastAvailable) - quantity
+                        ledgerEntry.Date = Now
+                        ledgerEntry.Note = "<color=gray>" & quantity.ToString & " Item Sold"
+                        ledgerEntry.Type = "Sale"
+                        ledgerEntry.Doc_No = Invoice_ID.ToString
+                        ledgerEntry.Item = Val(_item)
+                        ledgerEntry.Counter_Name = GblCounterName
+                        ledgerEntry.User_ID = _UserName
+                        db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                         ' Submitting after every insert matters when the same item appears twice
                         ' in dt. The next lookup then starts from this new balance instead of the
                         ' older one.
-                        con.SubmitChanges()
+                        db.SubmitChanges()
                     End If
 
                     Using DX As New DataClasses1DataContext
                         ' Only the newest production recipe for this item within company_ID is used.
                         ' Each of its component rows is deducted as well as the item itself.
-                        Dim res1 = DX.Production_Masters.OrderByDescending(Function(i) i.ID).Where(Function(i) i.P_ItemID = Val(_item) And i.Company_ID = company_ID).FirstOrDefault()
-                        If res1 IsNot Nothing Then
-                            For Each x As Production_Row_Detail In DX.Production_Row_Details.AsEnumerable().Where(Function(items) items.P_ID = res1.ID).Select(Function(i) i)
-                                Dim dx1 As tblinventoryledger
-                                dx1 = con.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(x.P_Row_ID)).FirstOrDefault()
-                                If dx1 IsNot Nothing Then
-                                    Dim avalble As Double? = dx1.Available
-                                    Dim dd As tblinventoryledger
-                                    dd = New tblinventoryledger
+                        Dim recipe = DX.Production_Masters.OrderByDescending(Function(i) i.ID).Where(Function(i) i.P_ItemID = Val(_item) And i.Company_ID = company_ID).FirstOrDefault()
+                        If recipe IsNot Nothing Then
+                            For Each component As Production_Row_Detail In DX.Production_Row_Details.AsEnumerable().Where(Function(items) items.P_ID = recipe.ID).Select(Function(i) i)
+                                Dim componentLastEntry As tblinventoryledger
+                                componentLastEntry = db.tblinventoryledgers.OrderByDescending(Function(i) i.id).Where(Function(i) i.Item = Val(component.P_Row_ID)).FirstOrDefault()
+                                If componentLastEntry IsNot Nothing Then
+                                    Dim lastAvailable As Double? = componentLastEntry.Available
+                                    Dim ledgerEntry As tblinventoryledger
+                                    ledgerEntry = New tblinventoryledger
                                     ' The component quantity is the sold quantity times the recipe
                                     ' Unit. For example, 2 sold with a Unit of 0.5 books 1 of the
                                     ' component.
-                                    dd.Sold = p * Convert.ToDouble(x.Unit)
-                                    dd.Available = Convert.ToDouble(avalble) - p * Convert.ToDouble(x.Unit)
-                                    dd.Date = Now
-                                    dd.Note = "<color=gray>" & (p * Convert.ToDouble(x.Unit)).ToString & " Item Sold"
-                                    dd.Type = "Sale"
-                                    dd.Doc_No = Invoice_ID.ToString
-                                    dd.Item = Val(x.P_Row_ID)
-                                    dd.Counter_Name = GblCounterName
-                                    dd.User_ID = _UserName
-                                    con.tblinventoryledgers.InsertOnSubmit(dd)
-                                    con.SubmitChanges()
+                                    ledgerEntry.Sold = quantity * Convert.ToDouble(component.Unit)
+                                    ledgerEntry.Available = Convert.ToDouble(lastAvailable) - quantity * Convert.ToDouble(component.Unit)
+                                    ledgerEntry.Date = Now
+                                    ledgerEntry.Note = "<color=gray>" & (quantity * Convert.ToDouble(component.Unit)).ToString & " Item Sold"
+                                    ledgerEntry.Type = "Sale"
+                                    ledgerEntry.Doc_No = Invoice_ID.ToString
+                                    ledgerEntry.Item = Val(component.P_Row_ID)
+                                    ledgerEntry.Counter_Name = GblCounterName
+                                    ledgerEntry.User_ID = _UserName
+                                    db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
+                                    db.SubmitChanges()
                                 End If
                             Next
                         End If
@@ -255,8 +255,8 @@ Partial Public Class Startup
             If thr_RgOffline IsNot Nothing Then
                 thr_RgOffline.Abort()
             End If
-            If th IsNot Nothing Then
-                th.Abort()
+            If apiThread IsNot Nothing Then
+                apiThread.Abort()
             End If
             ' Under Mono the quit message that Application.Exit posts after disposing this window is
             ' dropped and the process stays in its message loop, so the program ends once its main

@@ -489,9 +489,9 @@ Partial Public Class Startup
   Private Sub BarButtonItem152_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem152.ItemClick
 
     ' Hosts the template form modally in a message-box-style flyout over this window.
-    Dim ff As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me, New frmTemplates)
-    ff.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
-    ff.ShowDialog()
+    Dim templatesDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me, New frmTemplates)
+    templatesDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.MessageBox
+    templatesDialog.ShowDialog()
   End Sub
 
 
@@ -519,12 +519,12 @@ Partial Public Class Startup
   Private Sub BarButtonItem176_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem176.ItemClick
     ' The main window is hidden while the counter screen runs modally.
     Me.Visible = False
-    Dim jj = New frmHandler
+    Dim posScreen = New frmHandler
     ' Shown before ShowDialog, so the welcome alert appears as the counter screen opens.
     alert(Me, "Welcome to POS", "You're fliped to POS screen for sale items via counters.")
     ' Only a Yes result brings the main window back. Any other result, including closing the
     ' counter screen, ends the whole application.
-    If jj.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+    If posScreen.ShowDialog() = Windows.Forms.DialogResult.Yes Then
       Me.Visible = True
     Else
       System.Windows.Forms.Application.Exit()

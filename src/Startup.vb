@@ -6,7 +6,7 @@ Partial Public Class Startup
     ''' lets members other than the one that starts it still refer to it. It is Nothing until
     ''' assigned, so any member that touches it must allow for that.
     ''' </summary>
-    Dim th As System.Threading.Thread
+    Dim apiThread As System.Threading.Thread
     ''' <summary>
     ''' Public and writable, so any code holding this form can read or replace the chosen report
     ''' file name. A String field starts as Nothing, not "", so a check such as String.IsNullOrEmpty
