@@ -11,8 +11,8 @@ Public Class XtraForm1
         Try
 
 
-            Dim xxx As Integer = 20
-            Dim yyy As Integer = 10
+            Dim buttonLeft As Integer = 20
+            Dim buttonTop As Integer = 10
             Dim Dt As New DataTable
             Dim CmD As SqlCommand
             Using cn As New SqlConnection(con)
@@ -33,13 +33,13 @@ Public Class XtraForm1
 
                     CType(b, DevExpress.XtraEditors.SimpleButton).Size = New Size(46, 20)
 
-                    b.Location = New Point(xxx, yyy)
+                    b.Location = New Point(buttonLeft, buttonTop)
 
                     ' Adding the button to the panel moves it off the form, and the panel's flow
                     ' layout then sets its position.
                     FlowLayoutPanel1.Controls.Add(b)
 
-                    xxx = xxx + 50
+                    buttonLeft = buttonLeft + 50
 
                 Next
                 cn.Close()
