@@ -212,9 +212,9 @@ Public Class frmExpanses
                      Dim MemoryPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {
                 .Name = PageCaptionAndName(1)
            }
-                     For Each x As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If x.Name = MemoryCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(x)
+                     For Each category As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
+                         If category.Name = MemoryCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(category)
                              Exit For
                          End If
                      Next
@@ -223,16 +223,16 @@ Public Class frmExpanses
 
                      'page groups
 
-                     Dim lol As New DevExpress.XtraBars.BarSubItem()
+                     Dim NewSubItem As New DevExpress.XtraBars.BarSubItem()
                      ' GetNewItemId gives each item an id that is unique within the ribbon's bar
                      ' manager. Each new item needs its own.
-                     lol.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-                     lol.Caption = "New"
+                     NewSubItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+                     NewSubItem.Caption = "New"
                      ' The image file must exist relative to the current directory. If it is
                      ' missing, the Bitmap constructor throws inside the task and the page is
                      ' never added.
-                     lol.Glyph = New Bitmap("Images\Add_32x32.png")
-                     lol.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+                     NewSubItem.Glyph = New Bitmap("Images\Add_32x32.png")
+                     NewSubItem.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
                      ' AllowHtmlText is what makes the size, br and color tags render instead of
                      ' showing as literal text.
                      Dim PurchaseFormButton As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Pay For Purchases</size><br><color=gray>Payment for purchases items") With {
@@ -254,34 +254,34 @@ Public Class frmExpanses
                                                                Me.NewLocalExpense()
                                                            End Sub
                      LocalFormButton.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-                     lol.AddItems(PurchaseFormButton, LocalFormButton)
-                     Dim Group As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {
+                     NewSubItem.AddItems(PurchaseFormButton, LocalFormButton)
+                     Dim NewPageGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False
             }
-                     Group.ItemLinks.AddRange({lol})
-                     Dim xs As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
-                     xs.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-                     xs.Caption = "Edit"
-                     xs.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
-                     AddHandler xs.ItemClick, Sub()
+                     NewPageGroup.ItemLinks.AddRange({NewSubItem})
+                     Dim EditButton As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem()
+                     EditButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+                     EditButton.Caption = "Edit"
+                     EditButton.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+                     AddHandler EditButton.ItemClick, Sub()
 
                                                   Me.EditExpense()
 
                                               End Sub
-                     Dim xx As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem With {
+                     Dim ReportButton As DevExpress.XtraBars.BarButtonItem = New DevExpress.XtraBars.BarButtonItem With {
                 .Caption = "Report"
             }
 
-                     xx.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-                     xx.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
-                     xx.ButtonStyle = Global.DevExpress.XtraBars.BarButtonStyle.Check
-                     xx.ActAsDropDown = False
-                     AddHandler xx.ItemClick, Sub()
+                     ReportButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+                     ReportButton.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+                     ReportButton.ButtonStyle = Global.DevExpress.XtraBars.BarButtonStyle.Check
+                     ReportButton.ActAsDropDown = False
+                     AddHandler ReportButton.ItemClick, Sub()
 
                                                   Me.ShowReportPreview()
                                               End Sub
-                     Dim Popup1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                     Dim ReportMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                      Dim PrintQuick As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {
                  .Id = Startup.RibbonControl1.Manager.GetNewItemId()
              }
@@ -291,17 +291,17 @@ Public Class frmExpanses
                                                           Me.PrintReport()
                                                       End Sub
 
-                     Dim Sub1 As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-                     Sub1.Glyph = New Bitmap("Images\SaveHollow.png")
+                     Dim ExportTo As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
+                     ExportTo.Glyph = New Bitmap("Images\SaveHollow.png")
                      Dim ExportPDF As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "PDF",
                                                                             .Id = Startup.RibbonControl1.Manager.GetNewItemId,
                                                                             .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
                                                                        }
 
-                     Sub1.AddItems(ExportPDF)
+                     ExportTo.AddItems(ExportPDF)
 
-                     Popup1.ItemLinks.AddRange({PrintQuick, Sub1})
-                     xx.DropDownControl = Popup1
+                     ReportMenu.ItemLinks.AddRange({PrintQuick, ExportTo})
+                     ReportButton.DropDownControl = ReportMenu
                      Dim ReceipButton As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Receipt",
                                                                             .Id = Startup.RibbonControl1.Manager.GetNewItemId,
                                                                             .LargeGlyph = SharedImageCollection1.ImageSource.Images.Item("FileInternetFax.png"),
@@ -313,7 +313,7 @@ Public Class frmExpanses
                                                         End Sub
 
 
-                     Dim Popup2 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                     Dim ReceiptMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                      Dim PrintQuickReceipt As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {
                  .Id = Startup.RibbonControl1.Manager.GetNewItemId
              }
@@ -323,8 +323,8 @@ Public Class frmExpanses
                                                                  Me.QuickPrintReceipt()
                                                              End Sub
 
-                     Dim Sub2 As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-                     Sub2.Glyph = New Bitmap("Images\SaveHollow.png")
+                     Dim ExportToReceipt As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
+                     ExportToReceipt.Glyph = New Bitmap("Images\SaveHollow.png")
                      Dim ExportPDFs As New DevExpress.XtraBars.BarButtonItem() With {.Caption = "PDF",
                                                                             .Id = Startup.RibbonControl1.Manager.GetNewItemId,
                                                                             .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
@@ -333,14 +333,14 @@ Public Class frmExpanses
 
                                                           Me.ExportReceiptPdf()
                                                       End Sub
-                     Sub2.AddItems(ExportPDFs)
-                     Popup2.ItemLinks.AddRange({PrintQuickReceipt, Sub2})
-                     ReceipButton.DropDownControl = Popup1
-                     Dim group2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {
+                     ExportToReceipt.AddItems(ExportPDFs)
+                     ReceiptMenu.ItemLinks.AddRange({PrintQuickReceipt, ExportToReceipt})
+                     ReceipButton.DropDownControl = ReportMenu
+                     Dim ActionGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False
             }
-                     group2.ItemLinks.AddRange({xs, xx, ReceipButton})
+                     ActionGroup.ItemLinks.AddRange({EditButton, ReportButton, ReceipButton})
                      'group3 start
                      Dim Filter As New DevExpress.XtraBars.BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Category" & vbNewLine + "Group", .LargeGlyph = SharedImageCollection1.ImageSource.Images.Item("GroupInkTools.png")}
                      Dim NewGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "New Category") With {
@@ -366,19 +366,19 @@ Public Class frmExpanses
                      AddHandler CategoryGroup.ItemClick, AddressOf BtnCategoryGroupclick
                      Filter.AddItems(NewGroup, EditGroup, CategoryGroup)
 
-                     Dim group3 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Group") With {
+                     Dim CategoryPageGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Group") With {
                .ShowCaptionButton = False,
                .AllowTextClipping = False
            }
-                     group3.ItemLinks.AddRange({Filter})
-                     Dim btn2 As New DevExpress.XtraBars.BarButtonItem() With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")}
+                     CategoryPageGroup.ItemLinks.AddRange({Filter})
+                     Dim RefreshButton As New DevExpress.XtraBars.BarButtonItem() With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")}
 
-                     Dim gp4 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {
+                     Dim RefreshGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {
                   .ShowCaptionButton = False,
                   .AllowTextClipping = False
               }
-                     gp4.ItemLinks.AddRange({btn2})
-                     AddHandler btn2.ItemClick, Sub() refresh()
+                     RefreshGroup.ItemLinks.AddRange({RefreshButton})
+                     AddHandler RefreshButton.ItemClick, Sub() refresh()
                      Dim ClearSort As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {
                     .Id = Startup.RibbonControl1.Manager.GetNewItemId,
                     .Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
@@ -406,11 +406,11 @@ Public Class frmExpanses
 
                                                           End Sub
 
-                     Dim group5 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {
+                     Dim AdditionalGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False
             }
-                     group5.ItemLinks.AddRange({ClearGroup, ClearSort, Remove_Filters})
+                     AdditionalGroup.ItemLinks.AddRange({ClearGroup, ClearSort, Remove_Filters})
                      'view tab
 
                      Dim FixedGroupTop As New DevExpress.XtraBars.BarEditItem() With {.EditValue = True, .EditWidth = 110, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
@@ -453,11 +453,11 @@ Public Class frmExpanses
                                                                            End If
                                                                        End Sub
 
-                     Dim group6 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {
+                     Dim ViewGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False
             }
-                     group6.ItemLinks.AddRange({ShowFooter, FixedGroupTop, SmoothScrolling})
+                     ViewGroup.ItemLinks.AddRange({ShowFooter, FixedGroupTop, SmoothScrolling})
 
                      'Notify
                      Dim Message As New DevExpress.XtraBars.BarButtonItem() With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Send" + vbNewLine + "Message", .LargeGlyph = New Bitmap("Images\custom mail 2.png")}
@@ -473,13 +473,13 @@ Public Class frmExpanses
                 }
                      OnlyReceiptButton.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
                      MessageWithMailMerge.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-                     Dim group7 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {
+                     Dim NotifyGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {
                       .ShowCaptionButton = True,
                       .AllowTextClipping = False
                      }
                      ' The caption button appears only because ShowCaptionButton is True. A new
                      ' popup is built on each click.
-                     AddHandler group7.CaptionButtonClick, Sub()
+                     AddHandler NotifyGroup.CaptionButtonClick, Sub()
                                                                Dim SettingsPopup As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                                                                Dim MailSettingButton As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "Mail Setting"}
                                                                Dim SmsSettingButton As New DevExpress.XtraBars.BarButtonItem With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Caption = "SMS Setting"}
@@ -502,8 +502,8 @@ Public Class frmExpanses
                      AddHandler OnlyReceiptButton.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT)
                      AddHandler MessageWithMailMerge.ItemClick, Sub() Reporting(JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
 
-                     group7.ItemLinks.AddRange({Message, Mail})
-                     MemoryPage.Groups.AddRange({Group, group2, group3, gp4, group5, group7})
+                     NotifyGroup.ItemLinks.AddRange({Message, Mail})
+                     MemoryPage.Groups.AddRange({NewPageGroup, ActionGroup, CategoryPageGroup, RefreshGroup, AdditionalGroup, NotifyGroup})
 
                      ' The category is added last, after every group is attached, so the page
                      ' shows up complete.
