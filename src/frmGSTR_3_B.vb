@@ -30,18 +30,18 @@ Public Class frmGSTR_3_B
     ''' </summary>
     Function G(col As String)
         If InvokeRequired Then Return Invoke(Function() G(col))
-        Dim vv
+        Dim summaryValue
         Try
-            vv = GridView1.Columns(col).Summary(0).SummaryValue
+            summaryValue = GridView1.Columns(col).Summary(0).SummaryValue
         Catch ex As Exception
-            vv = 0
+            summaryValue = 0
         End Try
-        Return vv
+        Return summaryValue
     End Function
     Function G(col As DevExpress.XtraGrid.Columns.GridColumn)
-        Dim vv
-        vv = col.Summary(0).SummaryValue
-        Return vv
+        Dim summaryValue
+        summaryValue = col.Summary(0).SummaryValue
+        Return summaryValue
     End Function
 
     Private Sub frmGSTR_3_B_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -50,10 +50,10 @@ Public Class frmGSTR_3_B
     End Sub
 
     Private Sub frmGSTR_3_B_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Dim _SS = "GSTR_3_B"
+        Dim reportName = "GSTR_3_B"
         ' An empty path closes the form before the template is loaded or any totals are written.
-        Saving = SaveFile(".xlsx", _SS & " - " & Now.ToString("dd MMMM yyyy")) : If Saving = "" Then Close() : Exit Sub
-        PictureEdit1.Image = Image.FromFile("Images\GSTR_3_B\" & _SS & ".gif")
+        Saving = SaveFile(".xlsx", reportName & " - " & Now.ToString("dd MMMM yyyy")) : If Saving = "" Then Close() : Exit Sub
+        PictureEdit1.Image = Image.FromFile("Images\GSTR_3_B\" & reportName & ".gif")
         ' The workbook is filled on a worker thread, and each progress update goes back through
         ' Invoke.
         Task.Run(Sub()
@@ -61,7 +61,7 @@ Public Class frmGSTR_3_B
                                 ProgressBarControl1.EditValue = 10
                             End Sub)
                      Dim Workbook1 As New DevExpress.Spreadsheet.Workbook
-                     Workbook1.LoadDocument("Taxation\" & _SS & ".xlsx")
+                     Workbook1.LoadDocument("Taxation\" & reportName & ".xlsx")
                      Invoke(Sub()
                                 ProgressBarControl1.EditValue = 20
                             End Sub)
