@@ -20,21 +20,21 @@ Partial Public Class frmManageItem
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         GlobalModule.HideAllHeader()
-        Dim pages As DevExpress.XtraBars.Ribbon.RibbonPageCategory
-        pages = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
+        Dim category As DevExpress.XtraBars.Ribbon.RibbonPageCategory
+        category = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
 
 
         Dim myCustomPage As New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
-        For Each pag1 As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pag1.Name = pages.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(pag1)
+        For Each existingCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
+            If existingCategory.Name = category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(existingCategory)
                 Startup.RibbonControl1.Pages.Remove(myCustomPage)
                 Exit For
             End If
         Next
 
         Startup.RibbonControl1.SelectedPage = myCustomPage
-        pages.Pages.Add(myCustomPage)
+        category.Pages.Add(myCustomPage)
         '_____________________________________________Manage ______________________________________________________
 
         Dim newentry As New DevExpress.XtraBars.BarButtonItem
@@ -94,23 +94,23 @@ Partial Public Class frmManageItem
 
 
         '_____________________________________action
-        Dim editamoutn As New DevExpress.XtraBars.BarButtonItem
-        editamoutn.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        editamoutn.Caption = "Edit"
-        editamoutn.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
-        AddHandler editamoutn.ItemClick, AddressOf EditItem
+        Dim editButton As New DevExpress.XtraBars.BarButtonItem
+        editButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        editButton.Caption = "Edit"
+        editButton.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+        AddHandler editButton.ItemClick, AddressOf EditItem
         ' A button, not a group: with DropDown style and ActAsDropDown False, clicking the main
         ' part raises PrintPreviewItems while the arrow opens the popup menu.
-        Dim printgroup As New DevExpress.XtraBars.BarButtonItem With {.Caption = "Report"}
-        printgroup.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        printgroup.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
-        printgroup.ButtonStyle = BarButtonStyle.DropDown
-        printgroup.ActAsDropDown = False
+        Dim reportButton As New DevExpress.XtraBars.BarButtonItem With {.Caption = "Report"}
+        reportButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        reportButton.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+        reportButton.ButtonStyle = BarButtonStyle.DropDown
+        reportButton.ActAsDropDown = False
 
-        AddHandler printgroup.ItemClick, AddressOf PrintPreviewItems
+        AddHandler reportButton.ItemClick, AddressOf PrintPreviewItems
 
 
-        Dim pm As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        Dim reportMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
 
         Dim qprint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         qprint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -126,16 +126,16 @@ Partial Public Class frmManageItem
 
         subItem.AddItems(New DevExpress.XtraBars.BarButtonItem() {pdfprint})
 
-        pm.ItemLinks.AddRange(New BarItem() {qprint})
-        printgroup.DropDownControl = pm
+        reportMenu.ItemLinks.AddRange(New BarItem() {qprint})
+        reportButton.DropDownControl = reportMenu
         Dim actiongroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        actiongroup.ItemLinks.AddRange(New BarItem() {editamoutn, printgroup})
+        actiongroup.ItemLinks.AddRange(New BarItem() {editButton, reportButton})
 
         '___________________________________________Additional
 
-        Dim clrrowcol As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {.Glyph = New Bitmap("Images\SlicerClearFilter.png")}
-        clrrowcol.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        AddHandler clrrowcol.ItemClick, AddressOf ClearItemSorting
+        Dim clearSortButton As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {.Glyph = New Bitmap("Images\SlicerClearFilter.png")}
+        clearSortButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        AddHandler clearSortButton.ItemClick, AddressOf ClearItemSorting
         Dim clrgrp As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group") With {.Glyph = New Bitmap("Images\FilterReapply.png")}
         clrgrp.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         AddHandler clrgrp.ItemClick, AddressOf ClearItemGrouping
@@ -144,175 +144,175 @@ Partial Public Class frmManageItem
         clrfil.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         AddHandler clrfil.ItemClick, AddressOf ClearItemFilter
         Dim additionalgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        additionalgroup.ItemLinks.AddRange(New BarItem() {clrgrp, clrrowcol, clrfil})
+        additionalgroup.ItemLinks.AddRange(New BarItem() {clrgrp, clearSortButton, clrfil})
 
         '__________________________________view
         Dim opt As New PopupOptions(Nothing) With {.db = Me}
-        Dim fgt As New DevExpress.XtraBars.BarEditItem
-        fgt.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        fgt.EditValue = False
-        fgt.EditWidth = 110
-        Dim repalfgt As New RepositoryItemCheckEdit()
-        repalfgt.GlyphAlignment = HorzAlignment.Default
-        repalfgt.Caption = "Fixed Group Top"
-        repalfgt.AllowFocused = False
-        fgt.Edit = repalfgt
+        Dim fixedGroupTopItem As New DevExpress.XtraBars.BarEditItem
+        fixedGroupTopItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        fixedGroupTopItem.EditValue = False
+        fixedGroupTopItem.EditWidth = 110
+        Dim fixedGroupTopEdit As New RepositoryItemCheckEdit()
+        fixedGroupTopEdit.GlyphAlignment = HorzAlignment.Default
+        fixedGroupTopEdit.Caption = "Fixed Group Top"
+        fixedGroupTopEdit.AllowFocused = False
+        fixedGroupTopItem.Edit = fixedGroupTopEdit
 
         ' The view toggles subscribe to the repository editor, so their handlers get the in-place
         ' check editor as sender; the tax toggles below subscribe to the bar item instead.
-        AddHandler fgt.Edit.EditValueChanged, AddressOf opt.WeightByDefault_EditValueChanged
+        AddHandler fixedGroupTopItem.Edit.EditValueChanged, AddressOf opt.WeightByDefault_EditValueChanged
 
 
         ' Transparent so the check editor shows the ribbon's own background.
-        fgt.Edit.Appearance.BackColor = Color.Transparent
+        fixedGroupTopItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        Dim joint As New DevExpress.XtraBars.BarEditItem
-        joint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        joint.EditValue = False
-        joint.EditWidth = 110
-        Dim repaljoint As New RepositoryItemCheckEdit()
-        repaljoint.GlyphAlignment = HorzAlignment.Default
-        repaljoint.Caption = "Show Footer"
-        repaljoint.AllowFocused = False
-        joint.Edit = repaljoint
+        Dim showFooterItem As New DevExpress.XtraBars.BarEditItem
+        showFooterItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        showFooterItem.EditValue = False
+        showFooterItem.EditWidth = 110
+        Dim showFooterEdit As New RepositoryItemCheckEdit()
+        showFooterEdit.GlyphAlignment = HorzAlignment.Default
+        showFooterEdit.Caption = "Show Footer"
+        showFooterEdit.AllowFocused = False
+        showFooterItem.Edit = showFooterEdit
 
-        AddHandler joint.Edit.EditValueChanged, AddressOf opt.ShowFooter_EditValueChanged
+        AddHandler showFooterItem.Edit.EditValueChanged, AddressOf opt.ShowFooter_EditValueChanged
 
-        joint.Edit.Appearance.BackColor = Color.Transparent
+        showFooterItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        Dim sco As New DevExpress.XtraBars.BarEditItem
-        sco.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        sco.EditValue = True
-        sco.EditWidth = 110
-        Dim repalipalSco As New RepositoryItemCheckEdit()
-        repalipalSco.GlyphAlignment = HorzAlignment.Default
-        repalipalSco.Caption = "Smooth Scrolling"
-        repalipalSco.AllowFocused = False
-        sco.Edit = repalipalSco
+        Dim smoothScrollingItem As New DevExpress.XtraBars.BarEditItem
+        smoothScrollingItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        smoothScrollingItem.EditValue = True
+        smoothScrollingItem.EditWidth = 110
+        Dim smoothScrollingEdit As New RepositoryItemCheckEdit()
+        smoothScrollingEdit.GlyphAlignment = HorzAlignment.Default
+        smoothScrollingEdit.Caption = "Smooth Scrolling"
+        smoothScrollingEdit.AllowFocused = False
+        smoothScrollingItem.Edit = smoothScrollingEdit
 
-        AddHandler sco.Edit.EditValueChanged, AddressOf opt.DDetailsByPixel_EditValueChanged
+        AddHandler smoothScrollingItem.Edit.EditValueChanged, AddressOf opt.DDetailsByPixel_EditValueChanged
 
-        sco.Edit.Appearance.BackColor = Color.Transparent
+        smoothScrollingItem.Edit.Appearance.BackColor = Color.Transparent
 
         Dim viewgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         ' The order here sets display order: Show Footer, Fixed Group Top, then Smooth Scrolling.
-        viewgroup.ItemLinks.AddRange(New BarItem() {joint, fgt, sco})
+        viewgroup.ItemLinks.AddRange(New BarItem() {showFooterItem, fixedGroupTopItem, smoothScrollingItem})
 
         '___________________________________________Include Tax
 
 
-        Dim ict As New DevExpress.XtraBars.BarEditItem
-        ict.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        ict.EditValue = False
+        Dim cateAutoWeightItem As New DevExpress.XtraBars.BarEditItem
+        cateAutoWeightItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        cateAutoWeightItem.EditValue = False
         ' Wider than the view toggles to fit the longer category captions.
-        ict.EditWidth = 140
-        Dim repalict As New RepositoryItemCheckEdit()
-        repalict.GlyphAlignment = HorzAlignment.Default
-        repalict.Caption = "Is CateAutoWeight"
-        repalict.AllowFocused = False
-        ict.Edit = repalict
+        cateAutoWeightItem.EditWidth = 140
+        Dim cateAutoWeightEdit As New RepositoryItemCheckEdit()
+        cateAutoWeightEdit.GlyphAlignment = HorzAlignment.Default
+        cateAutoWeightEdit.Caption = "Is CateAutoWeight"
+        cateAutoWeightEdit.AllowFocused = False
+        cateAutoWeightItem.Edit = cateAutoWeightEdit
 
         ' Raised by the bar item when its EditValue changes, so the handler receives the
         ' BarEditItem as sender.
-        AddHandler ict.EditValueChanged, AddressOf opt.AllAskWeight_EditValueChanged
+        AddHandler cateAutoWeightItem.EditValueChanged, AddressOf opt.AllAskWeight_EditValueChanged
 
 
-        ict.Edit.Appearance.BackColor = Color.Transparent
+        cateAutoWeightItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        Dim ico As New DevExpress.XtraBars.BarEditItem
-        ico.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        ico.EditValue = False
-        ico.EditWidth = 150
-        Dim repalico As New RepositoryItemCheckEdit()
-        repalico.GlyphAlignment = HorzAlignment.Default
-        repalico.Caption = "Is CateSellIncludeTax"
-        repalico.AllowFocused = False
-        ico.Edit = repalico
+        Dim cateSellIncludeTaxItem As New DevExpress.XtraBars.BarEditItem
+        cateSellIncludeTaxItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        cateSellIncludeTaxItem.EditValue = False
+        cateSellIncludeTaxItem.EditWidth = 150
+        Dim cateSellIncludeTaxEdit As New RepositoryItemCheckEdit()
+        cateSellIncludeTaxEdit.GlyphAlignment = HorzAlignment.Default
+        cateSellIncludeTaxEdit.Caption = "Is CateSellIncludeTax"
+        cateSellIncludeTaxEdit.AllowFocused = False
+        cateSellIncludeTaxItem.Edit = cateSellIncludeTaxEdit
 
-        AddHandler ico.EditValueChanged, AddressOf opt.AllSellIncludeTax_EditValueChanged
+        AddHandler cateSellIncludeTaxItem.EditValueChanged, AddressOf opt.AllSellIncludeTax_EditValueChanged
 
-        ico.Edit.Appearance.BackColor = Color.Transparent
-
-
-        Dim ictp As New DevExpress.XtraBars.BarEditItem
-        ictp.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        ictp.EditValue = False
-        ictp.EditWidth = 150
-        Dim repalictp As New RepositoryItemCheckEdit()
-        repalictp.GlyphAlignment = HorzAlignment.Default
-        repalictp.Caption = "Is CatPurchaseIncludeTax"
-        repalictp.AllowFocused = False
-        ictp.Edit = repalictp
-
-        MenuCheckBy = ictp
-
-        ictp.Edit.Appearance.BackColor = Color.Transparent
+        cateSellIncludeTaxItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        Dim ct As New DevExpress.XtraBars.BarEditItem
-        ct.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        ct.EditValue = False
-        ct.EditWidth = 110
-        Dim repalct As New RepositoryItemCheckEdit()
-        repalct.GlyphAlignment = HorzAlignment.Default
-        repalct.Caption = "Is Auto Weight"
-        repalct.AllowFocused = False
-        ct.Edit = repalct
+        Dim catePurchaseIncludeTaxItem As New DevExpress.XtraBars.BarEditItem
+        catePurchaseIncludeTaxItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        catePurchaseIncludeTaxItem.EditValue = False
+        catePurchaseIncludeTaxItem.EditWidth = 150
+        Dim catePurchaseIncludeTaxEdit As New RepositoryItemCheckEdit()
+        catePurchaseIncludeTaxEdit.GlyphAlignment = HorzAlignment.Default
+        catePurchaseIncludeTaxEdit.Caption = "Is CatPurchaseIncludeTax"
+        catePurchaseIncludeTaxEdit.AllowFocused = False
+        catePurchaseIncludeTaxItem.Edit = catePurchaseIncludeTaxEdit
 
-        MenuUnCheckAll = ct
+        MenuCheckBy = catePurchaseIncludeTaxItem
 
-
-        ct.Edit.Appearance.BackColor = Color.Transparent
-
-
-        Dim cit As New DevExpress.XtraBars.BarEditItem
-        cit.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        cit.EditValue = False
-        cit.EditWidth = 110
-        Dim repalict1 As New RepositoryItemCheckEdit()
-        repalict1.GlyphAlignment = HorzAlignment.Default
-        repalict1.Caption = "Is Sell Include Tax"
-        repalict1.AllowFocused = False
-        cit.Edit = repalict1
-
-        MenuCheckBySaleTax = cit
+        catePurchaseIncludeTaxItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        cit.Edit.Appearance.BackColor = Color.Transparent
+        Dim autoWeightItem As New DevExpress.XtraBars.BarEditItem
+        autoWeightItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        autoWeightItem.EditValue = False
+        autoWeightItem.EditWidth = 110
+        Dim autoWeightEdit As New RepositoryItemCheckEdit()
+        autoWeightEdit.GlyphAlignment = HorzAlignment.Default
+        autoWeightEdit.Caption = "Is Auto Weight"
+        autoWeightEdit.AllowFocused = False
+        autoWeightItem.Edit = autoWeightEdit
+
+        MenuUnCheckAll = autoWeightItem
 
 
-        Dim cip As New DevExpress.XtraBars.BarEditItem
-        cip.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        cip.EditValue = False
-        cip.EditWidth = 110
-        Dim repalict2 As New RepositoryItemCheckEdit()
-        repalict2.GlyphAlignment = HorzAlignment.Default
-        repalict2.Caption = "Is Purchase Include Tax"
-        repalict2.AllowFocused = False
-        cip.Edit = repalict2
-
-        MenuCheckByPurchaseTax = cip
+        autoWeightItem.Edit.Appearance.BackColor = Color.Transparent
 
 
-        cip.Edit.Appearance.BackColor = Color.Transparent
+        Dim sellIncludeTaxItem As New DevExpress.XtraBars.BarEditItem
+        sellIncludeTaxItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        sellIncludeTaxItem.EditValue = False
+        sellIncludeTaxItem.EditWidth = 110
+        Dim sellIncludeTaxEdit As New RepositoryItemCheckEdit()
+        sellIncludeTaxEdit.GlyphAlignment = HorzAlignment.Default
+        sellIncludeTaxEdit.Caption = "Is Sell Include Tax"
+        sellIncludeTaxEdit.AllowFocused = False
+        sellIncludeTaxItem.Edit = sellIncludeTaxEdit
 
-        opt.WeightByDefault = fgt : opt.ShowFooter = joint : opt.DDetailsByPixel = sco : opt.AllAskWeight = ict : opt.AllSellIncludeTax = ico
+        MenuCheckBySaleTax = sellIncludeTaxItem
+
+
+        sellIncludeTaxItem.Edit.Appearance.BackColor = Color.Transparent
+
+
+        Dim purchaseIncludeTaxItem As New DevExpress.XtraBars.BarEditItem
+        purchaseIncludeTaxItem.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        purchaseIncludeTaxItem.EditValue = False
+        purchaseIncludeTaxItem.EditWidth = 110
+        Dim purchaseIncludeTaxEdit As New RepositoryItemCheckEdit()
+        purchaseIncludeTaxEdit.GlyphAlignment = HorzAlignment.Default
+        purchaseIncludeTaxEdit.Caption = "Is Purchase Include Tax"
+        purchaseIncludeTaxEdit.AllowFocused = False
+        purchaseIncludeTaxItem.Edit = purchaseIncludeTaxEdit
+
+        MenuCheckByPurchaseTax = purchaseIncludeTaxItem
+
+
+        purchaseIncludeTaxItem.Edit.Appearance.BackColor = Color.Transparent
+
+        opt.WeightByDefault = fixedGroupTopItem : opt.ShowFooter = showFooterItem : opt.DDetailsByPixel = smoothScrollingItem : opt.AllAskWeight = cateAutoWeightItem : opt.AllSellIncludeTax = cateSellIncludeTaxItem
         Dim includeTaxgroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Include Tax") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         ' Is Auto Weight sits with the item-level tax options, while the category-level toggles go
         ' in the group below.
-        includeTaxgroup.ItemLinks.AddRange(New BarItem() {cit, cip, ct})
+        includeTaxgroup.ItemLinks.AddRange(New BarItem() {sellIncludeTaxItem, purchaseIncludeTaxItem, autoWeightItem})
 
         Dim CategoryGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Category") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        CategoryGroup.ItemLinks.AddRange(New BarItem() {ico, ictp, ict})
+        CategoryGroup.ItemLinks.AddRange(New BarItem() {cateSellIncludeTaxItem, catePurchaseIncludeTaxItem, cateAutoWeightItem})
 
         ' This array fixes the left-to-right order of groups on the page, independent of the order
         ' they were built in.
         myCustomPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {newgroup, deletegroup, Editgroup, exportgroup, actiongroup, Producitongroup, refreashgroup, viewgroup, additionalgroup, includeTaxgroup, CategoryGroup})
         ' Added last, after the page already holds all its groups.
-        Startup.RibbonControl1.PageCategories.Add(pages)
+        Startup.RibbonControl1.PageCategories.Add(category)
     End Sub
 
 
