@@ -170,11 +170,11 @@ Public Class frmPurchaseCategorywiseReport
 
         Try
 
-            Dim CC As Net.Mail.MailAddress
+            Dim toAddress As Net.Mail.MailAddress
             Dim From As New Net.Mail.MailAddress(_From, _EmailDisplayName)
-            CC = New Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
+            toAddress = New Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
 
-            Using msg As New Net.Mail.MailMessage(From, CC)
+            Using msg As New Net.Mail.MailMessage(From, toAddress)
 
             If _SendInvoiceCopyToMe = True Then msg.To.Add(_From)
 
