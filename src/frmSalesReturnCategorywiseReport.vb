@@ -106,25 +106,25 @@ Public Class frmSalesReturnCategorywiseReport
         Finally
             SQLconn.Dispose()
         End Try
-        Dim sum1 As Double = 0
-        Dim sum2 As Double = 0
-        Dim sum3 As Double = 0
-        Dim sum4 As Double = 0
-        Dim sum5 As Double = 0
+        Dim totalQty As Double = 0
+        Dim totalCost As Double = 0
+        Dim totalTotCost As Double = 0
+        Dim totalSales As Double = 0
+        Dim totalProfit As Double = 0
         ' Compute on an empty table gives DBNull, so the sums stay at zero when no rows come back.
         If dt.Rows.Count > 0 Then
-            sum1 = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
-            sum2 = Convert.ToDouble(dt.Compute("SUM(Cost)", ""))
-            sum3 = Convert.ToDouble(dt.Compute("SUM(TotCost)", ""))
-            sum4 = Convert.ToDouble(dt.Compute("SUM(Sales)", ""))
-            sum5 = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
+            totalQty = Convert.ToDouble(dt.Compute("SUM(Qty)", ""))
+            totalCost = Convert.ToDouble(dt.Compute("SUM(Cost)", ""))
+            totalTotCost = Convert.ToDouble(dt.Compute("SUM(TotCost)", ""))
+            totalSales = Convert.ToDouble(dt.Compute("SUM(Sales)", ""))
+            totalProfit = Convert.ToDouble(dt.Compute("SUM(Profit)", ""))
         End If
         ' A zero total shows as "[Qty Empty]" in the mail rather than 0.
-        Replace("Qty", CStr(IIf(sum1 <> "0", sum1, "[" + "Qty".ToString + " Empty]")))
-        Replace("Cost", CStr(IIf(sum2 <> "0", sum2, "[" + "Cost".ToString + " Empty]")))
-        Replace("TotCost", CStr(IIf(sum3 <> "0", sum3, "[" + "TotCost".ToString + " Empty]")))
-        Replace("Sales", CStr(IIf(sum4 <> "0", sum4, "[" + "Sales".ToString + " Empty]")))
-        Replace("Profit", CStr(IIf(sum5 <> "0", sum5, "[" + "Profit".ToString + " Empty]")))
+        Replace("Qty", CStr(IIf(totalQty <> "0", totalQty, "[" + "Qty".ToString + " Empty]")))
+        Replace("Cost", CStr(IIf(totalCost <> "0", totalCost, "[" + "Cost".ToString + " Empty]")))
+        Replace("TotCost", CStr(IIf(totalTotCost <> "0", totalTotCost, "[" + "TotCost".ToString + " Empty]")))
+        Replace("Sales", CStr(IIf(totalSales <> "0", totalSales, "[" + "Sales".ToString + " Empty]")))
+        Replace("Profit", CStr(IIf(totalProfit <> "0", totalProfit, "[" + "Profit".ToString + " Empty]")))
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(Me.PublicMEM)
         End If
@@ -191,8 +191,8 @@ Public Class frmSalesReturnCategorywiseReport
 
             ' Converts the filled rich-text document into the mail body, so it must run after all
             ' replacements.
-            Dim xx = New RichEditMailMessageExporter(Me.richcontrol, mailMsg)
-            xx.Export()
+            Dim exporter = New RichEditMailMessageExporter(Me.richcontrol, mailMsg)
+            exporter.Export()
 
             Using smtpClient As New SmtpClient(_EmailHost) With {.Port = 587}
             Dim s As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
