@@ -195,25 +195,25 @@ Public Class frminventory
         PageGroupFlow.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {barEditItem2, itemPageGroupContain8, barEditItem3})
         OwnPage.Groups.Add(PageGroupFlow)
 
-        Dim givenotificationg2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
-        AddHandler givenotificationg2.CaptionButtonClick, Sub()
+        Dim notifyGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
+        AddHandler notifyGroup.CaptionButtonClick, Sub()
                                                               ''SMS ADDING
 
-                                                              Dim qwe As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+                                                              Dim settingsMenu As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
                                                               Dim Mail_sett, sms_sett As DevExpress.XtraBars.BarButtonItem
-                                                              Dim asm As New DevExpress.XtraBars.BarButtonItem
-                                                              asm.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
-                                                              asm.Caption = "Mail Setting"
-                                                              Mail_sett = asm
-                                                              Dim bsms As New DevExpress.XtraBars.BarButtonItem
-                                                              bsms.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
-                                                              bsms.Caption = "SMS Setting"
-                                                              sms_sett = bsms
+                                                              Dim mailSettingButton As New DevExpress.XtraBars.BarButtonItem
+                                                              mailSettingButton.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
+                                                              mailSettingButton.Caption = "Mail Setting"
+                                                              Mail_sett = mailSettingButton
+                                                              Dim smsSettingButton As New DevExpress.XtraBars.BarButtonItem
+                                                              smsSettingButton.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
+                                                              smsSettingButton.Caption = "SMS Setting"
+                                                              sms_sett = smsSettingButton
                                                               AddHandler sms_sett.ItemClick, Sub() RibbonClass.SMSMMANAGER()
                                                               AddHandler Mail_sett.ItemClick, Sub() Child(Email_Manager, False)
-                                                              qwe.AddItem(Mail_sett)
-                                                              qwe.AddItem(sms_sett)
-                                                              qwe.ShowPopup(MousePosition)
+                                                              settingsMenu.AddItem(Mail_sett)
+                                                              settingsMenu.AddItem(sms_sett)
+                                                              settingsMenu.ShowPopup(MousePosition)
                                                           End Sub
 
         Dim btnAdvance_reapplyfiltera1 As New DevExpress.XtraBars.BarButtonItem
