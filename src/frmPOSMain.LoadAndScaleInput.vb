@@ -258,9 +258,9 @@ Partial Public Class frmPOSMain
             txtWeightDisplay.BackColor = Color.White
 
 
-            th1 = Nothing
-            th1 = New Thread(AddressOf serialtohere1) With {.IsBackground = True}
-            th1.Start()
+            scaleWatchThread = Nothing
+            scaleWatchThread = New Thread(AddressOf serialtohere1) With {.IsBackground = True}
+            scaleWatchThread.Start()
             Timer1.Start()
 
         Catch ex As Exception

@@ -216,10 +216,10 @@ Partial Public Class frmPOSMain
 
         Try
             Try
-                If Not th1 Is Nothing Then
+                If Not scaleWatchThread Is Nothing Then
                     ' Aborting raises ThreadAbortException, which is swallowed here so the
                     ' shutdown carries on.
-                    th1.Abort()
+                    scaleWatchThread.Abort()
                 End If
             Catch Tex As ThreadAbortException
             Catch ex As Exception

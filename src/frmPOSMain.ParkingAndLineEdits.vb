@@ -42,51 +42,51 @@ Partial Public Class frmPOSMain
 
             If e.Column.FieldName = "posweight" Then
                 If GridView5.GetFocusedRowCellValue(colweightfrommachine).ToString = "True" Then
-                    Dim frgrm As Double
+                    Dim weight As Double
                     Try
-                        frgrm = serialtohere()
+                        weight = serialtohere()
                         ' The scale reading is scaled down by 1000, so 1250 becomes 1.25.
-                        frgrm = frgrm / 1000
+                        weight = weight / 1000
                     Catch ex As Exception
                         Try
-                            Dim grm As New frmCustomWeightAsk((GridView5.GetFocusedRowCellValue(colmesure)).ToString)
-                            grm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
-                            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, grm)
+                            Dim weightForm As New frmCustomWeightAsk((GridView5.GetFocusedRowCellValue(colmesure)).ToString)
+                            weightForm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
+                            Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, weightForm)
                             flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                             flyout.ShowDialog()
                             Dim totalgramsindecimaltokg As Integer
-                            If grm.ComboBoxEdit1.Text > 0 Then
-                                totalgramsindecimaltokg = 1000 * grm.ComboBoxEdit1.Text
+                            If weightForm.ComboBoxEdit1.Text > 0 Then
+                                totalgramsindecimaltokg = 1000 * weightForm.ComboBoxEdit1.Text
                             Else
                                 totalgramsindecimaltokg = 0
                             End If
-                            totalgramsindecimaltokg += grm.ComboBoxEdit2.Text
+                            totalgramsindecimaltokg += weightForm.ComboBoxEdit2.Text
                             ' TextEdit1 was prefilled with the row's current quantity, so closing
                             ' the dialog unchanged keeps that quantity.
-                            frgrm = grm.TextEdit1.Text
+                            weight = weightForm.TextEdit1.Text
 
                         Catch ex1 As Exception
                             Throw
                         End Try
                     End Try
 
-                    SetRowValue(GridView5, colQuantity, frgrm)
+                    SetRowValue(GridView5, colQuantity, weight)
 
                     ' The row stays flagged as weighed even when the weight was typed in, so the
                     ' next click takes the same path.
                     SetRowValue(GridView5, colweightfrommachine, True)
                     ' The shown weight joins the quantity and measure, so 1.25 with measure M
                     ' shows as "1.25 M".
-                    SetRowValue(GridView5, colposweight, frgrm.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                    SetRowValue(GridView5, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
                 Else
 
 
-                    Dim grm As New ItemQuantity
-                    grm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
-                    Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, grm)
+                    Dim weightForm As New ItemQuantity
+                    weightForm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
+                    Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, weightForm)
                     flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                     flyout.ShowDialog()
-                    Dim str As String = grm.TextEdit1.Text
+                    Dim str As String = weightForm.TextEdit1.Text
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, str)
                     ' A measure of "0" means no unit, so only the quantity is shown, for example
                     ' "3" rather than "3 M".
@@ -126,9 +126,9 @@ Partial Public Class frmPOSMain
 
             End Try
             Try
-                If th1 IsNot Nothing Then
+                If scaleWatchThread IsNot Nothing Then
                     ' Aborting raises ThreadAbortException, which is caught and ignored here.
-                    th1.Abort()
+                    scaleWatchThread.Abort()
                 End If
             Catch exthread As Threading.ThreadAbortException
             Catch ex As Exception
@@ -240,14 +240,14 @@ Partial Public Class frmPOSMain
                 ' globalchangenames stays False while the park dialog and save_Park run, and is
                 ' set back to True before the bill is cleared.
                 globalchangenames = False
-                Dim obj As New FrmPark_Invoice
+                Dim parkForm As New FrmPark_Invoice
 
-                Dim flout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, obj)
-                flout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                flout.ShowDialog()
+                Dim parkDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, parkForm)
+                parkDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                parkDialog.ShowDialog()
                 ' CustomerNm must hold the entered name before save_Park runs. It is reset
                 ' afterwards along with the sale globals so the next bill starts fresh.
-                CustomerNm = obj.TextEdit1.Text
+                CustomerNm = parkForm.TextEdit1.Text
 
                 save_Park()
                 globalchangenames = True
@@ -338,47 +338,47 @@ Partial Public Class frmPOSMain
             Dim invid As Integer = GetRowValue(GridView4, colInvoiceID)
             ' AsEnumerable makes the Where run in memory, so every Park_List1 row is fetched
             ' before filtering on InSales.
-            Dim v = (From i In New DataClasses1DataContext().Park_List1s.AsEnumerable _
+            Dim parkedLines = (From i In New DataClasses1DataContext().Park_List1s.AsEnumerable _
                            Where i.InSales = invid
                            Select i)
 
-            If v Is Nothing Then Exit Sub
+            If parkedLines Is Nothing Then Exit Sub
             ' The current bill is cleared first, so unparking replaces it rather than merging. If
             ' no parked lines match, the bill ends up empty and the panels still close.
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each ff In v
+            For Each parkedLine In parkedLines
 
                 ' Each parked line becomes a new grid row. UpdateCurrentRow below commits it
                 ' before the next AddNewRow, so the SetRowValue calls always land on the row just
                 ' added.
                 GridView5.AddNewRow()
-                SetRowValue(GridView5, colItem, ff.Item)
-                SetRowValue(GridView5, colType, ff.Type)
-                SetRowValue(GridView5, colWithoutGSTRate_New, ff.Saving)
-                SetRowValue(GridView5, GridColumn1, ff.HSN_SAC)
+                SetRowValue(GridView5, colItem, parkedLine.Item)
+                SetRowValue(GridView5, colType, parkedLine.Type)
+                SetRowValue(GridView5, colWithoutGSTRate_New, parkedLine.Saving)
+                SetRowValue(GridView5, GridColumn1, parkedLine.HSN_SAC)
 
-                SetRowValue(GridView5, colQuantity, ff.Quantity)
-                SetRowValue(GridView5, colposweight, ff.Quantity & " " & ff.mesure)
-                SetRowValue(GridView5, GridColumn2, ff._1_Rate)
-                SetRowValue(GridView5, GridColumn3, ff._1_Discount)
-                SetRowValue(GridView5, colTotalDiscount, ff.Total_Discount)
-                SetRowValue(GridView5, colTaxableValues, ff.Taxable_Values)
-                SetRowValue(GridView5, colwithoutGSTTotal, ff.Taxable_Values)
-                SetRowValue(GridView5, colTotalAmt_, ff.Total_Amt_)
-                SetRowValue(GridView5, colCGST, ff.CGST)
-                SetRowValue(GridView5, colCGSTAmt_, ff.CGST_Amt_)
-                SetRowValue(GridView5, colSGST, ff.SGST)
-                SetRowValue(GridView5, colSGSTAmt_, ff.SGST_Amt_)
-                SetRowValue(GridView5, colIGST, ff.IGST)
-                SetRowValue(GridView5, colIGSTAmt_, ff.IGST_Amt_)
-                SetRowValue(GridView5, colCESS, ff.CESS)
-                SetRowValue(GridView5, colCESSAmt_, ff.CESS_Amt_)
+                SetRowValue(GridView5, colQuantity, parkedLine.Quantity)
+                SetRowValue(GridView5, colposweight, parkedLine.Quantity & " " & parkedLine.mesure)
+                SetRowValue(GridView5, GridColumn2, parkedLine._1_Rate)
+                SetRowValue(GridView5, GridColumn3, parkedLine._1_Discount)
+                SetRowValue(GridView5, colTotalDiscount, parkedLine.Total_Discount)
+                SetRowValue(GridView5, colTaxableValues, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, colwithoutGSTTotal, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, colTotalAmt_, parkedLine.Total_Amt_)
+                SetRowValue(GridView5, colCGST, parkedLine.CGST)
+                SetRowValue(GridView5, colCGSTAmt_, parkedLine.CGST_Amt_)
+                SetRowValue(GridView5, colSGST, parkedLine.SGST)
+                SetRowValue(GridView5, colSGSTAmt_, parkedLine.SGST_Amt_)
+                SetRowValue(GridView5, colIGST, parkedLine.IGST)
+                SetRowValue(GridView5, colIGSTAmt_, parkedLine.IGST_Amt_)
+                SetRowValue(GridView5, colCESS, parkedLine.CESS)
+                SetRowValue(GridView5, colCESSAmt_, parkedLine.CESS_Amt_)
                 ' Unparked rows are always marked as weighed, so a later click on their weight
                 ' cell goes down the scale path.
                 SetRowValue(GridView5, colweightfrommachine, True)
-                SetRowValue(GridView5, stablerate, ff.Saving)
-                SetRowValue(GridView5, colmesure, ff.mesure)
-                SetRowValue(GridView5, ColSalesman_ID, ff.Salesman_ID)
+                SetRowValue(GridView5, stablerate, parkedLine.Saving)
+                SetRowValue(GridView5, colmesure, parkedLine.mesure)
+                SetRowValue(GridView5, ColSalesman_ID, parkedLine.Salesman_ID)
                 ' Totals are recalculated after every row, so the bill figures stay correct even
                 ' if a later row fails.
                 LeaveOrEditvalueEvent()

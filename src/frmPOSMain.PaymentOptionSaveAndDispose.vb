@@ -244,8 +244,8 @@ Partial Public Class frmPOSMain
             Catch ex As Exception
             End Try
             Try
-                If Not th1 Is Nothing Then
-                    th1.Abort()
+                If Not scaleWatchThread Is Nothing Then
+                    scaleWatchThread.Abort()
 
 
                 End If

@@ -25,13 +25,13 @@ Partial Public Class frmPOSMain
     Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
 
     ''' <summary>
-    ''' Code on th1 runs off the UI thread, so it must not touch any control directly; it has to
+    ''' Code on scaleWatchThread runs off the UI thread, so it must not touch any control directly; it has to
     ''' go through Invoke or BeginInvoke. Under the debugger, Windows Forms throws
     ''' InvalidOperationException on cross-thread control access. A Thread is a foreground
     ''' thread unless IsBackground is set, so it keeps the process alive after this screen
     ''' closes.
     ''' </summary>
-    Private th1 As System.Threading.Thread
+    Private scaleWatchThread As System.Threading.Thread
     ''' <summary>
     ''' cropIamge and cropIamgeT are declared outside the designer list, so they are in no
     ''' Controls collection unless code adds them. A control that is in no Controls collection
