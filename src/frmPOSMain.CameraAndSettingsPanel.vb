@@ -48,13 +48,13 @@ Partial Public Class frmPOSMain
 
     Private Sub BarButtonItem10_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem10.ItemClick
         Try
-            Dim Cam As FilterInfo
+            Dim camera As FilterInfo
             Try
                 CheckEdit2.Checked = True
                 CaptureDevice = New FilterInfoCollection(FilterCategory.VideoInputDevice)
                 ComboBoxEdit3.Properties.Items.Clear()
-                For Each Cam In CaptureDevice
-                    ComboBoxEdit3.Properties.Items.Add(Cam.Name)
+                For Each camera In CaptureDevice
+                    ComboBoxEdit3.Properties.Items.Add(camera.Name)
                 Next
                 ComboBoxEdit3.SelectedIndex = 0
                 ' An empty name means no camera was listed, so leave before any device is opened.

@@ -22,44 +22,44 @@ Partial Public Class frmPOSMain
         Try
 
             Dim db As New DataClasses1DataContext
-            Dim Olddr As Tbl_StaffMaster
+            Dim lastUserEntry As Tbl_StaffMaster
             ' The newest register row for this user, company and counter supplies the new row's
             ' opening amount and shift number; without one, the opening amount starts at zero.
-            Olddr = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
-            Dim fs As String
-            Dim start As String = Application.StartupPath.Replace("\bin\x86\Release", "")
-            fs = start & "\BillingCounter.txt"
-            Dim fullname As String = ""
+            lastUserEntry = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
+            Dim counterFile As String
+            Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+            counterFile = appFolder & "\BillingCounter.txt"
+            Dim counterName As String = ""
             ' If the file is missing, Billing_Counter is saved as an empty string.
-            If File.Exists(start & "\BillingCounter.txt") = True Then
-                Using reader As TextReader = New StreamReader(fs)
-                    fullname = reader.ReadLine()
+            If File.Exists(appFolder & "\BillingCounter.txt") = True Then
+                Using reader As TextReader = New StreamReader(counterFile)
+                    counterName = reader.ReadLine()
                 End Using
             End If
 
-            Dim dr As Tbl_StaffMaster
+            Dim lastCounterEntry As Tbl_StaffMaster
             ' This picks the newest row for the counter from any user, so Sr_No continues the
             ' counter's sequence and starts at 1 when there is none.
-            dr = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
+            lastCounterEntry = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName Order By i.ID Descending Select i).FirstOrDefault
 
-            Dim drr As New Tbl_StaffMaster
+            Dim newEntry As New Tbl_StaffMaster
             ' Only cash sales are written to the shift register.
             If RadioGroup2.Text = "Cash" Then
-                With drr
-                    If dr IsNot Nothing Then
-                        .Sr_No = dr.Sr_No + 1
+                With newEntry
+                    If lastCounterEntry IsNot Nothing Then
+                        .Sr_No = lastCounterEntry.Sr_No + 1
                     Else
                         .Sr_No = 1
                     End If
                     .P_Date = Date.Now
-                    .Billing_Counter = fullname
+                    .Billing_Counter = counterName
                     .UserName = _UserName
                     .Type = "BUY"
-                    .Opening_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount)
-                    If Olddr IsNot Nothing Then .Sift_No = Olddr.Sift_No
+                    .Opening_Amount = If(lastUserEntry Is Nothing, 0, lastUserEntry.Closing_Amount)
+                    If lastUserEntry IsNot Nothing Then .Sift_No = lastUserEntry.Sift_No
                     .Remark = ""
                     .Amount = 0
-                    .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount)
+                    .Closing_Amount = If(lastUserEntry Is Nothing, 0, lastUserEntry.Closing_Amount)
 
                     ' LabelControl10.Text is converted to a number for these comparisons. When the
                     ' old and new totals are equal, neither branch runs, so Cr_Dr stays unset and
@@ -70,17 +70,17 @@ Partial Public Class frmPOSMain
                         .Cr_Dr = "CR"
                         Dim Diff As Double = LabelControl10.Text - OldGrandTotal
                         .Amount = Diff
-                        .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount) + Diff
+                        .Closing_Amount = If(lastUserEntry Is Nothing, 0, lastUserEntry.Closing_Amount) + Diff
                     ElseIf OldGrandTotal > LabelControl10.Text Then
                         .Cr_Dr = "DR"
                         Dim Diff As Double = OldGrandTotal - LabelControl10.Text
                         .Amount = -Diff
-                        .Closing_Amount = If(Olddr Is Nothing, 0, Olddr.Closing_Amount) - Diff
+                        .Closing_Amount = If(lastUserEntry Is Nothing, 0, lastUserEntry.Closing_Amount) - Diff
                     End If
                     .Doc_No = OldInvoice
                     .Company_Code = _CompanyCode
                 End With
-                db.Tbl_StaffMasters.InsertOnSubmit(drr)
+                db.Tbl_StaffMasters.InsertOnSubmit(newEntry)
                 db.SubmitChanges()
             End If
 
@@ -93,8 +93,8 @@ Partial Public Class frmPOSMain
         Try
             Dim db = New DataClasses1DataContext
 
-            Dim dr As New tblPaymentOption
-            With dr
+            Dim paymentRow As New tblPaymentOption
+            With paymentRow
                 .Company_Code = _CompanyCode
                 .User_ID = _UserName
                 ' If the totals are equal, Amount is left unset but the payment row is still
@@ -112,21 +112,21 @@ Partial Public Class frmPOSMain
                 .Invoice_ID = OldInvoice
                 .Counter_Name = GblCounterName
             End With
-            db.tblPaymentOptions.InsertOnSubmit(dr)
+            db.tblPaymentOptions.InsertOnSubmit(paymentRow)
             ' The payment row is committed before the ledger work, so a ledger failure still
             ' leaves the payment saved.
             db.SubmitChanges()
 
             If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
-                Dim LA As Business_Balance_Ledger
+                Dim lastEntry As Business_Balance_Ledger
                 ' A ledger entry is only added when this customer already has a ledger row.
-                LA = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If LA IsNot Nothing Then
+                lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If lastEntry IsNot Nothing Then
 
-                    Dim BL As New Business_Balance_Ledger
+                    Dim ledgerEntry As New Business_Balance_Ledger
                     ' "ON A/C" sales are never written to the ledger here.
                     If RadioGroup2.Text <> "ON A/C" Then
-                        With BL
+                        With ledgerEntry
                             .Date = Date.Now
                             .Type = "Sale Item"
                             .Doc_No = OldInvoice
@@ -136,16 +136,16 @@ Partial Public Class frmPOSMain
                                 Dim Diff As Double = LabelControl10.Text - OldGrandTotal
                                 .Note = Diff.ToString & "Ruppes Credit added"
                                 .Credit = Diff
-                                .Closing_Balance = LA.Closing_Balance + Diff
+                                .Closing_Balance = lastEntry.Closing_Balance + Diff
                             ElseIf OldGrandTotal > LabelControl10.Text Then
                                 Dim Diff As Double = OldGrandTotal - LabelControl10.Text
                                 .Note = -Diff.ToString & "Ruppes Debit added"
                                 .Debit = -Diff
-                                .Closing_Balance = LA.Closing_Balance + -Diff
+                                .Closing_Balance = lastEntry.Closing_Balance + -Diff
                             End If
 
                         End With
-                        db.Business_Balance_Ledgers.InsertOnSubmit(BL)
+                        db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                         db.SubmitChanges()
                     End If
 

@@ -34,39 +34,39 @@ Partial Public Class frmPOSMain
             Next
 
 
-            Dim obj As New DataClasses1DataContext
-            ' If no header matches, bb1(0) throws. The outer handler then logs the error, and no
+            Dim db As New DataClasses1DataContext
+            ' If no header matches, invoices(0) throws. The outer handler then logs the error, and no
             ' header or line is saved.
-            Dim bb1 = (From cust In obj.Sale_Invoices Where cust.Invoice_ID = OldInvoice And cust.Company_Code = _CompanyCode).ToList()
-            bb1(0).CashAmount = 0
-            bb1(0).ChangeAmount = 0
-            bb1(0).IsUpload = False
-            bb1(0).Company_Code = _CompanyCode
+            Dim invoices = (From cust In db.Sale_Invoices Where cust.Invoice_ID = OldInvoice And cust.Company_Code = _CompanyCode).ToList()
+            invoices(0).CashAmount = 0
+            invoices(0).ChangeAmount = 0
+            invoices(0).IsUpload = False
+            invoices(0).Company_Code = _CompanyCode
             ' The value in LabelControl12 is subtracted from the grid total. Val reads leading
             ' digits and gives 0 for non-numeric text. For example, a total of 1050 with the label
             ' "50" stores 1000. Grand_Total below uses the same formula, so the two stay equal.
-            bb1(0).Total_Invoice = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
-            bb1(0).POSfinalpayment = Convert.ToDouble(LabelControl10.Text)
-            bb1(0).Total_Discount = GetTotal(colTotalDiscount)
-            bb1(0).Total_Taxable = GetTotal(colTaxableValues)
+            invoices(0).Total_Invoice = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
+            invoices(0).POSfinalpayment = Convert.ToDouble(LabelControl10.Text)
+            invoices(0).Total_Discount = GetTotal(colTotalDiscount)
+            invoices(0).Total_Taxable = GetTotal(colTaxableValues)
             ' The sum of the four tax columns. For example, CGST 9 + SGST 9 + IGST 0 + CESS 1
             ' gives 19.
-            bb1(0).Total_Tax = GetTotal(colIGSTAmt_) + GetTotal(colSGSTAmt_) + GetTotal(colCGSTAmt_) + GetTotal(colCESSAmt_)
-            bb1(0).Total_IGST = GetTotal(colIGSTAmt_)
-            bb1(0).Total_SGST = GetTotal(colSGSTAmt_)
-            bb1(0).Total_CGST = GetTotal(colCGSTAmt_)
-            bb1(0).Total_CESS = GetTotal(colCESSAmt_)
-            bb1(0).Grand_Total = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
-            bb1(0).Counter_Name = GblCounterName
-            bb1(0).User_ID = _UserName
+            invoices(0).Total_Tax = GetTotal(colIGSTAmt_) + GetTotal(colSGSTAmt_) + GetTotal(colCGSTAmt_) + GetTotal(colCESSAmt_)
+            invoices(0).Total_IGST = GetTotal(colIGSTAmt_)
+            invoices(0).Total_SGST = GetTotal(colSGSTAmt_)
+            invoices(0).Total_CGST = GetTotal(colCGSTAmt_)
+            invoices(0).Total_CESS = GetTotal(colCESSAmt_)
+            invoices(0).Grand_Total = GetTotal(colTotalAmt_) - Val(LabelControl12.Text)
+            invoices(0).Counter_Name = GblCounterName
+            invoices(0).User_ID = _UserName
             ' Date.Now.Month runs from 1 to 12, hence the index Month - 1. Month and Year come
             ' from the clock at save time, not from the invoice.
-            Dim mnt = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+            Dim monthNames = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
 
-            bb1(0).Month = mnt(Date.Now.Month - 1)
-            bb1(0).Year = Date.Now.Year
+            invoices(0).Month = monthNames(Date.Now.Month - 1)
+            invoices(0).Year = Date.Now.Year
             ' This commits only the header. The item lines are saved one by one after it.
-            obj.SubmitChanges()
+            db.SubmitChanges()
             ' Each row gets its own data context. A row that fails leaves its pending changes in a
             ' context that is then dropped, so they are not resubmitted with later rows.
             For i As Integer = 0 To GridView5.DataRowCount - 1
@@ -78,14 +78,14 @@ Partial Public Class frmPOSMain
                     Dim Item_Quanity As Double = CDbl(GridView5.GetRowCellValue(i, colQuantity))
                     ' A line is matched on invoice code, item and company. If several lines match,
                     ' only the first one is updated.
-                    Dim bbj_line = (From cust In obj_Item_List.Sale_Invoice_Item_Lists Where cust.Invoice_Code = GblSalesID And cust.Item = Item_I And cust.Company_Code = _CompanyCode).FirstOrDefault()
+                    Dim existingLine = (From cust In obj_Item_List.Sale_Invoice_Item_Lists Where cust.Invoice_Code = GblSalesID And cust.Item = Item_I And cust.Company_Code = _CompanyCode).FirstOrDefault()
 
                     ' When no line matches, a new line is inserted. Otherwise the matching line is
                     ' reloaded by id and overwritten.
-                    If bbj_line Is Nothing Then
-                        Dim newDocument1 As New Sale_Invoice_Item_List
+                    If existingLine Is Nothing Then
+                        Dim newLine As New Sale_Invoice_Item_List
 
-                        With newDocument1
+                        With newLine
                             .Item = Convert.ToString(GridView5.GetRowCellValue(i, colItem))
                             .Description = Convert.ToString(GridView5.GetRowCellValue(i, colDescription))
                             .Type = Convert.ToString(GridView5.GetRowCellValue(i, colType))
@@ -135,14 +135,14 @@ Partial Public Class frmPOSMain
 
                         End With
 
-                        obj_Item_List.Sale_Invoice_Item_Lists.InsertOnSubmit(newDocument1)
+                        obj_Item_List.Sale_Invoice_Item_Lists.InsertOnSubmit(newLine)
                         obj_Item_List.SubmitChanges()
                     Else
                         ' The line is reloaded by id in a fresh context. Only the changes tracked
-                        ' by this context are written by newDocument1.SubmitChanges.
-                        Dim newDocument1 As New DataClasses1DataContext
-                        Dim bb2 = (From cust In newDocument1.Sale_Invoice_Item_Lists Where cust.id = bbj_line.id And cust.Company_Code = _CompanyCode).ToList()
-                        With bb2(0)
+                        ' by this context are written by lineDb.SubmitChanges.
+                        Dim lineDb As New DataClasses1DataContext
+                        Dim lines = (From cust In lineDb.Sale_Invoice_Item_Lists Where cust.id = existingLine.id And cust.Company_Code = _CompanyCode).ToList()
+                        With lines(0)
                             .Item = Convert.ToString(GridView5.GetRowCellValue(i, colItem))
                             .Description = Convert.ToString(GridView5.GetRowCellValue(i, colDescription))
                             .Type = Convert.ToString(GridView5.GetRowCellValue(i, colType))
@@ -187,7 +187,7 @@ Partial Public Class frmPOSMain
                             End If
 
                         End With
-                        newDocument1.SubmitChanges()
+                        lineDb.SubmitChanges()
                     End If
 
                 Catch ex As Exception

@@ -108,20 +108,20 @@ Partial Public Class frmPOSMain
 
             ' Cash tendered is asked for only for cash sales with the due-amount box checked. It
             ' is written through a separate LINQ to SQL context, found by id and company code. If
-            ' no row matches, gg(0) throws and the error is ignored.
+            ' no row matches, invoices(0) throws and the error is ignored.
             If ChkDueAmount.Checked AndAlso RadioGroup2.Text = "Cash" Then
 
-                Dim aa As New DataClasses1DataContext
-                Dim tt As New FrmDueAmount(LabelControl10.Text, 0)
-                Dim ff As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, tt)
-                ff.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                If ff.ShowDialog = DialogResult.OK Then
+                Dim invoiceDb As New DataClasses1DataContext
+                Dim dueAmountForm As New FrmDueAmount(LabelControl10.Text, 0)
+                Dim dueDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, dueAmountForm)
+                dueDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                If dueDialog.ShowDialog = DialogResult.OK Then
                     Try
 
-                        Dim gg = (From cust In aa.Sale_Invoices Where (cust.id = Val(id) And cust.Company_Code = _CompanyCode)).ToList
-                        gg(0).CashAmount = tt.txtCashAmount.Text
-                        gg(0).ChangeAmount = tt.txtChangeAmount.Text
-                        aa.SubmitChanges()
+                        Dim invoices = (From cust In invoiceDb.Sale_Invoices Where (cust.id = Val(id) And cust.Company_Code = _CompanyCode)).ToList
+                        invoices(0).CashAmount = dueAmountForm.txtCashAmount.Text
+                        invoices(0).ChangeAmount = dueAmountForm.txtChangeAmount.Text
+                        invoiceDb.SubmitChanges()
                     Catch ex As Exception
 
                     End Try
@@ -155,16 +155,16 @@ Partial Public Class frmPOSMain
                             Dim dr1 As SqlDataReader
                             Dim cmd11 As New SqlCommand
                             Dim dt As New DataTable
-                            Dim ConnectionString As New SqlClient.SqlConnection(GblConectionString)
-                            ConnectionString.Open()
-                            Dim SqlCommand As New SqlClient.SqlCommand(query, ConnectionString)
-                            SqlCommand.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-                            SqlCommand.Parameters.AddWithValue("@InvoiceCode", id)
+                            Dim groupConnection As New SqlClient.SqlConnection(GblConectionString)
+                            groupConnection.Open()
+                            Dim groupCommand As New SqlClient.SqlCommand(query, groupConnection)
+                            groupCommand.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
+                            groupCommand.Parameters.AddWithValue("@InvoiceCode", id)
 
-                            Using sda As SqlDataAdapter = New SqlDataAdapter(SqlCommand)
+                            Using sda As SqlDataAdapter = New SqlDataAdapter(groupCommand)
                                 sda.Fill(dt)
                             End Using
-                            ConnectionString.Close()
+                            groupConnection.Close()
                             ' An error while printing any group lands in the Catch below, so the
                             ' remaining groups are not printed.
                             For Each row As Object In dt.Rows

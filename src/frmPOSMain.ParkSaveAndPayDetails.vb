@@ -186,14 +186,14 @@ Partial Public Class frmPOSMain
             End If
             ' This lookup ignores the user, so Sr_No runs on per counter across all cashiers. With
             ' no earlier row it starts at 1.
-            Dim obj2 As Tbl_StaffMaster = (From i In DB.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And (i.Billing_Counter = GblCounterName) Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastCounterEntry As Tbl_StaffMaster = (From i In DB.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And (i.Billing_Counter = GblCounterName) Order By i.ID Descending Select i).FirstOrDefault
             For Each row As DataRow In dtDetail.Rows
                 ' Only cash goes into the cash-drawer ledger; other pay types are skipped.
                 If row("PayType") = "CASH" Then
-                    Dim Stf = New Tbl_StaffMaster
-                    With Stf
-                        If obj2 IsNot Nothing Then
-                            .Sr_No = obj2.Sr_No + 1
+                    Dim staffEntry = New Tbl_StaffMaster
+                    With staffEntry
+                        If lastCounterEntry IsNot Nothing Then
+                            .Sr_No = lastCounterEntry.Sr_No + 1
                         Else
                             .Sr_No = 1
                         End If
@@ -221,12 +221,12 @@ Partial Public Class frmPOSMain
                         End If
                         .Company_Code = _CompanyCode
                     End With
-                    DB.Tbl_StaffMasters.InsertOnSubmit(Stf)
+                    DB.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                     ' Each cash row is submitted on its own, so rows saved before a failure stay
                     ' saved.
                     DB.SubmitChanges()
-                    obj2 = Stf
-                    objstaff = Stf
+                    lastCounterEntry = staffEntry
+                    objstaff = staffEntry
                 End If
             Next
         Catch ex As Exception

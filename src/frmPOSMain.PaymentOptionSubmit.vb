@@ -301,11 +301,11 @@ Partial Public Class frmPOSMain
                         Try
                             ' Indexing with (0) throws when the invoice is not found. The empty
                             ' Catch then skips storing cash and change, but the sale stays saved.
-                            Dim st = (From cust In db.Sale_Invoices
+                            Dim invoice = (From cust In db.Sale_Invoices
                                       Where CDbl(cust.id) = Val(_id) And cust.Company_Code = _CompanyCode
                                       ).ToList()(0)
-                            st.CashAmount = FrmInputQuantity.txtCashAmount.Text
-                            st.ChangeAmount = FrmInputQuantity.txtChangeAmount.Text
+                            invoice.CashAmount = FrmInputQuantity.txtCashAmount.Text
+                            invoice.ChangeAmount = FrmInputQuantity.txtChangeAmount.Text
 
                             db.SubmitChanges()
 

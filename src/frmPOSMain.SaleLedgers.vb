@@ -50,8 +50,8 @@ Partial Public Class frmPOSMain
                 ' A customer with no gift detail row yet gets a master row and an opening row with
                 ' zero balances, so the read below always has a Closing_Balance to add to.
                 If CType((From i In dc.GiftLedgerDetails Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault, GiftLedgerDetail) Is Nothing Then
-                    Dim dle As New GiftLedgerMaster With {.CreditDebit = 0, .Company_Code = _CompanyCode, .Business_Id = Val(LookUpEdit1.EditValue)}
-                    dc.GiftLedgerMasters.InsertOnSubmit(dle)
+                    Dim giftLedger As New GiftLedgerMaster With {.CreditDebit = 0, .Company_Code = _CompanyCode, .Business_Id = Val(LookUpEdit1.EditValue)}
+                    dc.GiftLedgerMasters.InsertOnSubmit(giftLedger)
                     dc.SubmitChanges()
 
                     Dim obj As New GiftLedgerDetail

@@ -59,16 +59,16 @@ Partial Public Class frmPOSMain
                 Dim vMinDB As New DataClasses1DataContext
                 ' The newest production master for this item in the current company is used as its
                 ' recipe. Items without a recipe deduct only themselves.
-                Dim Man As Production_Master = (From r In vMinDB.Production_Masters Where r.P_ItemID = Val(Itm) And r.Company_ID = _CompanyCode Order By r.ID Descending Select r).FirstOrDefault
-                If Man IsNot Nothing Then
-                    Dim vRow As IEnumerable(Of Production_Row_Detail) = From r In vMinDB.Production_Row_Details.AsEnumerable Where r.P_Main_ID = Man.ID Select r
+                Dim recipe As Production_Master = (From r In vMinDB.Production_Masters Where r.P_ItemID = Val(Itm) And r.Company_ID = _CompanyCode Order By r.ID Descending Select r).FirstOrDefault
+                If recipe IsNot Nothing Then
+                    Dim vRow As IEnumerable(Of Production_Row_Detail) = From r In vMinDB.Production_Row_Details.AsEnumerable Where r.P_Main_ID = recipe.ID Select r
                     For Each Rowitm As Production_Row_Detail In vRow
-                        Dim v1 As tblinventoryledger = (From r In vDB.tblinventoryledgers
+                        Dim componentLastEntry As tblinventoryledger = (From r In vDB.tblinventoryledgers
                             Where r.Item = Val(Rowitm.P_Row_ID)
                             Order By r.id Descending
                             Select r).FirstOrDefault
-                        If v1 IsNot Nothing Then
-                            Dim VAvail As Double? = v1.Available
+                        If componentLastEntry IsNot Nothing Then
+                            Dim VAvail As Double? = componentLastEntry.Available
                             Dim vInv As New tblinventoryledger
                             With vInv
                                 ' Each component is deducted by the sold quantity times its recipe

@@ -76,7 +76,7 @@ Partial Public Class frmPOSMain
             If Validation() = True Then
                 Dim db As DataClasses1DataContext
                 db = New DataClasses1DataContext
-                Dim ci1 = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault
+                Dim lastUserEntry = (From i In db.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault
                 Dim BillingCounter As String
                 ' The release build folder is stripped from the start-up path, so the counter file
                 ' is read from the folder above it. If the file is missing, the stored
@@ -89,23 +89,23 @@ Partial Public Class frmPOSMain
                     End Using
                 End If
 
-                Dim ci2 = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.UserName = _UserName And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault
+                Dim lastEntry = (From i In db.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.UserName = _UserName And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault
                 If ComboBoxEdit1.Text = "Adjust" Then
                     ' An Adjust entry is saved only when the typed password matches Adjust_Pwd of
                     ' the login whose id equals _UserName. Otherwise the method exits before
                     ' anything is inserted.
-                    Dim aa = (From i In New NewsDBMLDataContext().TblLogins Where i.Adjust_Pwd = txtPassword.Text And i.id = _UserName).OrderByDescending(Function(i) i.UserName).FirstOrDefault
-                    If aa Is Nothing Then
+                    Dim adjustLogin = (From i In New NewsDBMLDataContext().TblLogins Where i.Adjust_Pwd = txtPassword.Text And i.id = _UserName).OrderByDescending(Function(i) i.UserName).FirstOrDefault
+                    If adjustLogin Is Nothing Then
                         MessageBox.Show("Password is incorrect")
                         Exit Sub
                     End If
                 End If
 
-                Dim ci As New Tbl_StaffMaster
-                With ci
+                Dim newEntry As New Tbl_StaffMaster
+                With newEntry
                     ' The serial number follows on from the latest row, so a last Sr_No of 7 gives
                     ' 8. It starts at 1 when there is no earlier row.
-                    .Sr_No = If(ci2 Is Nothing, 1, ci2.Sr_No + 1)
+                    .Sr_No = If(lastEntry Is Nothing, 1, lastEntry.Sr_No + 1)
                     .P_Date = Date.Now
                     .Billing_Counter = BillingCounter
                     .UserName = _UserName
@@ -115,7 +115,7 @@ Partial Public Class frmPOSMain
                     ' company and counter, which keeps the running balance chained. With a
                     ' previous closing of 500, a WithDraw of 120 gives opening 500 and closing
                     ' 380.
-                    .Opening_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount))
+                    .Opening_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount))
                     ' Only Adjust lets the user pick the direction: CR adds the amount and any
                     ' other choice subtracts it. Deposit always adds, while WithDraw, Cash
                     ' Purchase and Cash Expense always subtract. A type matching none of these
@@ -123,32 +123,32 @@ Partial Public Class frmPOSMain
                     If ComboBoxEdit1.Text = "Adjust" Then
                         If ComboBoxEdit2.Text = "CR" Then
                             .Cr_Dr = ComboBoxEdit2.Text
-                            .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) + Convert.ToDouble(TextEdit3.Text)
+                            .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) + Convert.ToDouble(TextEdit3.Text)
                         Else
                             .Cr_Dr = ComboBoxEdit2.Text
-                            .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
+                            .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
                         End If
                     ElseIf ComboBoxEdit1.Text = "WithDraw" Then
                         .Cr_Dr = "DR"
-                        .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
+                        .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
                     ElseIf ComboBoxEdit1.Text = "Deposit" Then
                         .Cr_Dr = "CR"
-                        .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) + Convert.ToDouble(TextEdit3.Text)
+                        .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) + Convert.ToDouble(TextEdit3.Text)
                     ElseIf ComboBoxEdit1.Text = "Cash Purchase" Then
                         .Cr_Dr = "DR"
-                        .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
+                        .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
                     ElseIf ComboBoxEdit1.Text = "Cash Expense" Then
                         .Cr_Dr = "DR"
-                        .Closing_Amount = Convert.ToDouble(CObj(ci1.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
+                        .Closing_Amount = Convert.ToDouble(CObj(lastUserEntry.Closing_Amount)) - Convert.ToDouble(TextEdit3.Text)
                     End If
                     .Remark = TextEdit4.Text
                     .Doc_No = ""
                     .Company_Code = _CompanyCode
                     ' The shift number is taken from the latest row rather than entered by the
                     ' user.
-                    .Sift_No = ci1.Sift_No
+                    .Sift_No = lastUserEntry.Sift_No
                 End With
-                db.Tbl_StaffMasters.InsertOnSubmit(ci)
+                db.Tbl_StaffMasters.InsertOnSubmit(newEntry)
                 ' The entry form is cleared only after the insert succeeds, so a failed save
                 ' leaves the typed values in place.
                 db.SubmitChanges()
@@ -185,21 +185,21 @@ Partial Public Class frmPOSMain
 
                 Try
                     Dim db As New DataClasses1DataContext
-                    Dim bys As String = CStr(GetRowValue(TileView2, colGroupName))
-                    Dim gb = (From i In db.Tbl_ItemGroups Where i.GroupName = bys And i.CompanyCode = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
-                    If gb Is Nothing = False Then
+                    Dim groupName As String = CStr(GetRowValue(TileView2, colGroupName))
+                    Dim itemGroup = (From i In db.Tbl_ItemGroups Where i.GroupName = groupName And i.CompanyCode = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
+                    If itemGroup Is Nothing = False Then
                         ' The layout combo decides which tile view gets the group filter. Any
                         ' other text, including empty, filters TileView1.
                         If CmbLayout.Text = "LayOut2" Then
                             ' The Group column is filtered by the group id, not its name. When
                             ' names repeat, the highest id is used.
-                            TileView3.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
+                            TileView3.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id))
                         ElseIf CmbLayout.Text = "LayOut3" Then
-                            TileView4.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
+                            TileView4.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id))
                         ElseIf CmbLayout.Text = "LayOut4" Then
-                            TileView5.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
+                            TileView5.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id))
                         Else
-                            TileView1.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(gb.id))
+                            TileView1.Columns("Group").FilterInfo = (New DevExpress.XtraGrid.Columns.ColumnFilterInfo(itemGroup.id))
                         End If
                     End If
                 Catch ex As Exception
