@@ -146,20 +146,20 @@ Partial Public Class frmPOSMain
             Try
 
                 If GetRowValue(Me.TileView6, SellIncludeTax6) = True Then
-                    Dim aa As Double = 0, bb As Double = 0
+                    Dim newRate As Double = 0, preTaxPrice As Double = 0
 
                     ' Takes tax out of the tax-inclusive price after the discount, always using
                     ' the IGST rate. Example: price 118, discount 5, IGST 18 gives (118 - 5) /
                     ' 1.18 = 95.7627.
-                    bb = Convert.ToDouble((price - GetRowValue(Me.TileView6, Discount6))) / (1 + ((Convert.ToDouble(GetRowValue(TileView6, IGST6))) / 100))
+                    preTaxPrice = Convert.ToDouble((price - GetRowValue(Me.TileView6, Discount6))) / (1 + ((Convert.ToDouble(GetRowValue(TileView6, IGST6))) / 100))
 
                     ' The discount is added back once to that base and rounded to two places,
                     ' whatever the quantity: 5 + 95.7627 = 100.76.
-                    aa = Math.Round(Convert.ToDouble(GetRowValue(Me.TileView6, Discount6)) + bb, 2)
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(Me.TileView6, Discount6)) + preTaxPrice, 2)
 
 
-                    SetRowValue(GridView5, GridColumn2, aa.ToString)
-                    SetRowValue(GridView5, stablerate, aa.ToString)
+                    SetRowValue(GridView5, GridColumn2, newRate.ToString)
+                    SetRowValue(GridView5, stablerate, newRate.ToString)
 
                 Else
                     SetRowValue(GridView5, GridColumn2, price)

@@ -20,7 +20,7 @@ Partial Public Class frmPOSMain
     Private Sub TileView1_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemClick
         Try
 
-            Dim qty1 As Double = 0
+            Dim quantity As Double = 0
             For i = 0 To GridView5.DataRowCount - 1
                 ' An item already on the bill is updated in place instead of getting a second
                 ' line.
@@ -31,8 +31,8 @@ Partial Public Class frmPOSMain
                             ' On an existing row the category price is only checked for existence,
                             ' and the row's rate is not changed. A missing price stops the tap. A
                             ' query error is only logged, and the quantity update goes on.
-                            Dim g11 = (From j In (New DataClasses1DataContext()).Multi_PriceMasters Where (j.Item = Convert.ToInt32(GetRowValue(TileView1, colid1))) And (j.Category_ID = (Convert.ToInt32(LookUpEdit2.EditValue))) And (j.Company_Code = _CompanyCode) Order By j.ID Descending Select j).FirstOrDefault
-                            If g11 Is Nothing Then
+                            Dim categoryPrice = (From j In (New DataClasses1DataContext()).Multi_PriceMasters Where (j.Item = Convert.ToInt32(GetRowValue(TileView1, colid1))) And (j.Category_ID = (Convert.ToInt32(LookUpEdit2.EditValue))) And (j.Company_Code = _CompanyCode) Order By j.ID Descending Select j).FirstOrDefault
+                            If categoryPrice Is Nothing Then
                                 MessageBox.Show("Please Frist Add To Price In This Item")
                                 Exit Sub
                             End If
@@ -58,28 +58,28 @@ Partial Public Class frmPOSMain
                                 ' it is divided by 1000, so "01250" becomes 1.25.
                                 If CheckEdit4.Checked Then
                                     Me.txtWeightDisplay.Text = serialno
-                                    qty1 = CDbl(serialno)
+                                    quantity = CDbl(serialno)
                                 Else
                                     txtWeightDisplay.Text = (CDbl(serialno) / 1000)
-                                    qty1 = CDbl(serialno) / 1000
+                                    quantity = CDbl(serialno) / 1000
                                 End If
                             Else
 
-                                qty1 = CDbl(serialtohere())
+                                quantity = CDbl(serialtohere())
                                 ' Same scaling rule as the lastString path: kept as it is with
                                 ' CheckEdit4, otherwise divided by 1000.
                                 If CheckEdit4.Checked Then
-                                    qty1 = Convert.ToDouble(qty1)
+                                    quantity = Convert.ToDouble(quantity)
                                 Else
-                                    qty1 /= 1000
+                                    quantity /= 1000
                                 End If
 
                             End If
                             ProcessDataAsync(GetRowValue(TileView1, colItemName))
 
-                            GridView5.SetRowCellValue(i, colQuantity, Convert.ToDouble(qty1))
+                            GridView5.SetRowCellValue(i, colQuantity, Convert.ToDouble(quantity))
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(i, colposweight, Convert.ToDouble(qty1).ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
+                            GridView5.SetRowCellValue(i, colposweight, Convert.ToDouble(quantity).ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
                         Catch exp As Exception
                             ' Reached whenever the scale read fails: a "00000" reading, text that
                             ' CDbl cannot parse, or an exception from serialtohere(). The cashier
@@ -104,7 +104,7 @@ Partial Public Class frmPOSMain
                                                 If frm.txtKg.Text.ToString() = "" Then
                                                     Exit Sub
                                                 End If
-                                                qty1 = Convert.ToDouble(frm.txtKg.Text)
+                                                quantity = Convert.ToDouble(frm.txtKg.Text)
                                             Else
                                                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
                                                 Dim flyoutDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
@@ -121,11 +121,11 @@ Partial Public Class frmPOSMain
                                                 If frm.TextEdit1.Text.ToString() = "" Then
                                                     Exit Sub
                                                 End If
-                                                qty1 = Convert.ToDouble(frm.TextEdit1.Text)
+                                                quantity = Convert.ToDouble(frm.TextEdit1.Text)
                                             End If
-                                            GridView5.SetRowCellValue(i, colQuantity, Convert.ToDouble(qty1))
+                                            GridView5.SetRowCellValue(i, colQuantity, Convert.ToDouble(quantity))
                                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                            GridView5.SetRowCellValue(i, colposweight, Convert.ToDouble(qty1).ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
+                                            GridView5.SetRowCellValue(i, colposweight, Convert.ToDouble(quantity).ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
                                         Case Else
                                             GridView5.SetRowCellValue(i, colQuantity, strarr(1))
                                             GridView5.SetRowCellValue(i, colposweight, (CStr(strarr(1)).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), "")))
@@ -139,7 +139,7 @@ Partial Public Class frmPOSMain
                                         If frm.txtKg.Text.ToString() = "" Then
                                             Exit Sub
                                         End If
-                                        qty1 = Convert.ToDouble(frm.txtKg.Text)
+                                        quantity = Convert.ToDouble(frm.txtKg.Text)
                                     Else
                                         Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
                                         Dim flyoutDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
@@ -156,11 +156,11 @@ Partial Public Class frmPOSMain
                                         If frm.TextEdit1.Text.ToString() = "" Then
                                             Exit Sub
                                         End If
-                                        qty1 = Convert.ToDouble(frm.TextEdit1.Text)
+                                        quantity = Convert.ToDouble(frm.TextEdit1.Text)
                                     End If
-                                    GridView5.SetRowCellValue(i, colQuantity, qty1)
+                                    GridView5.SetRowCellValue(i, colQuantity, quantity)
                                     GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                    GridView5.SetRowCellValue(i, colposweight, (qty1.ToString() + " " + GridView5.GetRowCellValue(i, colmesure)))
+                                    GridView5.SetRowCellValue(i, colposweight, (quantity.ToString() + " " + GridView5.GetRowCellValue(i, colmesure)))
                                 End If
                             Catch exp1 As Exception
 
@@ -216,9 +216,9 @@ Partial Public Class frmPOSMain
             If CheckEdit1.Checked Then
                 Try
 
-                    Dim g11 = (From i In (New DataClasses1DataContext()).Multi_PriceMasters Where (i.Item = Convert.ToInt32(GetRowValue(TileView1, colid1))) And (i.Category_ID = (Convert.ToInt32(LookUpEdit2.EditValue))) And (i.Company_Code = _CompanyCode) Order By i.ID Descending Select i).FirstOrDefault
-                    If g11 IsNot Nothing Then
-                        sprice = g11.Price
+                    Dim categoryPrice = (From i In (New DataClasses1DataContext()).Multi_PriceMasters Where (i.Item = Convert.ToInt32(GetRowValue(TileView1, colid1))) And (i.Category_ID = (Convert.ToInt32(LookUpEdit2.EditValue))) And (i.Company_Code = _CompanyCode) Order By i.ID Descending Select i).FirstOrDefault
+                    If categoryPrice IsNot Nothing Then
+                        sprice = categoryPrice.Price
                     Else
                         MessageBox.Show("Please Frist Add To Price In This Item")
                         Exit Sub
@@ -244,18 +244,18 @@ Partial Public Class frmPOSMain
                         End If
                         If CheckEdit4.Checked Then
                             Me.txtWeightDisplay.Text = serialno
-                            qty1 = CDbl(serialno)
+                            quantity = CDbl(serialno)
                         Else
                             txtWeightDisplay.Text = (CDbl(serialno) / 1000)
-                            qty1 = CDbl(serialno) / 1000
+                            quantity = CDbl(serialno) / 1000
                         End If
                     Else
 
-                        qty1 = CDbl(serialtohere())
+                        quantity = CDbl(serialtohere())
                         If CheckEdit4.Checked Then
-                            qty1 = Convert.ToDouble(qty1)
+                            quantity = Convert.ToDouble(quantity)
                         Else
-                            qty1 /= 1000
+                            quantity /= 1000
                         End If
                     End If
 
@@ -275,7 +275,7 @@ Partial Public Class frmPOSMain
                                     If frm.txtKg.Text.ToString() = "" Then
                                         Exit Sub
                                     End If
-                                    qty1 = Convert.ToDouble(frm.txtKg.Text)
+                                    quantity = Convert.ToDouble(frm.txtKg.Text)
                                 Else
                                     Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
                                     Dim flyoutDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
@@ -292,7 +292,7 @@ Partial Public Class frmPOSMain
                                     If frm.TextEdit1.Text.ToString() = "" Then
                                         Exit Sub
                                     End If
-                                    qty1 = Convert.ToDouble(frm.TextEdit1.Text)
+                                    quantity = Convert.ToDouble(frm.TextEdit1.Text)
                                 End If
 
                             End If
@@ -305,7 +305,7 @@ Partial Public Class frmPOSMain
                                 If frm.txtKg.Text.ToString() = "" Then
                                     Exit Sub
                                 End If
-                                qty1 = Convert.ToDouble(frm.txtKg.Text)
+                                quantity = Convert.ToDouble(frm.txtKg.Text)
                             Else
                                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
                                 Dim flyoutDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), frm)
@@ -322,7 +322,7 @@ Partial Public Class frmPOSMain
                                 If frm.TextEdit1.Text.ToString() = "" Then
                                     Exit Sub
                                 End If
-                                qty1 = Convert.ToDouble(frm.TextEdit1.Text)
+                                quantity = Convert.ToDouble(frm.TextEdit1.Text)
                             End If
 
                         End If
@@ -366,9 +366,9 @@ Partial Public Class frmPOSMain
                 Select Case strarr(1)
                     Case ""
                         If GetRowValue(TileView1, colAskWeight) Then
-                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Convert.ToDouble(qty1))
+                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Convert.ToDouble(quantity))
                             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, Convert.ToDouble(qty1).ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, Convert.ToDouble(quantity).ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
                         Else
                             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, ("1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), "")))
@@ -382,9 +382,9 @@ Partial Public Class frmPOSMain
             Else
 
                 If GetRowValue(TileView1, colAskWeight) Then
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Convert.ToDouble(qty1))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, Convert.ToDouble(quantity))
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, Convert.ToDouble(qty1).ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, Convert.ToDouble(quantity).ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
                 Else
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, ("1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), "")))
@@ -395,13 +395,13 @@ Partial Public Class frmPOSMain
             ' The cashier may overwrite the rate. An entered number replaces sprice before both the
             ' without-GST rates and the tax split below.
             If GetRowValue(TileView1, colRateEditable) Then
-                Dim fr As New ItemQuantity
-                fr.TextEdit1.Text = sprice
-                fr.LabelControl3.Text = "Price"
-                Dim fd As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fr)
-                fd.Properties.Style = FlyoutStyle.Popup
-                fd.ShowDialog()
-                If IsNumeric(fr.TextEdit1.Text) Then sprice = fr.TextEdit1.Text
+                Dim priceForm As New ItemQuantity
+                priceForm.TextEdit1.Text = sprice
+                priceForm.LabelControl3.Text = "Price"
+                Dim priceDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), priceForm)
+                priceDialog.Properties.Style = FlyoutStyle.Popup
+                priceDialog.ShowDialog()
+                If IsNumeric(priceForm.TextEdit1.Text) Then sprice = priceForm.TextEdit1.Text
             End If
 
 
@@ -410,18 +410,18 @@ Partial Public Class frmPOSMain
             SetRowValue(GridView5, colWithoutGSTRate_New, sprice)
             Try
                 If GetRowValue(TileView1, colSellIncludeTax) = True Then
-                    Dim adkk As Double = 0
-                    Dim sprice3 As Double = 0
+                    Dim newRate As Double = 0
+                    Dim preTaxPrice As Double = 0
                     ' For tax-inclusive items the rate is backed out of the price using the tile's
                     ' IGST percentage, whichever of IGST or CGST/SGST is filled in below. Example:
                     ' price 118, discount 0, IGST 18 gives 118 / 1.18 = 100.
-                    sprice3 = Convert.ToDouble(sprice - GetRowValue(TileView1, colDiscount)) / (1 + (Convert.ToDouble(GetRowValue(TileView1, colIGST1)) / 100))
+                    preTaxPrice = Convert.ToDouble(sprice - GetRowValue(TileView1, colDiscount)) / (1 + (Convert.ToDouble(GetRowValue(TileView1, colIGST1)) / 100))
                     ' The per-unit discount is added back once after tax is removed, whatever the
                     ' quantity. Example: price 118, discount 10, IGST 18 gives
                     ' 108 / 1.18 = 91.525 plus 10, rounded to 101.53.
-                    adkk = Math.Round(Convert.ToDouble(GetRowValue(TileView1, colDiscount)) + sprice3, 2)
-                    SetRowValue(GridView5, GridColumn2, adkk.ToString())
-                    SetRowValue(GridView5, stablerate, adkk.ToString())
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(TileView1, colDiscount)) + preTaxPrice, 2)
+                    SetRowValue(GridView5, GridColumn2, newRate.ToString())
+                    SetRowValue(GridView5, stablerate, newRate.ToString())
                 Else
                     SetRowValue(GridView5, GridColumn2, sprice)
                     SetRowValue(GridView5, stablerate, sprice)

@@ -20,7 +20,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Private Sub TileView3_ItemClick(sender As Object, e As TileViewItemClickEventArgs) Handles TileView3.ItemClick
         Try
-            Dim ppt, userpri As Double
+            Dim price, userQuantity As Double
             For i = 0 To GridView5.DataRowCount - 1
                 If GetRowValue(TileView3, TileViewColumn1) = GridView5.GetRowCellValue(i, colItem) Then
 
@@ -31,10 +31,10 @@ Partial Public Class frmPOSMain
                     ' changed.
                     If CheckEdit1.Checked = True Then
                         Try
-                            Dim pre As Multi_PriceMaster = (From j In New DataClasses1DataContext().Multi_PriceMasters
+                            Dim categoryPrice As Multi_PriceMaster = (From j In New DataClasses1DataContext().Multi_PriceMasters
                                                             Where j.Item = Convert.ToInt32(GetRowValue(TileView3, TileViewColumn1)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode
                                                             Order By j.ID Descending).FirstOrDefault()
-                            If pre Is Nothing Then
+                            If categoryPrice Is Nothing Then
                                 MessageBox.Show("Please Frist Add To Price In This Item")
                                 Exit Sub
                             End If
@@ -51,14 +51,14 @@ Partial Public Class frmPOSMain
                             ' A weighed item takes the scale reading divided by 1000, so a reading
                             ' of 1250 becomes 1.25. If reading the scale throws, the catch falls
                             ' back to manual entry.
-                            userpri = serialtohere()
-                            userpri = userpri / 1000
+                            userQuantity = serialtohere()
+                            userQuantity = userQuantity / 1000
 
                             ' For a weighed item already on the bill, the new weight replaces the
                             ' old quantity rather than adding to it.
-                            GridView5.SetRowCellValue(i, colQuantity, userpri)
+                            GridView5.SetRowCellValue(i, colQuantity, userQuantity)
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(i, colposweight, userpri.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
+                            GridView5.SetRowCellValue(i, colposweight, userQuantity.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
                         Catch ex As Exception
                             Try
                                 ' If strarr has exactly two entries and the second is non-empty,
@@ -80,7 +80,7 @@ Partial Public Class frmPOSMain
                                                 If frm.txtKg.Text.ToString = "" Then
                                                     Exit Sub
                                                 End If
-                                                userpri = Convert.ToDouble(frm.txtKg.Text)
+                                                userQuantity = Convert.ToDouble(frm.txtKg.Text)
                                             Else
                                                 Dim frm1 As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
                                                 Dim dlg1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm1)
@@ -98,14 +98,14 @@ Partial Public Class frmPOSMain
 
                                                     Exit Sub
                                                 End If
-                                                userpri = Convert.ToDouble(frm1.TextEdit1.Text)
+                                                userQuantity = Convert.ToDouble(frm1.TextEdit1.Text)
 
 
                                             End If
 
-                                            GridView5.SetRowCellValue(i, colQuantity, userpri)
+                                            GridView5.SetRowCellValue(i, colQuantity, userQuantity)
                                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                            GridView5.SetRowCellValue(i, colposweight, userpri.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
+                                            GridView5.SetRowCellValue(i, colposweight, userQuantity.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
                                         Case Else
                                             GridView5.SetRowCellValue(i, colQuantity, strarr(1))
                                             GridView5.SetRowCellValue(i, colposweight, strarr(1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
@@ -122,7 +122,7 @@ Partial Public Class frmPOSMain
 
                                             Exit Sub
                                         End If
-                                        userpri = Convert.ToDouble(frm.txtKg.Text)
+                                        userQuantity = Convert.ToDouble(frm.txtKg.Text)
                                     Else
 
                                         Dim frm1 As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
@@ -141,17 +141,17 @@ Partial Public Class frmPOSMain
 
                                             Exit Sub
                                         End If
-                                        userpri = Convert.ToDouble(frm1.TextEdit1.Text)
+                                        userQuantity = Convert.ToDouble(frm1.TextEdit1.Text)
 
 
                                     End If
 
 
-                                    GridView5.SetRowCellValue(i, colQuantity, userpri)
+                                    GridView5.SetRowCellValue(i, colQuantity, userQuantity)
                                     GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                    GridView5.SetRowCellValue(i, colposweight, userpri.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
+                                    GridView5.SetRowCellValue(i, colposweight, userQuantity.ToString() + " " + GridView5.GetRowCellValue(i, colmesure))
                                 End If
-                            Catch ss As Exception
+                            Catch fallbackEx As Exception
 
                             End Try
 
@@ -201,20 +201,20 @@ Partial Public Class frmPOSMain
             Next
             ' The tile price is the default. The category price list, or the price prompt further
             ' down, may replace it.
-            ppt = GetRowValue(TileView3, TileViewColumn14)
+            price = GetRowValue(TileView3, TileViewColumn14)
 
 
             If CheckEdit1.Checked = True Then
                 Try
 
                     ' New rows look the item up by TileViewColumn2. If the newest list entry has a
-                    ' null Price, .Value throws. The catch then logs it, and ppt keeps the tile
+                    ' null Price, .Value throws. The catch then logs it, and price keeps the tile
                     ' price from above.
-                    Dim pre As Multi_PriceMaster = (From i In New DataClasses1DataContext().Multi_PriceMasters
+                    Dim categoryPrice As Multi_PriceMaster = (From i In New DataClasses1DataContext().Multi_PriceMasters
                                                     Where i.Item = Convert.ToInt32(GetRowValue(TileView3, TileViewColumn2)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode
                                                     Order By i.ID Descending).FirstOrDefault()
-                    If pre IsNot Nothing Then
-                        ppt = pre.Price.Value
+                    If categoryPrice IsNot Nothing Then
+                        price = categoryPrice.Price.Value
                     Else
                         MessageBox.Show("Please Frist Add To Price In This Item")
                         Exit Sub
@@ -225,12 +225,12 @@ Partial Public Class frmPOSMain
                     File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Pos MultiplePrice Tileview3" & Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
                 End Try
             Else
-                ppt = GetRowValue(TileView3, TileViewColumn14)
+                price = GetRowValue(TileView3, TileViewColumn14)
             End If
             If GetRowValue(TileView3, TileViewColumn35) Then
                 Try
-                    userpri = serialtohere()
-                    userpri = userpri / 1000
+                    userQuantity = serialtohere()
+                    userQuantity = userQuantity / 1000
                 Catch ex As Exception
                     Try
                         If strarr.Count = 2 Then
@@ -247,7 +247,7 @@ Partial Public Class frmPOSMain
 
                                             Exit Sub
                                         End If
-                                        userpri = Convert.ToDouble(frm.txtKg.Text)
+                                        userQuantity = Convert.ToDouble(frm.txtKg.Text)
                                     Else
 
                                         Dim frm1 As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
@@ -266,7 +266,7 @@ Partial Public Class frmPOSMain
 
                                             Exit Sub
                                         End If
-                                        userpri = Convert.ToDouble(frm1.TextEdit1.Text)
+                                        userQuantity = Convert.ToDouble(frm1.TextEdit1.Text)
 
 
                                     End If
@@ -286,7 +286,7 @@ Partial Public Class frmPOSMain
 
                                     Exit Sub
                                 End If
-                                userpri = Convert.ToDouble(frm.txtKg.Text)
+                                userQuantity = Convert.ToDouble(frm.txtKg.Text)
                             Else
 
                                 Dim frm1 As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
@@ -305,13 +305,13 @@ Partial Public Class frmPOSMain
 
                                     Exit Sub
                                 End If
-                                userpri = Convert.ToDouble(frm1.TextEdit1.Text)
+                                userQuantity = Convert.ToDouble(frm1.TextEdit1.Text)
 
 
                             End If
 
                         End If
-                    Catch pp As Exception
+                    Catch fallbackEx As Exception
                         Exit Sub
                     End Try
 
@@ -331,7 +331,7 @@ Partial Public Class frmPOSMain
                 ' The expiry date is only used for a warning. If it cannot be read, the error is
                 ' ignored and the item is still added.
                 If Now >= Convert.ToDateTime(GetRowValue(TileView3, TileViewColumn20)) Then Msg("W:Keep in mind that item date has been expired!")
-            Catch oo As Exception
+            Catch ex As Exception
             End Try
 
 
@@ -341,9 +341,9 @@ Partial Public Class frmPOSMain
                 Select Case strarr(1)
                     Case ""
                         If GetRowValue(TileView3, TileViewColumn35) Then
-                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, userpri)
+                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, userQuantity)
                             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, userpri.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, userQuantity.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
                         Else
 
 
@@ -357,9 +357,9 @@ Partial Public Class frmPOSMain
                 End Select
             Else
                 If GetRowValue(TileView3, TileViewColumn35) Then
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, userpri)
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, userQuantity)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, userpri.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, userQuantity.ToString() + " " + GridView5.GetFocusedRowCellValue(colmesure))
                 Else
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
@@ -367,40 +367,40 @@ Partial Public Class frmPOSMain
             End If
 
 
-            ' Tiles flagged in TileViewColumn34 ask for the price at sale, with ppt prefilled.
-            ' A number entered replaces ppt.
+            ' Tiles flagged in TileViewColumn34 ask for the price at sale, with price prefilled.
+            ' A number entered replaces price.
             If GetRowValue(TileView3, TileViewColumn34) Then
                 Dim frm As New ItemQuantity()
-                frm.TextEdit1.Text = ppt
+                frm.TextEdit1.Text = price
                 frm.LabelControl3.Text = "Price"
                 Dim dlg As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                 dlg.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                 dlg.ShowDialog()
-                If IsNumeric(frm.TextEdit1.Text) Then ppt = frm.TextEdit1.Text
+                If IsNumeric(frm.TextEdit1.Text) Then price = frm.TextEdit1.Text
             End If
             ' The rate before tax is stored in both columns so that both start from the same
             ' value.
-            SetRowValue(GridView5, colWithoutGSTRate, ppt)
-            SetRowValue(GridView5, colWithoutGSTRate_New, ppt)
+            SetRowValue(GridView5, colWithoutGSTRate, price)
+            SetRowValue(GridView5, colWithoutGSTRate_New, price)
             Try
                 If GetRowValue(TileView3, TileViewColumn23) = True Then
-                    Dim uprs, inm As Double
+                    Dim newRate, preTaxPrice As Double
                     ' For tax-inclusive tiles, the amount in TileViewColumn17 is taken off the
                     ' price before the GST rate in TileViewColumn6 is divided out. That amount is
                     ' then added back once, whatever the quantity. Example: price 118,
                     ' TileViewColumn17 10, rate 18 gives (118 - 10) / 1.18 = 91.525,
                     ' plus 10, which rounds to 101.53.
-                    inm = Convert.ToDouble(ppt - GetRowValue(TileView3, TileViewColumn17)) / (1 + (Convert.ToDouble(GetRowValue(TileView3, TileViewColumn6)) / 100))
-                    uprs = Math.Round(Convert.ToDouble(GetRowValue(TileView3, TileViewColumn17)) + inm, 2)
-                    SetRowValue(GridView5, GridColumn2, uprs.ToString())
-                    SetRowValue(GridView5, stablerate, uprs.ToString())
+                    preTaxPrice = Convert.ToDouble(price - GetRowValue(TileView3, TileViewColumn17)) / (1 + (Convert.ToDouble(GetRowValue(TileView3, TileViewColumn6)) / 100))
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(TileView3, TileViewColumn17)) + preTaxPrice, 2)
+                    SetRowValue(GridView5, GridColumn2, newRate.ToString())
+                    SetRowValue(GridView5, stablerate, newRate.ToString())
                 Else
-                    SetRowValue(GridView5, GridColumn2, ppt)
-                    SetRowValue(GridView5, stablerate, ppt)
+                    SetRowValue(GridView5, GridColumn2, price)
+                    SetRowValue(GridView5, stablerate, price)
                 End If
             Catch ex As Exception
-                SetRowValue(GridView5, GridColumn2, ppt)
-                SetRowValue(GridView5, stablerate, ppt)
+                SetRowValue(GridView5, GridColumn2, price)
+                SetRowValue(GridView5, stablerate, price)
             End Try
 
 

@@ -30,7 +30,7 @@ Partial Public Class frmPOSMain
     ''' </summary>
     Private Sub TileView5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView5.ItemClick
         Try
-            Dim abc As Double = 0
+            Dim quantity As Double = 0
             For i = 0 To GridView5.DataRowCount - 1
                 ' Rows are matched on the item key. Only the first matching row is changed,
                 ' because the loop returns after it.
@@ -57,10 +57,10 @@ Partial Public Class frmPOSMain
                             Dim t As Double = serialtohere()
                             ' The reading from serialtohere is divided by 1000, so 1250 becomes a
                             ' quantity of 1.25.
-                            abc = t / 1000.0
-                            GridView5.SetRowCellValue(i, colQuantity, (abc))
+                            quantity = t / 1000.0
+                            GridView5.SetRowCellValue(i, colQuantity, (quantity))
                             GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                            GridView5.SetRowCellValue(i, colposweight, abc.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
+                            GridView5.SetRowCellValue(i, colposweight, quantity.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
                         Catch ex As Exception
                             ' Manual entry is reached only when the scale read throws. Any error
                             ' inside it is swallowed, which leaves the row's quantity unchanged.
@@ -70,8 +70,8 @@ Partial Public Class frmPOSMain
                                 ' that text becomes the quantity as typed and no dialog opens. In
                                 ' that case colweightfrommachine is not set.
                                 If strarr.Count = 2 Then
-                                    Dim abcd As String = strarr(1)
-                                    If abcd = "" Then
+                                    Dim typedQuantity As String = strarr(1)
+                                    If typedQuantity = "" Then
                                         If Convert.ToString(GetRowValue(TileView5, TileViewColumn88)).ToUpper = "KG" Or Convert.ToString(GetRowValue(TileView5, TileViewColumn88)).ToUpper = "GRAM" Then
                                             Dim k As New FrmPriceWiseWeight(GetRowValue(TileView5, TileViewColumn88), GetRowValue(TileView5, TileViewColumn86))
                                             Dim f As New FlyoutDialog(Me.FindForm(), k)
@@ -82,30 +82,30 @@ Partial Public Class frmPOSMain
                                             If k.txtKg.Text.ToString = "" Then
                                                 Exit Sub
                                             End If
-                                            abc = Convert.ToDouble(k.txtKg.Text)
+                                            quantity = Convert.ToDouble(k.txtKg.Text)
                                         Else
                                             Dim k As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
                                             Dim f As New FlyoutDialog(Me.FindForm(), k)
                                             f.Properties.Style = FlyoutStyle.MessageBox
                                             f.ShowDialog()
-                                            Dim mm As Integer
+                                            Dim grams As Integer
                                             If k.ComboBoxEdit1.Text > 0 Then
-                                                mm = 1000 * k.ComboBoxEdit1.Text
+                                                grams = 1000 * k.ComboBoxEdit1.Text
                                             Else
-                                                mm = 0
+                                                grams = 0
                                             End If
-                                            mm = mm + k.ComboBoxEdit2.Text
+                                            grams = grams + k.ComboBoxEdit2.Text
                                             If k.TextEdit1.Text.ToString = "" Then
                                                 Exit Sub
                                             End If
-                                            abc = Convert.ToDouble(k.TextEdit1.Text)
+                                            quantity = Convert.ToDouble(k.TextEdit1.Text)
                                         End If
-                                        GridView5.SetRowCellValue(i, colQuantity, abc)
+                                        GridView5.SetRowCellValue(i, colQuantity, quantity)
                                         GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                        GridView5.SetRowCellValue(i, colposweight, abc.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
+                                        GridView5.SetRowCellValue(i, colposweight, quantity.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
                                     Else
-                                        GridView5.SetRowCellValue(i, colQuantity, abcd)
-                                        GridView5.SetRowCellValue(i, colposweight, abcd.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                                        GridView5.SetRowCellValue(i, colQuantity, typedQuantity)
+                                        GridView5.SetRowCellValue(i, colposweight, typedQuantity.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                                     End If
                                 Else
                                     ' KG or GRAM, in any case, opens the price-wise weight dialog
@@ -119,27 +119,27 @@ Partial Public Class frmPOSMain
                                         If k.txtKg.Text.ToString = "" Then
                                             Exit Sub
                                         End If
-                                        abc = Convert.ToDouble(k.txtKg.Text)
+                                        quantity = Convert.ToDouble(k.txtKg.Text)
                                     Else
                                         Dim k As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
                                         Dim f As New FlyoutDialog(Me.FindForm(), k)
                                         f.Properties.Style = FlyoutStyle.MessageBox
                                         f.ShowDialog()
-                                        Dim mm As Integer
+                                        Dim grams As Integer
                                         If k.ComboBoxEdit1.Text > 0 Then
-                                            mm = 1000 * k.ComboBoxEdit1.Text
+                                            grams = 1000 * k.ComboBoxEdit1.Text
                                         Else
-                                            mm = 0
+                                            grams = 0
                                         End If
-                                        mm = mm + k.ComboBoxEdit2.Text
+                                        grams = grams + k.ComboBoxEdit2.Text
                                         If k.TextEdit1.Text.ToString = "" Then
                                             Exit Sub
                                         End If
-                                        abc = Convert.ToDouble(k.TextEdit1.Text)
+                                        quantity = Convert.ToDouble(k.TextEdit1.Text)
                                     End If
-                                    GridView5.SetRowCellValue(i, colQuantity, (abc))
+                                    GridView5.SetRowCellValue(i, colQuantity, (quantity))
                                     GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                                    GridView5.SetRowCellValue(i, colposweight, abc.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
+                                    GridView5.SetRowCellValue(i, colposweight, quantity.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
                                 End If
                             Catch ex1 As Exception
 
@@ -151,13 +151,13 @@ Partial Public Class frmPOSMain
                         ' Without one, the quantity goes up by exactly 1.
                         Dim a As Object = GridView5.GetRowCellValue(i, colQuantity)
                         If strarr.Count = 2 Then
-                            Dim bcd As String = strarr(1)
-                            If bcd = "" Then
+                            Dim typedQuantity As String = strarr(1)
+                            If typedQuantity = "" Then
                                 GridView5.SetRowCellValue(i, colQuantity, a + 1)
                                 GridView5.SetRowCellValue(i, colposweight, (a + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                             Else
-                                GridView5.SetRowCellValue(i, colQuantity, bcd)
-                                GridView5.SetRowCellValue(i, colposweight, bcd.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                                GridView5.SetRowCellValue(i, colQuantity, typedQuantity)
+                                GridView5.SetRowCellValue(i, colposweight, typedQuantity.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                             End If
                         Else
                             GridView5.SetRowCellValue(i, colQuantity, a + 1)
@@ -188,9 +188,9 @@ Partial Public Class frmPOSMain
                     ' Same lookup as for existing lines. A missing price stops the add before any
                     ' row is created. A lookup exception is logged and the tile's own rate is
                     ' used.
-                    Dim Gg = (From i In New DataClasses1DataContext().Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending).FirstOrDefault
-                    If Gg Is Nothing = False Then
-                        rate = Gg.Price
+                    Dim categoryPrice = (From i In New DataClasses1DataContext().Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending).FirstOrDefault
+                    If categoryPrice Is Nothing = False Then
+                        rate = categoryPrice.Price
                     Else
                         MessageBox.Show("Please Frist Add To Price In This Item")
                         Exit Sub
@@ -202,11 +202,11 @@ Partial Public Class frmPOSMain
                 rate = GetRowValue(TileView5, TileViewColumn86)
             End If
             ' For a new weighed item, a failed manual entry ends the tap without a new line. When
-            ' strarr already carries a typed quantity, abc is not used.
+            ' strarr already carries a typed quantity, the weighed quantity is not used.
             If GetRowValue(TileView5, TileViewColumn107) Then
                 Try
                     Dim t As Double = serialtohere()
-                    abc = t / 1000.0
+                    quantity = t / 1000.0
                 Catch ex As Exception
                     Try
                         If strarr.Count = 2 Then
@@ -219,23 +219,23 @@ Partial Public Class frmPOSMain
                                     If k.txtKg.Text.ToString = "" Then
                                         Exit Sub
                                     End If
-                                    abc = Convert.ToDouble(k.txtKg.Text)
+                                    quantity = Convert.ToDouble(k.txtKg.Text)
                                 Else
                                     Dim k As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
                                     Dim f As New FlyoutDialog(Me.FindForm(), k)
                                     f.Properties.Style = FlyoutStyle.MessageBox
                                     f.ShowDialog()
-                                    Dim mm As Integer
+                                    Dim grams As Integer
                                     If k.ComboBoxEdit1.Text > 0 Then
-                                        mm = 1000 * k.ComboBoxEdit1.Text
+                                        grams = 1000 * k.ComboBoxEdit1.Text
                                     Else
-                                        mm = 0
+                                        grams = 0
                                     End If
-                                    mm = mm + k.ComboBoxEdit2.Text
+                                    grams = grams + k.ComboBoxEdit2.Text
                                     If k.TextEdit1.Text.ToString = "" Then
                                         Exit Sub
                                     End If
-                                    abc = Convert.ToDouble(k.TextEdit1.Text)
+                                    quantity = Convert.ToDouble(k.TextEdit1.Text)
                                 End If
                             End If
                         Else
@@ -247,23 +247,23 @@ Partial Public Class frmPOSMain
                                 If k.txtKg.Text.ToString = "" Then
                                     Exit Sub
                                 End If
-                                abc = Convert.ToDouble(k.txtKg.Text)
+                                quantity = Convert.ToDouble(k.txtKg.Text)
                             Else
                                 Dim k As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
                                 Dim f As New FlyoutDialog(Me.FindForm(), k)
                                 f.Properties.Style = FlyoutStyle.MessageBox
                                 f.ShowDialog()
-                                Dim mm As Integer
+                                Dim grams As Integer
                                 If k.ComboBoxEdit1.Text > 0 Then
-                                    mm = 1000 * k.ComboBoxEdit1.Text
+                                    grams = 1000 * k.ComboBoxEdit1.Text
                                 Else
-                                    mm = 0
+                                    grams = 0
                                 End If
-                                mm = mm + k.ComboBoxEdit2.Text
+                                grams = grams + k.ComboBoxEdit2.Text
                                 If k.TextEdit1.Text.ToString = "" Then
                                     Exit Sub
                                 End If
-                                abc = Convert.ToDouble(k.TextEdit1.Text)
+                                quantity = Convert.ToDouble(k.TextEdit1.Text)
                             End If
                         End If
                     Catch ex1 As Exception
@@ -293,25 +293,25 @@ Partial Public Class frmPOSMain
             End Try
             SetRowValue(GridView5, GridColumn1, GetRowValue(TileView5, TileViewColumn76))
             If strarr.Count = 2 Then
-                Dim ss As String = strarr(1)
-                If ss = "" Then
+                Dim typedQuantity As String = strarr(1)
+                If typedQuantity = "" Then
                     If GetRowValue(TileView5, TileViewColumn107) Then
-                        GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (abc))
+                        GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (quantity))
                         GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                        GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, abc.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                        GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, quantity.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
                     Else
                         GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                         GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
                     End If
                 Else
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (ss))
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, ss.ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (typedQuantity))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, typedQuantity.ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
                 End If
             Else
                 If GetRowValue(TileView5, TileViewColumn107) Then
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (abc))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, (quantity))
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, abc.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, quantity.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
                 Else
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
@@ -339,17 +339,17 @@ Partial Public Class frmPOSMain
                 ' GridColumn2 and stablerate fall back to the plain rate.
                 If GetRowValue(TileView5, TileViewColumn95) = True Then
 
-                    Dim z As Double = 0
-                    Dim aq As Double = 0
+                    Dim newRate As Double = 0
+                    Dim preTaxPrice As Double = 0
                     ' Backs tax out of a tax-inclusive rate. TileViewColumn89 is taken off before
                     ' dividing by 1 plus the TileViewColumn78 percentage, then added back once,
                     ' whatever the quantity. For example, rate 118, column89 0, column78 18 gives
                     ' 100. Rate 118, column89 10, column78 18 gives 108 / 1.18 = 91.525…, plus 10,
                     ' rounded to 101.53.
-                    aq = Convert.ToDouble(rate - GetRowValue(TileView5, TileViewColumn89)) / (1 + (Convert.ToDouble(GetRowValue(TileView5, TileViewColumn78)) / 100))
-                    z = Math.Round(Convert.ToDouble(GetRowValue(TileView5, TileViewColumn89)) + aq, 2)
-                    SetRowValue(GridView5, GridColumn2, z.ToString)
-                    SetRowValue(GridView5, stablerate, z.ToString)
+                    preTaxPrice = Convert.ToDouble(rate - GetRowValue(TileView5, TileViewColumn89)) / (1 + (Convert.ToDouble(GetRowValue(TileView5, TileViewColumn78)) / 100))
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(TileView5, TileViewColumn89)) + preTaxPrice, 2)
+                    SetRowValue(GridView5, GridColumn2, newRate.ToString)
+                    SetRowValue(GridView5, stablerate, newRate.ToString)
                 Else
                     SetRowValue(GridView5, GridColumn2, rate)
                     SetRowValue(GridView5, stablerate, rate)

@@ -8,7 +8,7 @@ Partial Public Class frmPOSMain
             ' Per-unit discount times quantity. Every later step reads this line total, not the
             ' per-unit figure.
             SetRowValue(GridView5, colTotalDiscount, (GetRowValue(GridView5, GridColumn3) * GetRowValue(GridView5, colQuantity)))
-            Dim kk As Object = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
+            Dim grossAmount As Object = GetRowValue(GridView5, GridColumn2) * GetRowValue(GridView5, colQuantity)
 
             Dim taxvalue As Object = GetRowValue(GridView5, colTaxableValues)
 
@@ -58,20 +58,20 @@ Partial Public Class frmPOSMain
             ' Cess applies in both branches.
             SetRowValue(GridView5, colCESSAmt_, ((GetRowValue(GridView5, colTaxableValues) * GetRowValue(GridView5, colCESS)) / 100))
 
-            Dim ab As Integer = Math.Round(Val(GetRowValue(GridView5, colTaxableValues)) - Val(GetRowValue(GridView5, colTotalDiscount)))
+            Dim netAmount As Integer = Math.Round(Val(GetRowValue(GridView5, colTaxableValues)) - Val(GetRowValue(GridView5, colTotalDiscount)))
             Dim coltotaletax As Double = (Convert.ToDouble(GetRowValue(GridView5, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView5, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView5, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView5, colCESSAmt_)))
 
             ' The line total is the taxable value plus every tax amount, e.g. 100 + 9 + 9 + 0 =
             ' 118.
             SetRowValue(GridView5, colTotalAmt_, Convert.ToDouble(GetRowValue(GridView5, colTaxableValues)) + coltotaletax)
 
-            Dim a1 As Object = (GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colWithoutGSTRate_New)) - GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colTotalDiscount)
-            Dim a2 As Object = (GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS))
-            Dim direct As Object = (a1 / (1 + (a2 / 100)))
+            Dim grossLine As Object = (GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity) * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colWithoutGSTRate_New)) - GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colTotalDiscount)
+            Dim taxRateSum As Object = (GetRowValue(GridView5, colIGST) + GetRowValue(GridView5, colCGST) + GetRowValue(GridView5, colSGST) + GetRowValue(GridView5, colCESS))
+            Dim direct As Object = (grossLine / (1 + (taxRateSum / 100)))
             ' The GST discount is the gap between the line at the current rate and the
             ' tax-stripped gross. With rate 100, quantity 1 and gross 118 at 18%: 100 - 100 = 0.
-            Dim sampleGst1 As Object = ((GetRowValue(GridView5, GridColumn2) * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)) - direct)
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colGSTDiscount, sampleGst1)
+            Dim gstDiscount As Object = ((GetRowValue(GridView5, GridColumn2) * GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)) - direct)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colGSTDiscount, gstDiscount)
             ' Footer totals are refreshed only after every value in the row is set.
             rr()
         Catch ex As Exception
@@ -100,24 +100,24 @@ Partial Public Class frmPOSMain
             If LabelControl6.Text.Contains("N") Then
                 LabelControl6.Text = "0"
             Else
-                Dim aaaa As Double
-                aaaa = CType(LabelControl6.Text, Double)
-                LabelControl6.Text = aaaa.ToString("n2")
+                Dim amount As Double
+                amount = CType(LabelControl6.Text, Double)
+                LabelControl6.Text = amount.ToString("n2")
             End If
             If LabelControl8.Text.Contains("N") Then
                 LabelControl8.Text = "0"
             Else
-                Dim aaaa As Double
-                aaaa = CType(LabelControl8.Text, Double)
-                LabelControl8.Text = aaaa.ToString("n2")
+                Dim amount As Double
+                amount = CType(LabelControl8.Text, Double)
+                LabelControl8.Text = amount.ToString("n2")
             End If
 
             If LabelControl1.Text.Contains("N") Then
                 LabelControl1.Text = "0"
             Else
-                Dim aaaa As Double
-                aaaa = CType(LabelControl1.Text, Double)
-                LabelControl1.Text = aaaa.ToString("n2")
+                Dim amount As Double
+                amount = CType(LabelControl1.Text, Double)
+                LabelControl1.Text = amount.ToString("n2")
             End If
 
             ' Every footer refresh resets the sales lookup to 0.

@@ -16,15 +16,15 @@ Partial Public Class frmPOSMain
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Try
             If CheckEdit5.Checked = True Then
-                Dim objds As New DataClasses1DataContext
+                Dim balanceDb As New DataClasses1DataContext
                 ' The customer's current balance is the Closing_Balance of their newest ledger row
                 ' for this company, by highest id. With no ledger row the balance counts as 0.
-                Dim drpto = (From i In objds.Business_Balance_Ledgers
+                Dim lastEntry = (From i In balanceDb.Business_Balance_Ledgers
                              Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode
                              Order By i.id Descending).FirstOrDefault
                 Dim Acc_CloseBal As String = 0
-                If drpto IsNot Nothing Then
-                    Acc_CloseBal = Convert.ToDouble(drpto.Closing_Balance)
+                If lastEntry IsNot Nothing Then
+                    Acc_CloseBal = Convert.ToDouble(lastEntry.Closing_Balance)
                 Else
                     Acc_CloseBal = 0
                 End If
@@ -57,7 +57,7 @@ Partial Public Class frmPOSMain
                             ' The newest invoice of this company only decides whether a number is
                             ' requested. With no invoice yet, Invoice_ID and the bound Invoice ID
                             ' are left as they are.
-                            Dim dr = (From i In db.Sale_Invoices
+                            Dim lastInvoice = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
                             s.Clear()
@@ -66,7 +66,7 @@ Partial Public Class frmPOSMain
                             For i As Integer = 1 To _InvoiceLength
                                 s.Append("0")
                             Next
-                            If dr IsNot Nothing Then
+                            If lastInvoice IsNot Nothing Then
                                 Dim conn = New SqlConnection(GblConectionString)
                                 Try
                                     conn.Open()
@@ -159,14 +159,14 @@ Partial Public Class frmPOSMain
                             If GridView5.DataRowCount = 0 Then Exit Sub
                             globalchangenames = False
                             Dim db = New DataClasses1DataContext
-                            Dim dr = (From i In db.Sale_Invoices
+                            Dim lastInvoice = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
                             s.Clear()
                             For i As Integer = 1 To _InvoiceLength
                                 s.Append("0")
                             Next
-                            If dr IsNot Nothing Then
+                            If lastInvoice IsNot Nothing Then
                                 Dim conn = New SqlConnection(GblConectionString)
                                 Try
                                     conn.Open()
@@ -310,10 +310,10 @@ Partial Public Class frmPOSMain
             ' Empty input is ignored before the key is checked.
             If TextEdit2.Text = "" Then Exit Sub
             If e.KeyCode = Keys.Enter Then
-                Dim ss As String
+                Dim savedFilter As String
                 ' The user's tile filter is saved so the barcode lookup can be undone whether or
                 ' not a match is found.
-                ss = TileView1.ActiveFilterString
+                savedFilter = TileView1.ActiveFilterString
                 Dim s As String
                 s = TextEdit2.Text
                 strarr = s.Split("*")
@@ -330,7 +330,7 @@ Partial Public Class frmPOSMain
                     Array.Clear(strarr, 0, strarr.Length)
                     TextEdit2.Focus()
                 End If
-                TileView1.ActiveFilterString = ss
+                TileView1.ActiveFilterString = savedFilter
             End If
 
         Catch ex As Exception
