@@ -59,17 +59,17 @@ Partial Public Class frmPOSMain1
 
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now)
             Dim db1 As New DataClasses1DataContext
-            Dim p_s1 = db1.linqBusinesses
+            Dim businesses = db1.linqBusinesses
             ' In VB, And binds tighter than Or, so the Or is grouped. A row matches when User_Name
             ' or Business_Name is "Visitor" within _CompanyCode.
-            Dim p_o1 = From i In p_s1
+            Dim visitors = From i In businesses
                        Where ((i.User_Name = "Visitor") Or (i.Business_Name = "Visitor")) And (i.Company_Code = _CompanyCode)
 
             ' FirstOrDefault yields 0 when no row matches, and the check below then leaves the
             ' customer lookup unchanged.
-            Dim pro = p_o1.Select(Function(i) i.id).FirstOrDefault
-            If (pro <> 0) Then
-                LookUpEdit1.EditValue = pro
+            Dim visitorId = visitors.Select(Function(i) i.id).FirstOrDefault
+            If (visitorId <> 0) Then
+                LookUpEdit1.EditValue = visitorId
             End If
         Catch ex As Exception
             System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS SimpleButton9.Click" & Environment.NewLine & ex.Message.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -170,7 +170,7 @@ Partial Public Class frmPOSMain1
     ''' looks unchanged afterwards.
     ''' </summary>
     Sub jigar()
-        Dim fis = TileView1.ActiveFilterString
+        Dim savedFilter = TileView1.ActiveFilterString
         TileView1.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
         If TileView1.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -181,13 +181,13 @@ Partial Public Class frmPOSMain1
             TextEdit2.Text = ""
             TextEdit2.Focus()
         End If
-        TileView1.ActiveFilterString = fis
+        TileView1.ActiveFilterString = savedFilter
     End Sub
     ''' <summary>
     ''' Same as jigar, but for TileView3.
     ''' </summary>
     Sub jigar1()
-        Dim fis = TileView3.ActiveFilterString
+        Dim savedFilter = TileView3.ActiveFilterString
         TileView3.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
         If TileView3.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -196,13 +196,13 @@ Partial Public Class frmPOSMain1
             TextEdit2.Text = ""
             TextEdit2.Focus()
         End If
-        TileView3.ActiveFilterString = fis
+        TileView3.ActiveFilterString = savedFilter
     End Sub
     ''' <summary>
     ''' Same as jigar, but for TileView4.
     ''' </summary>
     Sub jigar2()
-        Dim fis = TileView4.ActiveFilterString
+        Dim savedFilter = TileView4.ActiveFilterString
         TileView4.ActiveFilterString = "StartsWith([id], " & GridLookUpEdit1.Properties.View.GetFocusedRowCellValue("id").ToString & ")"
         If TileView4.DataRowCount = 0 Then
             Msg("First enter search criteria")
@@ -211,7 +211,7 @@ Partial Public Class frmPOSMain1
             TextEdit2.Text = ""
             TextEdit2.Focus()
         End If
-        TileView4.ActiveFilterString = fis
+        TileView4.ActiveFilterString = savedFilter
     End Sub
     ''' <summary>
     ''' Enter in the code lookup adds the item and keeps focus there for the next code.
@@ -275,41 +275,41 @@ Partial Public Class frmPOSMain1
     ''' an exception with message "No".
     ''' </summary>
     Private Function serialtohere()
-        Dim COM3 As System.IO.Ports.SerialPort = Nothing
+        Dim scalePort As System.IO.Ports.SerialPort = Nothing
         Try
-            Dim pol(6) As Integer
-            Dim con As Integer = -1
-            COM3 = My.Computer.Ports.OpenSerialPort("COM5")
+            Dim readings(6) As Integer
+            Dim readingIndex As Integer = -1
+            scalePort = My.Computer.Ports.OpenSerialPort("COM5")
             ' ReadTimeout is in milliseconds, so each ReadLine waits up to 9.6 s before throwing a
             ' TimeoutException.
-            COM3.ReadTimeout = 9600
-            Dim texti As String
+            scalePort.ReadTimeout = 9600
+            Dim line As String
             Do
 
-                texti = COM3.ReadLine()
-                If texti Is Nothing Then
+                line = scalePort.ReadLine()
+                If line Is Nothing Then
                     Throw New Exception("No")
                 End If
 
-                con = con + 1
+                readingIndex = readingIndex + 1
                 ' The line goes into an Integer slot, so text that is not a whole number throws
                 ' here and ends the read.
-                pol(con) = texti
-                ' After the sixth reading (con = 5), the first and last are compared. With 120,
+                readings(readingIndex) = line
+                ' After the sixth reading (readingIndex = 5), the first and last are compared. With 120,
                 ' 121, 120, 120, 120, 120 the result is 120. With 118 … 120 all six slots are
                 ' zeroed and counting starts over, so a moving load keeps the loop reading.
-                If (con > 4) Then
-                    If pol(0) = pol(5) Then
-                        serialtohere = pol(0)
+                If (readingIndex > 4) Then
+                    If readings(0) = readings(5) Then
+                        serialtohere = readings(0)
                         Exit Do
                     Else
-                        pol(0) = 0
-                        pol(1) = 0
-                        pol(2) = 0
-                        pol(3) = 0
-                        pol(4) = 0
-                        pol(5) = 0
-                        con = -1
+                        readings(0) = 0
+                        readings(1) = 0
+                        readings(2) = 0
+                        readings(3) = 0
+                        readings(4) = 0
+                        readings(5) = 0
+                        readingIndex = -1
 
                     End If
                 End If
@@ -319,8 +319,8 @@ Partial Public Class frmPOSMain1
             System.IO.File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine & ex.ToString() & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Throw New Exception("No")
         Finally
-            If COM3 IsNot Nothing Then
-                COM3.Close()
+            If scalePort IsNot Nothing Then
+                scalePort.Close()
             End If
         End Try
     End Function

@@ -15,7 +15,7 @@ Partial Public Class frmPOSMain1
     ''' through to add a new row; only the first matching row is ever touched.
     ''' </summary>
     Private Sub TileView1_ItemPress(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemPress
-        Dim costt As Double
+        Dim price As Double
         For i = 0 To GridView5.DataRowCount - 1
             If GetRowValue(TileView1, colid1) = GridView5.GetRowCellValue(i, colItem) Then
 
@@ -80,17 +80,17 @@ Partial Public Class frmPOSMain1
                     ' If strarr has two parts and the second is not empty, that text becomes the
                     ' quantity. Otherwise the quantity goes up by one.
                     If strarr.Count = 2 Then
-                        Dim dsa As String = strarr(1)
-                        If dsa = "" Then
+                        Dim typedQuantity As String = strarr(1)
+                        If typedQuantity = "" Then
                             GridView5.SetRowCellValue(i, colQuantity, qty + 1)
 
                             ' The display text is the quantity followed by the measure, and the
                             ' measure is left off when it is "0".
                             GridView5.SetRowCellValue(i, colposweight, (qty + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                         Else
-                            GridView5.SetRowCellValue(i, colQuantity, dsa)
+                            GridView5.SetRowCellValue(i, colQuantity, typedQuantity)
 
-                            GridView5.SetRowCellValue(i, colposweight, dsa.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                            GridView5.SetRowCellValue(i, colposweight, typedQuantity.ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
 
                         End If
                     Else
@@ -119,7 +119,7 @@ Partial Public Class frmPOSMain1
         Next
 
         ' The tile's selling price is used unless a category price applies.
-        costt = GetRowValue(TileView1, colSellingPrice)
+        price = GetRowValue(TileView1, colSellingPrice)
         If CheckEdit1.Checked = True Then
 
             Try
@@ -129,7 +129,7 @@ Partial Public Class frmPOSMain1
                 Dim chekdataexist = (From i In db2.Multi_PriceMasters Where i.Item = Convert.ToInt32(GetRowValue(TileView1, colid1)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i).FirstOrDefault
 
                 If chekdataexist IsNot Nothing Then
-                    costt = chekdataexist.Price
+                    price = chekdataexist.Price
                 Else
 
                     MessageBox.Show("Please Frist Add To Price In This Item")
@@ -140,7 +140,7 @@ Partial Public Class frmPOSMain1
 
             End Try
         Else
-            costt = GetRowValue(TileView1, colSellingPrice)
+            price = GetRowValue(TileView1, colSellingPrice)
         End If
         ' AddNewRow focuses the new row, so the focused-row writes below all go into it.
         GridView5.AddNewRow()
@@ -195,15 +195,15 @@ Partial Public Class frmPOSMain1
         Else
 
             If strarr.Count = 2 Then
-                Dim dsa As String = strarr(1)
-                If dsa = "" Then
+                Dim typedQuantity As String = strarr(1)
+                If typedQuantity = "" Then
                     ' A new row starts at quantity 1 unless strarr supplies a value.
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
                     GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, CInt(1).ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
                 Else
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, dsa)
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, typedQuantity)
 
-                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, dsa.ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, typedQuantity.ToString + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
 
                 End If
             Else
@@ -214,34 +214,34 @@ Partial Public Class frmPOSMain1
         End If
         ' For rate-editable items a price typed by the cashier replaces the looked-up price.
         If GetRowValue(TileView1, colRateEditable) = True Then
-            Dim ff As New ItemQuantity
-            ff.TextEdit1.Text = costt
-            ff.LabelControl3.Text = "Price"
-            Dim Flyout As New FlyoutDialog(FindForm, ff)
+            Dim priceForm As New ItemQuantity
+            priceForm.TextEdit1.Text = price
+            priceForm.LabelControl3.Text = "Price"
+            Dim Flyout As New FlyoutDialog(FindForm, priceForm)
             Flyout.Properties.Style = FlyoutStyle.Popup
 
             Flyout.ShowDialog()
-            If IsNumeric(ff.TextEdit1.Text) Then costt = ff.TextEdit1.Text
+            If IsNumeric(priceForm.TextEdit1.Text) Then price = priceForm.TextEdit1.Text
         End If
         ' Both rate columns keep the price as entered, including tax if the tile price includes
         ' it.
-        SetRowValue(GridView5, colWithoutGSTRate, costt)
-        SetRowValue(GridView5, colWithoutGSTRate_New, costt)
+        SetRowValue(GridView5, colWithoutGSTRate, price)
+        SetRowValue(GridView5, colWithoutGSTRate_New, price)
         Try
             ' When the selling price includes tax, GridColumn2 and stablerate hold the price
             ' without IGST; for example, 118 with IGST 18 gives 118 / 1.18 = 100.
             If GetRowValue(TileView1, colSellIncludeTax) = True Then
 
-                SetRowValue(GridView5, GridColumn2, costt / (1 + (GetRowValue(TileView1, colIGST1) / 100)))
-                SetRowValue(GridView5, stablerate, costt / (1 + (GetRowValue(TileView1, colIGST1) / 100)))
+                SetRowValue(GridView5, GridColumn2, price / (1 + (GetRowValue(TileView1, colIGST1) / 100)))
+                SetRowValue(GridView5, stablerate, price / (1 + (GetRowValue(TileView1, colIGST1) / 100)))
 
             Else
-                SetRowValue(GridView5, GridColumn2, costt)
-                SetRowValue(GridView5, stablerate, costt)
+                SetRowValue(GridView5, GridColumn2, price)
+                SetRowValue(GridView5, stablerate, price)
             End If
         Catch ex As Exception
-            SetRowValue(GridView5, GridColumn2, costt)
-            SetRowValue(GridView5, stablerate, costt)
+            SetRowValue(GridView5, GridColumn2, price)
+            SetRowValue(GridView5, stablerate, price)
         End Try
 
 

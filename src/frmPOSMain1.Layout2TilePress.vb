@@ -16,9 +16,9 @@ Partial Public Class frmPOSMain1
     ''' code after the loop. Rows are matched on colItem against TileViewColumn2.
     ''' </summary>
     Private Sub TileView3_ItemPress(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView3.ItemPress
-        Dim item_price_kiit As Double
-        For i_12 = 0 To GridView5.DataRowCount - 1
-            If GetRowValue(TileView3, TileViewColumn2) = GridView5.GetRowCellValue(i_12, colItem) Then
+        Dim itemPrice As Double
+        For rowIndex = 0 To GridView5.DataRowCount - 1
+            If GetRowValue(TileView3, TileViewColumn2) = GridView5.GetRowCellValue(rowIndex, colItem) Then
 
                 ' With the special price list on, even a repeat tap needs a list entry for this
                 ' item, category and company. Without one the tap shows a message and leaves the
@@ -38,46 +38,46 @@ Partial Public Class frmPOSMain1
                 End If
                 ' Weighed item. The weight replaces the row quantity instead of adding to it.
                 If GetRowValue(TileView3, TileViewColumn35) Then
-                    Dim i As Double
+                    Dim weight As Double
 
                     Try
-                        i = CDbl(serialtohere())
+                        weight = CDbl(serialtohere())
                         ' The reading is divided by 1000, so 1250 becomes 1.25.
-                        i = i / 1000
+                        weight = weight / 1000
                     Catch ex As Exception
                         ' If reading the scale throws, a flyout asks for the weight. Only
                         ' TextEdit1 of that dialog becomes the quantity.
-                        Dim ff As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
-                        Dim ff1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, ff)
-                        ff1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                        ff1.ShowDialog()
-                        Dim j As Integer
+                        Dim weightForm As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
+                        Dim weightDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, weightForm)
+                        weightDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                        weightDialog.ShowDialog()
+                        Dim grams As Integer
 
-                        If CDbl(ff.ComboBoxEdit1.Text) > 0 Then
-                            j = 1000 * CDbl(ff.ComboBoxEdit1.Text)
+                        If CDbl(weightForm.ComboBoxEdit1.Text) > 0 Then
+                            grams = 1000 * CDbl(weightForm.ComboBoxEdit1.Text)
                         Else
-                            j = 0
+                            grams = 0
                         End If
-                        j += CDbl(ff.ComboBoxEdit2.Text)
+                        grams += CDbl(weightForm.ComboBoxEdit2.Text)
                         ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
-                        If ff.TextEdit1.Text = "" Then Exit Sub
-                        i = CDbl(ff.TextEdit1.Text)
+                        If weightForm.TextEdit1.Text = "" Then Exit Sub
+                        weight = CDbl(weightForm.TextEdit1.Text)
                     End Try
-                    GridView5.SetRowCellValue(i_12, colQuantity, i)
-                    GridView5.SetRowCellValue(i_12, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(i_12, colposweight, i.ToString + " " + GridView5.GetRowCellValue(i_12, colmesure))
+                    GridView5.SetRowCellValue(rowIndex, colQuantity, weight)
+                    GridView5.SetRowCellValue(rowIndex, colweightfrommachine, True)
+                    GridView5.SetRowCellValue(rowIndex, colposweight, weight.ToString + " " + GridView5.GetRowCellValue(rowIndex, colmesure))
                 Else
 
-                    Dim iii = GridView5.GetRowCellValue(i_12, colQuantity)
-                    GridView5.SetRowCellValue(i_12, colQuantity, iii + 1)
+                    Dim quantity = GridView5.GetRowCellValue(rowIndex, colQuantity)
+                    GridView5.SetRowCellValue(rowIndex, colQuantity, quantity + 1)
                     ' The display text is the quantity plus the unit. The unit is left out when
                     ' the measure is "0", so 3 shows as "3" and not "3 0".
-                    GridView5.SetRowCellValue(i_12, colposweight, (iii + 1).ToString + IIf(GridView5.GetRowCellValue(i_12, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i_12, colmesure), ""))
+                    GridView5.SetRowCellValue(rowIndex, colposweight, (quantity + 1).ToString + IIf(GridView5.GetRowCellValue(rowIndex, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(rowIndex, colmesure), ""))
                 End If
-                GridView5.FocusedRowHandle = i_12
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(2)
                 GridView5.ShowEditor()
-                GridView5.FocusedRowHandle = i_12
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(0)
                 GridView5.ShowEditor()
                 ' Commits the changed cell values to the row.
@@ -88,7 +88,7 @@ Partial Public Class frmPOSMain1
                 Exit Sub
             End If
         Next
-        item_price_kiit = CDbl(GetRowValue(TileView3, TileViewColumn14))
+        itemPrice = CDbl(GetRowValue(TileView3, TileViewColumn14))
 
 
         If CheckEdit1.Checked Then
@@ -98,7 +98,7 @@ Partial Public Class frmPOSMain1
                 ' tile price.
                 Dim data = (From i In db Where i.Item = Convert.ToInt32(GetRowValue(TileView3, TileViewColumn2)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.ID Descending Select i).FirstOrDefault
                 If data IsNot Nothing Then
-                    item_price_kiit = data.Price
+                    itemPrice = data.Price
                 Else
                     MessageBox.Show("Please Frist Add To Price In This Item")
                     Exit Sub
@@ -107,7 +107,7 @@ Partial Public Class frmPOSMain1
 
             End Try
         Else
-            item_price_kiit = CDbl(GetRowValue(TileView3, TileViewColumn14))
+            itemPrice = CDbl(GetRowValue(TileView3, TileViewColumn14))
         End If
 
         GridView5.AddNewRow()
@@ -128,33 +128,33 @@ Partial Public Class frmPOSMain1
         SetRowValue(GridView5, GridColumn1, GetRowValue(TileView3, TileViewColumn4))
 
         If GetRowValue(TileView3, TileViewColumn35) Then
-            Dim i As Double
+            Dim weight As Double
 
             Try
-                i = CDbl(serialtohere())
-                i = i / 1000
+                weight = CDbl(serialtohere())
+                weight = weight / 1000
             Catch ex As Exception
-                Dim ff As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
-                Dim ff1 As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, ff)
-                ff1.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                ff1.ShowDialog()
-                Dim j As Integer
-                If CDbl(ff.ComboBoxEdit1.Text) > 0 Then
-                    j = 1000 * CDbl(ff.ComboBoxEdit1.Text)
+                Dim weightForm As New frmCustomWeightAsk(GetRowValue(TileView3, TileViewColumn16))
+                Dim weightDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, weightForm)
+                weightDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                weightDialog.ShowDialog()
+                Dim grams As Integer
+                If CDbl(weightForm.ComboBoxEdit1.Text) > 0 Then
+                    grams = 1000 * CDbl(weightForm.ComboBoxEdit1.Text)
                 Else
-                    j = 0
+                    grams = 0
                 End If
-                j += CDbl(ff.ComboBoxEdit2.Text)
-                If ff.TextEdit1.Text = "" Then
+                grams += CDbl(weightForm.ComboBoxEdit2.Text)
+                If weightForm.TextEdit1.Text = "" Then
                     ' An empty weight box (Close empties it) drops the row just added.
                     GridView5.CancelUpdateCurrentRow()
                     Exit Sub
                 End If
-                i = CDbl(ff.TextEdit1.Text)
+                weight = CDbl(weightForm.TextEdit1.Text)
             End Try
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, i)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, i.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
         Else
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
@@ -163,32 +163,32 @@ Partial Public Class frmPOSMain1
         ' Price-asking items open a dialog prefilled with the list or tile price. A typed number
         ' becomes the price used for all rate columns below.
         If GetRowValue(TileView3, TileViewColumn34) Then
-            Dim i As New ItemQuantity
-            i.TextEdit1.Text = item_price_kiit
-            i.LabelControl3.Text = "Price"
-            Dim ii As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, i)
-            ii.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-            ii.ShowDialog()
-            If IsNumeric(i.TextEdit1.Text) Then item_price_kiit = CDbl(i.TextEdit1.Text)
+            Dim priceForm As New ItemQuantity
+            priceForm.TextEdit1.Text = itemPrice
+            priceForm.LabelControl3.Text = "Price"
+            Dim priceDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, priceForm)
+            priceDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+            priceDialog.ShowDialog()
+            If IsNumeric(priceForm.TextEdit1.Text) Then itemPrice = CDbl(priceForm.TextEdit1.Text)
         End If
 
         ' Both without-tax columns keep the price as entered, whatever tax handling follows.
-        SetRowValue(GridView5, colWithoutGSTRate, item_price_kiit)
-        SetRowValue(GridView5, colWithoutGSTRate_New, item_price_kiit)
+        SetRowValue(GridView5, colWithoutGSTRate, itemPrice)
+        SetRowValue(GridView5, colWithoutGSTRate_New, itemPrice)
         Try
             ' For a tax-inclusive item, tax is taken out of the price. For example, 118 at 18%
             ' gives 118 / 1.18 = 100. If the tax lookup fails, the price is used as it is.
             If GetRowValue(TileView3, TileViewColumn23) = True Then
-                SetRowValue(GridView5, GridColumn2, item_price_kiit / (1 + (GetRowValue(TileView3, TileViewColumn6) / 100)))
-                SetRowValue(GridView5, stablerate, item_price_kiit / (1 + (GetRowValue(TileView3, TileViewColumn6) / 100)))
+                SetRowValue(GridView5, GridColumn2, itemPrice / (1 + (GetRowValue(TileView3, TileViewColumn6) / 100)))
+                SetRowValue(GridView5, stablerate, itemPrice / (1 + (GetRowValue(TileView3, TileViewColumn6) / 100)))
             Else
 
-                SetRowValue(GridView5, GridColumn2, item_price_kiit)
-                SetRowValue(GridView5, stablerate, item_price_kiit)
+                SetRowValue(GridView5, GridColumn2, itemPrice)
+                SetRowValue(GridView5, stablerate, itemPrice)
             End If
         Catch ex As Exception
-            SetRowValue(GridView5, GridColumn2, item_price_kiit)
-            SetRowValue(GridView5, stablerate, item_price_kiit)
+            SetRowValue(GridView5, GridColumn2, itemPrice)
+            SetRowValue(GridView5, stablerate, itemPrice)
         End Try
         ' Only GridColumn2 is divided by 1000 here, so 100 becomes 0.1. stablerate keeps the
         ' undivided rate. This check comes after the weight step, which sets colweightfrommachine

@@ -32,10 +32,10 @@ Partial Public Class frmPOSMain1
                 ' on.
                 If CheckEdit1.Checked = True Then
                     Try
-                        Dim tq = (From j In New DataClasses1DataContext().Multi_PriceMasters
+                        Dim categoryPrice = (From j In New DataClasses1DataContext().Multi_PriceMasters
                                   Where j.Item = Convert.ToInt32(GetRowValue(TileView4, TileViewColumn37)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode _
                                     Order By j.ID Descending).FirstOrDefault()
-                        If tq IsNot Nothing Then
+                        If categoryPrice IsNot Nothing Then
                         Else
                             MessageBox.Show("Please Frist Add To Price In This Item")
                             Exit Sub
@@ -47,38 +47,38 @@ Partial Public Class frmPOSMain1
                 ' For weighed items the quantity is replaced, not increased. The scale value is
                 ' divided by 1000, so 1250 becomes 1.25.
                 If GetRowValue(TileView4, TileViewColumn71) Then
-                    Dim qty1 As Double
+                    Dim weight As Double
                     Try
-                        qty1 = serialtohere()
-                        qty1 = qty1 / 1000
+                        weight = serialtohere()
+                        weight = weight / 1000
                     Catch ex As Exception
                         ' If reading the scale throws, the weight is asked for by hand. The
                         ' quantity stored is whatever TextEdit1 holds.
-                        Dim fd As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                        Dim form = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fd)
-                        form.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                        form.ShowDialog()
-                        Dim qty As Integer
-                        If fd.ComboBoxEdit1.Text > 0 Then
-                            qty = 1000 * fd.ComboBoxEdit1.Text
+                        Dim weightForm As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
+                        Dim weightDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), weightForm)
+                        weightDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                        weightDialog.ShowDialog()
+                        Dim grams As Integer
+                        If weightForm.ComboBoxEdit1.Text > 0 Then
+                            grams = 1000 * weightForm.ComboBoxEdit1.Text
                         Else
-                            qty = 0
+                            grams = 0
                         End If
-                        qty = qty + fd.ComboBoxEdit2.Text
+                        grams = grams + weightForm.ComboBoxEdit2.Text
                         ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
-                        If fd.TextEdit1.Text = "" Then Exit Sub
-                        qty1 = fd.TextEdit1.Text
+                        If weightForm.TextEdit1.Text = "" Then Exit Sub
+                        weight = weightForm.TextEdit1.Text
                     End Try
 
 
-                    GridView5.SetRowCellValue(i, colQuantity, qty1)
+                    GridView5.SetRowCellValue(i, colQuantity, weight)
                     GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(i, colposweight, qty1.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
+                    GridView5.SetRowCellValue(i, colposweight, weight.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
                 Else
                     ' For items that are not weighed, each tap adds one to the quantity.
-                    Dim y = GridView5.GetRowCellValue(i, colQuantity)
-                    GridView5.SetRowCellValue(i, colQuantity, y + 1)
-                    GridView5.SetRowCellValue(i, colposweight, (y + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString() <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                    Dim quantity = GridView5.GetRowCellValue(i, colQuantity)
+                    GridView5.SetRowCellValue(i, colQuantity, quantity + 1)
+                    GridView5.SetRowCellValue(i, colposweight, (quantity + 1).ToString + IIf(GridView5.GetRowCellValue(i, colmesure).ToString() <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                 End If
                 ' Opening the editor in column 2 and then column 0 on the same row comes before
                 ' UpdateCurrentRow, which commits the row.
@@ -96,18 +96,18 @@ Partial Public Class frmPOSMain1
             End If
         Next
         ' The tile price is the default when category pricing is off.
-        Dim d As Double
-        d = GetRowValue(TileView4, TileViewColumn50)
+        Dim price As Double
+        price = GetRowValue(TileView4, TileViewColumn50)
 
         If CheckEdit1.Checked = True Then
             Try
                 ' When several prices match the item, category and company, the one with the
                 ' highest ID wins.
-                Dim tq = (From i In New DataClasses1DataContext().Multi_PriceMasters
+                Dim categoryPrice = (From i In New DataClasses1DataContext().Multi_PriceMasters
                           Where i.Item = Convert.ToInt32(GetRowValue(TileView4, TileViewColumn37)) And i.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode _
                             Order By i.ID Descending).FirstOrDefault()
-                If tq IsNot Nothing Then
-                    d = tq.Price
+                If categoryPrice IsNot Nothing Then
+                    price = categoryPrice.Price
                 Else
                     MessageBox.Show("Please Frist Add To Price In This Item")
                     Exit Sub
@@ -115,7 +115,7 @@ Partial Public Class frmPOSMain1
             Catch ex As Exception
             End Try
         Else
-            d = GetRowValue(TileView4, TileViewColumn50)
+            price = GetRowValue(TileView4, TileViewColumn50)
         End If
         ' AddNewRow focuses the new row. The writes below go to the focused row.
         GridView5.AddNewRow()
@@ -134,33 +134,33 @@ Partial Public Class frmPOSMain1
 
         SetRowValue(GridView5, GridColumn1, GetRowValue(TileView4, TileViewColumn40))
         If GetRowValue(TileView4, TileViewColumn71) Then
-            Dim qty As Double
+            Dim weight As Double
             Try
-                qty = serialtohere()
-                qty = qty / 1000
+                weight = serialtohere()
+                weight = weight / 1000
             Catch ex As Exception
-                Dim fd As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
-                Dim form = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fd)
-                form.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-                form.ShowDialog()
-                Dim qty1 As Integer
-                If fd.ComboBoxEdit1.Text > 0 Then
-                    qty1 = 1000 * fd.ComboBoxEdit1.Text
+                Dim weightForm As New frmCustomWeightAsk(GetRowValue(TileView4, TileViewColumn52))
+                Dim weightDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), weightForm)
+                weightDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+                weightDialog.ShowDialog()
+                Dim grams As Integer
+                If weightForm.ComboBoxEdit1.Text > 0 Then
+                    grams = 1000 * weightForm.ComboBoxEdit1.Text
                 Else
-                    qty1 = 0
+                    grams = 0
                 End If
-                qty1 = qty1 + fd.ComboBoxEdit2.Text
-                If fd.TextEdit1.Text = "" Then
+                grams = grams + weightForm.ComboBoxEdit2.Text
+                If weightForm.TextEdit1.Text = "" Then
                     ' An empty weight box (Close empties it) drops the row just added.
                     GridView5.CancelUpdateCurrentRow()
                     Exit Sub
                 End If
-                qty = fd.TextEdit1.Text
+                weight = weightForm.TextEdit1.Text
             End Try
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, qty)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, qty.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
         Else
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString() <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))
@@ -169,33 +169,33 @@ Partial Public Class frmPOSMain1
         ' For items priced at sale, the prompt opens with the current price, and whatever is
         ' entered replaces it when it is a number.
         If GetRowValue(TileView4, TileViewColumn70) Then
-            Dim fd As New ItemQuantity
-            fd.TextEdit1.Text = d
-            fd.LabelControl3.Text = "Price"
+            Dim priceForm As New ItemQuantity
+            priceForm.TextEdit1.Text = price
+            priceForm.LabelControl3.Text = "Price"
 
-            Dim form = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), fd)
-            form.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-            form.ShowDialog()
-            If IsNumeric(fd.TextEdit1.Text) Then d = fd.TextEdit1.Text
+            Dim priceDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm(), priceForm)
+            priceDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+            priceDialog.ShowDialog()
+            If IsNumeric(priceForm.TextEdit1.Text) Then price = priceForm.TextEdit1.Text
         End If
 
         ' The price as entered is kept before any tax is taken out.
-        SetRowValue(GridView5, colWithoutGSTRate, d)
-        SetRowValue(GridView5, colWithoutGSTRate_New, d)
+        SetRowValue(GridView5, colWithoutGSTRate, price)
+        SetRowValue(GridView5, colWithoutGSTRate_New, price)
 
         Try
             ' A tax-inclusive price is reduced to its base: 118 at 18% gives 118 / 1.18 = 100. If
             ' this fails, the price is used unchanged.
             If GetRowValue(TileView4, TileViewColumn60) = True Then
-                SetRowValue(GridView5, GridColumn2, d / (1 + (GetRowValue(TileView4, TileViewColumn42) / 100)))
-                SetRowValue(GridView5, stablerate, d / (1 + (GetRowValue(TileView4, TileViewColumn42) / 100)))
+                SetRowValue(GridView5, GridColumn2, price / (1 + (GetRowValue(TileView4, TileViewColumn42) / 100)))
+                SetRowValue(GridView5, stablerate, price / (1 + (GetRowValue(TileView4, TileViewColumn42) / 100)))
             Else
-                SetRowValue(GridView5, GridColumn2, d)
-                SetRowValue(GridView5, stablerate, d)
+                SetRowValue(GridView5, GridColumn2, price)
+                SetRowValue(GridView5, stablerate, price)
             End If
         Catch ex As Exception
-            SetRowValue(GridView5, GridColumn2, d)
-            SetRowValue(GridView5, stablerate, d)
+            SetRowValue(GridView5, GridColumn2, price)
+            SetRowValue(GridView5, stablerate, price)
 
         End Try
         ' For weighed items only GridColumn2 is divided by 1000, so 500 becomes 0.5. stablerate

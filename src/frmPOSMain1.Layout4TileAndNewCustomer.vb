@@ -19,15 +19,15 @@ Partial Public Class frmPOSMain1
     ''' appends a new row. Each branch returns before reaching the append code.
     ''' </summary>
     Private Sub TileView5_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView5.ItemClick
-        For a As Integer = 0 To GridView5.DataRowCount - 1
-            If GetRowValue(TileView5, TileViewColumn73) = GridView5.GetRowCellValue(a, colItem) Then
+        For rowIndex As Integer = 0 To GridView5.DataRowCount - 1
+            If GetRowValue(TileView5, TileViewColumn73) = GridView5.GetRowCellValue(rowIndex, colItem) Then
                 If CheckEdit1.Checked = True Then
                     Try
                         ' With CheckEdit1 checked, the item must have a Multi_PriceMasters entry
                         ' for the selected category and company. Without one, the click stops here
                         ' so nothing is changed.
-                        Dim p = New DataClasses1DataContext().Multi_PriceMasters.Where(Function(j) j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode).OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
-                        If p Is Nothing Then
+                        Dim categoryPrice = New DataClasses1DataContext().Multi_PriceMasters.Where(Function(j) j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode).OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
+                        If categoryPrice Is Nothing Then
                             MessageBox.Show("Please Frist Add To Price In This Item")
                             Return
                         End If
@@ -38,12 +38,12 @@ Partial Public Class frmPOSMain1
                 ' TileViewColumn107 marks a weighed item. Its quantity is replaced by the new
                 ' weight, not added to the existing quantity.
                 If GetRowValue(TileView5, TileViewColumn107) Then
-                    Dim customsize As Double
+                    Dim weight As Double
                     Try
-                        customsize = serialtohere()
+                        weight = serialtohere()
                         ' The value from serialtohere is divided by 1000, so a reading of 1250
                         ' becomes 1.25.
-                        customsize = customsize / 1000
+                        weight = weight / 1000
                     Catch ex As Exception
                         ' If reading the scale throws, the user is asked for the weight instead,
                         ' and TextEdit1 supplies the quantity.
@@ -51,33 +51,33 @@ Partial Public Class frmPOSMain1
                         Dim dialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                         dialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                         dialog.ShowDialog()
-                        Dim inc As Integer
+                        Dim grams As Integer
                         If frm.ComboBoxEdit1.Text > 0 Then
-                            inc = 1000 * frm.ComboBoxEdit1.Text
+                            grams = 1000 * frm.ComboBoxEdit1.Text
                         Else
-                            inc = 0
+                            grams = 0
                         End If
-                        inc = inc + frm.ComboBoxEdit2.Text
+                        grams = grams + frm.ComboBoxEdit2.Text
                         ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
                         If frm.TextEdit1.Text = "" Then Exit Sub
-                        customsize = frm.TextEdit1.Text
+                        weight = frm.TextEdit1.Text
                     End Try
-                    GridView5.SetRowCellValue(a, colQuantity, customsize)
-                    GridView5.SetRowCellValue(a, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(a, colposweight, customsize.ToString + " " + GridView5.GetRowCellValue(a, colmesure))
+                    GridView5.SetRowCellValue(rowIndex, colQuantity, weight)
+                    GridView5.SetRowCellValue(rowIndex, colweightfrommachine, True)
+                    GridView5.SetRowCellValue(rowIndex, colposweight, weight.ToString + " " + GridView5.GetRowCellValue(rowIndex, colmesure))
                 Else
                     ' For counted items, a repeat click adds one. A measure of "0" means no unit
                     ' is appended, so the display reads "3" instead of "3 kg".
-                    Dim qty = GridView5.GetRowCellValue(a, colQuantity)
-                    GridView5.SetRowCellValue(a, colQuantity, qty + 1)
-                    GridView5.SetRowCellValue(a, colposweight, (qty + 1).ToString + IIf(GridView5.GetRowCellValue(a, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(a, colmesure), ""))
+                    Dim qty = GridView5.GetRowCellValue(rowIndex, colQuantity)
+                    GridView5.SetRowCellValue(rowIndex, colQuantity, qty + 1)
+                    GridView5.SetRowCellValue(rowIndex, colposweight, (qty + 1).ToString + IIf(GridView5.GetRowCellValue(rowIndex, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(rowIndex, colmesure), ""))
                 End If
                 ' The focus moves to visible column 2 and then column 0, opening the editor at
                 ' each, before UpdateCurrentRow commits the row.
-                GridView5.FocusedRowHandle = a
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(2)
                 GridView5.ShowEditor()
-                GridView5.FocusedRowHandle = a
+                GridView5.FocusedRowHandle = rowIndex
                 GridView5.FocusedColumn = GridView5.VisibleColumns(0)
                 GridView5.ShowEditor()
                 GridView5.UpdateCurrentRow()
@@ -92,9 +92,9 @@ Partial Public Class frmPOSMain1
             Try
                 ' The category price is the newest entry (highest ID) for this item, category and
                 ' company. It replaces the tile's default rate.
-                Dim p = New DataClasses1DataContext().Multi_PriceMasters.Where(Function(j) j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode).OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
-                If p IsNot Nothing Then
-                    rate = p.Price
+                Dim categoryPrice = New DataClasses1DataContext().Multi_PriceMasters.Where(Function(j) j.Item = Convert.ToInt32(GetRowValue(TileView5, TileViewColumn73)) And j.Category_ID = Convert.ToInt32(LookUpEdit2.EditValue) And j.Company_Code = _CompanyCode).OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
+                If categoryPrice IsNot Nothing Then
+                    rate = categoryPrice.Price
                 Else
                     MessageBox.Show("Please Frist Add To Price In This Item")
                     Return
@@ -120,32 +120,32 @@ Partial Public Class frmPOSMain1
         End Try
         SetRowValue(GridView5, GridColumn1, GetRowValue(TileView5, TileViewColumn76))
         If GetRowValue(TileView5, TileViewColumn107) Then
-            Dim customsize As Double
+            Dim weight As Double
             Try
-                customsize = serialtohere()
-                customsize = customsize / 1000
+                weight = serialtohere()
+                weight = weight / 1000
             Catch ex As Exception
                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView5, TileViewColumn88))
                 Dim dialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, frm)
                 dialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
                 dialog.ShowDialog()
-                Dim inc As Integer
+                Dim grams As Integer
                 If frm.ComboBoxEdit1.Text > 0 Then
-                    inc = 1000 * frm.ComboBoxEdit1.Text
+                    grams = 1000 * frm.ComboBoxEdit1.Text
                 Else
-                    inc = 0
+                    grams = 0
                 End If
-                inc = inc + frm.ComboBoxEdit2.Text
+                grams = grams + frm.ComboBoxEdit2.Text
                 If frm.TextEdit1.Text = "" Then
                     ' An empty weight box (Close empties it) drops the row just added.
                     GridView5.CancelUpdateCurrentRow()
                     Exit Sub
                 End If
-                customsize = frm.TextEdit1.Text
+                weight = frm.TextEdit1.Text
             End Try
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, customsize)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, customsize.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
         Else
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, 1)
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, "1" + IIf(GridView5.GetFocusedRowCellValue(colmesure).ToString <> "0", " " + GridView5.GetFocusedRowCellValue(colmesure), ""))

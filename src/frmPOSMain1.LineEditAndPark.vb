@@ -10,46 +10,46 @@ Partial Public Class frmPOSMain1
             ' Rows flagged as weighed take the reading from serialtohere; any exception there
             ' falls back to the manual weight dialog.
             If GridView5.GetFocusedRowCellValue(Me.colweightfrommachine).ToString = "True" Then
-                Dim kjahsid As Double
+                Dim weight As Double
                 Try
-                    kjahsid = serialtohere()
+                    weight = serialtohere()
                 Catch ex As Exception
-                    Dim f85 As New frmCustomWeightAsk(GridView5.GetFocusedRowCellValue(Me.colmesure).ToString)
-                    f85.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
-                    Dim RF As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, f85)
-                    RF.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
-                    RF.ShowDialog()
-                    Dim quntyo As Integer
+                    Dim weightForm As New frmCustomWeightAsk(GridView5.GetFocusedRowCellValue(Me.colmesure).ToString)
+                    weightForm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colQuantity)
+                    Dim weightDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, weightForm)
+                    weightDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
+                    weightDialog.ShowDialog()
+                    Dim grams As Integer
 
-                    If CDbl(f85.ComboBoxEdit1.Text) > 0 Then
-                        quntyo = 1000 * f85.ComboBoxEdit1.Text
+                    If CDbl(weightForm.ComboBoxEdit1.Text) > 0 Then
+                        grams = 1000 * weightForm.ComboBoxEdit1.Text
                     Else
-                        quntyo = 0
+                        grams = 0
                     End If
-                    quntyo = quntyo + f85.ComboBoxEdit2.Text
+                    grams = grams + weightForm.ComboBoxEdit2.Text
 
                     ' The fallback keeps the value left in the dialog's TextEdit1, which starts as
                     ' the current quantity.
-                    kjahsid = f85.TextEdit1.Text
+                    weight = weightForm.TextEdit1.Text
                 End Try
 
-                SetRowValue(GridView5, colQuantity, kjahsid)
+                SetRowValue(GridView5, colQuantity, weight)
                 ' The flag is set again even after a manual entry, so the next click tries
                 ' serialtohere first.
                 SetRowValue(GridView5, colweightfrommachine, True)
-                SetRowValue(GridView5, colposweight, kjahsid.ToString + " " + GridView5.GetFocusedRowCellValue(Me.colmesure))
+                SetRowValue(GridView5, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(Me.colmesure))
             Else
-                Dim dlt As New ItemQuantity
-                dlt.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity)
-                Dim RF As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, dlt)
-                RF.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
-                RF.ShowDialog()
-                Dim quantyasid As String = dlt.TextEdit1.Text
-                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity, quantyasid)
+                Dim quantityForm As New ItemQuantity
+                quantityForm.TextEdit1.Text = GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity)
+                Dim quantityDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, quantityForm)
+                quantityDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
+                quantityDialog.ShowDialog()
+                Dim quantity As String = quantityForm.TextEdit1.Text
+                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colQuantity, quantity)
 
                 ' The unit is appended only when colmesure is not "0"; quantity 2 with unit kg
                 ' shows "2 kg".
-                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colposweight, quantyasid.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colmesure), ""))
+                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, Me.colposweight, quantity.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, Me.colmesure), ""))
             End If
 
             GridView5.FocusedRowHandle = GridView5.FocusedRowHandle
@@ -76,20 +76,20 @@ Partial Public Class frmPOSMain1
     End Sub
 
     Private Sub RepositoryItemButtonEdit6_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit6.ButtonClick
-        Dim K As New frmdiscountbig
+        Dim discountForm As New frmdiscountbig
         ' EditRecordInvoiceID is loaded with the row quantity before the dialog opens and is read
         ' back after OK to give the per-unit value.
         EditRecordInvoiceID = GetRowValue(GridView5, colQuantity)
 
         ' The three totals start as rate without GST times quantity; a rate of 20 and a quantity
         ' of 3 gives 60.
-        K.ftotal.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
-        K.stotal.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
-        K.TextEdit3.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
+        discountForm.ftotal.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
+        discountForm.stotal.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
+        discountForm.TextEdit3.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
 
-        Dim RF As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, K)
-        RF.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
-        If RF.ShowDialog() = DialogResult.OK Then
+        Dim discountDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, discountForm)
+        discountDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
+        If discountDialog.ShowDialog() = DialogResult.OK Then
             ' After OK, EditRecordInvoiceID is divided by the row quantity and stored in
             ' GridColumn3, which save_Park writes as _1_Discount; for example 50 over a quantity
             ' of 5 stores 10.
@@ -223,13 +223,13 @@ Partial Public Class frmPOSMain1
             ' globalchangenames stays False across the dialog and the save and is set back to True
             ' before the cart is cleared.
             globalchangenames = False
-            Dim Kim As New FrmPark_Invoice
-            Dim RF As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Kim)
-            RF.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
-            RF.ShowDialog()
+            Dim parkForm As New FrmPark_Invoice
+            Dim parkDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, parkForm)
+            parkDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.WindowsUI8
+            parkDialog.ShowDialog()
             ' The dialog result is not checked; whatever is in TextEdit1, even empty text, becomes
             ' the customer name.
-            Me.CustomerNm = Kim.TextEdit1.Text
+            Me.CustomerNm = parkForm.TextEdit1.Text
             ' save_Park passes its exceptions on, so the cart below is cleared only when the
             ' park was stored.
             save_Park()
@@ -291,52 +291,52 @@ Partial Public Class frmPOSMain1
 
     Private Sub SimpleButton13_Click(sender As Object, e As EventArgs) Handles btnUnpark.Click
         Try
-            Dim bwc As Integer
+            Dim parkInvoiceId As Integer
             ' The focused row of GridView4 picks the park; its InvoiceID matches Invoice_Code on
             ' the lines saved by save_Park.
-            bwc = GetRowValue(GridView4, colInvoiceID)
+            parkInvoiceId = GetRowValue(GridView4, colInvoiceID)
             Dim db As New DataClasses1DataContext
             ' AsEnumerable moves the Where into memory, so every Park_List1s row is read before
             ' filtering by Invoice_Code.
-            Dim qqq = From rp In db.Park_List1s.AsEnumerable() Where rp.Invoice_Code = bwc Select rp
-            If qqq Is Nothing Then Exit Sub
+            Dim parkedLines = From rp In db.Park_List1s.AsEnumerable() Where rp.Invoice_Code = parkInvoiceId Select rp
+            If parkedLines Is Nothing Then Exit Sub
             ' The cart is cleared before the lines are read back; with no matching lines it stays
             ' empty and the panels still close.
             Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
-            For Each de In qqq
+            For Each parkedLine In parkedLines
                 GridView5.AddNewRow()
 
-                SetRowValue(GridView5, Me.colItem, de.Item)
-                SetRowValue(GridView5, Me.colType, de.Type)
-                SetRowValue(GridView5, Me.colWithoutGSTRate_New, de.Saving)
-                SetRowValue(GridView5, Me.GridColumn1, de.HSN_SAC)
-                SetRowValue(GridView5, Me.colQuantity, de.Quantity)
+                SetRowValue(GridView5, Me.colItem, parkedLine.Item)
+                SetRowValue(GridView5, Me.colType, parkedLine.Type)
+                SetRowValue(GridView5, Me.colWithoutGSTRate_New, parkedLine.Saving)
+                SetRowValue(GridView5, Me.GridColumn1, parkedLine.HSN_SAC)
+                SetRowValue(GridView5, Me.colQuantity, parkedLine.Quantity)
                 ' colposweight gets the bare quantity without the unit, unlike the cell click
                 ' handler, which appends colmesure.
-                SetRowValue(GridView5, Me.colposweight, de.Quantity)
-                SetRowValue(GridView5, Me.GridColumn2, de._1_Rate)
-                SetRowValue(GridView5, Me.GridColumn3, de._1_Discount)
-                SetRowValue(GridView5, Me.colTotalDiscount, de.Total_Discount)
-                SetRowValue(GridView5, Me.colTaxableValues, de.Taxable_Values)
-                SetRowValue(GridView5, Me.colwithoutGSTTotal, de.Taxable_Values)
-                SetRowValue(GridView5, Me.colTotalAmt_, de.Total_Amt_)
-                SetRowValue(GridView5, Me.colCGST, de.CGST)
-                SetRowValue(GridView5, Me.colCGSTAmt_, de.CGST_Amt_)
+                SetRowValue(GridView5, Me.colposweight, parkedLine.Quantity)
+                SetRowValue(GridView5, Me.GridColumn2, parkedLine._1_Rate)
+                SetRowValue(GridView5, Me.GridColumn3, parkedLine._1_Discount)
+                SetRowValue(GridView5, Me.colTotalDiscount, parkedLine.Total_Discount)
+                SetRowValue(GridView5, Me.colTaxableValues, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, Me.colwithoutGSTTotal, parkedLine.Taxable_Values)
+                SetRowValue(GridView5, Me.colTotalAmt_, parkedLine.Total_Amt_)
+                SetRowValue(GridView5, Me.colCGST, parkedLine.CGST)
+                SetRowValue(GridView5, Me.colCGSTAmt_, parkedLine.CGST_Amt_)
 
-                SetRowValue(GridView5, Me.colSGST, de.SGST)
-                SetRowValue(GridView5, Me.colSGSTAmt_, de.SGST_Amt_)
-                SetRowValue(GridView5, Me.colIGST, de.IGST)
-                SetRowValue(GridView5, Me.colIGSTAmt_, de.IGST_Amt_)
+                SetRowValue(GridView5, Me.colSGST, parkedLine.SGST)
+                SetRowValue(GridView5, Me.colSGSTAmt_, parkedLine.SGST_Amt_)
+                SetRowValue(GridView5, Me.colIGST, parkedLine.IGST)
+                SetRowValue(GridView5, Me.colIGSTAmt_, parkedLine.IGST_Amt_)
 
-                SetRowValue(GridView5, Me.colCESS, de.CESS)
-                SetRowValue(GridView5, Me.colCESSAmt_, de.CESS_Amt_)
+                SetRowValue(GridView5, Me.colCESS, parkedLine.CESS)
+                SetRowValue(GridView5, Me.colCESSAmt_, parkedLine.CESS_Amt_)
                 ' Every restored row is marked as weighed from the machine, whatever it was when
                 ' parked.
                 SetRowValue(GridView5, Me.colweightfrommachine, True)
                 ' Saving holds the rate without GST, so it feeds both colWithoutGSTRate_New and
                 ' stablerate; keep this mapping in step with the fields written in save_Park.
-                SetRowValue(GridView5, stablerate, de.Saving)
-                SetRowValue(GridView5, Me.colmesure, de.mesure)
+                SetRowValue(GridView5, stablerate, parkedLine.Saving)
+                SetRowValue(GridView5, Me.colmesure, parkedLine.mesure)
                 ' Each row is committed and the totals recalculated before the next row is added.
                 LeaveOrEditvalueEvent()
 

@@ -42,10 +42,10 @@ Partial Public Class frmPOSMain1
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Counter_Name", GblCounterName)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "User_ID", _UserName)
 
-            Dim a() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+            Dim monthNames() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
 
             ' Month is 1–12, so subtracting 1 indexes the 0-based array.
-            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", a(Date.Now.Month - 1))
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Month", monthNames(Date.Now.Month - 1))
 
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Year", Date.Now.Year)
 
@@ -235,20 +235,20 @@ Partial Public Class frmPOSMain1
         Else
             ' The implicit string-to-Double conversion uses the current culture, which matches the
             ' ToString above.
-            Dim d As Double = LabelControl6.Text
-            LabelControl6.Text = d.ToString("n2")
+            Dim amount As Double = LabelControl6.Text
+            LabelControl6.Text = amount.ToString("n2")
         End If
         If LabelControl8.Text.Contains("N") Then
             LabelControl8.Text = "0"
         Else
-            Dim b8 As Double = LabelControl8.Text
-            LabelControl8.Text = b8.ToString("n2")
+            Dim amount As Double = LabelControl8.Text
+            LabelControl8.Text = amount.ToString("n2")
         End If
         If LabelControl1.Text.Contains("N") Then
             LabelControl1.Text = "0"
         Else
-            Dim b1 As Double = LabelControl1.Text
-            LabelControl1.Text = b1.ToString("n2")
+            Dim amount As Double = LabelControl1.Text
+            LabelControl1.Text = amount.ToString("n2")
         End If
     End Sub
 
