@@ -41,74 +41,74 @@ Partial Public Class frmPOSMain1
     Private Sub SimpleButton18_Click(sender As Object, e As EventArgs) Handles SimpleButton18.Click
         Try
             If Validation() Then
-                Dim Obj As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' Takes the newest row by ID for this user, company and counter. Its
                 ' Closing_Amount becomes the new opening and its Sift_No is carried forward.
-                Dim Maxdata = (From i In Obj.Tbl_StaffMasters
+                Dim lastUserEntry = (From i In db.Tbl_StaffMasters
                                   Where i.UserName = _UserName _
                                       And i.Company_Code = _CompanyCode _
                                       And i.Billing_Counter = GblCounterName _
                                 Order By i.ID Descending Select i).FirstOrDefault
                 ' Drops the build-output folder from the start path, so BillingCounter.txt is
                 ' looked for in the folder above the build output.
-                Dim BillingCounter1 = Application.StartupPath.Replace("\bin\x86\Release", "")
-                Dim Billingpath As String = BillingCounter1 & "\BillingCounter.txt"
+                Dim appFolder = Application.StartupPath.Replace("\bin\x86\Release", "")
+                Dim Billingpath As String = appFolder & "\BillingCounter.txt"
                 Dim BillingCounter As String = ""
                 ' Only the first line of the file is used. If the file is missing, the row is
                 ' saved with an empty Billing_Counter, even though the lookups filter on
                 ' GblCounterName.
-                If File.Exists(BillingCounter1 & "\BillingCounter.txt") Then
+                If File.Exists(appFolder & "\BillingCounter.txt") Then
                     Using sr As TextReader = New StreamReader(Billingpath)
                         BillingCounter = sr.ReadLine
                     End Using
                 End If
-                Dim Maxdata1 = (From i In Obj.Tbl_StaffMasters
+                Dim lastEntry = (From i In db.Tbl_StaffMasters
                                  Where i.Company_Code = _CompanyCode _
                                      And i.UserName = _UserName _
                                      And i.Billing_Counter = GblCounterName _
                                      Order By i.ID Descending Select i).FirstOrDefault
-                If Maxdata Is Nothing Then Maxdata = New Tbl_StaffMaster
-                Dim obj1 = New Tbl_StaffMaster With {
-                                            .Sr_No = If(Maxdata1 Is Nothing, 1, Maxdata1.Sr_No + 1),
+                If lastUserEntry Is Nothing Then lastUserEntry = New Tbl_StaffMaster
+                Dim newEntry = New Tbl_StaffMaster With {
+                                            .Sr_No = If(lastEntry Is Nothing, 1, lastEntry.Sr_No + 1),
                                             .P_Date = Date.Now,
                                             .Billing_Counter = BillingCounter,
                                             .UserName = _UserName,
                                             .Type = ComboBoxEdit1.Text,
                                             .Amount = Convert.ToDouble(TextEdit3.Text),
-                                            .Opening_Amount = Convert.ToDouble(Maxdata.Closing_Amount)
+                                            .Opening_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount)
                                             }
                 ' Only Adjust takes its direction from ComboBoxEdit2. Every other type has a fixed
                 ' direction: Deposit adds, while WithDraw, Cash Purchase and Cash Expense
                 ' subtract. For example, an Adjust DR of 50 on 500 closes at 450.
                 If ComboBoxEdit1.Text = "Adjust" Then
                     If ComboBoxEdit2.Text = "CR" Then
-                        obj1.Cr_Dr = ComboBoxEdit2.Text
-                        obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) + Convert.ToDouble(TextEdit3.Text)
+                        newEntry.Cr_Dr = ComboBoxEdit2.Text
+                        newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) + Convert.ToDouble(TextEdit3.Text)
                     Else
-                        obj1.Cr_Dr = ComboBoxEdit2.Text
-                        obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
+                        newEntry.Cr_Dr = ComboBoxEdit2.Text
+                        newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
                     End If
                 ElseIf ComboBoxEdit1.Text = "WithDraw" Then
-                    obj1.Cr_Dr = "DR"
-                    obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
+                    newEntry.Cr_Dr = "DR"
+                    newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
                 ElseIf ComboBoxEdit1.Text = "Deposit" Then
-                    obj1.Cr_Dr = "CR"
-                    obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) + Convert.ToDouble(TextEdit3.Text)
+                    newEntry.Cr_Dr = "CR"
+                    newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) + Convert.ToDouble(TextEdit3.Text)
                 ElseIf ComboBoxEdit1.Text = "Cash Purchase" Then
-                    obj1.Cr_Dr = "DR"
-                    obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
+                    newEntry.Cr_Dr = "DR"
+                    newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
                 ElseIf ComboBoxEdit1.Text = "Cash Expense" Then
-                    obj1.Cr_Dr = "DR"
-                    obj1.Closing_Amount = Convert.ToDouble(Maxdata.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
+                    newEntry.Cr_Dr = "DR"
+                    newEntry.Closing_Amount = Convert.ToDouble(lastUserEntry.Closing_Amount) - Convert.ToDouble(TextEdit3.Text)
                 End If
-                obj1.Remark = TextEdit4.Text
-                obj1.Doc_No = ""
-                obj1.Company_Code = _CompanyCode
-                obj1.Sift_No = Maxdata.Sift_No
-                Obj.Tbl_StaffMasters.InsertOnSubmit(obj1)
+                newEntry.Remark = TextEdit4.Text
+                newEntry.Doc_No = ""
+                newEntry.Company_Code = _CompanyCode
+                newEntry.Sift_No = lastUserEntry.Sift_No
+                db.Tbl_StaffMasters.InsertOnSubmit(newEntry)
                 ' The fields are cleared only after the save succeeds, so a failed save leaves the
                 ' entered values on screen.
-                Obj.SubmitChanges()
+                db.SubmitChanges()
                 Clear_StaffManage()
             End If
         Catch ex As Exception
@@ -142,15 +142,15 @@ Partial Public Class frmPOSMain1
             ' A tile with a blank group name does nothing.
             If GetRowValue(TileView2, colGroupName) <> "" Then
                 Try
-                    Dim bwi As String
+                    Dim groupName As String
 
-                    Dim obj As New DataClasses1DataContext
-                    bwi = GetRowValue(TileView2, colGroupName)
+                    Dim db As New DataClasses1DataContext
+                    groupName = GetRowValue(TileView2, colGroupName)
 
                     ' Groups are matched by name within the company. If a name occurs more than
                     ' once, the highest id wins.
-                    Dim GetGrp As Tbl_ItemGroup = (From i In obj.Tbl_ItemGroups
-                                                   Where i.GroupName = bwi _
+                    Dim GetGrp As Tbl_ItemGroup = (From i In db.Tbl_ItemGroups
+                                                   Where i.GroupName = groupName _
                                                    And i.CompanyCode = _CompanyCode _
                                                    Order By i.id Descending Select i).FirstOrDefault
                     If GetGrp IsNot Nothing Then

@@ -178,21 +178,21 @@ Partial Public Class frmPOSMain1
     Public Sub saveinventory()
         Try
 
-            Dim ner As New NewsDBMLDataContext
+            Dim db As New NewsDBMLDataContext
 
             ' Each ledger row is committed before the next query. An item on two grid rows
             ' therefore deducts from the first row's new balance. If an exception occurs, rows
             ' already saved stay saved, the remaining grid rows are skipped and the error is
             ' passed to the caller.
-            For rr As Integer = 0 To GridView5.DataRowCount - 1
+            For rowIndex As Integer = 0 To GridView5.DataRowCount - 1
 
-                Dim ItemID As Integer = GridView5.GetRowCellValue(rr, colItem)
-                Dim SoldItem As Integer = GridView5.GetRowCellValue(rr, colQuantity)
+                Dim ItemID As Integer = GridView5.GetRowCellValue(rowIndex, colItem)
+                Dim SoldItem As Integer = GridView5.GetRowCellValue(rowIndex, colQuantity)
 
                 ' The newest entry for the item holds its running Available. Items with no entry
                 ' yet get no sale entry.
                 Dim result As tblinventoryledger =
-                    (From i In ner.tblinventoryledgers
+                    (From i In db.tblinventoryledgers
                         Where i.Item = Val(ItemID)
                         ) _
                         .OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
@@ -231,8 +231,8 @@ Partial Public Class frmPOSMain1
                     inventoryled1.Counter_Name = GblCounterName
                     inventoryled1.User_ID = _UserName
 
-                    ner.tblinventoryledgers.InsertOnSubmit(inventoryled1)
-                    ner.SubmitChanges()
+                    db.tblinventoryledgers.InsertOnSubmit(inventoryled1)
+                    db.SubmitChanges()
 
                 End If
 
@@ -262,7 +262,7 @@ Partial Public Class frmPOSMain1
 
                             'Stock Decreased
                             Dim result2 As tblinventoryledger =
-                    (From i In ner.tblinventoryledgers
+                    (From i In db.tblinventoryledgers
                         Where i.Item = Val(id.P_Row_ID)
                         ) _
                         .OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
@@ -296,8 +296,8 @@ Partial Public Class frmPOSMain1
                                 inventoryled0.Counter_Name = GblCounterName
                                 inventoryled0.User_ID = _UserName
 
-                                ner.tblinventoryledgers.InsertOnSubmit(inventoryled0)
-                                ner.SubmitChanges()
+                                db.tblinventoryledgers.InsertOnSubmit(inventoryled0)
+                                db.SubmitChanges()
 
                             End If
 

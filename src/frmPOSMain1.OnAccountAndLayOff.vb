@@ -15,9 +15,9 @@ Partial Public Class frmPOSMain1
     Private Sub btn_OnAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_OnAC.Click
         Try
             Dim db As New DataClasses1DataContext
-            Dim acc = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
             ' With no ledger row for the selected account in this company, the click does nothing.
-            If acc Is Nothing Then Exit Sub
+            If lastEntry Is Nothing Then Exit Sub
             Dim TotaAmount As Double = CType(GridView6.Columns("Amount").Summary(0).SummaryValue, Double)
             ' Both amounts are floored before subtracting, so paise are dropped. For example, a
             ' total of 1250.75 with 1000.40 already entered gives 1250 - 1000 = 250.
@@ -58,16 +58,16 @@ Partial Public Class frmPOSMain1
     End Sub
 
     Public Function GETCODE_Receipt()
-        Dim sName As New StringBuilder
+        Dim zeroPattern As New StringBuilder
         ' This builds a zero mask of _InvoiceLength digits. For example, a length of 5 and a last
         ' receipt of 41 give the prefix followed by "00042".
         For J As Integer = 1 To _InvoiceLength
-            sName.Append("0")
+            zeroPattern.Append("0")
         Next
         Dim MaxCnt As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
         ' Each call advances the stored counter, so a second call yields the next number.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", MaxCnt + 1)
-        Return _NewReceiptPrefix & String.Format("{0:" & sName.ToString & "}", MaxCnt + 1)
+        Return _NewReceiptPrefix & String.Format("{0:" & zeroPattern.ToString & "}", MaxCnt + 1)
     End Function
 
     Sub Save_StaffMaster1()
@@ -75,7 +75,7 @@ Partial Public Class frmPOSMain1
             Dim db1 As New DataClasses1DataContext
             ' This is the user's latest open ledger row at this counter. Its closing amount
             ' becomes the opening amount of the new entry.
-            Dim acc = (From i In db1.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName And Not i.Yearly_Update Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastUserEntry = (From i In db1.Tbl_StaffMasters Where i.UserName = _UserName And i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName And Not i.Yearly_Update Order By i.ID Descending Select i).FirstOrDefault
             'storing last staff master data
             Dim path As String = Application.StartupPath.Replace("\bin\x86\Release", "") & "\BillingCounter.txt"
             Dim strBilling_Counter = ""
@@ -87,27 +87,27 @@ Partial Public Class frmPOSMain1
                 End Using
             End If
 
-            Dim dbJV As New DataClasses1DataContext
+            Dim counterDb As New DataClasses1DataContext
             ' This is the latest open row from any user at the counter. The serial number
             ' continues from it and starts at 1 when there is none.
-            Dim accJV = (From i In dbJV.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName And Not i.Yearly_Update Order By i.ID Descending Select i).FirstOrDefault
+            Dim lastCounterEntry = (From i In counterDb.Tbl_StaffMasters Where i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName And Not i.Yearly_Update Order By i.ID Descending Select i).FirstOrDefault
             For Each Row As DataRow In dtDetail.Rows
                 If Row.Item("PayType") = "CASH" Then
                     If Row.Item("PayType") = "CASH" Then
-                        Dim st As New Tbl_StaffMaster
-                        With st
-                            .Sr_No = If(accJV IsNot Nothing, accJV.Sr_No + 1, 1)
+                        Dim staffEntry As New Tbl_StaffMaster
+                        With staffEntry
+                            .Sr_No = If(lastCounterEntry IsNot Nothing, lastCounterEntry.Sr_No + 1, 1)
                             .P_Date = Date.Now
                             .Billing_Counter = strBilling_Counter
                             .UserName = _UserName
                             .Type = "BUY"
                             .Amount = Convert.ToDouble(Row.Item("Amount"))
                             .Cr_Dr = "CR"
-                            .Opening_Amount = If(acc Is Nothing, 0, Convert.ToDouble(acc.Closing_Amount))
+                            .Opening_Amount = If(lastUserEntry Is Nothing, 0, Convert.ToDouble(lastUserEntry.Closing_Amount))
                             ' The closing amount is the previous closing plus this payment, e.g.
                             ' 1000 + 250 = 1250.
-                            .Closing_Amount = If(acc Is Nothing, 0, Convert.ToDouble(acc.Closing_Amount)) + Convert.ToDouble(Row.Item("Amount"))
-                            If acc IsNot Nothing Then .Sift_No = acc.Sift_No
+                            .Closing_Amount = If(lastUserEntry Is Nothing, 0, Convert.ToDouble(lastUserEntry.Closing_Amount)) + Convert.ToDouble(Row.Item("Amount"))
+                            If lastUserEntry IsNot Nothing Then .Sift_No = lastUserEntry.Sift_No
                             .Remark = ""
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
@@ -117,11 +117,11 @@ Partial Public Class frmPOSMain1
 
                             .Company_Code = _CompanyCode
                         End With
-                        db1.Tbl_StaffMasters.InsertOnSubmit(st)
+                        db1.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
                         ' Each cash row is saved on its own as it is reached.
                         db1.SubmitChanges()
-                        acc = st
-                        accJV = st
+                        lastUserEntry = staffEntry
+                        lastCounterEntry = staffEntry
                     End If
                 End If
             Next

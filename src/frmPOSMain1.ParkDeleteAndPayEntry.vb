@@ -12,11 +12,11 @@ Partial Public Class frmPOSMain1
         Try
             ' A selected park row is required. If the invoice ID is missing or non-numeric, CInt
             ' throws and the error is only logged.
-            Dim IId = CInt(GetRowValue(GridView4, colInvoiceID))
+            Dim invoiceId = CInt(GetRowValue(GridView4, colInvoiceID))
             Dim dbDataContext As New DataClasses1DataContext
             ' AsEnumerable loads every Park_List1s row and filters in memory. The query is
             ' deferred, so each For Each below runs it again.
-            Dim datasource = (From i In dbDataContext.Park_List1s.AsEnumerable Where i.Invoice_ID = CInt(IId) Select i)
+            Dim datasource = (From i In dbDataContext.Park_List1s.AsEnumerable Where i.Invoice_ID = CInt(invoiceId) Select i)
             If datasource Is Nothing Then
                 Exit Sub
             Else
@@ -63,7 +63,7 @@ Partial Public Class frmPOSMain1
 
                 Next
 
-                Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = Convert.ToString(IId) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+                Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = Convert.ToString(invoiceId) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
                 ' Without a matching header there is no header to delete; the park rows of the
                 ' items already loaded into the grid are still removed below.
                 If datasource4 IsNot Nothing Then
@@ -96,15 +96,15 @@ Partial Public Class frmPOSMain1
     Private Sub SimpleButton15_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim dbDataContext As New DataClasses1DataContext
-            Dim IId = CInt(GetRowValue(GridView4, colInvoiceID))
+            Dim invoiceId = CInt(GetRowValue(GridView4, colInvoiceID))
             ' This filters by Invoice_ID as a string and by company. The item query below matches
             ' only the numeric Invoice_ID. The header is committed before the items are read.
-            Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = IId.ToString And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+            Dim datasource4 = (From i In dbDataContext.Parks Where i.Invoice_ID = invoiceId.ToString And i.Company_Code = _CompanyCode Select i).FirstOrDefault
             ' The header is deleted before the items. If no header matches, the exception stops
             ' the handler before any items are removed.
             dbDataContext.Parks.DeleteOnSubmit(datasource4)
             dbDataContext.SubmitChanges()
-            Dim datasource = (From i In dbDataContext.Park_List1s.AsEnumerable Where i.Invoice_ID = CInt(IId) Select i)
+            Dim datasource = (From i In dbDataContext.Park_List1s.AsEnumerable Where i.Invoice_ID = CInt(invoiceId) Select i)
             If datasource Is Nothing Then
                 Exit Sub
             Else

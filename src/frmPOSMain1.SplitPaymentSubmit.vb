@@ -19,8 +19,8 @@ Partial Public Class frmPOSMain1
                 If Convert.ToDecimal(GridView6.Columns.Item("Amount").SummaryItem.SummaryValue) + Convert.ToDecimal(lblDiscount.Text) = Convert.ToDecimal(LabelControl10.Text) Then
                     globalchangenames = False
 
-                    Dim dbb As New DataClasses1DataContext
-                    Dim iinvoice = (From i In dbb.Sale_Invoices Where i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
+                    Dim db As New DataClasses1DataContext
+                    Dim iinvoice = (From i In db.Sale_Invoices Where i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
 
                     s.Clear()
                     ' Builds a run of zeros _InvoiceLength long to use as a custom numeric format.
@@ -30,16 +30,16 @@ Partial Public Class frmPOSMain1
                     Next
 
                     If iinvoice IsNot Nothing Then
-                        Dim c As String = iinvoice.Invoice_ID
+                        Dim lastInvoiceId As String = iinvoice.Invoice_ID
                         ' Strips the prefix to leave the numeric part of the latest invoice
                         ' number. With prefix "S" and last ID "S00041", this gives "00041".
-                        Invoice_ID = c.Substring(_NewSalePrefix.Length)
+                        Invoice_ID = lastInvoiceId.Substring(_NewSalePrefix.Length)
                         ' Adding 1 to the string converts it to a number, so "00041" + 1 gives 42.
                         ' The same value is stored as the company's last sale number.
-                        Dim BalancePurchase As Object = Invoice_ID.ToString + 1
-                        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", BalancePurchase)
-                        Dim BalanceInvoice As Object = _NewSalePrefix & String.Format("{0:" + s.ToString() + "}", Invoice_ID.ToString + 1)
-                        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", BalanceInvoice)
+                        Dim nextSaleNumber As Object = Invoice_ID.ToString + 1
+                        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", nextSaleNumber)
+                        Dim nextInvoiceId As Object = _NewSalePrefix & String.Format("{0:" + s.ToString() + "}", Invoice_ID.ToString + 1)
+                        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", nextInvoiceId)
                     End If
                     ' Order matters here: save1 writes the company counter, the invoice and its
                     ' items before any payment, ledger or receipt row refers to that invoice
@@ -52,17 +52,17 @@ Partial Public Class frmPOSMain1
 
                     Dim db1 As New DataClasses1DataContext
 
-                    For Each dr1 As DataRow In dtDetail.Rows
+                    For Each paymentRow As DataRow In dtDetail.Rows
 
 
-                        Dim user As New tblPaymentOption
-                        With user
+                        Dim payment As New tblPaymentOption
+                        With payment
                             .Company_Code = _CompanyCode
                             .User_ID = _UserName
-                            .Amount = Convert.ToDouble(dr1.Item("Amount"))
-                            .PayType = dr1.Item("PayType").ToString
-                            .Detail = dr1.Item("Detail").ToString
-                            .Tra_ID = dr1.Item("Tra_ID").ToString
+                            .Amount = Convert.ToDouble(paymentRow.Item("Amount"))
+                            .PayType = paymentRow.Item("PayType").ToString
+                            .Detail = paymentRow.Item("Detail").ToString
+                            .Tra_ID = paymentRow.Item("Tra_ID").ToString
                             If Invoice_ID.ToString = "" Then
                                 .Invoice_ID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                             Else
@@ -74,25 +74,25 @@ Partial Public Class frmPOSMain1
 
                             .Counter_Name = GblCounterName
                         End With
-                        db1.tblPaymentOptions.InsertOnSubmit(user)
+                        db1.tblPaymentOptions.InsertOnSubmit(payment)
                         ' Each payment is committed on its own. If a later row fails, the earlier
                         ' rows stay saved.
                         db1.SubmitChanges()
                     Next
 
                     If LookUpEdit1.EditValue IsNot Nothing AndAlso LookUpEdit1.EditValue.ToString <> "" Then
-                        Dim bb = (From i In db1.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
+                        Dim lastEntry = (From i In db1.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
                         ' Ledger credits are added only when the customer already has a ledger row
                         ' to carry the balance forward. Receipts below are written either way.
-                        If bb IsNot Nothing Then
+                        If lastEntry IsNot Nothing Then
 
                             For Each dr As DataRow In dtDetail.Rows
-                                Dim itemPurchase As New Business_Balance_Ledger
+                                Dim ledgerEntry As New Business_Balance_Ledger
                                 ' Payments of type ONAC and LAY OFF get neither a ledger credit
                                 ' nor a receipt.
                                 If dr("PayType") <> "ONAC" _
                                     AndAlso dr("PayType") <> "LAY OFF" Then
-                                    With itemPurchase
+                                    With ledgerEntry
                                         .Date = DateTime.Now
                                         .Type = "Sale Item"
                                         .Note = dr("Amount").ToString & "Ruppes Credit added"
@@ -109,11 +109,11 @@ Partial Public Class frmPOSMain1
                                         ' the row written before it. With a balance of 500 and
                                         ' payments of 100 and 200, the closing balances written
                                         ' are 600 and 800.
-                                        .Closing_Balance = Convert.ToDouble(bb.Closing_Balance) + Convert.ToDouble(dr("Amount"))
+                                        .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(dr("Amount"))
                                     End With
-                                    db1.Business_Balance_Ledgers.InsertOnSubmit(itemPurchase)
+                                    db1.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                                     db1.SubmitChanges()
-                                    bb = itemPurchase
+                                    lastEntry = ledgerEntry
                                 End If
 
                             Next
@@ -261,13 +261,13 @@ Partial Public Class frmPOSMain1
                 ' The bank list comes from the distinct details of earlier cheque and card payments.
                 ' It is empty until one has been recorded.
                 Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType in ('CHEQUE','CREDIT CARD','DEBIT CARD')", conn)
-                Using sdad As New SqlDataAdapter(sqlcmd)
-                    sdad.Fill(dt)
+                Using sda As New SqlDataAdapter(sqlcmd)
+                    sda.Fill(dt)
                 End Using
                 ' Clearing first keeps repeated calls from adding the same banks twice.
                 cmbBank.Properties.Items.Clear()
-                For Each dr1 As DataRow In dt.Rows
-                    cmbBank.Properties.Items.Add(dr1("Detail"))
+                For Each row As DataRow In dt.Rows
+                    cmbBank.Properties.Items.Add(row("Detail"))
                 Next
             End Using
         Catch ex As Exception
@@ -280,13 +280,13 @@ Partial Public Class frmPOSMain1
             Using conn As New System.Data.SqlClient.SqlConnection(con)
                 conn.Open()
                 Dim sqlcmd As New SqlCommand("SELECT DISTINCT Detail FROM [dbo].[Payment_Option] where PayType='WALLET'", conn)
-                Using sdad As New SqlDataAdapter(sqlcmd)
-                    sdad.Fill(dt)
+                Using sda As New SqlDataAdapter(sqlcmd)
+                    sda.Fill(dt)
                 End Using
                 ' Cleared first so that reloading does not duplicate wallet names.
                 CmbWallet.Properties.Items.Clear()
-                For Each dr1 As DataRow In dt.Rows
-                    CmbWallet.Properties.Items.Add(dr1("Detail"))
+                For Each row As DataRow In dt.Rows
+                    CmbWallet.Properties.Items.Add(row("Detail"))
                 Next
             End Using
         Catch ex As Exception

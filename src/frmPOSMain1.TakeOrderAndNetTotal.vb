@@ -28,15 +28,15 @@ Partial Public Class frmPOSMain1
                 Billingcounter = reader.ReadLine
                 reader.Close()
             End If
-            ' chk is the counter's latest row from any user and only drives the Sr_No sequence.
+            ' lastCounterEntry is the counter's latest row from any user and only drives the Sr_No sequence.
             ' checkstaff is this user's latest row and supplies the opening and closing amounts.
-            Dim chk As Tbl_StaffMaster = db.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault()
+            Dim lastCounterEntry As Tbl_StaffMaster = db.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode And i.Billing_Counter = GblCounterName).OrderByDescending(Function(i) i.ID).FirstOrDefault()
             Dim objstaffmasterpayment As New Tbl_StaffMaster
             ' Only cash payments touch the cashier's cash record.
             If CmdPayment.Text = "Cash" Then
                 With objstaffmasterpayment
-                    If chk IsNot Nothing Then
-                        .Sr_No = chk.Sr_No + 1
+                    If lastCounterEntry IsNot Nothing Then
+                        .Sr_No = lastCounterEntry.Sr_No + 1
                     Else
                         .Sr_No = 1
                     End If
@@ -214,12 +214,12 @@ Partial Public Class frmPOSMain1
     End Sub
 
     Private Sub SimpleButton5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
-        Dim n As New ItemQuantity
-        n.LabelControl3.Text = "Discount"
-        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, n)
+        Dim discountForm As New ItemQuantity
+        discountForm.LabelControl3.Text = "Discount"
+        Dim flyout As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm, discountForm)
         flyout.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
         flyout.ShowDialog()
-        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", n.TextEdit1.Text)
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", discountForm.TextEdit1.Text)
 
         ' A whole number gets ".00" appended, e.g. "15" shows as "15.00", while "15.5" is shown
         ' unchanged.
@@ -281,8 +281,8 @@ Partial Public Class frmPOSMain1
     Private Sub TextEdit2_KeyDown(sender As Object, e As KeyEventArgs) Handles TextEdit2.KeyDown
         If TextEdit2.Text = "" Then Exit Sub
         If e.KeyCode = Keys.Enter Then
-            Dim orig As String
-            orig = TileView1.ActiveFilterString
+            Dim savedFilter As String
+            savedFilter = TileView1.ActiveFilterString
 
 
             Dim t As String = TextEdit2.Text
@@ -303,7 +303,7 @@ Partial Public Class frmPOSMain1
                 TextEdit2.Focus()
             End If
             ' The user's own filter is put back after the lookup, whether or not an item matched.
-            TileView1.ActiveFilterString = orig
+            TileView1.ActiveFilterString = savedFilter
         End If
     End Sub
 
