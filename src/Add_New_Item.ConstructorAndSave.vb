@@ -161,12 +161,12 @@ Partial Public Class Add_New_Item
             Dim db As NewsDBMLDataContext = New NewsDBMLDataContext()
             ' The inventory and ledger rows are tied to this company's item with the highest id,
             ' so the item Update above must already have run for the new item to be that row.
-            Dim ig As IQueryable(Of Itemslinqtable) = From i In db.Itemslinqtables Where (i.Company_Code = _CompanyCode) Order By i.id Descending Select i
+            Dim companyItems As IQueryable(Of Itemslinqtable) = From i In db.Itemslinqtables Where (i.Company_Code = _CompanyCode) Order By i.id Descending Select i
             ' With no items for the company this is Nothing, and the next use throws into the
             ' Catch below, which closes the form.
-            Dim LasformenId As Itemslinqtable = ig.FirstOrDefault
+            Dim lastItem As Itemslinqtable = companyItems.FirstOrDefault
             TblInventoryBindingSource.AddNew()
-            SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Item", LasformenId.id)
+            SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Item", lastItem.id)
             ' Val reads the leading number and gives 0 for text that does not start with one, e.g.
             ' "12abc" gives 12.
             SetCurrentRowValueViaBinding(TblInventoryBindingSource, "Warn Quantity", Val(TextEdit5.Text))
@@ -185,7 +185,7 @@ Partial Public Class Add_New_Item
             Me.TblInventoryTableAdapter.Update(Me.DrateNex_OfficeDataSet.tblInventory)
             ' The ledger entry is written only after the inventory row is saved; if either step
             ' fails the form closes before the error is shown.
-            SaveLedgerByLINQ(LasformenId.id)
+            SaveLedgerByLINQ(lastItem.id)
             Me.Close()
         Catch ex As Exception
             Me.Close()

@@ -97,11 +97,11 @@ Partial Public Class Add_New_Item
     ''' returns 0, so the tax boxes show 0 rather than staying blank.
     ''' </summary>
     Function SearchLookUpColumn(Field As String)
-        Dim srl As DevExpress.XtraGrid.Views.Grid.GridView = TextEdit2.Properties.View
-        Dim RowHandle As Integer = srl.FocusedRowHandle
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TextEdit2.Properties.View
+        Dim RowHandle As Integer = view.FocusedRowHandle
         Try
-            If Not IsDBNull(srl.GetRowCellValue(RowHandle, Field)) Then
-                Return srl.GetRowCellValue(RowHandle, Field)
+            If Not IsDBNull(view.GetRowCellValue(RowHandle, Field)) Then
+                Return view.GetRowCellValue(RowHandle, Field)
             Else
                 Return 0
             End If
