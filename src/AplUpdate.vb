@@ -110,10 +110,10 @@ Public Class AplUpdate
                             _group.CompanyCode = _CompanyCode
                             db.SubmitChanges()
                         Else
-                            Dim _ent As New Tbl_ItemGroup
-                            _ent.GroupName = item.categoryname
-                            _ent.CompanyCode = _CompanyCode
-                            db.Tbl_ItemGroups.InsertOnSubmit(_ent)
+                            Dim newGroup As New Tbl_ItemGroup
+                            newGroup.GroupName = item.categoryname
+                            newGroup.CompanyCode = _CompanyCode
+                            db.Tbl_ItemGroups.InsertOnSubmit(newGroup)
                             db.SubmitChanges()
                         End If
 
@@ -146,10 +146,10 @@ Public Class AplUpdate
                         _measure.Value = im.base_unit
                         db.SubmitChanges()
                     Else
-                        Dim _ent As New Measurement
-                        _ent.Name = im.base_unit
-                        _ent.Value = im.base_unit
-                        db.Measurements.InsertOnSubmit(_ent)
+                        Dim newUnit As New Measurement
+                        newUnit.Name = im.base_unit
+                        newUnit.Value = im.base_unit
+                        db.Measurements.InsertOnSubmit(newUnit)
                         db.SubmitChanges()
                     End If
 
@@ -331,14 +331,14 @@ Public Class AplUpdate
                 _db.tblInventorylinqs.InsertOnSubmit(item)
                 _db.SubmitChanges()
                 Using _db1 As New NewsDBMLDataContext
-                    Dim _led As New tblinventoryledger
-                    _led.Purchased = 0
-                    _led.Available = 0
-                    _led.Date = Now
-                    _led.Type = "Opening"
-                    _led.Doc_No = "Not available"
-                    _led.Item = getitem
-                    _db1.tblinventoryledgers.InsertOnSubmit(_led)
+                    Dim ledgerEntry As New tblinventoryledger
+                    ledgerEntry.Purchased = 0
+                    ledgerEntry.Available = 0
+                    ledgerEntry.Date = Now
+                    ledgerEntry.Type = "Opening"
+                    ledgerEntry.Doc_No = "Not available"
+                    ledgerEntry.Item = getitem
+                    _db1.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                     _db1.SubmitChanges()
                 End Using
             End If
@@ -500,9 +500,9 @@ Public Class AplUpdate
             ' left join keeps stock rows whose item is missing, with a null itemcode.
             Dim cmd1 As New SqlCommand("SELECT [Item].[SKU/Barcode] as itemcode,[CreditDebit] as itemcurrentstock,[Item].Measure as itemunit FROM [dbo].[tblInventory] left join [dbo].[Item] on [dbo].[tblInventory].Item=[dbo].[Item].[id] where [tblInventory].[Company Code]=@CompanyCode", newcon)
             cmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-            Using Adt = New SqlDataAdapter(cmd1)
+            Using sda = New SqlDataAdapter(cmd1)
 
-                Adt.Fill(dt)
+                sda.Fill(dt)
             End Using
             Stock.items = dt
             Stock.counter_id = getreg(_ProductName, "regFruitCounterid")
@@ -548,8 +548,8 @@ Public Class AplUpdate
             ' date matches today exactly are counted.
             cmd1.Parameters.AddWithValue("@InvoiceDate", Today.Date.ToString("yyyy-MM-dd"))
             cmd1.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-            Using Adt = New SqlDataAdapter(cmd1)
-                Adt.Fill(dt)
+            Using sda = New SqlDataAdapter(cmd1)
+                sda.Fill(dt)
             End Using
             Stock.items = dt
             Stock.counter_id = getreg(_ProductName, "regFruitCounterid")
@@ -623,19 +623,19 @@ Public Class AplUpdate
                 ' The vendor is stored as a number in Vendor_Name, and Val converts it. The newest
                 ' row by id carries the vendor's running balance. With no earlier row, no ledger
                 ' entry is added for this purchase.
-                Dim __led = (From i In _db.Business_Balance_Ledgers Where i.Identy = Val(Porder.Vendor_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If __led IsNot Nothing Then
+                Dim lastEntry = (From i In _db.Business_Balance_Ledgers Where i.Identy = Val(Porder.Vendor_Name) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If lastEntry IsNot Nothing Then
                     Dim led As New Business_Balance_Ledger
                     led.Date = Now
                     led.Type = "Purchase Item"
-                    led.Note = Convert.ToDouble(__led.Closing_Balance) & " Ruppes credit added"
+                    led.Note = Convert.ToDouble(lastEntry.Closing_Balance) & " Ruppes credit added"
                     led.Doc_No = OrderId
                     led.Company_Code = _CompanyCode
                     led.Identy = Val(Porder.Vendor_Name)
                     led.Credit = Porder.Total_Invoice
                     ' The closing balance adds the invoice total to the previous balance, e.g.
                     ' 1000 + 250 = 1250. The note above records the previous balance.
-                    led.Closing_Balance = Convert.ToDouble(__led.Closing_Balance) + Porder.Total_Invoice
+                    led.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Porder.Total_Invoice
                     _db.Business_Balance_Ledgers.InsertOnSubmit(led)
                     _db.SubmitChanges()
                 End If
