@@ -383,30 +383,30 @@ Public Class DeliveryChallan
         Dim BtnNotifyGroup As New RibbonPageGroup("Notify") With {.ShowCaptionButton = True, .AllowTextClipping = False}
         ' The settings menu is built on every caption-button click and shown at the cursor.
         AddHandler BtnNotifyGroup.CaptionButtonClick, Sub(sa As Object, ba As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs)
-                                                          Dim POP1 As New PopupMenu(Startup.RibbonControl1.Manager)
-                                                          Dim BTN1 As New BarButtonItem
-                                                          Dim BTN2 As New BarButtonItem
-                                                          With BTN1
+                                                          Dim settingsMenu As New PopupMenu(Startup.RibbonControl1.Manager)
+                                                          Dim mailSettingButton As New BarButtonItem
+                                                          Dim smsSettingButton As New BarButtonItem
+                                                          With mailSettingButton
                                                               .AllowStubGlyph = False
                                                               .Caption = "Mail Setting"
                                                           End With
 
-                                                          With BTN2
+                                                          With smsSettingButton
                                                               .AllowStubGlyph = False
                                                               .Caption = "SMS Setting"
                                                           End With
 
-                                                          AddHandler BTN2.ItemClick,
+                                                          AddHandler smsSettingButton.ItemClick,
                                                           Sub(sender2 As System.Object,
                                                           e3 As DevExpress.XtraBars.ItemClickEventArgs) RibbonClass.SMSMMANAGER()
 
-                                                          AddHandler BTN1.ItemClick,
+                                                          AddHandler mailSettingButton.ItemClick,
                                                           Sub(sender1 As System.Object,
                                                              e1 As DevExpress.XtraBars.ItemClickEventArgs) Child(Email_Manager, False)
-                                                          POP1.AddItem(BTN1)
-                                                          POP1.AddItem(BTN2)
+                                                          settingsMenu.AddItem(mailSettingButton)
+                                                          settingsMenu.AddItem(smsSettingButton)
 
-                                                          POP1.ShowPopup(Control.MousePosition)
+                                                          settingsMenu.ShowPopup(Control.MousePosition)
                                                       End Sub
         BtnMail.AddItems(New BarButtonItem() {BtnOnlySMS, BtnReceiptandMessage})
         BtnNotifyGroup.ItemLinks.AddRange(New BarItem() {BtnSMS, BtnMail})
