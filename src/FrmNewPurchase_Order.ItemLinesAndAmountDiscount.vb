@@ -299,8 +299,8 @@ Partial Public Class FrmNewPurchase_Order
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString) 'ASSIGN VALUES TO GRID COLUMN
                         ' The unit rate is taxable value per unit plus the unit discount, so 450
                         ' taxable over 5 units with a discount of 10 gives 100.
-                        Dim reate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                        SetRowValue(GridView1, col1rate, reate)
+                        Dim unitRate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                        SetRowValue(GridView1, col1rate, unitRate)
                         Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
                         SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     End If

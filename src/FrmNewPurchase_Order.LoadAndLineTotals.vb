@@ -61,13 +61,13 @@ Partial Public Class FrmNewPurchase_Order
         If globamode = Mode.NewRow Then
             ' Order numbers are unique per Company_Code only, so the same number can exist in
             ' another company.
-            Dim mq = (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault
-            If mq IsNot Nothing Then Msg("Invoice ID Already Exist.Please Enter Other Order ID...!") : Exit Sub
+            Dim existingOrderId = (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault
+            If existingOrderId IsNot Nothing Then Msg("Invoice ID Already Exist.Please Enter Other Order ID...!") : Exit Sub
         ElseIf globamode = Mode.EditRow Then
             ' When editing, the record being edited is excluded, so saving it again under its own
             ' number is not a duplicate.
-            Dim mq = (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode And i.id <> EditRecordID Select i.Order_ID).FirstOrDefault
-            If mq IsNot Nothing Then Msg("Invoice ID Already Exist.Please Enter Other Order ID...!") : Exit Sub
+            Dim existingOrderId = (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode And i.id <> EditRecordID Select i.Order_ID).FirstOrDefault
+            If existingOrderId IsNot Nothing Then Msg("Invoice ID Already Exist.Please Enter Other Order ID...!") : Exit Sub
         End If
         ' Saving happens only after the duplicate check and the validation provider both pass.
         If DxValidationProvider1.Validate = True Then
@@ -107,8 +107,8 @@ Partial Public Class FrmNewPurchase_Order
         End If
         ' Cess applies to both intra-state and inter-state rows.
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100)
-        Dim taxi As Double = Val(GetRowValue(GridView1, colTaxableValues))
-        Dim oth As Double = Val(GetRowValue(GridView1, colTotalDiscount))
+        Dim taxableValue As Double = Val(GetRowValue(GridView1, colTaxableValues))
+        Dim totalDiscount As Double = Val(GetRowValue(GridView1, colTotalDiscount))
         Dim tax As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
         ' The discount is already taken out of the taxable value, so it is not subtracted again
         ' here.
@@ -171,8 +171,8 @@ Partial Public Class FrmNewPurchase_Order
     ''' s.
     ''' </summary>
     Public Function GetFromSearchLookup(s As Object, col As String)
-        Dim sgv As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
-        Return sgv.GetRowCellValue(sgv.FocusedRowHandle, col)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = s.Properties.View
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 #End Region
 

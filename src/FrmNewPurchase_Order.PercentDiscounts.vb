@@ -163,13 +163,13 @@ Partial Public Class FrmNewPurchase_Order
 
                     Else
 
-                        Dim Discount As Double = 0
+                        Dim baseValue As Double = 0
                         ' The entered percentage is taken as already included in the taxable
                         ' value, so this divides it back out. For example, a taxable value of 590
                         ' at 18 gives 590 / 1.18 = 500.00, and the 90 difference is treated as the
                         ' discount.
-                        Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100))), 2)
-                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (Discount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                        baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100))), 2)
+                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (baseValue)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
                         'Here Set the value in Discount From Taxablevalue
 
                         'Here Total Discount Will be Calculate
@@ -178,8 +178,8 @@ Partial Public Class FrmNewPurchase_Order
                         Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                         SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
 
-                        Dim TaxableValue As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (Discount)) + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, (colQuantity))), 2)
-                        SetRowValue(GridView1, col1rate, TaxableValue)
+                        Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (baseValue)) + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, (colQuantity))), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
                     End If
                 ElseIf (GridView1.FocusedColumn.FieldName = "Total Discount") Then
                     'Calculation For Discount When User Enter Any Value In TextEdit2 and from Column [Total Discount]
@@ -187,18 +187,18 @@ Partial Public Class FrmNewPurchase_Order
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) = 0 Then
 
                     Else
-                        Dim Discount As Double = 0
-                        Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100))), 2)
+                        Dim baseValue As Double = 0
+                        baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1.0 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100))), 2)
                         ' The total discount is the taxable value minus the divided-out base. For
                         ' example, 590 − 500.00 = 90.00. The per-unit value below is this figure
                         ' divided by the quantity.
-                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (Discount)).ToString)
+                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - (baseValue)).ToString)
                         Dim One_DiscountTotal As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, col1discount, One_DiscountTotal)
                         ' The rate is rebuilt as (taxable value + total discount) / quantity. For
                         ' example, (590 + 90) / 2 = 340.00.
-                        Dim TaxableValue As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + (Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1rate, TaxableValue)
+                        Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + (Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
                     End If
 
                 End If

@@ -20,21 +20,21 @@ Partial Public Class FrmNewPurchase_Order
 
                     Dim IRowIndex As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
-                    Dim PrimaryUnitRate11 As Double = 0.0
-                    Dim GridTexableTaxValue11 As Double = 0.0
+                    Dim taxableValue As Double = 0.0
+                    Dim unitRate As Double = 0.0
 
-                    PrimaryUnitRate11 = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    taxableValue = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
                     ' Rate is the per-unit discount plus taxable value per unit. With discount 5,
                     ' quantity 10 and taxable 1000: (50 + 1000) / 10 = 105.
-                    GridTexableTaxValue11 = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + PrimaryUnitRate11) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                    unitRate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
                     ' The "F" format stores the taxable value as a two-decimal string. The tax
-                    ' steps below read this stored value, not PrimaryUnitRate11, so this write
+                    ' steps below read this stored value, not taxableValue, so this write
                     ' must come before them.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(PrimaryUnitRate11).ToString("F"))
-                    SetRowValue(GridView1, col1rate, GridTexableTaxValue11.ToString)
-                    Dim D1 As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                    SetRowValue(GridView1, colTotalDiscount, D1)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
+                    SetRowValue(GridView1, col1rate, unitRate.ToString)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
 
                     ' Each tax column has its own Try, so a failure in one still lets the others
@@ -98,23 +98,23 @@ Partial Public Class FrmNewPurchase_Order
         Try
             If Not TextEdit8.Text.Trim() = "" And Not TextEdit9.Text.Trim() = "" And Not TextEdit8.Text.Trim() = "0" And Not TextEdit9.Text.Trim() = "0" Then
                 ' Gross value before discount, as the new quantity times the current rate.
-                Dim OrgRate88 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
-                Dim PrimaryUnitRate11 As Double = 0.0
+                Dim taxableValue As Double = 0.0
 
                 ' Unlike the first handler, the taxable value is rounded before the discount is
                 ' derived from it.
-                PrimaryUnitRate11 = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100), 2)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(PrimaryUnitRate11).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                 ' Per-unit discount. With quantity 10, rate 105 and total 1180 at 18%, the taxable
                 ' value is 1000, the gross is 1050, and the discount is (1050 - 1000) / 10 = 5.
-                SetRowValue(GridView1, col1discount, Math.Round((OrgRate88 - PrimaryUnitRate11) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads the row after the writes above. With the numbers above, the total discount
                 ' is 10 × 5 = 50.
-                Dim D1 As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, D1)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 Try
                     If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100, 2))

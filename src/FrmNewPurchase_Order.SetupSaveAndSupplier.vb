@@ -108,9 +108,9 @@ Partial Public Class FrmNewPurchase_Order
 
         ' Read only after the header update has run, so every line is stamped with the header id
         ' as it stands after saving. The header must therefore be saved before the lines.
-        Dim IOIid = GetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "id")
+        Dim orderId = GetCurrentRowValueViaBinding(Purchase_Invoice_OrderBindingSource, "id")
         For i = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, ColOrder_Id, IOIid)
+            GridView1.SetRowCellValue(i, ColOrder_Id, orderId)
         Next i
 
         Try
@@ -216,8 +216,8 @@ Partial Public Class FrmNewPurchase_Order
     ''' </summary>
     Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
         Try
-            Dim clue As LookUpEdit = sender
-            Dim data As DataRowView = clue.Properties.GetDataSourceRowByKeyValue(clue.EditValue)
+            Dim lookUp As LookUpEdit = sender
+            Dim data As DataRowView = lookUp.Properties.GetDataSourceRowByKeyValue(lookUp.EditValue)
             Return data(Field)
         Catch ex As Exception
             Return ""
