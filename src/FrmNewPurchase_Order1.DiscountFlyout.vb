@@ -23,13 +23,13 @@ Partial Public Class FrmNewPurchase_Order1
                         SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                         ' Example: taxable 900, quantity 10 and discount 10 give rate 100 and
                         ' total discount 100.
-                        Dim rpi As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                        SetRowValue(GridView1, col1rate, rpi)
+                        Dim unitRate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                        SetRowValue(GridView1, col1rate, unitRate)
 
                         ' Reads back the per-unit discount written just above, so that write has
                         ' to come first.
-                        Dim rdt As Double = (Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)))
-                        SetRowValue(GridView1, colTotalDiscount, rdt)
+                        Dim totalDiscount As Double = (Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)))
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
@@ -38,12 +38,12 @@ Partial Public Class FrmNewPurchase_Order1
 
                         ' Example: taxable 900, total discount 100 and quantity 10 give rate 100
                         ' and per-unit discount 10.
-                        Dim rpi As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
-                        SetRowValue(GridView1, col1rate, rpi)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
-                        Dim rdt As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, rdt)
+                        Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, unitDiscount)
                     End If
                 End If
 
@@ -89,8 +89,8 @@ Partial Public Class FrmNewPurchase_Order1
                 Try
                     ' Line total is the taxable value plus the four tax amounts, rounded to 2
                     ' places.
-                    Dim tval As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
-                    SetRowValue(GridView1, colTotalAmt_, tval)
+                    Dim totalAmount As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
@@ -120,33 +120,33 @@ Partial Public Class FrmNewPurchase_Order1
             If TextEdit13.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim rdt As Double = 0
+                        Dim unitDiscount As Double = 0
                         ' Example: rate 100, quantity 10 and 5% give a per-unit discount of 5,
                         ' taxable 950 and total discount 50.
-                        rdt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
-                        SetRowValue(GridView1, col1discount, rdt.ToString)
+                        unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                        SetRowValue(GridView1, col1discount, unitDiscount.ToString)
 
                         ' Uses the rounded per-unit amount, so taxable = quantity × (rate −
                         ' per-unit discount).
-                        Dim rpi As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - rdt * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, colTaxableValues, rpi)
+                        Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
 
-                        Dim rTot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, rTot)
+                        Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim rdt As Double = 0
+                        Dim totalDiscount As Double = 0
                         ' The discount is taken on the whole line, then split per unit. Example:
                         ' rate 99.99, quantity 3 and 10% give a total of 30.00 (29.997 rounded),
                         ' taxable 269.97 and 10.00 per unit.
-                        rdt = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
-                        SetRowValue(GridView1, colTotalDiscount, rdt.ToString)
+                        totalDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
 
-                        Dim rpi As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - rdt, 2)
-                        SetRowValue(GridView1, colTaxableValues, rpi)
-                        Dim ssd As Double = Math.Round(rdt / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, ssd)
+                        Dim taxableValue As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) - totalDiscount, 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
+                        Dim unitDiscount As Double = Math.Round(totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, unitDiscount)
                     End If
                 End If
                 ' Same tax and total recalculation as the fixed-amount handler. Here it runs on
@@ -189,8 +189,8 @@ Partial Public Class FrmNewPurchase_Order1
                     TextEdit13.Text = ""
                 End Try
                 Try
-                    Dim tval As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, tval)
+                    Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try
@@ -216,33 +216,33 @@ Partial Public Class FrmNewPurchase_Order1
             If TextEdit14.Text.ToString.Trim <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim rdt As Double = 0
-                        ' rdt is the value net of the percentage. Example: taxable 1180 at 18%
-                        ' gives rdt 1000, a discount of 180. Over quantity 10 that is 18 per unit
+                        Dim baseValue As Double = 0
+                        ' baseValue is the value net of the percentage. Example: taxable 1180 at 18%
+                        ' gives baseValue 1000, a discount of 180. Over quantity 10 that is 18 per unit
                         ' and a rate of (180 + 1180) / 10 = 136.
-                        rdt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                        baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                         ' This per-unit value is written unrounded. Only the total and the rate
                         ' derived from it are rounded.
-                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - rdt) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                        Dim rpi As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
-                        SetRowValue(GridView1, colTotalDiscount, rpi)
+                        Dim totalDiscount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                        Dim rTot As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - rdt + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, rTot)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
                     End If
                 ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim rdt As Double = 0
+                        Dim baseValue As Double = 0
                         ' Same split as the per-unit branch: 1180 at 18% over quantity 10 gives a
                         ' total of 180, 18 per unit and a rate of 136.
-                        rdt = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
-                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - rdt).ToString)
-                        Dim ssd As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1discount, ssd)
+                        baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                        SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
+                        Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1discount, unitDiscount)
 
-                        Dim rTot As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, col1rate, rTot)
+                        Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
                     End If
                 End If
                 ' Same tax and total recalculation as above. The taxable value is unchanged here,
@@ -284,8 +284,8 @@ Partial Public Class FrmNewPurchase_Order1
                     TextEdit14.Text = ""
                 End Try
                 Try
-                    Dim tval As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                    SetRowValue(GridView1, colTotalAmt_, tval)
+                    Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
                 Catch ex As Exception
                     TextEdit14.Text = ""
                 End Try

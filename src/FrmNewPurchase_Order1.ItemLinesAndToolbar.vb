@@ -202,18 +202,18 @@ Partial Public Class FrmNewPurchase_Order1
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim OID As Integer
+            Dim orderId As Integer
             ' An empty order id is treated as 0, meaning the line was never saved.
             If GridView1.GetFocusedRowCellValue(ColOrder_Id) = Nothing Then
-                OID = 0
+                orderId = 0
             Else
-                OID = GridView1.GetFocusedRowCellValue(ColOrder_Id)
+                orderId = GridView1.GetFocusedRowCellValue(ColOrder_Id)
             End If
 
-            Dim VAR As New DeletedList With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .OrderID = OID}
+            Dim removedRow As New DeletedList With {.ItemID = CInt(GridView1.GetFocusedRowCellValue(colItem)), .ItemQuantity = GridView1.GetFocusedRowCellValue(colQuantity), .OrderID = orderId}
             ' Only saved lines, with a nonzero OrderID, are recorded as deleted. Unsaved lines are
             ' just removed from the grid.
-            If VAR.OrderID <> 0 Then iDeletedDictionary.Add(VAR)
+            If removedRow.OrderID <> 0 Then iDeletedDictionary.Add(removedRow)
             GridView1.DeleteSelectedRows()
 
         End If

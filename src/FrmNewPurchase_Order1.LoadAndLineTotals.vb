@@ -15,9 +15,9 @@ Partial Public Class FrmNewPurchase_Order1
     ''' </summary>
     Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
         Try
-            Dim lkp As LookUpEdit = sender
+            Dim lookUp As LookUpEdit = sender
             Dim Row As DataRowView
-            Row = lkp.Properties.GetDataSourceRowByKeyValue(lkp.EditValue)
+            Row = lookUp.Properties.GetDataSourceRowByKeyValue(lookUp.EditValue)
             Return Row(Field)
         Catch
             Return ""
@@ -93,23 +93,23 @@ Partial Public Class FrmNewPurchase_Order1
         If TextEdit1.Text = "" Then
             Msg("Please Enter Order ID") : Exit Sub
         Else
-            Dim mk As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             If globamode = Mode.NewRow Then
                 ' Order IDs must be unique within the company only.
-                If (From i In mk.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault() <> Nothing Then
+                If (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault() <> Nothing Then
                     Msg("Invoice ID Already Exist.Please Enter Other Invoice ID...!") : Exit Sub
                 End If
 
             ElseIf globamode = Mode.EditRow Then
 
                 ' Skips the record being edited so it does not clash with itself.
-                If (From i In mk.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode And i.id <> EditRecordID Select i.Order_ID).FirstOrDefault() <> Nothing Then
+                If (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode And i.id <> EditRecordID Select i.Order_ID).FirstOrDefault() <> Nothing Then
                     Msg("Invoice ID Already Exist.Please Enter Other Invoice ID...!") : Exit Sub
                 End If
             ElseIf globamode = Mode.ChangeAttenstion Then
                 ' An order built from an invoice is checked like a new one, against every existing
                 ' order of the company.
-                If (From i In mk.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault() <> Nothing Then
+                If (From i In db.Purchase_Invoice_Orders Where i.Order_ID = TextEdit1.Text And i.Company_Code = _CompanyCode Select i.Order_ID).FirstOrDefault() <> Nothing Then
                     Msg("Invoice ID Already Exist.Please Enter Other Invoice ID...!") : Exit Sub
                 End If
             End If

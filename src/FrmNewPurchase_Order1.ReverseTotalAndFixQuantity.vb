@@ -38,7 +38,7 @@ Partial Public Class FrmNewPurchase_Order1
                 ' A zero quantity skips the whole recalculation, which divides by quantity. The
                 ' panel then stays open with the input kept.
                 If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
-                    Dim ncnt As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
+                    Dim newRowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
                     Dim Taxable_Vaues As Double = 0
                     Dim Rate As Double = 0
                     ' Backs the tax out of the entered gross total using the sum of all four
