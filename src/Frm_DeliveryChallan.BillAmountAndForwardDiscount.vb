@@ -122,14 +122,14 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtRate.Text.ToString.Trim() <> "" Then
-                Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)
-                txtDis.Text = ss_b.ToString("F")
+                Dim discount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)
+                txtDis.Text = discount.ToString("F")
             End If
         Else
             If txtDis.Text.ToString.Trim <> "" Then
                 If txtRate.Text.ToString.Trim() <> "" Then
-                    Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
-                    txtBillAmt.Text = ss_b.ToString("F")
+                    Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                    txtBillAmt.Text = billAmount.ToString("F")
                 End If
             End If
         End If

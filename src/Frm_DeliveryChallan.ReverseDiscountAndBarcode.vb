@@ -204,10 +204,10 @@ Partial Public Class Frm_DeliveryChallan
             If DxValidationProvider1.Validate Then
 
                 If e.KeyCode = Keys.Enter Then
-                    Dim dbm = New NewsDBMLDataContext
+                    Dim db = New NewsDBMLDataContext
                     ' Matches on barcode within the current company. If several items share the
                     ' barcode, the first one is used.
-                    Dim ItemRow = (From i As Itemslinqtable In dbm.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
+                    Dim ItemRow = (From i As Itemslinqtable In db.Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
 
                     If Not ItemRow Is Nothing Then
 

@@ -16,11 +16,11 @@ Partial Public Class Frm_DeliveryChallan
         Next
         ' Reads the current Company row, so the Company table must already be filled when this
         ' runs.
-        Dim sd As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", sd + 1)
+        Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", lastNumber + 1)
         ' Each "0" in s is a digit placeholder in the custom format, so the number is left-padded
         ' with zeros to that width.
-        Return _DeliveryChallanPrefix + String.Format("{0:" & s.ToString() & "}", sd + 1)
+        Return _DeliveryChallanPrefix + String.Format("{0:" & s.ToString() & "}", lastNumber + 1)
     End Function
 
     Private Sub BarButtonItem2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)

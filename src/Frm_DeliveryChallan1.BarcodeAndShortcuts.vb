@@ -75,21 +75,21 @@ Partial Public Class Frm_DeliveryChallan1
 
                         Try
                             If item.Sell_Include_Tax = True Then
-                                Dim bv As Double = 0
-                                Dim amout1 As Double = 0
+                                Dim newRate As Double = 0
+                                Dim preTaxPrice As Double = 0
                                 ' The rate is backed out of a tax-inclusive price using the IGST
                                 ' rate. For example, price 155, discount 5 and IGST 5% gives (155
                                 ' - 5) / 1.05 = 142.857.
-                                amout1 = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(item.IGST) / 100)) '150/1.05=142
+                                preTaxPrice = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(item.IGST) / 100)) '150/1.05=142
                                 ' The discount times quantity is added back, and quantity was just
                                 ' set to 1. For example, 142.857 + 5 = 147.857, which rounds to
                                 ' 147.86 as the row rate.
-                                bv = (GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + amout1 '5+142
-                                bv = Math.Round(bv, 2)
-                                SetRowValue(GridView1, col1rate, bv)
-                                Dim z As String
-                                z = bv.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & z)
+                                newRate = (GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + preTaxPrice '5+142
+                                newRate = Math.Round(newRate, 2)
+                                SetRowValue(GridView1, col1rate, newRate)
+                                Dim rateText As String
+                                rateText = newRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & rateText)
                             Else
                                 SetRowValue(GridView1, col1rate, item.Selling_Price)
                             End If

@@ -153,16 +153,16 @@ Partial Public Class Frm_DeliveryChallan1
             Try
             If globamode = Mode.NewRow Then
 
-                Dim dt = New DataClasses1DataContext
-                Dim ot = (From i In dt.Delivery_Challans Where i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                Dim db = New DataClasses1DataContext
+                Dim lastChallan = (From i In db.Delivery_Challans Where i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
                 s.Clear()
                 ' Builds one zero per digit of the challan number for the numeric format below.
                 For i As Integer = 1 To _InvoiceLength
                     s.Append("0")
                 Next
-                If Not ot Is Nothing Then
-                    Dim oInvoiceNumber As String = ot.Challan_ID
+                If Not lastChallan Is Nothing Then
+                    Dim oInvoiceNumber As String = lastChallan.Challan_ID
                     ' The last challan is the one with the highest id for this company, not the
                     ' highest number. Its Challan_ID must be the current prefix followed by digits
                     ' only, or CInt throws.
