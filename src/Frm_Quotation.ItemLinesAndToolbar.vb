@@ -17,7 +17,7 @@ Partial Public Class Frm_Quotation
                 Using db As New DataClasses1DataContext
                     ' Take the company's quotation with the highest id; its Quotation ID holds the
                     ' last number used.
-                    Dim Qt = (From i In db.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
+                    Dim lastQuotation = (From i In db.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
                     s.Clear()
                     ' Builds a zero pad of _InvoiceLength digits for the number format. With
                     ' length 5 the pad is "00000".
@@ -26,8 +26,8 @@ Partial Public Class Frm_Quotation
                     Next
                     ' With no earlier quotation for this company, no number is set here and the
                     ' bound Quotation ID stays as it is.
-                    If Qt IsNot Nothing Then
-                        Dim b As String = Qt.Quotation_ID
+                    If lastQuotation IsNot Nothing Then
+                        Dim b As String = lastQuotation.Quotation_ID
                         ' Strip the prefix and parse the rest. With prefix "QT", "QT00042" gives
                         ' 42; a non-numeric rest throws here.
                         Invoice_ID = CType(b.Substring(_QTPrefix.Length), Integer)
@@ -218,16 +218,16 @@ Partial Public Class Frm_Quotation
         ' Formats are set again on every count change. Dates show as long dates. Doubles show two
         ' decimals and are summed in the footer, so 1234.5 shows as 1,234.50 in the current
         ' culture.
-        For Each h As GridColumn In GridView1.Columns
-            If h.ColumnType.ToString = "System.DateTime" Then
-                h.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                h.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
+        For Each column As GridColumn In GridView1.Columns
+            If column.ColumnType.ToString = "System.DateTime" Then
+                column.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                column.DisplayFormat.FormatString = "dd MMMM yyyy, dddd"
             End If
-            If h.ColumnType.ToString = "System.Double" Then
-                h.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-                h.DisplayFormat.FormatString = " {0:n2}"
-                h.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
-                h.SummaryItem.DisplayFormat = " {0:n2}"
+            If column.ColumnType.ToString = "System.Double" Then
+                column.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                column.DisplayFormat.FormatString = " {0:n2}"
+                column.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+                column.SummaryItem.DisplayFormat = " {0:n2}"
             End If
         Next
     End Sub

@@ -18,19 +18,19 @@ Partial Public Class Frm_Quotation1
     ''' </summary>
     Function GETCODE()
         Dim str As String, code As Integer
-        Dim cd As StringBuilder = New StringBuilder
+        Dim zeroPattern As StringBuilder = New StringBuilder
         ' One "0" per digit of _InvoiceLength gives a minimum-width format. With a length of 4 and
         ' Qt_Last = 41, the result is _QTPrefix & "0042". A number with more digits than the
         ' format is printed in full, not cut.
         For i As Integer = 1 To _InvoiceLength
-            cd.Append("0")
+            zeroPattern.Append("0")
         Next
 
         code = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
         ' The counter moves forward even if the quotation is never saved, so calling this twice
         ' uses up two numbers.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", code + 1)
-        str = _QTPrefix & String.Format("{0:" & cd.ToString & "}", code + 1)
+        str = _QTPrefix & String.Format("{0:" & zeroPattern.ToString & "}", code + 1)
 
         Return str
 
