@@ -9,9 +9,9 @@ Public Class Inventory_StockConsumptionReport
         HideAllHeader()
         Dim pagecategory As RibbonPageCategory = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
         Dim page As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
-        For Each RPC As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If RPC.Name = pagecategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(RPC)
+        For Each existingCategory As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
+            If existingCategory.Name = pagecategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(existingCategory)
                 Startup.RibbonControl1.Pages.Remove(page)
                 Exit For
             End If
@@ -34,10 +34,10 @@ Public Class Inventory_StockConsumptionReport
                                      End Sub
 
         Dim popupMenu As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
-        Dim ils As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
-        ils.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        ils.Glyph = New System.Drawing.Bitmap("Images\PrintListRange (2).png")
-        AddHandler ils.ItemClick, Sub()
+        Dim quickPrintButton As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
+        quickPrintButton.Id = Startup.RibbonControl1.Manager.GetNewItemId
+        quickPrintButton.Glyph = New System.Drawing.Bitmap("Images\PrintListRange (2).png")
+        AddHandler quickPrintButton.ItemClick, Sub()
                                       GridView1.Print()
                                   End Sub
 
@@ -48,7 +48,7 @@ Public Class Inventory_StockConsumptionReport
         export_PDF.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
 
         export_menu.AddItems(New BarItem() {export_PDF})
-        popupMenu.ItemLinks.AddRange(New BarItem() {ils})
+        popupMenu.ItemLinks.AddRange(New BarItem() {quickPrintButton})
 
         Dim ribbonPageGroupRole As RibbonPageGroup = New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         ribbonPageGroupRole.ItemLinks.AddRange(New BarItem() {report})

@@ -46,14 +46,14 @@ Public Class LedgerReport
         Dim Popup_Menu2 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
 
         '========================================================================================Quick Print Menu Option
-        Dim ui As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
-        ui.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        ui.Glyph = New Bitmap("Images\PrintListRange (2).png")
-        AddHandler ui.ItemClick, AddressOf QuickPrintoption_ItemClick
+        Dim quickPrintButton As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
+        quickPrintButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        quickPrintButton.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        AddHandler quickPrintButton.ItemClick, AddressOf QuickPrintoption_ItemClick
 
         '========================================================================================Export To Sub Item
-        Dim gh As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        gh.Glyph = New Bitmap("Images\SaveHollow.png")
+        Dim exportTo As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
+        exportTo.Glyph = New Bitmap("Images\SaveHollow.png")
 
         '========================================================================================PDF
         Dim PDFOption As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
@@ -61,8 +61,8 @@ Public Class LedgerReport
         PDFOption.AllowStubGlyph = DefaultBoolean.True
         AddHandler PDFOption.ItemClick, AddressOf PDFOption_ItemClick
 
-        gh.AddItems(New DevExpress.XtraBars.BarItem() {PDFOption})
-        Popup_Menu2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {ui, gh})
+        exportTo.AddItems(New DevExpress.XtraBars.BarItem() {PDFOption})
+        Popup_Menu2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {quickPrintButton, exportTo})
         BarButtonItem2.DropDownControl = Popup_Menu2
         Dim CustomRibbonPageGroup2 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         CustomRibbonPageGroup2.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {BarButtonItem2})

@@ -23,9 +23,9 @@ Public Class Sales_Return_ItemWise_Report
         Dim HomePage As New RibbonPage(PageCaptionAndName(0))
         HomePage.Name = PageCaptionAndName(1)
 
-        For Each kasd As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If kasd.Name = categoryinfo.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(kasd)
+        For Each existingCategory As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
+            If existingCategory.Name = categoryinfo.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(existingCategory)
                 Startup.RibbonControl1.Pages.Remove(HomePage)
                 Exit For
             End If
@@ -217,14 +217,14 @@ Public Class Sales_Return_ItemWise_Report
         AddHandler btnchildd.ItemClick, DirectCast(Sub(a, b) Reporting(Global.JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE), ItemClickEventHandler)
         btnchild.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         btnchildd.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-        Dim grpsr As New RibbonPageGroup("Notify")
-        grpsr.ShowCaptionButton = True
-        grpsr.AllowTextClipping = False
+        Dim notifyGroup As New RibbonPageGroup("Notify")
+        notifyGroup.ShowCaptionButton = True
+        notifyGroup.AllowTextClipping = False
         ' The popup and its two items are built anew on each caption-button click and shown at the
         ' mouse position.
-        AddHandler grpsr.CaptionButtonClick, DirectCast(Sub()
+        AddHandler notifyGroup.CaptionButtonClick, DirectCast(Sub()
 
-                                                            Dim rtp As New PopupMenu(Startup.RibbonControl1.Manager)
+                                                            Dim settingsMenu As New PopupMenu(Startup.RibbonControl1.Manager)
                                                             Dim mail As New DevExpress.XtraBars.BarButtonItem
                                                             mail.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
                                                             mail.Caption = "Mail Setting"
@@ -235,14 +235,14 @@ Public Class Sales_Return_ItemWise_Report
                                                             notmsg.Caption = "SMS Setting"
                                                             AddHandler notmsg.ItemClick, DirectCast(Sub() RibbonClass.SMSMMANAGER(), ItemClickEventHandler)
                                                             AddHandler mail.ItemClick, DirectCast(Sub() Child(Email_Manager, False), ItemClickEventHandler)
-                                                            rtp.AddItem(mail)
-                                                            rtp.AddItem(notmsg)
-                                                            rtp.ShowPopup(System.Windows.Forms.Control.MousePosition)
+                                                            settingsMenu.AddItem(mail)
+                                                            settingsMenu.AddItem(notmsg)
+                                                            settingsMenu.ShowPopup(System.Windows.Forms.Control.MousePosition)
                                                         End Sub, RibbonPageGroupEventHandler)
         btnmain.AddItems(New BarButtonItem() {btnchildd})
-        grpsr.ItemLinks.AddRange(New BarItem() {btnmain})
+        notifyGroup.ItemLinks.AddRange(New BarItem() {btnmain})
         ' The group order here is the order shown on the page.
-        HomePage.Groups.AddRange(New RibbonPageGroup() {grouprpt, grprfsh, grpeexcel, grpview, grphelp, grpsr})
+        HomePage.Groups.AddRange(New RibbonPageGroup() {grouprpt, grprfsh, grpeexcel, grpview, grphelp, notifyGroup})
         ' The category is added last, after its page and groups are complete.
         Startup.RibbonControl1.PageCategories.Add(categoryinfo)
         Startup.RibbonControl1.SelectedPage = HomePage

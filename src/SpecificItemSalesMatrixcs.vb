@@ -59,23 +59,23 @@ Public Class SpecificItemSalesMatrixcs
         reportDesignerButton.DropDownControl = popupreportDesigner
         '' ADD TO SUB EXPORTTO
         SubExportTo.AddItems({exporttoPDF})
-        Dim sub1 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        sub1.ItemLinks.AddRange(New BarItem() {reportDesignerButton})
+        Dim actionGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        actionGroup.ItemLinks.AddRange(New BarItem() {reportDesignerButton})
         Dim RefreshButton As New BarButtonItem()
         RefreshButton.Id = Startup.RibbonControl1.Manager.GetNewItemId
         RefreshButton.Caption = "Refresh"
         RefreshButton.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
-        Dim Grp3 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        Grp3.ItemLinks.AddRange(New BarItem() {RefreshButton})
+        Dim refreshGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        refreshGroup.ItemLinks.AddRange(New BarItem() {RefreshButton})
         AddHandler RefreshButton.ItemClick, AddressOf Refreshtask
         ''''''''''''''''''''''''''''EXCEL EXPORT PANEL ''''''''''''''''
-        Dim Grp4 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        Dim exportGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Export To Excel") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         Dim BrnExporttoexcel As New BarButtonItem()
         BrnExporttoexcel.Id = Startup.RibbonControl1.Manager.GetNewItemId
         BrnExporttoexcel.Caption = "Export To Excel"
         BrnExporttoexcel.LargeGlyph = New Bitmap("Images\ExportExcel.png")
         AddHandler BrnExporttoexcel.ItemClick, AddressOf ExporttoItem
-        Grp4.ItemLinks.AddRange(New BarItem() {BrnExporttoexcel})
+        exportGroup.ItemLinks.AddRange(New BarItem() {BrnExporttoexcel})
         ' The keys must match the names given to ImageCollection1 images in the designer.
         Dim ClearSort As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort") With {.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")}
         ClearSort.Id = Startup.RibbonControl1.Manager.GetNewItemId
@@ -86,8 +86,8 @@ Public Class SpecificItemSalesMatrixcs
         Dim ClearFiltering As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter") With {.Glyph = ImageCollection1.Images("FilterClear.png")}
         ClearFiltering.Id = Startup.RibbonControl1.Manager.GetNewItemId
         AddHandler ClearFiltering.ItemClick, AddressOf ClearFilter
-        Dim Grp6 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        Grp6.ItemLinks.AddRange(New BarItem() {ClearGropping, ClearSort, ClearFiltering})
+        Dim additionalGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        additionalGroup.ItemLinks.AddRange(New BarItem() {ClearGropping, ClearSort, ClearFiltering})
       
 
         ''''''''''''''view panel'''''''''''''
@@ -149,14 +149,14 @@ Public Class SpecificItemSalesMatrixcs
                                                                        End If
                                                                    End Sub
 
-        Dim Grp5 As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
-        Grp5.ItemLinks.AddRange(New BarItem() { _
+        Dim viewGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("View") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        viewGroup.ItemLinks.AddRange(New BarItem() { _
                                                 barOptionsShowFooter, _
                                                 barOptionsFixedGroupTop, _
                                                 barOptionsSmoothScrolling _
             })
         ' Groups appear on the page in this order, left to right.
-        subPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {sub1, Grp3, Grp4, Grp5, Grp6})
+        subPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {actionGroup, refreshGroup, exportGroup, viewGroup, additionalGroup})
         ' The category is added last, after the page and all of its groups are built.
         Startup.RibbonControl1.PageCategories.Add(page)
         Startup.RibbonControl1.SelectedPage = subPage

@@ -26,9 +26,9 @@ Public Class frmBusiness_Balance
         aCategory.Name = CategoryCaptionAndName(1)
         Dim aPage As DevExpress.XtraBars.Ribbon.RibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0))
         aPage.Name = PageCaptionAndName(1)
-        For Each CSC As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-            If CSC.Name = aCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(CSC)
+        For Each existingCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
+            If existingCategory.Name = aCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(existingCategory)
                 Exit For
             End If
         Next

@@ -53,10 +53,10 @@ Public Class inventory_Report
 
             ''Begin Reports PopUpmenu
             Dim ReportPopup As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
-            Dim pop1 As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
-            pop1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-            pop1.Glyph = New Bitmap("Images\PrintListRange (2).png")
-            AddHandler pop1.ItemClick, AddressOf QuickPrint_ItemClick
+            Dim QuickPrintButton As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
+            QuickPrintButton.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+            QuickPrintButton.Glyph = New Bitmap("Images\PrintListRange (2).png")
+            AddHandler QuickPrintButton.ItemClick, AddressOf QuickPrint_ItemClick
 
             Dim ExportTo As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
             ExportTo.Glyph = New Bitmap("Images\SaveHollow.png")
@@ -71,7 +71,7 @@ Public Class inventory_Report
                                           If SaveFileDialog1.ShowDialog() = DialogResult.OK Then GridView1.ExportToPdf(SaveFileDialog1.FileName)
                                       End Sub
 
-            ReportPopup.ItemLinks.AddRange(New BarItem() {pop1, ExportTo})
+            ReportPopup.ItemLinks.AddRange(New BarItem() {QuickPrintButton, ExportTo})
             CreateReportToolbar.DropDownControl = ReportPopup
             ''End Reports PopUpmenu
 
