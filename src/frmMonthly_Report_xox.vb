@@ -207,18 +207,18 @@ Public Class frmMonthly_Report_xox
             SGST = Convert.ToDouble(GetTotal(GridView1, colSGST))
             CESS = Convert.ToDouble(GetTotal(GridView1, colCESS))
 
-            Dim ser3 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series("A Pie Series", DevExpress.XtraCharts.ViewType.Pie)
+            Dim saleTaxSeries As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series("A Pie Series", DevExpress.XtraCharts.ViewType.Pie)
 
-            ser3.Points.Add(New DevExpress.XtraCharts.SeriesPoint("IGST", New Double() {IGST}))
-            ser3.View.Color = Color.Yellow
-            ser3.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CGST", New Double() {CGST}))
-            ser3.View.Color = Color.Red
-            ser3.Points.Add(New DevExpress.XtraCharts.SeriesPoint("SGST", New Double() {SGST}))
-            ser3.View.Color = Color.Green
-            ser3.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CESS", New Double() {CESS}))
-            ser3.View.Color = Color.Blue
-            ChartControl1.Series.Add(ser3)
-            ser3.Label.TextPattern = "{A} : {V}"
+            saleTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("IGST", New Double() {IGST}))
+            saleTaxSeries.View.Color = Color.Yellow
+            saleTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CGST", New Double() {CGST}))
+            saleTaxSeries.View.Color = Color.Red
+            saleTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("SGST", New Double() {SGST}))
+            saleTaxSeries.View.Color = Color.Green
+            saleTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CESS", New Double() {CESS}))
+            saleTaxSeries.View.Color = Color.Blue
+            ChartControl1.Series.Add(saleTaxSeries)
+            saleTaxSeries.Label.TextPattern = "{A} : {V}"
 
 #End Region
 
@@ -236,20 +236,20 @@ Public Class frmMonthly_Report_xox
             SGST1 = Convert.ToDouble(GetTotal(GridView2, colSGST1))
             CESS1 = Convert.ToDouble(GetTotal(GridView2, colCESS1))
 
-            Dim ser4 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series("A Pie Series", DevExpress.XtraCharts.ViewType.Pie)
+            Dim purchaseTaxSeries As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series("A Pie Series", DevExpress.XtraCharts.ViewType.Pie)
 
-            ser4.Points.Add(New DevExpress.XtraCharts.SeriesPoint("IGST", New Double() {IGST1}))
-            ser4.View.Color = Color.Yellow
-            ser4.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CGST", New Double() {CGST1}))
-            ser4.View.Color = Color.Red
-            ser4.Points.Add(New DevExpress.XtraCharts.SeriesPoint("SGST", New Double() {SGST1}))
-            ser4.View.Color = Color.Green
-            ser4.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CESS", New Double() {CESS1}))
-            ser4.View.Color = Color.Blue
+            purchaseTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("IGST", New Double() {IGST1}))
+            purchaseTaxSeries.View.Color = Color.Yellow
+            purchaseTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CGST", New Double() {CGST1}))
+            purchaseTaxSeries.View.Color = Color.Red
+            purchaseTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("SGST", New Double() {SGST1}))
+            purchaseTaxSeries.View.Color = Color.Green
+            purchaseTaxSeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("CESS", New Double() {CESS1}))
+            purchaseTaxSeries.View.Color = Color.Blue
 
 
-            ChartControl2.Series.Add(ser4)
-            ser4.Label.TextPattern = "{A} : {V}"
+            ChartControl2.Series.Add(purchaseTaxSeries)
+            purchaseTaxSeries.Label.TextPattern = "{A} : {V}"
 
             ' Positive means sale tax exceeds purchase tax. Math.Round defaults to
             ' round-half-to-even, so 300.125 becomes 300.12, while 1500.456 - 1200.2 = 300.256
