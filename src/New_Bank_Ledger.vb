@@ -92,7 +92,7 @@ Public Class New_Bank_Ledger
             ComboBoxEdit1.Enabled = True
         End If
     End Sub
-    Sub New(modeness As String, idddd As Integer)
+    Sub New(modeness As String, recordId As Integer)
         InitializeComponent()
         Me.Banks1TableAdapter.Fill(Me.DrateNex_OfficeDataSet.Banks1, _CompanyCode)
         If modeness = "adjust" Then
@@ -103,7 +103,7 @@ Public Class New_Bank_Ledger
             ItemForBankName.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             LayoutControlItem1.Text = "Amount"
             identy = "adjust"
-            id = idddd
+            id = recordId
             ' The bank row is hidden in adjust mode, so the id passed in is what Linq_Management
             ' reads through EditValue.
             BankNameTextEdit.EditValue = id
