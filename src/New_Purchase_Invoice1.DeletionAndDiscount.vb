@@ -19,16 +19,16 @@ Partial Public Class New_Purchase_Invoice1
 
         If UserMeessageYesNo("Dear sir, If you're sure this person had given you money, then may i add debit to him?") = 1 Then
 
-            Dim Taxob As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' The newest row by id holds the party's current running balance, which the refund
             ' entry continues from.
-            Dim result = (From i In Taxob.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim result = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
             ' With no earlier ledger row for this party there is no balance to carry on, so no
             ' refund is recorded even after a Yes.
             If Not result Is Nothing Then
                 ' The closing balance drops by the refund. For example, a last balance of 5000 and
                 ' a refund of 1200 gives 3800.
-                Dim Business As New Business_Balance_Ledger With
+                Dim ledgerEntry As New Business_Balance_Ledger With
                     {
                         .Date = DateEdit1.DateTime,
                         .Type = "Payment Get Back",
@@ -38,8 +38,8 @@ Partial Public Class New_Purchase_Invoice1
                         .Company_Code = _CompanyCode,
                         .Identy = Val(TextEdit2.EditValue),
                         .Closing_Balance = result.Closing_Balance + -totalamount}
-                Taxob.Business_Balance_Ledgers.InsertOnSubmit(Business)
-                Taxob.SubmitChanges()
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+                db.SubmitChanges()
             End If
         End If
 

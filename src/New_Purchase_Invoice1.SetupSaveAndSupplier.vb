@@ -100,29 +100,29 @@ Partial Public Class New_Purchase_Invoice1
             ' resubmitted.
             Dim _DataContextDataContext As New DataClasses1DataContext
             For i = 0 To GridView1.DataRowCount - 1
-                Dim pi As New Purchase_Invoice_Item_List
-                pi.Item = GridView1.GetRowCellValue(i, colItem)
-                pi.Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
-                pi.Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
-                pi.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
-                pi.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
-                pi._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
-                pi._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
-                pi.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
-                pi.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(i, colTaxableValues))
-                pi.CGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGST))
-                pi.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGSTAmt_))
-                pi.SGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGST))
-                pi.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGSTAmt_))
-                pi.IGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGST))
-                pi.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGSTAmt_))
-                pi.CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
-                pi.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
-                pi.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
-                pi.Invoice_Code = Convert.ToString(id)
-                pi.Company_Code = _CompanyCode
-                pi.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
-                _DataContextDataContext.Purchase_Invoice_Item_Lists.InsertOnSubmit(pi)
+                Dim itemRow As New Purchase_Invoice_Item_List
+                itemRow.Item = GridView1.GetRowCellValue(i, colItem)
+                itemRow.Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription))
+                itemRow.Type = Convert.ToString(GridView1.GetRowCellValue(i, colType))
+                itemRow.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(i, colhsn_sac))
+                itemRow.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colQuantity))
+                itemRow._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(i, col1rate))
+                itemRow._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, col1discount))
+                itemRow.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalDiscount))
+                itemRow.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(i, colTaxableValues))
+                itemRow.CGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGST))
+                itemRow.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCGSTAmt_))
+                itemRow.SGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGST))
+                itemRow.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colSGSTAmt_))
+                itemRow.IGST = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGST))
+                itemRow.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colIGSTAmt_))
+                itemRow.CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
+                itemRow.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
+                itemRow.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
+                itemRow.Invoice_Code = Convert.ToString(id)
+                itemRow.Company_Code = _CompanyCode
+                itemRow.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
+                _DataContextDataContext.Purchase_Invoice_Item_Lists.InsertOnSubmit(itemRow)
                 ' Each line is submitted on its own. If row n fails, the header and the rows
                 ' before it stay stored, the rest are skipped, and the catch reports the error
                 ' with the form left open.
