@@ -373,7 +373,7 @@ Select i.id).FirstOrDefault
                 ' carry the balance from.
                 If frmBusiCode IsNot Nothing Then
                     'Business Ledger
-                    Dim mdow As New Business_Balance_Ledger With {
+                    Dim ledgerEntry As New Business_Balance_Ledger With {
                 .Date = DateTime.Now,
                 .Type = "Sale Item",
                 .Note = Convert.ToDouble(TotalAmt).ToString() + ("Ruppes Credit added"),
@@ -383,7 +383,7 @@ Select i.id).FirstOrDefault
                 .Credit = Convert.ToDouble(TotalAmt),
                 .Closing_Balance = Convert.ToDouble(frmBusiCode.Closing_Balance) + Convert.ToDouble(Convert.ToDouble(TotalAmt))
                       }
-                    dbContext.Business_Balance_Ledgers.InsertOnSubmit(mdow)
+                    dbContext.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                     dbContext.SubmitChanges()
 
                 End If
@@ -434,7 +434,7 @@ Select i.id).FirstOrDefault
                                   Select i).FirstOrDefault
             'Business Ledger
             If BusiCode IsNot Nothing Then
-                Dim mdow As New Business_Balance_Ledger With {
+                Dim ledgerEntry As New Business_Balance_Ledger With {
                 .Date = DateTime.Now,
                 .Type = "Sale Item",
                 .Note = TotalAmt.ToString() + " Ruppes debit added",
@@ -444,7 +444,7 @@ Select i.id).FirstOrDefault
                 .Debit = TotalAmt,
                 .Closing_Balance = Convert.ToDouble(BusiCode.Closing_Balance) + -TotalAmt
                       }
-                dbContext.Business_Balance_Ledgers.InsertOnSubmit(mdow)
+                dbContext.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 dbContext.SubmitChanges()
             End If
         Catch ex As Exception
