@@ -50,28 +50,28 @@ Public Class PosReceipt
     Private Sub Save_StaffMaster()
         Try
 
-            Dim acc As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             Dim OPReport As String = ""
             ' This is the newest row for this user, and its closing amount is the base.
-            Dim llc = acc.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            Dim lastUserEntry = db.Tbl_StaffMasters.Where(Function(i) i.UserName = _UserName And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
             ' When the program runs from the release build folder, this points at the project
             ' folder, so BillingCounter.txt is read from there.
-            Dim SFile As String = System.Windows.Forms.Application.StartupPath.Replace("\bin\x86\Release", "")
-            Dim fileName As String = SFile & "\BillingCounter.txt"
+            Dim appFolder As String = System.Windows.Forms.Application.StartupPath.Replace("\bin\x86\Release", "")
+            Dim fileName As String = appFolder & "\BillingCounter.txt"
             Dim BillingCounter As String = ""
             ' If the file is missing, the counter name stays empty. Only its first line is used.
-            If File.Exists(SFile & "\BillingCounter.txt") Then
+            If File.Exists(appFolder & "\BillingCounter.txt") Then
                 Using reader As TextReader = New StreamReader(fileName)
                     BillingCounter = reader.ReadLine()
                 End Using
             End If
             ' This is the newest row for the company across all users, and it gives the next
             ' Sr_No.
-            Dim ld = acc.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
-            Dim lc As New Tbl_StaffMaster
-            With lc
-                If ld IsNot Nothing Then
-                    .Sr_No = ld.Sr_No + 1
+            Dim lastEntry = db.Tbl_StaffMasters.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault
+            Dim staffEntry As New Tbl_StaffMaster
+            With staffEntry
+                If lastEntry IsNot Nothing Then
+                    .Sr_No = lastEntry.Sr_No + 1
                 Else
                     .Sr_No = 1
                 End If
@@ -82,13 +82,13 @@ Public Class PosReceipt
                 .Amount = Convert.ToDouble(AmountSpinEdit.Text)
                 .Cr_Dr = "CR"
                 ' Cash taken in adds to the counter, for example 1000 + 250 = 1250.
-                .Closing_Amount = If(llc IsNot Nothing, Convert.ToDouble(llc.Closing_Amount), 0) + Convert.ToDouble(AmountSpinEdit.Text)
+                .Closing_Amount = If(lastUserEntry IsNot Nothing, Convert.ToDouble(lastUserEntry.Closing_Amount), 0) + Convert.ToDouble(AmountSpinEdit.Text)
                 .Remark = AmountSpinEdit.Text & "Cash Receipt"
                 .Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
                 .Company_Code = _CompanyCode
             End With
-            acc.Tbl_StaffMasters.InsertOnSubmit(lc)
-            acc.SubmitChanges()
+            db.Tbl_StaffMasters.InsertOnSubmit(staffEntry)
+            db.SubmitChanges()
 
         Catch ex As Exception
 
@@ -164,46 +164,46 @@ Public Class PosReceipt
     Sub BankLedger()
         ' This runs when a bank value is set and, for a new receipt, the check box is ticked.
         If Not IsDBNull(LookUpEdit2.EditValue) AndAlso (CheckEdit1.Checked OrElse gmode <> Mode.NewRow) Then
-            Dim lh = New DataClasses1DataContext
+            Dim db = New DataClasses1DataContext
             ' Same rule as the customer ledger: it needs an earlier row for this bank and adds the
             ' amount to its newest closing balance.
-            Dim Business = lh.Bank_Balance_Ledgers.Where(Function(i) i.identy = Val(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-            If Business IsNot Nothing Then
-                Dim lc As New Bank_Balance_Ledger
+            Dim lastEntry = db.Bank_Balance_Ledgers.Where(Function(i) i.identy = Val(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim ledgerEntry As New Bank_Balance_Ledger
                 If gmode = Mode.NewRow Then
-                    lc.Date = DateDateEdit.DateTime
-                    lc.Type = "Payment"
-                    lc.note = AmountSpinEdit.Text.ToString & " Rupees Credit Added"
-                    lc.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
-                    lc.Company_Code = _CompanyCode
-                    lc.identy = Val(LookUpEdit2.EditValue)
-                    lc.Credit = Val(AmountSpinEdit.EditValue)
-                    lc.Closing_Balance = Convert.ToDouble(Business.Closing_Balance) + Val(AmountSpinEdit.EditValue)
+                    ledgerEntry.Date = DateDateEdit.DateTime
+                    ledgerEntry.Type = "Payment"
+                    ledgerEntry.note = AmountSpinEdit.Text.ToString & " Rupees Credit Added"
+                    ledgerEntry.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
+                    ledgerEntry.Company_Code = _CompanyCode
+                    ledgerEntry.identy = Val(LookUpEdit2.EditValue)
+                    ledgerEntry.Credit = Val(AmountSpinEdit.EditValue)
+                    ledgerEntry.Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Val(AmountSpinEdit.EditValue)
                 End If
-                lh.Bank_Balance_Ledgers.InsertOnSubmit(lc)
-                lh.SubmitChanges()
+                db.Bank_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+                db.SubmitChanges()
             End If
         End If
     End Sub
     Private Sub BusinessLedger()
-        Dim lh = New DataClasses1DataContext
+        Dim db = New DataClasses1DataContext
         ' The closing balance is the newest closing (0 for a customer without ledger rows) plus the
         ' amount, for example 500 + 200 = 700.
-        Dim Business = lh.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-        Dim lc As New Business_Balance_Ledger
+        Dim lastEntry = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+        Dim ledgerEntry As New Business_Balance_Ledger
         ' Fields are filled only in NewRow mode.
         If gmode = Mode.NewRow Then
-            lc.Date = DateDateEdit.DateTime
-            lc.Type = "Payment"
-            lc.Note = AmountSpinEdit.Text.ToString & " Rupees credit added"
-            lc.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
-            lc.Company_Code = _CompanyCode
-            lc.Identy = Val(LookUpEdit1.EditValue)
-            lc.Credit = Val(AmountSpinEdit.EditValue)
-            lc.Closing_Balance = If(Business IsNot Nothing, Convert.ToDouble(Business.Closing_Balance), 0) + Val(AmountSpinEdit.EditValue)
+            ledgerEntry.Date = DateDateEdit.DateTime
+            ledgerEntry.Type = "Payment"
+            ledgerEntry.Note = AmountSpinEdit.Text.ToString & " Rupees credit added"
+            ledgerEntry.Doc_No = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
+            ledgerEntry.Company_Code = _CompanyCode
+            ledgerEntry.Identy = Val(LookUpEdit1.EditValue)
+            ledgerEntry.Credit = Val(AmountSpinEdit.EditValue)
+            ledgerEntry.Closing_Balance = If(lastEntry IsNot Nothing, Convert.ToDouble(lastEntry.Closing_Balance), 0) + Val(AmountSpinEdit.EditValue)
         End If
-        lh.Business_Balance_Ledgers.InsertOnSubmit(lc)
-        lh.SubmitChanges()
+        db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+        db.SubmitChanges()
     End Sub
 
     Private Sub New_Receipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -216,12 +216,12 @@ Public Class PosReceipt
             ' no ledger rows.
             If LookUpEdit1.EditValue <> 0 Then
 
-                Dim lh = New DataClasses1DataContext
-                Dim Business = lh.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-                If Business Is Nothing Then
+                Dim db = New DataClasses1DataContext
+                Dim lastEntry = db.Business_Balance_Ledgers.Where(Function(i) i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                If lastEntry Is Nothing Then
                     LblPayment.Text = "0.00"
                 Else
-                    LblPayment.Text = Convert.ToDouble(Business.Closing_Balance)
+                    LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
 
                 End If
             End If
