@@ -13,10 +13,10 @@ Partial Public Class frmPOSMain
                     LookUpEdit1.EditValue = GblBussiness
                 Else
                     Dim dc As New DataClasses1DataContext
-                    Dim Business = (From i In dc.linqBusinesses Where ((i.User_Name = "Visitor" And i.Business_Name = "Visitor") And i.Company_Code = _CompanyCode) Select i.id).FirstOrDefault
+                    Dim visitorId = (From i In dc.linqBusinesses Where ((i.User_Name = "Visitor" And i.Business_Name = "Visitor") And i.Company_Code = _CompanyCode) Select i.id).FirstOrDefault
 
-                    If Business <> Nothing Then
-                        LookUpEdit1.EditValue = Business
+                    If visitorId <> Nothing Then
+                        LookUpEdit1.EditValue = visitorId
                     End If
                 End If
                 ' Cleared so a later quick add cannot reselect this id.

@@ -160,20 +160,20 @@ Partial Public Class frmPOSMain
                         ' Non-weighed items go up by one per tap unless strarr supplies an
                         ' explicit quantity. The display text appends the measure unless it is
                         ' "0". For example, 2 with measure PCS shows "2 PCS".
-                        Dim qty1 = GridView5.GetRowCellValue(i, colQuantity)
+                        Dim currentQuantity = GridView5.GetRowCellValue(i, colQuantity)
 
                         If strarr.Count = 2 Then
                             Select Case strarr(1)
                                 Case ""
-                                    GridView5.SetRowCellValue(i, colQuantity, qty1 + 1)
-                                    GridView5.SetRowCellValue(i, colposweight, (qty1 + 1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                                    GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                                    GridView5.SetRowCellValue(i, colposweight, (currentQuantity + 1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                                 Case Else
                                     GridView5.SetRowCellValue(i, colQuantity, strarr(1))
                                     GridView5.SetRowCellValue(i, colposweight, strarr(1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                             End Select
                         Else
-                            GridView5.SetRowCellValue(i, colQuantity, qty1 + 1)
-                            GridView5.SetRowCellValue(i, colposweight, (qty1 + 1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
+                            GridView5.SetRowCellValue(i, colQuantity, currentQuantity + 1)
+                            GridView5.SetRowCellValue(i, colposweight, (currentQuantity + 1).ToString() + IIf(GridView5.GetRowCellValue(i, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(i, colmesure), ""))
                         End If
                     End If
 
