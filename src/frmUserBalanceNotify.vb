@@ -37,19 +37,19 @@ Public Class frmUserBalanceNotify
         Dim db As New DataClasses1DataContext()
         Dim From As Date = Now
         Dim ToDate As Date = Now
-        Dim cl As Business_Balance_Ledger
+        Dim lastEntry As Business_Balance_Ledger
         Try
             ' Any failure in these ledger lookups puts "Unknow" in From and To. If it fails before
             ' the balance step, the [Current Balance] tag stays in the text.
             From = (From i In db.Business_Balance_Ledgers Where (i.Company_Code = _CompanyCode) And i.Identy = globalid Select i.Date).Min
             ToDate = (From i In db.Business_Balance_Ledgers Where (i.Company_Code = _CompanyCode) And i.Identy = globalid Select i.Date).Max
             ' The ledger row with the highest id holds the current closing balance.
-            cl = (From i In db.Business_Balance_Ledgers Where i.Identy = globalid And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+            lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = globalid And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
 
-            If cl IsNot Nothing Then
+            If lastEntry IsNot Nothing Then
                 ' A negative closing balance is shown without its sign as Debit. For example -250
                 ' becomes "250 Debit", 250 becomes "250 Credit", and 0 becomes "0 Credit".
-                Replace("Current Balance", IIf(cl.Closing_Balance < 0, cl.Closing_Balance.ToString.Replace("-", "") + " Debit", cl.Closing_Balance.ToString + " Credit"))
+                Replace("Current Balance", IIf(lastEntry.Closing_Balance < 0, lastEntry.Closing_Balance.ToString.Replace("-", "") + " Debit", lastEntry.Closing_Balance.ToString + " Credit"))
             Else
                 Replace("Current Balance", "Unknown")
             End If
