@@ -37,8 +37,8 @@ Public Class FrmFruitVeg
             ' Categories and measures are sent before the items. Their result is not checked; only
             ' the item result picks the message.
             ObjUpItem.InsertUpdateCategoryandMeasure()
-            Dim InsEdi As Object = ObjUpItem.InsertUpdateItem()
-            If InsEdi = 1 Then
+            Dim insertResult As Object = ObjUpItem.InsertUpdateItem()
+            If insertResult = 1 Then
                 XtraMessageBox.Show("SuccessFully Insert", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 XtraMessageBox.Show("Some Error Occur", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -57,8 +57,8 @@ Public Class FrmFruitVeg
             WaitStart()
             ObjUpItem = New AplUpdate
             ObjUpItem.InsertUpdateCategoryandMeasure()
-            Dim InsEdi As Object = ObjUpItem.InsertOnlyItem()
-            If InsEdi = 1 Then
+            Dim insertResult As Object = ObjUpItem.InsertOnlyItem()
+            If insertResult = 1 Then
                 XtraMessageBox.Show("SuccessFully Insert", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 XtraMessageBox.Show("Some Error Occur", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
