@@ -121,7 +121,7 @@ Public Class FrmPurchaseOrderFruitApi
                     ' Unions today's sale quantities with every tblInventory CreditDebit row and
                     ' sums both per item. It returns at most one row for @Item, and no row when
                     ' the item has neither.
-                    Dim sdasStr = "  select [Item],sum(TodaySale) as TodaySale,sum(CurrentStock) as CurrentStock from (" _
+                    Dim stockQuery = "  select [Item],sum(TodaySale) as TodaySale,sum(CurrentStock) as CurrentStock from (" _
                 & "   SELECT [Item],sum([Quantity]) as TodaySale, 0 as CurrentStock " _
                 & " FROM [dbo].[Sale Invoice Item List] " _
                 & "  left join [dbo].[Sale Invoice] on [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] " _
@@ -130,7 +130,7 @@ Public Class FrmPurchaseOrderFruitApi
                 & "  union all  " _
                 & "  SELECT [Item] ,0  as TodaySale ,[CreditDebit] as CurrentStock  FROM [dbo].[tblInventory] " _
                 & "  where [Company Code]=@CompanyCode) ItemList where [Item]=@Item group by [Item]"
-                    SqlCmd = New System.Data.SqlClient.SqlCommand(sdasStr, sqlconn)
+                    SqlCmd = New System.Data.SqlClient.SqlCommand(stockQuery, sqlconn)
                     ' The date is sent as a yyyy-MM-dd string, and SQL Server converts it for the
                     ' comparison with [Invoice Date].
                     SqlCmd.Parameters.AddWithValue("@InvoiceDate", Now.ToString("yyyy-MM-dd"))
@@ -171,7 +171,7 @@ Public Class FrmPurchaseOrderFruitApi
                         Dim Dttbl As New System.Data.DataTable
                         sqlconn = New SqlConnection(GblConectionString)
                         sqlconn.Open()
-                        Dim sdasStr = "  SELECT [Item],sum(TodaySale) as TodaySale,sum(CurrentStock) as CurrentStock from (" _
+                        Dim stockQuery = "  SELECT [Item],sum(TodaySale) as TodaySale,sum(CurrentStock) as CurrentStock from (" _
                     & "   SELECT [Item],sum([Quantity]) as TodaySale, 0 as CurrentStock " _
                     & " FROM [dbo].[Sale Invoice Item List] " _
                     & "  left join [dbo].[Sale Invoice] on [Sale Invoice].id=[Sale Invoice Item List].[Invoice Code] " _
@@ -180,7 +180,7 @@ Public Class FrmPurchaseOrderFruitApi
                     & "  union all  " _
                     & "  SELECT [Item] ,0  as TodaySale ,[CreditDebit] as CurrentStock  FROM [dbo].[tblInventory] " _
                     & "  where [Company Code]=@CompanyCode) ItemList where [Item]=@Item group by [Item]"
-                        SqlCmd = New System.Data.SqlClient.SqlCommand(sdasStr, sqlconn)
+                        SqlCmd = New System.Data.SqlClient.SqlCommand(stockQuery, sqlconn)
                         ' In edit mode today's sales are counted for the day the order was saved
                         ' (Insertdata stores Now as Invoice_Date). CurrentStock is still the full
                         ' inventory sum, with no date limit.
@@ -192,14 +192,14 @@ Public Class FrmPurchaseOrderFruitApi
                         End Using
                         sqlconn.Close()
 
-                        Dim dsadas = DBRead.linqItems.Where(Function(i) i.Company_Code = _CompanyCode And i.id = xs.Item).FirstOrDefault
+                        Dim item = DBRead.linqItems.Where(Function(i) i.Company_Code = _CompanyCode And i.id = xs.Item).FirstOrDefault
                         If Dttbl.Rows.Count > 0 Then
                             ' The first value is the saved list row id, which is non-zero.
                             ' UpdateData filters on this. The item must still exist for this
-                            ' company, because dsadas is dereferenced.
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(xs.Quantity), _CompanyCode)
+                            ' company, because item is dereferenced.
+                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(xs.Quantity), _CompanyCode)
                         Else
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(dsadas.SKU_Barcode), Convert.ToString(dsadas.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(xs.Quantity), _CompanyCode)
+                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(xs.Quantity), _CompanyCode)
                         End If
 
 
@@ -396,17 +396,17 @@ Public Class FrmPurchaseOrderFruitApi
                 For Each dr As DataRow In dtPaymentINVItems.Rows
                     ' Val turns the cell into a number for the match. Of several matches the
                     ' highest id is used; with no match the row is skipped.
-                    Dim dsadas = DB.linqItems.Where(Function(cust) cust.Company_Code = _CompanyCode And cust.id = Val(dr("Item_ID"))).OrderByDescending(Function(cust) cust.id).FirstOrDefault
-                    If dsadas IsNot Nothing Then
+                    Dim item = DB.linqItems.Where(Function(cust) cust.Company_Code = _CompanyCode And cust.id = Val(dr("Item_ID"))).OrderByDescending(Function(cust) cust.id).FirstOrDefault
+                    If item IsNot Nothing Then
                         Dim DR1 As DataRow = TblDetail.NewRow
                         DR1("Item") = Convert.ToString(dr("Item_ID"))
-                        DR1("Type") = Convert.ToString(dsadas.Type)
-                        DR1("HSN_SAC") = Convert.ToString(dsadas.HSN_SAC)
+                        DR1("Type") = Convert.ToString(item.Type)
+                        DR1("HSN_SAC") = Convert.ToString(item.HSN_SAC)
                         DR1("Quantity") = Val(dr("Price"))
                         Dim Taxaba_Value As Double = 0
-                        If dsadas.Purchase_Include_Tax = True Then
-                            Dim BasicPrice = Convert.ToDouble(dsadas.Purchase_Price)
-                            Dim TaxPercent = dsadas.IGST / 100
+                        If item.Purchase_Include_Tax = True Then
+                            Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
+                            Dim TaxPercent = item.IGST / 100
                             Dim DivideBy = 1 + TaxPercent
                             Dim BasicVal As Double = BasicPrice / DivideBy
                             ' For a tax-inclusive purchase price, the IGST rate strips the tax
@@ -414,23 +414,23 @@ Public Class FrmPurchaseOrderFruitApi
                             ' value. Example: price 118, IGST 18, quantity 5, discount 2 gives
                             ' rate 100 and taxable 100×5 − 2×5 = 490; with CGST 9, SGST 9 and CESS
                             ' 0 the line total is 490 + 44.1 + 44.1 = 578.2.
-                            DR1("_1_Rate") = Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100))) * Val(dr("Price")) - (dsadas.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100))) * Val(dr("Price")) - (dsadas.Discount * Val(dr("Price")))
+                            DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
+                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
 
                         Else
-                            Dim BasicPrice = Convert.ToDouble(dsadas.Purchase_Price)
+                            Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
                             ' When the price excludes tax it is used as the rate directly.
                             ' Example: price 100, quantity 5, discount 2 gives taxable 490.
-                            DR1("_1_Rate") = Convert.ToDouble(dsadas.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(dsadas.Purchase_Price) * Val(dr("Price"))) - (dsadas.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(dsadas.Purchase_Price) * Val(dr("Price"))) - (dsadas.Discount * Val(dr("Price")))
+                            DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
+                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
                         End If
 
-                        DR1("_1_Discount") = dsadas.Discount
-                        DR1("Total_Discount") = dsadas.Discount * Val(dr("Price"))
-                        DR1("SGST") = dsadas.SGST : DR1("SGST_Amt_") = (Taxaba_Value * dsadas.SGST / 100)
-                        DR1("CGST") = dsadas.CGST : DR1("CGST_Amt_") = (Taxaba_Value * dsadas.CGST / 100)
-                        DR1("CESS") = dsadas.CESS : DR1("CESS_Amt_") = (Taxaba_Value * dsadas.CESS / 100)
-                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * dsadas.CGST / 100) + Convert.ToDouble(Taxaba_Value * dsadas.SGST / 100) + Convert.ToDouble(Taxaba_Value * dsadas.CESS / 100)
+                        DR1("_1_Discount") = item.Discount
+                        DR1("Total_Discount") = item.Discount * Val(dr("Price"))
+                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (Taxaba_Value * item.SGST / 100)
+                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (Taxaba_Value * item.CGST / 100)
+                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (Taxaba_Value * item.CESS / 100)
+                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * item.CGST / 100) + Convert.ToDouble(Taxaba_Value * item.SGST / 100) + Convert.ToDouble(Taxaba_Value * item.CESS / 100)
 
                         DR1("Total_Amt_") = Taxaba_Value + TAXIGST
                         DR1("Company_Code") = _CompanyCode
@@ -540,34 +540,34 @@ Public Class FrmPurchaseOrderFruitApi
                 Dim Svdflik = New DataClasses1DataContext()
 
                 For Each dr As DataRow In dtPaymentINVItems.Rows
-                    Dim dsadas = DB.linqItems.Where(Function(cust) cust.Company_Code = _CompanyCode And cust.id = Val(dr("Item_ID"))).OrderByDescending(Function(cust) cust.id).FirstOrDefault
-                    If dsadas IsNot Nothing Then
+                    Dim item = DB.linqItems.Where(Function(cust) cust.Company_Code = _CompanyCode And cust.id = Val(dr("Item_ID"))).OrderByDescending(Function(cust) cust.id).FirstOrDefault
+                    If item IsNot Nothing Then
                         Dim DR1 As DataRow = TblDetail.NewRow
                         DR1("Item") = Convert.ToString(dr("Item_ID"))
-                        DR1("Type") = Convert.ToString(dsadas.Type)
-                        DR1("HSN_SAC") = Convert.ToString(dsadas.HSN_SAC)
+                        DR1("Type") = Convert.ToString(item.Type)
+                        DR1("HSN_SAC") = Convert.ToString(item.HSN_SAC)
                         DR1("Quantity") = Val(dr("Price"))
                         Dim Taxaba_Value As Double = 0
-                        If dsadas.Purchase_Include_Tax = True Then
-                            Dim BasicPrice = Convert.ToDouble(dsadas.Purchase_Price)
-                            Dim TaxPercent = dsadas.IGST / 100
+                        If item.Purchase_Include_Tax = True Then
+                            Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
+                            Dim TaxPercent = item.IGST / 100
                             Dim DivideBy = 1 + TaxPercent
                             Dim BasicVal As Double = BasicPrice / DivideBy
-                            DR1("_1_Rate") = Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100))) * Val(dr("Price")) - (dsadas.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(dsadas.Purchase_Price) / (1 + (dsadas.IGST / 100))) * Val(dr("Price")) - (dsadas.Discount * Val(dr("Price")))
+                            DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
+                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
 
                         Else
-                            Dim BasicPrice = Convert.ToDouble(dsadas.Purchase_Price)
-                            DR1("_1_Rate") = Convert.ToDouble(dsadas.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(dsadas.Purchase_Price) * Val(dr("Price"))) - (dsadas.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(dsadas.Purchase_Price) * Val(dr("Price"))) - (dsadas.Discount * Val(dr("Price")))
+                            Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
+                            DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
+                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
                         End If
 
-                        DR1("_1_Discount") = dsadas.Discount
-                        DR1("Total_Discount") = dsadas.Discount * Val(dr("Price"))
-                        DR1("SGST") = dsadas.SGST : DR1("SGST_Amt_") = (Taxaba_Value * dsadas.SGST / 100)
-                        DR1("CGST") = dsadas.CGST : DR1("CGST_Amt_") = (Taxaba_Value * dsadas.CGST / 100)
-                        DR1("CESS") = dsadas.CESS : DR1("CESS_Amt_") = (Taxaba_Value * dsadas.CESS / 100)
-                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * dsadas.CGST / 100) + Convert.ToDouble(Taxaba_Value * dsadas.SGST / 100) + Convert.ToDouble(Taxaba_Value * dsadas.CESS / 100)
+                        DR1("_1_Discount") = item.Discount
+                        DR1("Total_Discount") = item.Discount * Val(dr("Price"))
+                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (Taxaba_Value * item.SGST / 100)
+                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (Taxaba_Value * item.CGST / 100)
+                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (Taxaba_Value * item.CESS / 100)
+                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * item.CGST / 100) + Convert.ToDouble(Taxaba_Value * item.SGST / 100) + Convert.ToDouble(Taxaba_Value * item.CESS / 100)
 
                         DR1("Total_Amt_") = Taxaba_Value + TAXIGST
                         DR1("Company_Code") = _CompanyCode
