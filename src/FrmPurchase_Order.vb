@@ -390,10 +390,10 @@ Public Class FrmPurchase_Order
                          New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {.AutoStretchPageHeaders = True, .Name = CategoryCaptionAndName(1)}
                      Dim NewPage As DevExpress.XtraBars.Ribbon.RibbonPage =
                          New DevExpress.XtraBars.Ribbon.RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
-                     Dim Catego As DevExpress.XtraBars.Ribbon.RibbonPageCategory
-                     For Each Catego In Startup.RibbonControl1.TotalPageCategory.Collection
-                         If Catego.Name = categoryNew.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(Catego)
+                     Dim existingCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory
+                     For Each existingCategory In Startup.RibbonControl1.TotalPageCategory.Collection
+                         If existingCategory.Name = categoryNew.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(existingCategory)
                              Exit For
                          End If
                      Next
