@@ -26,20 +26,20 @@ Partial Public Class Frm_DeliveryChallan
                     ' taxable value and tax amounts. That sum can differ from the entered bill
                     ' amount by rounding.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString()), 2))
-                    Dim ssd_Basic As Double = 0
+                    Dim taxableValue As Double = 0
                     ' The bill amount includes tax, so dividing by dratenex the summed CESS, IGST,
                     ' SGST and CGST rates gives the taxable value. For example, 1180 with CGST 9
                     ' and SGST 9 gives 1180 / 1.18 = 1000.
-                    ssd_Basic = Convert.ToDouble(txtBillAmt.Text.ToString()) / ((1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(ssd_Basic).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / ((1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
 
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString()), 2))
 
                     ' Discount is the entered rate minus the back-calculated taxable value. For
                     ' example, rate 1200 and taxable value 1000 give a discount of 200.
-                    Dim ss_per As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, ss_per)
-                    SetRowValue(GridView1, colTotalDiscount, ss_per)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
                     ' Each tax is computed in its own Try, so a failure on one tax clears the
                     ' entry boxes without stopping the remaining taxes or the total.
@@ -141,14 +141,14 @@ Partial Public Class Frm_DeliveryChallan
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
         If txtBillAmt.Text.ToString.Trim <> "" Then
             If txtDis.Text.ToString.Trim() <> "" Then
-                Dim ss_b As Double = Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)
-                txtRate.Text = ss_b.ToString("F")
+                Dim rate As Double = Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)
+                txtRate.Text = rate.ToString("F")
             End If
         Else
             If txtDis.Text.ToString.Trim <> "" Then
                 If txtRate.Text.ToString.Trim() <> "" Then
-                    Dim ss_b As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
-                    txtBillAmt.Text = ss_b.ToString("F")
+                    Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                    txtBillAmt.Text = billAmount.ToString("F")
                 End If
             End If
         End If
@@ -165,33 +165,33 @@ Partial Public Class Frm_DeliveryChallan
 
                 ' A zero quantity skips the discount update.
                 If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim ss_per1 As Double = 0
+                    Dim unitDiscount As Double = 0
                     ' Per-unit discount is the percentage of the unit rate. Taxable value is then
                     ' quantity × (rate - discount). For example, rate 500 at 10% gives 50 per
                     ' unit, and quantity 3 gives taxable 1350 and total discount 150.
-                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
-                    SetRowValue(GridView1, col1discount, ss_per1.ToString)
-                    Dim ss_Tax As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1rate))) - (ss_per1 * Convert.ToDouble((GetRowValue(GridView1, colQuantity)))), 2)
-                    SetRowValue(GridView1, colTaxableValues, ss_Tax)
+                    unitDiscount = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble((GetRowValue(GridView1, colQuantity)))), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
 
-                    Dim ss_Dis_price_per As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1discount))), 2)
-                    SetRowValue(GridView1, colTotalDiscount, ss_Dis_price_per)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble((GetRowValue(GridView1, col1discount))), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim ss_per1 As Double = 0
+                    Dim totalDiscount As Double = 0
                     ' Here the percentage is taken of the line amount (rate × quantity) and used as
                     ' the whole line's discount. For example, rate 500, quantity 4 and 10% give total
                     ' discount 200, taxable value 1800 and per-unit discount 50.
-                    ss_per1 = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
-                    SetRowValue(GridView1, colTotalDiscount, ss_per1.ToString)
-                    Dim ss_Tax As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) - ss_per1, 2)
-                    SetRowValue(GridView1, colTaxableValues, ss_Tax)
+                    totalDiscount = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
+                    Dim taxableValue As Double = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1rate))) * Convert.ToDouble((GetRowValue(GridView1, colQuantity))) - totalDiscount, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                     ' Division by quantity is reached only after the non-zero check above.
-                    Dim ss_Dis_price_per As Double = Math.Round(ss_per1 / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, ss_Dis_price_per)
+                    Dim unitDiscount As Double = Math.Round(totalDiscount / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
 

@@ -116,22 +116,22 @@ Partial Public Class Frm_DeliveryChallan
         End If
         Dim getsellingProducts2 As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
         SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
-        Dim TotalAfterTax As Double = 0
-        Dim no As Double = 0
+        Dim taxableValue As Double = 0
+        Dim unitRate As Double = 0
         ' The entered total includes tax, so it is divided by dratenex the sum of all four rates
         ' to get the taxable value. For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 =
         ' 100. Unlike the quantity-and-total path, this value is not rounded until it is stored.
-        TotalAfterTax = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+        taxableValue = Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
         ' The unit rate is rebuilt from the taxable value plus the discount already on the row.
         ' For example, a discount of 2, quantity 5 and taxable value 100 give (10 + 100) / 5 = 22.
-        no = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + TotalAfterTax) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+        unitRate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
         ' The taxable value is written before the tax amounts because each tax line below reads it
         ' back from the row. The "F" format means they use the two-decimal figure.
-        SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TotalAfterTax).ToString("F"))
-        SetRowValue(GridView1, col1rate, no.ToString())
+        SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
+        SetRowValue(GridView1, col1rate, unitRate.ToString())
         ' The total discount is quantity times the per-unit discount, read back from the row.
-        Dim GrosssAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-        SetRowValue(GridView1, colTotalDiscount, GrosssAmount)
+        Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
         Try
 
             ' When a rate is zero, its amount cell is left as it was, yet the row total still adds
@@ -197,21 +197,21 @@ Partial Public Class Frm_DeliveryChallan
 
                 ' This gross amount uses the quantity typed in the box, because the row's quantity
                 ' is only written on the next line.
-                Dim no As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
-                Dim TotalAfterTax As Double = 0
-                TotalAfterTax = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
+                Dim taxableValue As Double = 0
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)), 2)
 
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TotalAfterTax).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                 ' The per-unit discount is the gross amount minus the taxable value, spread over
                 ' the quantity. For example, quantity 5, rate 22 and total 118 at 18% give (110 -
                 ' 100) / 5 = 2.
-                SetRowValue(GridView1, col1discount, Math.Round((no - TotalAfterTax) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
 
                 ' The quantity and discount read here are the ones just written above.
-                Dim GrosssAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, GrosssAmount)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 Try
 
                     If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2) <> 0 Then
