@@ -81,9 +81,9 @@ Public Class New_Business
                 End Try
 
                 Dim context As New DataClasses1DataContext()
-                Dim BlError As New Business_Balance_Ledger()
+                Dim openingEntry As New Business_Balance_Ledger()
 
-                With BlError
+                With openingEntry
                     .Date = Now
                     .Type = "Opening"
                     ' SelectedIndex 0 is "CR" in the combo's item list.
@@ -100,7 +100,7 @@ Public Class New_Business
                     ' For example, 500 with CR gives 500, and 500 with DR gives -500.
                     .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(SpinEdit1.Text), Val(-SpinEdit1.Text))
                 End With
-                context.Business_Balance_Ledgers.InsertOnSubmit(BlError)
+                context.Business_Balance_Ledgers.InsertOnSubmit(openingEntry)
                 context.SubmitChanges()
             End If
         End If
