@@ -183,9 +183,9 @@ Partial Public Class New_Purchase_Invoice
     ''' </summary>
     Public Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
         Try
-            Dim CacheLue As LookUpEdit
-            CacheLue = CType(sender, LookUpEdit)
-            Dim selectedRowView As DataRowView = CacheLue.Properties.GetDataSourceRowByKeyValue(CacheLue.EditValue)
+            Dim lookUp As LookUpEdit
+            lookUp = CType(sender, LookUpEdit)
+            Dim selectedRowView As DataRowView = lookUp.Properties.GetDataSourceRowByKeyValue(lookUp.EditValue)
             Return selectedRowView(Field)
         Catch ex As Exception
             Return ""
