@@ -121,8 +121,8 @@ Public Class Sales_DateWise_Reprot
         exportToExcell.ItemLinks.AddRange(New BarItem() {btnExportToExcel})
 
         'Additional Setting
-        Dim brnandler As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
-        With brnandler
+        Dim btnClearSort As New BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
+        With btnClearSort
             ' Glyphs are looked up by the key names set on ImageCollection1 in the designer. If a
             ' key is renamed there, the lookup gives no glyph.
             .Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
@@ -149,7 +149,7 @@ Public Class Sales_DateWise_Reprot
             .ShowCaptionButton = False
             .AllowTextClipping = False
         End With
-        AdditionalGroup.ItemLinks.AddRange(New BarItem() {btnClearGroupping, brnandler, btnRemoveAllFilter})
+        AdditionalGroup.ItemLinks.AddRange(New BarItem() {btnClearGroupping, btnClearSort, btnRemoveAllFilter})
 
 
 
