@@ -79,9 +79,9 @@ Public Class Send_Email
     Sub sendingformail()
         Try
             CloseBox = False
-            Dim fromad As New System.Net.Mail.MailAddress(GetCurrentRowValueViaBinding(CompanyBindingSource, "From"), GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailDisplayName"))
+            Dim fromAddress As New System.Net.Mail.MailAddress(GetCurrentRowValueViaBinding(CompanyBindingSource, "From"), GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailDisplayName"))
             Dim recieveraddress As New System.Net.Mail.MailAddress(dictionery("[%123_TO123%]"), dictionery("[123%UserNameOfBusiness%123]"))
-            Dim mail As New MailMessage(fromad, recieveraddress)
+            Dim mail As New MailMessage(fromAddress, recieveraddress)
             mail.Subject = GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]") + " Subject")
             ' The subject comes from the column "<template> Subject". A value of "0" means no
             ' subject is set, so the template name minus "EF" is used instead, and "InvoiceEF"
@@ -307,9 +307,9 @@ Public Class Send_Email
             Dim response As HttpWebResponse = req.GetResponse()
 
             stream = response.GetResponseStream()
-            Dim lector As StreamReader = New StreamReader(stream)
-            response1 = lector.ReadToEnd
-            lector.Close()
+            Dim reader As StreamReader = New StreamReader(stream)
+            response1 = reader.ReadToEnd
+            reader.Close()
         Catch ex As Exception
             ' On failure the exception text takes the place of the response, so the success check
             ' below still runs against it.
