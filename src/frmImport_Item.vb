@@ -223,10 +223,10 @@ Public Class FrmImport_Item
 
 
                     'If the measurement is not in the master table, insert it into the measurement master table
-                    Dim rslmes = dbsave.Measurements.Where(Function(i) i.Name = Convert.ToString(row("Measure")).ToString).FirstOrDefault
+                    Dim existingMeasure = dbsave.Measurements.Where(Function(i) i.Name = Convert.ToString(row("Measure")).ToString).FirstOrDefault
                     ' A new measure is added to the master with Name and Value both set to the
                     ' sheet text. The item keeps the text whether or not it was new.
-                    If rslmes Is Nothing Then
+                    If existingMeasure Is Nothing Then
                         Dim objmes As New Measurement
                         objmes.Name = Convert.ToString(row("Measure")).ToString
                         objmes.Value = Convert.ToString(row("Measure")).ToString
