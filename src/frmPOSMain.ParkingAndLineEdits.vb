@@ -153,9 +153,9 @@ Partial Public Class frmPOSMain
             Discount_Percent.stotal.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
             Discount_Percent.TextEdit3.Text = GetRowValue(GridView5, colWithoutGSTRate_New) * GetRowValue(GridView5, colQuantity)
 
-            Dim fxwfldtolst As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Discount_Percent)
-            fxwfldtolst.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
-            If fxwfldtolst.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim discountDialog As New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(Me.FindForm, Discount_Percent)
+            discountDialog.Properties.Style = DevExpress.XtraBars.Docking2010.Views.WindowsUI.FlyoutStyle.Popup
+            If discountDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The dialog leaves its result in EditRecordInvoiceID, and dividing by the
                 ' quantity gives a per-unit value in GridColumn3, the column that unpark fills
                 ' from _1_Discount. For example, 30 on a quantity of 3 stores 10.

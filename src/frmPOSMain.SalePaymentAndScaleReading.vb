@@ -307,8 +307,8 @@ Partial Public Class frmPOSMain
     Private Function serialtohere()
         Try
             ' Holds six successive scale readings in slots 0 to 5; slot 6 is never written.
-            Dim PrioseNum(6) As Integer
-            Dim ArrNum As Integer = -1
+            Dim readings(6) As Integer
+            Dim readingIndex As Integer = -1
 
             ' The whole sampling loop runs under gno, so a second caller waits until the first has
             ' returned or thrown.
@@ -331,38 +331,38 @@ Partial Public Class frmPOSMain
                             Throw New Exception("No")
                         End If
 
-                        ArrNum += 1
+                        readingIndex += 1
                         Dim CheckIntString As Double = 0
                         If Double.TryParse(lastString.Trim, CheckIntString) Then
                             ' The text is converted to Integer here, so decimals are rounded away,
                             ' e.g. "12.6" becomes 13. A numeric value outside the Integer range
                             ' throws and also ends in "No". Non-numeric text counts as 0.
-                            PrioseNum(ArrNum) = lastString.Trim
+                            readings(readingIndex) = lastString.Trim
                         Else
-                            PrioseNum(ArrNum) = 0
+                            readings(readingIndex) = 0
                         End If
 
-                        If ArrNum > 4 Then
+                        If readingIndex > 4 Then
 
                             ' Only the first and sixth readings are compared, and the four between
                             ' have no effect. On a mismatch all six are discarded and a new window
                             ' starts.
-                            If PrioseNum(0) = PrioseNum(5) Then
+                            If readings(0) = readings(5) Then
                                 ' When checked, the latest raw text is returned with its decimals;
                                 ' when unchecked, the rounded first reading is returned.
                                 If CheckEdit4.Checked Then
                                     Return lastString.Trim
                                 Else
-                                    Return PrioseNum(0)
+                                    Return readings(0)
                                 End If
                             Else
-                                PrioseNum(0) = 0
-                                PrioseNum(1) = 0
-                                PrioseNum(2) = 0
-                                PrioseNum(3) = 0
-                                PrioseNum(4) = 0
-                                PrioseNum(5) = 0
-                                ArrNum = -1
+                                readings(0) = 0
+                                readings(1) = 0
+                                readings(2) = 0
+                                readings(3) = 0
+                                readings(4) = 0
+                                readings(5) = 0
+                                readingIndex = -1
                             End If
                         End If
                     Catch ex As Exception

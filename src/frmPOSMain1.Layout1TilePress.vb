@@ -37,12 +37,12 @@ Partial Public Class frmPOSMain1
 
                 End If
                 If GetRowValue(TileView1, colAskWeight) = True Then
-                    Dim wright As Double
+                    Dim weight As Double
                     Try
-                        wright = serialtohere()
+                        weight = serialtohere()
 
                         ' The scale reading is divided by 1000, so a reading of 1250 becomes 1.25.
-                        wright = wright / 1000
+                        weight = weight / 1000
                     Catch ex As Exception
                         ' Any failure while reading the scale falls back to asking the cashier,
                         ' and the weight then comes from the dialog's TextEdit1.
@@ -62,15 +62,15 @@ Partial Public Class frmPOSMain1
                         qty = qty + CDbl(frm.ComboBoxEdit2.Text)
                         ' An empty weight box (Close empties it) cancels the tap and the line stays as it was.
                         If frm.TextEdit1.Text = "" Then Exit Sub
-                        wright = frm.TextEdit1.Text
+                        weight = frm.TextEdit1.Text
 
                     End Try
 
                     ' A weighed item's quantity is replaced by the new weight, not added to the
                     ' old one.
-                    GridView5.SetRowCellValue(i, colQuantity, wright)
+                    GridView5.SetRowCellValue(i, colQuantity, weight)
                     GridView5.SetRowCellValue(i, colweightfrommachine, True)
-                    GridView5.SetRowCellValue(i, colposweight, wright.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
+                    GridView5.SetRowCellValue(i, colposweight, weight.ToString + " " + GridView5.GetRowCellValue(i, colmesure))
                 Else
 
 
@@ -159,10 +159,10 @@ Partial Public Class frmPOSMain1
         End Try
         SetRowValue(GridView5, GridColumn1, GetRowValue(TileView1, GridColumn4))
         If GetRowValue(TileView1, colAskWeight) = True Then
-            Dim wright As Double
+            Dim weight As Double
             Try
-                wright = serialtohere()
-                wright = wright / 1000
+                weight = serialtohere()
+                weight = weight / 1000
             Catch ex As Exception
                 Dim frm As New frmCustomWeightAsk(GetRowValue(TileView1, colMeasure))
                 Dim Flyout As New FlyoutDialog(FindForm, frm)
@@ -183,14 +183,14 @@ Partial Public Class frmPOSMain1
                     GridView5.CancelUpdateCurrentRow()
                     Exit Sub
                 End If
-                wright = frm.TextEdit1.Text
+                weight = frm.TextEdit1.Text
 
             End Try
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, wright)
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, weight)
 
             GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
 
-            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, wright.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
+            GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, weight.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure))
 
         Else
 

@@ -158,7 +158,7 @@ Partial Public Class frmPOSMain1
                 globalchangenames = False
 
                 Dim db As New DataClasses1DataContext
-                Dim Kalimsadad As Sale_Invoice = db.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault()
+                Dim lastInvoice As Sale_Invoice = db.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault()
 
                 ' s becomes a format pattern of _InvoiceLength zeros, e.g. "00000" for 5.
                 ' Save_StaffMaster and Save_PaymentOption use it for Doc_No, so it must be built
@@ -170,10 +170,10 @@ Partial Public Class frmPOSMain1
 
                 ' With no earlier invoice for the company, Invoice_ID keeps its last value (0 on
                 ' first use), so the number saved is that value plus 1.
-                If Kalimsadad IsNot Nothing Then
+                If lastInvoice IsNot Nothing Then
 
                     Dim strHaystack As String
-                    strHaystack = Kalimsadad.Invoice_ID
+                    strHaystack = lastInvoice.Invoice_ID
                     ' The prefix is cut off the newest invoice ID and the rest read as a number.
                     ' With a prefix "S" and ID "S00042", Invoice_ID is 42, and the new sale gets
                     ' 43 formatted with s, giving "S00043".
