@@ -436,46 +436,46 @@ Module GlobalModule
     ''' WaitStart shows the wait form. The Shown handler closes it once the dialog is visible. If
     ''' ShowDialog throws, the result is DialogResult.None.
     ''' </summary>
-    Function Child(ByVal ch As XtraForm, Optional ByVal fixedwith As Boolean = False) As DialogResult
+    Function Child(ByVal childForm As XtraForm, Optional ByVal fixedwith As Boolean = False) As DialogResult
         WaitStart()
-        ch.FormBorderEffect = FormBorderEffect.Glow
-        ch.ShowInTaskbar = False
+        childForm.FormBorderEffect = FormBorderEffect.Glow
+        childForm.ShowInTaskbar = False
         ' The form cannot be shrunk below its designed size.
-        ch.MinimumSize = New Size(ch.Width, ch.Height)
+        childForm.MinimumSize = New Size(childForm.Width, childForm.Height)
         If fixedwith Then
-            ch.FormBorderStyle = FormBorderStyle.Fixed3D
-            ch.MaximizeBox = True
+            childForm.FormBorderStyle = FormBorderStyle.Fixed3D
+            childForm.MaximizeBox = True
         Else
-            ch.FormBorderStyle = FormBorderStyle.Sizable
-            ch.MaximizeBox = False
+            childForm.FormBorderStyle = FormBorderStyle.Sizable
+            childForm.MaximizeBox = False
         End If
 
-        ch.MinimizeBox = False
-        ch.Icon = Startup.Icon
+        childForm.MinimizeBox = False
+        childForm.Icon = Startup.Icon
 
-        ch.StartPosition = FormStartPosition.CenterParent
+        childForm.StartPosition = FormStartPosition.CenterParent
 
-        ch.AutoSize = False
-        Dim a As DialogResult
-        Dim chtr As String
-        chtr = ch.Text.Replace("frm", "")
-        chtr = chtr.Replace("_", " ")
-        chtr = StrConv(chtr, VbStrConv.ProperCase)
-        ch.Text = chtr
-        ch.Text = "Brasatix Pos And Accounting Software"
+        childForm.AutoSize = False
+        Dim result As DialogResult
+        Dim caption As String
+        caption = childForm.Text.Replace("frm", "")
+        caption = caption.Replace("_", " ")
+        caption = StrConv(caption, VbStrConv.ProperCase)
+        childForm.Text = caption
+        childForm.Text = "Brasatix Pos And Accounting Software"
         ' Each call creates a new form, so this handler is attached once per dialog.
-        AddHandler ch.Shown, AddressOf shown
+        AddHandler childForm.Shown, AddressOf shown
         Try
             System.Threading.Thread.Sleep(500)
 
-            a = ch.ShowDialog()
+            result = childForm.ShowDialog()
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\Setting\\" + "log.txt", Environment.NewLine & "GlobalModule Child Function" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             ErrorMessage(ex)
 
         End Try
 
-        Return a
+        Return result
     End Function
     Sub stopuser()
         WaitStop()
