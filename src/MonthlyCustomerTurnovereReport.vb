@@ -41,7 +41,7 @@ Public Class MonthlyCustomerTurnovereReport
     Report.ButtonStyle = BarButtonStyle.DropDown
     Report.ActAsDropDown = False
     AddHandler Report.ItemClick, AddressOf ShowReportPreview
-    Dim Pop As New PopupMenu(Startup.RibbonControl1.Manager)
+    Dim ReportMenu As New PopupMenu(Startup.RibbonControl1.Manager)
     Dim QuickPrint1 As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
     QuickPrint1.Id = Startup.RibbonControl1.Manager.GetNewItemId
     QuickPrint1.Glyph = New Bitmap("Images\PrintListRange (2).png")
@@ -52,7 +52,7 @@ Public Class MonthlyCustomerTurnovereReport
     PDF1.Id = Startup.RibbonControl1.Manager.GetNewItemId
     PDF1.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
     ExportItem1.AddItems(New BarItem() {PDF1})
-    Pop.ItemLinks.AddRange(New BarItem() {QuickPrint1})
+    ReportMenu.ItemLinks.AddRange(New BarItem() {QuickPrint1})
 
     ExportItem.AddItems(New BarItem() {PDF})
 
@@ -64,12 +64,12 @@ Public Class MonthlyCustomerTurnovereReport
     RefreshItem.Id = Startup.RibbonControl1.Manager.GetNewItemId
     RefreshItem.Caption = "Refresh"
     RefreshItem.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
-    Dim Main As New RibbonPageGroup("Refresh") With {
+    Dim RefreshGroup As New RibbonPageGroup("Refresh") With {
         .ShowCaptionButton = False, .AllowTextClipping = False
     }
-    Main.ItemLinks.AddRange(New BarItem() {RefreshItem})
+    RefreshGroup.ItemLinks.AddRange(New BarItem() {RefreshItem})
     AddHandler RefreshItem.ItemClick, AddressOf RefreshReport
-    Dim Main1 As New RibbonPageGroup("Export To Excel") With {
+    Dim ExportGroup As New RibbonPageGroup("Export To Excel") With {
         .ShowCaptionButton = False, .AllowTextClipping = False
     }
     Dim Excel As New DevExpress.XtraBars.BarButtonItem
@@ -77,7 +77,7 @@ Public Class MonthlyCustomerTurnovereReport
     Excel.Caption = "Export To Excel"
     Excel.LargeGlyph = New Bitmap("Images\ExportExcel.png")
     AddHandler Excel.ItemClick, AddressOf ExportReport
-    Main1.ItemLinks.AddRange(New BarItem() {Excel})
+    ExportGroup.ItemLinks.AddRange(New BarItem() {Excel})
     Dim clearsort As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
     clearsort.Id = Startup.RibbonControl1.Manager.GetNewItemId
     clearsort.Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")
@@ -145,7 +145,7 @@ Public Class MonthlyCustomerTurnovereReport
     View.ItemLinks.AddRange(New BarItem() {ShowFooter, fixedgroup, SmoothScroll})
 
     ' The array order sets the left-to-right order of the groups on the page.
-    page.Groups.AddRange(New RibbonPageGroup() {Action, Main, Main1, View, Additional})
+    page.Groups.AddRange(New RibbonPageGroup() {Action, RefreshGroup, ExportGroup, View, Additional})
     ' The category is added to the ribbon only after its page and all groups are built.
     Startup.RibbonControl1.PageCategories.Add(category)
     Startup.RibbonControl1.SelectedPage = page
