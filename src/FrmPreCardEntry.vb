@@ -39,8 +39,8 @@ Public Class FrmPreCardEntry
         db.SubmitChanges()
     End Sub
 
-    Public Sub New(ByVal m As Mode)
-        gloabmode = m
+    Public Sub New(ByVal formMode As Mode)
+        gloabmode = formMode
         ' This call is required by the designer.
         InitializeComponent()
         ' The XpoProvider prefix tells SqlDataSource which database provider to use.
@@ -50,13 +50,13 @@ Public Class FrmPreCardEntry
         SqlDataSource2.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.DrateNex_OfficeConnectionString()
         Me.SqlDataSource2.Queries(0).Parameters(0).Value = _CompanyCode
         Me.SqlDataSource2.Fill()
-        If m = Mode.NewRow Then
+        If formMode = Mode.NewRow Then
             PrecardMasterBindingSource.AddNew()
 
         Else
             PrecardMasterTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.PrecardMaster, EditRecordID, _CompanyCode)
         End If
-        If m = Mode.Adjust Then
+        If formMode = Mode.Adjust Then
             txtPreCardNo.Enabled = False
 
             Me.Height = 205

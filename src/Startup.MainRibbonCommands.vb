@@ -149,9 +149,9 @@ Partial Public Class Startup
     If link IsNot Nothing AndAlso link.Item.SuperTip Is Nothing Then e.Show = False
   End Sub
 
-  Sub CountChanged(int As Integer)
+  Sub CountChanged(count As Integer)
     ' For example, 42 gives "Total: <B>42</b>".
-    BarStaticItem1.Caption = "Total: <B>" + int.ToString + "</b>"
+    BarStaticItem1.Caption = "Total: <B>" + count.ToString + "</b>"
   End Sub
 
   Private Sub BarButtonItem60_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem60.ItemClick

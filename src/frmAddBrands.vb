@@ -45,15 +45,15 @@ Public Class frmAddBrands
     End Sub
 
     ''' <summary>
-    ''' t is the product type id, used both as the lookup's value and as the Fill parameter.
+    ''' typeId is the product type id, used both as the lookup's value and as the Fill parameter.
     ''' </summary>
-    Sub New(t As Integer)
+    Sub New(typeId As Integer)
 
         ' This call is required by the designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        type = t
+        type = typeId
     End Sub
 
     ''' <summary>

@@ -5,9 +5,9 @@
 Public Class frmNew_Inventory
     Dim globalmode As Mode
 
-    Sub New(ByVal md As Mode)
+    Sub New(ByVal formMode As Mode)
         InitializeComponent()
-        globalmode = md
+        globalmode = formMode
     End Sub
 
     Private Sub frmNew_Inventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
