@@ -30,27 +30,27 @@ Partial Public Class Frm_DeliveryChallan1
 
         If globamode = Mode.ChangeAttenstion Then
 
-            Dim dt = New DataClasses1DataContext
-            Dim c = (From i In dt.Sale_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+            Dim db = New DataClasses1DataContext
+            Dim sourceInvoice = (From i In db.Sale_Invoices Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
 
-            If Not c Is Nothing Then
+            If Not sourceInvoice Is Nothing Then
 
                 Me.DateEdit1.DateTime = Now
                 Me.DateEdit2.DateTime = Now
 
                 ' The invoice stores the business id as text. Val converts it, and the company
                 ' code limits the match to this company.
-                Dim comname = (From i In dt.linqBusinesses Where ((i.id = Val(c.Business_Name))) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                Dim business = (From i In db.linqBusinesses Where ((i.id = Val(sourceInvoice.Business_Name))) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
-                If Not comname Is Nothing Then
-                    Me.TextEdit2.Text = comname.Business_Name
+                If Not business Is Nothing Then
+                    Me.TextEdit2.Text = business.Business_Name
                 End If
-                Me.ReferenceTextEdit.Text = c.Reference
-                Me.AdvanceTextEdit.EditValue = c.Advance
-                Me.TextEdit6.Text = c.Eco__Merchant_Id
-                Me.TextEdit5.Text = c.Eco__Ope__GSTTin
-                Me.TextEdit4.Text = c.Shipping_Address
-                Me.TextEdit3.Text = c.Billing_Address
+                Me.ReferenceTextEdit.Text = sourceInvoice.Reference
+                Me.AdvanceTextEdit.EditValue = sourceInvoice.Advance
+                Me.TextEdit6.Text = sourceInvoice.Eco__Merchant_Id
+                Me.TextEdit5.Text = sourceInvoice.Eco__Ope__GSTTin
+                Me.TextEdit4.Text = sourceInvoice.Shipping_Address
+                Me.TextEdit3.Text = sourceInvoice.Billing_Address
                 ' Item lines load for this company and the edited record.
                 Me.Sale_Invoice_Item_ListTableAdapter.Fill(Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, EditRecordID)
             End If

@@ -141,10 +141,10 @@ Partial Public Class Frm_Quotation1
         If DxValidationProvider1.Validate Then
             WaitStart()
             If globamode = Mode.NewRow Then
-                Dim dt As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' Only the newest quotation of this company is read; its ID is the previous prefix
                 ' followed by a zero-padded number.
-                Dim brg = (From i In dt.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
+                Dim lastQuotation = (From i In db.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
                 s.Clear()
                 ' This builds one "0" per digit of _InvoiceLength, giving a format string that
                 ' pads the number, e.g. length 4 gives "0000".
@@ -152,8 +152,8 @@ Partial Public Class Frm_Quotation1
                     s.Append("0")
                 Next
                 ' When the company has no quotation yet, no ID is assigned here.
-                If brg IsNot Nothing Then
-                    Dim Inv_last = brg.Quotation_ID
+                If lastQuotation IsNot Nothing Then
+                    Dim Inv_last = lastQuotation.Quotation_ID
                     ' The prefix is stripped by its length, e.g. "QT0041" with prefix "QT" leaves
                     ' 41.
                     Invoice_ID = Inv_last.Substring(_QTPrefix.Length)
