@@ -72,7 +72,7 @@ Partial Public Class New_Sale_Invoice
                                             ' Unit 2 gives Sold 4 and Available -4.
                                             .Type = "Sale Item  Edit"
                                             .Sold = (Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) * Convert.ToDouble(component.Unit)) - (Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) * Convert.ToDouble(component.Unit)))
-                                            ' Note and Available both read t.Sold, so Sold must be
+                                            ' Note and Available both read ledgerEntry.Sold, so Sold must be
                                             ' assigned first.
                                             .Note = "<color=gray>" & ledgerEntry.Sold.ToString & " Item Sale From Edit"
                                             .Available = Convert.ToDouble(lastAvailable) - Convert.ToDouble(ledgerEntry.Sold)

@@ -341,7 +341,7 @@ Public Class frmExpanses
                 .AllowTextClipping = False
             }
                      ActionGroup.ItemLinks.AddRange({EditButton, ReportButton, ReceipButton})
-                     'group3 start
+                     'CategoryPageGroup start
                      Dim Filter As New DevExpress.XtraBars.BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Category" & vbNewLine + "Group", .LargeGlyph = SharedImageCollection1.ImageSource.Images.Item("GroupInkTools.png")}
                      Dim NewGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "New Category") With {
                     .Id = Startup.RibbonControl1.Manager.GetNewItemId,

@@ -357,8 +357,8 @@ Partial Public Class frmPOSMain
             End Try
 
             SetRowValue(GridView5, GridColumn1, GetRowValue(TileView1, GridColumn4))
-            ' Quantity for the new row: a non-empty strarr(1) wins, then the weight in qty1 for
-            ' weighed items, otherwise 1. qty1 is still 0 if the weight was neither read nor
+            ' Quantity for the new row: a non-empty strarr(1) wins, then the weight in quantity for
+            ' weighed items, otherwise 1. quantity is still 0 if the weight was neither read nor
             ' entered, for example after non-numeric dialog text, so the row gets quantity 0.
             If strarr.Count = 2 Then
 
