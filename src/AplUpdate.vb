@@ -174,8 +174,7 @@ Public Class AplUpdate
         Try
             Dim jsonstring As String = GetApi(getreg(_ProductName, "regFruitUrl") + "/viewcompanyitems?company_id=" + getreg(_ProductName, "regFruitCompanyID"))
 
-            Dim jsonData As New ItemUpdate
-            jsonData = JsonConvert.DeserializeObject(Of ItemUpdate)(jsonstring)
+            Dim jsonData As ItemUpdate = JsonConvert.DeserializeObject(Of ItemUpdate)(jsonstring)
             If jsonData.Items.Length > 0 Then
                 Dim db As New DataClasses1DataContext
                 For Each itm In jsonData.Items
@@ -369,8 +368,7 @@ Public Class AplUpdate
         Try
             Dim jsonstring As String = GetApi(getreg(_ProductName, "regFruitUrl") + "/viewcompanyitems?company_id=" + getreg(_ProductName, "regFruitCompanyID"))
 
-            Dim jsonData As New ItemUpdate
-            jsonData = JsonConvert.DeserializeObject(Of ItemUpdate)(jsonstring)
+            Dim jsonData As ItemUpdate = JsonConvert.DeserializeObject(Of ItemUpdate)(jsonstring)
             If jsonData.Items.Length > 0 Then
                 Dim db As New DataClasses1DataContext
                 For Each itm In jsonData.Items
@@ -511,8 +509,7 @@ Public Class AplUpdate
             ' A failed post yields no JSON response, so the deserialize or the Status read throws
             ' and the failure goes to the log.
             Dim ExpVal As String = PostApI(getreg(_ProductName, "regFruitUrl") & "/counterinventory", JsonConvert.SerializeObject(Stock))
-            Dim reponse = New ReponseStock
-            reponse = JsonConvert.DeserializeObject(Of ReponseStock)(ExpVal)
+            Dim reponse As ReponseStock = JsonConvert.DeserializeObject(Of ReponseStock)(ExpVal)
             newcon.Close()
             If id = 1 Then
                 If reponse.Status Then
@@ -556,8 +553,7 @@ Public Class AplUpdate
             Stock.company_id = getreg(_ProductName, "regFruitCompanyID")
             Stock.company_name = getreg(_ProductName, "regFruitCompanyName")
             Dim ExpVal As String = PostApI(getreg(_ProductName, "regFruitUrl") & "/countertodaysale", JsonConvert.SerializeObject(Stock))
-            Dim reponse = New ReponseStock
-            reponse = JsonConvert.DeserializeObject(Of ReponseStock)(ExpVal)
+            Dim reponse As ReponseStock = JsonConvert.DeserializeObject(Of ReponseStock)(ExpVal)
             newcon.Close()
             If id = 1 Then
                 If reponse.Status Then

@@ -10,8 +10,7 @@ Partial Public Class FrmNewPurchase_Order1
 
     Private Sub RepbtnTotalAmt_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepbtnTotalAmt.ButtonClick
         Try
-            Dim P As New Point()
-            P = System.Windows.Forms.Cursor.Position
+            Dim P As Point = System.Windows.Forms.Cursor.Position
             ' Opens the entry panel at the mouse pointer, next to the clicked cell button.
             FlyoutPanel1.ShowBeakForm(P)
         Catch ex As Exception

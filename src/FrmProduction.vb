@@ -368,10 +368,8 @@ Public Class FrmProduction
     ''' </summary>
     Private Sub DeleteRecord()
         If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
-            Dim ndc As New DataClasses1DataContext
             If Question("Are you Sure To Delete This Production Item ?") = True Then
                 Dim kid As String = GetRowValue(GridView1, colID).ToString()
-                Dim mkc As New DataClasses1DataContext
                 Dim productionId As Integer = Convert.ToInt32(GetRowValue(GridView1, colID))
                 Dim CN As New SqlClient.SqlConnection(con)
                 CN.Open()

@@ -389,10 +389,8 @@ Public Class FrmPurchaseOrderFruitApi
             ' lives in the Price column. Negative quantities pass this filter.
             dtPaymentINVItems.DefaultView.RowFilter = "ID = 0 and Price <> 0"
             dtPaymentINVItems = dtPaymentINVItems.DefaultView.ToTable
-            Dim TblDetail = New DataTable
-            TblDetail = Me.DetailDataTable()
+            Dim TblDetail = Me.DetailDataTable()
             If dtPaymentINVItems.Rows.Count > 0 Then
-                Dim Svdflik = New DataClasses1DataContext()
                 For Each dr As DataRow In dtPaymentINVItems.Rows
                     ' Val turns the cell into a number for the match. Of several matches the
                     ' highest id is used; with no match the row is skipped.
@@ -533,11 +531,9 @@ Public Class FrmPurchaseOrderFruitApi
             ' loaded in edit mode always carry their list row id, so none have ID 0.
             dtPaymentINVItems.DefaultView.RowFilter = "ID <> 0 "
             dtPaymentINVItems = dtPaymentINVItems.DefaultView.ToTable
-            Dim TblDetail = New DataTable
-            TblDetail = Me.DetailDataTable()
+            Dim TblDetail = Me.DetailDataTable()
 
             If dtPaymentINVItems.Rows.Count > 0 Then
-                Dim Svdflik = New DataClasses1DataContext()
 
                 For Each dr As DataRow In dtPaymentINVItems.Rows
                     Dim item = DB.linqItems.Where(Function(cust) cust.Company_Code = _CompanyCode And cust.id = Val(dr("Item_ID"))).OrderByDescending(Function(cust) cust.id).FirstOrDefault

@@ -60,8 +60,7 @@ Public Class FrmPurchase_Order
             & "&order_id=" & OrderID _
             & "&counter_id=" & getreg(_ProductName, "regFruitCounterid"))
 
-            Dim goodsdetail = New GetPurchaseOrderSynData
-            goodsdetail = JsonConvert.DeserializeObject(Of GetPurchaseOrderSynData)(response)
+            Dim goodsdetail As GetPurchaseOrderSynData = JsonConvert.DeserializeObject(Of GetPurchaseOrderSynData)(response)
 
 
 
@@ -69,8 +68,7 @@ Public Class FrmPurchase_Order
             If goodsdetail.items.Length > 0 Then
 
                 Dim db As New DataClasses1DataContext
-                Dim itemdt As New DataTable
-                itemdt = DetailDataTable()
+                Dim itemdt As DataTable = DetailDataTable()
 
                 For Each item In goodsdetail.items
 

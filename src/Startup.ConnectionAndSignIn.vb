@@ -269,8 +269,7 @@ Partial Public Class Startup
                 Dim CompanyCount As Integer = _availablecompany.Count
                 Dim db As New DataClasses1DataContext
                 If CompanyCount = 1 Then
-                    Dim allowusercompany As New AllowUserForCompany
-                    allowusercompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = _UserName).FirstOrDefault()
+                    Dim allowusercompany As AllowUserForCompany = db.AllowUserForCompanies.Where(Function(i) i.UserName = _UserName).FirstOrDefault()
                     Dim cmp As New Company
                     If allowusercompany IsNot Nothing Then
                         cmp = db.Companies.Where(Function(i) i.id = Val(allowusercompany.Company.Value)).FirstOrDefault()

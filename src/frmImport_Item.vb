@@ -156,8 +156,7 @@ Public Class FrmImport_Item
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            Dim dt As New DataTable()
-            dt = dts.Tables(0)
+            Dim dt As DataTable = dts.Tables(0)
             Dim db As New DataClasses1DataContext
 
             For Each row As DataRow In dt.Rows

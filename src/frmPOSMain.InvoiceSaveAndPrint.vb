@@ -151,9 +151,6 @@ Partial Public Class frmPOSMain
 
 
                             Dim query = "select DISTINCT item.[Group]  from  [dbo].[Sale Invoice Item List]  left join  item on [dbo].[Sale Invoice Item List].item=item.id  where [Sale Invoice Item List].[Company Code]=@CompanyCode and [Sale Invoice Item List].[Invoice Code]=@InvoiceCode"
-                            Dim cmd1 As New SqlConnection
-                            Dim dr1 As SqlDataReader
-                            Dim cmd11 As New SqlCommand
                             Dim dt As New DataTable
                             Dim groupConnection As New SqlClient.SqlConnection(GblConectionString)
                             groupConnection.Open()
