@@ -108,9 +108,9 @@ Partial Public Class FrmSaleInvoice_Return
         Me.GridView1.FocusedColumn = Me.GridView1.VisibleColumns(0)
         If DxValidationProvider1.Validate Then 'This Control has Validated Nicely
             WaitStart()
-            ' Stock is written first, then Linq_Management_ForNew, then save. A globamode of 0
+            ' Stock is written first, then Linq_Management_ForNew, then save. A globamode of EditRow
             ' takes the edit-time stock path and any other value takes saveinventory.
-            If globamode = 0 Then
+            If globamode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             Else
                 saveinventory()

@@ -175,9 +175,9 @@ Partial Public Class FrmSaleInvoice_Return1
         GridView1.FocusedColumn = GridView1.VisibleColumns(0)
         If DxValidationProvider1.Validate() = True Then
             WaitStart()
-            ' Saveinventoryfor_edit_time runs only when globamode is 0, and always before the new
+            ' Saveinventoryfor_edit_time runs only when globamode is EditRow, and always before the new
             ' records are built and saved.
-            If globamode = 0 Then
+            If globamode = Mode.EditRow Then
                 Saveinventoryfor_edit_time()
             End If
             Linq_Management_ForNew()
