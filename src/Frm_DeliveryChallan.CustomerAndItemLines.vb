@@ -268,17 +268,17 @@ Partial Public Class Frm_DeliveryChallan
             End If
             Try
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim saleval As Double = 0.0
-                    Dim savePrice As Double = 0.0
+                    Dim newRate As Double = 0.0
+                    Dim preTaxPrice As Double = 0.0
                     ' A tax-inclusive price is taken back to a pre-tax rate using the IGST rate,
                     ' even on intra-state lines. For a price of 118, discount 10, IGST 18 and
                     ' quantity 1: 108 / 1.18 + 10 = 101.53.
-                    savePrice = (Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount))) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
+                    preTaxPrice = (Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount))) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
 
-                    saleval = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + savePrice), 2)
-                    SetRowValue(GridView1, col1rate, saleval)
-                    Dim rateprice As String = saleval.ToString
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateprice)
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
+                    SetRowValue(GridView1, col1rate, newRate)
+                    Dim rateText As String = newRate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
 
                 Else
 

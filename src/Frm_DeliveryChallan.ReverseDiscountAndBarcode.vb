@@ -38,29 +38,29 @@ Partial Public Class Frm_DeliveryChallan
 
     Private Sub WindowsUIButtonPanel6_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel6.Click
         If Not TextEdit14.Text.ToString.Trim = "" Then
-            Dim p As Double = 0
+            Dim baseValue As Double = 0
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' A zero quantity skips this branch.
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' Back-calculates a base from the taxable value, treating the entry as a
-                    ' percentage. For example, taxable 118 with an entry of 18 gives p = 100.00.
-                    p = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(TextEdit14.Text.ToString()) / 100))
-                    p = Math.Round(p, 2)
-                    ' The per-unit discount is the gap between the taxable value and p, spread
+                    ' percentage. For example, taxable 118 with an entry of 18 gives baseValue = 100.00.
+                    baseValue = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(TextEdit14.Text.ToString()) / 100))
+                    baseValue = Math.Round(baseValue, 2)
+                    ' The per-unit discount is the gap between the taxable value and baseValue, spread
                     ' over the quantity. For example, (118 - 100) / 2 = 9 per unit.
-                    SetRowValue(GridView1, col1discount, (System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - p) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    SetRowValue(GridView1, col1discount, (System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
                     Dim totdiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                     SetRowValue(GridView1, colTotalDiscount, totdiscount)
-                    Dim _rate As Double = Math.Round((System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - p + System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Dim _rate As Double = Math.Round((System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                     SetRowValue(GridView1, col1rate, _rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    p = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(Me.TextEdit14.Text.ToString()) / 100))
-                    p = Math.Round(p, 2)
-                    SetRowValue(GridView1, colTotalDiscount, (System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - p).ToString())
+                    baseValue = System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (System.Convert.ToDouble(Me.TextEdit14.Text.ToString()) / 100))
+                    baseValue = Math.Round(baseValue, 2)
+                    SetRowValue(GridView1, colTotalDiscount, (System.Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
                     ' The per-unit discount is read back from the stored total, so it follows that
-                    ' value rather than p.
+                    ' value rather than baseValue.
                     Dim _1discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                     SetRowValue(GridView1, col1discount, _1discount)
                     ' The rate is the taxable value plus the whole discount, per unit. For
@@ -134,8 +134,8 @@ Partial Public Class Frm_DeliveryChallan
                     Dim _rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString())).ToString()
                     SetRowValue(GridView1, col1rate, _rate)
                     ' The total discount is quantity times the per-unit discount, also unrounded.
-                    Dim _total As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, _total)
+                    Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then

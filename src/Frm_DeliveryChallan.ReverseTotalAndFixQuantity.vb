@@ -108,13 +108,13 @@ Partial Public Class Frm_DeliveryChallan
             MessageBox.Show("Please enter a valid number.")
             Exit Sub
         End If
-        Dim bindingSource As GridView = GridControl1.FocusedView
-        Dim drv As DataRowView = bindingSource.GetRow(bindingSource.FocusedRowHandle)
+        Dim view As GridView = GridControl1.FocusedView
+        Dim drv As DataRowView = view.GetRow(view.FocusedRowHandle)
         ' A zero quantity stops here, before the division by quantity below.
         If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then
             Exit Sub
         End If
-        Dim getsellingProducts2 As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
+        Dim newRowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
         SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
         Dim taxableValue As Double = 0
         Dim unitRate As Double = 0
