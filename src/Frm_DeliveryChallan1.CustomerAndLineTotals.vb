@@ -272,15 +272,15 @@ Partial Public Class Frm_DeliveryChallan1
         Else
             ID = CInt(GridView1.GetFocusedRowCellValue(colInvoiceCode))
         End If
-        Dim d As New DeletedList With {
+        Dim removedRow As New DeletedList With {
             .ItemID = CInt(GetRowValue(GridView1, colItem)),
             .ItemQuantity = CInt(GetRowValue(GridView1, colQuantity)),
             .ChallanID = ID
         }
         ' For an Integer, <> Nothing means non-zero. So only saved rows are recorded for deletion,
         ' and unsaved rows are just removed.
-        If d.ChallanID <> Nothing Then
-            iDeletedDictionary.Add(d)
+        If removedRow.ChallanID <> Nothing Then
+            iDeletedDictionary.Add(removedRow)
         End If
         GridView1.DeleteSelectedRows()
 

@@ -21,18 +21,18 @@ Partial Public Class Frm_DeliveryChallan1
                 ' A zero quantity leaves the row as it was. This also keeps the later
                 ' divisions by quantity off zero.
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim Totdiscount As Double = 0
+                    Dim unitDiscount As Double = 0
                     ' The percentage is taken off one unit's rate and rounded to 2 places. For
                     ' example, rate 200 at 10% gives 20 per unit, and quantity 3 then gives
                     ' taxable 540 and a total discount of 60.
-                    Totdiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate))) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
-                    SetRowValue(GridView1, col1discount, Totdiscount.ToString)  '  calculate once discount for one item
+                    unitDiscount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate))) * (Convert.ToDouble(TextEdit13.Text.ToString)) / 100, 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)  '  calculate once discount for one item
                     ' This uses the rounded per-unit discount, so the taxable value and the total
                     ' discount below agree to the paisa.
-                    Dim TaxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (Totdiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    Dim TaxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, colTaxableValues, TaxableValue) ' calculate Taxable value
-                    Dim once_discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, once_discount) ' Total discount for item 
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount) ' Total discount for item 
                 End If
 
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
@@ -131,27 +131,27 @@ Partial Public Class Frm_DeliveryChallan1
 
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim DiscountValue As Double = 0
+                    Dim baseValue As Double = 0
                     ' The taxable value is treated as already including the percentage and is left
                     ' unchanged. Dividing by 1 plus the percentage gives the value before that
                     ' share, so 1100 at 10% gives 1000 and a discount of 100.
-                    DiscountValue = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString)) / 100)), 2)
-                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - DiscountValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                    baseValue = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString)) / 100)), 2)
+                    SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
                     Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                     SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
                     ' Adding the discount back onto the taxable value gives the pre-discount rate,
                     ' so quantity times rate minus total discount still equals the taxable value.
                     ' For example, taxable 1100, 10% and quantity 4 give 1000, a 100 discount, 25
                     ' per unit and a rate of 300.
-                    Dim rate As Double = Math.Round((((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - DiscountValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    Dim rate As Double = Math.Round((((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                     SetRowValue(GridView1, col1rate, rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim Discount As Double = 0
-                    Discount = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString)) / 100)), 2)
+                    Dim baseValue As Double = 0
+                    baseValue = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString)) / 100)), 2)
 
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - Discount).ToString)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
                     ' The per-unit discount is derived from the total just written back into the
                     ' row, and is rounded to 2 places.
                     Dim one_discount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)

@@ -24,7 +24,7 @@ Partial Public Class Frm_DeliveryChallan1
             If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim() <> "0" And TextEdit9.Text.Trim() <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
                 ' This is the list price for the entered quantity, and its gap to the taxable
                 ' value becomes the discount. Example: 2 at 600 gives 1200.00.
-                Dim _BillAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
                 ' This is provisional. The total is recomputed below from the taxable value plus
                 ' the tax amounts, and rounding can make it differ from the entry by 0.01.
@@ -39,7 +39,7 @@ Partial Public Class Frm_DeliveryChallan1
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(_TaxableValue).ToString("F"))
 
                 ' With the figures above: (1200 − 1000) / 2 = 100.00 per unit.
-                SetRowValue(GridView1, col1discount, Math.Round((_BillAmt - _TaxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - _TaxableValue) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
                 ' Reads the quantity and per-unit discount back from the row just written, so the
                 ' order of these SetRowValue calls matters.
                 Dim _TotaloDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)

@@ -17,7 +17,7 @@ Partial Public Class Frm_DeliveryChallan1
         ' validates.
         If DxValidationProvider1.Validate() Then
             'Here I tried to get ItemID 
-            Dim index As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
 
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
@@ -59,8 +59,8 @@ Partial Public Class Frm_DeliveryChallan1
                     newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + SellPricewithoutTax), 2)
                     SetRowValue(GridView1, col1rate, newRate)
 
-                    Dim v As String = newRate.ToString()
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString() & ". But now it is " & v)
+                    Dim rateText As String = newRate.ToString()
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString() & ". But now it is " & rateText)
 
                 Else
 
@@ -277,22 +277,22 @@ Partial Public Class Frm_DeliveryChallan1
                 ' The entered total stays in the row if the sum at 326 fails. Otherwise 327
                 ' replaces it.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
-                Dim frate As Double = 0.00
-                Dim sellingprice As Double = 0.00
+                Dim taxableValue As Double = 0.00
+                Dim unitRate As Double = 0.00
                 ' The typed value is a tax-inclusive total, so dividing by dratenex the summed
                 ' CESS, IGST, SGST and CGST rates gives the taxable value. For example, 236 with
                 ' CGST 9 and SGST 9 gives 236 / 1.18 = 200.
-                frate = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                 ' Adds the per-unit discount back across all units, then spreads the result over
                 ' the quantity. With 200 taxable, quantity 2 and discount 5 per unit, (5 * 2 +
                 ' 200) / 2 = 105.
-                sellingprice = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + frate) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                unitRate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
                 ' Stored as a two-decimal string, and the tax amounts below read this rounded
                 ' value back, so they are worked on the rounded figure. In the example, CGST 18
                 ' and SGST 18 on 200 give 236 again.
-                SetRowValue(GridView1, colTaxableValues, frate.ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
 
-                SetRowValue(GridView1, col1rate, sellingprice.ToString)
+                SetRowValue(GridView1, col1rate, unitRate.ToString)
 
                 Dim totaldiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
                 SetRowValue(GridView1, colTotalDiscount, totaldiscount)
@@ -332,8 +332,8 @@ Partial Public Class Frm_DeliveryChallan1
                 Try
                     ' Reads the row back by field name, so these strings must match the bound
                     ' column field names.
-                    Dim t As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, t)
+                    Dim totalAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
 
                 Catch ex As Exception
                     TextEdit7.Text = ""

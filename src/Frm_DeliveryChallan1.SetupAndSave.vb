@@ -84,8 +84,8 @@ Partial Public Class Frm_DeliveryChallan1
     Sub save(ByVal noclose As String)
 
         ' LastQuantity records the quantity as it was saved.
-        For delivery = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(delivery, colLastQuantity, GridView1.GetRowCellValue(delivery, colQuantity))
+        For rowIndex = 0 To GridView1.DataRowCount - 1
+            GridView1.SetRowCellValue(rowIndex, colLastQuantity, GridView1.GetRowCellValue(rowIndex, colQuantity))
         Next
         GridView1.EndUpdate()
         SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Company Code", _CompanyCode)
@@ -146,9 +146,9 @@ Partial Public Class Frm_DeliveryChallan1
         ' Every line item is tied to this value.
         Dim id = GetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "id")
 
-        For delivery = 0 To GridView1.DataRowCount - 1
+        For rowIndex = 0 To GridView1.DataRowCount - 1
 
-            GridView1.SetRowCellValue(delivery, colInvoiceCode, id)
+            GridView1.SetRowCellValue(rowIndex, colInvoiceCode, id)
 
         Next
 
@@ -164,35 +164,35 @@ Partial Public Class Frm_DeliveryChallan1
 
             ' Each line is submitted on its own. If one row fails, the rows before it stay in the
             ' database, and the rest are skipped.
-            For delivery = 0 To GridView1.DataRowCount - 1
+            For rowIndex = 0 To GridView1.DataRowCount - 1
 
                 Dim challnlist As New Delivery_Challan_List
 
                 ' Convert.ToString turns an empty (Nothing) cell into an empty string rather than
                 ' failing.
-                challnlist.Item = Convert.ToString(GridView1.GetRowCellValue(delivery, colItem))
-                challnlist.Description = Convert.ToString(GridView1.GetRowCellValue(delivery, colDescription))
-                challnlist.Type = Convert.ToString(GridView1.GetRowCellValue(delivery, colType))
-                challnlist.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(delivery, colhsn_sac))
-                challnlist.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colQuantity))
-                challnlist._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(delivery, col1rate))
-                challnlist._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(delivery, col1discount))
-                challnlist.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colTotalDiscount))
-                challnlist.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colTaxableValues))
-                challnlist.CGST = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colCGST))
-                challnlist.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colCGSTAmt_))
-                challnlist.SGST = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colSGST))
-                challnlist.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colSGSTAmt_))
-                challnlist.IGST = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colIGST))
-                challnlist.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colIGSTAmt_))
-                challnlist.CESS = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colCESS))
-                challnlist.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colCESSAmt_))
-                challnlist.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colTotalAmt_))
+                challnlist.Item = Convert.ToString(GridView1.GetRowCellValue(rowIndex, colItem))
+                challnlist.Description = Convert.ToString(GridView1.GetRowCellValue(rowIndex, colDescription))
+                challnlist.Type = Convert.ToString(GridView1.GetRowCellValue(rowIndex, colType))
+                challnlist.HSN_SAC = Convert.ToString(GridView1.GetRowCellValue(rowIndex, colhsn_sac))
+                challnlist.Quantity = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
+                challnlist._1_Rate = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, col1rate))
+                challnlist._1_Discount = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, col1discount))
+                challnlist.Total_Discount = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colTotalDiscount))
+                challnlist.Taxable_Values = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colTaxableValues))
+                challnlist.CGST = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colCGST))
+                challnlist.CGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colCGSTAmt_))
+                challnlist.SGST = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colSGST))
+                challnlist.SGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colSGSTAmt_))
+                challnlist.IGST = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colIGST))
+                challnlist.IGST_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colIGSTAmt_))
+                challnlist.CESS = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colCESS))
+                challnlist.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colCESSAmt_))
+                challnlist.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colTotalAmt_))
                 ' Challan_ID comes from the header's id, not from the Challan ID text built by
                 ' GETCODE.
                 challnlist.Challan_ID = Convert.ToInt32(id)
                 challnlist.Company_Code = _CompanyCode
-                challnlist.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(delivery, colLastQuantity))
+                challnlist.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity))
 
                 db.Delivery_Challan_Lists.InsertOnSubmit(challnlist)
                 db.SubmitChanges()
