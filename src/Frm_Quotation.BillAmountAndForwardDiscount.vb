@@ -35,17 +35,17 @@ Partial Public Class Frm_Quotation
                     ' This total is provisional. The recomputed sum further down overwrites it,
                     ' and after rounding it can differ in the last decimal.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
-                    Dim TaxVal As Double = 0
+                    Dim taxableValue As Double = 0
                     ' Strips all four tax rates out of the inclusive amount. Example: bill 118
                     ' with CGST 9, SGST 9 and IGST and cess 0 gives 118 / 1.18 = 100 taxable.
-                    TaxVal = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(TaxVal).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
                     ' Reads back the rate and taxable value just written, so both must be set
                     ' above this line. Example: rate 120 and taxable 100 give a discount of 20.
-                    Dim val As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
-                    SetRowValue(GridView1, col1discount, val)
-                    SetRowValue(GridView1, colTotalDiscount, val)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
                     Try
                         ' Each tax amount is written only when its rate is nonzero. Each sits in
                         ' its own Try, so a failed conversion clears the entry fields without
@@ -168,9 +168,9 @@ Partial Public Class Frm_Quotation
                     disamt_ = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, col1discount, disamt_.ToString)
 
-                    Dim TaxValues As Double = 0
-                    TaxValues = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - disamt_ * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, colTaxableValues, TaxValues)
+                    Dim taxableValue As Double = 0
+                    taxableValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - disamt_ * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                     Dim totdisamt_ As Double = 0
                     ' Reads the per-unit discount back from the cell rather than using disamt_.
@@ -186,9 +186,9 @@ Partial Public Class Frm_Quotation
                     totdisamt_ = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                     SetRowValue(GridView1, colTotalDiscount, totdisamt_.ToString)
 
-                    Dim TaxValues As Double = 0
-                    TaxValues = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - totdisamt_, 2)
-                    SetRowValue(GridView1, colTaxableValues, TaxValues)
+                    Dim taxableValue As Double = 0
+                    taxableValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - totdisamt_, 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                     Dim disamt_ As Double = 0
                     ' The check above guarantees a nonzero quantity here, so this is never a

@@ -27,10 +27,10 @@ Partial Public Class Frm_Quotation
                     ' With no earlier quotation for this company, no number is set here and the
                     ' bound Quotation ID stays as it is.
                     If lastQuotation IsNot Nothing Then
-                        Dim b As String = lastQuotation.Quotation_ID
+                        Dim lastQuotationId As String = lastQuotation.Quotation_ID
                         ' Strip the prefix and parse the rest. With prefix "QT", "QT00042" gives
                         ' 42; a non-numeric rest throws here.
-                        Invoice_ID = CType(b.Substring(_QTPrefix.Length), Integer)
+                        Invoice_ID = CType(lastQuotationId.Substring(_QTPrefix.Length), Integer)
                         ' With a string and a number, + adds them as numbers, so "42" + 1 gives 43
                         ' and not "421".
                         SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
@@ -101,17 +101,17 @@ Partial Public Class Frm_Quotation
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
             GridView1.ShowEditor()
         Else
-            Dim g As Integer
+            Dim quotationId As Integer
             ' Only rows with an invoice code are recorded as deleted, with their item and
             ' quantity. Unsaved rows are dropped without a record.
             If GridView1.GetFocusedRowCellValue(colInvoiceCode).ToString = "" Then
-                g = 0
+                quotationId = 0
             Else
-                g = GridView1.GetFocusedRowCellValue(colInvoiceCode)
+                quotationId = GridView1.GetFocusedRowCellValue(colInvoiceCode)
             End If
-            Dim a As New DeletedList With {.ItemID = If(IsNumeric(GridView1.GetFocusedRowCellValue(colItem)), CInt(GridView1.GetFocusedRowCellValue(colItem)), 0), .ItemQuantity = If(IsNumeric(GridView1.GetFocusedRowCellValue(colQuantity)), CInt(GridView1.GetFocusedRowCellValue(colQuantity)), 0), .QuotationID = g}
-            If a.QuotationID <> 0 Then
-                iDeletedDictionary.Add(a)
+            Dim removedRow As New DeletedList With {.ItemID = If(IsNumeric(GridView1.GetFocusedRowCellValue(colItem)), CInt(GridView1.GetFocusedRowCellValue(colItem)), 0), .ItemQuantity = If(IsNumeric(GridView1.GetFocusedRowCellValue(colQuantity)), CInt(GridView1.GetFocusedRowCellValue(colQuantity)), 0), .QuotationID = quotationId}
+            If removedRow.QuotationID <> 0 Then
+                iDeletedDictionary.Add(removedRow)
             End If
             GridView1.DeleteSelectedRows()
         End If
@@ -121,8 +121,8 @@ Partial Public Class Frm_Quotation
     ''' bound, so the sender must expose Properties.View.
     ''' </summary>
     Public Function GetFromSearchLookup(ByVal s As Object, ByVal col As String)
-        Dim g As GridView = s.Properties.View
-        Return g.GetRowCellValue(g.FocusedRowHandle, col)
+        Dim view As GridView = s.Properties.View
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
@@ -151,13 +151,13 @@ Partial Public Class Frm_Quotation
                 ' Quantity is 1 here because of the earlier step. Example: price 118, discount 10,
                 ' IGST 18 gives 108 / 1.18 + 10 = 101.53.
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim PriceWithoutTax As Double = 0
-                    Dim pricewithTax As Double = 0
-                    pricewithTax = Convert.ToDouble((GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
-                    PriceWithoutTax = Math.Round(Convert.ToDouble(((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (pricewithTax))), 2)
-                    SetRowValue(GridView1, col1rate, PriceWithoutTax)
-                    Dim Msg As String = PriceWithoutTax.ToString
-                    alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + Msg)
+                    Dim newRate As Double = 0
+                    Dim preTaxPrice As Double = 0
+                    preTaxPrice = Convert.ToDouble((GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount))) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    newRate = Math.Round(Convert.ToDouble(((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (preTaxPrice))), 2)
+                    SetRowValue(GridView1, col1rate, newRate)
+                    Dim rateText As String = newRate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString + ". But now it is " + rateText)
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
                 End If

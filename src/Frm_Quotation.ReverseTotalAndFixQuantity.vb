@@ -138,7 +138,7 @@ Partial Public Class Frm_Quotation
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.ToString()) <> 0 Then
 
                 ' Undiscounted line value: quantity × per-unit rate, rounded to 2 places.
-                Dim CalRate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 Dim TaxableValues_ As Double = 0
 
@@ -154,7 +154,7 @@ Partial Public Class Frm_Quotation
                 ' / quantity. Quantity 5, rate 22 and a total of 118 at 18% give taxable 100 and a
                 ' discount of 2. A total above that undiscounted value with tax makes the discount
                 ' negative.
-                SetRowValue(GridView1, col1discount, Math.Round((CalRate - TaxableValues_) / (Convert.ToDouble(TextEdit9.Text.ToString())), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - TaxableValues_) / (Convert.ToDouble(TextEdit9.Text.ToString())), 2))
 
 
                 ' Reads Quantity and 1/Discount back from the row, so it must run after both are
