@@ -54,21 +54,21 @@ Partial Public Class Frm_Quotation1
 
                         Try
                             If _Item.Sell_Include_Tax = True Then
-                                Dim final As Double = 0
-                                Dim txbl_vl As Double = 0
+                                Dim newRate As Double = 0
+                                Dim preTaxPrice As Double = 0
                                 ' Works back from a tax-inclusive price to the taxable value using
                                 ' the IGST rate. Example: price 118, discount 0, IGST 18 gives 118
                                 ' / 1.18 = 100.
-                                txbl_vl = Convert.ToDouble(_Item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(_Item.IGST) / 100))
+                                preTaxPrice = Convert.ToDouble(_Item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(_Item.IGST) / 100))
 
                                 ' Reads the discount and quantity set above, so those must be set
                                 ' before this line. With quantity 1 and discount 0 the rate is
                                 ' 100.00.
-                                final = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + txbl_vl), 2)
+                                newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + preTaxPrice), 2)
 
-                                SetRowValue(GridView1, col1rate, final)
+                                SetRowValue(GridView1, col1rate, newRate)
 
-                                Dim rateText = final.ToString
+                                Dim rateText = newRate.ToString
 
                                 alert(Me, "Sale value included", "This item current prise is" + _Item.Selling_Price.ToString + ". But now it is " + rateText)
                             Else

@@ -25,14 +25,14 @@ Partial Public Class Frm_Quotation1
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 ' A zero quantity skips the discount step.
                 If CDbl(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim var_rate As Double = Nothing
+                    Dim unitDiscount As Double = Nothing
                     ' The per-unit discount is rounded before it is multiplied by quantity. For
                     ' example, rate 200 at 10% gives 20.00; with quantity 3, taxable value is 600
                     ' - 60 = 540.00.
-                    var_rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
-                    GlobalModule.SetRowValue(GridView1, col1discount, var_rate.ToString())
+                    unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
+                    GlobalModule.SetRowValue(GridView1, col1discount, unitDiscount.ToString())
 
-                    Dim taxable_value As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate))) - (var_rate * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity))), 2)
+                    Dim taxable_value As Double = Math.Round((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1rate))) - (unitDiscount * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity))), 2)
                     GlobalModule.SetRowValue(GridView1, colTaxableValues, taxable_value)
 
                     Dim total_disc As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GlobalModule.GetRowValue(GridView1, col1discount)), 2)
@@ -123,12 +123,12 @@ Partial Public Class Frm_Quotation1
         End If
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
             If Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
-                Dim var_rate As Double = Nothing
+                Dim baseValue As Double = Nothing
                 ' For example, taxable 540 at 8% gives base 540 / 1.08 = 500.00.
-                var_rate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
                 ' The per-unit discount is not rounded here. For example, (540 - 500) / 3 =
                 ' 13.333…
-                GlobalModule.SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - var_rate) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                GlobalModule.SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
 
                 Dim total_disc As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                 GlobalModule.SetRowValue(GridView1, colTotalDiscount, total_disc)
@@ -136,16 +136,16 @@ Partial Public Class Frm_Quotation1
                 ' With the numbers above, this gives ((540 - 500) + 540) / 3 = 193.33. Taxable
                 ' value is not rewritten in this handler, so the tax amounts below use the
                 ' unchanged taxable value.
-                Dim rate As Double = Math.Round(((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - var_rate) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
+                Dim rate As Double = Math.Round(((Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
                 GlobalModule.SetRowValue(GridView1, col1rate, rate)
             End If
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
             If Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)) <> 0 Then
-                Dim variable_totaldiscount As Double = Nothing
+                Dim baseValue As Double = Nothing
                 ' For example, taxable 540 at 8% gives 500.00, so total discount is 40.00,
                 ' per-unit discount is 13.33 and rate is (540 + 40) / 3 = 193.33.
-                variable_totaldiscount = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
-                GlobalModule.SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - variable_totaldiscount).ToString())
+                baseValue = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                GlobalModule.SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
 
                 Dim Variable_disc As Double = Math.Round(Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GlobalModule.GetRowValue(GridView1, colQuantity)), 2)
                 GlobalModule.SetRowValue(GridView1, col1discount, Variable_disc)

@@ -10,7 +10,7 @@ Partial Public Class Frm_Quotation1
 
                 ' This is the gross value at the row's unit rate, before discount. For example,
                 ' quantity 2 at 550 gives 1100.00.
-                Dim Rate As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 ' The entered amount includes tax, so the taxable value is backed out by dividing
                 ' by dratenex the summed rates. For example, 1180 with CGST 9 and SGST 9 gives
@@ -28,7 +28,7 @@ Partial Public Class Frm_Quotation1
 
                 ' This is the per-unit discount: the gross value at the row's rate minus the
                 ' taxable value, divided by quantity. For example, (1100 - 1000) / 2 = 50.00.
-                SetRowValue(GridView1, col1discount, Math.Round((Rate - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - TaxableValues) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
 
                 ' Quantity and 1/Discount are read back from the grid, so the writes above must
                 ' come first. Moving this earlier would multiply stale values.
@@ -142,10 +142,10 @@ Partial Public Class Frm_Quotation1
 
                     ' The rate cell written just above is read back here. The discount is the
                     ' entered rate minus the taxable value, for example 1200 - 1000 = 200.00.
-                    Dim dc As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
 
-                    SetRowValue(GridView1, col1discount, dc)
-                    SetRowValue(GridView1, colTotalDiscount, dc)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
 
                     Try
@@ -199,10 +199,10 @@ Partial Public Class Frm_Quotation1
                     End Try
 
                     Try
-                        Dim k As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + _
+                        Dim totalAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + _
                                                                                      Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
 
-                        SetRowValue(GridView1, colTotalAmt_, k)
+                        SetRowValue(GridView1, colTotalAmt_, totalAmount)
 
 
                     Catch ex As Exception

@@ -49,17 +49,17 @@ Partial Public Class Frm_Quotation1
                 ' Any failure here, such as a missing or non-numeric field, falls through to the
                 ' catch and uses the plain selling price.
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim NetSellingValue As Double = 0, Rate As Double = 0
+                    Dim newRate As Double = 0, preTaxPrice As Double = 0
                     ' A tax-inclusive selling price is turned back into a pre-tax rate using the
                     ' IGST rate alone. For example, price 118, discount 0 and IGST 18 give 118 /
                     ' 1.18 = 100.
-                    Rate = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                     ' The per-unit discount is added back, times quantity, so the rate column
                     ' holds the price before discount. Price 118, discount 10 and IGST 18 give 108
                     ' / 1.18 + 10 = 101.53.
-                    NetSellingValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Rate), 2)
-                    SetRowValue(GridView1, col1rate, NetSellingValue)
-                    Dim alertstring As String = NetSellingValue.ToString
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
+                    SetRowValue(GridView1, col1rate, newRate)
+                    Dim alertstring As String = newRate.ToString
                     alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & alertstring)
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
@@ -328,9 +328,9 @@ Partial Public Class Frm_Quotation1
                 Try
                     ' A zero rate leaves the existing amount cell as it was. Any conversion
                     ' failure only clears the input box.
-                    Dim DueAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
+                    Dim taxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)
 
-                    If DueAmt = 0.0 Then
+                    If taxRate = 0.0 Then
                     Else
                         SetRowValue(GridView1, colIGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) / 100), 2))
                     End If
@@ -340,9 +340,9 @@ Partial Public Class Frm_Quotation1
 
                 ''''''''''''''''''''CGST
                 Try
-                    Dim DueAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
+                    Dim taxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"), 2)
 
-                    If DueAmt = 0.0 Then
+                    If taxRate = 0.0 Then
                     Else
                         SetRowValue(GridView1, colCGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST")) / 100), 2))
                     End If
@@ -353,9 +353,9 @@ Partial Public Class Frm_Quotation1
 
                 '''''''''''''''''''SGST
                 Try
-                    Dim DueAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                    Dim taxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
 
-                    If DueAmt = 0.0 Then
+                    If taxRate = 0.0 Then
                     Else
                         SetRowValue(GridView1, colSGSTAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) / 100), 2))
                     End If
@@ -366,9 +366,9 @@ Partial Public Class Frm_Quotation1
 
                 '''''''''''''''''CESS
                 Try
-                    Dim DueAmt As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
+                    Dim taxRate As Double = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS"), 2)
 
-                    If DueAmt = 0.0 Then
+                    If taxRate = 0.0 Then
 
                     Else
                         SetRowValue(GridView1, colCESSAmt_, Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) / 100), 2))

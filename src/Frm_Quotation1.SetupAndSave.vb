@@ -140,9 +140,9 @@ Partial Public Class Frm_Quotation1
         End Try
         ' This is read after the quotation Update. Every line below gets this value as its
         ' Quotation_ID, and it is also written into the InvoiceCode cell of each grid row.
-        Dim _CustomerID As Object = GetCurrentRowValueViaBinding(Me.QuotationBindingSource, "id")
+        Dim id As Object = GetCurrentRowValueViaBinding(Me.QuotationBindingSource, "id")
         For i As Integer = 0 To GridView1.DataRowCount - 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, _CustomerID)
+            GridView1.SetRowCellValue(i, colInvoiceCode, id)
 
 
         Next
@@ -151,7 +151,7 @@ Partial Public Class Frm_Quotation1
         Try
             Me.Validate()
             Dim db As New DataClasses1DataContext
-            Dim qid As Integer = Convert.ToInt32(_CustomerID)
+            Dim qid As Integer = Convert.ToInt32(id)
             db.Quotation_Lists.DeleteAllOnSubmit(From q In db.Quotation_Lists Where q.Quotation_ID = qid)
             db.SubmitChanges()
             For i As Integer = 0 To GridView1.DataRowCount - 1
@@ -177,7 +177,7 @@ Partial Public Class Frm_Quotation1
                 Qt.CESS = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESS))
                 Qt.CESS_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colCESSAmt_))
                 Qt.Total_Amt_ = Convert.ToDouble(GridView1.GetRowCellValue(i, colTotalAmt_))
-                Qt.Quotation_ID = Convert.ToInt32(_CustomerID)
+                Qt.Quotation_ID = Convert.ToInt32(id)
                 Qt.Company_Code = _CompanyCode
                 Qt.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
 
