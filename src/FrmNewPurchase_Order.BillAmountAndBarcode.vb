@@ -105,8 +105,8 @@ Partial Public Class FrmNewPurchase_Order
                         ' written earlier, and rounding can make the two differ by a few paise. A
                         ' tax amount skipped because its rate is zero keeps whatever the cell
                         ' already held.
-                        Dim tm As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                        SetRowValue(GridView1, colTotalAmt_, (tm))
+                        Dim totalAmount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                        SetRowValue(GridView1, colTotalAmt_, (totalAmount))
                     Catch ex As Exception
 
                         txtBillAmt.Text = ""
@@ -145,44 +145,44 @@ Partial Public Class FrmNewPurchase_Order
                     Dim db = New NewsDBMLDataContext
                     ' Only live items of the current company match. If a barcode is shared, the
                     ' first row returned wins.
-                    Dim _itemPrice = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Is_Deleted = 0 And i.Company_Code = _CompanyCode Select i).FirstOrDefault
-                    If _itemPrice IsNot Nothing Then
+                    Dim item = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Is_Deleted = 0 And i.Company_Code = _CompanyCode Select i).FirstOrDefault
+                    If item IsNot Nothing Then
                         ' Every scan adds a new row, so scanning the same item twice gives two
                         ' lines rather than a higher quantity.
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, _itemPrice.id)
-                        SetRowValue(GridView1, colType, _itemPrice.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
                         Try
                             ' An item without an expiry date is accepted silently. An expired item
                             ' only raises a warning and is still added. A date that fails to parse
                             ' is ignored.
-                            If _itemPrice.ExpireDate = Nothing Then
-                            ElseIf Now >= Convert.ToDateTime(_itemPrice.ExpireDate) Then
+                            If item.ExpireDate = Nothing Then
+                            ElseIf Now >= Convert.ToDateTime(item.ExpireDate) Then
                                 Msg("W:Item Date expired")
                             End If
                         Catch ex As Exception
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, _itemPrice.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
 
                         SetRowValue(GridView1, colQuantity, 1)
 
-                        If Convert.ToString(_itemPrice.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
 
                         Else
-                            SetRowValue(GridView1, col1discount, _itemPrice.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
 
 
                         Try
 
-                            If _itemPrice.Purchase_Include_Tax Then
+                            If item.Purchase_Include_Tax Then
                                 Dim _ptaxable As Double = 0
                                 Dim _prate As Double = 0
                                 ' Only IGST is backed out of a tax-inclusive purchase price, even
                                 ' on rows that will carry CGST and SGST. For example, a price of
                                 ' 118 with IGST 18 gives 100.
-                                _ptaxable = Convert.ToDouble(_itemPrice.Purchase_Price) / (1 + (Convert.ToDouble(_itemPrice.IGST) / 100))
+                                _ptaxable = Convert.ToDouble(item.Purchase_Price) / (1 + (Convert.ToDouble(item.IGST) / 100))
 
                                 ' Adds the discount for the whole quantity back onto the taxable
                                 ' value, so the gross rate minus the discount still equals that
@@ -193,56 +193,56 @@ Partial Public Class FrmNewPurchase_Order
 
                                 SetRowValue(GridView1, col1rate, _prate.ToString)
                                 Dim pPrice As String = _prate.ToString
-                                alert(Me, "Purchase value included", "This item current price is " & _itemPrice.Purchase_Price.ToString & ". But now it is " & pPrice)
+                                alert(Me, "Purchase value included", "This item current price is " & item.Purchase_Price.ToString & ". But now it is " & pPrice)
                             Else
-                                If Convert.ToString(_itemPrice.Purchase_Price) = "" Then
+                                If Convert.ToString(item.Purchase_Price) = "" Then
                                     SetRowValue(GridView1, col1rate, 0.0)
                                 Else
-                                    SetRowValue(GridView1, col1rate, _itemPrice.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, item.Purchase_Price)
                                 End If
                             End If
                         Catch ex As Exception
 
-                            If Convert.ToString(_itemPrice.Purchase_Price) = "" Then
+                            If Convert.ToString(item.Purchase_Price) = "" Then
                                 SetRowValue(GridView1, col1rate, 0.0)
                             Else
-                                SetRowValue(GridView1, col1rate, _itemPrice.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, item.Purchase_Price)
                             End If
                         End Try
 
 
-                        SetRowValue(GridView1, colDescription, _itemPrice.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
 
                         ' A visible IGST column selects the integrated-tax layout, and CGST and
                         ' SGST are zeroed. Otherwise IGST is zeroed and the split rates are used.
                         ' CESS is applied in both cases.
                         If colIGST.Visible = True Then
 
-                            If Convert.ToDouble(_itemPrice.IGST) = "0.00" Then
+                            If Convert.ToDouble(item.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, _itemPrice.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
 
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(_itemPrice.CGST) = "0.00" Then
+                            If Convert.ToDouble(item.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, _itemPrice.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If Convert.ToDouble(_itemPrice.SGST) = "0.00" Then
+                            If Convert.ToDouble(item.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, _itemPrice.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
-                        If Convert.ToDouble(_itemPrice.CESS) = "0.00" Then
+                        If Convert.ToDouble(item.CESS) = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, _itemPrice.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

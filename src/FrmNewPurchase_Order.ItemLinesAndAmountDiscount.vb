@@ -36,17 +36,17 @@ Partial Public Class FrmNewPurchase_Order
 
                 Try
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim curr As Double = 0
-                        Dim curr_val As Double = 0
+                        Dim preTaxPrice As Double = 0
+                        Dim newRate As Double = 0
                         ' A tax-inclusive purchase price has IGST taken out, so 118 with 18% IGST
                         ' becomes 100.
-                        curr = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
+                        preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
                         ' The rate is the tax-free price plus discount times quantity, rounded to
                         ' 2 places; quantity is 1 here, so a discount of 5 gives a rate of 105.
-                        curr_val = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + curr), 2)
-                        SetRowValue(GridView1, col1rate, curr_val.ToString)
-                        Dim currValText As String = curr_val.ToString
-                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + currValText)
+                        newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + preTaxPrice), 2)
+                        SetRowValue(GridView1, col1rate, newRate.ToString)
+                        Dim rateText As String = newRate.ToString
+                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString + ". But now it is " + rateText)
                     ElseIf Convert.ToString(GetFromSearchLookup(sender, "Purchase Price")) = "" Then
                         SetRowValue(GridView1, col1rate, 0.0)
                     Else

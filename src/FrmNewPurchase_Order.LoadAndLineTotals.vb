@@ -126,10 +126,10 @@ Partial Public Class FrmNewPurchase_Order
             ' Clearing flag makes this happen once.
             If globamode = Mode.EditRow Then
                 If flag = True Then
-                    Dim mq = (From i In New DataClasses1DataContext().Purchase_Invoice_Orders Where i.id = EditRecordID
+                    Dim savedOrder = (From i In New DataClasses1DataContext().Purchase_Invoice_Orders Where i.id = EditRecordID
                              Order By i.id Descending Select i).FirstOrDefault
-                    If mq IsNot Nothing Then
-                        txtGrandtot.Text = mq.Grand_Total
+                    If savedOrder IsNot Nothing Then
+                        txtGrandtot.Text = savedOrder.Grand_Total
                     End If
                     flag = False
                 End If
@@ -152,10 +152,10 @@ Partial Public Class FrmNewPurchase_Order
             GridView1.UpdateCurrentRow()
             If globamode = Mode.EditRow Then
                 If flag = True Then
-                    Dim mq = (From i In New DataClasses1DataContext().Purchase_Invoice_Orders Where i.id = EditRecordID
+                    Dim savedOrder = (From i In New DataClasses1DataContext().Purchase_Invoice_Orders Where i.id = EditRecordID
                              Order By i.id Descending Select i).FirstOrDefault
-                    If mq IsNot Nothing Then
-                        txtGrandtot.Text = mq.Grand_Total
+                    If savedOrder IsNot Nothing Then
+                        txtGrandtot.Text = savedOrder.Grand_Total
                     End If
                     flag = False
                 End If
