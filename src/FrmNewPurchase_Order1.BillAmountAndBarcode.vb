@@ -142,93 +142,93 @@ Partial Public Class FrmNewPurchase_Order1
         Try
             If DxValidationProvider1.Validate Then
                 If e.KeyCode = Keys.Enter Then
-                    Dim DataContext As New NewsDBMLDataContext
+                    Dim db As New NewsDBMLDataContext
                     ' The match is by barcode within the current company. If a barcode occurs more
                     ' than once, only the first match is used.
-                    Dim MenuItem As Itemslinqtable = (From i In DataContext.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
-                    If Not MenuItem Is Nothing Then
+                    Dim item As Itemslinqtable = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode).FirstOrDefault
+                    If Not item Is Nothing Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, MenuItem.id)
-                        SetRowValue(GridView1, colType, MenuItem.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
                         Try
                             ' A midnight-only Date literal is the default Date value, so it is
                             ' treated as having no expiry date. An expired item only raises a
                             ' warning and is still added.
-                            If MenuItem.ExpireDate = #12:00:00 AM# Then
+                            If item.ExpireDate = #12:00:00 AM# Then
 
                             Else
-                                If Now >= Convert.ToDateTime(MenuItem.ExpireDate) Then
+                                If Now >= Convert.ToDateTime(item.ExpireDate) Then
                                     Msg("W:Item Date expired")
                                 End If
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, MenuItem.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
                         ' Convert.ToString of Nothing is empty, so a missing discount becomes 0.
-                        If Convert.ToString(MenuItem.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0)
                         Else
-                            SetRowValue(GridView1, col1discount, MenuItem.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
                         Try
                             ' For tax-inclusive purchase prices, only IGST is divided out. The
                             ' per-unit discount times the quantity is then added back. A price of
                             ' 118 with IGST 18, no discount and quantity 1 gives 100. If this
                             ' throws, the raw purchase price is used instead.
-                            If MenuItem.Purchase_Include_Tax = True Then
-                                Dim value As Double = 0
-                                Dim total As Double = 0
-                                value = Convert.ToDouble(MenuItem.Purchase_Price) / (1 + Convert.ToDouble(MenuItem.IGST) / 100)
-                                total = Math.Round((CDbl(GetRowValue(GridView1, col1discount)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + value, 2)
-                                SetRowValue(GridView1, col1rate, total.ToString)
-                                Dim data As String = total.ToString
-                                alert(Me, "Purchase value included", "This item current price is " + MenuItem.Purchase_Price.ToString + ". But now it is " + data)
+                            If item.Purchase_Include_Tax = True Then
+                                Dim preTaxPrice As Double = 0
+                                Dim newRate As Double = 0
+                                preTaxPrice = Convert.ToDouble(item.Purchase_Price) / (1 + Convert.ToDouble(item.IGST) / 100)
+                                newRate = Math.Round((CDbl(GetRowValue(GridView1, col1discount)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + preTaxPrice, 2)
+                                SetRowValue(GridView1, col1rate, newRate.ToString)
+                                Dim rateText As String = newRate.ToString
+                                alert(Me, "Purchase value included", "This item current price is " + item.Purchase_Price.ToString + ". But now it is " + rateText)
                             Else
-                                If Convert.ToString(MenuItem.Purchase_Price) = "" Then
+                                If Convert.ToString(item.Purchase_Price) = "" Then
                                     SetRowValue(GridView1, col1rate, 0)
                                 Else
-                                    SetRowValue(GridView1, col1rate, MenuItem.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, item.Purchase_Price)
                                 End If
                             End If
                         Catch ex As Exception
-                            If Convert.ToString(MenuItem.Purchase_Price) = "" Then
+                            If Convert.ToString(item.Purchase_Price) = "" Then
                                 SetRowValue(GridView1, col1rate, 0)
                             Else
-                                SetRowValue(GridView1, col1rate, MenuItem.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, item.Purchase_Price)
                             End If
                         End Try
 
-                        SetRowValue(GridView1, colDescription, MenuItem.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
                         ' A visible IGST column means only IGST applies, and CGST and SGST are set
                         ' to 0. Otherwise IGST is 0 and CGST and SGST come from the item. CESS is
                         ' copied in both cases.
                         If colIGST.Visible = True Then
-                            If Convert.ToDouble(MenuItem.IGST) = "0.00" Then
+                            If Convert.ToDouble(item.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0)
                             Else
-                                SetRowValue(GridView1, colIGST, MenuItem.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(MenuItem.CGST) = "0.00" Then
+                            If Convert.ToDouble(item.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0)
                             Else
-                                SetRowValue(GridView1, colCGST, MenuItem.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If Convert.ToDouble(MenuItem.SGST) = "0.00" Then
+                            If Convert.ToDouble(item.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, MenuItem.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
-                        If Convert.ToDouble(MenuItem.CESS) = "0.00" Then
+                        If Convert.ToDouble(item.CESS) = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, MenuItem.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
                         GridView1.FocusedRowHandle = GridView1.FocusedRowHandle

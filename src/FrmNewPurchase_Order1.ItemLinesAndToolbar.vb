@@ -76,20 +76,20 @@ Partial Public Class FrmNewPurchase_Order1
                     ' Compares the lookup value with True. A missing column or a value that will
                     ' not convert throws and falls to the catch below.
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim IncludeTaxPrice As Double = 0
-                        Dim TaxFreePurchasePrice As Double = 0
+                        Dim preTaxPrice As Double = 0
+                        Dim newRate As Double = 0
 
 
                         ' Strips tax out of a tax-inclusive purchase price using IGST alone, even
                         ' when the row gets CGST and SGST instead. Example: a price of 118 with
                         ' IGST 18 gives 118 / 1.18 = 100.
-                        IncludeTaxPrice = (Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)))
+                        preTaxPrice = (Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)))
 
-                        TaxFreePurchasePrice = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + IncludeTaxPrice), 2)
+                        newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + preTaxPrice), 2)
 
-                        SetRowValue(GridView1, col1rate, TaxFreePurchasePrice.ToString)
-                        Dim NewRate = TaxFreePurchasePrice.ToString
-                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & NewRate)
+                        SetRowValue(GridView1, col1rate, newRate.ToString)
+                        Dim rateText = newRate.ToString
+                        alert(Me, "Purchase value included", "This item current prise is " & GetFromSearchLookup(sender, "Purchase Price").ToString & ". But now it is " & rateText)
                     Else
                         If Convert.ToString(GetFromSearchLookup(sender, "Purchase Price")) = "" Then
                             SetRowValue(GridView1, col1rate, 0.00)

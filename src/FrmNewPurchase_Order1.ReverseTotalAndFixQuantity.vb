@@ -51,8 +51,8 @@ Partial Public Class FrmNewPurchase_Order1
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Taxable_Vaues).ToString("F"))
                     SetRowValue(GridView1, col1rate, Rate.ToString())
 
-                    Dim Amounts As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                    SetRowValue(GridView1, Me.colTotalDiscount, Amounts)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    SetRowValue(GridView1, Me.colTotalDiscount, totalDiscount)
                     Try
                         ' A tax amount is only rewritten when its rate is non-zero, so a zero-rate
                         ' column keeps whatever amount it held before.
@@ -130,7 +130,7 @@ Partial Public Class FrmNewPurchase_Order1
             ' Both total (TextEdit8) and quantity (TextEdit9) are required. An empty entry or the
             ' exact text "0" is rejected.
             If (TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim <> "") And (TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim <> "0") Then
-                Dim oldAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 Dim Taxable_Vaues As Double = 0
                 Taxable_Vaues = Math.Round((Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))), 2)
                 SetRowValue(GridView1, Me.colQuantity, TextEdit9.Text.ToString)
@@ -139,10 +139,10 @@ Partial Public Class FrmNewPurchase_Order1
                 ' The per-unit discount absorbs the gap between the old and new pre-tax amounts,
                 ' e.g. quantity 10 at rate 105 gives 1050; 1180 at 18% gives 1000; (1050 - 1000) /
                 ' 10 = 5.
-                SetRowValue(GridView1, Me.col1discount, Math.Round(((oldAmt - Taxable_Vaues) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
+                SetRowValue(GridView1, Me.col1discount, Math.Round(((grossValue - Taxable_Vaues) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
 
-                Dim Amounts As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, Me.colTotalDiscount, Amounts)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, Me.colTotalDiscount, totalDiscount)
                 ' Each tax is computed in its own Try, so a failure on one rate still lets the
                 ' others and the total be computed.
                 Try
