@@ -80,12 +80,12 @@ Partial Public Class FrmSaleInvoice_Return
         If Not TextEdit2.Text = "" Then
             ' The balance comes from the ledger row with the highest id for this customer in
             ' _CompanyCode. If there is no row, 0.00 is shown.
-            Dim _obj As Business_Balance_Ledger = (New DataClasses1DataContext).Business_Balance_Ledgers.Where(Function(i) (i.Identy = Val(Me.TextEdit2.EditValue) And i.Company_Code = _CompanyCode)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-            If _obj Is Nothing Then
+            Dim lastEntry As Business_Balance_Ledger = (New DataClasses1DataContext).Business_Balance_Ledgers.Where(Function(i) (i.Identy = Val(Me.TextEdit2.EditValue) And i.Company_Code = _CompanyCode)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If lastEntry Is Nothing Then
                 LblPayment.Text = "0.00"
 
             Else
-                LblPayment.Text = Convert.ToDouble(_obj.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
 
             End If
         End If
@@ -206,10 +206,10 @@ Partial Public Class FrmSaleInvoice_Return
 
     Function GetFromSearchLookup(s As Object, col As String) As Object
         ' Get the popup view of the search lookup editor:
-        Dim SearchLookupEdit As GridView = s.Properties.View
+        Dim view As GridView = s.Properties.View
 
         ' Your variable "col" stores column name:
-        Return SearchLookupEdit.GetRowCellValue(SearchLookupEdit.FocusedRowHandle, col)
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
     ''' <summary>
     ''' Filling an item row needs validation to pass first. Type, HSN/SAC, quantity, discount, rate,
@@ -217,7 +217,7 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
-            Dim oldValue As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
                 Dim today As Date = Now

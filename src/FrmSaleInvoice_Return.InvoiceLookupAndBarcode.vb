@@ -28,9 +28,9 @@ Partial Public Class FrmSaleInvoice_Return
 
                 ' Business_Name holds the business id as text. Val turns non-numeric text into 0,
                 ' which usually finds no business.
-                Dim z = (From r In DB.linqBusinesses Where r.id = Val(i.Business_Name) And r.Company_Code = _CompanyCode Order By r.id Descending Select r).FirstOrDefault
-                If z IsNot Nothing Then
-                    TextEdit2.Text = z.Business_Name
+                Dim business = (From r In DB.linqBusinesses Where r.id = Val(i.Business_Name) And r.Company_Code = _CompanyCode Order By r.id Descending Select r).FirstOrDefault
+                If business IsNot Nothing Then
+                    TextEdit2.Text = business.Business_Name
                 End If
 
                 ReferenceTextEdit.Text = i.Reference
@@ -99,19 +99,19 @@ Partial Public Class FrmSaleInvoice_Return
 
                     Try
                         If i.Sell_Include_Tax = True Then
-                            Dim j As Double = 0.0
-                            Dim k As Double = 0.0
+                            Dim newRate As Double = 0.0
+                            Dim preTaxPrice As Double = 0.0
                             ' Tax-inclusive price with 18% IGST, 118 selling price and 10 discount
-                            ' gives k = (118 - 10) / 1.18 = 91.525. The divisor is the IGST rate
+                            ' gives preTaxPrice = (118 - 10) / 1.18 = 91.525. The divisor is the IGST rate
                             ' even when the CGST/SGST columns are in use.
-                            k = (Convert.ToDouble((i.Selling_Price) - (GetRowValue(GridView1, col1discount)))) / (1 + (Convert.ToDouble(i.IGST) / 100))
+                            preTaxPrice = (Convert.ToDouble((i.Selling_Price) - (GetRowValue(GridView1, col1discount)))) / (1 + (Convert.ToDouble(i.IGST) / 100))
                             ' Quantity is always 1 at this point, so the discount is added back
                             ' once. With the numbers above this gives 10 + 91.525, stored as a
                             ' rate of 101.53.
-                            j = Math.Round(Convert.ToDouble(((GetRowValue(GridView1, col1discount)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (k))), 2)
-                            SetRowValue(GridView1, col1rate, j)
+                            newRate = Math.Round(Convert.ToDouble(((GetRowValue(GridView1, col1discount)) * (Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (preTaxPrice))), 2)
+                            SetRowValue(GridView1, col1rate, newRate)
 
-                            Dim rateText As String = j.ToString
+                            Dim rateText As String = newRate.ToString
                             alert(Me, "Sale value included", "This item current prise is" + i.Selling_Price.ToString + ". But now it is " + rateText)
                         Else
                             SetRowValue(GridView1, col1rate, i.Selling_Price)

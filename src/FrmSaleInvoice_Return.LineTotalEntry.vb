@@ -11,8 +11,8 @@ Partial Public Class FrmSaleInvoice_Return
     ''' and unit discount.
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WindowsUIButtonPanel3.Click
-        Dim xEntered As Double
-        If TextEdit7.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString(), xEntered) Then
+        Dim enteredTotal As Double
+        If TextEdit7.Text.ToString().Trim() <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString(), enteredTotal) Then
             Dim view As GridView = CType(GridControl1.FocusedView, GridView)
             Dim row As DataRowView = view.GetRow(view.FocusedRowHandle)
             ' A zero quantity changes nothing, no message shows and the pop-up stays open.
@@ -21,24 +21,24 @@ Partial Public Class FrmSaleInvoice_Return
                 ' Written first so the cell holds the typed total if the sum at the end fails.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString()), 2))
 
-                Dim val As Double = 0
-                Dim tval As Double = 0
+                Dim taxableValue As Double = 0
+                Dim unitRate As Double = 0
                 ' Strips all four tax rates from the typed total. Example: 1180 at CGST 9 and SGST
                 ' 9 gives 1180 / 1.18 = 1000. It is not rounded here, only when stored as text.
-                val = (Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)))
+                taxableValue = (Convert.ToDouble(TextEdit7.Text.ToString()) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)))
 
                 ' Unit rate before discount, kept so that rate × quantity − total discount equals
                 ' the taxable value. Example: discount 5, quantity 10 and taxable 1000 give (50 +
                 ' 1000) / 10 = 105.
-                tval = Math.Round((Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + val) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
-                SetRowValue(GridView1, colTaxableValues, val.ToString("F"))
+                unitRate = Math.Round((Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
+                SetRowValue(GridView1, colTaxableValues, taxableValue.ToString("F"))
 
-                SetRowValue(GridView1, col1rate, tval.ToString())
+                SetRowValue(GridView1, col1rate, unitRate.ToString())
 
                 ' The unit discount is left as it was. Only its total follows the quantity, e.g.
                 ' 10 × 5 = 50.
-                Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, total)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 Try
                     ' A tax amount is recomputed only when its rate rounds to nonzero. At 0 the
@@ -125,8 +125,8 @@ Partial Public Class FrmSaleInvoice_Return
 
                 ' Reads quantity and unit discount back from the row, so both must be written
                 ' above first.
-                Dim total As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                SetRowValue(GridView1, colTotalDiscount, total)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 Try
                     If CDbl(Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST"), 2)) = 0 Then

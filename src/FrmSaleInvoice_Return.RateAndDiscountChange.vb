@@ -33,12 +33,12 @@ Partial Public Class FrmSaleInvoice_Return
                     SetRowValue(GridView1, colQuantity, "1")
 
 
-                    Dim taxamt As Double = 0
+                    Dim taxableValue As Double = 0
                     ' The bill amount includes all four taxes, so dividing by dratenex the summed
                     ' rates gives the pre-tax value. For example, 118 with CGST 9, SGST 9, IGST 0
                     ' and CESS 0 gives 118 / 1.18 = 100.
-                    taxamt = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxamt).ToString("F"))
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
 
                     SetRowValue(GridView1, col1rate, enteredRate)
 

@@ -7,36 +7,36 @@ Partial Public Class FrmSaleInvoice_Return
         If TextEdit14.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim x As Double = 0
+                    Dim baseValue As Double = 0
                     ' The percentage is taken as already included in the taxable value, which is
-                    ' not changed here. Example: taxable 118 at 18 gives x = 100, so the discount
+                    ' not changed here. Example: taxable 118 at 18 gives baseValue = 100, so the discount
                     ' is 18.
-                    x = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                     ' The per-unit discount is not rounded here. Only the total derived from it on
                     ' the next line is rounded.
-                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - x) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
-                    Dim dis As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                    SetRowValue(GridView1, colTotalDiscount, dis)
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                     ' The rate becomes the taxable value plus the discount, per unit. Example:
                     ' taxable 118, discount 18, quantity 2 gives a rate of 68.
-                    Dim y As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - x) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, y)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 ' If the focused column is neither discount column, only the tax and total
                 ' recalculation below runs.
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim x As Double = 0
-                    x = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                    Dim baseValue As Double = 0
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
                     ' The total discount is stored unrounded, and the per-unit value derived from
                     ' it is rounded to 2 places.
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - x).ToString)
-                    Dim dis As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, dis)
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                     ' Example: taxable 118, total discount 18, quantity 2 gives a per-unit
                     ' discount of 9 and a rate of 68.
-                    Dim y As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, y)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
                 End If
             End If
 
@@ -46,8 +46,8 @@ Partial Public Class FrmSaleInvoice_Return
                 ' A zero rate leaves the existing amount in the column untouched. It is not reset
                 ' to zero.
                 If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> 0 Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2)
-                    SetRowValue(GridView1, colIGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
@@ -55,8 +55,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2) <> 0 Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2)
-                    SetRowValue(GridView1, colCGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
@@ -64,8 +64,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2) <> 0 Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2)
-                    SetRowValue(GridView1, colSGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
@@ -73,8 +73,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2) <> 0 Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2)
-                    SetRowValue(GridView1, colCESSAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit14.Text = ""
@@ -83,8 +83,8 @@ Partial Public Class FrmSaleInvoice_Return
             ' The line total is taxable plus all four tax amounts. Example: taxable 100 with CGST
             ' 9% and SGST 9% gives 9 + 9, so the total is 118.
             Try
-                Dim G As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, G)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit14.Text = ""
             End Try
@@ -112,31 +112,31 @@ Partial Public Class FrmSaleInvoice_Return
                     SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString)
                     ' Rate is the taxable value per unit plus the per-unit discount. Example:
                     ' taxable 200, quantity 4, discount 5 gives a rate of 55.
-                    Dim x As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
-                    SetRowValue(GridView1, col1rate, x)
+                    Dim unitRate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString
+                    SetRowValue(GridView1, col1rate, unitRate)
                     ' The total discount is the quantity times the per-unit value and is not
                     ' rounded. With 4 units at 5 it is 20.
-                    Dim y As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                    SetRowValue(GridView1, colTotalDiscount, y)
+                    Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                     ' The amount is rounded to 2 places before the rate and per-unit discount are
                     ' derived from it.
                     SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString)
-                    Dim y As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1rate, y)
+                    Dim unitRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1rate, unitRate)
                     ' Example: a total of 20 over 4 units gives a per-unit discount of 5, and with
                     ' taxable 200 the rate above is 55.
-                    Dim X As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                    SetRowValue(GridView1, col1discount, X)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
                 End If
             End If
 
             Try
                 If Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2) <> "0" Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2)
-                    SetRowValue(GridView1, colIGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST))) / 100, 2)
+                    SetRowValue(GridView1, colIGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
@@ -144,8 +144,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Convert.ToDouble(GetRowValue(GridView1, colCGST)) <> "0" Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2)
-                    SetRowValue(GridView1, colCGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST))) / 100, 2)
+                    SetRowValue(GridView1, colCGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
@@ -153,8 +153,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) <> 0 Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2)
-                    SetRowValue(GridView1, colSGSTAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST))) / 100, 2)
+                    SetRowValue(GridView1, colSGSTAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
@@ -162,8 +162,8 @@ Partial Public Class FrmSaleInvoice_Return
 
             Try
                 If Convert.ToDouble(GetRowValue(GridView1, colCESS)) <> "0" Then
-                    Dim C As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2)
-                    SetRowValue(GridView1, colCESSAmt_, C)
+                    Dim taxAmount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS))) / 100, 2)
+                    SetRowValue(GridView1, colCESSAmt_, taxAmount)
                 End If
             Catch ex As Exception
                 TextEdit15.Text = ""
@@ -172,8 +172,8 @@ Partial Public Class FrmSaleInvoice_Return
             ' The total uses whatever amounts are in the row, including ones kept from before when
             ' a rate was zero.
             Try
-                Dim x As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
-                SetRowValue(GridView1, colTotalAmt_, x)
+                Dim totalAmount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2)
+                SetRowValue(GridView1, colTotalAmt_, totalAmount)
             Catch ex As Exception
                 TextEdit15.Text = ""
             End Try
@@ -196,33 +196,33 @@ Partial Public Class FrmSaleInvoice_Return
             ' Only Enter triggers the lookup. If no invoice matches, the fields from any earlier
             ' invoice stay on screen.
             If e.KeyCode = Keys.Enter Then
-                Dim objNSidb As New DataClasses1DataContext()
+                Dim db As New DataClasses1DataContext()
                 ' When an invoice number repeats within the company, the row with the highest id
                 ' wins.
-                Dim brl As Sale_Invoice = (From i In objNSidb.Sale_Invoices Where i.Invoice_ID = TextEdit1.Text And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                Dim sourceInvoice As Sale_Invoice = (From i In db.Sale_Invoices Where i.Invoice_ID = TextEdit1.Text And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
 
-                If brl IsNot Nothing Then
+                If sourceInvoice IsNot Nothing Then
                     ' Both dates are set to the current time rather than copied from the invoice.
                     DateEdit1.DateTime = Now
                     DateEdit2.DateTime = Now
 
                     ' Business_Name holds the business id as text. Val turns a non-numeric value
                     ' into 0. If no business is found, TextEdit2 keeps its previous text.
-                    Dim b As linqBusiness = (From i In objNSidb.linqBusinesses Where i.id = Val(brl.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-                    If b IsNot Nothing Then
-                        TextEdit2.Text = b.Business_Name
+                    Dim business As linqBusiness = (From i In db.linqBusinesses Where i.id = Val(sourceInvoice.Business_Name) And i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                    If business IsNot Nothing Then
+                        TextEdit2.Text = business.Business_Name
                     End If
-                    ReferenceTextEdit.Text = brl.Reference
+                    ReferenceTextEdit.Text = sourceInvoice.Reference
 
-                    AdvanceTextEdit.EditValue = brl.Advance
-                    TextEdit6.Text = brl.Eco__Merchant_Id
-                    TextEdit5.Text = brl.Eco__Ope__GSTTin
-                    TextEdit4.Text = brl.Shipping_Address
-                    TextEdit3.Text = brl.Billing_Address
+                    AdvanceTextEdit.EditValue = sourceInvoice.Advance
+                    TextEdit6.Text = sourceInvoice.Eco__Merchant_Id
+                    TextEdit5.Text = sourceInvoice.Eco__Ope__GSTTin
+                    TextEdit4.Text = sourceInvoice.Shipping_Address
+                    TextEdit3.Text = sourceInvoice.Billing_Address
 
                     ' Item lines are loaded by the invoice's internal id, not by the number that
                     ' was typed.
-                    Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, brl.id)
+                    Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, sourceInvoice.id)
                 End If
             End If
         Catch ex As Exception

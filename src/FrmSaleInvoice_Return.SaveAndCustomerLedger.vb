@@ -27,9 +27,9 @@ Partial Public Class FrmSaleInvoice_Return
       SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Grand Total", GetTotal(colTotalAmt_))
       SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Counter_Name", GblCounterName)
       SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "User_ID", _UserName)
-      Dim str() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
-      ' DateTime.Month runs 1 to 12 and the array is zero-based, so March (3) reads str(2).
-      SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", str(DateEdit1.DateTime.Month - 1))
+      Dim monthNames() As String = {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+      ' DateTime.Month runs 1 to 12 and the array is zero-based, so March (3) reads monthNames(2).
+      SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Month", monthNames(DateEdit1.DateTime.Month - 1))
       SetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "Year", DateEdit1.DateTime.Year)
       Try
          Me.Validate()
@@ -61,7 +61,7 @@ Partial Public Class FrmSaleInvoice_Return
          Me.Validate()
          Dim db1 As New DataClasses1DataContext
          For i As Integer = 0 To GridView1.DataRowCount - 1
-            Dim n As New Sale_Invoice_ReturnList With {
+            Dim returnLine As New Sale_Invoice_ReturnList With {
    .Item = GridView1.GetRowCellValue(i, colItem),
    .Description = Convert.ToString(GridView1.GetRowCellValue(i, colDescription)),
    .Type = Convert.ToString(GridView1.GetRowCellValue(i, colType)),
@@ -84,7 +84,7 @@ Partial Public Class FrmSaleInvoice_Return
    .Company_Code = _CompanyCode,
    .Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
   }
-            db1.Sale_Invoice_ReturnLists.InsertOnSubmit(n)
+            db1.Sale_Invoice_ReturnLists.InsertOnSubmit(returnLine)
             ' Each row is submitted on its own, so a failure partway leaves earlier rows stored
             ' and skips printing and closing.
             db1.SubmitChanges()
@@ -145,23 +145,23 @@ Partial Public Class FrmSaleInvoice_Return
                ' Leaving here means no ledger entry is written for this return.
                Exit Sub
             End Try
-            Dim r As New Business_Balance_Ledger
-            r.Date = Now
-            r.Type = "Opening"
-            r.Note = "Opening with 0 Credit "
-            r.Doc_No = "Not Available"
-            r.Company_Code = _CompanyCode
-            r.Identy = Val(TextEdit2.EditValue)
-            r.Credit = 0
-            r.Closing_Balance = 0
-            db1.Business_Balance_Ledgers.InsertOnSubmit(r)
+            Dim openingEntry As New Business_Balance_Ledger
+            openingEntry.Date = Now
+            openingEntry.Type = "Opening"
+            openingEntry.Note = "Opening with 0 Credit "
+            openingEntry.Doc_No = "Not Available"
+            openingEntry.Company_Code = _CompanyCode
+            openingEntry.Identy = Val(TextEdit2.EditValue)
+            openingEntry.Credit = 0
+            openingEntry.Closing_Balance = 0
+            db1.Business_Balance_Ledgers.InsertOnSubmit(openingEntry)
             db1.SubmitChanges()
          End If
 
 
-         Dim o As New Business_Balance_Ledger
+         Dim ledgerEntry As New Business_Balance_Ledger
 
-         With o
+         With ledgerEntry
             .Date = DateEdit1.DateTime
             .Type = "Sale Item Return"
             .Note = GetTotal(colTotalAmt_).ToString & " Ruppes Credit added"
@@ -172,16 +172,16 @@ Partial Public Class FrmSaleInvoice_Return
                If OldValue > GetTotal(colTotalAmt_) Then
                   ' E.g. OldValue 500, new total 350: 150 is credited and the closing balance
                   ' rises by 150.
-                  Dim Va = OldValue - GetTotal(colTotalAmt_)
-                  .Note = Va.ToString & " Ruppes cleared from sale"
-                  .Credit = Va
+                  Dim difference = OldValue - GetTotal(colTotalAmt_)
+                  .Note = difference.ToString & " Ruppes cleared from sale"
+                  .Credit = difference
 
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
                   ' E.g. OldValue 500, new total 650: 150 is debited and the closing balance falls
                   ' by 150.
-                  Dim Va = GetTotal(colTotalAmt_) - OldValue
-                  .Note = Va.ToString & " Ruppes added from sale"
-                  .Debit = Va
+                  Dim difference = GetTotal(colTotalAmt_) - OldValue
+                  .Note = difference.ToString & " Ruppes added from sale"
+                  .Debit = difference
                End If
 
             End If
@@ -203,18 +203,18 @@ Partial Public Class FrmSaleInvoice_Return
             ' previous closing balance plus or minus the difference.
             If globamode = Mode.EditRow Then
                If OldValue > GetTotal(colTotalAmt_) Then
-                  Dim Va = OldValue - GetTotal(colTotalAmt_)
-                  .Closing_Balance = lastEntry.Closing_Balance + Va
+                  Dim difference = OldValue - GetTotal(colTotalAmt_)
+                  .Closing_Balance = lastEntry.Closing_Balance + difference
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                  Dim Va = GetTotal(colTotalAmt_) - OldValue
-                  .Closing_Balance = lastEntry.Closing_Balance + (-Va)
+                  Dim difference = GetTotal(colTotalAmt_) - OldValue
+                  .Closing_Balance = lastEntry.Closing_Balance + (-difference)
                End If
             End If
 
          End With
          ' This entry goes through db, a separate context from the one that wrote the Opening
          ' entry.
-         db.Business_Balance_Ledgers.InsertOnSubmit(o)
+         db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
          db.SubmitChanges()
       End If
    End Sub

@@ -50,11 +50,11 @@ Partial Public Class FrmSaleInvoice_Return
         For i = 0 To GridView1.DataRowCount - 1
             Dim itemId As Integer = GridView1.GetRowCellValue(i, colItem)
             Dim quantity As Double = GridView1.GetRowCellValue(i, colQuantity)
-            Dim getexixtinginvoice = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(itemId) Order By i1.id Descending Select i1).FirstOrDefault
+            Dim lastEntry = (From i1 In DB.tblinventoryledgers Where i1.Item = Val(itemId) Order By i1.id Descending Select i1).FirstOrDefault
             ' A blank last quantity counts as -1, so a newly added row always passes. A row whose
             ' quantity did not change writes nothing.
-            If getexixtinginvoice IsNot Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
-                Dim lastavailable = getexixtinginvoice.Available
+            If lastEntry IsNot Nothing And GridView1.GetRowCellValue(i, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity)), -1, GridView1.GetRowCellValue(i, colLastQuantity)) Then
+                Dim lastavailable = lastEntry.Available
                 Dim data As New tblinventoryledger
                 If (IsDBNull(GridView1.GetRowCellValue(i, colLastQuantity))) Then
                     data.Date = Now
@@ -163,11 +163,11 @@ Partial Public Class FrmSaleInvoice_Return
     ''' </summary>
     Public Sub deletinginventoryoperation()
         For i = 0 To GridView1.DataRowCount - 1
-            Dim d As New DeletedList With {
+            Dim removedRow As New DeletedList With {
                  .ItemID = GridView1.GetRowCellValue(i, colItem),
                  .ItemQuantity = GridView1.GetRowCellValue(i, colQuantity)
             }
-            iDeletedDictionary.Add(d)
+            iDeletedDictionary.Add(removedRow)
         Next
         Dim DB As New NewsDBMLDataContext
         For Each removedRow As DeletedList In iDeletedDictionary
