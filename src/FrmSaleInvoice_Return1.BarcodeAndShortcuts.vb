@@ -19,27 +19,27 @@ Partial Public Class FrmSaleInvoice_Return1
 
                 If e.KeyCode = Keys.Enter Then 'Add new row
                     Using db As New NewsDBMLDataContext
-                    Dim qur = db.Itemslinqtables
+                    Dim items = db.Itemslinqtables
                     ' The match is limited to the current company. If a barcode occurs more than
                     ' once for that company, the first row returned is used.
-                    Dim ItemTable As Itemslinqtable = (From i In qur
+                    Dim item As Itemslinqtable = (From i In items
                                                        Where i.SKU_Barcode = TxtBarcode.Text _
                                                           And i.Company_Code = _CompanyCode).FirstOrDefault
 
-                    If ItemTable IsNot Nothing Then
+                    If item IsNot Nothing Then
 
                         ' Every scan adds a new row with quantity 1, so scanning the same barcode
                         ' twice gives two rows instead of a larger quantity.
                         GridView1.AddNewRow()
 
-                        SetRowValue(GridView1, colItem, ItemTable.id)
-                        SetRowValue(GridView1, colType, ItemTable.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
                         'Expire Date
                         Try
                             ' Reading .Value on an empty nullable date throws, and the catch below
                             ' swallows it, so an item with no expiry date gets no warning.
-                            If ItemTable.ExpireDate.Value <> Nothing Then
-                                If Now >= Convert.ToDateTime(ItemTable.ExpireDate) Then
+                            If item.ExpireDate.Value <> Nothing Then
+                                If Now >= Convert.ToDateTime(item.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -47,78 +47,78 @@ Partial Public Class FrmSaleInvoice_Return1
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, ItemTable.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
 
                         SetRowValue(GridView1, colQuantity, 1)
 
                         ' An empty discount is stored as 0 so the rate calculation below always
                         ' has a number to work with.
-                        If Convert.ToString(ItemTable.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, ItemTable.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
 
                         Try
-                            If ItemTable.Sell_Include_Tax = True Then
+                            If item.Sell_Include_Tax = True Then
 
-                                Dim val, val2 As Double
-                                val = 0.0
-                                val2 = 0.0
+                                Dim newRate, preTaxPrice As Double
+                                newRate = 0.0
+                                preTaxPrice = 0.0
 
-                                'formula :  val2 = itemtable.Selling_Price - Discount
-                                '           val2 =  val2 / [1 + (gst /100)]
-                                '           val  =  (discount * qty ) + val2
+                                'formula :  preTaxPrice = item.Selling_Price - Discount
+                                '           preTaxPrice =  preTaxPrice / [1 + (gst /100)]
+                                '           newRate  =  (discount * qty ) + preTaxPrice
 
-                                val2 = Convert.ToDouble(ItemTable.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(ItemTable.IGST) / 100)
+                                preTaxPrice = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(item.IGST) / 100)
                                 ' Worked example: with a price of 118, discount 10, IGST 18 and
-                                ' quantity 1, val2 = 108 / 1.18 = 91.5254 and val = 10 × 1 +
+                                ' quantity 1, preTaxPrice = 108 / 1.18 = 91.5254 and newRate = 10 × 1 +
                                 ' 91.5254, which rounds to 101.53. The IGST rate is used here even
                                 ' when the row is filled with CGST and SGST.
-                                val = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (val2)), 2)
-                                SetRowValue(GridView1, col1rate, val)
+                                newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + (preTaxPrice)), 2)
+                                SetRowValue(GridView1, col1rate, newRate)
 
-                                Dim rate As String = val.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & ItemTable.Selling_Price.ToString & ". But now it is " & rate)
+                                Dim rateText As String = newRate.ToString
+                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & rateText)
 
                             Else
-                                SetRowValue(GridView1, col1rate, ItemTable.Selling_Price)
+                                SetRowValue(GridView1, col1rate, item.Selling_Price)
                             End If
                         Catch ex As Exception
                             ' If anything in the net-of-tax calculation throws, the full selling
                             ' price is used as the rate.
-                            SetRowValue(GridView1, col1rate, ItemTable.Selling_Price)
+                            SetRowValue(GridView1, col1rate, item.Selling_Price)
                         End Try
 
-                        SetRowValue(GridView1, colDescription, ItemTable.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
                         ' Only one tax scheme is filled per row. When the IGST column is visible,
                         ' CGST and SGST are zero; otherwise IGST is zero.
                         If colIGST.Visible Then 'Check  SetGST Grid
-                            If Convert.ToDouble(ItemTable.IGST) = "0.00" Then
+                            If Convert.ToDouble(item.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, ItemTable.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(ItemTable.CGST) = "0.00" Then
+                            If Convert.ToDouble(item.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, ItemTable.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If Convert.ToDouble(ItemTable.SGST) = "0.00" Then
+                            If Convert.ToDouble(item.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, ItemTable.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
 
                         End If
-                        If Convert.ToDouble(ItemTable.CESS) = "0.00" Then
+                        If Convert.ToDouble(item.CESS) = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, ItemTable.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
 

@@ -34,8 +34,8 @@ Partial Public Class FrmSaleInvoice_Return1
             Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             If Not lastEntry Is Nothing Then
                 Dim available = lastEntry.Available
-                Dim newitem As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(itemId), .Available = Convert.ToDouble(available) + (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
-                db.tblinventoryledgers.InsertOnSubmit(newitem)
+                Dim ledgerEntry As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(itemId), .Available = Convert.ToDouble(available) + (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Submitting inside the loop means that if one item appears twice, its second
                 ' lookup reads the row just inserted and adds to it, not to the older figure.
                 db.SubmitChanges()

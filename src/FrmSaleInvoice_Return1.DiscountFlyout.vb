@@ -22,10 +22,10 @@ Partial Public Class FrmSaleInvoice_Return1
                     ' gives 20.00.
                     Discount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate))) * Convert.ToDouble(TextEdit13.Text.ToString()) / 100, 2)
                     SetRowValue(GridView1, col1discount, Discount.ToString())
-                    Dim TaxvValues As Double
+                    Dim taxableValue As Double
                     'Taxble Amt Value Is Vary
-                    TaxvValues = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (Discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                    SetRowValue(GridView1, colTaxableValues, TaxvValues)
+                    taxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate))) - (Discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                    SetRowValue(GridView1, colTaxableValues, taxableValue)
                     Dim TotalDis As Double 'Total discount in Forn Pic Rate *Qty
                     ' Uses the discount just written to the grid: 3 × 20 = 60.00.
                     TotalDis = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
@@ -113,14 +113,14 @@ Partial Public Class FrmSaleInvoice_Return1
         If (TextEdit14.Text.ToString.Trim <> "") AndAlso Double.TryParse(TextEdit14.Text.ToString, percentValue) Then
             If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim TaxableValue As Double = 0
+                    Dim baseValue As Double = 0
                     ' Treats the entered percentage as already included in the current taxable
                     ' value: 1180 at 18% gives 1180 / 1.18 = 1000.00, and the 180 difference
                     ' becomes the discount.
-                    TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                    baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
                     ' The per-unit discount is stored unrounded: (1180 − 1000) / 2 = 90. The
                     ' taxable column itself is not rewritten by this button.
-                    SetRowValue(GridView1, col1discount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - TaxableValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                    SetRowValue(GridView1, col1discount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
 
                     Dim TotalDiscount As Double
                     ' Reads the per-unit discount back from the grid, so it must be written first.
@@ -131,14 +131,14 @@ Partial Public Class FrmSaleInvoice_Return1
                     ' The rate is raised so that rate × qty − total discount still equals the
                     ' unchanged taxable value: taxable 1180, stripped value 1000, qty 2 gives (180
                     ' + 1180) / 2 = 680.
-                    Rate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - TaxableValue + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Rate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) - baseValue + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                     SetRowValue(GridView1, col1rate, Rate)
                 End If
             ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                    Dim TaxableValue As Double = 0
-                    TaxableValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
-                    SetRowValue(GridView1, colTotalDiscount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) - TaxableValue).ToString())
+                    Dim baseValue As Double = 0
+                    baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100))), 2)
+                    SetRowValue(GridView1, colTotalDiscount, (((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) - baseValue).ToString())
 
                     Dim onePic As Double
                     ' The total is split evenly and rounded, so per-unit × qty can miss the total:

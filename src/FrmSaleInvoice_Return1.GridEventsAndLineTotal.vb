@@ -35,18 +35,18 @@ Partial Public Class FrmSaleInvoice_Return1
                 ' If this field is missing or not a boolean, the catch below uses the selling
                 ' price unchanged.
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim rate, tax As Double
-                    rate = 0.0 : tax = 0.0
+                    Dim rate, preTaxPrice As Double
+                    rate = 0.0 : preTaxPrice = 0.0
                     ' This holds the price before tax, computed from IGST alone. For example,
                     ' price 118, discount 0 and IGST 18 give 100. It needs the discount already
                     ' written to the row.
-                    tax = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
+                    preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100)
                     ' Quantity was set to 1 above, so this is the discount plus the pre-tax price,
                     ' rounded to two places.
-                    rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + tax), 2)
+                    rate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
                     SetRowValue(GridView1, col1rate, rate)
-                    Dim MSSG As String = rate.ToString
-                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & MSSG)
+                    Dim rateText As String = rate.ToString
+                    alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
                 Else
                     SetRowValue(GridView1, col1rate, GetFromSearchLookup(sender, "Selling Price"))
                 End If
@@ -186,28 +186,28 @@ Partial Public Class FrmSaleInvoice_Return1
 
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         ' A blank, whitespace or non-numeric entry is refused before any row value changes.
-        Dim xEntered As Double
-        If TextEdit7.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString, xEntered) Then
-            Dim row As GridView = CType(GridControl1.FocusedView, GridView)
-            Dim dataRow = CType(row.GetRow(row.FocusedRowHandle), DataRowView)
+        Dim enteredTotal As Double
+        If TextEdit7.Text.ToString.Trim <> "" AndAlso Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then
+            Dim view As GridView = CType(GridControl1.FocusedView, GridView)
+            Dim dataRow = CType(view.GetRow(view.FocusedRowHandle), DataRowView)
             ' Keeps the divisions by Quantity below from running on a zero quantity.
             If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
-                Dim j = GridView1.GetRowHandle(GridView1.DataRowCount)
+                Dim newRowHandle = GridView1.GetRowHandle(GridView1.DataRowCount)
                 ' Put in first so the row keeps the entered total if the rebuilt sum below fails.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
-                Dim txvalueAndRate = 0.0 : Dim rate = 0.0
+                Dim taxableValue = 0.0 : Dim rate = 0.0
                 ' Works back from the entered total to the taxable value by dividing by dratenex
                 ' the summed rates. For example, 118 with CGST 9 and SGST 9 gives 118 / 1.18 =
                 ' 100.
-                txvalueAndRate = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                 ' The unit rate adds the discount back before dividing by quantity. For example,
                 ' discount 5, quantity 2 and taxable 100 give (5 * 2 + 100) / 2 = 55.
-                rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + txvalueAndRate) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                rate = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
                 ' Stored as text with two decimals. The tax amounts below read this cell back, so
                 ' this write must come before them, and they are computed on the rounded value.
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(txvalueAndRate).ToString("F"))
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                 SetRowValue(GridView1, col1rate, rate.ToString)
 
                 Dim TotalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
@@ -254,8 +254,8 @@ Partial Public Class FrmSaleInvoice_Return1
                     ' Rebuilds the total from the taxable value and the four amounts. For example,
                     ' 100 + 9 + 9 = 118. After rounding it can differ slightly from the entered
                     ' figure. If any cell fails to convert, the entered total set earlier stays.
-                    Dim val = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
-                    SetRowValue(GridView1, colTotalAmt_, val)
+                    Dim totalAmount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST Amt_")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS Amt_")), 2)
+                    SetRowValue(GridView1, colTotalAmt_, totalAmount)
                 Catch ex As Exception
                     TextEdit7.Text = ""
                 End Try

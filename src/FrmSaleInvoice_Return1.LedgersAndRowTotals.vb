@@ -56,62 +56,62 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim DB1 As New NewsDBMLDataContext
         ' Each entry's quantity is taken off the item's latest available balance. Items with no
         ' ledger row are skipped.
-        For Each obj In iDeletedDictionary
-            Dim itemId = obj.ItemID
-            Dim itemQuantity = obj.ItemQuantity
-            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(itemId)) Order By i.id Descending Select i).FirstOrDefault
-            If Not item Is Nothing Then
-                Dim available As Double? = item.Available
+        For Each removedRow In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim itemQuantity = removedRow.ItemQuantity
+            Dim lastEntry = (From i In DB1.tblinventoryledgers Where (i.Item = Val(itemId)) Order By i.id Descending Select i).FirstOrDefault
+            If Not lastEntry Is Nothing Then
+                Dim available As Double? = lastEntry.Available
                 With DB1.tblinventoryledgers
-                    Dim iitem = New tblinventoryledger
-                    iitem.Date = Now
-                    iitem.Doc_No = TextEdit10.Text
-                    iitem.Item = Val(itemId)
+                    Dim ledgerEntry = New tblinventoryledger
+                    ledgerEntry.Date = Now
+                    ledgerEntry.Doc_No = TextEdit10.Text
+                    ledgerEntry.Item = Val(itemId)
                     ' A null Available converts to 0, so the new balance starts from zero.
-                    iitem.Available = Convert.ToDouble(available) - itemQuantity
-                    iitem.Type = "Sale Item Return Delete"
+                    ledgerEntry.Available = Convert.ToDouble(available) - itemQuantity
+                    ledgerEntry.Type = "Sale Item Return Delete"
 
 
-                    iitem.Note = "<color=red>" & itemQuantity.ToString & " Item Returned Delete"
-                    iitem.Counter_Name = GblCounterName
+                    ledgerEntry.Note = "<color=red>" & itemQuantity.ToString & " Item Returned Delete"
+                    ledgerEntry.Counter_Name = GblCounterName
 
-                    iitem.User_ID = _UserName
-                    .InsertOnSubmit(iitem)
+                    ledgerEntry.User_ID = _UserName
+                    .InsertOnSubmit(ledgerEntry)
                     DB1.SubmitChanges()
                 End With
             End If
 
         Next
         For rowIndex = 0 To GridView1.DataRowCount - 1
-            Dim iName As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
-            Dim iquadntydata As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
-            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(iName)) Order By i.id Descending Select i).FirstOrDefault
+            Dim itemId As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
+            Dim quantity As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim lastEntry = (From i In DB1.tblinventoryledgers Where (i.Item = Val(itemId)) Order By i.id Descending Select i).FirstOrDefault
             ' Only rows whose quantity differs from the last saved quantity get a ledger entry. A
             ' DBNull last quantity is compared as -1, so a row added during this edit is always
             ' posted unless its quantity is -1.
-            If Not item Is Nothing And GridView1.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
+            If Not lastEntry Is Nothing And GridView1.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
                 Dim available As Double?
-                available = item.Available
-                Dim iitem = New tblinventoryledger
+                available = lastEntry.Available
+                Dim ledgerEntry = New tblinventoryledger
                 ' A DBNull last quantity marks a row added during this edit, so its whole quantity
                 ' is added to stock. The second Type assignment below is the value that is stored.
                 If IsDBNull(GridView1.GetRowCellValue(rowIndex, colLastQuantity)) Then
                     'item adding from edting time
-                    iitem.Date = Now
-                    iitem.Doc_No = TextEdit10.Text
-                    iitem.Item = Val(iName)
-                    iitem.Type = "Sale Item Return Again"
-                    iitem.Available = Convert.ToDouble(available) + Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
-                    iitem.Type = "Sale Item "
-                    iitem.Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
-                    iitem.Note = "<color=gray>" & GridView1.GetRowCellValue(rowIndex, colQuantity).ToString & " Item Sale Return From Edit Invoice"
-                    iitem.Counter_Name = GblCounterName
-                    iitem.User_ID = _UserName
+                    ledgerEntry.Date = Now
+                    ledgerEntry.Doc_No = TextEdit10.Text
+                    ledgerEntry.Item = Val(itemId)
+                    ledgerEntry.Type = "Sale Item Return Again"
+                    ledgerEntry.Available = Convert.ToDouble(available) + Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
+                    ledgerEntry.Type = "Sale Item "
+                    ledgerEntry.Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity))
+                    ledgerEntry.Note = "<color=gray>" & GridView1.GetRowCellValue(rowIndex, colQuantity).ToString & " Item Sale Return From Edit Invoice"
+                    ledgerEntry.Counter_Name = GblCounterName
+                    ledgerEntry.User_ID = _UserName
                 Else
-                    With iitem
+                    With ledgerEntry
                         .Date = Now
                         .Doc_No = TextEdit10.Text
-                        .Item = Val(iName)
+                        .Item = Val(itemId)
                         If GridView1.GetRowCellValue(rowIndex, colQuantity) < GridView1.GetRowCellValue(rowIndex, colLastQuantity) Then
                             .Type = "Sale Item Returned Edit"
                             .Note = Convert.ToDouble(Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)))).ToString & "Item Returned From Edit"
@@ -125,8 +125,8 @@ Partial Public Class FrmSaleInvoice_Return1
                             ' to available. Example: last 3, now 5, available 40 gives Sold 2 and
                             ' available 42.
                             .Sold = Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colQuantity)) - Convert.ToDouble(GridView1.GetRowCellValue(rowIndex, colLastQuantity))
-                            .Note = "<color=gray>" & iitem.Sold.ToString & " Item sale Returned from Edit"
-                            .Available = Convert.ToDouble(available) + iitem.Sold
+                            .Note = "<color=gray>" & ledgerEntry.Sold.ToString & " Item sale Returned from Edit"
+                            .Available = Convert.ToDouble(available) + ledgerEntry.Sold
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
 
@@ -135,7 +135,7 @@ Partial Public Class FrmSaleInvoice_Return1
                 End If
 
                 With DB1.tblinventoryledgers
-                    .InsertOnSubmit(iitem)
+                    .InsertOnSubmit(ledgerEntry)
                     ' Each row is committed on its own, so rows already posted stay saved if a
                     ' later row fails. The next row's latest-ledger query also sees this entry, so
                     ' an item on two rows builds on its own new balance.
@@ -154,23 +154,23 @@ Partial Public Class FrmSaleInvoice_Return1
 
 
         For rowIndex = 0 To GridView1.DataRowCount - 1
-            Dim iName As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
-            Dim iquadntydata As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
-            Dim item = (From i In DB1.tblinventoryledgers Where (i.Item = Val(iName)) Order By i.id Descending Select i).FirstOrDefault
-            If Not item Is Nothing Then
-                Dim available As Double? = item.Available
-                Dim iitem = New tblinventoryledger
-                iitem.Sold = iquadntydata
-                iitem.Available = Convert.ToDouble(available) + Convert.ToDouble(iquadntydata)
-                iitem.Date = Now
-                iitem.Note = "<color=gray>" & iquadntydata.ToString & " Item Sold"
-                iitem.Type = "Sale Return"
-                iitem.Doc_No = TextEdit10.Text
-                iitem.Item = Val(iName)
-                iitem.Counter_Name = GblCounterName
-                iitem.User_ID = _UserName
+            Dim itemId As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
+            Dim quantity As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim lastEntry = (From i In DB1.tblinventoryledgers Where (i.Item = Val(itemId)) Order By i.id Descending Select i).FirstOrDefault
+            If Not lastEntry Is Nothing Then
+                Dim available As Double? = lastEntry.Available
+                Dim ledgerEntry = New tblinventoryledger
+                ledgerEntry.Sold = quantity
+                ledgerEntry.Available = Convert.ToDouble(available) + Convert.ToDouble(quantity)
+                ledgerEntry.Date = Now
+                ledgerEntry.Note = "<color=gray>" & quantity.ToString & " Item Sold"
+                ledgerEntry.Type = "Sale Return"
+                ledgerEntry.Doc_No = TextEdit10.Text
+                ledgerEntry.Item = Val(itemId)
+                ledgerEntry.Counter_Name = GblCounterName
+                ledgerEntry.User_ID = _UserName
                 With DB1.tblinventoryledgers
-                    .InsertOnSubmit(iitem)
+                    .InsertOnSubmit(ledgerEntry)
                     DB1.SubmitChanges()
                 End With
             End If

@@ -73,17 +73,17 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' change only reaches the database when save updates the Company table.
     ''' </summary>
     Function GETCODE()
-        Dim s As New System.Text.StringBuilder
+        Dim zeroPattern As New System.Text.StringBuilder
         Dim lastNumber As Integer
 
         For i As Integer = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
 
         lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
         ' A number with more digits than _InvoiceLength is written in full, not cut to the width.
-        Return _NewSalePrefix & String.Format("{0:" & s.ToString & "}", (lastNumber + 1))
+        Return _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", (lastNumber + 1))
 
     End Function
 
