@@ -70,18 +70,18 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
         If TextEdit2.Text <> "" Then
             Dim ctx As New DataClasses1DataContext()
-            Dim stat As Business_Balance_Ledger
+            Dim lastEntry As Business_Balance_Ledger
             ' Takes the newest ledger entry (highest id) for this business within the current
             ' company; its closing balance is the current balance.
-            stat = (From i In ctx.Business_Balance_Ledgers Where i.Identy = _
+            lastEntry = (From i In ctx.Business_Balance_Ledgers Where i.Identy = _
             Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode _
             Order By i.id Descending Select i).FirstOrDefault
 
             ' A business with no ledger entries shows a zero balance.
-            If stat Is Nothing Then
+            If lastEntry Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(stat.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
             End If
         End If
 

@@ -67,25 +67,25 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
                 If (e.KeyCode = Keys.Enter) Then
                     Using db As New NewsDBMLDataContext
-                    Dim q As Itemslinqtable = (From i In db.Itemslinqtables
+                    Dim item As Itemslinqtable = (From i In db.Itemslinqtables
                                                Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode
                                        Select i).FirstOrDefault()
 
-                    If (Not q Is Nothing) Then
+                    If (Not item Is Nothing) Then
 
                         Me.GridView1.AddNewRow()
 
 
-                        SetRowValue(Me.GridView1, colItem, q.id)
-                        SetRowValue(Me.GridView1, colType, q.Type)
+                        SetRowValue(Me.GridView1, colItem, item.id)
+                        SetRowValue(Me.GridView1, colType, item.Type)
 
                         Try
                             ' A time-only literal means midnight on 1 January of year 1, which
                             ' acts as "no expiry date". A null ExpireDate makes .Value throw, and
                             ' the empty Catch drops it, so no warning is shown. An expired item is
                             ' only warned about; the line is still added.
-                            If (q.ExpireDate.Value <> #12:00:00 AM# _
-                            AndAlso Now >= Convert.ToDateTime(q.ExpireDate)) Then
+                            If (item.ExpireDate.Value <> #12:00:00 AM# _
+                            AndAlso Now >= Convert.ToDateTime(item.ExpireDate)) Then
                                 Msg("W:Keep in mind that item date has been expired!")
                             End If
 
@@ -94,78 +94,78 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                         End Try
 
 
-                        SetRowValue(Me.GridView1, colhsn_sac, q.HSN_SAC)
+                        SetRowValue(Me.GridView1, colhsn_sac, item.HSN_SAC)
                         SetRowValue(Me.GridView1, colQuantity, 1)
 
                         ' A null discount converts to an empty string and is stored as 0.
-                        If (Convert.ToString(q.Discount) = "") Then
+                        If (Convert.ToString(item.Discount) = "") Then
                             SetRowValue(Me.GridView1, col1discount, 0.0)
 
                         Else
-                            SetRowValue(Me.GridView1, col1discount, q.Discount)
+                            SetRowValue(Me.GridView1, col1discount, item.Discount)
                         End If
 
 
                         Try
-                            If (q.Sell_Include_Tax = True) Then
-                                Dim t As Double = 0.0
+                            If (item.Sell_Include_Tax = True) Then
+                                Dim preTaxPrice As Double = 0.0
                                 Dim newRate As Double = 0.0
                                 ' A price that includes tax is turned into a pre-tax rate using
                                 ' IGST only, even when CGST/SGST are the active columns. The
                                 ' discount is then added back, times the quantity, which is 1
-                                ' here. Example: price 118, discount 10, IGST 18 gives t = 108 /
+                                ' here. Example: price 118, discount 10, IGST 18 gives preTaxPrice = 108 /
                                 ' 1.18 = 91.5254, so the rate is 10 + 91.5254 = 101.53.
-                                t = Convert.ToDouble(q.Selling_Price - GetRowValue(Me.GridView1, col1discount)) / (1 + (Convert.ToDouble(q.IGST) / 100))
-                                newRate = Math.Round(Convert.ToDouble(GetRowValue(Me.GridView1, col1discount) * Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) + t), 2)
+                                preTaxPrice = Convert.ToDouble(item.Selling_Price - GetRowValue(Me.GridView1, col1discount)) / (1 + (Convert.ToDouble(item.IGST) / 100))
+                                newRate = Math.Round(Convert.ToDouble(GetRowValue(Me.GridView1, col1discount) * Convert.ToDouble(GetRowValue(Me.GridView1, colQuantity)) + preTaxPrice), 2)
                                 SetRowValue(Me.GridView1, col1rate, newRate)
                                 Dim rateText As String = newRate.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & q.Selling_Price.ToString & ". But now it is " & rateText)
+                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & rateText)
 
                             Else
-                                SetRowValue(Me.GridView1, col1rate, q.Selling_Price)
+                                SetRowValue(Me.GridView1, col1rate, item.Selling_Price)
                             End If
 
                         Catch ex As Exception
                             ' Any failure in the tax-inclusive step keeps the raw selling price as
                             ' the rate.
-                            SetRowValue(Me.GridView1, col1rate, q.Selling_Price)
+                            SetRowValue(Me.GridView1, col1rate, item.Selling_Price)
                         End Try
 
-                        SetRowValue(Me.GridView1, colDescription, q.Description)
+                        SetRowValue(Me.GridView1, colDescription, item.Description)
 
                         ' A line carries either IGST, or CGST plus SGST, never both. The visible
                         ' IGST column decides which; the other set is written as zero.
                         If (colIGST.Visible = True) Then
-                            If (Convert.ToDouble(q.IGST) = "0.00") Then
+                            If (Convert.ToDouble(item.IGST) = "0.00") Then
                                 SetRowValue(Me.GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(Me.GridView1, colIGST, q.IGST)
+                                SetRowValue(Me.GridView1, colIGST, item.IGST)
                             End If
 
                             SetRowValue(Me.GridView1, colCGST, 0)
                             SetRowValue(Me.GridView1, colSGST, 0)
                         Else
                             SetRowValue(Me.GridView1, colIGST, 0)
-                            If (Convert.ToDouble(q.CGST) = "0.00") Then
+                            If (Convert.ToDouble(item.CGST) = "0.00") Then
                                 SetRowValue(Me.GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(Me.GridView1, colCGST, q.CGST)
+                                SetRowValue(Me.GridView1, colCGST, item.CGST)
                             End If
 
 
-                            If (Convert.ToDouble(q.SGST) = "0.00") Then
+                            If (Convert.ToDouble(item.SGST) = "0.00") Then
                                 SetRowValue(Me.GridView1, colSGST, 0)
                             Else
-                                SetRowValue(Me.GridView1, colSGST, q.SGST)
+                                SetRowValue(Me.GridView1, colSGST, item.SGST)
                             End If
                         End If
 
 
                         ' CESS is filled under either tax scheme.
-                        If (Convert.ToDouble(q.CESS) = "0.00") Then
+                        If (Convert.ToDouble(item.CESS) = "0.00") Then
                             SetRowValue(Me.GridView1, colCESS, 0)
                         Else
-                            SetRowValue(Me.GridView1, colCESS, q.CESS)
+                            SetRowValue(Me.GridView1, colCESS, item.CESS)
                         End If
 
 

@@ -10,26 +10,26 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' </summary>
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         If TextEdit7.Text.ToString.Trim = "" Then MessageBox.Show("Please Enter some value.") : Exit Sub
-        Dim xEntered As Double
-        If Not Double.TryParse(TextEdit7.Text.ToString, xEntered) Then MessageBox.Show("Please Enter some value.") : Exit Sub
-        Dim gridview As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
-        Dim row As DataRowView = gridview.GetRow(gridview.FocusedRowHandle)
+        Dim enteredTotal As Double
+        If Not Double.TryParse(TextEdit7.Text.ToString, enteredTotal) Then MessageBox.Show("Please Enter some value.") : Exit Sub
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = GridControl1.FocusedView
+        Dim row As DataRowView = view.GetRow(view.FocusedRowHandle)
         ' A zero quantity also exits silently. This keeps the division by Quantity below off zero.
         If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) = 0 Then Exit Sub
         Dim rowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
         SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
-        Dim xrate As Double = 0.0R
-        Dim xTotalDiscount As Double = 0.0R
+        Dim taxableValue As Double = 0.0R
+        Dim unitRate As Double = 0.0R
         ' Backs the taxable value out of the tax-inclusive amount using the summed rates. Example:
         ' 118 with CGST 9 and SGST 9 gives 118 / 1.18 = 100. It is not rounded here and is stored
         ' as two-decimal text.
-        xrate = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0R)
+        taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0R)
         ' Per-unit figure for col1rate is the row's total discount plus the new taxable value,
         ' divided by quantity. Example: "1/Discount" 5, quantity 2 and taxable 100 give (10 + 100)
         ' / 2 = 55.
-        xTotalDiscount = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + xrate) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
-        SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(xrate).ToString("F"))
-        SetRowValue(GridView1, col1rate, xTotalDiscount.ToString)
+        unitRate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+        SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
+        SetRowValue(GridView1, col1rate, unitRate.ToString)
         ' Quantity and "1/Discount" are unchanged here, so this only refreshes the rounded total
         ' discount.
         Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
@@ -95,17 +95,17 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
                 ' Gross is taken from the row's existing "1/Rate" before the quantity is
                 ' overwritten. The rate column itself is left as it was.
-                Dim TotalAmt As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
                 SetRowValue(GridView1, colQuantity, TextEdit9.Text.ToString())
-                Dim newrate = 0.0R
-                newrate = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0R), 2)
-                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(newrate).ToString("F"))
+                Dim taxableValue = 0.0R
+                taxableValue = Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100.0R), 2)
+                SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                 ' Per-unit discount is the gap between the gross at the old "1/Rate" and the new
                 ' taxable value, spread over the new quantity. Example: quantity 2 at 60 gives
                 ' 120; a total of 118 at 18% gives taxable 100, so (120 - 100) / 2 = 10. It goes
                 ' negative when the taxable value exceeds the gross.
-                SetRowValue(GridView1, col1discount, Math.Round(((TotalAmt - newrate) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
+                SetRowValue(GridView1, col1discount, Math.Round(((grossValue - taxableValue) / Convert.ToDouble(TextEdit9.Text.ToString)), 2))
                 ' Reads Quantity and "1/Discount" back from the grid, so it must run after both
                 ' are written above.
                 Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)

@@ -87,9 +87,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
         ' The header id is read only after the header update above, and every line below is tagged
         ' with this same value as its Invoice_Code, so the header must be saved first.
-        Dim MaxId As Object = GetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "id")
+        Dim id As Object = GetCurrentRowValueViaBinding(Sale_Invoice_ReturnBindingSource, "id")
         For i As Integer = 0 To GridView1.DataRowCount - 1 Step 1
-            GridView1.SetRowCellValue(i, colInvoiceCode, MaxId)
+            GridView1.SetRowCellValue(i, colInvoiceCode, id)
         Next
         Try
             Me.Validate()
@@ -121,7 +121,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
                 newdetail.Total_Amt_ = Convert.ToDouble((GridView1.GetRowCellValue(i, colTotalAmt_)))
 
-                newdetail.Invoice_Code = Convert.ToInt32(MaxId)
+                newdetail.Invoice_Code = Convert.ToInt32(id)
                 newdetail.Company_Code = _CompanyCode
                 newdetail.Last_Quantity = Convert.ToDouble((GridView1.GetRowCellValue(i, colLastQuantity)))
 
@@ -134,7 +134,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             ' Passing "noclose" saves without showing the preview and keeps the form open; any
             ' other value previews the saved return and closes the form.
             If noclose <> "noclose" Then
-                Reporting(MaxId)
+                Reporting(id)
                 Me.Close()
             End If
         Catch ex As Exception
@@ -168,12 +168,12 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         If GetTotal(colTotalAmt_) <> OldValue Then
             ' Takes the customer's latest ledger row, the one with the highest id, for this
             ' company. A non-numeric customer value reads as 0 through Val.
-            Dim B = (From i In dbLinq.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            Dim lastEntry = (From i In dbLinq.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
             ' A customer with no ledger rows first gets a Business_Balance row and a zero opening
             ' entry. If the Business_Balance save fails, the method returns and no ledger entry is
             ' written.
-            If B Is Nothing Then
+            If lastEntry Is Nothing Then
                 Dim dbLinq_ As New DataClasses1DataContext
                 BusinessBalanceBindingSource.AddNew()
                 SetCurrentRowValueViaBinding(BusinessBalanceBindingSource, "Company Code", _CompanyCode)
@@ -194,8 +194,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     Return
                 End Try
 
-                Dim NewBBL As New Business_Balance_Ledger
-                With NewBBL
+                Dim openingEntry As New Business_Balance_Ledger
+                With openingEntry
                     .Date = Now
                     .Type = "Opening"
                     .Note = "Opening with 0 Credit "
@@ -205,11 +205,11 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     .Credit = 0
                     .Closing_Balance = 0
                 End With
-                dbLinq_.Business_Balance_Ledgers.InsertOnSubmit(NewBBL)
+                dbLinq_.Business_Balance_Ledgers.InsertOnSubmit(openingEntry)
                 dbLinq_.SubmitChanges()
             End If
-            Dim NewBBL1 As New Business_Balance_Ledger
-            With NewBBL1
+            Dim ledgerEntry As New Business_Balance_Ledger
+            With ledgerEntry
 
                 .Date = DateEdit1.DateTime
                 .Type = "Sale Item Return"
@@ -238,15 +238,15 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 ' For example, a previous closing of 1000 and a total of 350 give 1350. In edit
                 ' mode only the posted difference is applied. With no earlier row, the closing
                 ' equals the total.
-                If B Is Nothing Then
+                If lastEntry Is Nothing Then
                     .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_))
                 ElseIf globamode = Mode.EditRow Then
-                    .Closing_Balance = Convert.ToDouble(B.Closing_Balance) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
+                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
                 Else
-                    .Closing_Balance = Convert.ToDouble(B.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
+                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
                 End If
             End With
-            dbLinq.Business_Balance_Ledgers.InsertOnSubmit(NewBBL1)
+            dbLinq.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
             dbLinq.SubmitChanges()
         End If
     End Sub

@@ -58,9 +58,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             ' still computed. A rate of zero, which is what Nothing means for a Double, leaves
             ' that stored amount as it was instead of setting it to zero.
             Try
-                Dim checkvaluestr As Double
-                checkvaluestr = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If checkvaluestr = Nothing Then
+                Dim taxRate As Double
+                taxRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If taxRate = Nothing Then
                 Else
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
                 End If
@@ -71,9 +71,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             End Try
 
             Try
-                Dim checkvaluestr As Double
-                checkvaluestr = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
-                If checkvaluestr = Nothing Then
+                Dim taxRate As Double
+                taxRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCGST)), 2)
+                If taxRate = Nothing Then
                 Else
                     SetRowValue(GridView1, colCGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCGST)) / 100, 2))
                 End If
@@ -83,9 +83,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             End Try
             Try
 
-                Dim checkvaluestr As Double
-                checkvaluestr = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
-                If checkvaluestr = Nothing Then
+                Dim taxRate As Double
+                taxRate = Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST"), 2)
+                If taxRate = Nothing Then
                 Else
                     SetRowValue(GridView1, colSGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colSGST)) / 100, 2))
                 End If
@@ -94,9 +94,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
             End Try
             Try
-                Dim checkvaluestr As Double
-                checkvaluestr = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
-                If checkvaluestr = Nothing Then
+                Dim taxRate As Double
+                taxRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colCESS)), 2)
+                If taxRate = Nothing Then
                 Else
                     SetRowValue(GridView1, colCESSAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colCESS)) / 100, 2))
                 End If
@@ -155,9 +155,9 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 End If
             End If
             Try
-                Dim checkvaluestr As Double
-                checkvaluestr = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
-                If CDbl(checkvaluestr) = 0 Then
+                Dim taxRate As Double
+                taxRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colIGST)), 2)
+                If CDbl(taxRate) = 0 Then
                 Else
                     SetRowValue(GridView1, colIGSTAmt_, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) * Convert.ToDouble(GetRowValue(GridView1, colIGST)) / 100, 2))
                 End If
@@ -225,26 +225,26 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     Private Sub TextEdit1_KeyDown(sender As Object, e As KeyEventArgs)
         Try
             If e.KeyCode = Keys.Enter Then
-                Dim objectDataContext As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 ' If an invoice number repeats for the company, the highest id wins.
-                Dim objectTable As Sale_Invoice = (From i In objectDataContext.GetTable(Of Sale_Invoice)() Order By i.id Descending Where i.Invoice_ID = TextEdit1.Text And i.Company_Code = _CompanyCode).FirstOrDefault
-                If Not objectTable Is Nothing Then
+                Dim sourceInvoice As Sale_Invoice = (From i In db.GetTable(Of Sale_Invoice)() Order By i.id Descending Where i.Invoice_ID = TextEdit1.Text And i.Company_Code = _CompanyCode).FirstOrDefault
+                If Not sourceInvoice Is Nothing Then
 
                     ' The return is dated now, not with the original invoice's date.
                     DateEdit1.DateTime = Now
                     ' Business_Name on the invoice holds the business id as text, and Val reads it
                     ' as a number. Text that is not numeric reads as 0.
-                    Dim Companyobj As linqBusiness = (From i In objectDataContext.GetTable(Of linqBusiness)() Order By i.id Descending Where i.id = Val(objectTable.Business_Name) And i.Company_Code = _CompanyCode).FirstOrDefault
-                    If Not Companyobj Is Nothing Then
-                        TextEdit2.Text = Companyobj.Business_Name
+                    Dim business As linqBusiness = (From i In db.GetTable(Of linqBusiness)() Order By i.id Descending Where i.id = Val(sourceInvoice.Business_Name) And i.Company_Code = _CompanyCode).FirstOrDefault
+                    If Not business Is Nothing Then
+                        TextEdit2.Text = business.Business_Name
                     End If
-                    ReferenceTextEdit.Text = objectTable.Reference
-                    AdvanceTextEdit.EditValue = objectTable.Advance
-                    TextEdit4.Text = objectTable.Shipping_Address
-                    TextEdit3.Text = objectTable.Billing_Address
+                    ReferenceTextEdit.Text = sourceInvoice.Reference
+                    AdvanceTextEdit.EditValue = sourceInvoice.Advance
+                    TextEdit4.Text = sourceInvoice.Shipping_Address
+                    TextEdit3.Text = sourceInvoice.Billing_Address
                     ' The items are loaded by the invoice's internal id, not by the typed invoice
                     ' number. When no invoice matches, every field keeps its previous value.
-                    Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, objectTable.id)
+                    Sale_Invoice_Item_ListTableAdapter.Fill(DrateNex_OfficeDataSet.Sale_Invoice_Item_List, _CompanyCode, sourceInvoice.id)
 
                 End If
 

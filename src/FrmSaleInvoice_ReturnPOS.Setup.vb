@@ -39,10 +39,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
 
         ' Val turns an empty or non-numeric value into 0, so the first code then ends in "1". A
         ' value beyond the Integer range makes CInt throw.
-        Dim V As Integer = CInt(Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last")))
+        Dim lastNumber As Integer = CInt(Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last")))
         ' At Integer.MaxValue the addition overflows and throws.
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last", V + 1)
-        GETCODE = _NewCN_Prefix + CStr(V + 1)
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "CN_Last", lastNumber + 1)
+        GETCODE = _NewCN_Prefix + CStr(lastNumber + 1)
     End Function
     ''' <summary>
     ''' Reads only the first summary item of the column. A column with no summary items fails on the

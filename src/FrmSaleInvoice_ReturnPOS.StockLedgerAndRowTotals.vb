@@ -17,10 +17,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             Dim ItemQuatity = removedRow.ItemQuantity
             ' The ledger keeps a running balance, so the item's newest row (highest id) supplies
             ' the Available figure to build on. An item with no ledger row gets no entry.
-            Dim i = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
-            If i IsNot Nothing Then
-                Dim Available As Double? = i.Available
-                Dim tbil As New tblinventoryledger With {
+            Dim lastEntry = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim Available As Double? = lastEntry.Available
+                Dim ledgerEntry As New tblinventoryledger With {
                     .Date = Now,
                     .Doc_No = TextEdit5.Text,
                     .Item = Val(ItemID),
@@ -31,7 +31,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                     .User_ID = _UserName,
                     .Sold = ItemQuatity
                 }
-                db.tblinventoryledgers.InsertOnSubmit(tbil)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Submitting per row lets a later row for the same item read the balance just
                 ' written.
                 db.SubmitChanges()
@@ -46,22 +46,22 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             ' whose quantity is unchanged writes nothing.
             If lastEntry IsNot Nothing And GridView1.GetRowCellValue(i, Me.colQuantity) <> IIf(IsDBNull(GridView1.GetRowCellValue(i, Me.colLastQuantity)), -1, GridView1.GetRowCellValue(i, Me.colLastQuantity)) Then
                 Dim AvaStock = lastEntry.Available
-                Dim tbil As New tblinventoryledger
+                Dim ledgerEntry As New tblinventoryledger
                 ' New row: its whole quantity goes back into stock.
                 If IsDBNull(GridView1.GetRowCellValue(i, Me.colLastQuantity)) Then
-                    tbil.Date = Now
-                    tbil.Doc_No = TextEdit5.Text
-                    tbil.Item = Val(ItemID)
-                    tbil.Type = "Sale Item Return Again"
-                    tbil.Available = AvaStock + GridView1.GetRowCellValue(i, Me.colQuantity)
+                    ledgerEntry.Date = Now
+                    ledgerEntry.Doc_No = TextEdit5.Text
+                    ledgerEntry.Item = Val(ItemID)
+                    ledgerEntry.Type = "Sale Item Return Again"
+                    ledgerEntry.Available = AvaStock + GridView1.GetRowCellValue(i, Me.colQuantity)
                     ' Type is assigned twice, and only this later value is stored.
-                    tbil.Type = "Sale Item Return"
-                    tbil.Sold = -CDbl(GridView1.GetRowCellValue(i, Me.colQuantity))
-                    tbil.Note = "<color=Red>" & GridView1.GetRowCellValue(i, Me.colQuantity).ToString & " Item Sale Retrun From Edit Invoice"
-                    tbil.Counter_Name = GblCounterName
-                    tbil.User_ID = _UserName
+                    ledgerEntry.Type = "Sale Item Return"
+                    ledgerEntry.Sold = -CDbl(GridView1.GetRowCellValue(i, Me.colQuantity))
+                    ledgerEntry.Note = "<color=Red>" & GridView1.GetRowCellValue(i, Me.colQuantity).ToString & " Item Sale Retrun From Edit Invoice"
+                    ledgerEntry.Counter_Name = GblCounterName
+                    ledgerEntry.User_ID = _UserName
                 Else
-                    With tbil
+                    With ledgerEntry
                         .Date = Now
                         .Doc_No = TextEdit5.Text
                         .Item = Val(ItemID)
@@ -80,15 +80,15 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                             .Type = "Sale Item Return"
                             .Sold = -(CDbl(GridView1.GetRowCellValue(i, Me.colQuantity)) - CDbl(GridView1.GetRowCellValue(i, Me.colLastQuantity)))
                             ' The note and Available read Sold, so Sold must be set first.
-                            .Note = "<color=Red>" & tbil.Sold.ToString & " Item sale from Edit"
-                            .Available = AvaStock - tbil.Sold
+                            .Note = "<color=Red>" & ledgerEntry.Sold.ToString & " Item sale from Edit"
+                            .Available = AvaStock - ledgerEntry.Sold
                             .Counter_Name = GblCounterName
                             .User_ID = _UserName
                         End If
                     End With
                 End If
 
-                db.tblinventoryledgers.InsertOnSubmit(tbil)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 db.SubmitChanges()
             End If
         Next
@@ -105,19 +105,19 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
             Dim lastEntry = (From i2 In db.tblinventoryledgers Where i2.Item = Val(ItemID) Order By i2.id Descending Select i2).FirstOrDefault
             If lastEntry IsNot Nothing Then
                 Dim Ava As Double? = lastEntry.Available
-                Dim tbil As New tblinventoryledger
-                tbil.Sold = -ItemQuatity
-                tbil.Available = Ava + ItemQuatity
-                tbil.Date = Now
-                tbil.Note = "<color=Red>" & CDbl(ItemQuatity).ToString & " Item Sold"
-                With tbil
+                Dim ledgerEntry As New tblinventoryledger
+                ledgerEntry.Sold = -ItemQuatity
+                ledgerEntry.Available = Ava + ItemQuatity
+                ledgerEntry.Date = Now
+                ledgerEntry.Note = "<color=Red>" & CDbl(ItemQuatity).ToString & " Item Sold"
+                With ledgerEntry
                     .Type = "Sale Return"
                     .Doc_No = TextEdit5.Text
                     .Item = Val(ItemID)
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(tbil)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 db.SubmitChanges()
             End If
         Next
@@ -148,8 +148,8 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * (GetRowValue(GridView1, colCESS))) / 100)
         Dim TaxableValue = Val((GetRowValue(GridView1, colTaxableValues)))
         Dim TotalDiscount = Val((GetRowValue(GridView1, colTotalDiscount)))
-        Dim TotaPercet = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
-        SetRowValue(GridView1, colTotalAmt_, Val((GetRowValue(GridView1, colTaxableValues))) + TotaPercet)
+        Dim taxTotal = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        SetRowValue(GridView1, colTotalAmt_, Val((GetRowValue(GridView1, colTaxableValues))) + taxTotal)
     End Sub
     ''' <summary>
     ''' Copies every grid row into the deleted list, then writes one ledger entry per list entry,
@@ -169,10 +169,10 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         For Each removedRow In Me.iDeletedDictionary
             Dim ItemID = removedRow.ItemID
             Dim ItemQuatity = removedRow.ItemQuantity
-            Dim i = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
-            If i IsNot Nothing Then
-                Dim Available As Double? = i.Available
-                Dim tbil As New tblinventoryledger With {
+            Dim lastEntry = (From i1 In db.tblinventoryledgers Where i1.Item = Val(ItemID) Order By i1.id Descending Select i1).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim Available As Double? = lastEntry.Available
+                Dim ledgerEntry As New tblinventoryledger With {
                     .Date = Now,
                     .Doc_No = TextEdit5.Text,
                     .Item = Val(ItemID),
@@ -183,7 +183,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 .User_ID = _UserName,
                 .Sold = ItemQuatity
             }
-                db.tblinventoryledgers.InsertOnSubmit(tbil)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 db.SubmitChanges()
             End If
         Next
