@@ -119,98 +119,98 @@ Partial Public Class New_Purchase_Invoice
             ' once per Enter.
             If e.KeyCode = Keys.Enter AndAlso DxValidationProvider1.Validate = True Then
                 If e.KeyCode = Keys.Enter Then
-                    Dim Newsdt22 As New NewsDBMLDataContext
+                    Dim db As New NewsDBMLDataContext
                     ' This is the first match on barcode within the current company. A barcode
                     ' shared by several items adds only one of them, and no match returns Nothing.
-                    Dim Data = (From i In Newsdt22.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
-                    If (Not Data Is Nothing) Then
+                    Dim item = (From i In db.Itemslinqtables Where i.SKU_Barcode = txtBorcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
+                    If (Not item Is Nothing) Then
                         ' AddNewRow focuses the new-item row, so the values set below go into that
                         ' row.
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, Data.id)
-                        SetRowValue(GridView1, colType, Data.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
                         Try
                             ' A null ExpireDate makes .Value throw, and the empty Catch swallows
                             ' that. The default Date value is also treated as no expiry, so
                             ' neither case stops the item being added.
-                            If Data.ExpireDate.Value <> #12:00:00 AM# Then
+                            If item.ExpireDate.Value <> #12:00:00 AM# Then
                                 ' The comparison uses the current time, so an item expiring today
                                 ' is flagged from that date's time onward.
-                                If Now >= (Convert.ToDateTime((Data.ExpireDate))) Then
+                                If Now >= (Convert.ToDateTime((item.ExpireDate))) Then
                                     Msg("W:Item Date expired")
                                 End If
                             End If
                         Catch ex As Exception
 
                         End Try
-                        SetRowValue(GridView1, colhsn_sac, Data.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
 
                         SetRowValue(GridView1, colQuantity, 1)
-                        If Convert.ToString(Data.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, Data.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
 
                         Try
-                            If Data.Purchase_Include_Tax = True Then
-                                Dim Case1_itemrate As Double = 0
+                            If item.Purchase_Include_Tax = True Then
+                                Dim preTaxPrice As Double = 0
                                 Dim newRate As Double = 0
                                 ' Only IGST is divided out of a tax-inclusive purchase price. A
                                 ' price of 112 with IGST 12 gives 100.
-                                Case1_itemrate = Convert.ToDouble(Data.Purchase_Price) / (1 + Convert.ToDouble(Data.IGST) / 100)
+                                preTaxPrice = Convert.ToDouble(item.Purchase_Price) / (1 + Convert.ToDouble(item.IGST) / 100)
 
                                 ' The discount times quantity is added back onto the tax-free
                                 ' rate. A discount of 5, quantity 1 and rate 100 give 105.
-                                newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Case1_itemrate), 2)
+                                newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
 
                                 SetRowValue(GridView1, col1rate, newRate.ToString)
-                                alert(Me, "Purchase value included", "This item current price is " & Data.Purchase_Price.ToString & ". But now it is " & newRate.ToString)
+                                alert(Me, "Purchase value included", "This item current price is " & item.Purchase_Price.ToString & ". But now it is " & newRate.ToString)
                             Else
-                                If Convert.ToString(Data.Purchase_Price) = "" Then
+                                If Convert.ToString(item.Purchase_Price) = "" Then
                                     SetRowValue(GridView1, col1rate, 0.0)
                                 Else
-                                    SetRowValue(GridView1, col1rate, Data.Purchase_Price)
+                                    SetRowValue(GridView1, col1rate, item.Purchase_Price)
                                 End If
                             End If
                         Catch
-                            If Convert.ToString(Data.Purchase_Price) = "" Then
+                            If Convert.ToString(item.Purchase_Price) = "" Then
                                 SetRowValue(GridView1, col1rate, 0.0)
                             Else
-                                SetRowValue(GridView1, col1rate, Data.Purchase_Price)
+                                SetRowValue(GridView1, col1rate, item.Purchase_Price)
                             End If
                         End Try
 
 
-                        SetRowValue(GridView1, colDescription, Data.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
                         ' Only one tax scheme is kept per row: IGST when its column is shown,
                         ' otherwise CGST plus SGST. The other scheme's rates are zeroed.
                         If colIGST.Visible = True Then
-                            If Convert.ToDouble(Data.IGST) = "0.00" Then
+                            If Convert.ToDouble(item.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, Data.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(Data.CGST) = "0.00" Then
+                            If Convert.ToDouble(item.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, Data.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If Convert.ToDouble(Data.SGST) = "0.00" Then
+                            If Convert.ToDouble(item.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, Data.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
                         ' Cess is applied under either scheme.
-                        If Convert.ToDouble(Data.CESS) = "0.00" Then
+                        If Convert.ToDouble(item.CESS) = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, Data.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
                         ' Opening an editor on another column and then on the first returns focus
                         ' to the item column for the next entry. UpdateCurrentRow then commits the

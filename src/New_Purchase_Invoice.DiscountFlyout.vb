@@ -131,8 +131,8 @@ Partial Public Class New_Purchase_Invoice
                         ' becomes 1000 - 100 = 900 and the total discount 100.
                         unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
                         SetRowValue(GridView1, col1discount, unitDiscount.ToString())
-                        Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, colTaxableValues, tot)
+                        Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                         Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                         SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
@@ -146,8 +146,8 @@ Partial Public Class New_Purchase_Invoice
                         ' quantity 10 gives a total discount of 100, a taxable value of 900 and 10 per unit.
                         distotal = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * (Convert.ToDouble(TextEdit13.Text.ToString())) / 100, 2)
                         SetRowValue(GridView1, colTotalDiscount, distotal.ToString())
-                        Dim tot As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - distotal, 2)
-                        SetRowValue(GridView1, colTaxableValues, tot)
+                        Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - distotal, 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                         Dim discount1 As Double = Math.Round(distotal / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, col1discount, discount1)
@@ -217,19 +217,19 @@ Partial Public Class New_Purchase_Invoice
             If TextEdit14.Text.ToString().Trim() <> "" Then
                 If GridView1.FocusedColumn.FieldName = "1/Discount" Then
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                        Dim Aomount As Double = 0
-                        ' Aomount is the value before the percentage is added. Taxable 1100 at 10%
+                        Dim baseValue As Double = 0
+                        ' baseValue is the value before the percentage is added. Taxable 1100 at 10%
                         ' gives 1000, leaving 100 of discount.
-                        Aomount = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
+                        baseValue = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString()) / 100)), 2)
                         ' The per-unit discount is stored unrounded. Only the total on the next
                         ' line is rounded to 2 places.
-                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - Aomount) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                        SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
 
                         Dim TotalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                         SetRowValue(GridView1, colTotalDiscount, TotalDiscount)
                         ' The discount is added to the full taxable value here. With the figures
                         ' above, (100 + 1100) / 10 gives rate 120, 10 per unit and 100 in total.
-                        Dim Onerate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - Aomount + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        Dim Onerate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)))) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
                         SetRowValue(GridView1, col1rate, Onerate)
 
                     End If

@@ -153,14 +153,14 @@ Partial Public Class New_Purchase_Invoice
             Dim qty As Double = removedRow.ItemQuantity
             Dim lastEntry As tblinventoryledger = (From i As tblinventoryledger In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             If lastEntry IsNot Nothing Then
-                Dim total As Nullable(Of Double) = (lastEntry.Available)
+                Dim available As Nullable(Of Double) = (lastEntry.Available)
                 Dim ledgerEntry As New tblinventoryledger
                 ledgerEntry.Date = Now
                 ledgerEntry.Doc_No = TextEdit1.Text
                 ledgerEntry.Item = Val(itemId)
                 ' The new row carries the running stock down by the returned quantity, e.g.
                 ' Available 50 and quantity 8 give 42.
-                ledgerEntry.Available = Convert.ToDouble(total) - qty
+                ledgerEntry.Available = Convert.ToDouble(available) - qty
                 ledgerEntry.Type = "Purchase Item Return"
                 ledgerEntry.Note = "<color=red>" & qty.ToString & " Return (Delete Purchase Invoice)"
                 ledgerEntry.Counter_Name = GlobalModule.GblCounterName

@@ -27,13 +27,13 @@ Partial Public Class New_Purchase_Invoice
                     If globamode = Mode.EditRow Then
                         .Type = "Purchase Item Adjust"
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim val = OldValue - GetTotal(colTotalAmt_)
-                            .Note = val.ToString() & " Ruppes cleared from purchase"
-                            .Debit = val
+                            Dim difference = OldValue - GetTotal(colTotalAmt_)
+                            .Note = difference.ToString() & " Ruppes cleared from purchase"
+                            .Debit = difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                            Dim val = GetTotal(colTotalAmt_) - OldValue
-                            .Note = val.ToString() & " Ruppes added from sale"
-                            .Credit = val
+                            Dim difference = GetTotal(colTotalAmt_) - OldValue
+                            .Note = difference.ToString() & " Ruppes added from sale"
+                            .Credit = difference
                         End If
                     End If
                     .Doc_No = TextEdit1.Text
@@ -49,11 +49,11 @@ Partial Public Class New_Purchase_Invoice
                         ' For example, an old total of 500 and a new total of 450 give a debit of
                         ' 50 and a closing balance of the previous value minus 50.
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim val As Double = OldValue - GetTotal(colTotalAmt_)
-                            .Closing_Balance = vBusiness_Balance_Ledger.Closing_Balance + -val
+                            Dim difference As Double = OldValue - GetTotal(colTotalAmt_)
+                            .Closing_Balance = vBusiness_Balance_Ledger.Closing_Balance + -difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                            Dim val As Double = GetTotal(colTotalAmt_) - OldValue
-                            .Closing_Balance = vBusiness_Balance_Ledger.Closing_Balance + val
+                            Dim difference As Double = GetTotal(colTotalAmt_) - OldValue
+                            .Closing_Balance = vBusiness_Balance_Ledger.Closing_Balance + difference
                         End If
                     End If
                 End With

@@ -61,8 +61,8 @@ Partial Public Class New_Purchase_Invoice
     End Sub
 
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String) As Object
-        Dim v As GridView = s.Properties.View
-        Return v.GetRowCellValue(v.FocusedRowHandle, col)
+        Dim view As GridView = s.Properties.View
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 
     ''' <summary>An item picked in the line fills the line from the item's card, as the barcode box does.</summary>

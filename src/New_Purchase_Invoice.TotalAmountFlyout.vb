@@ -33,7 +33,7 @@ Partial Public Class New_Purchase_Invoice
     Private Sub WindowsUIButtonPanel3_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel3.Click
         Try
             If TextEdit7.Text.ToString.Trim <> "" Then
-                Dim _GridView1 As GridView = GridControl1.FocusedView, dataRow As DataRowView = _GridView1.GetRow(_GridView1.FocusedRowHandle)
+                Dim view As GridView = GridControl1.FocusedView, dataRow As DataRowView = view.GetRow(view.FocusedRowHandle)
 
                 ' Guards the division by quantity in the rate below. With a zero quantity nothing
                 ' is written, no message shows and the flyout stays open.
@@ -135,7 +135,7 @@ Partial Public Class New_Purchase_Invoice
             If TextEdit8.Text.Trim <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" AndAlso Convert.ToDouble(TextEdit9.Text.Trim()) <> 0 Then
 
                 ' Gross value before discount. Example: quantity 10 at rate 120 gives 1200.
-                Dim _Rate1 As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
                 Dim _Taxable_Values As Double = 0
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString), 2))
                 ' Quantity must be in the grid before the total discount below reads it back.
@@ -146,7 +146,7 @@ Partial Public Class New_Purchase_Invoice
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(_Taxable_Values).ToString("F"))
                 ' Example: (1200 - 1000) / 10 = 20 per unit. Written before the total discount
                 ' reads it back from the grid.
-                SetRowValue(GridView1, col1discount, Math.Round((_Rate1 - _Taxable_Values) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - _Taxable_Values) / Convert.ToDouble(TextEdit9.Text.ToString), 2))
                 Dim _TotalDisc As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
                 SetRowValue(GridView1, colTotalDiscount, _TotalDisc)
 
