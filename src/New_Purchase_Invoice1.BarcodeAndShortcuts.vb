@@ -104,20 +104,20 @@ Partial Public Class New_Purchase_Invoice1
                         ' stores the purchase price as it is.
                         Try
                             If row.Purchase_Include_Tax = True Then
-                                Dim netPrice As Double = 0.00
-                                Dim rateafterTax As Double = 0.00
+                                Dim preTaxPrice As Double = 0.00
+                                Dim newRate As Double = 0.00
                                 ' Strips tax out of a tax-inclusive price using the IGST rate,
                                 ' even when CGST and SGST are used. Example: price 118 with IGST
                                 ' 18 gives 118 / 1.18 = 100.
-                                netPrice = Convert.ToDouble(row.Purchase_Price) / (1 + (Convert.ToDouble(row.IGST) / 100))
+                                preTaxPrice = Convert.ToDouble(row.Purchase_Price) / (1 + (Convert.ToDouble(row.IGST) / 100))
                                 ' The rate is the net price plus discount times quantity, rounded
                                 ' to 2 places. Example: net 100, discount 5, quantity 1 gives 105.
-                                rateafterTax = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + netPrice)), 2)
-                                SetRowValue(GridView1, col1rate, rateafterTax.ToString)
-                                Dim stacker As String = rateafterTax.ToString
+                                newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice)), 2)
+                                SetRowValue(GridView1, col1rate, newRate.ToString)
+                                Dim rateText As String = newRate.ToString
                                 ' Shows both the stored price and the recalculated rate so the
                                 ' user can see the change.
-                                alert(Me, "Purchase value included", "This item current price is " & row.Purchase_Price.ToString & ". But now it is " & stacker)
+                                alert(Me, "Purchase value included", "This item current price is " & row.Purchase_Price.ToString & ". But now it is " & rateText)
 
                             Else
                                 If Convert.ToString(row.Purchase_Price) = "" Then

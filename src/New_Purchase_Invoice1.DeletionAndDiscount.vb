@@ -210,8 +210,8 @@ Partial Public Class New_Purchase_Invoice1
                 Try
                     ' The line total is taxable plus the CGST, SGST, IGST and CESS amounts. For
                     ' example, 900 + 81 + 81 + 0 + 0 = 1062.
-                    Dim s As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
-                    SetRowValue(GridView1, colTotalAmt_, (s))
+                    Dim totalAmount As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
+                    SetRowValue(GridView1, colTotalAmt_, (totalAmount))
                 Catch ex As Exception
                     TextEdit15.Text = ""
                 End Try
@@ -248,8 +248,8 @@ Partial Public Class New_Purchase_Invoice1
                         unit_discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
                         SetRowValue(GridView1, col1discount, unit_discount.ToString)
 
-                        Dim unit_raw_price As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unit_discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                        SetRowValue(GridView1, colTaxableValues, unit_raw_price)
+                        Dim taxableValue As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1rate)) - unit_discount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
 
                         Dim total_disc As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
                         SetRowValue(GridView1, colTotalDiscount, total_disc)
@@ -260,17 +260,17 @@ Partial Public Class New_Purchase_Invoice1
 
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                        Dim unit_discount As Double = 0
+                        Dim totalDiscount As Double = 0
                         ' Here the percentage is taken of the rate times the quantity. For example,
                         ' a rate of 100 at 10% with quantity 5 gives a total discount of 50,
                         ' taxable 450 and a per-unit discount of 10.
-                        unit_discount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
-                        SetRowValue(GridView1, colTotalDiscount, unit_discount.ToString)
+                        totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount.ToString)
 
-                        Dim total_raw_price As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - unit_discount), 2)
-                        SetRowValue(GridView1, colTaxableValues, total_raw_price)
+                        Dim taxableValue As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) - totalDiscount), 2)
+                        SetRowValue(GridView1, colTaxableValues, taxableValue)
 
-                        Dim unit_disc As Double = Math.Round((unit_discount) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        Dim unit_disc As Double = Math.Round((totalDiscount) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
                         SetRowValue(GridView1, col1discount, unit_disc)
 
                     End If
@@ -315,8 +315,8 @@ Partial Public Class New_Purchase_Invoice1
                 End Try
 
                 Try
-                    Dim s As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
-                    SetRowValue(GridView1, colTotalAmt_, (s))
+                    Dim totalAmount As Double = (Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colCGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colSGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colIGSTAmt_)) + Convert.ToDouble(GetRowValue(GridView1, colCESSAmt_)), 2))
+                    SetRowValue(GridView1, colTotalAmt_, (totalAmount))
                 Catch ex As Exception
                     TextEdit13.Text = ""
                 End Try

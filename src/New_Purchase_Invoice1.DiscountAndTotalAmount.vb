@@ -23,27 +23,27 @@ Partial Public Class New_Purchase_Invoice1
                     ' it.
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                        Dim taxablevalue As Double
-                        Dim td As Double
-                        Dim Rte As Double
+                        Dim baseValue As Double
+                        Dim totalDiscount As Double
+                        Dim unitRate As Double
 
-                        taxablevalue = 0
+                        baseValue = 0
 
                         ' This removes the percentage from the current taxable value. For example,
                         ' 1100 at 10% gives 1000.00, a discount of 100.
-                        taxablevalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                        baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
                         ' The unit discount is stored unrounded. With the numbers above and
                         ' quantity 4 it is 25.
-                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - taxablevalue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                        SetRowValue(GridView1, col1discount, ((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
                         ' This reads back the unit discount just written, so the previous line
                         ' must run first.
-                        td = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                        SetRowValue(GridView1, colTotalDiscount, td)
+                        totalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                        SetRowValue(GridView1, colTotalDiscount, totalDiscount)
                         ' The Taxable Values cell is read here but never written by this handler.
                         ' The rate, and the tax amounts below, therefore use the value already in
                         ' the cell. With the numbers above the rate is (100 + 1100) / 4 = 300.
-                        Rte = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - taxablevalue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
-                        SetRowValue(GridView1, col1rate, Rte)
+                        unitRate = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))), 2)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
                     End If
 
@@ -51,22 +51,22 @@ Partial Public Class New_Purchase_Invoice1
 
                     If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                        Dim taxablevalue As Double
+                        Dim baseValue As Double
                         Dim totaldis As Double
-                        Dim r As Double
+                        Dim unitRate As Double
 
-                        taxablevalue = 0
-                        taxablevalue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
-                        totaldis = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - taxablevalue)
+                        baseValue = 0
+                        baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString) / 100)), 2)
+                        totaldis = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue)
                         ' The total discount is stored as text and read back on the next lines. It
                         ' must be set before the unit discount and rate that depend on it.
                         SetRowValue(GridView1, colTotalDiscount, totaldis.ToString)
                         SetRowValue(GridView1, col1discount, Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2))
                         ' With taxable 1100, total discount 100 and quantity 4, the rate is 300
                         ' and the unit discount is 25.
-                        r = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                        unitRate = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
-                        SetRowValue(GridView1, col1rate, r)
+                        SetRowValue(GridView1, col1rate, unitRate)
 
                     End If
                 End If
@@ -160,17 +160,17 @@ Partial Public Class New_Purchase_Invoice1
                 ' flyout also stays open.
                 If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
 
-                    Dim r As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
+                    Dim newRowHandle As Integer = GridView1.GetRowHandle(GridView1.DataRowCount)
 
                     ' The total entered is stored first, then overwritten by the recomputed sum
                     ' further down. The final total can differ from the input by rounding.
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
                     Dim taxablevalue As Double
-                    Dim td As Double
-                    Dim Rte As Double
+                    Dim totalDiscount As Double
+                    Dim unitRate As Double
 
                     taxablevalue = 0
-                    Rte = 0
+                    unitRate = 0
 
 
                     ' Tax is taken out of the total using all four rates. For example, 1180 with
@@ -178,17 +178,17 @@ Partial Public Class New_Purchase_Invoice1
                     taxablevalue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + ((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100))
                     ' The rate adds the existing unit discount back per unit. Unit discount 5,
                     ' quantity 4 and taxable 1000 give (20 + 1000) / 4 = 255.
-                    Rte = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxablevalue)) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
+                    unitRate = Math.Round((Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) + taxablevalue)) / (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))), 2)
 
                     ' The cell gets "F"-formatted text, while the rate above used the unrounded
                     ' value.
                     SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxablevalue).ToString("F"))
-                    SetRowValue(GridView1, col1rate, Rte.ToString)
+                    SetRowValue(GridView1, col1rate, unitRate.ToString)
 
                     ' The unit discount is not changed here. Only its total over the quantity is
                     ' refreshed.
-                    td = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
-                    SetRowValue(GridView1, colTotalDiscount, td)
+                    totalDiscount = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount")), 2)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                     Try
                         ' This reads the Taxable Values cell written above, so the tax amounts use

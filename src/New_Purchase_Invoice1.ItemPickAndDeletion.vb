@@ -29,18 +29,18 @@ Partial Public Class New_Purchase_Invoice1
                 End If
                 Try
                     If GetFromSearchLookup(sender, "Purchase Include Tax") = True Then
-                        Dim Price As Double = 0.0
-                        Dim Product As Double = 0
+                        Dim preTaxPrice As Double = 0.0
+                        Dim newRate As Double = 0
                         ' A tax-inclusive purchase price is turned into a pre-tax price using the
                         ' IGST rate alone. For example, 118 at 18% IGST gives 100.
-                        Price = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                        preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Purchase Price")) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
                         ' Discount times quantity is added to the pre-tax price and rounded to 2
                         ' places. Quantity was set to 1 above, so 100 with a discount of 5 becomes
                         ' 105.
-                        Product = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + Price), 2)
-                        SetRowValue(GridView1, col1rate, Product.ToString())
-                        Dim s = Product.ToString()
-                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString() + ". But now it is " + s)
+                        newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + preTaxPrice), 2)
+                        SetRowValue(GridView1, col1rate, newRate.ToString())
+                        Dim rateText = newRate.ToString()
+                        alert(Me, "Purchase value included", "This item current prise is " + GetFromSearchLookup(sender, "Purchase Price").ToString() + ". But now it is " + rateText)
                     Else
                         If Convert.ToString(GetFromSearchLookup(sender, "Purchase Price")) = "" Then
                             SetRowValue(GridView1, col1rate, 0.0)
@@ -234,16 +234,16 @@ Partial Public Class New_Purchase_Invoice1
             iDeletedDictionary.Add(del)
         Next
         Dim DB As New NewsDBMLDataContext
-        For Each item In iDeletedDictionary
-            Dim itemId = item.ItemID
-            Dim quantity As Double = item.ItemQuantity
+        For Each removedRow In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim quantity As Double = removedRow.ItemQuantity
             ' The latest ledger entry for the item is the one with the highest id. An item with no
             ' ledger history is skipped.
             Dim getLast = (From i In DB.tblinventoryledgers Order By i.id Descending Where i.Item = Val(itemId) Select i).FirstOrDefault
             If getLast IsNot Nothing Then
                 Dim prev_qty = getLast.Available
-                Dim newinvofitem As New tblinventoryledger
-                With newinvofitem
+                Dim ledgerEntry As New tblinventoryledger
+                With ledgerEntry
 
                     .Date = Now
                     .Doc_No = TextEdit1.Text
@@ -255,7 +255,7 @@ Partial Public Class New_Purchase_Invoice1
                     .Note = "<color=red>" & quantity.ToString() & " Return (Delete Purchase Invoice)"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
-                    DB.tblinventoryledgers.InsertOnSubmit(newinvofitem)
+                    DB.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                     ' Each entry is committed on its own. A repeated item therefore sees its
                     ' earlier return and is reduced again, and a failure partway leaves earlier
                     ' entries saved.
@@ -272,8 +272,8 @@ Partial Public Class New_Purchase_Invoice1
         ' adjustment is written.
         Dim getLast = (From i In DB.Business_Balance_Ledgers Order By i.id Descending Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Select i).FirstOrDefault
         If getLast IsNot Nothing Then
-            Dim newhold As New Business_Balance_Ledger
-            With newhold
+            Dim ledgerEntry As New Business_Balance_Ledger
+            With ledgerEntry
 
                 .Date = DateEdit1.DateTime
                 .Type = "Purchase Invoice Deleted"
@@ -285,7 +285,7 @@ Partial Public Class New_Purchase_Invoice1
                 ' The closing balance drops by the invoice total. For example, 10,000 minus 2,500
                 ' gives 7,500.
                 .Closing_Balance = Convert.ToDouble(getLast.Closing_Balance) + (-GetTotal(colTotalAmt_))
-                DB.Business_Balance_Ledgers.InsertOnSubmit(newhold)
+                DB.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 DB.SubmitChanges()
             End With
         End If

@@ -131,9 +131,9 @@ Partial Public Class New_Purchase_Invoice1
     ''' </summary>
     Function LookUpColumn(ByVal sender As Object, ByVal Field As String) As String
         Try
-            Dim BaseEdit As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
+            Dim lookUp As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
 
-            Dim row As DataRowView = BaseEdit.Properties.GetDataSourceRowByKeyValue(BaseEdit.EditValue)
+            Dim row As DataRowView = lookUp.Properties.GetDataSourceRowByKeyValue(lookUp.EditValue)
 
             LookUpColumn = row(Field)
         Catch ex As Exception

@@ -73,7 +73,7 @@ Partial Public Class New_Purchase_Invoice1
         ' Cess is charged on the taxable value whichever tax split applies.
         SetRowValue(GridView1, colCESSAmt_, (GetRowValue(GridView1, colTaxableValues) * GetRowValue(GridView1, colCESS)) / 100)
 
-        Dim assbl As Double = Val(GetRowValue(GridView1, colTaxableValues))
+        Dim taxableValue As Double = Val(GetRowValue(GridView1, colTaxableValues))
         Dim totdiscount As Double = Val(GetRowValue(GridView1, colTotalDiscount))
 
         ' With 285 taxable, 9% central and 9% state tax and no cess, the line total is 285 + 25.65
@@ -95,10 +95,10 @@ Partial Public Class New_Purchase_Invoice1
             ' or 0 when it is null. Clearing flag lets later passes show the computed sum.
             If globamode = Mode.ChangeAttenstion And flag Then
                 Dim db As New DataClasses1DataContext
-                Dim data As Purchase_Invoice_Order = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-                If data IsNot Nothing Then
-                    If data.Grand_Total IsNot Nothing Then
-                        txtGrandtot.Text = data.Grand_Total
+                Dim savedOrder As Purchase_Invoice_Order = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                If savedOrder IsNot Nothing Then
+                    If savedOrder.Grand_Total IsNot Nothing Then
+                        txtGrandtot.Text = savedOrder.Grand_Total
                     Else
                         txtGrandtot.Text = 0
                     End If
@@ -122,10 +122,10 @@ Partial Public Class New_Purchase_Invoice1
             GridView1.UpdateCurrentRow()
             If globamode = Mode.ChangeAttenstion And flag Then
                 Dim db As New DataClasses1DataContext
-                Dim data As Purchase_Invoice_Order = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
-                If data IsNot Nothing Then
-                    If data.Grand_Total IsNot Nothing Then
-                        txtGrandtot.Text = data.Grand_Total
+                Dim savedOrder As Purchase_Invoice_Order = (From i In db.Purchase_Invoice_Orders Where i.id = EditRecordID Order By i.id Descending Select i).FirstOrDefault
+                If savedOrder IsNot Nothing Then
+                    If savedOrder.Grand_Total IsNot Nothing Then
+                        txtGrandtot.Text = savedOrder.Grand_Total
                     Else
                         txtGrandtot.Text = 0
                     End If
@@ -143,8 +143,8 @@ Partial Public Class New_Purchase_Invoice1
     ''' that popup view.
     ''' </summary>
     Function GetFromSearchLookup(ByVal s As Object, ByVal col As String)
-        Dim v As GridView = s.Properties.View
-        Return v.GetRowCellValue(v.FocusedRowHandle, col)
+        Dim view As GridView = s.Properties.View
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 
 End Class

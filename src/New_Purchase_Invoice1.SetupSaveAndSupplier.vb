@@ -98,7 +98,7 @@ Partial Public Class New_Purchase_Invoice1
             Me.Validate()
             ' A new data context is created on every save, so nothing from an earlier save is
             ' resubmitted.
-            Dim _DataContextDataContext As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             For i = 0 To GridView1.DataRowCount - 1
                 Dim itemRow As New Purchase_Invoice_Item_List
                 itemRow.Item = GridView1.GetRowCellValue(i, colItem)
@@ -122,11 +122,11 @@ Partial Public Class New_Purchase_Invoice1
                 itemRow.Invoice_Code = Convert.ToString(id)
                 itemRow.Company_Code = _CompanyCode
                 itemRow.Last_Quantity = Convert.ToDouble(GridView1.GetRowCellValue(i, colLastQuantity))
-                _DataContextDataContext.Purchase_Invoice_Item_Lists.InsertOnSubmit(itemRow)
+                db.Purchase_Invoice_Item_Lists.InsertOnSubmit(itemRow)
                 ' Each line is submitted on its own. If row n fails, the header and the rows
                 ' before it stay stored, the rest are skipped, and the catch reports the error
                 ' with the form left open.
-                _DataContextDataContext.SubmitChanges()
+                db.SubmitChanges()
             Next
 
             ' The form stays open only for the exact string "noclose". Any other value, including
