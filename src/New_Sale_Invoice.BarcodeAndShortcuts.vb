@@ -17,16 +17,16 @@ Partial Public Class New_Sale_Invoice
                 If (DxValidationProvider1.Validate) Then
                     ' Only the first item with this barcode in the current company is used. No
                     ' match shows "BarCode Not Found".
-                    Dim obj As Itemslinqtable = (From i In (New NewsDBMLDataContext()).Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
-                    If (obj IsNot Nothing) Then
+                    Dim item As Itemslinqtable = (From i In (New NewsDBMLDataContext()).Itemslinqtables Where i.SKU_Barcode = TxtBarcode.Text And i.Company_Code = _CompanyCode Select i).FirstOrDefault()
+                    If (item IsNot Nothing) Then
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, obj.id)
-                        SetRowValue(GridView1, colType, obj.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
                         Try
                             ' A missing expiry date throws on .Value and is swallowed below, so
                             ' such items get no warning. DateTime.MinValue also means no date.
-                            If (obj.ExpireDate.Value <> DateTime.MinValue) Then
-                                If Now >= Convert.ToDateTime(obj.ExpireDate) Then
+                            If (item.ExpireDate.Value <> DateTime.MinValue) Then
+                                If Now >= Convert.ToDateTime(item.ExpireDate) Then
                                     Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -35,13 +35,13 @@ Partial Public Class New_Sale_Invoice
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, obj.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
                         ' A null discount converts to an empty string and is stored as zero.
-                        If Convert.ToString(obj.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0.00)
                         Else
-                            SetRowValue(GridView1, col1discount, obj.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
 
                         ' Any failure while working out the tax-inclusive rate falls back to the
@@ -49,7 +49,7 @@ Partial Public Class New_Sale_Invoice
                         Try
                             ' Relies on discount and quantity already being in the row, so those
                             ' must be set before this block.
-                            If obj.Sell_Include_Tax = True Then
+                            If item.Sell_Include_Tax = True Then
                                 Dim newRate As Double = 0
                                 Dim preTaxPrice As Double = 0
 
@@ -57,7 +57,7 @@ Partial Public Class New_Sale_Invoice
                                 ' Tax-inclusive price is reduced to its pre-tax value using the
                                 ' IGST rate. Example: price 118, discount 0, IGST 18 gives 118 /
                                 ' 1.18 = 100.
-                                preTaxPrice = Convert.ToDouble(obj.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(obj.IGST) / 100)
+                                preTaxPrice = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(item.IGST) / 100)
                                 ' Adds discount times quantity back onto the pre-tax value.
                                 ' Quantity is always 1 here, so with price 118, discount 10 and
                                 ' IGST 18 the rate is 10 + 91.525 = 101.53.
@@ -66,46 +66,46 @@ Partial Public Class New_Sale_Invoice
 
                                 SetRowValue(GridView1, col1rate, newRate)
                                 Dim ItemRate As String = newRate.ToString
-                                alert(Me, "Sale value included", "This item current prise is" & obj.Selling_Price.ToString & ". But now it is " & ItemRate)
+                                alert(Me, "Sale value included", "This item current prise is" & item.Selling_Price.ToString & ". But now it is " & ItemRate)
                             Else
-                                SetRowValue(GridView1, col1rate, obj.Selling_Price)
+                                SetRowValue(GridView1, col1rate, item.Selling_Price)
                             End If
                         Catch ex As Exception
-                            SetRowValue(GridView1, col1rate, obj.Selling_Price)
+                            SetRowValue(GridView1, col1rate, item.Selling_Price)
                         End Try
 
 
-                        SetRowValue(GridView1, colDescription, obj.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
                         ' With IGST shown, only IGST is filled and CGST/SGST are zeroed. Otherwise
                         ' IGST is zeroed and CGST/SGST are filled.
                         If (colIGST.Visible = True) Then
-                            If (Convert.ToDouble(obj.IGST) = "0.00") Then
+                            If (Convert.ToDouble(item.IGST) = "0.00") Then
                                 SetRowValue(GridView1, colIGST, 0.00)
                             Else
-                                SetRowValue(GridView1, colIGST, obj.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
 
                             SetRowValue(GridView1, colCGST, 0)
                             SetRowValue(GridView1, colSGST, 0)
                         Else
                             SetRowValue(GridView1, colIGST, 0)
-                            If (Convert.ToDouble(obj.CGST) = "0.00") Then
+                            If (Convert.ToDouble(item.CGST) = "0.00") Then
                                 SetRowValue(GridView1, colCGST, 0.00)
                             Else
-                                SetRowValue(GridView1, colCGST, obj.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If (Convert.ToDouble(obj.SGST) = "0.00") Then
+                            If (Convert.ToDouble(item.SGST) = "0.00") Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, obj.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
 
                         ' Cess is filled whichever tax columns are in use.
-                        If (Convert.ToDouble(obj.CESS) = "0.00") Then
+                        If (Convert.ToDouble(item.CESS) = "0.00") Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, obj.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
                         ' Moving the editor to visible column 2 and then column 0 leaves the new

@@ -85,11 +85,11 @@ Partial Public Class New_Sale_Invoice
             Dim db = New DataClasses1DataContext
             ' The unfrozen row with the highest id for this customer and company holds the current
             ' balance. If there is none, 0.00 is shown.
-            Dim dc As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where (i.Identy = Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode And i.freezed = False Order By i.id Descending Select i).FirstOrDefault
-            If dc Is Nothing Then
+            Dim lastEntry As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where (i.Identy = Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode And i.freezed = False Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry Is Nothing Then
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(dc.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
             End If
         End If
         If TextEdit2.Text <> "" Then
@@ -110,13 +110,13 @@ Partial Public Class New_Sale_Invoice
         ' ledger rows.
         If Not GetTotal(colTotalAmt_) = OldValue Then
 
-            Dim dc As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where (i.Identy = Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode And i.freezed = False Order By i.id Descending Select i).FirstOrDefault
+            Dim lastEntry As Business_Balance_Ledger = (From i In db.Business_Balance_Ledgers Where (i.Identy = Val(TextEdit2.EditValue)) And i.Company_Code = _CompanyCode And i.freezed = False Order By i.id Descending Select i).FirstOrDefault
             ' A customer with no unfrozen ledger row gets no entry, because the new closing
             ' balance is built from the previous one.
-            If Not dc Is Nothing Then
+            If Not lastEntry Is Nothing Then
 
-                Dim newrecord1 As New Business_Balance_Ledger
-                With newrecord1
+                Dim ledgerEntry As New Business_Balance_Ledger
+                With ledgerEntry
 
                     .Date = DateEdit1.DateTime
 
@@ -130,17 +130,17 @@ Partial Public Class New_Sale_Invoice
                     If globamode = Mode.Edit Then
                         .Type = "Sale Item Adjust"
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim G = OldValue - GetTotal(colTotalAmt_)
-                            .Note = G.ToString & " Ruppes cleared from sale"
+                            Dim difference = OldValue - GetTotal(colTotalAmt_)
+                            .Note = difference.ToString & " Ruppes cleared from sale"
 
-                            .Credit = G
+                            .Credit = difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
 
 
-                            Dim G = GetTotal(colTotalAmt_) - OldValue
-                            .Note = G.ToString & " Ruppes added from sale"
+                            Dim difference = GetTotal(colTotalAmt_) - OldValue
+                            .Note = difference.ToString & " Ruppes added from sale"
 
-                            .Debit = G
+                            .Debit = difference
 
 
                         End If
@@ -162,20 +162,20 @@ Partial Public Class New_Sale_Invoice
                     ' Default for a new invoice: the total lowers the balance, e.g. previous
                     ' balance 1000 and total 250 give 750. In Edit mode the block below replaces
                     ' this.
-                    .Closing_Balance = dc.Closing_Balance + -GetTotal(colTotalAmt_)
+                    .Closing_Balance = lastEntry.Closing_Balance + -GetTotal(colTotalAmt_)
 
                     If globamode = Mode.Edit Then
 
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim G = OldValue - GetTotal(colTotalAmt_)
+                            Dim difference = OldValue - GetTotal(colTotalAmt_)
 
-                            .Closing_Balance = dc.Closing_Balance + G
+                            .Closing_Balance = lastEntry.Closing_Balance + difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
 
 
-                            Dim G = GetTotal(colTotalAmt_) - OldValue
+                            Dim difference = GetTotal(colTotalAmt_) - OldValue
 
-                            .Closing_Balance = dc.Closing_Balance + -G
+                            .Closing_Balance = lastEntry.Closing_Balance + -difference
 
 
                         End If
@@ -184,7 +184,7 @@ Partial Public Class New_Sale_Invoice
 
                 End With
 
-                db.Business_Balance_Ledgers.InsertOnSubmit(newrecord1)
+                db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 db.SubmitChanges()
 
             End If

@@ -183,19 +183,19 @@ Partial Public Class New_Sale_Invoice
                 ' throws.
                 Call SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit7.Text.ToString), 2))
 
-                Dim _1Price As Double = 0.0
+                Dim taxableValue As Double = 0.0
                 Dim _1Rate As Double = 0.0
 
                 ' Removes all four tax rates at once: 1180 with CGST 9 and SGST 9 gives 1180 /
                 ' 1.18 = 1000.
-                _1Price = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                taxableValue = Convert.ToDouble(TextEdit7.Text.ToString) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
                 ' The rate is the unit price before discount: with "1/Discount" 5 and quantity 10,
                 ' (50 + 1000) / 10 = 105.
-                _1Rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + _1Price) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
+                _1Rate = Math.Round(Convert.ToDouble((GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Discount") * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity"))) + taxableValue) / Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")), 2)
 
                 ' Must be written before the tax steps, which read "Taxable Values" back from the
                 ' row; "F" rounds it to two decimals.
-                Call SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(_1Price).ToString("F"))
+                Call SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
                 Call SetRowValue(GridView1, col1rate, _1Rate.ToString)
 
                 ' Quantity times the per-unit discount, so 10 x 5 = 50.

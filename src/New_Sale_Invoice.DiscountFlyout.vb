@@ -153,22 +153,22 @@ Partial Public Class New_Sale_Invoice
 
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                    Dim calculateDiscount As Double = 0
+                    Dim baseValue As Double = 0
 
                     ' The base price is the taxable value with the mark-up removed. Example:
                     ' taxable 1100 at 10% gives 1000.00. The taxable value itself is not rewritten
                     ' in this branch.
-                    calculateDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString())) / 100), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + (Convert.ToDouble(TextEdit14.Text.ToString())) / 100), 2)
 
                     ' Example: (1100 - 1000) / 4 = 25. This value is stored unrounded.
-                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - calculateDiscount) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
+                    SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / (Convert.ToDouble(GetRowValue(GridView1, colQuantity))))
 
                     Dim calculateTotalDiscount As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))), 2)
 
                     SetRowValue(GridView1, colTotalDiscount, calculateTotalDiscount)
 
                     ' Example: ((1100 - 1000) + 1100) / 4 = 300.00.
-                    Dim calculateNewRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - calculateDiscount) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Dim calculateNewRate As Double = Math.Round(((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
                     SetRowValue(GridView1, col1rate, calculateNewRate)
 
@@ -178,13 +178,13 @@ Partial Public Class New_Sale_Invoice
 
                 If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                    Dim calculateTotalDiscount As Double = 0
+                    Dim baseValue As Double = 0
 
                     ' Example: taxable 1100 at 10% gives a base of 1000.00, so 100 is stored as
                     ' the total discount.
-                    calculateTotalDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
+                    baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString()) / 100), 2)
 
-                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - calculateTotalDiscount).ToString())
+                    SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
 
                     ' This reads the total discount back from the row, so it must follow the write
                     ' above. Example: 100 / 4 = 25.00.

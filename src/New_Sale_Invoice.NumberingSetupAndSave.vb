@@ -11,7 +11,7 @@ Partial Public Class New_Sale_Invoice
     ''' table.
     ''' </summary>
     Public Function GETCODE() As Object
-        Dim a As Integer
+        Dim lastNumber As Integer
 
         ' Builds a zero pattern as long as the invoice length. For a length of 4 and a last value
         ' of 41, the result is the prefix followed by "0042".
@@ -21,10 +21,10 @@ Partial Public Class New_Sale_Invoice
 
         ' Val gives 0 for text with no leading number, so an empty counter yields invoice number
         ' 1.
-        a = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", a + 1)
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
 
-        Return GlobalModule._NewSalePrefix & String.Format("{0:" & s.ToString & "}", a + 1)
+        Return GlobalModule._NewSalePrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
     End Function
     Dim s As New StringBuilder
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)

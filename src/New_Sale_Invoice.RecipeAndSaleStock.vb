@@ -113,12 +113,12 @@ Partial Public Class New_Sale_Invoice
             Dim _Quantity = CType(GridView1.GetRowCellValue(rowIndex, colQuantity), Double)
             ' An item with no previous ledger entry gets no item entry, but its recipe components
             ' are still processed.
-            Dim inventory1 = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(item_id)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-            If inventory1 IsNot Nothing Then
-                Dim Available = inventory1.Available
+            Dim lastEntry = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(item_id)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
+                Dim Available = lastEntry.Available
 
-                Dim p As New tblinventoryledger
-                With p
+                Dim ledgerEntry As New tblinventoryledger
+                With ledgerEntry
                     .Sold = Convert.ToDouble(_Quantity)
                     .Available = Convert.ToDouble(Available) - Convert.ToDouble(_Quantity)
                     .Date = Now
@@ -134,7 +134,7 @@ Partial Public Class New_Sale_Invoice
                     .User_ID = _UserName
 
                 End With
-                NewsDB.tblinventoryledgers.InsertOnSubmit(p)
+                NewsDB.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Submitted immediately so later lookups of the newest entry for this item see it.
                 NewsDB.SubmitChanges()
 
@@ -146,12 +146,12 @@ Partial Public Class New_Sale_Invoice
                 Dim componentRows = From p In DB1.Production_Row_Details Where p.P_Master_ID = RowMasterD1.ID Select p
                 If componentRows IsNot Nothing Then
                     For Each component In componentRows
-                        Dim inventory = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(component.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
-                        If inventory IsNot Nothing Then
-                            Dim Available = inventory.Available
+                        Dim componentLastEntry = NewsDB.tblinventoryledgers.Where(Function(i) i.Item = Val(component.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault
+                        If componentLastEntry IsNot Nothing Then
+                            Dim Available = componentLastEntry.Available
 
-                            Dim p As New tblinventoryledger
-                            With p
+                            Dim componentEntry As New tblinventoryledger
+                            With componentEntry
                                 ' Component usage is the sold quantity times the recipe Unit. For
                                 ' example, 3 sold with Unit 0.5 gives 1.5.
                                 .Sold = Convert.ToDouble(_Quantity) * Convert.ToDouble(component.Unit)
@@ -167,7 +167,7 @@ Partial Public Class New_Sale_Invoice
                                 .Item = Val(component.P_Row_ID)
 
                             End With
-                            NewsDB.tblinventoryledgers.InsertOnSubmit(p)
+                            NewsDB.tblinventoryledgers.InsertOnSubmit(componentEntry)
                             NewsDB.SubmitChanges()
                         End If
                     Next

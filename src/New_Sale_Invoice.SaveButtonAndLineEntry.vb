@@ -19,10 +19,10 @@ Partial Public Class New_Sale_Invoice
             If globamode = Mode.NewRow Then
 
 
-                Dim m As System.Data.Linq.Table(Of Sale_Invoice) = (New DataClasses1DataContext).Sale_Invoices
+                Dim saleInvoices As System.Data.Linq.Table(Of Sale_Invoice) = (New DataClasses1DataContext).Sale_Invoices
 
                 ' Takes the company's invoice with the highest id, not the highest invoice number.
-                Dim r As Sale_Invoice = (From i In m Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
+                Dim lastInvoice As Sale_Invoice = (From i In saleInvoices Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
 
 
                 ' Builds a mask of _InvoiceLength zeros, used as a numeric format to pad the
@@ -35,10 +35,10 @@ Partial Public Class New_Sale_Invoice
 
                 ' If the company has no earlier invoice, no number is assigned here, and the
                 ' Invoice ID keeps whatever the binding already holds.
-                If r IsNot Nothing Then
+                If lastInvoice IsNot Nothing Then
 
 
-                    Dim lastSale As String = r.Invoice_ID
+                    Dim lastSale As String = lastInvoice.Invoice_ID
 
                     ' This assumes the last ID starts with the current prefix and the rest is all
                     ' digits. If the prefix length changes, or other characters remain, the
@@ -198,14 +198,14 @@ Partial Public Class New_Sale_Invoice
     End Sub
 
     Function GetFromSearchLookup(s As Object, col As String)
-        Dim t As GridView = CType(s.Properties.View, GridView)
-        Return t.GetRowCellValue(t.FocusedRowHandle, col)
+        Dim view As GridView = CType(s.Properties.View, GridView)
+        Return view.GetRowCellValue(view.FocusedRowHandle, col)
     End Function
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate() = True Then
 
-            Dim businessname As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
 
@@ -216,8 +216,8 @@ Partial Public Class New_Sale_Invoice
 
                 ' A missing or unreadable expiry date is ignored by the empty Catch. An expired
                 ' item only triggers a warning and can still be added.
-                Dim todate As Date = Convert.ToDateTime(GetFromSearchLookup(sender, "ExpireDate"))
-                If nowdate >= todate Then
+                Dim expiryDate As Date = Convert.ToDateTime(GetFromSearchLookup(sender, "ExpireDate"))
+                If nowdate >= expiryDate Then
                     Msg("W:Keep in mind that item date has been expired!"
                             )
                 End If
@@ -239,21 +239,21 @@ Partial Public Class New_Sale_Invoice
 
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
 
-                    Dim billrate As Double = 0.0
-                    Dim productvalue As Double = 0.0
+                    Dim newRate As Double = 0.0
+                    Dim preTaxPrice As Double = 0.0
 
                     ' When the item's price includes tax, tax is taken out using the item's IGST
                     ' rate, after the unit discount is removed first. With a price of 118,
                     ' discount 5 and IGST 18: (118 - 5) / 1.18 = 95.76.
-                    productvalue = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
+                    preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) / (1 + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
 
                     ' The discount is added back because LeaveOrEditvalueEvent subtracts it again
                     ' later. Quantity is always 1 here, since it was set just above, so the rate
                     ' is 5 + 95.76 = 100.76.
-                    billrate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + productvalue), 2)
+                    newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + preTaxPrice), 2)
 
-                    SetRowValue(GridView1, col1rate, billrate)
-                    Dim rateText = billrate.ToString
+                    SetRowValue(GridView1, col1rate, newRate)
+                    Dim rateText = newRate.ToString
 
                     alert(Me, "Sale value included", "This item current prise is " & GetFromSearchLookup(sender, "Selling Price").ToString & ". But now it is " & rateText)
 
