@@ -25,25 +25,25 @@ Partial Public Class New_Sale_Invoice1
 
                     SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(txtBillAmt.Text.ToString), 2))
 
-                    Dim Addition As Double = 0
+                    Dim taxableValue As Double = 0
 
                     ' Takes out all four tax rates at once. For example, a bill of 1180 with CGST
                     ' 9 and SGST 9 gives 1180 / 1.18 = 1000.
-                    Addition = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
+                    taxableValue = Convert.ToDouble(txtBillAmt.Text.ToString()) / (1 + (Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CESS")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "SGST")) + Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "CGST"))) / 100)
 
                     ' This must be written before the tax steps, because they read "Taxable
                     ' Values" back from the row.
-                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(Addition).ToString("F"))
+                    SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(taxableValue).ToString("F"))
 
                     SetRowValue(GridView1, col1rate, Math.Round(Convert.ToDouble(txtRate.Text.ToString), 2))
 
                     ' The discount is rate minus taxable value, not rate minus bill amount. With
                     ' rate 1200 and the example above, it is 200.
-                    Dim col1discount_ As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
+                    Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")) - Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Taxable Values")), 2)
 
-                    SetRowValue(GridView1, col1discount, col1discount_)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
-                    SetRowValue(GridView1, colTotalDiscount, col1discount_)
+                    SetRowValue(GridView1, colTotalDiscount, unitDiscount)
 
                     Try
                         ' Each tax has its own Try, so a bad cell clears the inputs but the
@@ -202,20 +202,20 @@ Partial Public Class New_Sale_Invoice1
 
                 If CDbl(GetRowValue(GridView1, colQuantity)) <> 0 Then
 
-                    Dim Total_Dis As Double = 0
+                    Dim unitDiscount As Double = 0
                     ' Rate 500, 10% and quantity 3 give 50 per unit, a taxable value of 1350 and a
                     ' total discount of 150.
-                    Total_Dis = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
+                    unitDiscount = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1rate)) * Convert.ToDouble(TextEdit13.Text.ToString) / 100, 2)
 
-                    SetRowValue(GridView1, col1discount, Total_Dis.ToString)
+                    SetRowValue(GridView1, col1discount, unitDiscount.ToString)
 
-                    Dim Taxable_Value_ As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * (Convert.ToDouble(GetRowValue(GridView1, col1rate))) - Total_Dis * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Dim Taxable_Value_ As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colQuantity))) * (Convert.ToDouble(GetRowValue(GridView1, col1rate))) - unitDiscount * Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
                     SetRowValue(GridView1, colTaxableValues, Taxable_Value_)
 
-                    Dim colTotalDiscount_ As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                    Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
 
-                    SetRowValue(GridView1, colTotalDiscount, colTotalDiscount_)
+                    SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
                 End If
 
@@ -234,9 +234,9 @@ Partial Public Class New_Sale_Invoice1
                     SetRowValue(GridView1, colTaxableValues, Taxable_Value_)
 
                     ' Division is reached only when the quantity is nonzero.
-                    Dim colDiscount_ As Double = Math.Round(Total_Dis / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                    Dim unitDiscount As Double = Math.Round(Total_Dis / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
 
-                    SetRowValue(GridView1, col1discount, colDiscount_)
+                    SetRowValue(GridView1, col1discount, unitDiscount)
 
                 End If
             End If

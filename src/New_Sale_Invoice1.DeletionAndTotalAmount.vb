@@ -129,7 +129,7 @@ Partial Public Class New_Sale_Invoice1
             If TextEdit8.Text.Trim() <> "" And TextEdit9.Text.Trim() <> "" And TextEdit8.Text.Trim <> "0" And TextEdit9.Text.Trim() <> "0" And Not (Double.TryParse(TextEdit9.Text.Trim(), qtyValue) AndAlso qtyValue = 0) Then
                 ' Gives the undiscounted line value from the row's per-unit rate. Example: 10 ×
                 ' 120 = 1200.
-                Dim rate_with_tax As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
+                Dim grossValue As Double = Math.Round(Convert.ToDouble(TextEdit9.Text.ToString()) * Convert.ToDouble(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "1/Rate")), 2)
 
                 ' The quantity must be in the row before the total discount reads it back.
                 SetRowValue(GridView1, colTotalAmt_, Math.Round(Convert.ToDouble(TextEdit8.Text.ToString()), 2))
@@ -141,7 +141,7 @@ Partial Public Class New_Sale_Invoice1
                 SetRowValue(GridView1, colTaxableValues, Convert.ToDouble(tv).ToString("F"))
 
                 ' Example: (1200 − 1000) / 10 = 20 per unit.
-                SetRowValue(GridView1, col1discount, Math.Round((rate_with_tax - tv) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
+                SetRowValue(GridView1, col1discount, Math.Round((grossValue - tv) / Convert.ToDouble(TextEdit9.Text.ToString()), 2))
 
 
                 ' This reads the quantity just stored, so 10 × 20 gives 200.

@@ -17,26 +17,26 @@ Partial Public Class New_Sale_Invoice1
 
         If GridView1.FocusedColumn.FieldName = "1/Discount" Then
             If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                Dim TxblValu As Double = 0
-                TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
-                SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
+                Dim baseValue As Double = 0
+                baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                SetRowValue(GridView1, col1discount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)))
 
-                Dim TtlDscnt As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
-                SetRowValue(GridView1, colTotalDiscount, TtlDscnt)
+                Dim totalDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount)), 2)
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
 
-                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                SetRowValue(GridView1, col1rate, Prc)
+                Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue + Convert.ToDouble(GetRowValue(GridView1, colTaxableValues))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, unitRate)
             End If
 
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
             If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
-                Dim TxblValu As Double = 0
-                TxblValu = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
-                SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - TxblValu).ToString())
-                Dim Disct As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                SetRowValue(GridView1, col1discount, Disct)
-                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                SetRowValue(GridView1, col1rate, Prc)
+                Dim baseValue As Double = 0
+                baseValue = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / (1 + Convert.ToDouble(TextEdit14.Text.ToString) / 100), 2)
+                SetRowValue(GridView1, colTotalDiscount, (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) - baseValue).ToString())
+                Dim unitDiscount As Double = Math.Round(Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1discount, unitDiscount)
+                Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, unitRate)
             End If
 
         End If
@@ -90,17 +90,17 @@ Partial Public Class New_Sale_Invoice1
                 SetRowValue(GridView1, col1discount, Convert.ToDouble(TextEdit15.Text.ToString).ToString())
                 Dim Rate As Double = (Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + Convert.ToDouble(TextEdit15.Text.ToString)).ToString()
                 SetRowValue(GridView1, col1rate, Rate)
-                Dim TtlDis As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
-                SetRowValue(GridView1, colTotalDiscount, TtlDis)
+                Dim totalDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colQuantity)) * Convert.ToDouble(GetRowValue(GridView1, col1discount))
+                SetRowValue(GridView1, colTotalDiscount, totalDiscount)
             End If
 
         ElseIf GridView1.FocusedColumn.FieldName = "Total Discount" Then
             If Convert.ToDouble(GetRowValue(GridView1, colQuantity)) <> 0 Then
                 SetRowValue(GridView1, colTotalDiscount, Math.Round(Convert.ToDouble(TextEdit15.Text.ToString), 2).ToString())
-                Dim Prc As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
-                SetRowValue(GridView1, col1rate, Prc)
-                Dim Disct As Double = Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))
-                SetRowValue(GridView1, col1discount, Math.Round(Disct, 2))
+                Dim unitRate As Double = Math.Round((Convert.ToDouble(GetRowValue(GridView1, colTaxableValues)) + Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount))) / Convert.ToDouble(GetRowValue(GridView1, colQuantity)), 2)
+                SetRowValue(GridView1, col1rate, unitRate)
+                Dim unitDiscount As Double = Convert.ToDouble(GetRowValue(GridView1, colTotalDiscount)) / Convert.ToDouble(GetRowValue(GridView1, colQuantity))
+                SetRowValue(GridView1, col1discount, Math.Round(unitDiscount, 2))
             End If
         End If
         Try
@@ -156,21 +156,21 @@ Partial Public Class New_Sale_Invoice1
                 If DxValidationProvider1.Validate = True Then
                     Dim db As New NewsDBMLDataContext
 
-                    Dim check = (From i In db.Itemslinqtables
+                    Dim item = (From i In db.Itemslinqtables
                                  Where (i.SKU_Barcode = TxtBarcode.Text) And
                                     (i.Company_Code = _CompanyCode)
                                  Select i).FirstOrDefault
-                    If check IsNot Nothing Then
+                    If item IsNot Nothing Then
 
                         GridView1.AddNewRow()
-                        SetRowValue(GridView1, colItem, check.id)
-                        SetRowValue(GridView1, colType, check.Type)
+                        SetRowValue(GridView1, colItem, item.id)
+                        SetRowValue(GridView1, colType, item.Type)
 
 
                         Try
                             'Message show if item is expired
-                            If Not check.ExpireDate.Value = Nothing Then
-                                If Now >= Convert.ToDateTime(check.ExpireDate) Then
+                            If Not item.ExpireDate.Value = Nothing Then
+                                If Now >= Convert.ToDateTime(item.ExpireDate) Then
                                     GlobalModule.Msg("W:Keep in mind that item date has been expired!")
                                 End If
                             End If
@@ -179,45 +179,45 @@ Partial Public Class New_Sale_Invoice1
 
                         End Try
 
-                        SetRowValue(GridView1, colhsn_sac, check.HSN_SAC)
+                        SetRowValue(GridView1, colhsn_sac, item.HSN_SAC)
                         SetRowValue(GridView1, colQuantity, 1)
-                        If Convert.ToString(check.Discount) = "" Then
+                        If Convert.ToString(item.Discount) = "" Then
                             SetRowValue(GridView1, col1discount, 0.0)
                         Else
-                            SetRowValue(GridView1, col1discount, check.Discount)
+                            SetRowValue(GridView1, col1discount, item.Discount)
                         End If
 
 
                         Try
 
-                            If check.Sell_Include_Tax = True Then
-                                Dim Sale As Double = 0
-                                Dim Percent As Double = 0
+                            If item.Sell_Include_Tax = True Then
+                                Dim newRate As Double = 0
+                                Dim preTaxPrice As Double = 0
 
-                                Percent = Convert.ToDouble(check.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(check.IGST) / 100)
+                                preTaxPrice = Convert.ToDouble(item.Selling_Price - GetRowValue(GridView1, col1discount)) / (1 + Convert.ToDouble(item.IGST) / 100)
 
 
-                                Sale = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + Percent), 2)
-                                SetRowValue(GridView1, col1rate, Sale)
-                                Dim ST As String
-                                ST = Sale.ToString
+                                newRate = Math.Round(Convert.ToDouble((GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity))) + preTaxPrice), 2)
+                                SetRowValue(GridView1, col1rate, newRate)
+                                Dim rateText As String
+                                rateText = newRate.ToString
 
-                                alert(Me, "Sale value included", "This item current prise is" + check.Selling_Price.ToString + ". " + "But now it is" + " " + ST)
+                                alert(Me, "Sale value included", "This item current prise is" + item.Selling_Price.ToString + ". " + "But now it is" + " " + rateText)
                             Else
-                                SetRowValue(GridView1, col1rate, check.Selling_Price)
+                                SetRowValue(GridView1, col1rate, item.Selling_Price)
 
                             End If
                         Catch ex1 As Exception
-                            SetRowValue(GridView1, col1rate, check.Selling_Price)
+                            SetRowValue(GridView1, col1rate, item.Selling_Price)
                         End Try
 
-                        SetRowValue(GridView1, colDescription, check.Description)
+                        SetRowValue(GridView1, colDescription, item.Description)
 
                         If colIGST.Visible = True Then
-                            If Convert.ToDouble(check.IGST) = "0.00" Then
+                            If Convert.ToDouble(item.IGST) = "0.00" Then
                                 SetRowValue(GridView1, colIGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colIGST, check.IGST)
+                                SetRowValue(GridView1, colIGST, item.IGST)
                             End If
 
                             SetRowValue(GridView1, colCGST, 0)
@@ -226,23 +226,23 @@ Partial Public Class New_Sale_Invoice1
                         Else
 
                             SetRowValue(GridView1, colIGST, 0)
-                            If Convert.ToDouble(check.CGST) = "0.00" Then
+                            If Convert.ToDouble(item.CGST) = "0.00" Then
                                 SetRowValue(GridView1, colCGST, 0.0)
                             Else
-                                SetRowValue(GridView1, colCGST, check.CGST)
+                                SetRowValue(GridView1, colCGST, item.CGST)
                             End If
-                            If Convert.ToDouble(check.SGST) = "0.00" Then
+                            If Convert.ToDouble(item.SGST) = "0.00" Then
                                 SetRowValue(GridView1, colSGST, 0)
                             Else
-                                SetRowValue(GridView1, colSGST, check.SGST)
+                                SetRowValue(GridView1, colSGST, item.SGST)
                             End If
                         End If
 
 
-                        If Convert.ToDouble(check.CESS) = "0.00" Then
+                        If Convert.ToDouble(item.CESS) = "0.00" Then
                             SetRowValue(GridView1, colCESS, 0)
                         Else
-                            SetRowValue(GridView1, colCESS, check.CESS)
+                            SetRowValue(GridView1, colCESS, item.CESS)
                         End If
 
                         'Grid Item Goes to edit open

@@ -20,8 +20,8 @@ Partial Public Class New_Sale_Invoice1
             ' The customer's latest ledger row is the one with the highest id for this customer
             ' and company. Its Closing_Balance is the base for the new row. If the customer has no
             ' earlier row, nothing is posted.
-            Dim lastPOHOpeningBalanceLedgerrecord As Business_Balance_Ledger = (From i In context.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If lastPOHOpeningBalanceLedgerrecord IsNot Nothing Then
+            Dim lastEntry As Business_Balance_Ledger = (From i In context.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
                 Dim ledgerEntry As New Business_Balance_Ledger
                 With ledgerEntry
                     .Date = DateEdit1.DateTime
@@ -30,13 +30,13 @@ Partial Public Class New_Sale_Invoice1
                     If globamode = Mode.UpdateRow Then
                         .Type = "Sale Item Adjust"
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim t = OldValue - GetTotal(colTotalAmt_)
-                            .Note = t.ToString + " Ruppes cleared from sale"
-                            .Credit = t
+                            Dim difference = OldValue - GetTotal(colTotalAmt_)
+                            .Note = difference.ToString + " Ruppes cleared from sale"
+                            .Credit = difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                            Dim x = GetTotal(colTotalAmt_) - OldValue
-                            .Note = x.ToString + " Ruppes added from sale"
-                            .Debit = x
+                            Dim difference = GetTotal(colTotalAmt_) - OldValue
+                            .Note = difference.ToString + " Ruppes added from sale"
+                            .Debit = difference
                         End If
                     End If
                     If Invoice_ID = 0 Then
@@ -54,17 +54,17 @@ Partial Public Class New_Sale_Invoice1
                     End If
                     ' A new sale is a debit and lowers the balance. A previous closing balance of
                     ' 1000 and a total of 250 give 750.
-                    .Closing_Balance = Convert.ToDouble(lastPOHOpeningBalanceLedgerrecord.Closing_Balance) + (-GetTotal(colTotalAmt_))
+                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + (-GetTotal(colTotalAmt_))
                     ' On edit only the difference is posted. An old total of 300 and a new one of
                     ' 250 give Credit 50 and closing +50. An old total of 300 and a new one of 400
                     ' give Debit 100 and closing −100.
                     If globamode = Mode.UpdateRow Then
                         If OldValue > GetTotal(colTotalAmt_) Then
-                            Dim t = OldValue - GetTotal(colTotalAmt_)
-                            .Closing_Balance = lastPOHOpeningBalanceLedgerrecord.Closing_Balance + t
+                            Dim difference = OldValue - GetTotal(colTotalAmt_)
+                            .Closing_Balance = lastEntry.Closing_Balance + difference
                         ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                            Dim x = GetTotal(colTotalAmt_) - OldValue
-                            .Closing_Balance = lastPOHOpeningBalanceLedgerrecord.Closing_Balance + (-x)
+                            Dim difference = GetTotal(colTotalAmt_) - OldValue
+                            .Closing_Balance = lastEntry.Closing_Balance + (-difference)
                         End If
                     End If
 
@@ -87,7 +87,7 @@ Partial Public Class New_Sale_Invoice1
         For Each row As DeletedList In iDeletedDictionary
 
             Dim itemId = row.ItemID
-            Dim rowcvbb = row.ItemQuantity
+            Dim quantity = row.ItemQuantity
 
             Dim lastinventoryledgerrecord As tblinventoryledger = (From i In _NewsDBMLDataContext.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
 
@@ -99,9 +99,9 @@ Partial Public Class New_Sale_Invoice1
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemId)
-                    .Available = (Convert.ToDouble(previousAvailable) + rowcvbb)
+                    .Available = (Convert.ToDouble(previousAvailable) + quantity)
                     .Type = "Sale Item Return"
-                    .Note = "<color=red>" & rowcvbb.ToString & " Item returned"
+                    .Note = "<color=red>" & quantity.ToString & " Item returned"
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
 
@@ -120,7 +120,7 @@ Partial Public Class New_Sale_Invoice1
         For rowIndex As Integer = 0 To GridView1.DataRowCount - 1
 
             Dim itemCode As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
-            Dim rowcv As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim quantity As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
 
             Dim lastinventoryledgerrecord As tblinventoryledger = (From i In _NewsDBMLDataContext.tblinventoryledgers Where i.Item = Val(itemCode) Order By i.id Descending Select i).FirstOrDefault
             ' A row gets a movement only when Quantity differs from LastQuantity. An empty
@@ -186,7 +186,7 @@ Partial Public Class New_Sale_Invoice1
         For rowIndex As Integer = 0 To GridView1.DataRowCount - 1
 
             Dim itemCode As Integer = GridView1.GetRowCellValue(rowIndex, colItem)
-            Dim rowcv As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
+            Dim quantity As Double = GridView1.GetRowCellValue(rowIndex, colQuantity)
 
             Dim lastinventoryledgerrecord As tblinventoryledger = (From i In _NewsDBMLDataContext.tblinventoryledgers Where i.Item = Val(itemCode) Order By i.id Descending Select i).FirstOrDefault
             If lastinventoryledgerrecord IsNot Nothing Then
@@ -194,10 +194,10 @@ Partial Public Class New_Sale_Invoice1
                 Dim previousAvailable = lastinventoryledgerrecord.Available
                 Dim inventoryledgerrecord As New tblinventoryledger '' instance of transction_voucher and assignment of values
                 With inventoryledgerrecord
-                    .Sold = Convert.ToDouble(rowcv)
-                    .Available = (Convert.ToDouble(previousAvailable) - Convert.ToDouble(rowcv))
+                    .Sold = Convert.ToDouble(quantity)
+                    .Available = (Convert.ToDouble(previousAvailable) - Convert.ToDouble(quantity))
                     .Date = Now
-                    .Note = ("<color=gray>") & Convert.ToDouble(rowcv).ToString & " Item Sold"
+                    .Note = ("<color=gray>") & Convert.ToDouble(quantity).ToString & " Item Sold"
                     .Type = "Sale"
                     If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text

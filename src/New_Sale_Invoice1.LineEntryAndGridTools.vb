@@ -93,14 +93,14 @@ Partial Public Class New_Sale_Invoice1
 
     Private Sub RepositoryItemSearchLookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEdit1.EditValueChanged
         If DxValidationProvider1.Validate Then
-            Dim Item As String = GridView1.GetFocusedRowCellDisplayText(colItem)
+            Dim itemText As String = GridView1.GetFocusedRowCellDisplayText(colItem)
 
             SetRowValue(GridView1, colType, GetFromSearchLookup(sender, "Type"))
             Try
-                Dim d As Date = Convert.ToDateTime(GetFromSearchLookup(sender, "ExpireDate"))
+                Dim expiryDate As Date = Convert.ToDateTime(GetFromSearchLookup(sender, "ExpireDate"))
                 ' The warning fires when the expiry is now or earlier. A missing or unparseable
                 ' ExpireDate is swallowed by the Catch, so no warning appears.
-                Dim c As Integer = Date.Compare(Now, d)
+                Dim c As Integer = Date.Compare(Now, expiryDate)
                 If c >= 0 Then
                     Msg("W:Keep in mind that item date has been expired!")
                 End If
@@ -116,17 +116,17 @@ Partial Public Class New_Sale_Invoice1
             End If
             Try
                 If GetFromSearchLookup(sender, "Sell Include Tax") = True Then
-                    Dim allRate As Double = 0.0
-                    Dim itemRate As Double = 0.0
+                    Dim newRate As Double = 0.0
+                    Dim preTaxPrice As Double = 0.0
 
                     ' This backs tax out of a tax-inclusive price, always using the IGST rate.
                     ' Example: price 118, discount 5, IGST 18 gives 113 / 1.18 = 95.76.
-                    itemRate = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) _
+                    preTaxPrice = Convert.ToDouble(GetFromSearchLookup(sender, "Selling Price") - GetRowValue(GridView1, col1discount)) _
                                     / ((1) + (Convert.ToDouble(GetFromSearchLookup(sender, "IGST")) / 100))
 
-                    allRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + itemRate), 2)
-                    SetRowValue(GridView1, col1rate, allRate)
-                    Dim rateText As String = allRate.ToString()
+                    newRate = Math.Round(Convert.ToDouble(GetRowValue(GridView1, col1discount) * Convert.ToDouble(GetRowValue(GridView1, colQuantity)) + preTaxPrice), 2)
+                    SetRowValue(GridView1, col1rate, newRate)
+                    Dim rateText As String = newRate.ToString()
                     alert(Me, "Sale value included", "This item current prise is " + GetFromSearchLookup(sender, "Selling Price").ToString() + ". But now it is " + rateText)
 
 
@@ -276,16 +276,16 @@ Partial Public Class New_Sale_Invoice1
             iDeletedDictionary.Add(del)
         Next
         Dim db As New NewsDBMLDataContext
-        For Each item As DeletedList In iDeletedDictionary
-            Dim itemId = item.ItemID
-            Dim qty As Double = item.ItemQuantity
+        For Each removedRow As DeletedList In iDeletedDictionary
+            Dim itemId = removedRow.ItemID
+            Dim qty As Double = removedRow.ItemQuantity
             ' The newest ledger row by id holds the current available quantity.
-            Dim availableItem = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault()
+            Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault()
             ' Items with no ledger history are skipped, so no return is recorded for them.
-            If availableItem IsNot Nothing Then
-                Dim AvailableQty = availableItem.Available
-                Dim itemFromLedger As New tblinventoryledger
-                With itemFromLedger
+            If lastEntry IsNot Nothing Then
+                Dim AvailableQty = lastEntry.Available
+                Dim ledgerEntry As New tblinventoryledger
+                With ledgerEntry
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(itemId)
@@ -296,7 +296,7 @@ Partial Public Class New_Sale_Invoice1
                     .Counter_Name = GblCounterName
                     .User_ID = _UserName
                 End With
-                db.tblinventoryledgers.InsertOnSubmit(itemFromLedger)
+                db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Each return is submitted on its own. A later entry for the same item therefore
                 ' reads the row just inserted, and repeated items accumulate.
                 db.SubmitChanges()

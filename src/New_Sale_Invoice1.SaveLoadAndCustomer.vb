@@ -233,16 +233,16 @@ Partial Public Class New_Sale_Invoice1
 
         End If
         If TextEdit2.Text <> "" Then
-            Dim dx As New DataClasses1DataContext
+            Dim db As New DataClasses1DataContext
             ' Takes the ledger entry with the highest id for this customer in this company, and
             ' shows its closing balance as the outstanding amount.
-            Dim bc = (From i In dx.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If bc Is Nothing Then
+            Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry Is Nothing Then
 
                 ' A customer with no ledger entries shows a zero balance.
                 LblPayment.Text = "0.00"
             Else
-                LblPayment.Text = Convert.ToDouble(bc.Closing_Balance)
+                LblPayment.Text = Convert.ToDouble(lastEntry.Closing_Balance)
             End If
         End If
         ' The button panel is enabled only once a customer is chosen.
