@@ -110,8 +110,8 @@ Public Class FrmPurchaseOrderFruitApi
             GridView1.SelectAll()
             If G_Mode.ToString = "NewRow" Then
                 ' AsEnumerable loads every item row before the company filter runs in memory.
-                Dim ready = From i In New DataClasses1DataContext().linqItems.AsEnumerable Where i.Company_Code = _CompanyCode Select i
-                For Each xs In ready
+                Dim companyItems = From i In New DataClasses1DataContext().linqItems.AsEnumerable Where i.Company_Code = _CompanyCode Select i
+                For Each item In companyItems
                     Dim db As New DataClasses1DataContext()
                     Dim sqlconn As New System.Data.SqlClient.SqlConnection()
                     Dim SqlCmd As New System.Data.SqlClient.SqlCommand()
@@ -135,7 +135,7 @@ Public Class FrmPurchaseOrderFruitApi
                     ' comparison with [Invoice Date].
                     SqlCmd.Parameters.AddWithValue("@InvoiceDate", Now.ToString("yyyy-MM-dd"))
                     SqlCmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-                    SqlCmd.Parameters.AddWithValue("@Item", xs.id)
+                    SqlCmd.Parameters.AddWithValue("@Item", item.id)
                     Using da1 As New System.Data.SqlClient.SqlDataAdapter(SqlCmd)
                         da1.Fill(Dttbl)
                     End Using
@@ -144,10 +144,10 @@ Public Class FrmPurchaseOrderFruitApi
                     If Dttbl.Rows.Count > 0 Then
                         ' ID 0 marks a row as not yet saved; Insertdata picks up only these rows.
                         ' Price holds the order quantity and starts at 0.
-                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(0), _CompanyCode)
+                        dtDetail.Rows.Add(0, Convert.ToInt32(item.id), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(0), _CompanyCode)
                     Else
                         ' No sales today and no inventory rows: both figures show as 0.
-                        dtDetail.Rows.Add(0, Convert.ToInt32(xs.id), Convert.ToString(xs.SKU_Barcode), Convert.ToString(xs.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(0), _CompanyCode)
+                        dtDetail.Rows.Add(0, Convert.ToInt32(item.id), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(0), _CompanyCode)
                     End If
 
 
@@ -156,14 +156,14 @@ Public Class FrmPurchaseOrderFruitApi
                 GridControl1.DataSource = dtDetail
             Else
                 Dim DBRead As New DataClasses1DataContext()
-                Dim Ready2 = DBRead.Purchase_Invoice_Orders.Where(Function(i) i.Company_Code = _CompanyCode And i.id = G_PID).FirstOrDefault
-                If Ready2 IsNot Nothing Then
-                    txtOrderId.Text = Ready2.Order_ID
-                    txtSupplierName.EditValue = Ready2.Vendor_Name
+                Dim savedOrder = DBRead.Purchase_Invoice_Orders.Where(Function(i) i.Company_Code = _CompanyCode And i.id = G_PID).FirstOrDefault
+                If savedOrder IsNot Nothing Then
+                    txtOrderId.Text = savedOrder.Order_ID
+                    txtSupplierName.EditValue = savedOrder.Vendor_Name
                     txtOrderId.Enabled = False
                     txtSupplierName.Enabled = False
-                    Dim Detials = From i In DBRead.Purchase_Invoice_Order_Lists.AsEnumerable Where i.Company_Code = _CompanyCode And i.Order_Id = Ready2.id Select i
-                    For Each xs In Detials
+                    Dim orderLines = From i In DBRead.Purchase_Invoice_Order_Lists.AsEnumerable Where i.Company_Code = _CompanyCode And i.Order_Id = savedOrder.id Select i
+                    For Each orderLine In orderLines
 
                         Dim db As New DataClasses1DataContext()
                         Dim sqlconn As New System.Data.SqlClient.SqlConnection()
@@ -184,22 +184,22 @@ Public Class FrmPurchaseOrderFruitApi
                         ' In edit mode today's sales are counted for the day the order was saved
                         ' (Insertdata stores Now as Invoice_Date). CurrentStock is still the full
                         ' inventory sum, with no date limit.
-                        SqlCmd.Parameters.AddWithValue("@InvoiceDate", Convert.ToDateTime(Ready2.Invoice_Date).ToString("yyyy-MM-dd"))
+                        SqlCmd.Parameters.AddWithValue("@InvoiceDate", Convert.ToDateTime(savedOrder.Invoice_Date).ToString("yyyy-MM-dd"))
                         SqlCmd.Parameters.AddWithValue("@CompanyCode", _CompanyCode)
-                        SqlCmd.Parameters.AddWithValue("@Item", xs.Item)
+                        SqlCmd.Parameters.AddWithValue("@Item", orderLine.Item)
                         Using da1 As New System.Data.SqlClient.SqlDataAdapter(SqlCmd)
                             da1.Fill(Dttbl)
                         End Using
                         sqlconn.Close()
 
-                        Dim item = DBRead.linqItems.Where(Function(i) i.Company_Code = _CompanyCode And i.id = xs.Item).FirstOrDefault
+                        Dim item = DBRead.linqItems.Where(Function(i) i.Company_Code = _CompanyCode And i.id = orderLine.Item).FirstOrDefault
                         If Dttbl.Rows.Count > 0 Then
                             ' The first value is the saved list row id, which is non-zero.
                             ' UpdateData filters on this. The item must still exist for this
                             ' company, because item is dereferenced.
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(xs.Quantity), _CompanyCode)
+                            dtDetail.Rows.Add(orderLine.id, Convert.ToInt32(orderLine.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(Dttbl.Rows(0)("CurrentStock")), Convert.ToDouble(Dttbl.Rows(0)("TodaySale")), Convert.ToDouble(orderLine.Quantity), _CompanyCode)
                         Else
-                            dtDetail.Rows.Add(xs.id, Convert.ToInt32(xs.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(xs.Quantity), _CompanyCode)
+                            dtDetail.Rows.Add(orderLine.id, Convert.ToInt32(orderLine.Item), Convert.ToString(item.SKU_Barcode), Convert.ToString(item.Measure), Convert.ToDouble(0), Convert.ToDouble(0), Convert.ToDouble(orderLine.Quantity), _CompanyCode)
                         End If
 
 
@@ -401,7 +401,7 @@ Public Class FrmPurchaseOrderFruitApi
                         DR1("Type") = Convert.ToString(item.Type)
                         DR1("HSN_SAC") = Convert.ToString(item.HSN_SAC)
                         DR1("Quantity") = Val(dr("Price"))
-                        Dim Taxaba_Value As Double = 0
+                        Dim taxableValue As Double = 0
                         If item.Purchase_Include_Tax = True Then
                             Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
                             Dim TaxPercent = item.IGST / 100
@@ -413,24 +413,24 @@ Public Class FrmPurchaseOrderFruitApi
                             ' rate 100 and taxable 100×5 − 2×5 = 490; with CGST 9, SGST 9 and CESS
                             ' 0 the line total is 490 + 44.1 + 44.1 = 578.2.
                             DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
+                            taxableValue = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
 
                         Else
                             Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
                             ' When the price excludes tax it is used as the rate directly.
                             ' Example: price 100, quantity 5, discount 2 gives taxable 490.
                             DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
+                            taxableValue = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
                         End If
 
                         DR1("_1_Discount") = item.Discount
                         DR1("Total_Discount") = item.Discount * Val(dr("Price"))
-                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (Taxaba_Value * item.SGST / 100)
-                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (Taxaba_Value * item.CGST / 100)
-                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (Taxaba_Value * item.CESS / 100)
-                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * item.CGST / 100) + Convert.ToDouble(Taxaba_Value * item.SGST / 100) + Convert.ToDouble(Taxaba_Value * item.CESS / 100)
+                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (taxableValue * item.SGST / 100)
+                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (taxableValue * item.CGST / 100)
+                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (taxableValue * item.CESS / 100)
+                        Dim taxTotal As Double = Convert.ToDouble(taxableValue * item.CGST / 100) + Convert.ToDouble(taxableValue * item.SGST / 100) + Convert.ToDouble(taxableValue * item.CESS / 100)
 
-                        DR1("Total_Amt_") = Taxaba_Value + TAXIGST
+                        DR1("Total_Amt_") = taxableValue + taxTotal
                         DR1("Company_Code") = _CompanyCode
                         TblDetail.Rows.Add(DR1)
 
@@ -459,10 +459,10 @@ Public Class FrmPurchaseOrderFruitApi
                     ' Needs at least one detail row. Items whose lookup returned nothing were
                     ' skipped above and add no row.
                     .Company_Code = TblDetail.Rows(0)("Company_Code")
-                    Dim PastMonth As String() = New String() {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
+                    Dim monthNames As String() = New String() {"January", "February", "March", "April", "May", "June", "july", "August", "September", "October", "November", "December"}
                     ' Now.Month is 1–12, so subtracting 1 indexes the array. Month is stored
                     ' exactly as written in this list.
-                    .Month = PastMonth(Now.Month - 1)
+                    .Month = monthNames(Now.Month - 1)
                     .Year = Now.Year
                     .User_ID = _UserName
                     .Counter_Name = GblCounterName
@@ -543,29 +543,29 @@ Public Class FrmPurchaseOrderFruitApi
                         DR1("Type") = Convert.ToString(item.Type)
                         DR1("HSN_SAC") = Convert.ToString(item.HSN_SAC)
                         DR1("Quantity") = Val(dr("Price"))
-                        Dim Taxaba_Value As Double = 0
+                        Dim taxableValue As Double = 0
                         If item.Purchase_Include_Tax = True Then
                             Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
                             Dim TaxPercent = item.IGST / 100
                             Dim DivideBy = 1 + TaxPercent
                             Dim BasicVal As Double = BasicPrice / DivideBy
                             DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100)) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
+                            taxableValue = (Convert.ToDouble(item.Purchase_Price) / (1 + (item.IGST / 100))) * Val(dr("Price")) - (item.Discount * Val(dr("Price")))
 
                         Else
                             Dim BasicPrice = Convert.ToDouble(item.Purchase_Price)
                             DR1("_1_Rate") = Convert.ToDouble(item.Purchase_Price) : DR1("Taxable_Values") = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
-                            Taxaba_Value = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
+                            taxableValue = (Convert.ToDouble(item.Purchase_Price) * Val(dr("Price"))) - (item.Discount * Val(dr("Price")))
                         End If
 
                         DR1("_1_Discount") = item.Discount
                         DR1("Total_Discount") = item.Discount * Val(dr("Price"))
-                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (Taxaba_Value * item.SGST / 100)
-                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (Taxaba_Value * item.CGST / 100)
-                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (Taxaba_Value * item.CESS / 100)
-                        Dim TAXIGST As Double = Convert.ToDouble(Taxaba_Value * item.CGST / 100) + Convert.ToDouble(Taxaba_Value * item.SGST / 100) + Convert.ToDouble(Taxaba_Value * item.CESS / 100)
+                        DR1("SGST") = item.SGST : DR1("SGST_Amt_") = (taxableValue * item.SGST / 100)
+                        DR1("CGST") = item.CGST : DR1("CGST_Amt_") = (taxableValue * item.CGST / 100)
+                        DR1("CESS") = item.CESS : DR1("CESS_Amt_") = (taxableValue * item.CESS / 100)
+                        Dim taxTotal As Double = Convert.ToDouble(taxableValue * item.CGST / 100) + Convert.ToDouble(taxableValue * item.SGST / 100) + Convert.ToDouble(taxableValue * item.CESS / 100)
 
-                        DR1("Total_Amt_") = Taxaba_Value + TAXIGST
+                        DR1("Total_Amt_") = taxableValue + taxTotal
                         DR1("Company_Code") = _CompanyCode
                         TblDetail.Rows.Add(DR1)
 
