@@ -173,43 +173,43 @@ Partial Public Class frmPOSMain
 
         Try
 
-            Dim first As Object
-            Dim second As Object
-            Dim third As Object
+            Dim totalDiscount As Object
+            Dim invoiceAmount As Object
+            Dim overallDiscount As Object
 
             Try
-                first = Convert.ToDouble(LabelControl6.Text)
+                totalDiscount = Convert.ToDouble(LabelControl6.Text)
             Catch ex As Exception
-                first = 0
+                totalDiscount = 0
             End Try
             Try
-                second = Convert.ToDouble(LabelControl8.Text)
+                invoiceAmount = Convert.ToDouble(LabelControl8.Text)
             Catch ex As Exception
-                second = 0
+                invoiceAmount = 0
             End Try
 
             Try
-                third = Convert.ToDouble(LabelControl12.Text)
+                overallDiscount = Convert.ToDouble(LabelControl12.Text)
             Catch ex As Exception
-                third = 0
+                overallDiscount = 0
             End Try
 
             ' Payable is LabelControl8 minus LabelControl12, and text that fails to parse counts
             ' as 0. A whole result gets ".00" appended, e.g. 150 shows as "150.00", so the next
             ' step can find a point.
-            LabelControl10.Text = IIf(((second - third).ToString.Contains(".")), (second - third).ToString, (second - third).ToString & ".00")
+            LabelControl10.Text = IIf(((invoiceAmount - overallDiscount).ToString.Contains(".")), (invoiceAmount - overallDiscount).ToString, (invoiceAmount - overallDiscount).ToString & ".00")
 
             Try
 
                 ' The two digits after the point become the round-off, e.g. "149.75" gives 75.
                 ' With one decimal digit, as in "149.5", a zero is appended first, giving 50.
-                Dim NpayRoundUp As String = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(NpayRoundUp))
+                Dim roundUpValue As String = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
+                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(roundUpValue))
             Catch ex As Exception
             End Try
 
             Try
-                LabelControl10.Text = Convert.ToInt32(IIf(((second - third).ToString.Contains(".")), (second - third).ToString, (second - third).ToString & ".00")).ToString
+                LabelControl10.Text = Convert.ToInt32(IIf(((invoiceAmount - overallDiscount).ToString.Contains(".")), (invoiceAmount - overallDiscount).ToString, (invoiceAmount - overallDiscount).ToString & ".00")).ToString
             Catch ex As Exception
             End Try
 

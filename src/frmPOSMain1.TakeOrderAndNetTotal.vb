@@ -227,11 +227,11 @@ Partial Public Class frmPOSMain1
     End Sub
     Sub gettingoverallvalues()
         ' Any label that cannot be parsed counts as 0.
-        Dim TotalAmount, InvoiceAmount, TotalDis
+        Dim totalDiscount, InvoiceAmount, overallDiscount
         Try
-            TotalAmount = Convert.ToDouble(LabelControl6.Text)
+            totalDiscount = Convert.ToDouble(LabelControl6.Text)
         Catch ex As Exception
-            TotalAmount = 0
+            totalDiscount = 0
         End Try
         Try
             InvoiceAmount = Convert.ToDouble(LabelControl8.Text)
@@ -239,22 +239,22 @@ Partial Public Class frmPOSMain1
             InvoiceAmount = 0
         End Try
         Try
-            TotalDis = Convert.ToDouble(LabelControl12.Text)
+            overallDiscount = Convert.ToDouble(LabelControl12.Text)
         Catch ex As Exception
-            TotalDis = 0
+            overallDiscount = 0
         End Try
         ' Net payable is invoice amount minus overall discount, e.g. 250.75 - 10 = "240.75".
-        LabelControl10.Text = IIf((InvoiceAmount - TotalDis).ToString.Contains("."), (InvoiceAmount - TotalDis).ToString, (InvoiceAmount - TotalDis).ToString & ".00")
+        LabelControl10.Text = IIf((InvoiceAmount - overallDiscount).ToString.Contains("."), (InvoiceAmount - overallDiscount).ToString, (InvoiceAmount - overallDiscount).ToString & ".00")
         Try
-            Dim strHaystack As String
+            Dim roundUpValue As String
             ' The two digits after the point are stored as RoundUpValue, e.g. 75 from "240.75".
             ' With one decimal digit, as in "240.5", a zero is appended first, giving 50.
-            strHaystack = (LabelControl10.Text & "0").Substring((LabelControl10.Text.IndexOf(".") + 1), 2)
-            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(strHaystack))
+            roundUpValue = (LabelControl10.Text & "0").Substring((LabelControl10.Text.IndexOf(".") + 1), 2)
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(roundUpValue))
         Catch ex As Exception
         End Try
         Try
-            LabelControl10.Text = Convert.ToInt32(IIf((InvoiceAmount - TotalDis).ToString.Contains("."), (InvoiceAmount - TotalDis).ToString, (InvoiceAmount - TotalDis).ToString & ".00")).ToString
+            LabelControl10.Text = Convert.ToInt32(IIf((InvoiceAmount - overallDiscount).ToString.Contains("."), (InvoiceAmount - overallDiscount).ToString, (InvoiceAmount - overallDiscount).ToString & ".00")).ToString
         Catch ex As Exception
 
         End Try
