@@ -7,33 +7,33 @@ Partial Public Class Frm_DeliveryChallan1
     Public Class DeletedList   'For deleting the items
         Public Property ItemID() As Integer
             Get
-                Return newPropertyValue
+                Return _itemID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue = value
+                _itemID = value
             End Set
         End Property
-        Private newPropertyValue As Integer
+        Private _itemID As Integer
 
         Public Property ItemQuantity() As Integer
             Get
-                Return newPropertyValue2
+                Return _itemQuantity
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue2 = value
+                _itemQuantity = value
             End Set
         End Property
-        Private newPropertyValue2 As Integer
+        Private _itemQuantity As Integer
 
         Public Property ChallanID() As Integer
             Get
-                Return newPropertyValue3
+                Return _challanID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue3 = value
+                _challanID = value
             End Set
         End Property
-        Private newPropertyValue3 As Integer
+        Private _challanID As Integer
     End Class
 
     Private Sub TxtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtBarcode.KeyDown

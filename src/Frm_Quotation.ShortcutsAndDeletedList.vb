@@ -39,31 +39,31 @@ Partial Public Class Frm_Quotation
     Public Class DeletedList
         Property ItemID As Integer
             Get
-                Return newPropertyValue
+                Return _itemID
             End Get
             Set(value As Integer)
-                newPropertyValue = value
+                _itemID = value
             End Set
         End Property
-        Private newPropertyValue As Integer
+        Private _itemID As Integer
         Property ItemQuantity As Integer
             Get
-                Return newPropertyValue2
+                Return _itemQuantity
             End Get
             Set(value As Integer)
-                newPropertyValue2 = value
+                _itemQuantity = value
             End Set
         End Property
-        Private newPropertyValue2 As Integer
+        Private _itemQuantity As Integer
         Property QuotationID As Integer
             Get
-                Return newPropertyValue3
+                Return _quotationID
             End Get
             Set(value As Integer)
-                newPropertyValue3 = value
+                _quotationID = value
             End Set
         End Property
-        Private newPropertyValue3 As Integer
+        Private _quotationID As Integer
 
     End Class
 End Class

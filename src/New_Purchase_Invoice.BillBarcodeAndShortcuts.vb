@@ -268,31 +268,31 @@ Partial Public Class New_Purchase_Invoice
     Public Class DeletedList
         Public Property ItemID As Integer
             Get
-                Return newPropertyValue
+                Return _itemID
             End Get
             Set(ByVal Value As Integer)
-                newPropertyValue = Value
+                _itemID = Value
             End Set
         End Property
-        Private newPropertyValue As Integer
+        Private _itemID As Integer
         Public Property ItemQuantity As Double
             Get
-                Return newPropertyValue2
+                Return _itemQuantity
             End Get
             Set(ByVal Value As Double)
-                newPropertyValue2 = Value
+                _itemQuantity = Value
             End Set
         End Property
-        Private newPropertyValue2 As Double
+        Private _itemQuantity As Double
         Public Property InvoicrID As Integer
             Get
-                Return newPropertyValue3
+                Return _invoiceID
             End Get
             Set(ByVal Value As Integer)
-                newPropertyValue3 = Value
+                _invoiceID = Value
             End Set
         End Property
-        Private newPropertyValue3 As Integer
+        Private _invoiceID As Integer
     End Class
 
 #End Region

@@ -11,34 +11,34 @@ Partial Public Class New_Purchase_Invoice1
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Public Class DeletedList
-        Private newPropertyValue As Integer
-        Private newPropertyValue2 As Integer
-        Private newPropertyValue3 As Integer
+        Private _itemID As Integer
+        Private _itemQuantity As Integer
+        Private _invoiceID As Integer
 
         Public Property ItemID() As Integer
             Get
-                Return newPropertyValue
+                Return _itemID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue = value
+                _itemID = value
             End Set
         End Property
 
         Public Property ItemQuantity() As Integer
             Get
-                Return newPropertyValue2
+                Return _itemQuantity
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue2 = value
+                _itemQuantity = value
             End Set
         End Property
 
         Public Property InvoicrID() As Integer
             Get
-                Return newPropertyValue3
+                Return _invoiceID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue3 = value
+                _invoiceID = value
             End Set
         End Property
     End Class

@@ -214,35 +214,35 @@ Partial Public Class frmPOSMain
     ''' Each entry holds an item, its quantity and an invoice id.
     ''' </summary>
     Public Class DeletedList
-        Private newPropertyValue As Integer
-        Private newPropertyValue2 As Double
-        Private newPropertyValue3 As Integer
+        Private _itemID As Integer
+        Private _itemQuantity As Double
+        Private _invoiceID As Integer
 
         Public Property ItemID() As Integer
             Get
-                Return newPropertyValue
+                Return _itemID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue = value
+                _itemID = value
             End Set
         End Property
 
         Public Property ItemQuantity() As Double
             Get
-                Return newPropertyValue2
+                Return _itemQuantity
             End Get
             Set(ByVal value As Double)
                 ' The quantity is stored as given, so fractional quantities keep their fraction.
-                newPropertyValue2 = value
+                _itemQuantity = value
             End Set
         End Property
 
         Public Property InvoicrID() As Integer
             Get
-                Return newPropertyValue3
+                Return _invoiceID
             End Get
             Set(ByVal value As Integer)
-                newPropertyValue3 = value
+                _invoiceID = value
             End Set
         End Property
     End Class
