@@ -81,11 +81,11 @@ Partial Public Class Frm_DeliveryChallan
                 ' For a new note, this takes this company's challan with the highest id as the
                 ' last number issued.
                 Dim returnedEntity = (From i In defaultQuery Where i.Company_Code = _CompanyCode Or False Select i).OrderByDescending(Function(i) i.id).FirstOrDefault
-                s.Clear()
+                zeroPattern.Clear()
                 ' A run of _InvoiceLength zeros used as a numeric format pads the number, e.g.
                 ' length 4 gives 42 as "0042".
                 For loopVariable As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
                 ' With no earlier challan for this company, the Challan ID already on the row is
                 ' kept.
@@ -96,7 +96,7 @@ Partial Public Class Frm_DeliveryChallan
                     ' becomes "DC0042".
                     Invoice_ID = Integer.Parse(num.Substring(_DeliveryChallanPrefix.Length))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", Double.Parse(Invoice_ID.ToString) + 1)
-                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Challan ID", _DeliveryChallanPrefix & String.Format("{0:" & s.ToString & "}", (Double.Parse(Invoice_ID.ToString) + 1)))
+                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "Challan ID", _DeliveryChallanPrefix & String.Format("{0:" & zeroPattern.ToString & "}", (Double.Parse(Invoice_ID.ToString) + 1)))
                 End If
 
             End If

@@ -3,7 +3,7 @@ Partial Public Class Frm_DeliveryChallan
 
     Dim characters As New System.Text.StringBuilder
     Dim numbers As New System.Text.StringBuilder
-    Dim s As New System.Text.StringBuilder
+    Dim zeroPattern As New System.Text.StringBuilder
     Dim Invoice_ID As Integer = 0
     ''' <summary>
     ''' Returns the next challan number and advances the company's "DeliveryChallnLast" counter by
@@ -12,15 +12,15 @@ Partial Public Class Frm_DeliveryChallan
     ''' </summary>
     Function GETCODE()
         For I = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
         ' Reads the current Company row, so the Company table must already be filled when this
         ' runs.
         Dim lastNumber As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast"))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", lastNumber + 1)
-        ' Each "0" in s is a digit placeholder in the custom format, so the number is left-padded
+        ' Each "0" in zeroPattern is a digit placeholder in the custom format, so the number is left-padded
         ' with zeros to that width.
-        Return _DeliveryChallanPrefix + String.Format("{0:" & s.ToString() & "}", lastNumber + 1)
+        Return _DeliveryChallanPrefix + String.Format("{0:" & zeroPattern.ToString() & "}", lastNumber + 1)
     End Function
 
     Private Sub BarButtonItem2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -156,10 +156,10 @@ Partial Public Class Frm_DeliveryChallan1
                 Dim db = New DataClasses1DataContext
                 Dim lastChallan = (From i In db.Delivery_Challans Where i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
-                s.Clear()
+                zeroPattern.Clear()
                 ' Builds one zero per digit of the challan number for the numeric format below.
                 For i As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
                 If Not lastChallan Is Nothing Then
                     Dim oInvoiceNumber As String = lastChallan.Challan_ID
@@ -170,10 +170,10 @@ Partial Public Class Frm_DeliveryChallan1
                     ' With a string on the left, + adds numerically, so "41" + 1 gives 42, not
                     ' "411".
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", Invoice_ID.ToString + 1)
-                    ' The zeros in s become the custom format, so with a length of 4, prefix "DC"
+                    ' The zeros in zeroPattern become the custom format, so with a length of 4, prefix "DC"
                     ' and a last number of 41 the new ID is "DC0042". This is set only when an
                     ' earlier challan exists.
-                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix + String.Format("{0:" + s.ToString + "}", Invoice_ID.ToString + 1))
+                    SetCurrentRowValueViaBinding(Delivery_ChallanBindingSource, "[Challan ID]", _DeliveryChallanPrefix + String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID.ToString + 1))
                 End If
 
             End If

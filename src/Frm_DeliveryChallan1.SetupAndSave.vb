@@ -7,7 +7,7 @@ Partial Public Class Frm_DeliveryChallan1
 
     Private characters As New StringBuilder()
     Private numbers As New StringBuilder()
-    Private s As New StringBuilder()
+    Private zeroPattern As New StringBuilder()
 
     Dim Invoice_ID As Integer = 0
     Dim iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)()
@@ -18,7 +18,7 @@ Partial Public Class Frm_DeliveryChallan1
     ''' </summary>
     Public Function GETCODE()
         For a = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
 
 
@@ -28,7 +28,7 @@ Partial Public Class Frm_DeliveryChallan1
         ' The counter is raised only in the in-memory Company row. It reaches the database only
         ' when save updates the Company table.
         SetCurrentRowValueViaBinding(CompanyBindingSource, "DeliveryChallnLast", invoicenumber + 1)
-        GETCODE = _DeliveryChallanPrefix & String.Format("{0:" & s.ToString() & "}", invoicenumber + 1)
+        GETCODE = _DeliveryChallanPrefix & String.Format("{0:" & zeroPattern.ToString() & "}", invoicenumber + 1)
     End Function
 
 

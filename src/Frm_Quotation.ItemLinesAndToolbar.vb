@@ -18,11 +18,11 @@ Partial Public Class Frm_Quotation
                     ' Take the company's quotation with the highest id; its Quotation ID holds the
                     ' last number used.
                     Dim lastQuotation = (From i In db.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
-                    s.Clear()
+                    zeroPattern.Clear()
                     ' Builds a zero pad of _InvoiceLength digits for the number format. With
                     ' length 5 the pad is "00000".
                     For j = 1 To _InvoiceLength
-                        s.Append("0")
+                        zeroPattern.Append("0")
                     Next
                     ' With no earlier quotation for this company, no number is set here and the
                     ' bound Quotation ID stays as it is.
@@ -36,7 +36,7 @@ Partial Public Class Frm_Quotation
                         SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
                         ' New ID is prefix plus the padded next number. 43 with pad "00000" gives
                         ' "QT00043".
-                        SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" + s.ToString + "}", Invoice_ID.ToString + 1))
+                        SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID.ToString + 1))
                     End If
                 End Using
             End If

@@ -19,21 +19,21 @@ Partial Public Class Frm_Quotation
     ''' table.
     ''' </summary>
     Function GETCODE()
-        ' Each pass adds one "0" to the class-level s, which is then used as the numeric format
+        ' Each pass adds one "0" to the class-level zeroPattern, which is then used as the numeric format
         ' for the counter.
         For Col = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
 
         ' Val turns an empty or non-numeric Qt_Last into 0, so the first ID uses counter 1.
         Dim per As Integer = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last"))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", per + 1)
         ' With _InvoiceLength 4 and Qt_Last 41, this returns _QTPrefix followed by "0042".
-        Return _QTPrefix & String.Format("{0:" & s.ToString & "}", per + 1)
+        Return _QTPrefix & String.Format("{0:" & zeroPattern.ToString & "}", per + 1)
     End Function
 
 
-    Dim s As New System.Text.StringBuilder
+    Dim zeroPattern As New System.Text.StringBuilder
     Dim Invoice_ID As Integer = 0
     Private Sub AdvanceTextEdit_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles AdvanceTextEdit.SelectedIndexChanged
         If AdvanceTextEdit.EditValue = "TSC" Then

@@ -145,11 +145,11 @@ Partial Public Class Frm_Quotation1
                 ' Only the newest quotation of this company is read; its ID is the previous prefix
                 ' followed by a zero-padded number.
                 Dim lastQuotation = (From i In db.Quotations Where i.Company_Code = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
-                s.Clear()
+                zeroPattern.Clear()
                 ' This builds one "0" per digit of _InvoiceLength, giving a format string that
                 ' pads the number, e.g. length 4 gives "0000".
                 For b As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
                 ' When the company has no quotation yet, no ID is assigned here.
                 If lastQuotation IsNot Nothing Then
@@ -160,7 +160,7 @@ Partial Public Class Frm_Quotation1
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "Qt_Last", Invoice_ID.ToString + 1)
                     ' Continuing the example, 41 + 1 formatted with "0000" gives "QT0042", and
                     ' Qt_Last becomes 42.
-                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" + s.ToString + "}", Invoice_ID.ToString + 1))
+                    SetCurrentRowValueViaBinding(QuotationBindingSource, "[Quotation ID]", _QTPrefix + String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID.ToString + 1))
                 End If
             End If
             save("")

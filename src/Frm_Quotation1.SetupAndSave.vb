@@ -8,7 +8,7 @@ Partial Public Class Frm_Quotation1
 
     Dim characters As New StringBuilder
     Dim numbers As New StringBuilder
-    Dim s As New StringBuilder
+    Dim zeroPattern As New StringBuilder
     Dim Invoice_ID As Integer = 0
     Dim iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)
 

@@ -8,7 +8,7 @@ Imports System.Text
 Public Class New_Receipt
     Dim characters As New StringBuilder
     Dim numbers As New StringBuilder
-    Dim s As New StringBuilder
+    Dim zeroPattern As New StringBuilder
     Dim gmode As Mode
     Dim OldValue As Double = 0
     Public Sub New(ByVal Mode As Mode)
@@ -97,7 +97,7 @@ Public Class New_Receipt
                 Dim lastid = (From i In DC.tblReceipts Where i.CompanyCode = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
                 Dim n As Integer
                 For n = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
                 If Not lastid Is Nothing Then
                     For Each c As Char In lastid.ReceiptNumber
@@ -113,7 +113,7 @@ Public Class New_Receipt
                     ' The company counter is moved to match, so the next GETCODE call continues
                     ' from this number.
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", CDbl(numbers.ToString()) + 1)
-                    SetCurrentRowValueViaBinding(ReceiptBindingSource, "[Receipt Number]", _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1))
+                    SetCurrentRowValueViaBinding(ReceiptBindingSource, "[Receipt Number]", _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1))
                 End If
             End If
             ' A bank picked and then unticked is not kept on a new receipt, so a later edit or
@@ -174,7 +174,7 @@ Public Class New_Receipt
                         If numbers.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                         Else
-                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                         End If
 
                         .Company_Code = _CompanyCode
@@ -206,7 +206,7 @@ Public Class New_Receipt
                         If numbers.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                         Else
-                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                         End If
                         .Company_Code = _CompanyCode
                         .identy = Val(LookUpEdit2.EditValue)
@@ -223,7 +223,7 @@ Public Class New_Receipt
                         If numbers.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                         Else
-                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                            .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                         End If
                         .Company_Code = _CompanyCode
                         .identy = Val(LookUpEdit2.EditValue)
@@ -250,7 +250,7 @@ Public Class New_Receipt
                     If numbers.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                     Else
-                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                     End If
 
                     .Company_Code = _CompanyCode
@@ -278,7 +278,7 @@ Public Class New_Receipt
                     If numbers.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                     Else
-                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(LookUpEdit1.EditValue)
@@ -293,7 +293,7 @@ Public Class New_Receipt
                     If numbers.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                     Else
-                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", CDbl(numbers.ToString()) + 1)
+                        .Doc_No = _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", CDbl(numbers.ToString()) + 1)
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(LookUpEdit1.EditValue)

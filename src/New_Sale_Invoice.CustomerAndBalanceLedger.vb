@@ -149,10 +149,10 @@ Partial Public Class New_Sale_Invoice
                     If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
-                        ' The number is Invoice_ID + 1 formatted with s as a custom numeric
-                        ' format. For example, with s "0000" and Invoice_ID 41 the result is the
-                        ' prefix followed by "0042". s must hold a format before this runs.
-                        .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                        ' The number is Invoice_ID + 1 formatted with zeroPattern as a custom numeric
+                        ' format. For example, with zeroPattern "0000" and Invoice_ID 41 the result is the
+                        ' prefix followed by "0042". zeroPattern must hold a format before this runs.
+                        .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(TextEdit2.EditValue)

@@ -16,7 +16,7 @@ Partial Public Class New_Sale_Invoice
         ' Builds a zero pattern as long as the invoice length. For a length of 4 and a last value
         ' of 41, the result is the prefix followed by "0042".
         For n = 1 To GlobalModule._InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
 
         ' Val gives 0 for text with no leading number, so an empty counter yields invoice number
@@ -24,9 +24,9 @@ Partial Public Class New_Sale_Invoice
         lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last"))
         SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", lastNumber + 1)
 
-        Return GlobalModule._NewSalePrefix & String.Format("{0:" & s.ToString & "}", lastNumber + 1)
+        Return GlobalModule._NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", lastNumber + 1)
     End Function
-    Dim s As New StringBuilder
+    Dim zeroPattern As New StringBuilder
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
 
     End Sub

@@ -126,7 +126,7 @@ Partial Public Class New_Sale_Invoice
                     .Type = "Sale"
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = TextEdit1.Text
-                    Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
+                    Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1)
                     End If
 
                     .Item = Val(item_id)
@@ -162,7 +162,7 @@ Partial Public Class New_Sale_Invoice
                                 If Invoice_ID.ToString = "" Then
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
 
-                                Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
+                                Else : .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1)
                                 End If
                                 .Item = Val(component.P_Row_ID)
 

@@ -27,9 +27,9 @@ Partial Public Class New_Sale_Invoice
 
                 ' Builds a mask of _InvoiceLength zeros, used as a numeric format to pad the
                 ' invoice number. A length of 5 formats 42 as "00042".
-                s.Clear()
+                zeroPattern.Clear()
                 For z As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
 
 
@@ -52,7 +52,7 @@ Partial Public Class New_Sale_Invoice
                     ' The new ID is the prefix plus the number padded with the zero mask. With
                     ' prefix "INV" and a length of 6, a last ID of "INV000041" becomes
                     ' "INV000042". A number longer than the mask is not cut short.
-                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1))
+                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1))
 
                 End If
 

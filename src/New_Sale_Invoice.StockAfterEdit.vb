@@ -101,8 +101,8 @@ Partial Public Class New_Sale_Invoice
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                 Else
                                     ' The document number is the prefix plus Invoice_ID + 1,
-                                    ' formatted with the pattern held in s.
-                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)
+                                    ' formatted with the pattern held in zeroPattern.
+                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1)
                                 End If
 
                                 .Item = Val(component.P_Row_ID)

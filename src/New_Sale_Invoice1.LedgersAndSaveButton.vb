@@ -42,10 +42,10 @@ Partial Public Class New_Sale_Invoice1
                     If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
-                        ' s is a string of zeros used as the format mask. With s = "00000" and
+                        ' zeroPattern is a string of zeros used as the format mask. With zeroPattern = "00000" and
                         ' Invoice_ID 41, this gives the prefix plus "00042", the same number the
                         ' save handler stores on the invoice.
-                        .Doc_No = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", CDbl(Invoice_ID.ToString) + 1)
+                        .Doc_No = _NewSalePrefix + String.Format("{0:" + zeroPattern.ToString + "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(TextEdit2.EditValue)
@@ -202,7 +202,7 @@ Partial Public Class New_Sale_Invoice1
                     If Invoice_ID = 0 Then
                         .Doc_No = TextEdit1.Text
                     Else
-                        .Doc_No = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", CDbl(Invoice_ID.ToString) + 1)
+                        .Doc_No = _NewSalePrefix + String.Format("{0:" + zeroPattern.ToString + "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
 
                     .Item = Val(itemCode)
@@ -235,7 +235,7 @@ Partial Public Class New_Sale_Invoice1
                 ' Builds the zero mask from _InvoiceLength that sets the padded width of the
                 ' invoice number.
                 For i = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
 
                 If lastInvoicerecord IsNot Nothing Then
@@ -250,7 +250,7 @@ Partial Public Class New_Sale_Invoice1
                     ' The company's last-used counter and the invoice ID both get Invoice_ID + 1,
                     ' which keeps them in step.
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", CDbl(Invoice_ID.ToString) + 1)
-                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix + String.Format("{0:" + s.ToString + "}", CDbl(Invoice_ID.ToString) + 1))
+                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix + String.Format("{0:" + zeroPattern.ToString + "}", CDbl(Invoice_ID.ToString) + 1))
                 Else
                 End If
             End If

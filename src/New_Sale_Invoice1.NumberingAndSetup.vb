@@ -23,7 +23,7 @@ Partial Public Class New_Sale_Invoice1
 
     Dim characters As New System.Text.StringBuilder
     Dim numbers As New System.Text.StringBuilder
-    Dim s As New System.Text.StringBuilder
+    Dim zeroPattern As New System.Text.StringBuilder
     Private Invoice_ID As Integer = 0
     Sub New(ByVal Mode As Mode)
 

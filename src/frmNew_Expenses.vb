@@ -16,7 +16,7 @@ Public Class frmNew_Expenses
     ''' <summary>
     ''' Zero mask shared by GETCODE and save.
     ''' </summary>
-    Dim s As New StringBuilder
+    Dim zeroPattern As New StringBuilder
     Dim Invoice_ID As Integer = 0
     Dim act As String
     Private Sub AllPurchasesGridLookUpEdit_EditValueChanged(sender As Object, e As EventArgs) Handles AllPurchasesGridLookUpEdit.EditValueChanged
@@ -116,14 +116,14 @@ Public Class frmNew_Expenses
         ' Appends to the form-wide builder, so every call lengthens the mask; save clears it
         ' before reuse.
         For i = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
 
         Dim Newcustomer_prefix As Integer = Val(GetCurrentRowValueViaBinding(Me.CompanyBindingSource, "New Expense Last"))
         SetCurrentRowValueViaBinding(Me.CompanyBindingSource, "New Expense Last", Newcustomer_prefix + 1)
         ' With prefix "EXP", length 4 and a stored counter of 41, this returns "EXP0042" and the
         ' bound Company row is set to 42.
-        Return _NewExpensePrefix & (String.Format("{0:" & s.ToString & "}", Newcustomer_prefix + 1))
+        Return _NewExpensePrefix & (String.Format("{0:" & zeroPattern.ToString & "}", Newcustomer_prefix + 1))
     End Function
     Private Sub CheckEdit1_MouseHover(sender As Object, e As EventArgs) Handles CheckEdit1.MouseHover
         FlyHelp(sender, FlyOutMode.ViaControll, BeakPanelBeakLocation.Right, "We'll add credit after debit directly.")
@@ -198,9 +198,9 @@ Public Class frmNew_Expenses
 
         ' GETCODE already appended zeros to this shared builder. Without clearing, the mask would
         ' be twice _InvoiceLength long and IDs would gain extra leading zeros.
-        s.Clear()
+        zeroPattern.Clear()
         For k = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
         ' With no saved expense for this company, the ID from GETCODE stands.
         If i IsNot Nothing Then
@@ -217,7 +217,7 @@ Public Class frmNew_Expenses
 
             ' The zero mask pads to _InvoiceLength digits. With length 4, 43 formats as "0043" and
             ' the ID becomes "EXP0043", replacing the ID given at construction.
-            SetCurrentRowValueViaBinding(TblExpensesBindingSource, "[Expense ID]", _NewExpensePrefix & (String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1)))
+            SetCurrentRowValueViaBinding(TblExpensesBindingSource, "[Expense ID]", _NewExpensePrefix & (String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1)))
 
         End If
 

@@ -29,8 +29,8 @@ Partial Public Class frmPOSMain
 
     Dim characters As New StringBuilder()
     Dim numbers As New StringBuilder()
-    Dim s As New StringBuilder()
-    Dim strInvoiceIDD As StringBuilder = s
+    Dim zeroPattern As New StringBuilder()
+    Dim strInvoiceIDD As StringBuilder = zeroPattern
     Dim Invoice_ID As Int64 = 0
     Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString

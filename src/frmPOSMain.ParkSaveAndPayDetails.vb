@@ -217,7 +217,7 @@ Partial Public Class frmPOSMain
                         If Invoice_ID.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                         Else
-                            .Doc_No = _NewSalePrefix & String.Format("{0:" + s.ToString + "}", Invoice_ID)
+                            .Doc_No = _NewSalePrefix & String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID)
                         End If
                         .Company_Code = _CompanyCode
                     End With

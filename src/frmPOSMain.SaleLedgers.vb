@@ -92,10 +92,10 @@ Partial Public Class frmPOSMain
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                             Else
-                                ' s is used as a custom numeric format and must be set before this
+                                ' zeroPattern is used as a custom numeric format and must be set before this
                                 ' runs. For example, "00000" with invoice 42 gives the prefix
                                 ' followed by "00042".
-                                .Doc_No = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", Invoice_ID)
+                                .Doc_No = _NewSalePrefix + String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID)
                             End If
 
                             .Company_Code = _CompanyCode
@@ -135,7 +135,7 @@ Partial Public Class frmPOSMain
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                     Else
-                        .Doc_No = _NewSalePrefix + String.Format("{0:" + s.ToString + "}", Invoice_ID)
+                        .Doc_No = _NewSalePrefix + String.Format("{0:" + zeroPattern.ToString + "}", Invoice_ID)
                     End If
                     .Company_Code = _CompanyCode
                     .Identy = Val(LookUpEdit1.EditValue)

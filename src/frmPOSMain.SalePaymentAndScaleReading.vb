@@ -52,9 +52,9 @@ Partial Public Class frmPOSMain
                 If Invoice_ID.ToString = "" Then
                     objStaffLedger.Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                 Else
-                    ' The text of s is the numeric format, e.g. with "0000" an ID of 42 becomes
+                    ' The text of zeroPattern is the numeric format, e.g. with "0000" an ID of 42 becomes
                     ' the prefix followed by "0042".
-                    objStaffLedger.Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                    objStaffLedger.Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                 End If
 
 
@@ -88,7 +88,7 @@ Partial Public Class frmPOSMain
                 If Invoice_ID.ToString = "" Then
                     .Invoice_ID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                 Else
-                    .Invoice_ID = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                    .Invoice_ID = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                 End If
 
                 .Counter_Name = GblCounterName
@@ -120,7 +120,7 @@ Partial Public Class frmPOSMain
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                             Else
-                                .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                                .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                             End If
 
                             .Company_Code = _CompanyCode
@@ -153,7 +153,7 @@ Partial Public Class frmPOSMain
                         If Invoice_ID.ToString = "" Then
                             .Invoice_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                         Else
-                            .Invoice_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                            .Invoice_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                         End If
 
                     End With

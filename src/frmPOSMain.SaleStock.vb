@@ -43,8 +43,8 @@ Partial Public Class frmPOSMain
                         If Invoice_ID.ToString = "" Then
                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                         Else
-                            ' s holds the number format pattern and must be set before this runs.
-                            .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                            ' zeroPattern holds the number format pattern and must be set before this runs.
+                            .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                         End If
                         .Item = Val(Itm)
                         .Counter_Name = GblCounterName
@@ -81,7 +81,7 @@ Partial Public Class frmPOSMain
                                 If Invoice_ID.ToString = "" Then
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                 Else
-                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID)
+                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID)
                                 End If
                                 .Item = Val(Rowitm.P_Row_ID)
                                 .Counter_Name = GblCounterName

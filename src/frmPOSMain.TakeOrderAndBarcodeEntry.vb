@@ -60,11 +60,11 @@ Partial Public Class frmPOSMain
                             Dim lastInvoice = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
-                            s.Clear()
+                            zeroPattern.Clear()
                             ' This builds a zero mask _InvoiceLength digits long. With length 5
                             ' and number 42 the shown ID is _NewSalePrefix followed by "00042".
                             For i As Integer = 1 To _InvoiceLength
-                                s.Append("0")
+                                zeroPattern.Append("0")
                             Next
                             If lastInvoice IsNot Nothing Then
                                 Dim conn = New SqlConnection(GblConectionString)
@@ -100,7 +100,7 @@ Partial Public Class frmPOSMain
                                 ' The company's "New Sale Last" gets the issued number before the
                                 ' invoice row gets its formatted ID.
                                 SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Invoice_ID.ToString)
-                                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID))
+                                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID))
                             End If
                             ' The savers run in this order: stock, invoice, gift voucher, staff,
                             ' payment and customer ledger. A failure in one skips the rest and
@@ -162,9 +162,9 @@ Partial Public Class frmPOSMain
                             Dim lastInvoice = (From i In db.Sale_Invoices
                                       Where i.Company_Code = _CompanyCode
                                       Order By i.id Descending).FirstOrDefault
-                            s.Clear()
+                            zeroPattern.Clear()
                             For i As Integer = 1 To _InvoiceLength
-                                s.Append("0")
+                                zeroPattern.Append("0")
                             Next
                             If lastInvoice IsNot Nothing Then
                                 Dim conn = New SqlConnection(GblConectionString)
@@ -192,7 +192,7 @@ Partial Public Class frmPOSMain
                                     Exit Sub
                                 End Try
                                 SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Invoice_ID.ToString)
-                                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Invoice_ID))
+                                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID))
                             End If
                             saveinventory() '' save inventory
                             Linq_Management_ForNew() '' Save Sale Invoice 

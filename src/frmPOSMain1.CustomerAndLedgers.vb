@@ -221,8 +221,8 @@ Partial Public Class frmPOSMain1
                         inventoryled1.Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                     Else
                         ' Integer plus string is numeric here. Invoice_ID 41 gives 42, formatted
-                        ' with the pattern in s and prefixed with _NewSalePrefix.
-                        inventoryled1.Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", (Invoice_ID.ToString + 1))
+                        ' with the pattern in zeroPattern and prefixed with _NewSalePrefix.
+                        inventoryled1.Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", (Invoice_ID.ToString + 1))
                     End If
 
 
@@ -288,7 +288,7 @@ Partial Public Class frmPOSMain1
                                 If Invoice_ID.ToString = "" Then
                                     inventoryled0.Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                 Else
-                                    inventoryled0.Doc_No = (_NewSalePrefix) + (String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1))
+                                    inventoryled0.Doc_No = (_NewSalePrefix) + (String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1))
                                 End If
 
                                 inventoryled0.Item = Val(id.P_Row_ID)
@@ -349,7 +349,7 @@ Partial Public Class frmPOSMain1
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                     Else
-                        .Doc_No = (_NewSalePrefix) + (String.Format("{0:" & s.ToString & "}", Invoice_ID.ToString + 1))
+                        .Doc_No = (_NewSalePrefix) + (String.Format("{0:" & zeroPattern.ToString & "}", Invoice_ID.ToString + 1))
                     End If
 
                     .Company_Code = _CompanyCode

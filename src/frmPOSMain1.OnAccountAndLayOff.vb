@@ -112,7 +112,7 @@ Partial Public Class frmPOSMain1
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                             Else
-                                .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", Val(Invoice_ID.ToString) + 1)
+                                .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", Val(Invoice_ID.ToString) + 1)
                             End If
 
                             .Company_Code = _CompanyCode

@@ -13,7 +13,7 @@ Partial Public Class frmPOSMain1
     Dim CustomerNm As String = ""
     Dim characters As New StringBuilder
     Dim numbers As New StringBuilder
-    Dim s As New StringBuilder
+    Dim zeroPattern As New StringBuilder
 
     Private consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 

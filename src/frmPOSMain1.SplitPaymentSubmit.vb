@@ -22,11 +22,11 @@ Partial Public Class frmPOSMain1
                     Dim db As New DataClasses1DataContext
                     Dim iinvoice = (From i In db.Sale_Invoices Where i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault
 
-                    s.Clear()
+                    zeroPattern.Clear()
                     ' Builds a run of zeros _InvoiceLength long to use as a custom numeric format.
                     ' For length 5 the format is "00000", so 42 prints as "00042".
                     For loop1 As Integer = 1 To _InvoiceLength
-                        s.Append("0")
+                        zeroPattern.Append("0")
                     Next
 
                     If iinvoice IsNot Nothing Then
@@ -38,7 +38,7 @@ Partial Public Class frmPOSMain1
                         ' The same value is stored as the company's last sale number.
                         Dim nextSaleNumber As Object = Invoice_ID.ToString + 1
                         SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", nextSaleNumber)
-                        Dim nextInvoiceId As Object = _NewSalePrefix & String.Format("{0:" + s.ToString() + "}", Invoice_ID.ToString + 1)
+                        Dim nextInvoiceId As Object = _NewSalePrefix & String.Format("{0:" + zeroPattern.ToString() + "}", Invoice_ID.ToString + 1)
                         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", nextInvoiceId)
                     End If
                     ' Order matters here: save1 writes the company counter, the invoice and its
@@ -69,7 +69,7 @@ Partial Public Class frmPOSMain1
                                 ' Payments must carry the same number that was bound to the
                                 ' invoice. Keep this formula in step with the ones that set the
                                 ' invoice ID and the ledger document number.
-                                .Invoice_ID = _NewSalePrefix & String.Format("{0:" + s.ToString() + "}", Invoice_ID.ToString + 1)
+                                .Invoice_ID = _NewSalePrefix & String.Format("{0:" + zeroPattern.ToString() + "}", Invoice_ID.ToString + 1)
                             End If
 
                             .Counter_Name = GblCounterName
@@ -99,7 +99,7 @@ Partial Public Class frmPOSMain1
                                         If Invoice_ID.ToString = "" Then
                                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                         Else
-                                            .Doc_No = _NewSalePrefix & String.Format("{0:" + s.ToString() + "}", Invoice_ID.ToString + 1)
+                                            .Doc_No = _NewSalePrefix & String.Format("{0:" + zeroPattern.ToString() + "}", Invoice_ID.ToString + 1)
                                         End If
                                         .Company_Code = _CompanyCode
 

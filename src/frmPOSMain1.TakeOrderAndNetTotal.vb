@@ -58,7 +58,7 @@ Partial Public Class frmPOSMain1
                     If Invoice_ID.ToString = "" Then
                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                     Else
-                        .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                        .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                     End If
                     .Company_Code = _CompanyCode
                 End With
@@ -83,7 +83,7 @@ Partial Public Class frmPOSMain1
                 If Invoice_ID.ToString = "" Then
                     .Invoice_ID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                 Else
-                    .Invoice_ID = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                    .Invoice_ID = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                 End If
                 .Counter_Name = GblCounterName
             End With
@@ -107,7 +107,7 @@ Partial Public Class frmPOSMain1
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                             Else
-                                .Doc_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                                .Doc_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                             End If
                             .Company_Code = _CompanyCode
                             .Identy = Val(LookUpEdit1.EditValue)
@@ -135,7 +135,7 @@ Partial Public Class frmPOSMain1
                         If Invoice_ID.ToString = "" Then
                             .Invoice_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                         Else
-                            .Invoice_No = _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
+                            .Invoice_No = _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1)
                         End If
 
                     End With
@@ -160,12 +160,12 @@ Partial Public Class frmPOSMain1
                 Dim db As New DataClasses1DataContext
                 Dim lastInvoice As Sale_Invoice = db.Sale_Invoices.Where(Function(i) i.Company_Code = _CompanyCode).OrderByDescending(Function(i) i.id).FirstOrDefault()
 
-                ' s becomes a format pattern of _InvoiceLength zeros, e.g. "00000" for 5.
+                ' zeroPattern becomes a format pattern of _InvoiceLength zeros, e.g. "00000" for 5.
                 ' Save_StaffMaster and Save_PaymentOption use it for Doc_No, so it must be built
                 ' before they run.
-                s.Clear()
+                zeroPattern.Clear()
                 For int As Integer = 1 To _InvoiceLength
-                    s.Append("0")
+                    zeroPattern.Append("0")
                 Next
 
                 ' With no earlier invoice for the company, Invoice_ID keeps its last value (0 on
@@ -176,10 +176,10 @@ Partial Public Class frmPOSMain1
                     strHaystack = lastInvoice.Invoice_ID
                     ' The prefix is cut off the newest invoice ID and the rest read as a number.
                     ' With a prefix "S" and ID "S00042", Invoice_ID is 42, and the new sale gets
-                    ' 43 formatted with s, giving "S00043".
+                    ' 43 formatted with zeroPattern, giving "S00043".
                     Invoice_ID = CInt(strHaystack.Substring(_NewSalePrefix.Length))
                     SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", CDbl(Invoice_ID.ToString) + 1)
-                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & s.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
+                    SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & zeroPattern.ToString & "}", CDbl(Invoice_ID.ToString) + 1))
                 End If
                 ' Each Save_ method opens its own data context and nothing is rolled back. The
                 ' others catch their own errors, but a saveinventory failure skips the rest and
