@@ -451,39 +451,39 @@ Public Class Sale_InvoiceWindow
                 Dim BusinessCode As Integer = GetRowValue(GridView1, ColSaleInvoice_BusinessName)
 
                 Dim newsdbmlcontext As New NewsDBMLDataContext
-                Dim Bc = New DataClasses1DataContext
+                Dim invoiceContext = New DataClasses1DataContext
 
                 Dim rowid As Integer = Val(GetRowValue(GridView1, colid))
-                Dim m As Sale_Invoice = (From i As Sale_Invoice In Bc.Sale_Invoices Where i.id = rowid Select i).FirstOrDefault()
-                Bc.Sale_Invoices.DeleteOnSubmit(m)
-                Bc.SubmitChanges()
+                Dim invoice As Sale_Invoice = (From i As Sale_Invoice In invoiceContext.Sale_Invoices Where i.id = rowid Select i).FirstOrDefault()
+                invoiceContext.Sale_Invoices.DeleteOnSubmit(invoice)
+                invoiceContext.SubmitChanges()
 
                 ' Items are matched by Invoice_Code equal to the invoice id. AsEnumerable makes
                 ' the filter run in memory over the whole item table, and the query runs here,
                 ' before the loop.
-                Dim items = (From i As Sale_Invoice_Item_List In Bc.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i).ToList()
+                Dim items = (From i As Sale_Invoice_Item_List In invoiceContext.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i).ToList()
 
                 ' items holds a list, not Nothing, so this block runs even for an invoice
                 ' without items.
                 If items IsNot Nothing Then
                     ' The newest ledger row by id for this business and company holds the running
                     ' closing balance. Without any earlier row, no credit row is written.
-                    Dim minusofam = (From i As Business_Balance_Ledger In context.Business_Balance_Ledgers Where i.Identy = Val(BusinessCode) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+                    Dim lastBalanceEntry = (From i As Business_Balance_Ledger In context.Business_Balance_Ledgers Where i.Identy = Val(BusinessCode) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
 
-                    If minusofam IsNot Nothing Then
-                        Dim addbsl As New Business_Balance_Ledger
-                        addbsl.Date = Now
-                        addbsl.Type = "Sale Invoice Delete"
-                        addbsl.Note = GetRowValue(GridView1, colGrandTotal).ToString + " Ruppes Credit added"
-                        addbsl.Doc_No = documentcode
-                        addbsl.Company_Code = _CompanyCode
-                        addbsl.Identy = Val(BusinessCode)
-                        addbsl.Credit = GetRowValue(GridView1, colGrandTotal).ToString
+                    If lastBalanceEntry IsNot Nothing Then
+                        Dim balanceEntry As New Business_Balance_Ledger
+                        balanceEntry.Date = Now
+                        balanceEntry.Type = "Sale Invoice Delete"
+                        balanceEntry.Note = GetRowValue(GridView1, colGrandTotal).ToString + " Ruppes Credit added"
+                        balanceEntry.Doc_No = documentcode
+                        balanceEntry.Company_Code = _CompanyCode
+                        balanceEntry.Identy = Val(BusinessCode)
+                        balanceEntry.Credit = GetRowValue(GridView1, colGrandTotal).ToString
                         ' VB adds the Grand Total string as a number: a closing balance of 1500
                         ' plus a grand total of 400 gives 1900.
-                        addbsl.Closing_Balance = Convert.ToDouble(minusofam.Closing_Balance) + GetRowValue(GridView1, colGrandTotal).ToString
+                        balanceEntry.Closing_Balance = Convert.ToDouble(lastBalanceEntry.Closing_Balance) + GetRowValue(GridView1, colGrandTotal).ToString
 
-                        context.Business_Balance_Ledgers.InsertOnSubmit(addbsl)
+                        context.Business_Balance_Ledgers.InsertOnSubmit(balanceEntry)
                         context.SubmitChanges()
                     End If
 
@@ -492,31 +492,31 @@ Public Class Sale_InvoiceWindow
 
                         ' The newest inventory row by id for the item holds the running Available
                         ' count. Items with no such row get no stock row but are still deleted.
-                        Dim avaliable = (From li As tblinventoryledger In newsdbmlcontext.tblinventoryledgers Where li.Item = Val(i.Item) Order By li.id Descending Select li).FirstOrDefault()
+                        Dim lastStockEntry = (From li As tblinventoryledger In newsdbmlcontext.tblinventoryledgers Where li.Item = Val(i.Item) Order By li.id Descending Select li).FirstOrDefault()
 
-                        If avaliable IsNot Nothing Then
-                            Dim a As Nullable(Of Double) = avaliable.Available
+                        If lastStockEntry IsNot Nothing Then
+                            Dim lastAvailable As Nullable(Of Double) = lastStockEntry.Available
 
-                            Dim Frame As New tblinventoryledger
+                            Dim stockEntry As New tblinventoryledger
                             ' Sold is written negative and Available grows by the quantity:
                             ' available 8 with quantity 3 gives Sold -3 and Available 11.
-                            Frame.Sold = -Convert.ToDouble(i.Quantity)
-                            Frame.Available = Convert.ToDouble(a) + Convert.ToDouble(i.Quantity)
-                            Frame.Date = Now
+                            stockEntry.Sold = -Convert.ToDouble(i.Quantity)
+                            stockEntry.Available = Convert.ToDouble(lastAvailable) + Convert.ToDouble(i.Quantity)
+                            stockEntry.Date = Now
                             ' The note shows the quantity through Convert.ToInt32, which rounds
                             ' halves to even, so 2.5 shows as 2.
-                            Frame.Note = "<color=Red>" + Convert.ToInt32(i.Quantity).ToString + " Item Sold"
-                            Frame.Type = "Sale Invoice Delete"
-                            Frame.Doc_No = documentcode
-                            Frame.Item = Val(i.Item)
-                            Frame.Counter_Name = GblCounterName
-                            Frame.User_ID = _UserName
-                            newsdbmlcontext.tblinventoryledgers.InsertOnSubmit(Frame)
+                            stockEntry.Note = "<color=Red>" + Convert.ToInt32(i.Quantity).ToString + " Item Sold"
+                            stockEntry.Type = "Sale Invoice Delete"
+                            stockEntry.Doc_No = documentcode
+                            stockEntry.Item = Val(i.Item)
+                            stockEntry.Counter_Name = GblCounterName
+                            stockEntry.User_ID = _UserName
+                            newsdbmlcontext.tblinventoryledgers.InsertOnSubmit(stockEntry)
                             newsdbmlcontext.SubmitChanges()
 
                         End If
-                        Bc.Sale_Invoice_Item_Lists.DeleteOnSubmit(i)
-                        Bc.SubmitChanges()
+                        invoiceContext.Sale_Invoice_Item_Lists.DeleteOnSubmit(i)
+                        invoiceContext.SubmitChanges()
 
 
                     Next
