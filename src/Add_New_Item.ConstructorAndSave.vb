@@ -198,8 +198,8 @@ Partial Public Class Add_New_Item
     ''' </summary>
     Public Sub SaveLedgerByLINQ(id As Integer)
         Using db As New NewsDBMLDataContext
-            Dim cash As New tblinventoryledger
-            With cash
+            Dim openingEntry As New tblinventoryledger
+            With openingEntry
                 If ComboBoxEdit1.SelectedIndex = 0 Then
                     .Purchased = Convert.ToDouble(SpinEdit1.EditValue)
                     .Available = Convert.ToDouble(SpinEdit1.EditValue)
@@ -215,7 +215,7 @@ Partial Public Class Add_New_Item
                 .Counter_Name = GblCounterName
                 .User_ID = _UserName
             End With
-            db.tblinventoryledgers.InsertOnSubmit(cash)
+            db.tblinventoryledgers.InsertOnSubmit(openingEntry)
             db.SubmitChanges()
         End Using
     End Sub

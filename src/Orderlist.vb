@@ -471,7 +471,7 @@ Select i.id).FirstOrDefault
                                                      Select i).FirstOrDefault
                 If linqinv IsNot Nothing Then
                     Dim availablestock = linqinv.Available
-                    Dim _order1 As New tblinventoryledger With {
+                    Dim ledgerEntry As New tblinventoryledger With {
                      .Sold = Convert.ToDouble(qty),
                      .Available = Convert.ToDouble(availablestock) - Convert.ToDouble(qty),
                      .Date = Now(),
@@ -482,7 +482,7 @@ Select i.id).FirstOrDefault
                      .Counter_Name = GblCounterName,
                      .User_ID = _UserName
                  }
-                    NewdbContext.tblinventoryledgers.InsertOnSubmit(_order1)
+                    NewdbContext.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                     NewdbContext.SubmitChanges()
                 End If
 
@@ -508,7 +508,7 @@ Select i.id).FirstOrDefault
                             If linqinvMM IsNot Nothing Then
                                 Dim availablestock = linqinvMM.Available
 
-                                Dim _order1 As New tblinventoryledger With {
+                                Dim componentEntry As New tblinventoryledger With {
                                  .Sold = Convert.ToDouble(qty) * Convert.ToDouble(ProductionDataRow.Unit),
                                  .Available = Convert.ToDouble(availablestock) - Convert.ToDouble(qty) * Convert.ToDouble(ProductionDataRow.Unit),
                                  .Date = Now(),
@@ -519,7 +519,7 @@ Select i.id).FirstOrDefault
                                  .Counter_Name = GblCounterName,
                                  .User_ID = _UserName
                              }
-                                NewdbContext.tblinventoryledgers.InsertOnSubmit(_order1)
+                                NewdbContext.tblinventoryledgers.InsertOnSubmit(componentEntry)
                                 NewdbContext.SubmitChanges()
                             End If
 
