@@ -60,16 +60,16 @@ Public Class Add_Users
             Dim View As GridView = CType(sender, GridView)
             Dim Col As GridColumn = If((TryCast(e, EditFormValidateEditorEventArgs) Is Nothing), View.FocusedColumn, TryCast(e, EditFormValidateEditorEventArgs).Column)
             If GridView1.FocusedColumn.FieldName = "UserName" Then
-                Dim row_handle As Integer = 0
-                Dim rh As Integer = GridView1.GetVisibleRowHandle(row_handle)
-                Do While rh <> Integer.MinValue
-                    If rh <> GridView1.FocusedRowHandle AndAlso Convert.ToString(GridView1.GetRowCellValue(rh, "UserName")).ToUpper = Convert.ToString(e.Value).ToUpper Then
+                Dim visibleIndex As Integer = 0
+                Dim rowHandle As Integer = GridView1.GetVisibleRowHandle(visibleIndex)
+                Do While rowHandle <> Integer.MinValue
+                    If rowHandle <> GridView1.FocusedRowHandle AndAlso Convert.ToString(GridView1.GetRowCellValue(rowHandle, "UserName")).ToUpper = Convert.ToString(e.Value).ToUpper Then
                         e.Valid = False
                         e.ErrorText = "Duplicated value"
                         Exit Sub
                     End If
-                    row_handle = GridView1.GetNextVisibleRow(row_handle)
-                    rh = GridView1.GetVisibleRowHandle(row_handle)
+                    visibleIndex = GridView1.GetNextVisibleRow(visibleIndex)
+                    rowHandle = GridView1.GetVisibleRowHandle(visibleIndex)
                 Loop
             End If
         Catch ex As Exception
