@@ -12,13 +12,13 @@ Public Class FrmBusiness_CatAssignPriceList
             ' An empty lookup gives Nothing, which converts to 0, and Clear sets -1, so both
             ' lookups must hold a positive id.
             If Convert.ToInt32(LookUpEdit1.EditValue) > 0 And Convert.ToInt32(LookUpEdit2.EditValue) > 0 Then
-                Dim cls As New DataClasses1DataContext
+                Dim db As New DataClasses1DataContext
                 Dim newEntry As New Business_CategoryWisePriceList
                 ' A category is refused if any link for it already exists; only whether a first
                 ' row exists is used.
-                Dim v = From i In cls.Business_CategoryWisePriceLists Where (i.Business_CategoryID) = Val(LookUpEdit1.EditValue) Order By i.ID Descending Select i
+                Dim existingLinks = From i In db.Business_CategoryWisePriceLists Where (i.Business_CategoryID) = Val(LookUpEdit1.EditValue) Order By i.ID Descending Select i
 
-                If v.FirstOrDefault Is Nothing Then
+                If existingLinks.FirstOrDefault Is Nothing Then
                     newEntry.Company_ID = _CompanyCode
                     newEntry.User_ID = _UserName
                     newEntry.Counter_Name = GblCounterName
@@ -28,8 +28,8 @@ Public Class FrmBusiness_CatAssignPriceList
                     newEntry.Business_CatName = LookUpEdit1.Text
                     newEntry.PriceList_CategoryID = Convert.ToInt32(LookUpEdit2.EditValue)
                     newEntry.PriceList_CatName = LookUpEdit2.Text
-                    cls.Business_CategoryWisePriceLists.InsertOnSubmit(newEntry)
-                    cls.SubmitChanges()
+                    db.Business_CategoryWisePriceLists.InsertOnSubmit(newEntry)
+                    db.SubmitChanges()
                     ' The insert goes through the LINQ DataContext, not the typed DataSet, so the
                     ' grid table is refilled to show the new row.
                     Business_CategoryWisePriceListTableAdapter.Fill(DrateNex_OfficeDataSet.Business_CategoryWisePriceList, _CompanyCode)
