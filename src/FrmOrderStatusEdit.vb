@@ -15,9 +15,9 @@ Public Class FrmOrderStatusEdit
 
     Private Sub FrmOrderStatusEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim list = JsonConvert.DeserializeObject(Of OrderStatus())(api.GetApi(getreg(_ProductName, "regFruitUrl") & "/orderstatuslist?company_id=" & getreg(_ProductName, "regFruitCompanyID")))
-            For Each s In list
-                ComboBoxEdit1.Properties.Items.Add(s.orderstatus)
+            Dim statuses = JsonConvert.DeserializeObject(Of OrderStatus())(api.GetApi(getreg(_ProductName, "regFruitUrl") & "/orderstatuslist?company_id=" & getreg(_ProductName, "regFruitCompanyID")))
+            For Each status In statuses
+                ComboBoxEdit1.Properties.Items.Add(status.orderstatus)
             Next
         Catch ex As Exception
             Msg(ex.Message)
