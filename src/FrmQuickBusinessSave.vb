@@ -9,15 +9,15 @@ Public Class FrmQuickBusinessSave
     Sub save()
 
 
-        Dim dDataContext As New DataClasses1DataContext
-        Dim linqBusiness As linqBusiness
+        Dim db As New DataClasses1DataContext
+        Dim business As linqBusiness
         ' When several rows share this mobile, the one with the highest id is used.
-        linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+        business = (From i In db.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
 
         ' A known number selects that customer and closes without saving a new row.
-        If Not linqBusiness Is Nothing Then
-            GblBussiness = linqBusiness.id
+        If Not business Is Nothing Then
+            GblBussiness = business.id
             Me.Close()
             Exit Sub
         Else
@@ -76,16 +76,16 @@ Public Class FrmQuickBusinessSave
     Private Sub MobileTextEdit_EditValueChanged(sender As Object, e As EventArgs) Handles MobileTextEdit.EditValueChanged
         Mask(MobileTextEdit, 1)
         Try
-            Dim dDataContext As New DataClasses1DataContext
-            Dim linqBusiness As linqBusiness
+            Dim db As New DataClasses1DataContext
+            Dim business As linqBusiness
 
 
-            linqBusiness = (From i In dDataContext.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            business = (From i In db.linqBusinesses Where i.Mobile = MobileTextEdit.Text And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
 
 
-            If Not linqBusiness Is Nothing Then
+            If Not business Is Nothing Then
                 ' A known number shows its stored name; an unknown one clears the name field.
-                TextEdit1.Text = linqBusiness.Business_Name
+                TextEdit1.Text = business.Business_Name
             Else
                 TextEdit1.Text = ""
             End If
