@@ -62,14 +62,14 @@ Public Class New_Receipt
     ''' </summary>
     Function GETCODE()
         Dim i As Integer
-        Dim s As New StringBuilder
+        Dim zeroPattern As New StringBuilder
         For i = 1 To _InvoiceLength
-            s.Append("0")
+            zeroPattern.Append("0")
         Next
-        Dim rowid As Integer
-        rowid = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
-        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", rowid + 1)
-        Return _NewReceiptPrefix + String.Format("{0:" & s.ToString & "}", rowid + 1)
+        Dim lastNumber As Integer
+        lastNumber = Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last"))
+        SetCurrentRowValueViaBinding(CompanyBindingSource, "New Receipt Last", lastNumber + 1)
+        Return _NewReceiptPrefix + String.Format("{0:" & zeroPattern.ToString & "}", lastNumber + 1)
     End Function
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged
         If CheckEdit1.Checked = True Then
@@ -89,18 +89,18 @@ Public Class New_Receipt
         If DxValidationProvider1.Validate() = True Or gmode = Mode.DeleteRow Then
             WaitStart()
             If gmode = Mode.NewRow Then
-                Dim DC = New DataClasses1DataContext
+                Dim db = New DataClasses1DataContext
                 ' The new number comes from the latest stored receipt, not from the counter
                 ' GETCODE read. Every digit in its number is joined, one is added, and the result
                 ' is zero-padded. For example, last "RC0041" with _InvoiceLength 4 gives 41 + 1 =
                 ' 42, formatted as "0042" after the prefix.
-                Dim lastid = (From i In DC.tblReceipts Where i.CompanyCode = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
+                Dim lastReceipt = (From i In db.tblReceipts Where i.CompanyCode = _CompanyCode Select i Order By i.id Descending).FirstOrDefault
                 Dim n As Integer
                 For n = 1 To _InvoiceLength
                     zeroPattern.Append("0")
                 Next
-                If Not lastid Is Nothing Then
-                    For Each c As Char In lastid.ReceiptNumber
+                If Not lastReceipt Is Nothing Then
+                    For Each c As Char In lastReceipt.ReceiptNumber
                         If [Char].IsNumber(c) Then
                             numbers.Append(c)
                         Else
