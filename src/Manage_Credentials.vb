@@ -161,9 +161,9 @@ Public Class Manage_Credentials
         Dim MainDB As New DataClasses1DataContext
 
         _availablecompany.Clear()
-        Dim AC As List(Of AllowUserForCompany) = (From i In MainDB.AllowUserForCompanies _
+        Dim allowedCompanies As List(Of AllowUserForCompany) = (From i In MainDB.AllowUserForCompanies _
            Where i.UserName = _UserName).Select(Function(i) i).ToList()
-        For Each item In AC
+        For Each item In allowedCompanies
             _availablecompany.Add(item.Company)
         Next
     End Sub
