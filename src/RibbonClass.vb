@@ -45,11 +45,11 @@ Public Class RibbonClass
                 Try
                     WaitStart()
                     My.Computer.Network.DownloadFile(My.Settings.UpdateServerUrl & "Update Manager/Contoso Works - Proffesional/Version.txt", Path.GetTempPath + "\v123.batch", "<FTP_USER>", "<FTP_PASSWORD>", False, 60000, True) 'FTP Login
-                    Dim s As String = File.ReadLines(Path.GetTempPath + "\v123.batch").ElementAtOrDefault(0)
-                    If s = _verson Then
+                    Dim latestVersion As String = File.ReadLines(Path.GetTempPath + "\v123.batch").ElementAtOrDefault(0)
+                    If latestVersion = _verson Then
                         Msg("Product is Up-to-date")
                     Else
-                        If Question(String.Format("You have new {0} Version available to update this product.{1}Do you want to close application and update", s, vbCrLf)) Then
+                        If Question(String.Format("You have new {0} Version available to update this product.{1}Do you want to close application and update", latestVersion, vbCrLf)) Then
                             If Not IO.File.Exists("Update.exe") Then
                                 Msg("We've no resource path to update version, Please reinstall software again")
                             Else
