@@ -172,7 +172,7 @@ Partial Public Class Email_WorkShop
 
     
 
-    Sub New(fi As List(Of String), Files As String)
+    Sub New(fieldNames As List(Of String), Files As String)
         InitializeComponent()
         ' The path is relative to the working directory, so Files = "Invoice" loads
         ' EMAIL\Invoice.rtf.
@@ -185,8 +185,8 @@ Partial Public Class Email_WorkShop
         ListBoxControl1.Items.Add("Company State")
         ListBoxControl1.Items.Add("Company Address")
         ' Caller fields follow the fixed ones in their given order; duplicates are not filtered.
-        For Each s In fi
-            ListBoxControl1.Items.Add(s)
+        For Each fieldName In fieldNames
+            ListBoxControl1.Items.Add(fieldName)
         Next
 
         Me.RichEditControl1.ActiveViewType = RichEditViewType.PrintLayout

@@ -6,7 +6,7 @@ Public Class SMS_WorkShop
     Dim FilePath As String
     Dim Saved As Boolean = True
 
-    Sub New(fi As List(Of String), Files As String)
+    Sub New(fieldNames As List(Of String), Files As String)
         InitializeComponent()
         Text = Files
         FilePath = "SMS\" + Files + ".rtf"
@@ -18,8 +18,8 @@ Public Class SMS_WorkShop
         ListBoxControl1.Items.Add("Company Name")
         ListBoxControl1.Items.Add("Company State")
         ListBoxControl1.Items.Add("Company Address")
-        For Each s In fi
-            ListBoxControl1.Items.Add(s)
+        For Each fieldName In fieldNames
+            ListBoxControl1.Items.Add(fieldName)
         Next
         Saved = True
     End Sub

@@ -185,15 +185,15 @@ Partial Public Class Startup
             ' This form is built only to read its grid layout. The designer's field list is
             ' exactly the FieldName of each GridView1 column in collection order, so renaming or
             ' reordering a column in FrmPosCurrentSms changes what this designer offers.
-            Dim ob = New FrmPosCurrentSms(today.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New FrmPosCurrentSms(today.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
 
             ' The caption passed here is the only thing that tells the SMS designer which alert it
             ' is editing; the field list alone does not.
-            Child(New SMS_WorkShop(lst, "SMS Alert Current Balance"), False)
+            Child(New SMS_WorkShop(fieldNames, "SMS Alert Current Balance"), False)
 
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Curent Alter SMS" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -207,13 +207,13 @@ Partial Public Class Startup
             Dim today = Now
             ' This builds the same field list as the SMS current-balance button, so both designers
             ' offer identical fields. Only the designer class and its caption differ.
-            Dim ob = New FrmPosCurrentSms(today.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New FrmPosCurrentSms(today.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
 
-            Child(New Email_WorkShop(lst, "Email Alert Current Balance"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Alert Current Balance"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Curent Alter Email" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -225,12 +225,12 @@ Partial Public Class Startup
             ' The closing-balance designers take their fields from FrmPosClosingSms, not
             ' FrmPosCurrentSms. The two alert families stay independent when either report's
             ' columns change.
-            Dim ob = New FrmPosClosingSms(today.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New FrmPosClosingSms(today.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New SMS_WorkShop(lst, "SMS Alert Closing Balance"), False)
+            Child(New SMS_WorkShop(fieldNames, "SMS Alert Closing Balance"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Curent Alter SMS" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -243,12 +243,12 @@ Partial Public Class Startup
             ' This email designer builds its field list with NotifyMode.SMS, the same mode the SMS
             ' closing designer uses. Both therefore see whatever column set that mode gives the
             ' form.
-            Dim ob = New FrmPosClosingSms(today.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New FrmPosClosingSms(today.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New Email_WorkShop(lst, "Email Alert Close Balance"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Alert Close Balance"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Closing Alter Email" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -287,12 +287,12 @@ Partial Public Class Startup
 
             ' The report is opened for a single day, today to today. Only its column definitions
             ' are read here, so the period does not reach the designer.
-            Dim ob = New frmSalesItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New frmSalesItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New Email_WorkShop(lst, "Email Sales ItemWise Report"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Sales ItemWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Design Sales Item Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -301,12 +301,12 @@ Partial Public Class Startup
     Private Sub BarButtonItem206_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem206.ItemClick
         Try
 
-            Dim ob = New frmSalesCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New frmSalesCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New Email_WorkShop(lst, "Email Sales CategoryWise Report"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Sales CategoryWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Design Sales Category Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -315,12 +315,12 @@ Partial Public Class Startup
     Private Sub BarButtonItem207_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem207.ItemClick
         Try
 
-            Dim ob = New frmSalesDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New frmSalesDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New Email_WorkShop(lst, "Email Sales DateWise Report"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Sales DateWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Design Sales Date Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -409,12 +409,12 @@ Partial Public Class Startup
             ' The purchase item-wise email designer takes its field list from
             ' frmPurchaseItemwiseReport. Changing that form's grid columns changes the fields this
             ' designer offers.
-            Dim ob = New frmPurchaseItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim lst As New List(Of String)
-            For Each itm As GridColumn In ob.GridView1.Columns
-                lst.Add(itm.FieldName)
+            Dim layoutForm = New frmPurchaseItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)
+            For Each column As GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Child(New Email_WorkShop(lst, "Email Purchase ItemWise Report"), False)
+            Child(New Email_WorkShop(fieldNames, "Email Purchase ItemWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Design Sales Item Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
