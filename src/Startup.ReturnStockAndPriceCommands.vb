@@ -12,17 +12,17 @@ Partial Public Class Startup
         Try
             ' The report form is built only to read its grid's column field names and is never
             ' shown here; the dates are today's date for both bounds.
-            Dim objcustomer As New frmPurchaseCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim columns As New List(Of String)()
+            Dim layoutForm As New frmPurchaseCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)()
             ' Field names are added in GridView1's column order, so Email_WorkShop receives them
             ' in that order, duplicates included.
-            For Each c As DevExpress.XtraGrid.Columns.GridColumn In objcustomer.GridView1.Columns
-                columns.Add(c.FieldName)
+            For Each column As DevExpress.XtraGrid.Columns.GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
 
 
             ' Email_WorkShop gets the field names and the title shown on the e-mail setup form.
-            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(columns, "Email Purchase CategoryWise Report"), False)
+            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(fieldNames, "Email Purchase CategoryWise Report"), False)
         Catch ex As Exception
             ' In Visual Basic "\\" is two characters, not an escape; Windows accepts the doubled
             ' separators, so this writes to Setting\log.txt under the startup folder.
@@ -32,14 +32,14 @@ Partial Public Class Startup
    
     Private Sub BarButtonItem219_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem219.ItemClick
         Try
-            Dim objcustomer As New frmPurchaseDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim columns As New List(Of String)()
-            For Each c As DevExpress.XtraGrid.Columns.GridColumn In objcustomer.GridView1.Columns
-                columns.Add(c.FieldName)
+            Dim layoutForm As New frmPurchaseDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)()
+            For Each column As DevExpress.XtraGrid.Columns.GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
 
 
-            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(columns, "Email Purchase DateWise Report"), False)
+            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(fieldNames, "Email Purchase DateWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Design Sales Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -112,14 +112,14 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem227_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem227.ItemClick
         Try
-            Dim objcustomer As New frmSalesReturnItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim columns As New List(Of String)()
-            For Each c As DevExpress.XtraGrid.Columns.GridColumn In objcustomer.GridView1.Columns
-                columns.Add(c.FieldName)
+            Dim layoutForm As New frmSalesReturnItemwiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)()
+            For Each column As DevExpress.XtraGrid.Columns.GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
             ' The same column-gathering step as the purchase reports, here for the sales return
             ' item-wise grid.
-            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(columns, "Email Sales Return ItemWise Report"), False)
+            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(fieldNames, "Email Sales Return ItemWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Design Sales  Return Item Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -127,12 +127,12 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem228_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem228.ItemClick
         Try
-            Dim objcustomer As New frmSalesReturnCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim columns As New List(Of String)()
-            For Each c As DevExpress.XtraGrid.Columns.GridColumn In objcustomer.GridView1.Columns
-                columns.Add(c.FieldName)
+            Dim layoutForm As New frmSalesReturnCategorywiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)()
+            For Each column As DevExpress.XtraGrid.Columns.GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(columns, "Email Sales Return CategoryWise Report"), False)
+            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(fieldNames, "Email Sales Return CategoryWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Design Sales Return Category Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
@@ -140,12 +140,12 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem229_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem229.ItemClick
         Try
-            Dim objcustomer As New frmSalesReturnDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
-            Dim columns As New List(Of String)()
-            For Each c As DevExpress.XtraGrid.Columns.GridColumn In objcustomer.GridView1.Columns
-                columns.Add(c.FieldName)
+            Dim layoutForm As New frmSalesReturnDatewiseReport(0, Now.Date, Now.Date, NotifyMode.SMS, Nothing)
+            Dim fieldNames As New List(Of String)()
+            For Each column As DevExpress.XtraGrid.Columns.GridColumn In layoutForm.GridView1.Columns
+                fieldNames.Add(column.FieldName)
             Next
-            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(columns, "Email Sales Return DateWise Report"), False)
+            Global.JalteNix.GlobalModule.Child(New Email_WorkShop(fieldNames, "Email Sales Return DateWise Report"), False)
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Design Sales Return  Date Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
