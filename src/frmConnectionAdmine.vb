@@ -6,12 +6,12 @@ Public Class frmConnectionAdmine
         WaitStart()
 
 
-        Dim a As String = ButtonEdit1.Text
+        Dim masterServer As String = ButtonEdit1.Text
         If ButtonEdit1.Text <> "." Then
 
             Try
                 ' The master may be given as "host,port", as SQL Server takes it; only the host is pinged.
-                If My.Computer.Network.Ping(a.Split(","c)(0)) Then
+                If My.Computer.Network.Ping(masterServer.Split(","c)(0)) Then
                     SimpleButton1.Image = My.Resources.QuickStylesSetAsDefault
                 Else
                     SimpleButton1.Image = My.Resources.Exclamation_Mark_11px
@@ -35,7 +35,7 @@ Public Class frmConnectionAdmine
                 My.Settings("DrateNex_OfficeConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Trusted_Connection=True", ".")
             Else
                 Dim builder As SqlConnectionStringBuilder = New SqlConnectionStringBuilder
-                builder.DataSource = a
+                builder.DataSource = masterServer
                 builder.InitialCatalog = "DrateNex Office"
                 builder.PersistSecurityInfo = True
                 builder.UserID = TextEdit1.Text
