@@ -3,14 +3,14 @@ Imports DevExpress.XtraGrid
 Public Class frmGSTR_1_Summary
     Private XYear As Integer
     Private XMonth As String
-    Public Sub New(ByVal m As String, ByVal i As Integer)
+    Public Sub New(ByVal month As String, ByVal year As Integer)
 
         WaitStart()
 
         ' The B2B query matches the month with StartsWith, so a prefix also selects rows, e.g.
         ' "Nov" matches "November".
-        XMonth = m
-        XYear = i
+        XMonth = month
+        XYear = year
 
         InitializeComponent()
 
