@@ -469,19 +469,19 @@ Public Class frmBank
         If CheckRow(AdvBandedGridView2) Then
             Try
                 Dim Context As New DataClasses1DataContext
-                Dim data = (From i In Context.Bank_Balance_Ledgers.AsEnumerable Where i.identy = Val(GetRowValue(AdvBandedGridView2, colid2))).Select(Function(i) i)
+                Dim ledgerEntries = (From i In Context.Bank_Balance_Ledgers.AsEnumerable Where i.identy = Val(GetRowValue(AdvBandedGridView2, colid2))).Select(Function(i) i)
 
-                For Each bill In data
+                For Each ledgerEntry In ledgerEntries
                     ' Each delete is committed on its own. If one fails partway, the entries
                     ' already submitted stay deleted.
-                    Context.Bank_Balance_Ledgers.DeleteOnSubmit(bill)
+                    Context.Bank_Balance_Ledgers.DeleteOnSubmit(ledgerEntry)
                     Context.SubmitChanges()
                 Next
-                Dim data1 = (From i In Context.Bank_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id))).Select(Function(i) i).FirstOrDefault
+                Dim bankBalance = (From i In Context.Bank_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id))).Select(Function(i) i).FirstOrDefault
 
                 ' When no Bank Balance row matches, FirstOrDefault gives Nothing. DeleteOnSubmit
                 ' then throws, and ErrorMessage reports it.
-                Context.Bank_Balances.DeleteOnSubmit(data1)
+                Context.Bank_Balances.DeleteOnSubmit(bankBalance)
                 Context.SubmitChanges()
                 AdvBandedGridView2.DeleteSelectedRows()
             Catch ex As Exception
