@@ -10,7 +10,7 @@ Imports DevExpress.XtraEditors
 ''' </summary>
 Public Class frmBank_Balance
     Dim Report As New Bank_Ledger_Report
-    Dim d As New DateBetween
+    Dim dateDialog As New DateBetween
     Dim LastQueryFilter As String = ""
     Private bankTileImage As System.Drawing.Image
     Public Sub QuickPrint()
@@ -70,12 +70,12 @@ Public Class frmBank_Balance
     End Sub
 
     Public Sub FilterByDate()
-        If XtraDialog.Show(d, "Date Filter", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
+        If XtraDialog.Show(dateDialog, "Date Filter", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
             ' Date criteria use #...# literals; the filter covers both end dates inclusively.
-            AdvBandedGridView1.ActiveFilterString = String.Format("[date] >= #{0}# and [date] <= #{1}#", d.DateEdit1.DateTime, d.DateEdit2.DateTime)
+            AdvBandedGridView1.ActiveFilterString = String.Format("[date] >= #{0}# and [date] <= #{1}#", dateDialog.DateEdit1.DateTime, dateDialog.DateEdit2.DateTime)
             ' Only the date filter is kept for Reapplay; type filters and the filter editor never
             ' change LastQueryFilter.
-            LastQueryFilter = String.Format("[date] >= #{0}# and [date] <= #{1}#", d.DateEdit1.DateTime, d.DateEdit2.DateTime)
+            LastQueryFilter = String.Format("[date] >= #{0}# and [date] <= #{1}#", dateDialog.DateEdit1.DateTime, dateDialog.DateEdit2.DateTime)
         End If
     End Sub
 
