@@ -212,18 +212,18 @@ Partial Public Class frmManageItem
                 ' AsEnumerable loads every item row and filters in memory. The group is matched
                 ' against the Category value of the grid's focused row, so the whole group of that
                 ' row is changed.
-                Dim li = From i In New DataClasses1DataContext().linqItems.AsEnumerable() Where i.Company_Code = _CompanyCode And i.Group = GetRowValue(db.GridView1, db.ColCategory) Select i
+                Dim groupItems = From i In New DataClasses1DataContext().linqItems.AsEnumerable() Where i.Company_Code = _CompanyCode And i.Group = GetRowValue(db.GridView1, db.ColCategory) Select i
 
 
                 ' Each item is saved in its own new context with its own SubmitChanges. A failed
                 ' save is swallowed and the loop goes on, so a group can end up partly updated.
-                For Each r In li
+                For Each item In groupItems
                     If AllAskWeight.EditValue = True Then
                         With New DataClasses1DataContext
-                            ' r comes from the same table under the same company filter, so this
+                            ' item comes from the same table under the same company filter, so this
                             ' lookup by id normally finds that row. If it finds none, ToList()(0)
                             ' throws.
-                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = r.id)).ToList()(0).AskWeight = True
+                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = item.id)).ToList()(0).AskWeight = True
                             Try
                                 .SubmitChanges()
                             Catch
@@ -231,7 +231,7 @@ Partial Public Class frmManageItem
                         End With
                     Else
                         With New DataClasses1DataContext
-                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = r.id)).ToList()(0).AskWeight = False
+                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = item.id)).ToList()(0).AskWeight = False
                             Try
                                 .SubmitChanges
                             Catch
@@ -249,13 +249,13 @@ Partial Public Class frmManageItem
                 WaitStart()
                 ' Same per-item pattern as AllAskWeight: load all rows, filter by the focused
                 ' row's group, and save each item separately with its failures swallowed.
-                Dim li = From i In New DataClasses1DataContext().linqItems.AsEnumerable() Where i.Company_Code = _CompanyCode And i.Group = GetRowValue(db.GridView1, db.ColCategory) Select i
+                Dim groupItems = From i In New DataClasses1DataContext().linqItems.AsEnumerable() Where i.Company_Code = _CompanyCode And i.Group = GetRowValue(db.GridView1, db.ColCategory) Select i
 
 
-                For Each r In li
+                For Each item In groupItems
                     If AllSellIncludeTax.EditValue = True Then
                         With New DataClasses1DataContext
-                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = r.id)).ToList()(0).Sell_Include_Tax = True
+                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = item.id)).ToList()(0).Sell_Include_Tax = True
                             Try
                                 .SubmitChanges()
                             Catch
@@ -263,7 +263,7 @@ Partial Public Class frmManageItem
                         End With
                     Else
                         With New DataClasses1DataContext
-                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = r.id)).ToList()(0).Sell_Include_Tax = False
+                            .linqItems.Where(Function(i) (i.Company_Code = _CompanyCode) And (i.id = item.id)).ToList()(0).Sell_Include_Tax = False
                             Try
                                 .SubmitChanges()
                             Catch

@@ -58,23 +58,23 @@ Partial Public Class frmManageItem
         End Try
     End Sub
     Private Sub ApplyingNavBars()
-        Dim A As NavBarGroup = New NavBarGroup()
-        Dim s As NavBarGroup = New NavBarGroup()
-        Dim z As NavBarGroup = New NavBarGroup()
-        A.Caption = "Group"
-        A.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+        Dim groupingGroup As NavBarGroup = New NavBarGroup()
+        Dim sortAscendingGroup As NavBarGroup = New NavBarGroup()
+        Dim sortDescendingGroup As NavBarGroup = New NavBarGroup()
+        groupingGroup.Caption = "Group"
+        groupingGroup.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
 
-        s.Caption = "Sort (A-Z)"
-        s.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+        sortAscendingGroup.Caption = "Sort (A-Z)"
+        sortAscendingGroup.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
 
-        z.Caption = "Sort (Z-A)"
-        z.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+        sortDescendingGroup.Caption = "Sort (Z-A)"
+        sortDescendingGroup.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
         For Each COl As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-            Dim nv As NavBarItem = NavBarControl1.Items.Add()
-            nv.Caption = COl.FieldName
+            Dim navItem As NavBarItem = NavBarControl1.Items.Add()
+            navItem.Caption = COl.FieldName
             ' Only DateTime columns get a small image to mark them.
             If COl.ColumnType.ToString = "System.DateTime" Then
-                nv.SmallImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+                navItem.SmallImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
             End If
             ' The comparison is lower-case. Id and company code columns get a nav item but are not
             ' linked into any group, so they cannot be grouped or sorted from the panel.
@@ -82,15 +82,15 @@ Partial Public Class frmManageItem
                 Case "id"
                 Case "company code"
                 Case Else
-                    s.ItemLinks.Add(nv)
-                    z.ItemLinks.Add(nv)
-                    A.ItemLinks.Add(nv)
+                    sortAscendingGroup.ItemLinks.Add(navItem)
+                    sortDescendingGroup.ItemLinks.Add(navItem)
+                    groupingGroup.ItemLinks.Add(navItem)
             End Select
         Next
 
-        NavBarControl1.Groups.Add(A)
-        NavBarControl1.Groups.Add(s)
-        NavBarControl1.Groups.Add(z)
+        NavBarControl1.Groups.Add(groupingGroup)
+        NavBarControl1.Groups.Add(sortAscendingGroup)
+        NavBarControl1.Groups.Add(sortDescendingGroup)
     End Sub
 
     Private Sub NavBarControl1_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles NavBarControl1.LinkClicked
