@@ -12,30 +12,30 @@ Partial Public Class frmPOSMain
 
     Public Sub EditdLinq_Management_ForNew()
         Try
-            Dim dbdatacontext2 = New DataClasses1DataContext()
+            Dim db = New DataClasses1DataContext()
 
-            Dim passportDTO1 = (From i In dbdatacontext2.Business_Balance_Ledgers
+            Dim lastEntry = (From i In db.Business_Balance_Ledgers
                                Where i.Identy = Val(LookUpEdit1.EditValue) And
                              i.Company_Code = _CompanyCode
                                Order By i.id Descending
                                Select i).FirstOrDefault()
             ' A customer with no earlier ledger entry gets no adjustment entry.
-            If passportDTO1 Is Nothing Then Return
+            If lastEntry Is Nothing Then Return
 
-            Dim m As New Business_Balance_Ledger
-            With m
+            Dim ledgerEntry As New Business_Balance_Ledger
+            With ledgerEntry
                 .Date = Date.Now
                 .Type = "Sale Item Adjust"
                 .Note = GetTotal(colTotalAmt_).ToString + " Ruppes debit added"
                 If Oldvalue > GetTotal(colTotalAmt_) Then
-                    Dim db As Object = Oldvalue - GetTotal(colTotalAmt_)
-                    .Note = db.ToString + "Ruppes cleared from sale"
-                    .Credit = db
+                    Dim difference As Object = Oldvalue - GetTotal(colTotalAmt_)
+                    .Note = difference.ToString + "Ruppes cleared from sale"
+                    .Credit = difference
                 Else
                     If Oldvalue < GetTotal(colTotalAmt_) Then
-                        Dim db As Object = GetTotal(colTotalAmt_) - Oldvalue
-                        .Note = db.ToString + " Ruppes added from sale"
-                        .Debit = db
+                        Dim difference As Object = GetTotal(colTotalAmt_) - Oldvalue
+                        .Note = difference.ToString + " Ruppes added from sale"
+                        .Debit = difference
                     End If
                 End If
                 .Doc_No = OldInvoice
@@ -43,25 +43,25 @@ Partial Public Class frmPOSMain
                 .Identy = Val(LookUpEdit1.EditValue)
                 ' This starting value survives only when the old and new totals are equal, and
                 ' then no debit or credit is set. Otherwise the branches below replace it.
-                .Closing_Balance = Convert.ToDouble(passportDTO1.Closing_Balance)
+                .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance)
                 If Oldvalue > GetTotal(colTotalAmt_) Then
-                    Dim db As Object = Oldvalue - GetTotal(colTotalAmt_)
+                    Dim difference As Object = Oldvalue - GetTotal(colTotalAmt_)
 
                     ' Worked numbers: with an old total of 500, a new total of 300 and a last
                     ' closing balance of 1000, the entry credits 200 and closes at 1200.
-                    .Closing_Balance = Convert.ToDouble(passportDTO1.Closing_Balance) + (db)
+                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + (difference)
                 Else
                     If Oldvalue < GetTotal(colTotalAmt_) Then
-                        Dim db As Object = GetTotal(colTotalAmt_) - Oldvalue
+                        Dim difference As Object = GetTotal(colTotalAmt_) - Oldvalue
                         ' With an old total of 300, a new total of 500 and a last closing balance
                         ' of 1000, the entry debits 200 and closes at 800.
-                        .Closing_Balance = Convert.ToDouble(passportDTO1.Closing_Balance) + (-db)
+                        .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + (-difference)
                     End If
                 End If
 
             End With
-            dbdatacontext2.Business_Balance_Ledgers.InsertOnSubmit(m)
-            dbdatacontext2.SubmitChanges()
+            db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
+            db.SubmitChanges()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "" & "\\Setting\\" & "log.txt", Environment.NewLine & "POS EDITDLINQ_MANAGEMENT_FORNEW" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
             Throw
@@ -73,30 +73,30 @@ Partial Public Class frmPOSMain
         Try
             ' The gift ledger is touched only when the current company row has a nonzero IsGift.
             If Val(GetCurrentRowValueViaBinding(CompanyBindingSource, "IsGift")) <> 0 Then
-                Dim dbdatacontexttop = New DataClasses1DataContext()
-                If (From i In dbdatacontexttop.linqBusinesses
+                Dim db = New DataClasses1DataContext()
+                If (From i In db.linqBusinesses
                     Where i.id = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode
                     Order By i.id Descending
                     Select i).FirstOrDefault().Business_Name = "Visitor" Then
                     Return
                 End If
-                Dim passportDTO = (From i In dbdatacontexttop.GiftLedgerDetails
+                Dim lastGiftEntry = (From i In db.GiftLedgerDetails
                                 Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode
                                 Order By i.id Descending
                                 Select i).FirstOrDefault()
                 ' A customer with no earlier gift entry gets no gift entry.
-                If passportDTO IsNot Nothing Then
+                If lastGiftEntry IsNot Nothing Then
                     Dim linqpos As NewsDBMLDataContext = New NewsDBMLDataContext
                     ' The band is matched on the new total rounded to a whole number, with both
                     ' bounds inclusive. Where bands overlap, the highest Id wins.
-                    Dim point = (From i In linqpos.Set_GiftCardValues
+                    Dim giftBand = (From i In linqpos.Set_GiftCardValues
                                  Where i.Company_Code = _CompanyCode And (i.From_Value <= Convert.ToInt32(GetTotal(colTotalAmt_)) And i.To_Value >= (Convert.ToInt32(GetTotal(colTotalAmt_))))
                                  Order By i.Id Descending
                                  Select i).FirstOrDefault()
                     ' If no band covers the total, no gift entry is written.
-                    If point IsNot Nothing Then
-                        Dim m As New GiftLedgerDetail
-                        With m
+                    If giftBand IsNot Nothing Then
+                        Dim giftEntry As New GiftLedgerDetail
+                        With giftEntry
                             .Date = Date.Now
                             .Type = ""
                             .Doc_No = OldInvoice
@@ -104,25 +104,25 @@ Partial Public Class frmPOSMain
                             .Identy = Val(LookUpEdit1.EditValue)
                             ' When the totals are equal, the entry keeps this closing balance and
                             ' gets no note, credit or debit.
-                            .Closing_Balance = Convert.ToDouble(passportDTO.Closing_Balance)
+                            .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance)
                             If Oldvalue > GetTotal(colTotalAmt_) Then
-                                Dim db As Object = Oldvalue - GetTotal(colTotalAmt_)
-                                .Note = point.Point.ToString + " Ruppes Credit added"
-                                .Credit = point.Point
+                                Dim difference As Object = Oldvalue - GetTotal(colTotalAmt_)
+                                .Note = giftBand.Point.ToString + " Ruppes Credit added"
+                                .Credit = giftBand.Point
                                 ' The gift closing balance moves by the rupee difference, not by
                                 ' the band's points.
-                                .Closing_Balance = Convert.ToDouble(passportDTO.Closing_Balance) + (db)
+                                .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + (difference)
                             Else
                                 If Oldvalue < GetTotal(colTotalAmt_) Then
-                                    Dim db As Object = GetTotal(colTotalAmt_) - Oldvalue
-                                    .Note = point.Point.ToString + "Ruppes Debit added"
-                                    .Debit = point.Point
-                                    .Closing_Balance = Convert.ToDouble(passportDTO.Closing_Balance) + (-db)
+                                    Dim difference As Object = GetTotal(colTotalAmt_) - Oldvalue
+                                    .Note = giftBand.Point.ToString + "Ruppes Debit added"
+                                    .Debit = giftBand.Point
+                                    .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + (-difference)
                                 End If
                             End If
                         End With
-                        dbdatacontexttop.GiftLedgerDetails.InsertOnSubmit(m)
-                        dbdatacontexttop.SubmitChanges()
+                        db.GiftLedgerDetails.InsertOnSubmit(giftEntry)
+                        db.SubmitChanges()
                     End If
                 End If
             End If
