@@ -54,8 +54,8 @@ Partial Public Class frmPOSMain
                     dc.GiftLedgerMasters.InsertOnSubmit(giftLedger)
                     dc.SubmitChanges()
 
-                    Dim obj As New GiftLedgerDetail
-                    With obj
+                    Dim openingEntry As New GiftLedgerDetail
+                    With openingEntry
                         .Date = Now()
                         .Type = "Opening"
                         .Note = "Opening with Credit"
@@ -67,27 +67,27 @@ Partial Public Class frmPOSMain
                         .Closing_Balance = New Int32
                     End With
 
-                    dc.GiftLedgerDetails.InsertOnSubmit(obj)
+                    dc.GiftLedgerDetails.InsertOnSubmit(openingEntry)
                     dc.SubmitChanges()
                 End If
 
 
                 ' The row with the highest id holds the current running balance.
-                Dim data As GiftLedgerDetail = (From i In dc.GiftLedgerDetails Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-                If data IsNot Nothing Then
+                Dim lastGiftEntry As GiftLedgerDetail = (From i In dc.GiftLedgerDetails Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+                If lastGiftEntry IsNot Nothing Then
                     Dim c As New NewsDBMLDataContext
                     ' Both tier bounds are inclusive, and the highest Id wins when tiers overlap.
                     ' Convert.ToInt32 rounds halves to even, so a total of 2500.5 is matched as
                     ' 2500. With no matching tier, nothing is credited.
-                    Dim d As Set_GiftCardValue = (From i In c.Set_GiftCardValues Where i.Company_Code = _CompanyCode And i.From_Value <= Convert.ToInt32(GetTotal(colTotalAmt_)) And i.To_Value >= Convert.ToInt32(GetTotal(colTotalAmt_)) Order By i.Id Descending Select i).FirstOrDefault
+                    Dim giftBand As Set_GiftCardValue = (From i In c.Set_GiftCardValues Where i.Company_Code = _CompanyCode And i.From_Value <= Convert.ToInt32(GetTotal(colTotalAmt_)) And i.To_Value >= Convert.ToInt32(GetTotal(colTotalAmt_)) Order By i.Id Descending Select i).FirstOrDefault
 
-                    If d IsNot Nothing Then
+                    If giftBand IsNot Nothing Then
 
-                        Dim obj_CR_DR_pend As New GiftLedgerDetail
-                        With obj_CR_DR_pend
+                        Dim giftEntry As New GiftLedgerDetail
+                        With giftEntry
                             .Date = DateTime.Now
                             .Type = "" 'Only customer new sale invoice, sale return, gift voucher add ect record credit and debit here as per total entry.
-                            .Note = d.Point.ToString + " Ruppes Credit added"
+                            .Note = giftBand.Point.ToString + " Ruppes Credit added"
 
                             If Invoice_ID.ToString = "" Then
                                 .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
@@ -100,11 +100,11 @@ Partial Public Class frmPOSMain
 
                             .Company_Code = _CompanyCode
                             .Identy = Val(LookUpEdit1.EditValue)
-                            .Credit = d.Point
+                            .Credit = giftBand.Point
                             ' Running balance: a previous 120 plus 50 points gives 170.
-                            .Closing_Balance = Convert.ToDouble(data.Closing_Balance) + d.Point
+                            .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + giftBand.Point
                         End With
-                        dc.GiftLedgerDetails.InsertOnSubmit(obj_CR_DR_pend)
+                        dc.GiftLedgerDetails.InsertOnSubmit(giftEntry)
                         dc.SubmitChanges()
 
                     End If
@@ -124,11 +124,11 @@ Partial Public Class frmPOSMain
     Public Sub Linq_Management_ForNew()
         Try
             Dim dc As New DataClasses1DataContext
-            Dim data As Business_Balance_Ledger = (From i In dc.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
-            If data IsNot Nothing Then
+            Dim lastEntry As Business_Balance_Ledger = (From i In dc.Business_Balance_Ledgers Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
+            If lastEntry IsNot Nothing Then
 
-                Dim obj_CR_DR_pend As New Business_Balance_Ledger
-                With obj_CR_DR_pend
+                Dim ledgerEntry As New Business_Balance_Ledger
+                With ledgerEntry
                     .Date = DateTime.Now
                     .Type = "Sale Item" 'Only customer new sale invoice, sale return, gift voucher add ect record credit and debit here as per total entry.
                     .Note = GetTotal(colTotalAmt_).ToString + " Ruppes debit added"
@@ -140,14 +140,14 @@ Partial Public Class frmPOSMain
                     .Company_Code = _CompanyCode
                     .Identy = Val(LookUpEdit1.EditValue)
                     .Debit = GetTotal(colTotalAmt_)
-                    If data IsNot Nothing Then
-                        .Closing_Balance = Convert.ToDouble(data.Closing_Balance) - GetTotal(colTotalAmt_)
+                    If lastEntry IsNot Nothing Then
+                        .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) - GetTotal(colTotalAmt_)
                     Else
                         .Closing_Balance = -GetTotal(colTotalAmt_)
                     End If
 
                 End With
-                dc.Business_Balance_Ledgers.InsertOnSubmit(obj_CR_DR_pend)
+                dc.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
                 dc.SubmitChanges()
 
             End If
