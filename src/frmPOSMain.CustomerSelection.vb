@@ -78,9 +78,9 @@ Partial Public Class frmPOSMain
                     Dim dc As New DataClasses1DataContext()
                     ' The newest price list assigned to this customer wins; without one, the
                     ' newest list for the customer's group is used.
-                    Dim group = (From j In dc.Business_PriceLists Where j.Business_ID = Convert.ToInt32(Me.LookUpEdit1.EditValue) And j.Company_ID = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
-                    If group IsNot Nothing Then
-                        LookUpEdit2.EditValue = group.PriceList_CategoryID
+                    Dim customerPriceList = (From j In dc.Business_PriceLists Where j.Business_ID = Convert.ToInt32(Me.LookUpEdit1.EditValue) And j.Company_ID = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
+                    If customerPriceList IsNot Nothing Then
+                        LookUpEdit2.EditValue = customerPriceList.PriceList_CategoryID
                         CheckEdit1.Checked = True
 
                     Else
@@ -88,9 +88,9 @@ Partial Public Class frmPOSMain
                         ' With an empty group there is nothing to look up, and the price list
                         ' checkbox stays cleared.
                         If LookUpColumn(sender, "Group") <> "" Then
-                            Dim categorywise = (From j In dc.Business_CategoryWisePriceLists Where j.Business_CategoryID = Convert.ToInt32(LookUpColumn(sender, "Group")) And j.Company_ID = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
-                            If categorywise IsNot Nothing Then
-                                Me.LookUpEdit2.EditValue = categorywise.PriceList_CategoryID
+                            Dim groupPriceList = (From j In dc.Business_CategoryWisePriceLists Where j.Business_CategoryID = Convert.ToInt32(LookUpColumn(sender, "Group")) And j.Company_ID = _CompanyCode Order By j.ID Descending Select j).FirstOrDefault
+                            If groupPriceList IsNot Nothing Then
+                                Me.LookUpEdit2.EditValue = groupPriceList.PriceList_CategoryID
 
                                 CheckEdit1.Checked = True
 

@@ -123,14 +123,14 @@ Partial Public Class frmPOSMain1
             ' The customer's own price list wins, taking the highest ID for this customer and
             ' company. Otherwise the list for the customer's Group is used. If neither exists, the
             ' editor gets -1 and CheckEdit1 is unchecked.
-            Dim ressult =
+            Dim customerPriceList =
                 (From j In db.Business_PriceLists
                 Where j.Business_ID = Convert.ToInt32(LookUpEdit1.EditValue) And j.Company_ID = _CompanyCode
             ) _
             .OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
 
-            If ressult IsNot Nothing Then
-                LookUpEdit2.EditValue = ressult.PriceList_CategoryID
+            If customerPriceList IsNot Nothing Then
+                LookUpEdit2.EditValue = customerPriceList.PriceList_CategoryID
                 CheckEdit1.Checked = True
 
             Else
@@ -140,14 +140,14 @@ Partial Public Class frmPOSMain1
                 LookUpEdit2.EditValue = -1
                 CheckEdit1.Checked = False
 
-                Dim resullt0 =
+                Dim groupPriceList =
                     (From j In db.Business_CategoryWisePriceLists
                     Where j.Business_CategoryID = Convert.ToInt32(LookUpColumn(sender, "Group")) And j.Company_ID = _CompanyCode
                 ) _
                 .OrderByDescending(Function(j) j.ID).Select(Function(j) j).FirstOrDefault
 
-                If resullt0 IsNot Nothing Then
-                    LookUpEdit2.EditValue = resullt0.PriceList_CategoryID
+                If groupPriceList IsNot Nothing Then
+                    LookUpEdit2.EditValue = groupPriceList.PriceList_CategoryID
                     CheckEdit1.Checked = True
 
                 Else
