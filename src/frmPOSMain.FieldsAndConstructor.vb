@@ -30,7 +30,7 @@ Partial Public Class frmPOSMain
     Dim characters As New StringBuilder()
     Dim numbers As New StringBuilder()
     Dim zeroPattern As New StringBuilder()
-    Dim strInvoiceIDD As StringBuilder = zeroPattern
+    Dim invoiceIdPattern As StringBuilder = zeroPattern
     Dim Invoice_ID As Int64 = 0
     Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString

@@ -48,9 +48,9 @@ Partial Public Class frmPOSMain
             ' Builds a zero mask of _InvoiceLength digits. With a length of 5 and number 42 the ID
             ' becomes prefix & "00042". A number longer than the mask is not cut short, so 123456
             ' stays "123456".
-            strInvoiceIDD.Clear()
+            invoiceIdPattern.Clear()
             For i = 1 To _InvoiceLength
-                strInvoiceIDD.Append("0")
+                invoiceIdPattern.Append("0")
             Next
 
             If InvoiceMax IsNot Nothing Then
@@ -88,7 +88,7 @@ Partial Public Class frmPOSMain
                 ' Both the company's last number and the formatted ID are set on the bound rows
                 ' before the saves below, so those saves store the new number.
                 SetCurrentRowValueViaBinding(CompanyBindingSource, "New Sale Last", Invoice_ID.ToString)
-                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID))
+                SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]", _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID))
             End If
             ' The stock, staff and invoice rows are saved before the payment and ledger rows that
             ' refer to the invoice ID.
@@ -118,7 +118,7 @@ Partial Public Class frmPOSMain
                         If Invoice_ID.ToString = "" Then
                             .Invoice_ID = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                         Else
-                            .Invoice_ID = _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID)
+                            .Invoice_ID = _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID)
                         End If
                         .Counter_Name = GblCounterName
                     End With
@@ -154,7 +154,7 @@ Partial Public Class frmPOSMain
                                                 If Invoice_ID.ToString = "" Then
                                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                                 Else
-                                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID)
+                                                    .Doc_No = _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID)
                                                 End If
                                                 .Company_Code = _CompanyCode
                                                 .Identy = Val(LookUpEdit1.EditValue)
@@ -188,7 +188,7 @@ Partial Public Class frmPOSMain
                                     If Invoice_ID.ToString = "" Then
                                         .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                     Else
-                                        .Doc_No = _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID)
+                                        .Doc_No = _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID)
                                     End If
                                     .Company_Code = _CompanyCode
                                     .Identy = Val(LookUpEdit1.EditValue)
@@ -223,7 +223,7 @@ Partial Public Class frmPOSMain
                                         If Invoice_ID.ToString = "" Then
                                             .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                         Else
-                                            .Doc_No = _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID)
+                                            .Doc_No = _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID)
                                         End If
                                         .Company_ID = _CompanyCode
                                         .PreCardNo = row("Detail").ToString
@@ -263,7 +263,7 @@ Partial Public Class frmPOSMain
                                             If Invoice_ID.ToString = "" Then
                                                 .Invoice_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                             Else
-                                                .Invoice_No = _NewSalePrefix & String.Format("{0:" & strInvoiceIDD.ToString & "}", Invoice_ID)
+                                                .Invoice_No = _NewSalePrefix & String.Format("{0:" & invoiceIdPattern.ToString & "}", Invoice_ID)
                                             End If
                                         End With
                                         .tblReceipts.InsertOnSubmit(StudentsTable)
