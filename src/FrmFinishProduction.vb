@@ -4,7 +4,7 @@ Imports System.Security.Cryptography
 Imports System.IO
 Public Class FrmFinishProduction
     Dim GblProRowTable As New DataTable
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim globamode As Mode
     Dim ID As Integer = -1

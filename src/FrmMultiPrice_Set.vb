@@ -36,7 +36,7 @@ Public Class FrmMultiPrice_Set
         End With
         Return dt
     End Function
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim conn As New SqlConnection
     Dim comm As New SqlCommand

@@ -15,7 +15,7 @@ Imports DevExpress.XtraNavBar
 ''' BindingSource1, and SqlDataSource1 feeds the component list.
 ''' </summary>
 Public Class FrmProduction
-    Private consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Private appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     ''' <summary>
     ''' The delete uses this connection string through SqlClient. The grids build theirs from
     ''' My.Settings in refresh and FocusedRowChanged.

@@ -7,7 +7,7 @@ Imports DevExpress.XtraNavBar
 ''' panel when it loads.
 ''' </summary>
 Public Class Frm_FinishProduction
-    Dim consss As String = System.Windows.Forms.Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = System.Windows.Forms.Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GlobalModule.GblConectionString
     ''' <summary>
     ''' Opens FrmFinishProduction in new-row mode, then reloads the master list. Also wired as a

@@ -4,7 +4,7 @@ Imports System.IO
 Public Class Frm_FtpBackup
   
     Dim G_URL As Integer = 0
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
 
     Private Sub Email_Manager_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Public Class Frm_Production
     Dim GblProRowTable As New DataTable
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Private con As String
     ''' <summary>
     ''' Chooses between insert (NewRow) and update (EditRow) in BtnSave_Click.

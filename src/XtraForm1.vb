@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Public Class XtraForm1
 
    
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
 
     Public Sub FillUrl()

@@ -32,7 +32,7 @@ Partial Public Class frmPOSMain
     Dim zeroPattern As New StringBuilder()
     Dim invoiceIdPattern As StringBuilder = zeroPattern
     Dim Invoice_ID As Int64 = 0
-    Dim consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Dim appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
     Dim con As String = GblConectionString
     Dim GblCashAmount As Double = 0
 

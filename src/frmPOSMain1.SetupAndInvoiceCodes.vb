@@ -15,7 +15,7 @@ Partial Public Class frmPOSMain1
     Dim numbers As New StringBuilder
     Dim zeroPattern As New StringBuilder
 
-    Private consss As String = Application.StartupPath.Replace("\bin\x86\Release", "")
+    Private appFolder As String = Application.StartupPath.Replace("\bin\x86\Release", "")
 
     Private con As String = GblConectionString
 
