@@ -30,10 +30,10 @@ Partial Public Class frmPOSMain
 
                     ' The newest ledger entry with a set Available holds the item's running
                     ' balance. An item with no such entry gets no restock entry.
-                    Dim lastquantity = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(deleteditem) And i.Available <> Nothing Select i).FirstOrDefault
-                    If lastquantity IsNot Nothing Then
+                    Dim lastEntry = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(deleteditem) And i.Available <> Nothing Select i).FirstOrDefault
+                    If lastEntry IsNot Nothing Then
 
-                        Dim Pro_Qty = lastquantity.Available
+                        Dim lastAvailable = lastEntry.Available
                         Dim inventoryEntry As New tblinventoryledger
 
                         With inventoryEntry
@@ -44,7 +44,7 @@ Partial Public Class frmPOSMain
                             .Item = Val(deleteditem)
                             ' Stock comes back. For example, a balance of 10 with 3 deleted gives
                             ' Available 13 and Sold -3.
-                            .Available = (Pro_Qty) + (deleteditemquantity)
+                            .Available = (lastAvailable) + (deleteditemquantity)
                             .Type = "Sale Item Deleted"
                             .Note = "<color=red>" & deleteditemquantity.ToString & " Item Deleted"
                             .Counter_Name = GblCounterName
@@ -68,20 +68,20 @@ Partial Public Class frmPOSMain
 
                         If BOM IsNot Nothing Then
 
-                            Dim all As IEnumerable(Of Production_Row_Detail) = _Context2.Production_Row_Details.AsEnumerable.Where(Function(i) i.P_ID = BOM.ID)
-                            If all IsNot Nothing Then
+                            Dim componentRows As IEnumerable(Of Production_Row_Detail) = _Context2.Production_Row_Details.AsEnumerable.Where(Function(i) i.P_ID = BOM.ID)
+                            If componentRows IsNot Nothing Then
 
-                                For Each row In all
-                                    Dim lastquantity_bom = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(row.P_Row_ID) And i.Available <> Nothing Select i).FirstOrDefault
-                                    If lastquantity_bom IsNot Nothing Then
+                                For Each row In componentRows
+                                    Dim componentLastEntry = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(row.P_Row_ID) And i.Available <> Nothing Select i).FirstOrDefault
+                                    If componentLastEntry IsNot Nothing Then
 
-                                        Dim Pro_Qty = lastquantity_bom.Available
+                                        Dim componentAvailable = componentLastEntry.Available
 
                                         Dim inventoryEntry_bom As New tblinventoryledger
                                         inventoryEntry_bom.Sold = -(deleteditemquantity * row.Unit)
                                         ' Each component gets back the deleted quantity times its
                                         ' Unit. For example, 2 deleted with Unit 0.5 returns 1.
-                                        inventoryEntry_bom.Available = (Pro_Qty) + (deleteditemquantity * row.Unit)
+                                        inventoryEntry_bom.Available = (componentAvailable) + (deleteditemquantity * row.Unit)
                                         inventoryEntry_bom.Date = Now
                                         With inventoryEntry_bom
                                             .Note = "<color=gray>" & (deleteditemquantity * row.Unit).ToString & " Item Sold"
@@ -105,14 +105,14 @@ Partial Public Class frmPOSMain
                     Dim item = GridView5.GetRowCellValue(rowIndex, colItem)
                     Dim quantity = GridView5.GetRowCellValue(rowIndex, colQuantity)
 
-                    Dim lastquantity1_1 = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(item) And i.Available <> Nothing Select i).FirstOrDefault
+                    Dim lastEntry = (From i In _Context11.tblinventoryledgers Order By i.id Descending Where i.Item = Val(item) And i.Available <> Nothing Select i).FirstOrDefault
                     ' An entry is written only when the quantity differs from the last saved
                     ' quantity. A DBNull last quantity compares as -1, so a line added during the
                     ' edit counts as changed.
-                    If lastquantity1_1 IsNot Nothing AndAlso lastquantity1_1 IsNot Nothing AndAlso GridView5.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView5.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView5.GetRowCellValue(rowIndex, colLastQuantity)) Then
+                    If lastEntry IsNot Nothing AndAlso lastEntry IsNot Nothing AndAlso GridView5.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView5.GetRowCellValue(rowIndex, colLastQuantity)) = True, -1, GridView5.GetRowCellValue(rowIndex, colLastQuantity)) Then
 
 
-                        Dim Pro_Qty7877 = lastquantity1_1.Available
+                        Dim lastAvailable = lastEntry.Available
                         Dim inventoryEntryedit As New tblinventoryledger
 
 
@@ -123,7 +123,7 @@ Partial Public Class frmPOSMain
                                 .Date = Now
                                 .Doc_No = OldInvoice
                                 .Item = Val(item)
-                                .Available = Pro_Qty7877 - GridView5.GetRowCellValue(rowIndex, colQuantity)
+                                .Available = lastAvailable - GridView5.GetRowCellValue(rowIndex, colQuantity)
                                 .Type = "Sale Item Edit Add "
                                 .Sold = (GridView5.GetRowCellValue(rowIndex, colQuantity))
                                 .Note = "<color=gray>" & GridView5.GetRowCellValue(rowIndex, colQuantity).ToString & " Item Sale From Edit Invoice"
@@ -142,7 +142,7 @@ Partial Public Class frmPOSMain
                                 If GridView5.GetRowCellValue(rowIndex, colQuantity) < GridView5.GetRowCellValue(rowIndex, colLastQuantity) Then
                                     .Type = "Sale Item Edit "
                                     .Note = Convert.ToDouble((Convert.ToDouble(GridView5.GetRowCellValue(rowIndex, colLastQuantity)) - Convert.ToDouble((GridView5.GetRowCellValue(rowIndex, colQuantity))))).ToString & "Sale Item From Edit"
-                                    .Available = Pro_Qty7877 + (GridView5.GetRowCellValue(rowIndex, colLastQuantity) - GridView5.GetRowCellValue(rowIndex, colQuantity))
+                                    .Available = lastAvailable + (GridView5.GetRowCellValue(rowIndex, colLastQuantity) - GridView5.GetRowCellValue(rowIndex, colQuantity))
                                     .Counter_Name = GblCounterName
                                     .User_ID = _UserName
                                     .Sold = -(GridView5.GetRowCellValue(rowIndex, colLastQuantity) - GridView5.GetRowCellValue(rowIndex, colQuantity))
@@ -152,7 +152,7 @@ Partial Public Class frmPOSMain
                                     ' example, last 3 and now 5 gives Sold 2 and Available -2.
                                     .Sold = (Convert.ToDouble(GridView5.GetRowCellValue(rowIndex, colQuantity)) - Convert.ToDouble(GridView5.GetRowCellValue(rowIndex, colLastQuantity)))
                                     .Note = "<color=gray>" & inventoryEntryedit.Sold.ToString & " Item Sale From Edit"
-                                    .Available = Pro_Qty7877 - inventoryEntryedit.Sold
+                                    .Available = lastAvailable - inventoryEntryedit.Sold
                                     .Counter_Name = GblCounterName
                                     .User_ID = _UserName
                                 End If
