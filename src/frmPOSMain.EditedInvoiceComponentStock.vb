@@ -5,23 +5,23 @@ Partial Public Class frmPOSMain
 
     Private Sub Edit_Production()
         Try
-            Dim dtr As NewsDBMLDataContext = New NewsDBMLDataContext
+            Dim db As NewsDBMLDataContext = New NewsDBMLDataContext
 
             For rowIndex As Integer = 0 To GridView5.DataRowCount - 1 Step 1
-                Dim _FindItamId = CInt(GridView5.GetRowCellValue(rowIndex, colItem))
+                Dim itemId = CInt(GridView5.GetRowCellValue(rowIndex, colItem))
 
                 Dim _Quantity = CDbl(GridView5.GetRowCellValue(rowIndex, colQuantity))
                 Dim productionDataContext = New DataClasses1DataContext
 
-                Dim _productionMaster = productionDataContext.Production_Masters.Where(Function(i) i.P_ItemID = Val(_FindItamId) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault()
+                Dim _productionMaster = productionDataContext.Production_Masters.Where(Function(i) i.P_ItemID = Val(itemId) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault()
                 If _productionMaster IsNot Nothing Then
                     ' AsEnumerable runs this filter in memory over every production row.
-                    Dim CalProductProducedQuantity = productionDataContext.Production_Row_Details.AsEnumerable().Where(Function(i) Val(i.P_Item) = _FindItamId).Select(Function(i) i)
-                    If CalProductProducedQuantity IsNot Nothing Then
-                        For Each item In CalProductProducedQuantity
+                    Dim componentRows = productionDataContext.Production_Row_Details.AsEnumerable().Where(Function(i) Val(i.P_Item) = itemId).Select(Function(i) i)
+                    If componentRows IsNot Nothing Then
+                        For Each item In componentRows
                             ' The newest ledger row for the component holds its running balance,
                             ' which the new row builds on.
-                            Dim _inventoryLedger = dtr.tblinventoryledgers.Where(Function(i) i.Item = Val(item.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
+                            Dim _inventoryLedger = db.tblinventoryledgers.Where(Function(i) i.Item = Val(item.P_Row_ID)).OrderByDescending(Function(i) i.id).Select(Function(i) i).FirstOrDefault()
                             ' A ledger row is written only when the quantity changed. A missing
                             ' last quantity compares as -1, so any non-negative quantity passes.
                             If _inventoryLedger IsNot Nothing And GridView5.GetRowCellValue(rowIndex, colQuantity) <> IIf(IsDBNull(GridView5.GetRowCellValue(rowIndex, colLastQuantity)), -1, GridView5.GetRowCellValue(rowIndex, colLastQuantity)) Then
@@ -70,11 +70,11 @@ Partial Public Class frmPOSMain
                                     End With
                                 End If
 
-                                dtr.tblinventoryledgers.InsertOnSubmit(_inventoryLedgerNew)
+                                db.tblinventoryledgers.InsertOnSubmit(_inventoryLedgerNew)
                                 ' Each row is submitted before the next lookup, so a later
                                 ' component with the same P_Row_ID reads this row as the newest
                                 ' balance.
-                                dtr.SubmitChanges()
+                                db.SubmitChanges()
                             End If
                         Next
                     End If
