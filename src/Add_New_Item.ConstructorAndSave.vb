@@ -153,6 +153,7 @@ Partial Public Class Add_New_Item
             End If
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' The stock record and its opening entry are made once, for a new item; frminventory
         ' adjusts them afterwards.
