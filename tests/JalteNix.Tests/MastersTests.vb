@@ -252,6 +252,32 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub BankListOfTheOpeningBalanceFormSavesToTheBanks()
+        Dim company = UseCompany()
+        Dim name = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using f As New New_Bank_Ledger("new", 0)
+            f.Show()
+            Dim banks = f.DrateNex_OfficeDataSet.Banks1
+            Dim row = banks.NewRow()
+            row("Bank Name") = name
+            row("A/C No") = "001122"
+            row("Company Code") = company
+            banks.Rows.Add(row)
+            f.Banks1TableAdapter.Update(banks)
+            row("Branch Name") = "Main"
+            f.Banks1TableAdapter.Update(banks)
+            Using db As New DataClasses1DataContext
+                Assert.Equal("Main", db.ExecuteQuery(Of String)("SELECT [Branch Name] FROM Banks WHERE [Bank Name] = {0} AND [Company Code] = {1}", name, company).Single())
+            End Using
+            row.Delete()
+            f.Banks1TableAdapter.Update(banks)
+        End Using
+        Using db As New DataClasses1DataContext
+            Assert.Equal(0, db.ExecuteQuery(Of Integer)("SELECT COUNT(*) FROM Banks WHERE [Bank Name] = {0}", name).Single())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AddUserSavesALoginThatCanSignInToManagement()
         UseTestDatabase()
         Dim name = "clerk" & Guid.NewGuid().ToString("N").Substring(0, 6)
