@@ -137,7 +137,7 @@ Partial Public Class Frm_Quotation
         Try
             If txtBillAmt.Text.ToString.Trim <> "" Then
                 If txtDis.Text.ToString.Trim <> "" Then
-                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
                 End If
             ElseIf txtDis.Text.ToString.Trim <> "" Then
                 If txtRate.Text.ToString.Trim <> "" Then

@@ -343,6 +343,9 @@ Public Class SalesTests
         f.Show() : Pump(200)
         SetQuantity(f.GridView1, 5)
         Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.txtRate.Text = "" : f.txtBillAmt.Text = "100" : f.txtDis.Text = "10"
+        f.GetType().GetMethod("txtDis_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtDis, EventArgs.Empty})
+        Assert.Equal("110.00", f.txtRate.Text)
         f.Dispose()
         Using db As New DataClasses1DataContext
             Assert.Equal(1, db.Quotations.Count(Function(x) x.Company_Code = s.Company))
