@@ -3,7 +3,7 @@ Public Class OrderListClass
     Public Property billingstatus As Integer
     Public Property cust_id As Integer
     Public Property customer_name As String
-    Public Property mobileno As Integer
+    Public Property mobileno As String
     Public Property order_id As Integer
     Public Property clientorderno As Integer
     Public Property companyorderno As Integer

@@ -490,7 +490,7 @@ Public Class ServicesTests
         Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure, [Selling Price], IGST, SGST, CGST, CESS, Discount, [Sell Include Tax], AskWeight, [Company Code]) VALUES ('Papaya', '" & sku & "', 'KG', 50, 0, 0, 0, 0, 0, 0, 0, " & company & ")")
         AnswerDialogs()
         ShopSignIn()
-        ShopAdmin("orders", "{""order_id"":" & orderId & ",""customer_name"":""Online Buyer"",""billingstatus"":0,""orderstatus"":""New"",""grandtotal"":100}")
+        ShopAdmin("orders", "{""order_id"":" & orderId & ",""customer_name"":""Online Buyer"",""mobileno"":""9876543210"",""billingstatus"":0,""orderstatus"":""New"",""grandtotal"":100}")
         ShopAdmin("orderdetails", "{""order_id"":" & orderId & ",""itemcode"":""" & sku & """,""itemname"":""Papaya"",""baseqty"":""2"",""itemquantity"":2,""itemprice"":50}")
         ShopAdmin("orderstatus", "{""orderstatus"":""Delivered""}")
         Dim host As New Form
