@@ -28,9 +28,10 @@ Public Class frmBank_Balance_xox
                      myPage = New RibbonPage(PageCaptionAndName(0))
                      myPage.Name = PageCaptionAndName(1)
                      For Each p As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-                         If p.Name Is myPageCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(myPageCategory)
+                         If p.Name = myPageCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(p)
                              Startup.RibbonControl1.Pages.Remove(myPage)
+                             Exit For
                          End If
                      Next
 
