@@ -335,7 +335,7 @@ Public Class frmExpanses
                                                       End Sub
                      ExportToReceipt.AddItems(ExportPDFs)
                      ReceiptMenu.ItemLinks.AddRange({PrintQuickReceipt, ExportToReceipt})
-                     ReceipButton.DropDownControl = ReportMenu
+                     ReceipButton.DropDownControl = ReceiptMenu
                      Dim ActionGroup As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {
                 .ShowCaptionButton = False,
                 .AllowTextClipping = False

@@ -275,6 +275,9 @@ Public Class PurchaseTests
         Dim register = Host(New frmExpanses)
         CallByName(register, "refresh", CallType.Method) : SalesTests.Pump()
         Assert.Equal(2, register.GridView1.RowCount)
+        Dim buttons = Global.JalteNix.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)).Select(Function(l) l.Item).ToList()
+        Dim menuOf = Function(caption As String) CType(buttons.Single(Function(i) i.Caption = caption), DevExpress.XtraBars.BarButtonItem).DropDownControl
+        Assert.NotSame(menuOf("Report"), menuOf("Receipt"))
         register.FindForm().Dispose()
         Assert.Contains("to=9000000002", SalesTests.SentSms(New frmExprensesNotify(local, NotifyMode.SMS, Nothing)))
     End Sub
