@@ -114,7 +114,7 @@ Public Class Acount
                 If Question(String.Format("You have new {0} Version available to update this product." & vbNewLine &
                                               "Do you want to close application and update", latestVersion)) = True Then
 
-                    If Not File.Exists("Update.exe") Then
+                    If Not File.Exists(Path.Combine(Application.StartupPath, "Update.exe")) Then
                         Msg("We've no resource path to update version, Please reinstall software again")
                         Exit Sub
                     End If
@@ -125,7 +125,7 @@ Public Class Acount
                     Dim pathofzip = host & dir & zipName
                     pathofzip = pathofzip.Replace(" ", "?")
 
-                    Process.Start("Update.exe", pathofzip & "|<FTP_USER>|<FTP_PASSWORD>|")
+                    Process.Start(Path.Combine(Application.StartupPath, "Update.exe"), pathofzip & "|<FTP_USER>|<FTP_PASSWORD>|")
                     Application.Exit()
                 End If
             End If

@@ -50,12 +50,12 @@ Public Class RibbonClass
                         Msg("Product is Up-to-date")
                     Else
                         If Question(String.Format("You have new {0} Version available to update this product.{1}Do you want to close application and update", latestVersion, vbCrLf)) Then
-                            If Not IO.File.Exists("Update.exe") Then
+                            If Not IO.File.Exists(Path.Combine(Application.StartupPath, "Update.exe")) Then
                                 Msg("We've no resource path to update version, Please reinstall software again")
                             Else
                                 Dim DownloadPAth As String = My.Settings.UpdateServerUrl & "Update Manager/Contoso Works - Proffesional/Version.zip"
                                 DownloadPAth = DownloadPAth.Replace(" ", "?")
-                                Process.Start("Update.exe", DownloadPAth & "|" & "<FTP_USER>" & "|" & "<FTP_PASSWORD>" & "|")
+                                Process.Start(Path.Combine(Application.StartupPath, "Update.exe"), DownloadPAth & "|" & "<FTP_USER>" & "|" & "<FTP_PASSWORD>" & "|")
                                 Application.Exit()
                             End If
 
