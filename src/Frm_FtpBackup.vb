@@ -195,7 +195,7 @@ Public Class Frm_FtpBackup
     Private Sub btnUpload_Click(sender As Object, e As EventArgs) Handles btnUpload.Click
         Try
             If Validation() Then
-                BackgroundWorker1.RunWorkerAsync()
+                BackgroundWorker1.RunWorkerAsync({cmbFtp_URL.Text, txt_Username.Text, txt_Password.Text})
                 PnlLoading.Visible = True
                 PnlLoading.BringToFront()
             End If
@@ -222,20 +222,22 @@ Public Class Frm_FtpBackup
             comm = New SqlCommand("BACKUP DATABASE @dbName TO DISK = @diskPath", conn)
             comm.Parameters.AddWithValue("@dbName", GblBackupPath)
             comm.Parameters.AddWithValue("@diskPath", filetoupload)
+            comm.CommandTimeout = 0
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Ftp Backup BackgroundWorker1.DoWork" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
         End Try
+        comm.ExecuteNonQuery()
+        conn.Close()
+        Dim client As New WebClient()
+        client.Credentials = New NetworkCredential(CStr(e.Argument(1)), CStr(e.Argument(2)))
+        client.UploadFile(e.Argument(0) & "/" & FileName, "STOR", filetoupload)
 
 
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
-            comm.ExecuteNonQuery()
-            conn.Close()
-            Dim client As New WebClient()
-            client.Credentials = New NetworkCredential(txt_Username.Text, txt_Password.Text)
-            client.UploadFile(cmbFtp_URL.Text & "/" & FileName, "STOR", filetoupload)
+            If e.Error IsNot Nothing Then Throw e.Error
             PnlLoading.Visible = False
 
             Me.Close()

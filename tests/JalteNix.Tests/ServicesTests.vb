@@ -309,8 +309,13 @@ Public Class ServicesTests
         Enter(ftp.cmbFtp_URL, "ftp://127.0.0.1:" & Port("FTP_PORT", 2121))
         Enter(ftp.txt_Username, If(Environment.GetEnvironmentVariable("FTP_USER"), "backup"))
         Enter(ftp.txt_Password, If(Environment.GetEnvironmentVariable("FTP_PASSWORD"), "backup1"))
+        ' The backup and the upload are the worker's job, off the screen's thread: the file is on the server when it ends.
+        Dim landedByWorker As Boolean
+        AddHandler ftp.BackgroundWorker1.DoWork, Sub() landedByWorker = Directory.GetFiles(root, "*.bak", SearchOption.AllDirectories).Length > before
         ftp.btnUpload.PerformClick()
         Assert.True(WaitFor(Function() Directory.GetFiles(root, "*.bak", SearchOption.AllDirectories).Length > before, 60), String.Join("; ", Messages))
+        Assert.True(WaitFor(Function() ftp.IsDisposed))
+        Assert.True(landedByWorker)
     End Sub
 
     <Fact>
