@@ -32,6 +32,8 @@ Partial Public Class FrmSaleInvoice_Return1
                             .Note = amt.ToString & " Ruppes added from sale Return"
                             .Credit = amt
                         End If
+                    Else
+                        .Credit = GetTotal(Me.colTotalAmt_)
                     End If
                     .Doc_No = Me.TextEdit10.Text
                     .Company_Code = _CompanyCode
@@ -44,6 +46,9 @@ Partial Public Class FrmSaleInvoice_Return1
                             Dim amt = (GetTotal(Me.colTotalAmt_) - OldValue)
                             .Closing_Balance = lastdata.Closing_Balance + amt
                         End If
+                    Else
+                        ' A new return credits the full total, e.g. 1000 + 250 = 1250.
+                        .Closing_Balance = lastdata.Closing_Balance + GetTotal(Me.colTotalAmt_)
                     End If
                 End With
                 db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)

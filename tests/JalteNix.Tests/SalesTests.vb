@@ -588,6 +588,18 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub NewSalesReturnOnTheEditFormCreditsTheWholeTotal()
+        Dim s As New Shop()
+        Dim f As New FrmSaleInvoice_Return1(Mode.NewRow)
+        f.Show() : Pump(200)
+        f.TextEdit2.EditValue = s.Customer
+        TypeLine(f.GridView1, s.Item, 2)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Assert.Equal(236.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
     Public Sub EditedSalesReturnFillsTheRateAsBillAmountPlusDiscount()
         Dim s As New Shop()
         Dim ret = NewReturn(s, NewInvoice(s, 2))
