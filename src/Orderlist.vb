@@ -73,6 +73,9 @@ Public Class Orderlist
                 ' suffix will not parse as a number.
                 Invoicepostfix = TableName.Invoice_ID.Substring(_NewSalePrefix.Length)
                 SaveInvoice = _NewSalePrefix & String.Format("{0:" & sb.ToString() & "}", CDbl(Invoicepostfix.ToString) + 1)
+            Else
+                ' The company's first invoice is number 1; New Sale Last below then stores 1.
+                SaveInvoice = _NewSalePrefix & String.Format("{0:" & sb.ToString() & "}", 1)
             End If
             'Business
             Dim BusinessTable As Integer = (From i In dbContextt.linqBusinesses _

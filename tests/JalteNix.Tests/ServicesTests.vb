@@ -510,6 +510,7 @@ Public Class ServicesTests
         list.GridView1.FocusedRowHandle = row
         list.SaveBilled()
         Assert.Equal(100.0, CDbl(Scalar("SELECT [Total Invoice] FROM [Sale Invoice] WHERE [Company Code] = " & company)))
+        Assert.Equal(100.0, CDbl(Scalar("SELECT Amount FROM Payment_Option WHERE Company_Code = @p0", company)))
         Assert.Contains("""billingstatus"":1", ShopOrder(orderId))
 
         Dim status As New FrmOrderStatusEdit(orderId)
