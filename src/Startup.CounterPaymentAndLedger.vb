@@ -111,7 +111,7 @@ Partial Public Class Startup
             db.SubmitChanges()
 
             '''''for business balnce ledger'''''''
-            If BusinessId.ToString() <> "" Then
+            If BusinessId <> 0 Then
 
                 ' The credit is posted only when the business already has a ledger row to carry
                 ' its closing balance forward.

@@ -381,6 +381,18 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub CashSaleWithNoCustomerIsPaidWithoutAReceipt()
+        Dim c As New Counter()
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        main.Save_PaymentOption(100, _NewSalePrefix & "001", 0, c.Company)
+        main.Save_PaymentOption(50, _NewSalePrefix & "002", c.Customer, c.Company)
+        Using db As New DataClasses1DataContext
+            Assert.Equal(2, db.tblPaymentOptions.Count(Function(x) x.Company_Code = c.Company))
+            Assert.Equal({c.Customer}, db.tblReceipts.Where(Function(x) x.CompanyCode = c.Company).Select(Function(x) CInt(x.BusinessName)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CounterReturnGivesBackStockAndBalanceAndIsSaved()
         Dim c As New Counter()
         Dim tea As Integer
