@@ -75,9 +75,9 @@ Partial Public Class New_Sale_Invoice
 
             If Not production Is Nothing Then
 
-                ' Component rows are matched on P_Row_ID against the deleted item's ID.
+                ' Component rows belong to the production master found above; P_Row_ID is the component item.
                 Dim componentRows = (From i As Production_Row_Detail In ctx.Production_Row_Details.AsEnumerable
-                            Where i.P_Row_ID = itemId).Select(Function(i) i)
+                            Where i.P_Master_ID = production.ID).Select(Function(i) i)
 
 
                 If Not componentRows Is Nothing Then

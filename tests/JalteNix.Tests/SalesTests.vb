@@ -719,6 +719,40 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub LineRemovedFromAnEditedInvoiceGivesBackItsRecipesParts()
+        Dim s As New Shop()
+        NewInvoice(s, 1)
+        Dim inv = NewInvoice(s, 2)
+        Dim part As Integer
+        Using db As New DataClasses1DataContext
+            Dim p As New linqItem With {.Item_Name = "Part " & s.Company, .Company_Code = s.Company, .Selling_Price = 10, .IGST = 0, .CGST = 0, .SGST = 0, .CESS = 0, .Type = "Goods", .Status = True}
+            db.linqItems.InsertOnSubmit(p) : db.SubmitChanges() : part = p.id
+            Dim m As New Production_Master With {.P_ItemID = s.Item, .Company_ID = s.Company, .Unit = 1}
+            db.Production_Masters.InsertOnSubmit(m) : db.SubmitChanges()
+            db.Production_Row_Details.InsertOnSubmit(New Production_Row_Detail With {.P_ItemID = m.ID, .P_Row_ID = part, .Company_ID = s.Company, .Unit = 2})
+            db.SubmitChanges()
+        End Using
+        Using n As New NewsDBMLDataContext
+            n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = part, .Date = Now, .Type = "Opening", .Purchased = 20, .Available = 20})
+            n.SubmitChanges()
+        End Using
+        EditRecordID = inv.id
+        Dim f As New New_Sale_Invoice(Mode.EditRow)
+        f.Show() : Pump(200)
+        TypeLine(f.GridView1, s.Item, 1)
+        f.GridView1.FocusedRowHandle = 0
+        CType(f.WindowsUIButtonPanel1.Controls(1), Button).PerformClick()
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        ' 2 removed give back 4 parts, the line of 1 typed instead takes 2.
+        Using n As New NewsDBMLDataContext
+            Dim entries = n.tblinventoryledgers.Where(Function(l) l.Item = part).OrderBy(Function(l) l.id).ToList()
+            Assert.Equal({20.0, 24.0, 22.0}, entries.Select(Function(l) CDbl(l.Available)).ToArray())
+        End Using
+        Assert.Equal(8.0, s.Available())
+    End Sub
+
+    <Fact>
     Public Sub PercentOnAnInvoiceLinesTotalDiscountTakesTheWholeLine()
         Dim s As New Shop()
         Dim inv = NewInvoice(s, 2)
