@@ -97,7 +97,7 @@ Partial Public Class New_Sale_Invoice
                                 .Date = Now
                                 .Note = "<color=gray>" & (Convert.ToDouble(quantity) * Convert.ToDouble(component.Unit)).ToString & " Item Sold"
                                 .Type = "Sale"
-                                If Invoice_ID.ToString = "" Then
+                                If Invoice_ID = 0 Then
                                     .Doc_No = GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Invoice ID]")
                                 Else
                                     ' The document number is the prefix plus Invoice_ID + 1,

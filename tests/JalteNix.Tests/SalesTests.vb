@@ -748,6 +748,7 @@ Public Class SalesTests
         Using n As New NewsDBMLDataContext
             Dim entries = n.tblinventoryledgers.Where(Function(l) l.Item = part).OrderBy(Function(l) l.id).ToList()
             Assert.Equal({20.0, 24.0, 22.0}, entries.Select(Function(l) CDbl(l.Available)).ToArray())
+            Assert.Equal(inv.Invoice_ID, entries(1).Doc_No)
         End Using
         Assert.Equal(8.0, s.Available())
     End Sub
