@@ -396,10 +396,11 @@ Public Class FrmFinishProduction
                     ' The date goes in as an MM/dd/yyyy string literal, which SQL Server reads
                     ' under its own date format settings. Convert.ToInt32 needs a whole number in
                     ' txtUnititem.
-                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & _CompanyCode & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID)", SqlCon)
+                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & _CompanyCode & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID); SET @ID = SCOPE_IDENTITY()", SqlCon)
                     sqlcmdM.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString)
                     sqlcmdM.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                     sqlcmdM.Parameters.AddWithValue("@User_ID", _UserName)
+                    sqlcmdM.Parameters.Add("@ID", SqlDbType.Int).Direction = ParameterDirection.Output
                     ' Row is the affected-row count, normally 1. It is also what is written as
                     ' [Doc No] in the ledger entries below.
                     Row = sqlcmdM.ExecuteNonQuery()
@@ -435,9 +436,10 @@ Public Class FrmFinishProduction
 
                         Dim iDCommand2 As Integer = 0
                         Dim Tball2 As New DataTable
-                        ' The detail rows are linked to the highest Finished_Production_Master ID,
-                        ' read straight after the insert above.
-                        Dim sqlcmd2 As SqlCommand = New SqlCommand("Select MAX(ID) as ID from Finished_Production_Master", SqlCon)
+                        ' The detail rows are linked to the Finished_Production_Master row inserted
+                        ' above, by the identity that insert returned in @ID.
+                        Dim sqlcmd2 As SqlCommand = New SqlCommand("Select ID from Finished_Production_Master WHERE ID = @ID", SqlCon)
+                        sqlcmd2.Parameters.AddWithValue("@ID", sqlcmdM.Parameters("@ID").Value)
                         Using Sqldap As New SqlDataAdapter(sqlcmd2)
                             Sqldap.Fill(Tball2)
                         End Using
