@@ -16,7 +16,7 @@ Partial Public Class frmPOSMain
                 Dim _productionMaster = productionDataContext.Production_Masters.Where(Function(i) i.P_ItemID = Val(itemId) And i.Company_ID = _CompanyCode).OrderByDescending(Function(i) i.ID).Select(Function(i) i).FirstOrDefault()
                 If _productionMaster IsNot Nothing Then
                     ' AsEnumerable runs this filter in memory over every production row.
-                    Dim componentRows = productionDataContext.Production_Row_Details.AsEnumerable().Where(Function(i) Val(i.P_Item) = itemId).Select(Function(i) i)
+                    Dim componentRows = productionDataContext.Production_Row_Details.AsEnumerable().Where(Function(i) Val(i.P_Item) = _productionMaster.ID).Select(Function(i) i)
                     If componentRows IsNot Nothing Then
                         For Each item In componentRows
                             ' The newest ledger row for the component holds its running balance,

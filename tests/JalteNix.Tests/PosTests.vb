@@ -440,6 +440,13 @@ Public Class PosTests
             db.SubmitChanges()
             ids = {"T", "S", "B"}.Select(Function(k) db.linqItems.Single(Function(i) i.SKU_Barcode = k & c.Code).id).ToArray()
             db.ExecuteCommand("update Company set IsSaleReturn = 1 where id = {0}", c.Company)
+            Dim part As New linqItem With {.Item_Name = "Tea leaf " & c.Code, .Company_Code = c.Company, .Selling_Price = 5, .IGST = 0, .CGST = 0, .SGST = 0, .CESS = 0, .Type = "Goods", .Status = True}
+            db.linqItems.InsertOnSubmit(part) : db.SubmitChanges()
+            Dim recipe As New Production_Master With {.P_ItemID = ids(0), .Company_ID = c.Company, .Unit = 1}
+            db.Production_Masters.InsertOnSubmit(recipe) : db.SubmitChanges()
+            db.Production_Row_Details.InsertOnSubmit(New Production_Row_Detail With {.P_ItemID = recipe.ID, .P_Row_ID = part.id, .Company_ID = c.Company, .Unit = 2})
+            db.SubmitChanges()
+            ids = ids.Concat({part.id}).ToArray()
         End Using
         Using n As New NewsDBMLDataContext
             For Each id In ids
@@ -472,7 +479,8 @@ Public Class PosTests
             Assert.Equal({3.0, 1.0}, {ids(0), ids(2)}.Select(Function(id) CDbl(db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(id)).Quantity)).ToArray())
         End Using
         Using n As New NewsDBMLDataContext
-            Assert.Equal({7.0, 10.0, 9.0}, ids.Select(Function(id) CDbl(n.tblinventoryledgers.Where(Function(l) l.Item = id).OrderByDescending(Function(l) l.id).First().Available)).ToArray())
+            ' The tea's recipe takes 2 leaves a cup: 2 cups sold and 1 more on the reopened bill.
+            Assert.Equal({7.0, 10.0, 9.0, 4.0}, ids.Select(Function(id) CDbl(n.tblinventoryledgers.Where(Function(l) l.Item = id).OrderByDescending(Function(l) l.id).First().Available)).ToArray())
         End Using
     End Sub
 
