@@ -119,36 +119,42 @@ Public Class New_Receipt
             ' A bank picked and then unticked is not kept on a new receipt, so a later edit or
             ' delete adjusts no bank that was never credited.
             If gmode = Mode.NewRow AndAlso Not CheckEdit1.Checked Then SetCurrentRowValueViaBinding(ReceiptBindingSource, "Account Name", DBNull.Value)
-            ' Both ledgers are written and submitted, each through its own data context, before
-            ' the receipt row is saved further down.
-            BusinessLedger()
-            BankLedger()
-            SetCurrentRowValueViaBinding(ReceiptBindingSource, "Company Code", _CompanyCode)
-            SetCurrentRowValueViaBinding(ReceiptBindingSource, "Counter_Name", GblCounterName)
-            SetCurrentRowValueViaBinding(ReceiptBindingSource, "User_ID", _UserName)
-            Try
-                ' Errors while saving the company counter are swallowed, and the receipt save
-                ' still goes ahead.
-                Me.Validate()
-                CompanyBindingSource.EndEdit()
-                Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
-                Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
-                Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
-            Catch ex As Exception
+            ' Both ledgers are written and submitted, each through its own data context on the
+            ' receipt's connection, before the receipt row is saved further down. They are kept only
+            ' when the receipt row saves; otherwise the whole save is rolled back.
+            Using scope As New Transactions.TransactionScope
+                BusinessLedger()
+                BankLedger()
+                SetCurrentRowValueViaBinding(ReceiptBindingSource, "Company Code", _CompanyCode)
+                SetCurrentRowValueViaBinding(ReceiptBindingSource, "Counter_Name", GblCounterName)
+                SetCurrentRowValueViaBinding(ReceiptBindingSource, "User_ID", _UserName)
+                Try
+                    ' Errors while saving the company counter are swallowed, and the receipt save
+                    ' still goes ahead.
+                    Me.Validate()
+                    CompanyBindingSource.EndEdit()
+                    Me.CompanyTableAdapter.Connection = Me.ReceiptTableAdapter.Connection
+                    Me.CompanyTableAdapter.Update(Me.DrateNex_OfficeDataSet.Company)
+                    Me.DrateNex_OfficeDataSet.Company.AcceptChanges()
+                    Me.CompanyTableAdapter.FillBy(Me.DrateNex_OfficeDataSet.Company, _CompanyCode)
+                Catch ex As Exception
 
-            End Try
+                End Try
 
-            ' RemoveCurrent marks the row as deleted, so the Update below sends a delete for it.
-            If gmode = Mode.DeleteRow Then
-                ReceiptBindingSource.RemoveCurrent()
-            End If
-            Try
-                Me.Validate()
-                ReceiptBindingSource.EndEdit()
-                Me.ReceiptTableAdapter.Update(Me.DrateNex_OfficeDataSet.Receipt)
-            Catch ex As Exception
-                ErrorMessage(ex)
-            End Try
+                ' RemoveCurrent marks the row as deleted, so the Update below sends a delete for it.
+                If gmode = Mode.DeleteRow Then
+                    ReceiptBindingSource.RemoveCurrent()
+                End If
+                Try
+                    Me.Validate()
+                    ReceiptBindingSource.EndEdit()
+                    Me.ReceiptTableAdapter.Update(Me.DrateNex_OfficeDataSet.Receipt)
+                    scope.Complete()
+                Catch ex As Exception
+                    scope.Dispose()
+                    ErrorMessage(ex)
+                End Try
+            End Using
             Me.Close()
         End If
     End Sub
@@ -158,7 +164,7 @@ Public Class New_Receipt
     ''' </summary>
     Sub BankLedger()
         If Not IsDBNull(LookUpEdit2.EditValue) AndAlso (CheckEdit1.Checked OrElse gmode <> Mode.NewRow) Then
-            Dim context = New DataClasses1DataContext
+            Dim context = New DataClasses1DataContext(ReceiptTableAdapter.Connection)
             Dim ledgercontext = context.Bank_Balance_Ledgers
             Dim latestrecord As Bank_Balance_Ledger
             latestrecord = (From i In ledgercontext Where i.identy = Val(LookUpEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
@@ -235,7 +241,7 @@ Public Class New_Receipt
         End If
     End Sub
     Private Sub BusinessLedger()
-        Dim context = New DataClasses1DataContext
+        Dim context = New DataClasses1DataContext(ReceiptTableAdapter.Connection)
         Dim ledgercontext = context.Business_Balance_Ledgers
         Dim latestrecord As Business_Balance_Ledger
         latestrecord = (From i In ledgercontext Where i.Identy = Val(LookUpEdit1.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault

@@ -653,6 +653,51 @@ Public Class SalesTests
         Assert.Equal(0.0, s.Balance(), 2)
     End Sub
     <Fact>
+    Public Sub ReceiptEditThatCannotBeSavedPostsNothingToTheLedgers()
+        Dim s As New Shop()
+        Dim bank As Integer
+        Using db As New DataClasses1DataContext
+            db.ExecuteCommand("INSERT INTO Banks ([Bank Name], [A/C No], [Company Code]) VALUES ({0}, {1}, {2})", "Bank " & s.Company, "001122", s.Company)
+            bank = db.ExecuteQuery(Of Integer)("SELECT id FROM Banks WHERE [Company Code] = {0}", s.Company).Single()
+            db.Bank_Balance_Ledgers.InsertOnSubmit(New Bank_Balance_Ledger With {.Date = Now, .Type = "Opening", .Credit = 1000, .Closing_Balance = 1000, .Company_Code = s.Company, .identy = bank})
+            db.SubmitChanges()
+        End Using
+        Dim bankBalance = Function() As Double
+                              Using db As New DataClasses1DataContext
+                                  Return db.Bank_Balance_Ledgers.Where(Function(l) l.identy = bank And l.Company_Code = s.Company).OrderByDescending(Function(l) l.id).First().Closing_Balance
+                              End Using
+                          End Function
+        Dim f As New New_Receipt(Mode.NewRow)
+        f.Show()
+        f.LookUpEdit1.EditValue = s.Customer
+        f.AmountSpinEdit.EditValue = 500
+        f.CheckEdit1.Checked = True
+        f.LookUpEdit2.EditValue = bank
+        Answering(DialogResult.OK, Sub() f.SimpleButton1.PerformClick())
+        f.Dispose()
+        Assert.Equal(500.0, s.Balance(), 2)
+        Assert.Equal(1500.0, bankBalance(), 2)
+        Using db As New DataClasses1DataContext
+            EditRecordID = db.tblReceipts.Single(Function(x) x.CompanyCode = s.Company).id
+        End Using
+        ' One counter opens the receipt to edit it while another counter deletes it.
+        Dim e As New New_Receipt(Mode.EditRow)
+        e.Show()
+        Dim d As New New_Receipt(Mode.DeleteRow)
+        Answering(DialogResult.OK, Sub()
+                                       d.Show()
+                                       Pump(300)
+                                   End Sub)
+        d.Dispose()
+        Assert.Equal(0.0, s.Balance(), 2)
+        Assert.Equal(1000.0, bankBalance(), 2)
+        e.AmountSpinEdit.EditValue = 300
+        Answering(DialogResult.Cancel, Sub() e.SimpleButton1.PerformClick())
+        e.Dispose()
+        Assert.Equal(0.0, s.Balance(), 2)
+        Assert.Equal(1000.0, bankBalance(), 2)
+    End Sub
+    <Fact>
     Public Sub ReceiptWithTheBankBoxUntickedLeavesTheBankLedgerAlone()
         Dim s As New Shop()
         Dim bank As Integer
