@@ -126,14 +126,6 @@ Public Class PosReceipt
             ' A bank picked and then unticked is not kept on a new receipt, so a later edit or
             ' delete adjusts no bank that was never credited.
             If gmode = Mode.NewRow AndAlso Not CheckEdit1.Checked Then SetCurrentRowValueViaBinding(ReceiptBindingSource, "Account Name", DBNull.Value)
-            ' The ledger rows are written first and read "Receipt Number" from the unsaved receipt
-            ' row. This number must already be set when they run.
-            BusinessLedger()
-            BankLedger()
-            ' Only a receipt whose payment method shows as "Cash" writes a cash counter record.
-            If ImageComboBoxEdit1.Text = "Cash" Then
-                Save_StaffMaster()
-            End If
             SetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Company Code", _CompanyCode)
             SetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Counter_Name", GblCounterName)
             SetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "User_ID", _UserName)
@@ -155,6 +147,14 @@ Public Class PosReceipt
                 WaitStop()
                 Exit Sub
             End Try
+            ' The ledger rows are written only once the receipt row has saved, so a failed save can
+            ' be tried again without posting twice. They read "Receipt Number" from the saved row.
+            BusinessLedger()
+            BankLedger()
+            ' Only a receipt whose payment method shows as "Cash" writes a cash counter record.
+            If ImageComboBoxEdit1.Text = "Cash" Then
+                Save_StaffMaster()
+            End If
             Dim Name = GetCurrentRowValueViaBinding(Me.ReceiptBindingSource, "Receipt Number")
             Reporting(Name)
             Me.Close()
