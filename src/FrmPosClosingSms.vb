@@ -8,7 +8,8 @@ Imports DevExpress.XtraRichEdit.API.Native
 Imports System.Web
 ''' <summary>
 ''' Loads the day's rows in the constructor, then Shown runs Senditnow on a worker thread, which
-''' fills a template, sends it and closes the form.
+''' fills a template, sends it and closes the form. The editor, the grid, the messages and the form
+''' itself are used through Invoke, on the UI thread.
 ''' </summary>
 Public Class FrmPosClosingSms
     Dim dt As New DataTable
@@ -40,16 +41,16 @@ Public Class FrmPosClosingSms
     ''' Template placeholders are written as [tag], and every occurrence is replaced.
     ''' </summary>
     Sub Replace(ByVal tag As String, ByVal value As String)
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
     Public Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
             ' Relative template paths resolve against the current working directory.
-            richcontrol.LoadDocument("EMAIL\Email Alert Close Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Alert Close Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)))
         Else
-            richcontrol.LoadDocument("SMS\SMS Alert Closing Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("SMS\SMS Alert Closing Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)))
         End If
 
         ' These dates come from the clock at send time, not from the InvoiceDate given to the
@@ -149,7 +150,7 @@ Public Class FrmPosClosingSms
         Else
             FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
 
 
@@ -163,25 +164,25 @@ Public Class FrmPosClosingSms
     Private Sub FinalSMSSend()
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
 
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colAlter_SMS).ToString() = "" Then
-            Msg("Alter Mobile Number not available")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS))).ToString() = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Alter Mobile Number not available")))
             Exit Sub
         End If
         Try
             ' Numbers are comma separated. Brackets and dashes are removed and spaces are kept, so
             ' "(98)765-4321" becomes "987654321".
-            Dim pNumbers() As String = GetRowValue(GridView1, colAlter_SMS).ToString().Split(","c)
+            Dim pNumbers() As String = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS))).ToString().Split(","c)
             For Each w As String In pNumbers
-                MakeWebRequest(w.ToString().Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, _SMSAPI)
+                MakeWebRequest(w.ToString().Replace("(", "").Replace(")", "").Replace("-", ""), Me.Invoke(New Func(Of Object)(Function() richcontrol.Document.Text)), _SMSAPI)
             Next
         Catch ex As Exception
-            Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub() Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")))
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
 
     End Sub
@@ -230,12 +231,12 @@ Public Class FrmPosClosingSms
 
     Private Sub FinalEMAILSend(MEM As MemoryStream)
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Alter Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Alter Email address not available.")))
             Exit Sub
         End If
 
@@ -243,7 +244,7 @@ Public Class FrmPosClosingSms
         Try
             ' setup from and to Address
             Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
-            Dim toAddress As New MailAddress(GetRowValue(GridView1, colAlert_Email), GetRowValue(GridView1, colCompanyName))
+            Dim toAddress As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colCompanyName))))
 
             'create message
             Using message As New MailMessage(fromAddress, toAddress)
@@ -253,7 +254,7 @@ Public Class FrmPosClosingSms
             message.Subject = "Closing Balance: " & _CompayName
             ' Turns the rich text document into the mail body.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, message)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
             Using SmtpMail As New SmtpClient(_EmailHost)
 
             ' Port 587 with EnableSsl upgrades the connection with STARTTLS.
@@ -264,10 +265,12 @@ Public Class FrmPosClosingSms
             SmtpMail.Send(message)
             End Using
             End Using
-            Me.DialogResult = DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
 
     End Sub
@@ -276,7 +279,5 @@ Public Class FrmPosClosingSms
         ' Created before Shown starts Senditnow, and never added to Controls; it is used only to
         ' edit the document.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl()
-
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

@@ -27,7 +27,7 @@ Public Class FrmPosCurrentSms
     Public Sub Replace(ByVal tag As String, ByVal value As String)
         ' Placeholders are written as [tag] in the template, and every whole-word match is
         ' replaced, so Replace("CompanyName", x) fills each "[CompanyName]".
-        richcontrol.Document.ReplaceAll("[" + tag + "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" + tag + "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
 
     Dim dt As New DataTable
@@ -38,11 +38,11 @@ Public Class FrmPosCurrentSms
     Sub Senditnow(Mode As NotifyMode)
 
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\Email Alert Current Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Alert Current Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)))
         Else
-            richcontrol.LoadDocument("SMS\SMS Alert Current Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("SMS\SMS Alert Current Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)))
         End If
 
 
@@ -185,12 +185,12 @@ Public Class FrmPosCurrentSms
     Private Sub FinalSMSSend()
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
         If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS))).ToString = "" Then
-            Msg("Alter Mobile Number not available")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Alter Mobile Number not available")))
             Exit Sub
         End If
 
@@ -200,12 +200,12 @@ Public Class FrmPosCurrentSms
             Dim strArray() As String = CStr(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlter_SMS)))).Split(",")
             For Each SingleStr In strArray
                 ' The message is the plain text of the filled template.
-                MakeWebRequest(SingleStr.ToString().Replace("(", "").Replace(")", "").Replace("-", ""), richcontrol.Document.Text, _SMSAPI)
+                MakeWebRequest(SingleStr.ToString().Replace("(", "").Replace(")", "").Replace("-", ""), Me.Invoke(New Func(Of Object)(Function() richcontrol.Document.Text)), _SMSAPI)
             Next
 
         Catch ex As Exception
-            Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub() Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine & "2. SMS API not specified" & vbNewLine & "3. Internet is limited")))
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
     End Sub
 
@@ -245,13 +245,13 @@ Public Class FrmPosCurrentSms
     Private Sub FinalEMAILSend(ByVal MEM As System.IO.MemoryStream)
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
         ' An Alert_Email value of "0" or an empty one counts as no address.
         If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
-            Msg("Alter Email address not available.")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Alter Email address not available.")))
             Exit Sub
         End If
 
@@ -267,7 +267,7 @@ Public Class FrmPosCurrentSms
 
                 'Add HTML message
                 Dim exporter As New RichEditMailMessageExporter(richcontrol, _message)
-                exporter.Export()
+                Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
                 Using _smtp As New SmtpClient(_EmailHost)
                     ' Port 587 with EnableSsl uses STARTTLS submission.
@@ -286,8 +286,10 @@ Public Class FrmPosCurrentSms
             End Using
 
         Catch ex As Exception
-            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = DialogResult.No))
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
 
     End Sub
@@ -298,6 +300,5 @@ Public Class FrmPosCurrentSms
         ' richcontrol is never added to the form; it only holds the template, and Load runs before
         ' Shown, so it exists before Senditnow uses it.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

@@ -418,13 +418,15 @@ Module GlobalModule
 
     ''' <summary>
     ''' The send forms run their work on a worker task from Shown, so their "Sending..." marquee
-    ''' keeps moving. A failure is reported back on the UI thread: the error is shown, the
-    ''' result is No and the form closes. Called on the UI thread.
+    ''' keeps moving; the work reaches the form and its controls through Invoke. A failure is
+    ''' reported back on the UI thread: the error is shown, the result is No and the form closes.
+    ''' A form already closed (its window gone, so Invoke can no longer reach it) is left as it
+    ''' is. Called on the UI thread.
     ''' </summary>
     Sub SendInBackground(form As Form, send As Action)
         Task.Run(send).ContinueWith(
             Sub(t)
-                If form.IsDisposed Then Return
+                If form.IsDisposed OrElse Not form.IsHandleCreated Then Return
                 ErrorMessage(t.Exception.GetBaseException())
                 form.DialogResult = DialogResult.No
                 form.Close()
