@@ -78,11 +78,11 @@ Public Class Send_Email
 
     Sub sendingformail()
         Try
-            CloseBox = False
-            Dim fromAddress As New System.Net.Mail.MailAddress(GetCurrentRowValueViaBinding(CompanyBindingSource, "From"), GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailDisplayName"))
+            Me.Invoke(Sub() CloseBox = False)
+            Dim fromAddress As New System.Net.Mail.MailAddress(Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "From")), Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailDisplayName")))
             Dim recieveraddress As New System.Net.Mail.MailAddress(dictionery("[%123_TO123%]"), dictionery("[123%UserNameOfBusiness%123]"))
             Dim mail As New MailMessage(fromAddress, recieveraddress)
-            mail.Subject = GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]") + " Subject")
+            mail.Subject = Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]") + " Subject"))
             ' The subject comes from the column "<template> Subject". A value of "0" means no
             ' subject is set, so the template name minus "EF" is used instead, and "InvoiceEF"
             ' becomes "Invoice".
@@ -95,25 +95,27 @@ Public Class Send_Email
             ' Export sets an HTML alternate view built from the editor's contents. It must run
             ' before Send so the body and inline images are part of the message.
             Dim exporter = New RichEditMailMessageExporter(richEdit, mail)
-            exporter.Export()
-            Dim smpt As New SmtpClient(GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailHost"))
+            Me.Invoke(Sub() exporter.Export())
+            Dim smpt As New SmtpClient(Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailHost")))
             Dim password As String
-            If GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailPassword") = "123%Hidden%123" Then
+            If Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailPassword")) = "123%Hidden%123" Then
                 password = "<EMAIL_PASSWORD>"
             Else
-                password = GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailPassword")
+                password = Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailPassword"))
             End If
-            smpt.Credentials = New NetworkCredential(GetCurrentRowValueViaBinding(CompanyBindingSource, "From"), password)
+            smpt.Credentials = New NetworkCredential(Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "From")), password)
             smpt.EnableSsl = True
             smpt.Send(mail)
-            alert(Startup, "Mail Sent!", "Mail has been sent to the client")
+            Me.Invoke(Sub() alert(Startup, "Mail Sent!", "Mail has been sent to the client"))
             ' The dialog returns OK only after Send succeeds. Any exception in this method returns
             ' No.
-            Me.DialogResult = DialogResult.OK
+            Me.Invoke(Sub() Me.DialogResult = DialogResult.OK)
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Send_Email sendingformail" & Environment.NewLine & ex.ToString)
-            ErrorMessage(ex)
+            Me.Invoke(Sub()
+                          Me.DialogResult = DialogResult.No
+                          IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Send_Email sendingformail" & Environment.NewLine & ex.ToString)
+                          ErrorMessage(ex)
+                      End Sub)
         End Try
     End Sub
 
@@ -245,10 +247,10 @@ Public Class Send_Email
 
     ''' <summary>
     ''' The send runs on a background task, which keeps the form and the progress timer responsive.
+    ''' The task reaches the editor, the company row and the form through Invoke, on the UI thread.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
         Timer1.Start()
-        CheckForIllegalCrossThreadCalls = False
         Dim thread As Task = New Task(Sub()
 
                                           If InformType = "EMAIL" Then
@@ -286,11 +288,11 @@ Public Class Send_Email
         SimpleButton1_Click(Nothing, Nothing)
     End Sub
     Private Sub sendingSMS()
-        Dim str As String = GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSURL")
+        Dim str As String = Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSURL"))
         ' The gateway URL from the company row must contain <MOBNO> and <MSG>. The message text is
         ' URL-encoded, while the phone number is inserted as is.
         str = str.Replace("<MOBNO>", dictionery("[123%UserPhoneNumber%123]").ToString)
-        str = str.Replace("<MSG>", System.Net.WebUtility.UrlEncode(richEdit.Document.Text))
+        str = str.Replace("<MSG>", System.Net.WebUtility.UrlEncode(Me.Invoke(Function() richEdit.Document.Text)))
         Dim response1 As String
         Dim stream As Stream
         Try
@@ -314,16 +316,18 @@ Public Class Send_Email
             ' On failure the exception text takes the place of the response, so the success check
             ' below still runs against it.
             response1 = ex.Message
-            Close()
-            ErrorMessage(ex)
+            Me.Invoke(Sub()
+                          Close()
+                          ErrorMessage(ex)
+                      End Sub)
         End Try
         ' A send counts as successful only when the gateway's reply contains the company's
         ' SMSResponse text.
-        If response1.Contains(GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSResponse")) Then
+        If response1.Contains(Me.Invoke(Function() GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSResponse"))) Then
             Me.Invoke(Sub()
                           Msg("Message Sended")
                       End Sub)
-            Close()
+            Me.Invoke(Sub() Close())
         End If
     End Sub
 End Class
