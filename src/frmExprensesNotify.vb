@@ -6,15 +6,15 @@ Public Class frmExprensesNotify
     Dim richcontrol
     Sub Replace(ByVal tag As String, ByVal value As String)
         ' Template tags are written in square brackets, e.g. "[Amount]", matched as whole words.
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
     Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\EMAIL Expenses.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\EMAIL Expenses.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         Else
-            richcontrol.LoadDocument("SMS\SMS Expenses.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("SMS\SMS Expenses.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf)))
         End If
 
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
@@ -23,15 +23,17 @@ Public Class frmExprensesNotify
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
-        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-            ' A display text of "0" counts as missing, so that tag becomes "[Field Name Empty]"
-            ' instead of showing a zero.
-            Replace(c.FieldName, IIf(GetRowDisplayText(GridView1, c).ToString <> "0", GetRowDisplayText(GridView1, c), "[" & c.FieldName.ToString & " Empty]"))
-        Next
+        Me.Invoke(New MethodInvoker(Sub()
+                                        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+                                            ' A display text of "0" counts as missing, so that tag becomes "[Field Name Empty]"
+                                            ' instead of showing a zero.
+                                            Replace(c.FieldName, IIf(GetRowDisplayText(GridView1, c).ToString <> "0", GetRowDisplayText(GridView1, c), "[" & c.FieldName.ToString & " Empty]"))
+                                        Next
+                                    End Sub))
 
-        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
-        Replace("Purchase Invoice ID", GetRowDisplayText(GridView1, colInvoiceID))
-        Replace("Client Bank", GetRowDisplayText(GridView1, colBankName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Purchase Invoice ID", GetRowDisplayText(GridView1, colInvoiceID))))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Client Bank", GetRowDisplayText(GridView1, colBankName))))
 
         If Mode = NotifyMode.SMS Then
             FinalSMSSend()
@@ -39,7 +41,7 @@ Public Class frmExprensesNotify
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
 
     Dim publicmode As NotifyMode
@@ -67,37 +69,37 @@ Public Class frmExprensesNotify
     End Sub
 
     Private Sub FinalSMSSend()
-        If My.Computer.Network.IsAvailable = False Then Msg("Internet not connected, Try after connect internet") : Exit Sub
+        If My.Computer.Network.IsAvailable = False Then Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet"))) : Exit Sub
         ' A mobile value of "0" means no number is stored.
-        If GetRowValue(GridView1, colMobile).ToString = "0" Then Msg("Mobile Number not available") : Exit Sub
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString = "0" Then Me.Invoke(New MethodInvoker(Sub() Msg("Mobile Number not available"))) : Exit Sub
         Try
             ' <MOBNO> and <MSG> in the SMS API string are replaced with the number, stripped of
             ' brackets and dashes, and the filled template text.
-            Dim client As HttpWebRequest = HttpWebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text)))
+            Dim client As HttpWebRequest = HttpWebRequest.Create(_SMSAPI.Replace("<MOBNO>", Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(Me.Invoke(New Func(Of Object)(Function() richcontrol.Document.Text)))))
             Dim response As HttpWebResponse = client.GetResponse
             response.Close()
         Catch ex As Exception
-            Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub() Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")))
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
-        If My.Computer.Network.IsAvailable = False Then Msg("Internet not connected, Try after connect internet") : Exit Sub
-        If GetRowValue(GridView1, colEmailID) = "" Then Msg("Business Email address not available.") : Exit Sub
+        If My.Computer.Network.IsAvailable = False Then Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet"))) : Exit Sub
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))) = "" Then Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available."))) : Exit Sub
         Try
             Dim sendfrom As New MailAddress(_From, _EmailDisplayName)
-            Dim sendto As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+            Dim sendto As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colBusinessName))))
             Using mail As New MailMessage(sendfrom, sendto)
                 If _SendInvoiceCopyToMe = True Then
                     mail.To.Add(_From)
                 End If
-                mail.Subject = "Expenses: " + GetRowValue(GridView1, colBusinessName)
+                mail.Subject = "Expenses: " + Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colBusinessName)))
                 Dim att As New Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
                 mail.Attachments.Add(att)
 
                 Dim exporter = New RichEditMailMessageExporter(richcontrol, mail)
-                exporter.Export()
+                Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
                 Using SmtpServer As New SmtpClient(_EmailHost)
                     SmtpServer.Port = 587
@@ -108,11 +110,13 @@ Public Class frmExprensesNotify
                 End Using
 
                 ' OK is set only after Send returns; any exception sets No.
-                Me.DialogResult = System.Windows.Forms.DialogResult.OK
+                Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = System.Windows.Forms.DialogResult.OK))
             End Using
         Catch ex As Exception
-            Me.DialogResult = System.Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = System.Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
 
     End Sub
@@ -120,7 +124,6 @@ Public Class frmExprensesNotify
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Created here because Load runs before Shown, so the editor exists when the send starts.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
    

@@ -7,7 +7,7 @@ Public Class frmUserBalanceNotify
     Dim richcontrol
     Public Sub Replace(ByVal tag As String, ByVal value As String)
         ' Tags are written in the template as "[name]" and match whole words only.
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
     Dim publicmode As NotifyMode
     Dim globalid As Integer
@@ -15,12 +15,12 @@ Public Class frmUserBalanceNotify
     Public Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
             ' "Only Receipt" sends the PDF with no mail-merge message.
-            If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Business Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)
+            If Not OnlyReceipt Then Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\EMAIL Business Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)))
         Else
             Threading.Thread.Sleep(500)
-            richcontrol.LoadDocument("SMS\SMS Business Balance.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("SMS\SMS Business Balance.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine)))
         End If
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
         Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
@@ -29,11 +29,13 @@ Public Class frmUserBalanceNotify
         Replace("Company Name", _CompayName)
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
-        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-            ' A display text of "0" counts as missing and becomes a visible marker, such as
-            ' "[Mobile Empty]".
-            Replace(c.FieldName, IIf(GetRowDisplayText(GridView1, c).ToString <> "0", GetRowDisplayText(GridView1, c), "[" & c.FieldName.ToString & " Empty]"))
-        Next
+        Me.Invoke(New MethodInvoker(Sub()
+                                        For Each c As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+                                            ' A display text of "0" counts as missing and becomes a visible marker, such as
+                                            ' "[Mobile Empty]".
+                                            Replace(c.FieldName, IIf(GetRowDisplayText(GridView1, c).ToString <> "0", GetRowDisplayText(GridView1, c), "[" & c.FieldName.ToString & " Empty]"))
+                                        Next
+                                    End Sub))
         Dim db As New DataClasses1DataContext()
         Dim From As Date = Now
         Dim ToDate As Date = Now
@@ -59,7 +61,7 @@ Public Class frmUserBalanceNotify
             Replace("From", "Unknow")
             Replace("To", "Unknow")
         End Try
-        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))))
         If Mode = NotifyMode.SMS Then
             FinalSMSSend()
 
@@ -67,7 +69,7 @@ Public Class frmUserBalanceNotify
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
 #Region "loadeveryting"
     Dim PublicMEM As IO.MemoryStream = Nothing
@@ -100,50 +102,50 @@ Public Class frmUserBalanceNotify
     End Sub
     Private Sub FinalSMSSend()
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colMobile).ToString = "0" Then
-            Msg("Mobile Number not available")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Mobile Number not available")))
             Exit Sub
         End If
         Try
 
             ' Parentheses and hyphens are taken out of the number, so "(12)345-678" becomes
             ' "12345678".
-            Dim myHttpWebResponse As HttpWebResponse = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))).GetResponse(), HttpWebResponse)
+            Dim myHttpWebResponse As HttpWebResponse = CType(WebRequest.Create(_SMSAPI.Replace("<MOBNO>", Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(Me.Invoke(New Func(Of Object)(Function() richcontrol.Document.Text))))).GetResponse(), HttpWebResponse)
             ' Closed so the connection goes back to the pool; open ones make the third send wait.
             myHttpWebResponse.Close()
         Catch ex As Exception
-            Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine + "2. SMS API not specified" & vbNewLine & "3. Internet is limited")
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub() Msg("We can't send message. Because may be.." & vbNewLine & "1. Mobile number not available" & vbNewLine + "2. SMS API not specified" & vbNewLine & "3. Internet is limited")))
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
             Exit Sub
         End Try
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
-        If GetRowValue(GridView1, colEmailID).ToString = "0" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))).ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
         Try
             Dim from As MailAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim _to As MailAddress = New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+            Dim _to As MailAddress = New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colBusinessName))))
             Using mail As MailMessage = New MailMessage(from, _to)
                 If _SendInvoiceCopyToMe = True Then
                     mail.To.Add(_From)
                 End If
 
-                mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
+                mail.Subject = "Balance Statement: " + Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colBusinessName)))
                 Dim att = New Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
                 mail.Attachments.Add(att)
                 Dim exp As New RichEditMailMessageExporter(richcontrol, mail)
-                exp.Export()
+                Me.Invoke(New MethodInvoker(Sub() exp.Export()))
                 Using client As SmtpClient = New SmtpClient(_EmailHost) With {
                         .Port = 587
                     }
@@ -154,18 +156,17 @@ Public Class frmUserBalanceNotify
                 End Using
             End Using
             ' The result is OK on success and No if building or sending the mail fails.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         richcontrol = New RichEditControl()
-        ' Senditnow runs on a worker task and touches the grid, the editor and the form, so this
-        ' switch turns off the cross-thread check those calls would otherwise trip.
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 #End Region
 End Class

@@ -12,19 +12,19 @@ Public Class frmsaleinvoicenotify
 
     Sub Replace(ByVal tag As String, ByVal value As String)
         ' Template tags are written in square brackets, such as [Company Name].
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
 
     Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
             ' "Only Receipt" sends the PDF with no mail-merge message.
-            If Not OnlyReceipt Then richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)
+            If Not OnlyReceipt Then Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\EMAIL Sale Invoice.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf + VbCrLf)))
 
         Else
             threading.Thread.Sleep(500)
-            richcontrol.LoadDocument("SMS\SMS Sale Invoice.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("SMS\SMS Sale Invoice.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, VbCrLf)))
 
 
         End If
@@ -38,13 +38,15 @@ Public Class frmsaleinvoicenotify
         Replace("Company State", _CompanyState)
         Replace("Company Address", _CompanyAddress)
 
-        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
-            ' A display text of "0" counts as empty, so the tag becomes "[Advance Empty]"
-            ' instead of "0".
-            Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" + col.FieldName.ToString + " Empty]"))
-        Next
+        Me.Invoke(New MethodInvoker(Sub()
+                                        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
+                                            ' A display text of "0" counts as empty, so the tag becomes "[Advance Empty]"
+                                            ' instead of "0".
+                                            Replace(col.FieldName, IIf(GetRowDisplayText(GridView1, col).ToString <> "0", GetRowDisplayText(GridView1, col), "[" + col.FieldName.ToString + " Empty]"))
+                                        Next
+                                    End Sub))
 
-        Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colUserName))))
 
         If Mode = NotifyMode.SMS Then
             FinalSMSSend()
@@ -52,7 +54,7 @@ Public Class frmsaleinvoicenotify
             FinalEMAILSend(PublicMEM)
         End If
         ' The form closes even when a send method exits early.
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
 
     Public Sub New(id As Integer, mode As NotifyMode, MEM As MemoryStream, Optional document As String = "Sale Invoice", Optional onlyReceipt As Boolean = False)
@@ -92,13 +94,13 @@ Public Class frmsaleinvoicenotify
 
     Private Sub FinalSMSSend()
         If (My.Computer.Network.IsAvailable = False) Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
         ' A value of "0" means the business has no mobile number.
-        If GetRowValue(GridView1, colMobile).ToString = "0" Then
-            Msg("Mobile Number not available")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Mobile Number not available")))
             Exit Sub
         End If
 
@@ -106,7 +108,7 @@ Public Class frmsaleinvoicenotify
             Dim mySourceString As String
             ' Parentheses and dashes are removed from the number before it goes into <MOBNO>, and
             ' the escaped document text replaces <MSG>.
-            mySourceString = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))
+            mySourceString = _SMSAPI.Replace("<MOBNO>", Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colMobile))).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", Uri.EscapeDataString(Me.Invoke(New Func(Of Object)(Function() richcontrol.Document.Text))))
             Dim request As System.Net.HttpWebRequest
 
             request = System.Net.WebRequest.Create(mySourceString)
@@ -119,26 +121,26 @@ Public Class frmsaleinvoicenotify
             ' Closed so the connection goes back to the pool; open ones make the third send wait.
             GetResponse.Close()
         Catch ex As Exception
-            Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub() Msg("We can't send message. Because may be.." & vbCrLf & "1. Mobile number not available" & vbCrLf & "2. SMS API not specified" & vbCrLf & "3. Internet is limited")))
+            Me.Invoke(New MethodInvoker(Sub() ErrorMessage(ex)))
         End Try
 
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
         If (My.Computer.Network.IsAvailable = False) Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
-        If GetRowValue(GridView1, colEmailID).ToString = "0" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))).ToString = "0" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
 
         Try
             Dim fromAddress As New MailAddress(_From, _EmailDisplayName)
-            Dim toAddress As New MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
+            Dim toAddress As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colEmailID))), Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colBusinessName))))
 
             Using mailMsg As New MailMessage(fromAddress, toAddress)
 
@@ -152,7 +154,7 @@ Public Class frmsaleinvoicenotify
                 mailMsg.Attachments.Add(newAttachment)
 
                 Dim sr As New RichEditMailMessageExporter(richcontrol, mailMsg)
-                sr.Export()
+                Me.Invoke(New MethodInvoker(Sub() sr.Export()))
 
                 Using mailSender As New SmtpClient(_EmailHost)
                     mailSender.Port = 587
@@ -164,17 +166,16 @@ Public Class frmsaleinvoicenotify
             End Using
             ' OK is set only after a successful email. The SMS path sets a result only when Senditnow
             ' throws (No, from Shown).
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Senditnow runs on a worker thread and touches the rich edit control and the form, so the
-        ' cross-thread check is switched off.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

@@ -288,6 +288,35 @@ Public Class SalesTests
         Assert.Contains("to=9000000001", SentSms(New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing)))
     End Sub
 
+    ''' <summary>
+    ''' The invoice SMS goes from a worker, but the form, its grid and its editor stay with the screen's thread: with
+    ''' the cross-thread check on, the message goes, the form closes itself without an error and leaves the check on.
+    ''' </summary>
+    <Fact>
+    Public Sub SaleInvoiceSmsLeavesItsFormToTheScreensThread()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        _SMSAPI = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>"
+        Dim log = IO.Path.Combine(State, "sms", "messages.jsonl")
+        Dim before = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
+        Dim checking = Control.CheckForIllegalCrossThreadCalls
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            AnswerDialogs()
+            Dim f As New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing)
+            f.Show()
+            Dim closed = WaitFor(Function() f.IsDisposed, 30)
+            StopAnswering()
+            Assert.True(closed, "the sending form stayed open")
+            Assert.DoesNotContain(Messages, Function(m) m.StartsWith("Error"))
+            Assert.True(IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length > before, "no SMS reached the gateway")
+            Assert.Contains("9000000001", IO.File.ReadAllLines(log).Last)
+            Assert.True(Control.CheckForIllegalCrossThreadCalls, "the form switched the cross-thread check off")
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = checking
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SaleInvoiceBecomesQuotationAndChallan()
         Dim s As New Shop()
