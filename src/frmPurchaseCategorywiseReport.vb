@@ -14,7 +14,7 @@ Public Class frmPurchaseCategorywiseReport
     ''' Tags are matched with their brackets, so "[Cost]" never matches inside "[TotCost]".
     ''' </summary>
     Sub Replace(tag As String, value As String)
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
 
 
@@ -23,8 +23,8 @@ Public Class frmPurchaseCategorywiseReport
         If Mode = NotifyMode.Email Then
             ' The template is loaded only in Email mode; other modes fill tags in an empty
             ' document.
-            richcontrol.LoadDocument("EMAIL\Email Purchase CategoryWise Report.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Purchase CategoryWise Report.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         End If
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
         Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
@@ -119,7 +119,7 @@ Public Class frmPurchaseCategorywiseReport
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
 
     End Sub
@@ -147,9 +147,9 @@ Public Class frmPurchaseCategorywiseReport
     End Sub
     Dim publicmode As NotifyMode
     Private Sub frmExprensesNotify_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
-        ' Sending runs on a worker thread so the form can paint its progress bar. It only works
-        ' because cross-thread checks are turned off in Load. A failure is reported on the UI
-        ' thread and closes the form.
+        ' Sending runs on a worker thread so the form can paint its progress bar; the worker reaches
+        ' the editor, the grid and the form through Invoke. A failure is reported on the UI thread
+        ' and closes the form.
         SendInBackground(Me, Sub() Senditnow(publicmode))
     End Sub
 
@@ -158,13 +158,13 @@ Public Class frmPurchaseCategorywiseReport
     Private Sub FinalEMAILSend(MEM As IO.MemoryStream)
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
         ' The recipient comes from the first grid row of the designer data source, and "0" marks a
         ' missing address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
 
@@ -172,7 +172,7 @@ Public Class frmPurchaseCategorywiseReport
 
             Dim toAddress As Net.Mail.MailAddress
             Dim From As New Net.Mail.MailAddress(_From, _EmailDisplayName)
-            toAddress = New Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
+            toAddress = New Net.Mail.MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
 
             Using msg As New Net.Mail.MailMessage(From, toAddress)
 
@@ -185,7 +185,7 @@ Public Class frmPurchaseCategorywiseReport
             msg.Attachments.Add(attachment)
             ' Export reads the document as it stands, so all replacements must come first.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, msg)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
             Using client As New Net.Mail.SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl upgrades the connection through STARTTLS.
             client.Port = 587
@@ -196,18 +196,17 @@ Public Class frmPurchaseCategorywiseReport
             End Using
             End Using
             ' The result is OK only after a successful send; the early exits leave it unset.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' This is created in Load, before Shown starts the sending thread.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Senditnow reads the grid and closes the form from a worker thread, so this line must
-        ' stay while it does.
-        Form.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

@@ -19,7 +19,7 @@ Public Class frmPurchaseDatewiseReport
     ''' text, a tag like [Cost] does not match inside [TotCost].
     ''' </summary>
     Sub Replace(ByVal tag As String, ByVal value As String)
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
 
     ''' <summary>
@@ -28,8 +28,8 @@ Public Class frmPurchaseDatewiseReport
     ''' </summary>
     Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\Email Purchase DateWise Report.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Purchase DateWise Report.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         End If
 
         ' These three tags are based on the current date, not the report range. The range is
@@ -121,11 +121,11 @@ Public Class frmPurchaseDatewiseReport
         Replace("Invoice Date", IIf(Dateorder <> "0", Dateorder, ""))
         ' The company name and alert e-mail are read from the designer grid filled in the
         ' constructor, not from dt.
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
     End Sub
     ''' <summary>
@@ -165,16 +165,16 @@ Public Class frmPurchaseDatewiseReport
     ''' </summary>
     Private Sub FinalEMAILSend(MEM As System.IO.MemoryStream)
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
         Try
             Dim from_ As MailAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim to_ As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim to_ As MailAddress = New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
             Using mail As MailMessage = New MailMessage(from_, to_)
             If _SendInvoiceCopyToMe = True Then
                 mail.To.Add(_From)
@@ -188,7 +188,7 @@ Public Class frmPurchaseDatewiseReport
             attachment = New System.Net.Mail.Attachment(Data, Date.Today.ToString("dd MMM yy") & ".pdf", System.Net.Mime.MediaTypeNames.Application.Pdf)
             mail.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, mail)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
             Using smtp As SmtpClient = New SmtpClient(_EmailHost)
             ' Port 587 with EnableSsl uses STARTTLS.
             smtp.Port = 587
@@ -198,10 +198,12 @@ Public Class frmPurchaseDatewiseReport
             smtp.Send(mail)
             End Using
             End Using
-            DialogResult = DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() DialogResult = DialogResult.OK))
         Catch ex As Exception
-            DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            DialogResult = DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
 
@@ -209,7 +211,6 @@ Public Class frmPurchaseDatewiseReport
         ' The control is created in Load, which runs before Shown, so it already exists when
         ' Senditnow starts.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl()
-        Control.CheckForIllegalCrossThreadCalls = False
 
     End Sub
 End Class

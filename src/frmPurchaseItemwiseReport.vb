@@ -13,14 +13,14 @@ Public Class frmPurchaseItemwiseReport
 
     Sub Replace(ByVal tag As String, ByVal value As String)
         ' Tags in the template are written in square brackets, so "Qty" matches the text "[Qty]".
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
 
     Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\Email Purchase ItemWise Report.rtf")
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Purchase ItemWise Report.rtf")))
             ' This adds two blank lines after the template text.
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine & vbNewLine)))
         End If
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
         Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
@@ -79,12 +79,12 @@ Public Class frmPurchaseItemwiseReport
         Replace("Sales", IIf(Sales <> "0", Sales, "[" & "Sales".ToString & " Empty]"))
         Replace("Profit", IIf(Profit <> "0", Profit, "[" & "Profit".ToString & " Empty]"))
 
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
 
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
         Return col.Summary(0).SummaryValue
@@ -125,20 +125,20 @@ Public Class frmPurchaseItemwiseReport
         ' When there is no network, it returns without sending, and Senditnow still closes the
         ' form.
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
         ' A value of "0" in Alert_Email means the business has no address, so nothing is sent.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
 
         End If
 
         Try
             Dim SenderEmailAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
-            Dim ReceiverEmailAddress As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim ReceiverEmailAddress As New System.Net.Mail.MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
             Using Mail As New System.Net.Mail.MailMessage(SenderEmailAddress, ReceiverEmailAddress)
             If _SendInvoiceCopyToMe = True Then
                 Mail.To.Add(_From)
@@ -149,7 +149,7 @@ Public Class frmPurchaseItemwiseReport
             Dim at As New System.Net.Mail.Attachment(ms, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
             Mail.Attachments.Add(at)
             Dim ex = New RichEditMailMessageExporter(richcontrol, Mail)
-            ex.Export()
+            Me.Invoke(New MethodInvoker(Sub() ex.Export()))
             Using SmtpServer As New System.Net.Mail.SmtpClient(_EmailHost)
 
             ' Port 587 with EnableSsl uses STARTTLS.
@@ -164,20 +164,18 @@ Public Class frmPurchaseItemwiseReport
 
 
             ' The dialog result is OK after a send and No after a failure.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
 
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
 
 
         End Try
     End Sub
     Private Sub frmExprensesNotify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-
-        ' This turns off the cross-thread check so that Senditnow, running on a worker thread, can
-        ' use richcontrol and the grid and call Me.Close.
-        Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

@@ -31,9 +31,8 @@ Public Class frmSalesCategorywiseReport
 
 
     ''' <summary>
-    ''' Senditnow runs on a thread-pool task, so it uses richcontrol, the grid and Close from
-    ''' outside the UI thread. Load disables cross-thread checks before this. A failure is
-    ''' reported on the UI thread and closes the form.
+    ''' Senditnow runs on a thread-pool task and uses richcontrol, the grid and Close through
+    ''' Invoke, on the UI thread. A failure is reported on the UI thread and closes the form.
     ''' </summary>
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
@@ -47,7 +46,7 @@ Public Class frmSalesCategorywiseReport
     ''' Template tags are written in square brackets, for example [Qty].
     ''' </summary>
     Sub Replace(tag As String, value As String)
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, DevExpress.XtraRichEdit.API.Native.SearchOptions.WholeWord)))
     End Sub
 
     ''' <summary>
@@ -59,8 +58,8 @@ Public Class frmSalesCategorywiseReport
         ' In other modes no template is loaded, so the tags are replaced in the empty document
         ' created in Load.
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\Email Sales CategoryWise Report.rtf") 'Note this happens to take rtf, but may change in the future
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Sales CategoryWise Report.rtf"))) 'Note this happens to take rtf, but may change in the future
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         End If
 
         ' These dates are taken from the current clock, not from the chosen range.
@@ -158,7 +157,7 @@ Public Class frmSalesCategorywiseReport
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
 
     End Sub
@@ -167,20 +166,20 @@ Public Class frmSalesCategorywiseReport
     Private Sub FinalEMAILSend(ByVal MEM As System.IO.MemoryStream)
         ' If the network is down, the method returns without sending or setting DialogResult.
         If Not My.Computer.Network.IsAvailable Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
         ' A value of "0" means no alert address. In that case nothing is sent and DialogResult is
         ' left unchanged.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
 
         End If
 
         Try
             Dim FromMail As New MailAddress(_From, _EmailDisplayName)
-            Dim ToMail As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim ToMail As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
             Using message As New MailMessage(FromMail, ToMail)
 
             If _SendInvoiceCopyToMe = True Then
@@ -191,7 +190,7 @@ Public Class frmSalesCategorywiseReport
             Dim AttachmentByMailPDFReport As Net.Mail.Attachment = New Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
             message.Attachments.Add(AttachmentByMailPDFReport)
             Dim exporter As New RichEditMailMessageExporter(TryCast(richcontrol, DevExpress.XtraRichEdit.RichEditControl), message)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
             ' Port 587 with EnableSsl makes SmtpClient use STARTTLS.
             Using smtp As New SmtpClient(_EmailHost) With {.Port = 587}
 
@@ -202,11 +201,13 @@ Public Class frmSalesCategorywiseReport
             End Using
             End Using
             ' OK is set only after Send returns. Any exception sets No instead.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
 
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
 
     End Sub
@@ -215,7 +216,6 @@ Public Class frmSalesCategorywiseReport
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        Control.CheckForIllegalCrossThreadCalls = False
 
     End Sub
 End Class

@@ -30,7 +30,7 @@ Public Class frmSalesDatewiseReport
     Public Sub Replace(tag As String, value As String)
         ' Placeholders in the template are written in square brackets, so [Cost] and [TotCost] do
         ' not collide.
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
 
     Public Sub Senditnow(Mode As NotifyMode)
@@ -39,8 +39,8 @@ Public Class frmSalesDatewiseReport
 
             ' The path is relative to the working directory. Only Email mode loads a template, and
             ' the Replace calls below act on whatever document is loaded.
-            richcontrol.LoadDocument("EMAIL\Email Sales DateWise Report.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf + vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Sales DateWise Report.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf + vbCrLf)))
 
         End If
 
@@ -166,7 +166,7 @@ Public Class frmSalesDatewiseReport
         Replace("Invoice Date", IIf(SubHead <> "0", SubHead, ""))
 
         ' The name is read from GridView1, which is bound to SQLExpenses, not from dt.
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
 
         If Mode = NotifyMode.Email Then
             ' PublicMEM is supplied by the caller and becomes the PDF attachment.
@@ -175,7 +175,7 @@ Public Class frmSalesDatewiseReport
 
 
         ' The form closes after the send whether it succeeded or not.
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
     End Sub
 
     ''' <summary>
@@ -212,22 +212,22 @@ Public Class frmSalesDatewiseReport
     Private Sub FinalEMAILSend(ByVal MEM As MemoryStream)
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
 
         ' "0" stands for no stored business email address. This exit and the network exit leave
         ' DialogResult unset.
-        If GetRowValue(GridView1, colAlert_Email).ToString() = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString() = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
         Try
 
 
             Dim fromAddress As MailAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim ToAddress As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim ToAddress As MailAddress = New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
 
             Using message As MailMessage = New MailMessage(fromAddress, ToAddress)
 
@@ -247,7 +247,7 @@ Public Class frmSalesDatewiseReport
             ' into the message body.
             Dim exporter As New RichEditMailMessageExporter(richcontrol, message)
 
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
             Using smtpClient As SmtpClient = New SmtpClient(_EmailHost)
             ' Port 587 is used together with EnableSsl.
@@ -265,18 +265,17 @@ Public Class frmSalesDatewiseReport
             End Using
             End Using
             ' DialogResult is OK only after Send returns, and No when any step throws.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This is created in Load, which runs before Shown, so Senditnow always finds it set.
         richcontrol = New RichEditControl()
-        ' Turning off cross-thread checks lets Senditnow, which runs on a pool thread, touch the
-        ' grid and close the form.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

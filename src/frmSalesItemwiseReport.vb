@@ -10,7 +10,7 @@ Public Class frmSalesItemwiseReport
     Public Sub Replace(ByVal tag As String, ByVal value As String)
         ' Template placeholders are written as [Tag]. Every occurrence is replaced, and a tag
         ' missing from the template is left alone.
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
     Dim richcontrol As Object
     Dim publicmode As NotifyMode
@@ -18,10 +18,10 @@ Public Class frmSalesItemwiseReport
 
     Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            richcontrol.LoadDocument("EMAIL\Email Sales ItemWise Report.rtf")
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Sales ItemWise Report.rtf")))
             ' Two blank lines are appended after the loaded template, ahead of what the exporter
             ' writes into the mail body.
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         End If
 
 
@@ -88,13 +88,13 @@ Public Class frmSalesItemwiseReport
         Replace("Profit", IIf(G_Profit <> "0", G_Profit, "[" + "Profit".ToString + " Empty" + "]"))
         ' The customer name and alert address come from GridView1, which is fed by SQLExpenses,
         ' not from dt.
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
 
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
 
-        Close()
+        Me.Invoke(New MethodInvoker(Sub() Close()))
     End Sub
 
     Public Function GetTotal(ByVal col As DevExpress.XtraGrid.Columns.GridColumn)
@@ -130,17 +130,17 @@ Public Class frmSalesItemwiseReport
     End Sub
     Private Sub FinalEMAILSend(ByVal MEM As System.IO.MemoryStream)
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
         ' A value of "0" means the company has no alert address, so nothing is sent.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
 
-            Msg("Business Email address not available.")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
         Else
             Try
                 Dim source As New MailAddress(_From, _EmailDisplayName)
-                Dim destination As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+                Dim destination As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
                 Using message As New MailMessage(source, destination)
                 If _SendInvoiceCopyToMe = True Then
                     message.To.Add(_From)
@@ -151,7 +151,7 @@ Public Class frmSalesItemwiseReport
 
                 'Exports the message into the body (must be after "New MailMessage..." and before "SMTP..." )
                 Dim exporter As New RichEditMailMessageExporter(richcontrol, message)
-                exporter.Export()
+                Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
                 'Sends the email
                 Using smtp As New SmtpClient(_EmailHost)
@@ -163,18 +163,17 @@ Public Class frmSalesItemwiseReport
                 End Using
                 End Using
                 ' The result is OK only after Send returns. Any exception sets No instead.
-                Me.DialogResult = System.Windows.Forms.DialogResult.OK
+                Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = System.Windows.Forms.DialogResult.OK))
             Catch ex As Exception
-                Me.DialogResult = System.Windows.Forms.DialogResult.No
-                ErrorMessage(ex)
+                Me.Invoke(New MethodInvoker(Sub()
+                                                Me.DialogResult = System.Windows.Forms.DialogResult.No
+                                                ErrorMessage(ex)
+                                            End Sub))
             End Try
         End If
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         richcontrol = New RichEditControl
-        ' Senditnow runs off the UI thread and reads the grid and calls Close. This turns off the
-        ' check that would otherwise throw there.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class

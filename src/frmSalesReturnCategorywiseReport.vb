@@ -21,16 +21,16 @@ Public Class frmSalesReturnCategorywiseReport
     Sub Replace(ByVal tag As String, ByVal value As String)
         ' Template placeholders must be written in square brackets, e.g. [Qty]; every occurrence
         ' in the document is replaced.
-        Me.richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() Me.richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
 
 
     Public Sub Senditnow(ByVal Mode As NotifyMode)
         If Mode = NotifyMode.Email Then
-            Me.richcontrol.LoadDocument("EMAIL\Email Sales Return CategoryWise Report.rtf")
+            Me.Invoke(New MethodInvoker(Sub() Me.richcontrol.LoadDocument("EMAIL\Email Sales Return CategoryWise Report.rtf")))
             ' Two line breaks are appended after the template. In other modes richcontrol is
             ' empty, so the replacements below find nothing.
-            Me.richcontrol.Document.InsertText(Me.richcontrol.Document.Range.End, vbCrLf + vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() Me.richcontrol.Document.InsertText(Me.richcontrol.Document.Range.End, vbCrLf + vbCrLf)))
         End If
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
         Replace("Yesterday", Date.Now.AddDays(-1).ToString("dd MMM yyyy"))
@@ -128,7 +128,7 @@ Public Class frmSalesReturnCategorywiseReport
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(Me.PublicMEM)
         End If
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
     End Sub
 
@@ -152,21 +152,21 @@ Public Class frmSalesReturnCategorywiseReport
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Sending runs off the UI thread so the marquee keeps animating; Senditnow then closes the
-        ' form from that thread. A failure is reported on the UI thread and closes the form.
+        ' form through Invoke. A failure is reported on the UI thread and closes the form.
         SendInBackground(Me, Sub() Me.Senditnow(Me.publicmode))
     End Sub
 
     Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
         ' An address of "0" is treated as not set.
-        Dim MY_Email As String = GetRowValue(GridView1, colAlert_Email).ToString
+        Dim MY_Email As String = Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString
 
         If MY_Email = "0" Then
-            Msg("Business Email address not available.")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
 
@@ -174,7 +174,7 @@ Public Class frmSalesReturnCategorywiseReport
             'From
             Dim loginInfo As New MailAddress(_From, _EmailDisplayName)
             'To
-            Dim toInfo As New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim toInfo As New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
 
             Using mailMsg As New MailMessage(loginInfo, toInfo)
 
@@ -192,7 +192,7 @@ Public Class frmSalesReturnCategorywiseReport
             ' Converts the filled rich-text document into the mail body, so it must run after all
             ' replacements.
             Dim exporter = New RichEditMailMessageExporter(Me.richcontrol, mailMsg)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
             Using smtpClient As New SmtpClient(_EmailHost) With {.Port = 587}
             Dim s As String = IIf(_EmailPassword = "123%Hidden%123", "<SMTP_PASSWORD>", _EmailPassword)
@@ -203,22 +203,21 @@ Public Class frmSalesReturnCategorywiseReport
             End Using
             End Using
 
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As System.Exception
 
             ' Any failure while building or sending the mail yields DialogResult.No and is
             ' reported, not rethrown.
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
     End Sub
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Created here because Load runs before Shown, so the control exists when Senditnow
         ' starts.
         Me.richcontrol = New RichEditControl()
-        ' Senditnow touches controls and closes the form from a worker thread; this stops those
-        ' cross-thread calls from throwing.
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
 End Class

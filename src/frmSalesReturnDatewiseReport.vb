@@ -54,7 +54,7 @@ Public Class frmSalesReturnDatewiseReport
     Public Sub Replace(tag As String, value As String)
         ' The brackets are part of the search text, so [Cost] and [TotCost] stay separate
         ' placeholders.
-        richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" & tag & "]", value, SearchOptions.WholeWord)))
     End Sub
 
     Public Sub Senditnow(Mode As NotifyMode)
@@ -62,8 +62,8 @@ Public Class frmSalesReturnDatewiseReport
         If Mode = NotifyMode.Email Then
             ' The template path is relative to the current directory. In other modes no template
             ' is loaded, so the replacements act on an empty document.
-            richcontrol.LoadDocument("EMAIL\Email Sales Return DateWise Report.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Sales Return DateWise Report.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbCrLf & vbCrLf)))
         End If
 
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
@@ -166,13 +166,13 @@ Public Class frmSalesReturnDatewiseReport
         Replace("Sales", (IIf(SalesTot_ <> "0", Math.Round(SalesTot_, 2), 0)))
         Replace("Profite", (IIf(ProfiteTot_ <> "0", Math.Round(ProfiteTot_, 2), 0)))
         Replace("Invoice Date", (IIf(Insp <> "0", Insp, "")))
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
 
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
 
     End Sub
@@ -181,21 +181,21 @@ Public Class frmSalesReturnDatewiseReport
     Private Sub FinalEMAILSend(ByVal MEM As IO.MemoryStream)
 
         If My.Computer.Network.IsAvailable = False Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
 
 
         ' A stored Alert_Email of "0" is treated as no address.
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
 
         Try
 
             Dim from As MailAddress = New MailAddress(_From, _EmailDisplayName)
-            Dim [to] As MailAddress = New MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim [to] As MailAddress = New MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
 
             Using message As MailMessage = New MailMessage(from, [to])
 
@@ -214,7 +214,7 @@ Public Class frmSalesReturnDatewiseReport
             ' document as it is at this point.
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, message)
 
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
 
             Using smtp As SmtpClient = New SmtpClient(_EmailHost)
 
@@ -231,21 +231,19 @@ Public Class frmSalesReturnDatewiseReport
 
             ' DialogResult is OK on success and No on failure. The early exits above leave it
             ' unset.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
 
         Catch ex As Exception
-            Me.DialogResult = Windows.Forms.DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = Windows.Forms.DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
         End Try
 
     End Sub
 
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-
-        ' Senditnow runs on a worker thread and reads GridView1 and closes the form. This turns
-        ' off the cross-thread check that would otherwise throw on those calls.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 
 End Class

@@ -23,15 +23,15 @@ Public Class frmSalesReturnItemwiseReport
     Public Sub Replace(tag As String, value As String)
         ' Tags are matched with their brackets and as whole words, so "[Cost]" does not hit
         ' "[TotCost]".
-        richcontrol.Document.ReplaceAll("[" + tag + "]", value, SearchOptions.WholeWord)
+        Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.ReplaceAll("[" + tag + "]", value, SearchOptions.WholeWord)))
     End Sub
     Sub Senditnow(Mode As NotifyMode)
 
         If Mode = NotifyMode.Email Then
             ' The relative path resolves against the working directory. In other modes the tags
             ' are replaced in an empty document.
-            richcontrol.LoadDocument("EMAIL\Email Sales Return ItemWise Report.rtf")
-            richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.LoadDocument("EMAIL\Email Sales Return ItemWise Report.rtf")))
+            Me.Invoke(New MethodInvoker(Sub() richcontrol.Document.InsertText(richcontrol.Document.Range.End, vbNewLine + vbNewLine)))
 
         End If
         Replace("Today Date", Date.Now.ToString("dd MMM yyyy"))
@@ -110,13 +110,13 @@ Public Class frmSalesReturnItemwiseReport
 
         ' Reads the designer grid filled in New, not dt, so it depends on that separate query
         ' returning a row.
-        Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))
+        Me.Invoke(New MethodInvoker(Sub() Replace("Customer Name", GetRowDisplayText(GridView1, colCompanyName))))
 
         If Mode = NotifyMode.Email Then
             FinalEMAILSend(PublicMEM)
         End If
 
-        Me.Close()
+        Me.Invoke(New MethodInvoker(Sub() Me.Close()))
 
     End Sub
     Function GetTotal(ByVal col As GridColumn)
@@ -159,17 +159,17 @@ Public Class frmSalesReturnItemwiseReport
     Private Sub FinalEMAILSend(MEM As IO.MemoryStream)
         ' Returns without setting DialogResult.
         If (My.Computer.Network.IsAvailable = False) Then
-            Msg("Internet not connected, Try after connect internet")
+            Me.Invoke(New MethodInvoker(Sub() Msg("Internet not connected, Try after connect internet")))
             Exit Sub
         End If
-        If GetRowValue(GridView1, colAlert_Email).ToString = "0" OrElse Convert.ToString(GetRowValue(GridView1, colAlert_Email)) = "" Then
-            Msg("Business Email address not available.")
+        If Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))).ToString = "0" OrElse Convert.ToString(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email)))) = "" Then
+            Me.Invoke(New MethodInvoker(Sub() Msg("Business Email address not available.")))
             Exit Sub
         End If
         Try
 
             Dim Fromemail As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
-            Dim Toemail As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colAlert_Email))
+            Dim Toemail As New System.Net.Mail.MailAddress(Me.Invoke(New Func(Of Object)(Function() GetRowValue(GridView1, colAlert_Email))))
             Using Msg As New System.Net.Mail.MailMessage(Fromemail, Toemail)
             If _SendInvoiceCopyToMe = True Then
                 Msg.To.Add(_From)
@@ -179,7 +179,7 @@ Public Class frmSalesReturnItemwiseReport
             attachment = New System.Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
             Msg.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(DirectCast(richcontrol, DevExpress.XtraRichEdit.RichEditControl), Msg)
-            exporter.Export()
+            Me.Invoke(New MethodInvoker(Sub() exporter.Export()))
             Using SMTP As New System.Net.Mail.SmtpClient(_EmailHost)
             SMTP.Port = 587
             Dim strPWD As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_SMTP_PASSWORD", _EmailPassword)
@@ -190,19 +190,17 @@ Public Class frmSalesReturnItemwiseReport
             SMTP.Send(Msg)
             End Using
             End Using
-            Me.DialogResult = DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = DialogResult.OK))
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            ErrorMessage(ex)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.DialogResult = DialogResult.No
+                                            ErrorMessage(ex)
+                                        End Sub))
 
         End Try
 
     End Sub
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles Me.Load
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Senditnow runs on a pool thread and reads the grid, sets DialogResult and closes the
-        ' form from there. This switch keeps WinForms from raising its cross-thread exception for
-        ' those calls.
-        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 End Class
