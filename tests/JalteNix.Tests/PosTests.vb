@@ -501,11 +501,6 @@ Public Class PosTests
         Assert.Contains("Tot Invoice = 1", closing)
     End Sub
 
-    ''' <summary>
-    ''' The closing-balance SMS goes from a worker, but the form, its grid and its editor stay with the screen's
-    ''' thread: with the cross-thread check on, the message goes, the form closes itself without an error and
-    ''' leaves the check on.
-    ''' </summary>
     <Fact>
     Public Sub ClosingBalanceSmsLeavesItsFormToTheScreensThread()
         Dim s As New SalesTests.Shop()
@@ -513,25 +508,7 @@ Public Class PosTests
         Using db As New DataClasses1DataContext
             db.ExecuteCommand("update Company set Alter_SMS = {0} where id = {1}", "9811111112", s.Company)
         End Using
-        _SMSAPI = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>"
-        Dim log = IO.Path.Combine(State, "sms", "messages.jsonl")
-        Dim before = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
-        Dim checking = Control.CheckForIllegalCrossThreadCalls
-        Control.CheckForIllegalCrossThreadCalls = True
-        Try
-            AnswerDialogs()
-            Dim f As New FrmPosClosingSms(Now.Date, NotifyMode.SMS, Nothing)
-            f.Show()
-            Dim closed = WaitFor(Function() f.IsDisposed, 30)
-            StopAnswering()
-            Assert.True(closed, "the sending form stayed open")
-            Assert.DoesNotContain(Messages, Function(m) m.StartsWith("Error"))
-            Assert.True(IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length > before, "no SMS reached the gateway")
-            Assert.Contains("9811111112", IO.File.ReadAllLines(log).Last)
-            Assert.True(Control.CheckForIllegalCrossThreadCalls, "the form switched the cross-thread check off")
-        Finally
-            Control.CheckForIllegalCrossThreadCalls = checking
-        End Try
+        SalesTests.SendsWithTheCrossThreadCheckOn(New FrmPosClosingSms(Now.Date, NotifyMode.SMS, Nothing), "9811111112")
     End Sub
 
     ''' <summary>A shop that sold today from the sales screen but never opened a counter has no closing cash yet: the SMS still goes, with counter cash 0.</summary>

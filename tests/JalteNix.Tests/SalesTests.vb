@@ -289,13 +289,11 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' The invoice SMS goes from a worker, but the form, its grid and its editor stay with the screen's thread: with
-    ''' the cross-thread check on, the message goes, the form closes itself without an error and leaves the check on.
+    ''' Shows a notify form with the cross-thread check on. Its SMS goes from a worker, but the form, its grid and its
+    ''' editor stay with the screen's thread: the message reaches the gateway for the number, the form closes itself
+    ''' without an error and leaves the check on.
     ''' </summary>
-    <Fact>
-    Public Sub SaleInvoiceSmsLeavesItsFormToTheScreensThread()
-        Dim s As New Shop()
-        Dim inv = NewInvoice(s, 2)
+    Friend Shared Sub SendsWithTheCrossThreadCheckOn(f As Form, number As String)
         _SMSAPI = "http://127.0.0.1:" & Port("SMS_PORT", 8090) & "/send?mobile=<MOBNO>&msg=<MSG>"
         Dim log = IO.Path.Combine(State, "sms", "messages.jsonl")
         Dim before = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
@@ -303,18 +301,24 @@ Public Class SalesTests
         Control.CheckForIllegalCrossThreadCalls = True
         Try
             AnswerDialogs()
-            Dim f As New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing)
             f.Show()
             Dim closed = WaitFor(Function() f.IsDisposed, 30)
             StopAnswering()
             Assert.True(closed, "the sending form stayed open")
             Assert.DoesNotContain(Messages, Function(m) m.StartsWith("Error"))
             Assert.True(IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length > before, "no SMS reached the gateway")
-            Assert.Contains("9000000001", IO.File.ReadAllLines(log).Last)
+            Assert.Contains(number, IO.File.ReadAllLines(log).Last)
             Assert.True(Control.CheckForIllegalCrossThreadCalls, "the form switched the cross-thread check off")
         Finally
             Control.CheckForIllegalCrossThreadCalls = checking
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaleInvoiceSmsLeavesItsFormToTheScreensThread()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        SendsWithTheCrossThreadCheckOn(New frmsaleinvoicenotify(inv.id, NotifyMode.SMS, Nothing), "9000000001")
     End Sub
 
     <Fact>
@@ -681,21 +685,28 @@ Public Class SalesTests
         End Using
         Assert.Equal(0.0, s.Balance(), 2)
     End Sub
+    ''' <summary>A bank of the shop's company with an opening balance of 1000; returns its id.</summary>
+    Private Shared Function NewBank(s As Shop) As Integer
+        Using db As New DataClasses1DataContext
+            db.ExecuteCommand("INSERT INTO Banks ([Bank Name], [A/C No], [Company Code]) VALUES ({0}, {1}, {2})", "Bank " & s.Company, "001122", s.Company)
+            Dim bank = db.ExecuteQuery(Of Integer)("SELECT id FROM Banks WHERE [Company Code] = {0}", s.Company).Single()
+            db.Bank_Balance_Ledgers.InsertOnSubmit(New Bank_Balance_Ledger With {.Date = Now, .Type = "Opening", .Credit = 1000, .Closing_Balance = 1000, .Company_Code = s.Company, .identy = bank})
+            db.SubmitChanges()
+            Return bank
+        End Using
+    End Function
+
+    Private Shared Function BalanceOfBank(s As Shop, bank As Integer) As Double
+        Using db As New DataClasses1DataContext
+            Return db.Bank_Balance_Ledgers.Where(Function(l) l.identy = bank And l.Company_Code = s.Company).OrderByDescending(Function(l) l.id).First().Closing_Balance
+        End Using
+    End Function
+
     <Fact>
     Public Sub ReceiptEditThatCannotBeSavedPostsNothingToTheLedgers()
         Dim s As New Shop()
-        Dim bank As Integer
-        Using db As New DataClasses1DataContext
-            db.ExecuteCommand("INSERT INTO Banks ([Bank Name], [A/C No], [Company Code]) VALUES ({0}, {1}, {2})", "Bank " & s.Company, "001122", s.Company)
-            bank = db.ExecuteQuery(Of Integer)("SELECT id FROM Banks WHERE [Company Code] = {0}", s.Company).Single()
-            db.Bank_Balance_Ledgers.InsertOnSubmit(New Bank_Balance_Ledger With {.Date = Now, .Type = "Opening", .Credit = 1000, .Closing_Balance = 1000, .Company_Code = s.Company, .identy = bank})
-            db.SubmitChanges()
-        End Using
-        Dim bankBalance = Function() As Double
-                              Using db As New DataClasses1DataContext
-                                  Return db.Bank_Balance_Ledgers.Where(Function(l) l.identy = bank And l.Company_Code = s.Company).OrderByDescending(Function(l) l.id).First().Closing_Balance
-                              End Using
-                          End Function
+        Dim bank = NewBank(s)
+        Dim bankBalance = Function() BalanceOfBank(s, bank)
         Dim f As New New_Receipt(Mode.NewRow)
         f.Show()
         f.LookUpEdit1.EditValue = s.Customer
@@ -729,18 +740,8 @@ Public Class SalesTests
     <Fact>
     Public Sub ReceiptWithTheBankBoxUntickedLeavesTheBankLedgerAlone()
         Dim s As New Shop()
-        Dim bank As Integer
-        Using db As New DataClasses1DataContext
-            db.ExecuteCommand("INSERT INTO Banks ([Bank Name], [A/C No], [Company Code]) VALUES ({0}, {1}, {2})", "Bank " & s.Company, "001122", s.Company)
-            bank = db.ExecuteQuery(Of Integer)("SELECT id FROM Banks WHERE [Company Code] = {0}", s.Company).Single()
-            db.Bank_Balance_Ledgers.InsertOnSubmit(New Bank_Balance_Ledger With {.Date = Now, .Type = "Opening", .Credit = 1000, .Closing_Balance = 1000, .Company_Code = s.Company, .identy = bank})
-            db.SubmitChanges()
-        End Using
-        Dim bankBalance = Function() As Double
-                              Using db As New DataClasses1DataContext
-                                  Return db.Bank_Balance_Ledgers.Where(Function(l) l.identy = bank And l.Company_Code = s.Company).OrderByDescending(Function(l) l.id).First().Closing_Balance
-                              End Using
-                          End Function
+        Dim bank = NewBank(s)
+        Dim bankBalance = Function() BalanceOfBank(s, bank)
         Dim f As New New_Receipt(Mode.NewRow)
         f.Show()
         f.LookUpEdit1.EditValue = s.Customer
