@@ -765,10 +765,8 @@ Public Class SalesTests
         Assert.Equal(1000.0, bankBalance(), 2)
     End Sub
 
-    <Fact>
-    Public Sub LineAddedToAnEditedInvoiceTakesItsRecipesPartsFromStock()
-        Dim s As New Shop()
-        Dim inv = NewInvoice(s, 2)
+    ''' <summary>A part with 20 in stock that the shop's item's recipe takes 2 of; returns the part's id.</summary>
+    Private Shared Function NewRecipePart(s As Shop) As Integer
         Dim part As Integer
         Using db As New DataClasses1DataContext
             Dim p As New linqItem With {.Item_Name = "Part " & s.Company, .Company_Code = s.Company, .Selling_Price = 10, .IGST = 0, .CGST = 0, .SGST = 0, .CESS = 0, .Type = "Goods", .Status = True}
@@ -782,6 +780,14 @@ Public Class SalesTests
             n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = part, .Date = Now, .Type = "Opening", .Purchased = 20, .Available = 20})
             n.SubmitChanges()
         End Using
+        Return part
+    End Function
+
+    <Fact>
+    Public Sub LineAddedToAnEditedInvoiceTakesItsRecipesPartsFromStock()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Dim part = NewRecipePart(s)
         EditRecordID = inv.id
         Dim f As New New_Sale_Invoice(Mode.EditRow)
         f.Show() : Pump(200)
@@ -798,19 +804,7 @@ Public Class SalesTests
         Dim s As New Shop()
         NewInvoice(s, 1)
         Dim inv = NewInvoice(s, 2)
-        Dim part As Integer
-        Using db As New DataClasses1DataContext
-            Dim p As New linqItem With {.Item_Name = "Part " & s.Company, .Company_Code = s.Company, .Selling_Price = 10, .IGST = 0, .CGST = 0, .SGST = 0, .CESS = 0, .Type = "Goods", .Status = True}
-            db.linqItems.InsertOnSubmit(p) : db.SubmitChanges() : part = p.id
-            Dim m As New Production_Master With {.P_ItemID = s.Item, .Company_ID = s.Company, .Unit = 1}
-            db.Production_Masters.InsertOnSubmit(m) : db.SubmitChanges()
-            db.Production_Row_Details.InsertOnSubmit(New Production_Row_Detail With {.P_ItemID = m.ID, .P_Row_ID = part, .Company_ID = s.Company, .Unit = 2})
-            db.SubmitChanges()
-        End Using
-        Using n As New NewsDBMLDataContext
-            n.tblinventoryledgers.InsertOnSubmit(New tblinventoryledger With {.Item = part, .Date = Now, .Type = "Opening", .Purchased = 20, .Available = 20})
-            n.SubmitChanges()
-        End Using
+        Dim part = NewRecipePart(s)
         EditRecordID = inv.id
         Dim f As New New_Sale_Invoice(Mode.EditRow)
         f.Show() : Pump(200)
