@@ -155,41 +155,24 @@ Public Class ServicesTests
         Dim dict As New Dictionary(Of String, Object) From {
             {"[123%Mail Templet%123]", "Invoice"}, {"[%123_TO123%]", "buyer@mail.test"},
             {"[123%UserNameOfBusiness%123]", "Buyer"}, {"[#123REPORTSET123#]", pdf}, {"Customer", "Buyer"}, {"No", "INV-7"}}
-        Dim sender As New Send_Email(dict, "EMAIL")
-        sender.Show()
-        Assert.True(WaitFor(Function() Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length > before), String.Join("; ", Messages))
-        Dim eml = File.ReadAllText(Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").OrderBy(Function(f) File.GetLastWriteTime(f)).Last)
-        Assert.Contains("buyer@mail.test", eml)
-        Assert.Contains("application/pdf", eml)
-        sender.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' The templated mail goes from a worker, but the editor, the "Mail Sent!" alert and the answer stay with the
-    ''' screen's thread: with the cross-thread check on, the dialog answers OK, the alert goes away by itself and the
-    ''' check is left on.
-    ''' </summary>
-    <Fact>
-    Public Sub TemplatedMailAnswersOkAndItsAlertGoesAway()
-        Dim company = UseNewCompany("Alert Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
-        Scalar("UPDATE Company SET EmailHost = '127.0.0.1', [From] = 'shop@mail.test', EmailPassword = 'secret1', EmailDisplayName = 'My Shop' WHERE id = @p0", company)
-        File.WriteAllText("Email Templet\Invoice.rtf", "{\rtf1 Dear [Customer], your invoice [No] is attached.}")
-        Dim dict As New Dictionary(Of String, Object) From {
-            {"[123%Mail Templet%123]", "Invoice"}, {"[%123_TO123%]", "buyer@mail.test"},
-            {"[123%UserNameOfBusiness%123]", "Buyer"}, {"[#123REPORTSET123#]", New MemoryStream(Text.Encoding.ASCII.GetBytes("%PDF-1.4 invoice"))}, {"Customer", "Buyer"}, {"No", "INV-8"}}
+        ' The mail goes from a worker, but the editor, the "Mail Sent!" alert and the answer stay with the screen's
+        ' thread: with the cross-thread check on, the dialog answers OK, the alert goes away by itself and the check
+        ' is left on.
         Dim checking = Control.CheckForIllegalCrossThreadCalls
         Control.CheckForIllegalCrossThreadCalls = True
         Try
-            AnswerDialogs()
             Dim sender As New Send_Email(dict, "EMAIL")
             sender.Show()
+            Assert.True(WaitFor(Function() Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length > before), String.Join("; ", Messages))
+            Dim eml = File.ReadAllText(Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").OrderBy(Function(f) File.GetLastWriteTime(f)).Last)
+            Assert.Contains("buyer@mail.test", eml)
+            Assert.Contains("application/pdf", eml)
             Assert.True(WaitFor(Function() sender.DialogResult <> DialogResult.None), "the mail was not answered")
             Assert.Equal(DialogResult.OK, sender.DialogResult)
             Assert.True(WaitFor(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(f) f.Text = "Mail Sent!"), 20), "the Mail Sent! alert stayed on screen")
             Assert.True(Control.CheckForIllegalCrossThreadCalls, "the form switched the cross-thread check off")
             sender.Dispose()
         Finally
-            StopAnswering()
             Control.CheckForIllegalCrossThreadCalls = checking
         End Try
     End Sub
