@@ -362,9 +362,8 @@ Public Class FrmProduction
     End Sub
     ''' <summary>
     ''' The master row is deleted first, then its rows in Production_Row_Detail. Both deletes are
-    ''' limited to the current company. The detail delete runs only if the master delete removed a
-    ''' row. The message and refresh need both deletes to remove at least one row, so an item with
-    ''' no detail rows is removed with neither.
+    ''' limited to the current company. The detail delete, the message and the refresh run only if
+    ''' the master delete removed a row, so an item with no detail rows also leaves the list.
     ''' </summary>
     Private Sub DeleteRecord()
         If GridView1.GetFocusedRowCellValue(GridView1.Columns("ID")) >= 0 Then
@@ -384,11 +383,9 @@ Public Class FrmProduction
                     Dim deleteDetails As New SqlClient.SqlCommand("Delete From Production_Row_Detail where P_ItemID = @ID and Company_ID = @CompanyID", CN)
                     deleteDetails.Parameters.AddWithValue("@ID", productionId)
                     deleteDetails.Parameters.AddWithValue("@CompanyID", _CompanyCode)
-                    Dim detailRowsDeleted As Integer = deleteDetails.ExecuteNonQuery
-                    If detailRowsDeleted > 0 Then
-                        MessageBox.Show("Delete Record Successfull.....")
-                        refresh()
-                    End If
+                    deleteDetails.ExecuteNonQuery()
+                    MessageBox.Show("Delete Record Successfull.....")
+                    refresh()
                 End If
                 Finally
                     CN.Close()

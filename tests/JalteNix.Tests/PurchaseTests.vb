@@ -356,12 +356,17 @@ Public Class PurchaseTests
             Assert.Equal(6, CInt(f.GridView1.GetRowCellValue(0, "Unit")))
         End Using
         Dim bom As Integer
+        Dim bare As New Production_Master With {.P_ItemID = flour, .Company_ID = _CompanyCode, .Unit = 1}
         Using db As New DataClasses1DataContext()
             bom = db.ExecuteQuery(Of Integer)("SELECT ID FROM Producttion_Master WHERE Company_ID = {0}", _CompanyCode).Single()
+            db.Production_Masters.InsertOnSubmit(bare) : db.SubmitChanges()
         End Using
         Dim list = Host(New FrmProduction)
         Using a As New Answer(Windows.Forms.DialogResult.Yes)
             SalesTests.Focus(list.GridView1, bom, "ID") : SalesTests.Press(list, "DeleteRecord") : SalesTests.Pump()
+            ' A production item without detail rows is deleted and leaves the list as well.
+            SalesTests.Focus(list.GridView1, bare.ID, "ID") : SalesTests.Press(list, "DeleteRecord") : SalesTests.Pump()
+            Assert.Equal(0, list.GridView1.RowCount)
         End Using
         list.FindForm().Dispose()
         Using db As New DataClasses1DataContext()
