@@ -103,12 +103,13 @@ Public Class FrmAddGiftValue
     End Sub
 
     Private Function Validation() As Boolean
-        ' Zero is refused for both ends, and CDbl runs only after the empty test has passed.
-        If txtFromPrice.Text = "" OrElse CDbl(txtFromPrice.Text) = 0 Then
+        ' Zero is refused for both ends; Val reads a lone point, which the key filter lets through,
+        ' as 0, so the CDbl calls below only see a number.
+        If txtFromPrice.Text = "" OrElse Val(txtFromPrice.Text) = 0 Then
             MsgBox("Please Enter FromPrice", MsgBoxStyle.Critical, "Price")
             txtFromPrice.Focus()
             Return False
-        ElseIf txtToPrice.Text = "" OrElse CDbl(txtToPrice.Text) = 0 Then
+        ElseIf txtToPrice.Text = "" OrElse Val(txtToPrice.Text) = 0 Then
             MsgBox("Please Enter ToPrice", MsgBoxStyle.Critical, "Price")
             txtToPrice.Focus()
             Return False

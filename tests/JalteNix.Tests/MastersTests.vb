@@ -752,6 +752,9 @@ Public Class MastersTests
         Dim company = UseCompany()
         Using f As New FrmAddGiftValue
             f.Show()
+            ' A lone point, which the key filter lets through, is refused as a missing price.
+            f.txtFromPrice.Text = "." : f.txtToPrice.Text = "500" : f.txtGiftPrice.Text = "5"
+            Assert.Single(Answering(DialogResult.OK, Sub() f.btnSave.PerformClick()))
             f.txtFromPrice.Text = "100" : f.txtToPrice.Text = "500" : f.txtGiftPrice.Text = "5"
             Dim seen = Answering(DialogResult.OK, Sub() f.btnSave.PerformClick())
             f.txtFromPrice.Text = "400" : f.txtToPrice.Text = "900" : f.txtGiftPrice.Text = "9"
