@@ -7,9 +7,9 @@ Public Class FrmDayEndProcess
     End Sub
     ''' <summary>
     ''' Adds an "Adjust" row to the staff cash ledger, taking its opening amount and shift from the
-    ''' user's latest row.
+    ''' user's latest row. Returns False when the row could not be written.
     ''' </summary>
-    Sub Save_StaffMaster()
+    Function Save_StaffMaster() As Boolean
         Try
             Dim Db As New DataClasses1DataContext()
             Dim CountUser = (From i In Db.Tbl_StaffMasters
@@ -52,10 +52,12 @@ Public Class FrmDayEndProcess
                  .Company_Code = _CompanyCode}
             Db.Tbl_StaffMasters.InsertOnSubmit(Add_Staff)
             Db.SubmitChanges()
+            Return True
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "---DAY END PROCESS SAVE STAFF ---" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Return False
         End Try
-    End Sub
+    End Function
     
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
@@ -68,7 +70,7 @@ Public Class FrmDayEndProcess
                 XtraMessageBox.Show("Password is incorrect!!!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If txtCloseAmount.Text = "" Then
+            If Not IsNumeric(txtCloseAmount.Text) Then
                 XtraMessageBox.Show("Please Enter Close Amount.!!!!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -95,8 +97,8 @@ Public Class FrmDayEndProcess
             Me.DayEndProcessBindingSource.EndEdit()
             Me.DayEndProcessTableAdapter.Update(Me.DrateNex_OfficeDataSet.DayEndProcess)
             ' The ledger entry is posted only after the day-end row is written. If Update throws,
-            ' this is skipped and the form stays open.
-            Save_StaffMaster()
+            ' this is skipped; if either fails, the form stays open.
+            If Not Save_StaffMaster() Then Exit Sub
             Me.Close()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath + "\\Setting\\log.txt", Environment.NewLine + "---DAY END PROCESS SAVE BTN---" + Environment.NewLine + ex.ToString() + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -307,6 +307,10 @@ Public Class PosTests
         Using d As New FrmDayEndProcess(100)
             d.Show()
             d.txtPassword.Text = "Admin"
+            d.txtCloseAmount.Text = "9O"
+            Press(d, "txtCloseAmount_Leave", Nothing, EventArgs.Empty)
+            SalesTests.Answering(DialogResult.OK, Sub() d.SimpleButton1.PerformClick())
+            Assert.True(d.Visible, "a close amount that is no number closed the day end")
             d.txtCloseAmount.Text = "90"
             Press(d, "txtCloseAmount_Leave", Nothing, EventArgs.Empty)
             d.SimpleButton1.PerformClick()
