@@ -249,7 +249,7 @@ Partial Public Class Startup
                 lblCounter.Text = GblCounterName
                 ' Admin has no company: the application button opens the backstage instead of the
                 ' home tiles.
-                PanelControl1.Controls.Clear()
+                ClearAndDispose(PanelControl1)
                 RibbonControl1.ShowApplicationButton = DevExpress.Utils.DefaultBoolean.True
                 RibbonControl1.ApplicationButtonDropDownControl = BackStage_View.BackstageViewControl1
                 BackStage_View.BackstageViewControl1.SelectedTab = BackStage_View.BackstageViewTabItem1

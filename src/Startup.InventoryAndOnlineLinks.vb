@@ -317,7 +317,7 @@ Partial Public Class Startup
             ' StartTransition comes before the panel is cleared, so the current content is
             ' captured and the swap animates from it.
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             Dim Home As New Orderlist With {.Dock = DockStyle.Fill}
             PanelControl1.Controls.Add(Home)
         Catch ex As Exception
@@ -341,7 +341,7 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem261_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem261.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         Dim Home As New FrmGiftLedgerReport With {.Dock = DockStyle.Fill}
         PanelControl1.Controls.Add(Home)
     End Sub
@@ -355,14 +355,14 @@ Partial Public Class Startup
 
     Private Sub BarButtonItem263_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem263.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         Dim Home As New CustomerWiseItemDisplay With {.Dock = DockStyle.Fill}
         PanelControl1.Controls.Add(Home)
     End Sub
 
     Private Sub BarButtonItem264_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem264.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         Dim Home As New FrmPreCard With {.Dock = DockStyle.Fill}
         PanelControl1.Controls.Add(Home)
     End Sub

@@ -27,9 +27,16 @@ Partial Public Class Startup
     ' Clearing first would animate from an empty panel.
     TransitionManager1.StartTransition(PanelControl1)
     ' The panel hosts one screen at a time. Each command builds a new instance, so nothing carries
-    ' over from an earlier visit.
-    PanelControl1.Controls.Clear()
+    ' over from an earlier visit, and the screen it replaces is released.
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New ManageCompany With {.Dock = DockStyle.Fill})
+  End Sub
+
+  Private Sub ClearAndDispose(panel As Control)
+    For i As Integer = panel.Controls.Count - 1 To 0 Step -1
+      panel.Controls(i).Dispose()
+    Next
+    panel.Controls.Clear()
   End Sub
 
   Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem10.ItemClick
@@ -50,7 +57,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem16_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem16.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frm_Purchase_Invoice With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -104,7 +111,7 @@ Partial Public Class Startup
       Exit Sub
     End If
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New Receipt With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -130,7 +137,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem54_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem54.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmMonthly_Report_xox With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -156,7 +163,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem60_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem60.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmBusiness_Balance With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -174,7 +181,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem61_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem61.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmBank_Balance With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -188,7 +195,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem8_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem8.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmBusiness With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -232,13 +239,13 @@ Partial Public Class Startup
       Exit Sub
     End If
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmExpanses With {.Dock = DockStyle.Fill})
   End Sub
 
   Private Sub BarButtonItem101_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem101.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frminventory With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -281,7 +288,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem133_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem133.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New Sale_InvoiceWindow With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -291,7 +298,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem100_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem100.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmManageItem With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -539,13 +546,13 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem178_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem178.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New Info With {.Dock = DockStyle.Fill})
   End Sub
 
   Private Sub BarButtonItem179_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem179.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New Backup With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -555,7 +562,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem181_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem181.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New Acount With {.Dock = DockStyle.Fill})
   End Sub
 
@@ -573,7 +580,7 @@ Partial Public Class Startup
 
   Private Sub BarButtonItem185_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem185.ItemClick
     TransitionManager1.StartTransition(PanelControl1)
-    PanelControl1.Controls.Clear()
+    ClearAndDispose(PanelControl1)
     PanelControl1.Controls.Add(New frmBank With {.Dock = DockStyle.Fill})
   End Sub
 

@@ -84,7 +84,7 @@ Partial Public Class Startup
             TransitionManager1.StartTransition(PanelControl1)
             ' The panel only ever holds one screen. Clearing first keeps the new report from
             ' docking alongside the previous one.
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             ' Dock Fill makes the screen take the whole panel, whatever size the window has.
             PanelControl1.Controls.Add(New FrmProduction With {.Dock = DockStyle.Fill})
         Catch ex As Exception
@@ -98,7 +98,7 @@ Partial Public Class Startup
     ''' </summary>
     Private Sub BarButtonItem192_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem192.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         PanelControl1.Controls.Add(New Frm_FinishProduction With {.Dock = DockStyle.Fill})
     End Sub
 #End Region
@@ -127,7 +127,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem194_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem194.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New StaffMaster_Report With {.Dock = DockStyle.Fill})
         Catch ex As Exception
 
@@ -142,7 +142,7 @@ Partial Public Class Startup
     ''' </summary>
     Private Sub BarButtonItem195_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem195.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         PanelControl1.Controls.Add(New DeliveryChallan With {.Dock = DockStyle.Fill})
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class Startup
     ''' </summary>
     Private Sub BarButtonItem196_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem196.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
-        PanelControl1.Controls.Clear()
+        ClearAndDispose(PanelControl1)
         PanelControl1.Controls.Add(New FrmQuotation With {.Dock = DockStyle.Fill})
     End Sub
 
@@ -264,7 +264,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem203_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem203.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Sales_ItemWise_Report With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sales Item Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -274,7 +274,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem204_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem204.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Sales_CategoryWise_Report With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sales Categoryh Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -329,7 +329,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem208_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem208.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Sales_DateWise_Reprot With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sales Date Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -352,7 +352,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem212_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem212.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Purchase_ItemWise_Report With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Purchase Item Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -362,7 +362,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem213_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem213.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Purchase_CategoryWise_Report With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Purchase Categoryh Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -372,7 +372,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem214_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem214.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Purchase_DateWise_Reprot With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Purchase Date Wise Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -384,7 +384,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem215_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem215.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New SpecificItemSalesMatrixcs With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Specific Item Sales Matrixcs Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -396,7 +396,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem216_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem216.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New SpecificItemPurchaseMatrixcs With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Specific Item Purchase Matrixcs Report" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

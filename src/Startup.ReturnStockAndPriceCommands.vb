@@ -52,9 +52,9 @@ Partial Public Class Startup
             ' StartTransition runs before the panel's contents change, so the transition starts
             ' from the view being replaced.
             TransitionManager1.StartTransition(PanelControl1)
-            ' Clearing first keeps only one report control in the panel; Clear detaches the old
-            ' control without disposing it.
-            PanelControl1.Controls.Clear()
+            ' Clearing first keeps only one report control in the panel and releases the old
+            ' control.
+            ClearAndDispose(PanelControl1)
             ' Dock Fill makes the new report take the whole panel.
             PanelControl1.Controls.Add(New MonthlyCustomerTurnovereReport() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
@@ -68,7 +68,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem222_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem222.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New CustomerProductMatrixMonthWIse() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Monthly Turnover Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -77,7 +77,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem223_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem223.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             ' This Catch has no body, so an error while opening the purchase order view leaves no
             ' log entry.
             PanelControl1.Controls.Add(New FrmPurchase_Order() With {.Dock = DockStyle.Fill})
@@ -89,7 +89,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem224_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem224.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             ' This Catch has no body, so an error while opening the sales return invoice view
             ' leaves no log entry.
             PanelControl1.Controls.Add(New SaleInvoice_Return() With {.Dock = DockStyle.Fill})
@@ -101,7 +101,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem225_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem225.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Sales_Return_ItemWise_Report() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             ' If the stack trace holds no lowercase "c", LastIndexOf gives -1 and Substring throws
@@ -154,7 +154,7 @@ Partial Public Class Startup
         Try
            
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             ' The panel is replaced in the same order as the other reports: transition, clear,
             ' then add the docked control.
             PanelControl1.Controls.Add(New Sales_Retrun_CategoryWise_Report() With {.Dock = DockStyle.Fill})
@@ -167,7 +167,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem231_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem231.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Sales_Return_DateWise_Reprot() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Sales Return Date Wise Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -177,7 +177,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem232_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem232.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New inventory_Report() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Inventory Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -187,7 +187,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem233_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem233.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Inventory_ClosingBalance_Reprot() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Inventory Closing Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -197,7 +197,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem234_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem234.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New Inventory_StockConsumptionReport() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Inventory Stock Consumption Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -236,7 +236,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem238_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem238.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             ' The type is written with the full JalteNix namespace here, the same class the short
             ' name would resolve to inside this namespace.
             PanelControl1.Controls.Add(New JalteNix.LedgerReport() With {.Dock = DockStyle.Fill})
@@ -258,7 +258,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem240_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem240.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New SalesManWiseReport() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Salesman Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -268,7 +268,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem241_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem241.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New SalesManItemWiseReport() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Salesman Item Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -278,7 +278,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem242_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem242.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New DayEndProcessReport() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + "Day End Process Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
@@ -297,7 +297,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem244_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem244.ItemClick
         Try
             TransitionManager1.StartTransition(PanelControl1)
-            PanelControl1.Controls.Clear()
+            ClearAndDispose(PanelControl1)
             PanelControl1.Controls.Add(New JalteNix.DailyCashCounterReport_Manage() With {.Dock = DockStyle.Fill})
         Catch ex As Exception
             IO.File.AppendAllText(Application.StartupPath + "\\" + "Setting\\" + "log.txt", Environment.NewLine + " Daily Cash Counter Report" + Environment.NewLine + ex.ToString + ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))

@@ -7,7 +7,7 @@ Partial Public Class Startup
         Me.Invoke(Sub()
                       ' Starting before the clear captures the old contents to animate from.
                       TransitionManager1.StartTransition(PanelControl1)
-                      PanelControl1.Controls.Clear()
+                      ClearAndDispose(PanelControl1)
                       Dim child As New StartupChild() With {.Dock = DockStyle.Fill}
                       PanelControl1.Controls.Add(child)
                       GlobalModule.StopAnimation()

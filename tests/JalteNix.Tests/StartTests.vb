@@ -41,6 +41,10 @@ Public Class StartTests
             System.Windows.Forms.Application.DoEvents()
         Loop
         Assert.Equal("Contact", main.RibbonControl1.SelectedPage?.Text)
+        Dim first = main.PanelControl1.Controls(0)
+        main.BarButtonItem8.PerformClick()
+        Assert.IsType(Of Global.JalteNix.frmBusiness)(main.PanelControl1.Controls(0))
+        Assert.True(first.IsDisposed, "the screen the ribbon replaced was kept")
         main.Hide()
     End Sub
 
