@@ -244,7 +244,9 @@ Public Class Frm_FtpBackup
 
         Catch ex As Exception
             conn.Close()
+            PnlLoading.Visible = False
             IO.File.AppendAllText(Application.StartupPath & "\\Setting\\" & "log.txt", Environment.NewLine & "Ftp Backup BackgroundWorker1.RunWorkerCompleted" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
 
     End Sub

@@ -329,6 +329,17 @@ Public Class ServicesTests
         Assert.True(WaitFor(Function() Directory.GetFiles(root, "*.bak", SearchOption.AllDirectories).Length > before, 60), String.Join("; ", Messages))
         Assert.True(WaitFor(Function() ftp.IsDisposed))
         Assert.True(landedByWorker)
+
+        ' A refused sign-in shows the error and takes the loading panel away.
+        Dim refused As New Frm_FtpBackup(1)
+        refused.Show()
+        Enter(refused.cmbFtp_URL, "ftp://127.0.0.1:" & Port("FTP_PORT", 2121))
+        Enter(refused.txt_Username, If(Environment.GetEnvironmentVariable("FTP_USER"), "backup"))
+        Enter(refused.txt_Password, "wrong" & Guid.NewGuid.ToString("N"))
+        refused.btnUpload.PerformClick()
+        Assert.True(WaitFor(Function() Messages.Exists(Function(m) m.StartsWith("Error")), 60), String.Join("; ", Messages))
+        Assert.False(refused.PnlLoading.Visible)
+        refused.Dispose()
     End Sub
 
     <Fact>
