@@ -115,8 +115,8 @@ Public Class FrmImport_Contact
         End Try
     End Sub
     ''' <summary>
-    ''' Each row, and any new group, is submitted on its own. If a later row throws, earlier rows
-    ''' stay saved, the error is logged and Clear is not run.
+    ''' Each row, and any new group, is submitted on its own inside one transaction. If a later row
+    ''' throws, no row is kept, the error is logged and shown, and Clear is not run.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
@@ -124,6 +124,7 @@ Public Class FrmImport_Contact
             dt = New DataTable
             dt = dts.Tables(0)
             Dim objdatabaseContact As New DataClasses1DataContext
+            Using scope As New Transactions.TransactionScope
             For Each dr As DataRow In dt.Rows
                 Dim objConatct As New linqBusiness
                 With objConatct
@@ -150,7 +151,7 @@ Public Class FrmImport_Contact
                     ' Groups are matched by name within _CompanyCode. A missing group is inserted
                     ' and submitted first so its id exists, and later rows with the same name then
                     ' find it.
-                    Dim existingGroup = (From i In (New DataClasses1DataContext).Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
+                    Dim existingGroup = (From i In objdatabaseContact.Tbl_BusinessGroups Where i.GroupName = Convert.ToString(dr("Group")) And i.CompanyCode = _CompanyCode Select i).FirstOrDefault
                     If existingGroup Is Nothing Then
                         Dim objgroup As New Tbl_BusinessGroup
                         objgroup.GroupName = Convert.ToString(dr("Group")).ToString
@@ -167,9 +168,12 @@ Public Class FrmImport_Contact
                     objdatabaseContact.SubmitChanges()
                 End With
             Next
+            scope.Complete()
+            End Using
             Clear()
         Catch ex As Exception
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Import_Contact Save" & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            ErrorMessage(ex)
         End Try
     End Sub
     Private Sub FrmImport_Item_Load(sender As Object, e As EventArgs) Handles Me.Load

@@ -972,6 +972,35 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub ImportedContactsWithABadPinCodeSaveNoneAndSaySo()
+        Dim company = UseCompany()
+        Dim sheet As New DataTable
+        For Each c In {"Business Name", "Role", "Contact Persone Name", "GST Tin", "Adhar No", "Pan No", "Mobile", "State", "Address", "PinCode", "City", "Email ID", "LandLine No", "Group"}
+            sheet.Columns.Add(c)
+        Next
+        sheet.Rows.Add("Imported 1", "Business", "Ravi", "", "", "", "", "Gujarat", "", "380001", "", "", "", "Retail")
+        sheet.Rows.Add("Imported 2", "Business", "Mina", "", "", "", "", "Gujarat", "", "38OOO1", "", "", "", "Retail")
+        Dim book As New DataSet
+        book.Tables.Add(sheet)
+        Dim import As New FrmImport_Contact
+        import.Show()
+        ' The sheet as Brower reads it.
+        GetType(FrmImport_Contact).GetField("dts", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(import, book)
+        AnswerDialogs()
+        import.BtnVerify.PerformClick()
+        import.btnSave.PerformClick()
+        StopAnswering()
+        ' The second row's PinCode is no number: the first row is not kept either, so the corrected sheet can be saved whole.
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM Business WHERE [Company Code] = {0}", company))
+        Assert.Contains(Messages, Function(m) m.StartsWith("Error"))
+        sheet.Rows(1)("PinCode") = "380002"
+        import.BtnVerify.PerformClick()
+        import.btnSave.PerformClick()
+        Assert.Equal(2, Count("SELECT COUNT(*) FROM Business WHERE [Company Code] = {0}", company))
+        import.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub CompanySearchShowsOnlyTheAllowedCompanies()
         UseCompany()
         Dim allowed = UseCompany()
