@@ -20,9 +20,9 @@ Partial Public Class frmPOSMain
 
 
     ''' <summary>
-    ''' Rewrites the header of an invoice that is being edited, then inserts or updates one item
-    ''' line per grid row. The header is committed before any line is written. A failure in one line
-    ''' does not undo the header or the lines already saved.
+    ''' Rewrites the header of an invoice that is being edited and deletes the lines removed from it,
+    ''' then inserts or updates one item line per grid row. The header is committed before any line
+    ''' is written. A failure in one line does not undo the header or the lines already saved.
     ''' </summary>
     Public Sub EditSave()
         Try
@@ -65,7 +65,13 @@ Partial Public Class frmPOSMain
 
             invoices(0).Month = monthNames(Date.Now.Month - 1)
             invoices(0).Year = Date.Now.Year
-            ' This commits only the header. The item lines are saved one by one after it.
+            ' Each line removed from the reopened bill takes its saved line out of the item list.
+            For Each removedLine In iDeletedDictionary
+                Dim savedLine = (From cust In db.Sale_Invoice_Item_Lists Where cust.Invoice_Code = removedLine.InvoicrID And cust.Item = CStr(removedLine.ItemID) And cust.Company_Code = _CompanyCode).FirstOrDefault()
+                If savedLine IsNot Nothing Then db.Sale_Invoice_Item_Lists.DeleteOnSubmit(savedLine)
+            Next
+            ' This commits the header and the removed lines. The item lines are saved one by one
+            ' after it.
             db.SubmitChanges()
             ' Each row gets its own data context. A row that fails leaves its pending changes in a
             ' context that is then dropped, so they are not resubmitted with later rows.

@@ -479,6 +479,7 @@ Public Class PosTests
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
+            Assert.False(db.Sale_Invoice_Item_Lists.Any(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(ids(1))), "the removed line is still saved")
             Assert.Equal(178.5, CDbl(db.Sale_Invoices.Single(Function(i) i.id = inv.id).Grand_Total), 2)
             Assert.Equal({3.0, 1.0}, {ids(0), ids(2)}.Select(Function(id) CDbl(db.Sale_Invoice_Item_Lists.Single(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(id)).Quantity)).ToArray())
         End Using
