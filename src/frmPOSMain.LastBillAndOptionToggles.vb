@@ -42,9 +42,10 @@ Partial Public Class frmPOSMain
                         Exit Sub
                     Else
 
-                        ' The item table is emptied first, so the grid holds only the lines of the
-                        ' reloaded sale.
+                        ' The item table and the removed-line list are emptied first, so the grid
+                        ' holds only the lines of the reloaded sale and the list only its removals.
                         Me.DrateNex_OfficeDataSet.Sale_Invoice_Item_List.Clear()
+                        iDeletedDictionary.Clear()
                         For Each savedLine In lst
                             ' Each saved line becomes a new grid row, filled column by column in
                             ' the order below.

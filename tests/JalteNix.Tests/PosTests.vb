@@ -462,11 +462,12 @@ Public Class PosTests
         ScanTeaAndSugar(p, c, "40")
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         Dim inv = LastSale(c)
-        Answer(Of FrmSaleRecord_Print)(Sub(r)
-                                           If r.GridView1.RowCount = 0 Then Return
-                                           r.GridView1.FocusedRowHandle = 0
-                                           r.BtnReturnSale.PerformClick()
-                                       End Sub, Sub() p.SimpleButton8.PerformClick())
+        Dim reopen As Action = Sub() Answer(Of FrmSaleRecord_Print)(Sub(r)
+                                                                        If r.GridView1.RowCount = 0 Then Return
+                                                                        r.GridView1.FocusedRowHandle = 0
+                                                                        r.BtnReturnSale.PerformClick()
+                                                                    End Sub, Sub() p.SimpleButton8.PerformClick())
+        reopen()
         Assert.Equal(2, p.GridView5.DataRowCount)
         p.GridView5.FocusedRowHandle = 0
         Answer(Of ItemQuantity)(Sub(q)
@@ -476,6 +477,8 @@ Public Class PosTests
         p.GridView5.FocusedRowHandle = 1
         Press(p, "RepositoryItemButtonEdit4_ButtonClick", Nothing, Nothing)
         Scan(p, "B" & c.Code) ' an item added to the saved bill
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        reopen() ' saved again unchanged: the removed line's stock comes back only once
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
