@@ -83,9 +83,10 @@ Partial Public Class frmPOSMain
 
 
         Catch ex As Exception
-            ' Any failure stops the remaining grid rows, but ledger rows already submitted stay
-            ' written.
+            ' Any failure stops the remaining grid rows and is passed on, but ledger rows already
+            ' submitted stay written.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "Sale Invoice Edit_Production " & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
 
 
         End Try

@@ -168,9 +168,10 @@ Partial Public Class frmPOSMain
                 Edit_Production()
             End Using
         Catch ex As Exception
-            ' Entries submitted before an exception stay in the ledger. The error is only appended
-            ' to Setting\log.txt under the startup path.
+            ' Entries submitted before an exception stay in the ledger. The error is appended to
+            ' Setting\log.txt under the startup path and passed on, so the save stops there.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS  EDITSAVEINVENTORY " & Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
 
     End Sub
