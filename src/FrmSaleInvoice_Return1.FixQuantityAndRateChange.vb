@@ -212,26 +212,34 @@ Partial Public Class FrmSaleInvoice_Return1
     ''' are present.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtRate.Text.ToString().Trim() <> "" Then
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtRate.Text.ToString().Trim() <> "" Then
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
+            ElseIf (txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "") Then
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
             End If
-        ElseIf (txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "") Then
-            txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
     ''' <summary>
     ''' With a bill amount present, the rate is filled as bill amount plus discount. Without one,
     ''' the bill amount is filled as rate minus discount, when both are present.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtDis.Text.ToString().Trim() <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtDis.Text.ToString().Trim() <> "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
+            ElseIf (txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "") Then
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
             End If
-        ElseIf (txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "") Then
-            txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
 End Class

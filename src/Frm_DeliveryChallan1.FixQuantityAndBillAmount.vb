@@ -209,17 +209,21 @@ Partial Public Class Frm_DeliveryChallan1
     ''' 1100 and bill 1000 give a discount of 100.00.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtRate.Text.ToString().Trim <> "" Then
-                ' This discount is the rate minus the tax-inclusive bill amount, while panel 2
-                ' stores the rate minus the taxable value.
-                txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtRate.Text.ToString().Trim <> "" Then
+                    ' This discount is the rate minus the tax-inclusive bill amount, while panel 2
+                    ' stores the rate minus the taxable value.
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)).ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        Else
-            If txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
 
@@ -228,15 +232,19 @@ Partial Public Class Frm_DeliveryChallan1
     ''' discount; otherwise the bill amount is rate less discount.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtDis.Text.ToString().Trim <> "" Then
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtDis.Text.ToString().Trim <> "" Then
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "" Then
+                    txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
+                End If
             End If
-        Else
-            If txtDis.Text.ToString().Trim <> "" AndAlso txtRate.Text.ToString().Trim <> "" Then
-                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)).ToString("F")
-            End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 #End Region
 

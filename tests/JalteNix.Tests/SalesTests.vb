@@ -333,6 +333,9 @@ Public Class SalesTests
         EditRecordID = inv.id
         Dim c As New Frm_DeliveryChallan1(Mode.ChangeAttenstion)
         c.Show() : Pump(200)
+        c.txtBillAmt.Text = "" : c.txtDis.Text = "10" : c.txtRate.Text = "abc"
+        Answering(DialogResult.OK, Sub() PosTests.Press(c, "txtRate_Leave", c.txtRate, EventArgs.Empty))
+        Assert.Equal("", c.txtBillAmt.Text)
         Answering(DialogResult.OK, Sub() c.BarButtonItem1.PerformClick())
         c.Dispose()
         Using db As New DataClasses1DataContext
@@ -643,6 +646,9 @@ Public Class SalesTests
         e.txtDis.Text = "20"
         PosTests.Press(e, "txtDis_Leave", Nothing, EventArgs.Empty)
         Assert.Equal("120.00", e.txtRate.Text)
+        e.txtBillAmt.Text = "" : e.txtDis.Text = "abc" : e.txtRate.Text = "100"
+        Answering(DialogResult.OK, Sub() PosTests.Press(e, "txtDis_Leave", Nothing, EventArgs.Empty))
+        Assert.Equal("", e.txtBillAmt.Text)
         e.Dispose()
     End Sub
 
