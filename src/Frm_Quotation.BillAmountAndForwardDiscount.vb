@@ -21,12 +21,19 @@ Partial Public Class Frm_Quotation
 
     ''' <summary>
     ''' Works back from a tax-inclusive bill amount for the focused row. The row becomes one unit at
-    ''' the entered rate, and the discount is the gap between that rate and the taxable value. Any
-    ''' failure is swallowed by the outer Catch with no message.
+    ''' the entered rate, and the discount is the gap between that rate and the taxable value. A bill
+    ''' amount or rate that is not a number is turned away with a message before the row is touched;
+    ''' any other failure is swallowed by the outer Catch with no message.
     ''' </summary>
     Private Sub WindowsUIButtonPanel2_Click(sender As Object, e As EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
+                Dim d_Bill As Double = 0
+                Dim d_Rate As Double = 0
+                If Not Double.TryParse(txtBillAmt.Text.ToString.Trim, d_Bill) OrElse Not Double.TryParse(txtRate.Text.ToString.Trim, d_Rate) Then
+                    MessageBox.Show("Please Enter valid numeric values.")
+                    Exit Sub
+                End If
                 ' Rows with zero quantity are left untouched.
                 If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then
                     ' Quantity is forced to one so that the per-unit discount and the total

@@ -118,6 +118,12 @@ Partial Public Class Frm_Quotation1
     Private Sub WindowsUIButtonPanel2_Click(sender As System.Object, e As System.EventArgs) Handles WindowsUIButtonPanel2.Click
         Try
             If txtBillAmt.Text.ToString.Trim <> "" And txtRate.Text.ToString.Trim <> "" Then
+                Dim d_Bill As Double = 0
+                Dim d_Rate As Double = 0
+                If Not Double.TryParse(txtBillAmt.Text.ToString.Trim, d_Bill) OrElse Not Double.TryParse(txtRate.Text.ToString.Trim, d_Rate) Then
+                    MessageBox.Show("Please Enter valid numeric values.")
+                    Exit Sub
+                End If
                 ' The line is recalculated only when the row's current quantity is nonzero. The
                 ' inputs are cleared either way below.
                 If CDbl(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Quantity")) <> 0 Then

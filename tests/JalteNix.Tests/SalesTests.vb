@@ -328,6 +328,9 @@ Public Class SalesTests
         EditRecordID = inv.id
         Dim q As New Frm_Quotation1(Mode.ChangeAttenstion)
         q.Show() : Pump(200)
+        q.GridView1.FocusedRowHandle = 0
+        q.txtBillAmt.Text = "abc" : q.txtRate.Text = "120"
+        Answering(DialogResult.OK, Sub() PosTests.Press(q, "WindowsUIButtonPanel2_Click", Nothing, EventArgs.Empty))
         Answering(DialogResult.OK, Sub() q.BarButtonItem1.PerformClick())
         q.Dispose()
         EditRecordID = inv.id
@@ -378,6 +381,8 @@ Public Class SalesTests
         Dim f As New Frm_Quotation(Mode.EditRow)
         f.Show() : Pump(200)
         SetQuantity(f.GridView1, 5)
+        f.txtBillAmt.Text = "abc" : f.txtRate.Text = "120"
+        Answering(DialogResult.OK, Sub() PosTests.Press(f, "WindowsUIButtonPanel2_Click", Nothing, EventArgs.Empty))
         Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
         f.txtRate.Text = "" : f.txtBillAmt.Text = "100" : f.txtDis.Text = "10"
         f.GetType().GetMethod("txtDis_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtDis, EventArgs.Empty})
