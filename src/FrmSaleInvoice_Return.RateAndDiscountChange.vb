@@ -147,36 +147,42 @@ Partial Public Class FrmSaleInvoice_Return
     End Sub
 
     Private Sub txtRate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtRate.Text.ToString().Trim() <> "" Then
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtRate.Text.ToString().Trim() <> "" Then
 
 
-                ' With a bill amount present, the discount is rate minus bill amount. For example,
-                ' rate 120 and bill 100 give discount 20. Otherwise the bill amount is derived
-                ' from the rate and the discount.
-                txtDis.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtBillAmt.Text())).ToString("F")
+                    ' With a bill amount present, the discount is rate minus bill amount. For example,
+                    ' rate 120 and bill 100 give discount 20. Otherwise the bill amount is derived
+                    ' from the rate and the discount.
+                    txtDis.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtBillAmt.Text())).ToString("F")
+                End If
+            ElseIf txtDis.Text.ToString().Trim() <> "" AndAlso txtRate.Text.ToString().Trim() <> "" Then
+
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtDis.Text())).ToString("F")
             End If
-        ElseIf txtDis.Text.ToString().Trim() <> "" AndAlso txtRate.Text.ToString().Trim() <> "" Then
-
-            txtBillAmt.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtDis.Text())).ToString("F")
-        End If
-
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     Private Sub txtDis_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtDis.Text.ToString().Trim() <> "" Then
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtDis.Text.ToString().Trim() <> "" Then
 
 
-                ' The rate is bill amount plus discount. For example, bill 100 and discount 20
-                ' give rate 120.
-                txtRate.Text = (Convert.ToDouble(txtBillAmt.Text()) + Convert.ToDouble(txtDis.Text())).ToString("F")
+                    ' The rate is bill amount plus discount. For example, bill 100 and discount 20
+                    ' give rate 120.
+                    txtRate.Text = (Convert.ToDouble(txtBillAmt.Text()) + Convert.ToDouble(txtDis.Text())).ToString("F")
+                End If
+            ElseIf txtDis.Text.ToString().Trim() <> "" AndAlso txtRate.Text.ToString().Trim() <> "" Then
+
+                txtBillAmt.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtDis.Text())).ToString("F")
             End If
-        ElseIf txtDis.Text.ToString().Trim() <> "" AndAlso txtRate.Text.ToString().Trim() <> "" Then
-
-            txtBillAmt.Text = (Convert.ToDouble(txtRate.Text()) - Convert.ToDouble(txtDis.Text())).ToString("F")
-        End If
-
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 #End Region
 

@@ -131,20 +131,22 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' bill 100 gives 20.00). Otherwise the bill amount is derived from rate and discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtRate.Text.ToString().Trim() <> "" Then
-                txtDis.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text))).ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString().Trim() <> "" Then
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
                 If txtRate.Text.ToString().Trim() <> "" Then
-                    txtBillAmt.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text))).ToString("F")
+                    txtDis.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text))).ToString("F")
                 End If
+            Else
+                If txtDis.Text.ToString().Trim() <> "" Then
+                    If txtRate.Text.ToString().Trim() <> "" Then
+                        txtBillAmt.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text))).ToString("F")
+                    End If
 
+                End If
             End If
-        End If
-
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     ''' <summary>
@@ -152,20 +154,22 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     ''' amount is derived as rate − discount.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-
-        If txtBillAmt.Text.ToString().Trim() <> "" Then
-            If txtDis.Text.ToString().Trim() <> "" Then
-                txtRate.Text = ((Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text))).ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString().Trim() <> "" Then
-                If txtRate.Text.ToString().Trim() <> "" Then
-                    txtBillAmt.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text))).ToString("F")
+        Try
+            If txtBillAmt.Text.ToString().Trim() <> "" Then
+                If txtDis.Text.ToString().Trim() <> "" Then
+                    txtRate.Text = ((Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text))).ToString("F")
                 End If
+            Else
+                If txtDis.Text.ToString().Trim() <> "" Then
+                    If txtRate.Text.ToString().Trim() <> "" Then
+                        txtBillAmt.Text = ((Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text))).ToString("F")
+                    End If
 
+                End If
             End If
-        End If
-
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
 
     ''' <summary>

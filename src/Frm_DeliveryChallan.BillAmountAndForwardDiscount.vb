@@ -120,38 +120,46 @@ Partial Public Class Frm_DeliveryChallan
     ''' - discount.
     ''' </summary>
     Private Sub txtRate_Leave(sender As Object, e As EventArgs) Handles txtRate.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtRate.Text.ToString.Trim() <> "" Then
-                Dim discount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)
-                txtDis.Text = discount.ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString.Trim <> "" Then
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
                 If txtRate.Text.ToString.Trim() <> "" Then
-                    Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
-                    txtBillAmt.Text = billAmount.ToString("F")
+                    Dim discount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtBillAmt.Text)
+                    txtDis.Text = discount.ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString.Trim <> "" Then
+                    If txtRate.Text.ToString.Trim() <> "" Then
+                        Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                        txtBillAmt.Text = billAmount.ToString("F")
+                    End If
                 End If
             End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
     ''' <summary>
     ''' Same relation as the rate box. With a bill amount, rate = bill + discount. Otherwise bill =
     ''' rate - discount, provided both rate and discount are present.
     ''' </summary>
     Private Sub txtDis_Leave(sender As Object, e As EventArgs) Handles txtDis.Leave
-        If txtBillAmt.Text.ToString.Trim <> "" Then
-            If txtDis.Text.ToString.Trim() <> "" Then
-                Dim rate As Double = Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)
-                txtRate.Text = rate.ToString("F")
-            End If
-        Else
-            If txtDis.Text.ToString.Trim <> "" Then
-                If txtRate.Text.ToString.Trim() <> "" Then
-                    Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
-                    txtBillAmt.Text = billAmount.ToString("F")
+        Try
+            If txtBillAmt.Text.ToString.Trim <> "" Then
+                If txtDis.Text.ToString.Trim() <> "" Then
+                    Dim rate As Double = Convert.ToDouble(txtBillAmt.Text) + Convert.ToDouble(txtDis.Text)
+                    txtRate.Text = rate.ToString("F")
+                End If
+            Else
+                If txtDis.Text.ToString.Trim <> "" Then
+                    If txtRate.Text.ToString.Trim() <> "" Then
+                        Dim billAmount As Double = Convert.ToDouble(txtRate.Text) - Convert.ToDouble(txtDis.Text)
+                        txtBillAmt.Text = billAmount.ToString("F")
+                    End If
                 End If
             End If
-        End If
+        Catch ex As FormatException
+            MessageBox.Show("Please Enter a numeric value.")
+        End Try
     End Sub
     ''' <summary>
     ''' Applies the percentage in TextEdit13 to whichever discount column is focused, then

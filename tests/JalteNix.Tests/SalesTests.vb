@@ -486,6 +486,9 @@ Public Class SalesTests
         EditRecordID = ch.id
         Dim e As New Frm_DeliveryChallan(Mode.EditRow)
         e.Show() : Pump(200)
+        e.txtBillAmt.Text = "" : e.txtDis.Text = "10" : e.txtRate.Text = "abc"
+        Answering(DialogResult.OK, Sub() PosTests.Press(e, "txtRate_Leave", Nothing, EventArgs.Empty))
+        Assert.Equal("", e.txtBillAmt.Text)
         SetQuantity(e.GridView1, 4)
         Answering(DialogResult.OK, Sub() e.BarButtonItem1.PerformClick())
         e.Dispose()
@@ -575,6 +578,9 @@ Public Class SalesTests
         f.Show()
         f.TextEdit1.Text = inv.Invoice_ID
         Pump(200)
+        f.txtBillAmt.Text = "100" : f.txtDis.Text = "abc"
+        Answering(DialogResult.OK, Sub() PosTests.Press(f, "txtDis_Leave", Nothing, EventArgs.Empty))
+        Assert.Equal("", f.txtRate.Text)
         f.GridView1.FocusedRowHandle = 0
         f.GridView1.FocusedColumn = f.GridView1.Columns("Total Discount")
         f.TextEdit13.Text = "10"
