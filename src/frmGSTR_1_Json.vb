@@ -332,7 +332,8 @@ Public Class frmGSTR_1_Json
         For Each Item In GroupTinCodeName
             Dim query = From i In DataClass.Sale_Invoices
                         Join o In DataClass.linqBusinesses On i.Business_Name Equals o.id
-                        Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000
+                        Join S In DataClass.Stbltates On o.State Equals S.State
+                        Where i.Company_Code = _CompanyCode And i.Year = XYear And i.Month = XMonth And i.Total_Taxable > 250000 And S.Tin = Item.GroupState
                         Select linqBusinesses = o, Sale_Invoices = i
 
             Dim Invl = New List(Of Invl)

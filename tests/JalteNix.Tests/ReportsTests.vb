@@ -321,6 +321,26 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub Gstr1LargeInvoicesAreListedUnderTheirBuyersStateOnly()
+        Using db As New DataClasses1DataContext()
+            db.ExecuteCommand("INSERT INTO Company (CompanyName, CompanyState) VALUES ({0}, 'Gujarat')", "B2CL Shop")
+            GlobalModule._CompanyCode = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+            For Each buyerState In {"Maharashtra", "Rajasthan"}
+                db.ExecuteCommand("INSERT INTO Business ([Business Name], Role, State, [Company Code]) VALUES ({0}, 'Customer', {0}, {1})", buyerState, GlobalModule._CompanyCode)
+                Dim buyer = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+                db.ExecuteCommand("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], Role, [Month], [Year], [Total Taxable], [Grand Total]) VALUES ({0}, {1}, {2}, {3}, 'Customer', 'May', 2026, 300000, 315000)", "L-" & buyerState, New Date(2026, 5, 2), CStr(buyer), GlobalModule._CompanyCode)
+            Next
+        End Using
+        Using f As New frmGSTR_1_Json("May", 2026, "Excel")
+            ' The B2CL sheet is the workbook's third.
+            Dim book = CType(GetType(frmGSTR_1_Json).GetField("workbook", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DevExpress.Spreadsheet.Workbook)
+            book.Worksheets.Add() : book.Worksheets.Add()
+            Dim b2cl = CType(f.function_b2cl_excel(), List(Of frmGSTR_1_Json.B2cl))
+            Assert.Equal({"08:L-Rajasthan", "27:L-Maharashtra"}, b2cl.Select(Function(b) b.pos & ":" & String.Join(",", b.Inv.Select(Function(i) i.inum))).OrderBy(Function(s) s).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StaffReportOpenedTwiceLeavesOneStaffCategoryOnTheRibbon()
         Dim main = Global.JalteNix.My.MyProject.Forms.Startup
         Assert.NotEqual(IntPtr.Zero, main.Handle)
