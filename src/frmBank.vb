@@ -350,6 +350,8 @@ Public Class frmBank
                 report.FilterString = "BankName =" & Document_ID.ToString
 
             End If
+            ' The wait covers building the report only, so no mode below leaves it on screen.
+            WaitStop()
 
             Select Case Mode
                 Case JalteNix.Reporting.QUICKPRINT

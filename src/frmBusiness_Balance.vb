@@ -224,6 +224,8 @@ Public Class frmBusiness_Balance
                 ' equals the focused business.
                 report.FilterString = "Business=" & BusinessId.ToString
             End If
+            ' The wait covers building the report only, so no mode below leaves it on screen.
+            WaitStop()
             Select Case Mode
                 Case JalteNix.Reporting.QUICKPRINT
                     Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)

@@ -299,6 +299,18 @@ Public Class ReportsTests
         Search(screen)
         SalesTests.Answering(DialogResult.Cancel, Sub() screen.Reporting(Global.JalteNix.Reporting.PDF))
         Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
+        ' The bank ledger's "Only Receipt" mail has no case of its own.
+        Using db As New DataClasses1DataContext()
+            db.ExecuteCommand("INSERT INTO [Bank Balance] (BankName, [Company Code], [Clossing Balance]) VALUES ({0}, {1}, 2500)", F.Bank, ReportsFixture.Company)
+        End Using
+        Dim host As New Form
+        Dim bank As New frmBank With {.Dock = DockStyle.Fill}
+        host.Controls.Add(bank)
+        host.Show()
+        SalesTests.Pump()
+        bank.Reporting(Global.JalteNix.Reporting.MAIL_RECEIPT)
+        Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
+        host.Dispose()
     End Sub
 
     <Fact>
