@@ -376,6 +376,7 @@ Public Class frmBank
                     Child(New frmUserBalanceNotify(Document_ID, NotifyMode.SMS, Nothing), False)
                 Case JalteNix.Reporting.CSV
                     Dim location = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
+                    If location = "" Then Exit Select
 
 
                     report.ExportToCsv(location)
@@ -387,6 +388,7 @@ Public Class frmBank
                     End If
                 Case JalteNix.Reporting.IMAGE
                     Dim location = SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
+                    If location = "" Then Exit Select
 
 
                     report.ExportToImage(location)
@@ -399,6 +401,7 @@ Public Class frmBank
 
                 Case JalteNix.Reporting.PDF
                     Dim location = SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
+                    If location = "" Then Exit Select
 
 
                     report.ExportToPdf(location)
@@ -411,6 +414,7 @@ Public Class frmBank
 
                 Case JalteNix.Reporting.WEBPAGE
                     Dim location = SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
+                    If location = "" Then Exit Select
 
 
                     report.ExportToHtml(location)

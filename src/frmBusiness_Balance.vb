@@ -246,6 +246,7 @@ Public Class frmBusiness_Balance
                     Child(New frmUserBalanceNotify(BusinessId, NotifyMode.SMS, Nothing), False)
                 Case JalteNix.Reporting.CSV
                     Dim FilePath As Object = SaveFile(JalteNix.Reporting.CSV.ToString, Now.ToShortDateString & JalteNix.Reporting.CSV.ToString)
+                    If FilePath = "" Then Exit Select
                     report.ExportToCsv(FilePath)
                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -253,6 +254,7 @@ Public Class frmBusiness_Balance
                     End If
                 Case JalteNix.Reporting.IMAGE
                     Dim FilePath As Object = SaveFile(JalteNix.Reporting.IMAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.IMAGE.ToString)
+                    If FilePath = "" Then Exit Select
                     report.ExportToImage(FilePath)
                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -260,6 +262,7 @@ Public Class frmBusiness_Balance
                     End If
                 Case JalteNix.Reporting.PDF
                     Dim FilePath As Object = SaveFile(JalteNix.Reporting.PDF.ToString, Now.ToShortDateString & JalteNix.Reporting.PDF.ToString)
+                    If FilePath = "" Then Exit Select
                     report.ExportToPdf(FilePath)
                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then
@@ -267,6 +270,7 @@ Public Class frmBusiness_Balance
                     End If
                 Case JalteNix.Reporting.WEBPAGE
                     Dim FilePath As Object = SaveFile(JalteNix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & JalteNix.Reporting.WEBPAGE.ToString)
+                    If FilePath = "" Then Exit Select
                     report.ExportToHtml(FilePath)
                     alert(FindForm(), Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") Then

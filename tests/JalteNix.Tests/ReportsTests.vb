@@ -310,6 +310,7 @@ Public Class ReportsTests
         SalesTests.Pump()
         bank.Reporting(Global.JalteNix.Reporting.MAIL_RECEIPT)
         Assert.False(DevExpress.XtraSplashScreen.SplashScreenManager.IsSplashFormVisible)
+        SalesTests.Answering(DialogResult.Cancel, Sub() bank.Reporting(Global.JalteNix.Reporting.PDF))
         host.Dispose()
     End Sub
 
