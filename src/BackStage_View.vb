@@ -57,13 +57,6 @@ Public Class BackStage_View
         End Select
     End Sub
 
-    Private Sub ClearAndDispose(panel As Control)
-        For i As Integer = panel.Controls.Count - 1 To 0 Step -1
-            panel.Controls(i).Dispose()
-        Next
-        panel.Controls.Clear()
-    End Sub
-
     Private Sub BackstageViewControl1_Shown(sender As Object, e As EventArgs) Handles BackstageViewControl1.Shown
 
     End Sub

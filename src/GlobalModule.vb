@@ -433,6 +433,17 @@ Module GlobalModule
             End Sub, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
+    ''' <summary>
+    ''' Empties a panel that hosts one screen at a time and releases the screens it held; each
+    ''' visit builds a new one.
+    ''' </summary>
+    Sub ClearAndDispose(panel As Control)
+        For i As Integer = panel.Controls.Count - 1 To 0 Step -1
+            panel.Controls(i).Dispose()
+        Next
+        panel.Controls.Clear()
+    End Sub
+
 
     ''' <summary>
     ''' WaitStart shows the wait form. The Shown handler closes it once the dialog is visible. If

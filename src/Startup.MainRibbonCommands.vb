@@ -32,13 +32,6 @@ Partial Public Class Startup
     PanelControl1.Controls.Add(New ManageCompany With {.Dock = DockStyle.Fill})
   End Sub
 
-  Private Sub ClearAndDispose(panel As Control)
-    For i As Integer = panel.Controls.Count - 1 To 0 Step -1
-      panel.Controls(i).Dispose()
-    Next
-    panel.Controls.Clear()
-  End Sub
-
   Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem10.ItemClick
     Child(New New_Business(Mode.NewRow, 1), False)
   End Sub
