@@ -200,14 +200,15 @@ Partial Public Class FrmSaleInvoice_Return
                .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
             End If
             ' In edit mode this overwrites the closing balance computed just above, using the
-            ' previous closing balance plus or minus the difference.
+            ' previous closing balance (0, the Opening entry's, when there was no prior entry)
+            ' plus or minus the difference.
             If globamode = Mode.EditRow Then
                If OldValue > GetTotal(colTotalAmt_) Then
                   Dim difference = OldValue - GetTotal(colTotalAmt_)
-                  .Closing_Balance = lastEntry.Closing_Balance + difference
+                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + difference
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
                   Dim difference = GetTotal(colTotalAmt_) - OldValue
-                  .Closing_Balance = lastEntry.Closing_Balance + (-difference)
+                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + (-difference)
                End If
             End If
 

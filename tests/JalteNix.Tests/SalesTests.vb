@@ -596,6 +596,23 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub SalesReturnEditedForACustomerWithoutLedgerRowsPostsTheChange()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        Using db As New DataClasses1DataContext
+            db.Business_Balance_Ledgers.DeleteAllOnSubmit(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer))
+            db.SubmitChanges()
+        End Using
+        Dim f As New FrmSaleInvoice_Return(Mode.EditRow)
+        f.Show()
+        f.TextEdit1.Text = inv.Invoice_ID
+        Pump(200)
+        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
+        f.Dispose()
+        Assert.Equal(-236.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
     Public Sub SalesReturnIsMailedWithOnlyItsPdf()
         Dim s As New Shop()
         Dim ret = NewReturn(s, NewInvoice(s, 2))
