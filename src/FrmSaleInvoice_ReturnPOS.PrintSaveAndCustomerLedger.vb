@@ -236,12 +236,12 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 If globamode = Mode.NewRow Then .Credit = Convert.ToDouble(GetTotal(colTotalAmt_))
                 ' In new mode the closing balance is the previous closing plus the full grid total.
                 ' For example, a previous closing of 1000 and a total of 350 give 1350. In edit
-                ' mode only the posted difference is applied. With no earlier row, the closing
-                ' equals the total.
-                If lastEntry Is Nothing Then
+                ' mode only the posted difference is applied, to 0 (the Opening entry's) when there
+                ' was no earlier row. A new return with no earlier row closes at the total.
+                If lastEntry Is Nothing And globamode <> Mode.EditRow Then
                     .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_))
                 ElseIf globamode = Mode.EditRow Then
-                    .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
+                    .Closing_Balance = Convert.ToDouble(If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance)) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
                 Else
                     .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
                 End If

@@ -14,6 +14,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
         MyBase.MaximizeBox = True
 
         MyBase.MaximizeBox = True
+        iDeletedDictionary = New List(Of DeletedList)
         globamode = Mode
 
         InitializeComponent()

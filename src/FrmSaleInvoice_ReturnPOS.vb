@@ -126,8 +126,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
     Dim OldValue As Double
 
     ''' <summary>
-    ''' Nothing until a list is assigned to it, so adding to it before then throws a
-    ''' NullReferenceException. Code that reads it must allow for the unassigned state.
+    ''' Rows removed from a saved return during an edit; the constructor starts it empty.
     ''' </summary>
     Private iDeletedDictionary As IList(Of DeletedList)
 

@@ -599,17 +599,25 @@ Public Class SalesTests
     Public Sub SalesReturnEditedForACustomerWithoutLedgerRowsPostsTheChange()
         Dim s As New Shop()
         Dim inv = NewInvoice(s, 2)
-        Using db As New DataClasses1DataContext
-            db.Business_Balance_Ledgers.DeleteAllOnSubmit(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer))
-            db.SubmitChanges()
-        End Using
-        Dim f As New FrmSaleInvoice_Return(Mode.EditRow)
-        f.Show()
-        f.TextEdit1.Text = inv.Invoice_ID
-        Pump(200)
-        Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
-        f.Dispose()
-        Assert.Equal(-236.0, s.Balance(), 2)
+        Dim edited = Sub(f As Form, fill As Action, save As DevExpress.XtraBars.BarItem)
+                         Using db As New DataClasses1DataContext
+                             db.Business_Balance_Ledgers.DeleteAllOnSubmit(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer))
+                             db.SubmitChanges()
+                         End Using
+                         f.Show()
+                         fill()
+                         Pump(200)
+                         Answering(DialogResult.OK, Sub() save.PerformClick())
+                         f.Dispose()
+                         Assert.Equal(-236.0, s.Balance(), 2)
+                     End Sub
+        Dim r As New FrmSaleInvoice_Return(Mode.EditRow)
+        edited(r, Sub() r.TextEdit1.Text = inv.Invoice_ID, r.BarButtonItem1)
+        Dim p As New FrmSaleInvoice_ReturnPOS(Mode.EditRow)
+        edited(p, Sub()
+                      p.TextEdit1.Text = inv.Invoice_ID
+                      TypeLine(p.GridView1, s.Item, 2)
+                  End Sub, p.BarButtonItem1)
     End Sub
 
     <Fact>
