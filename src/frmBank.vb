@@ -350,19 +350,16 @@ Public Class frmBank
                 report.FilterString = "BankName =" & Document_ID.ToString
 
             End If
-            ' The wait covers building the report only, so no mode below leaves it on screen.
+            ' The wait covers building the report only: it is closed before any mode below prints,
+            ' previews (both block until done), exports or sends, so none leaves it on screen.
             WaitStop()
 
             Select Case Mode
                 Case JalteNix.Reporting.QUICKPRINT
                     Dim ReportPrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-                    ' The wait indicator is closed before the print call, which blocks until
-                    ' printing or the preview dialog ends.
-                    WaitStop()
                     ReportPrintTool.Print()
                 Case JalteNix.Reporting.PRINTSHOW
                     Dim ReportPrintTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-                    WaitStop()
                     ReportPrintTool.ShowPreviewDialog()
                 Case JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                     Dim ms As New MemoryStream

@@ -224,16 +224,15 @@ Public Class frmBusiness_Balance
                 ' equals the focused business.
                 report.FilterString = "Business=" & BusinessId.ToString
             End If
-            ' The wait covers building the report only, so no mode below leaves it on screen.
+            ' The wait covers building the report only: it is closed before any mode below prints,
+            ' previews (both block until done), exports or sends, so none leaves it on screen.
             WaitStop()
             Select Case Mode
                 Case JalteNix.Reporting.QUICKPRINT
                     Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-                    WaitStop()
                     printTool.Print()
                 Case JalteNix.Reporting.PRINTSHOW
                     Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(report)
-                    WaitStop()
                     printTool.ShowPreviewDialog()
                 Case JalteNix.Reporting.MAIL_RECEIPT, JalteNix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                     Dim ms As New MemoryStream
