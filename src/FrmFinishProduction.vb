@@ -434,18 +434,9 @@ Public Class FrmFinishProduction
 
                         End Try
 
-                        Dim iDCommand2 As Integer = 0
-                        Dim Tball2 As New DataTable
                         ' The detail rows are linked to the Finished_Production_Master row inserted
                         ' above, by the identity that insert returned in @ID.
-                        Dim sqlcmd2 As SqlCommand = New SqlCommand("Select ID from Finished_Production_Master WHERE ID = @ID", SqlCon)
-                        sqlcmd2.Parameters.AddWithValue("@ID", sqlcmdM.Parameters("@ID").Value)
-                        Using Sqldap As New SqlDataAdapter(sqlcmd2)
-                            Sqldap.Fill(Tball2)
-                        End Using
-                        If Tball2.Rows.Count > 0 Then
-                            iDCommand2 = Convert.ToInt32(Tball2.Rows(0)("ID").ToString)
-                        End If
+                        Dim iDCommand2 As Integer = Convert.ToInt32(sqlcmdM.Parameters("@ID").Value)
 
                         ' These statements run one at a time, without a transaction and with no
                         ' inner Try. An exception leaves the earlier writes in place, stops the
