@@ -385,7 +385,7 @@ Public Class SalesTests
         Answering(DialogResult.OK, Sub() PosTests.Press(f, "WindowsUIButtonPanel2_Click", Nothing, EventArgs.Empty))
         Answering(DialogResult.OK, Sub() f.BarButtonItem1.PerformClick())
         f.txtRate.Text = "" : f.txtBillAmt.Text = "100" : f.txtDis.Text = "10"
-        f.GetType().GetMethod("txtDis_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtDis, EventArgs.Empty})
+        PosTests.Press(f, "txtDis_Leave", f.txtDis, EventArgs.Empty)
         Assert.Equal("110.00", f.txtRate.Text)
         f.Dispose()
         Using db As New DataClasses1DataContext
