@@ -347,7 +347,7 @@ Public Class frmGSTR_1_Json
                 Dim num As Integer = 1
                 Dim sumOrder As Double = 0.0
                 For Each inv In invoices
-                    num = 1
+                    num = itml.Count + 1
                     ' Taxable_Values, CESS_Amt_, IGST_Amt_ and the four rate columns must be
                     ' non-null, because .Value throws otherwise.
                     itml.Add(New itml() With {.num = num,
@@ -420,7 +420,7 @@ Public Class frmGSTR_1_Json
 
                 Dim num As Integer = 1
                 For Each inv In invoices
-                    num = 1
+                    num = itml.Count + 1
                     itml.Add(New itml() With {.num = num,
                              .itm_det = New Itm_Det1() With {
                                  .txval = inv.Taxable_Values.Value,

@@ -342,6 +342,10 @@ Public Class ReportsTests
                 db.ExecuteCommand("INSERT INTO Business ([Business Name], Role, State, [Company Code]) VALUES ({0}, 'Customer', {0}, {1})", buyerState, GlobalModule._CompanyCode)
                 Dim buyer = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
                 db.ExecuteCommand("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], Role, [Month], [Year], [Total Taxable], [Grand Total]) VALUES ({0}, {1}, {2}, {3}, 'Customer', 'May', 2026, 300000, 315000)", "L-" & buyerState, New Date(2026, 5, 2), CStr(buyer), GlobalModule._CompanyCode)
+                Dim inv = db.ExecuteQuery(Of Integer)("SELECT CONVERT(int, SCOPE_IDENTITY())").First()
+                For Each taxable In {100000.0, 200000.0}
+                    db.ExecuteCommand("INSERT INTO [Sale Invoice Item List] ([Taxable Values], IGST, SGST, CGST, CESS, [IGST Amt.], [CESS Amt.], [Invoice Code], [Company Code]) VALUES ({0}, 5, 0, 0, 0, {1}, 0, {2}, {3})", taxable, taxable * 0.05, inv, GlobalModule._CompanyCode)
+                Next
             Next
         End Using
         Using f As New frmGSTR_1_Json("May", 2026, "Excel")
@@ -350,6 +354,10 @@ Public Class ReportsTests
             book.Worksheets.Add() : book.Worksheets.Add()
             Dim b2cl = CType(f.function_b2cl_excel(), List(Of frmGSTR_1_Json.B2cl))
             Assert.Equal({"08:L-Rajasthan", "27:L-Maharashtra"}, b2cl.Select(Function(b) b.pos & ":" & String.Join(",", b.Inv.Select(Function(i) i.inum))).OrderBy(Function(s) s).ToArray())
+            ' Each invoice's lines are numbered 1, 2, … in the sheet's list and in the JSON's.
+            For Each list In {b2cl, CType(f.function_b2cl(), List(Of frmGSTR_1_Json.B2cl))}
+                Assert.All(list.SelectMany(Function(b) b.Inv), Sub(i) Assert.Equal({1, 2}, i.itms.Select(Function(l) l.num).ToArray()))
+            Next
         End Using
     End Sub
 
