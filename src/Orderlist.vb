@@ -170,7 +170,7 @@ Public Class Orderlist
                     dr("GSTDiscount") = GSTDiscount
                     dr("WithoutGSTRate_New") = Convert.ToDouble(Itemq.Selling_Price)
                     dr("withoutGSTTotal") = Convert.ToDouble(Convert.ToDouble(Itemq.Selling_Price) * Val(bto.baseqty)) - Itemq.Discount * Val(bto.baseqty)
-                    dr("B2cTaxable") = (Convert.ToDouble(Convert.ToDouble(Itemq.Selling_Price) * Val(bto.baseqty)) - Itemq.Discount * Val(bto.baseqty)) / (1 + (TotalSA1 / 100))
+                    dr("B2cTaxable") = (Convert.ToDouble(Convert.ToDouble(Itemq.Selling_Price) * Val(bto.baseqty)) - Itemq.Discount * Val(bto.baseqty)) / TotalTax
                     dr("Quantity") = Val(bto.baseqty)
                     dr("Company_Code") = _CompanyCode
                     dtSaleMan.Rows.Add(dr)

@@ -516,11 +516,11 @@ Public Class ServicesTests
         Dim company = UseNewCompany("Online Co " & Guid.NewGuid.ToString("N").Substring(0, 6))
         Dim sku = "5" & (Date.Now.Ticks Mod 100000000).ToString
         Dim orderId = CInt(Date.Now.Ticks Mod 1000000000)
-        Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure, [Selling Price], IGST, SGST, CGST, CESS, Discount, [Sell Include Tax], AskWeight, [Company Code]) VALUES ('Papaya', '" & sku & "', 'KG', 50, 0, 0, 0, 0, 0, 0, 0, " & company & ")")
+        Scalar("INSERT INTO Item ([Item Name], [SKU/Barcode], Measure, [Selling Price], IGST, SGST, CGST, CESS, Discount, [Sell Include Tax], AskWeight, [Company Code]) VALUES ('Papaya', '" & sku & "', 'KG', 100, 0, 9, 9, 0, 0, 0, 0, " & company & ")")
         AnswerDialogs()
         ShopSignIn()
-        ShopAdmin("orders", "{""order_id"":" & orderId & ",""customer_name"":""Online Buyer"",""mobileno"":""9876543210"",""billingstatus"":0,""orderstatus"":""New"",""grandtotal"":100}")
-        ShopAdmin("orderdetails", "{""order_id"":" & orderId & ",""itemcode"":""" & sku & """,""itemname"":""Papaya"",""baseqty"":""2"",""itemquantity"":2,""itemprice"":50}")
+        ShopAdmin("orders", "{""order_id"":" & orderId & ",""customer_name"":""Online Buyer"",""mobileno"":""9876543210"",""billingstatus"":0,""orderstatus"":""New"",""grandtotal"":236}")
+        ShopAdmin("orderdetails", "{""order_id"":" & orderId & ",""itemcode"":""" & sku & """,""itemname"":""Papaya"",""baseqty"":""2"",""itemquantity"":2,""itemprice"":100}")
         ShopAdmin("orderstatus", "{""orderstatus"":""Delivered""}")
         Dim host As New Form
         Dim list As New Orderlist With {.Dock = DockStyle.Fill}
@@ -533,8 +533,10 @@ Public Class ServicesTests
                             End Function), String.Join("; ", Messages))
         list.GridView1.FocusedRowHandle = row
         list.SaveBilled()
-        Assert.Equal(100.0, CDbl(Scalar("SELECT [Total Invoice] FROM [Sale Invoice] WHERE [Company Code] = " & company)))
-        Assert.Equal(100.0, CDbl(Scalar("SELECT Amount FROM Payment_Option WHERE Company_Code = @p0", company)))
+        Assert.Equal(236.0, CDbl(Scalar("SELECT [Total Invoice] FROM [Sale Invoice] WHERE [Company Code] = " & company)))
+        Assert.Equal(236.0, CDbl(Scalar("SELECT Amount FROM Payment_Option WHERE Company_Code = @p0", company)))
+        ' The B2C taxable value is the line's 200 without its 18% tax.
+        Assert.Equal(169.49, CDbl(Scalar("SELECT B2cTaxable FROM [Sale Invoice Item List] WHERE [Company Code] = @p0", company)), 2)
         Assert.Contains("""billingstatus"":1", ShopOrder(orderId))
 
         Dim status As New FrmOrderStatusEdit(orderId)
