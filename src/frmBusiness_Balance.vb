@@ -66,7 +66,7 @@ Public Class frmBusiness_Balance
         ' This glyph comes from the designer's shared collection by key, so the key must match a
         ' name set there.
         btnOut.LargeGlyph = SharedImageCollection1.ImageSource.Images("FileInternetFax.png")
-        btnOut.ButtonStyle = 1
+        btnOut.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         btnOut.ActAsDropDown = False
         btnOut.RibbonStyle = 1
         AddHandler btnOut.ItemClick, AddressOf ReportClick

@@ -112,7 +112,7 @@ Friend Module Services
         Return True
     End Function
 
-    Private Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
+    Friend Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
         For Each c As Control In parent.Controls
             Yield c
             For Each d In Descendants(c)
@@ -227,6 +227,13 @@ Public Class ServicesTests
         host.Controls.Add(balance)
         host.Show()
         MastersTests.Focus(balance.AdvBandedGridView2, "id", business)
+        ' The Report button opens its menu of Quick Print and Export To.
+        Dim main = Global.JalteNix.My.MyProject.Forms.Startup
+        Assert.NotEqual(IntPtr.Zero, main.Handle)
+        Dim report = Descendants(main.RibbonControl1).OfType(Of ToolStrip).SelectMany(Function(t) t.Items.OfType(Of ToolStripSplitButton)).First(Function(b) b.Text = "Report")
+        report.ShowDropDown()
+        Assert.Contains("Quick Print", report.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+        report.HideDropDown()
         SalesTests.Press(balance, "OnlyReceiptClick")
         Assert.True(WaitFor(Function() Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").Length > before), String.Join("; ", Messages))
         Dim eml = File.ReadAllText(Directory.GetFiles(Path.Combine(State, "mail"), "*.eml").OrderBy(Function(f) File.GetLastWriteTime(f)).Last)
