@@ -22,7 +22,8 @@ Partial Public Class frmPOSMain
     ''' <summary>
     ''' Rewrites the header of an invoice that is being edited and deletes the lines removed from it,
     ''' then inserts or updates one item line per grid row. The header is committed before any line
-    ''' is written. A failure in one line does not undo the header or the lines already saved.
+    ''' is written. A failure in one line stops the save and is passed on; it does not undo the
+    ''' header or the lines already saved.
     ''' </summary>
     Public Sub EditSave()
         Try
@@ -73,13 +74,13 @@ Partial Public Class frmPOSMain
             ' This commits the header and the removed lines. The item lines are saved one by one
             ' after it.
             db.SubmitChanges()
-            ' Each row gets its own data context. A row that fails leaves its pending changes in a
-            ' context that is then dropped, so they are not resubmitted with later rows.
+            ' Each row gets its own data context, so a row that fails leaves its pending changes in a
+            ' context that is then dropped.
             For i As Integer = 0 To GridView5.DataRowCount - 1
                 Dim obj_Item_List As New DataClasses1DataContext
                 Try
-                    ' A non-numeric item code throws here. The inner handler then skips the row
-                    ' with no log entry.
+                    ' A non-numeric item code throws here. The inner handler passes it on, so the
+                    ' save stops at this row.
                     Dim Item_I As Integer = CInt(GridView5.GetRowCellValue(i, colItem))
                     Dim Item_Quanity As Double = CDbl(GridView5.GetRowCellValue(i, colQuantity))
                     ' A line is matched on invoice code, item and company. If several lines match,
@@ -132,7 +133,7 @@ Partial Public Class frmPOSMain
                             .Sell_IncludeTax = Convert.ToBoolean(GridView5.GetRowCellValue(i, ColSell_Include_Tax))
 
                             ' An empty salesman cell is stored as 0. Any other value must convert
-                            ' to Int32, or the row is skipped.
+                            ' to Int32, or the save stops at this row.
                             If GridView5.GetRowCellValue(i, ColSalesman_ID).ToString = "" Then
                                 .Salesman_ID = 0
                             Else
@@ -197,14 +198,15 @@ Partial Public Class frmPOSMain
                     End If
 
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Next
 
         Catch ex As Exception
-            ' Errors outside the per-row handler end the save and are appended to the log file
-            ' under the startup path. Nothing is reported to the caller.
+            ' Any error ends the save, is appended to the log file under the startup path and is
+            ' passed on, so the caller tells the cashier and keeps the bill in edit mode.
             File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", Environment.NewLine & "POS EDITSAVE" & Environment.NewLine & ex.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+            Throw
         End Try
 
     End Sub

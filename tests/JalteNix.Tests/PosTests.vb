@@ -480,6 +480,14 @@ Public Class PosTests
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
         reopen() ' saved again unchanged: the removed line's stock comes back only once
         SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        ' A bill from the sale invoice screen has no GST discount on its line, so the line can't be
+        ' written back: the cashier is told and the bill stays open for editing.
+        SalesTests.NewInvoice(c, 1)
+        reopen()
+        SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
+        Dim stillEditing = GblSale
+        GblSale = False : GblSalesID = 0
+        Assert.True(stillEditing, "a line that could not be saved ended the edit as if saved")
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
             Assert.False(db.Sale_Invoice_Item_Lists.Any(Function(l) l.Invoice_Code = inv.id And l.Item = CStr(ids(1))), "the removed line is still saved")
