@@ -105,19 +105,17 @@ Partial Public Class frmPOSMain
                             ' When the totals are equal, the entry keeps this closing balance and
                             ' gets no note, credit or debit.
                             .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance)
+                            ' As on a sale, the gift closing balance moves by the band's points:
+                            ' a lower total takes them back, a higher one credits them.
                             If Oldvalue > GetTotal(colTotalAmt_) Then
-                                Dim difference As Object = Oldvalue - GetTotal(colTotalAmt_)
-                                .Note = giftBand.Point.ToString + " Ruppes Credit added"
-                                .Credit = giftBand.Point
-                                ' The gift closing balance moves by the rupee difference, not by
-                                ' the band's points.
-                                .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + (difference)
+                                .Note = giftBand.Point.ToString + "Ruppes Debit added"
+                                .Debit = giftBand.Point
+                                .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) - giftBand.Point
                             Else
                                 If Oldvalue < GetTotal(colTotalAmt_) Then
-                                    Dim difference As Object = GetTotal(colTotalAmt_) - Oldvalue
-                                    .Note = giftBand.Point.ToString + "Ruppes Debit added"
-                                    .Debit = giftBand.Point
-                                    .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + (-difference)
+                                    .Note = giftBand.Point.ToString + " Ruppes Credit added"
+                                    .Credit = giftBand.Point
+                                    .Closing_Balance = Convert.ToDouble(lastGiftEntry.Closing_Balance) + giftBand.Point
                                 End If
                             End If
                         End With

@@ -604,9 +604,15 @@ Public Class PosTests
                 SalesTests.Answering(DialogResult.OK, Sub() p.SimpleButton2.PerformClick())
                 Assert.Equal(CStr(buyer), LastSale(c).Business_Name)
             Next
+            If pass = 1 Then ' the customer's bill of 300 edited down to 262.50 takes the band's points back
+                p.LookUpEdit1.EditValue = c.Customer
+                Scan(p, "T" & c.Code & "*5")
+                p.GetType().GetField("Oldvalue", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(p, 300.0)
+                Press(p, "EditGiftVoucharLedger")
+            End If
             p.FindForm().Hide()
             Using db As New DataClasses1DataContext
-                Assert.Equal({0.0, 10.0}, db.GiftLedgerDetails.Where(Function(g) g.Identy = c.Customer).OrderBy(Function(g) g.id).Select(Function(g) CDbl(g.Closing_Balance)).ToArray())
+                Assert.Equal({0.0, 10.0, 0.0}, db.GiftLedgerDetails.Where(Function(g) g.Identy = c.Customer).OrderBy(Function(g) g.id).Select(Function(g) CDbl(g.Closing_Balance)).ToArray())
                 Assert.Equal(0, db.GiftLedgerDetails.Count(Function(g) g.Identy = visitor.id))
                 db.ExecuteCommand("update Company set IsGift = 0 where id = {0}", c.Company)
             End Using
