@@ -54,7 +54,8 @@ Partial Public Class frmPOSMain
                 SetRowValue(GridView5, colIGSTAmt_, i.IGST_Amt_)
                 SetRowValue(GridView5, colCESS, i.CESS)
                 SetRowValue(GridView5, colCESSAmt_, i.CESS_Amt_)
-                SetRowValue(GridView5, colweightfrommachine, True)
+                ' A line counts as weighed when its item asks for a weight, as on the line added.
+                SetRowValue(GridView5, colweightfrommachine, Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(i.Item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True))
                 SetRowValue(GridView5, stablerate, i.Saving)
                 SetRowValue(GridView5, colmesure, i.mesure)
 

@@ -330,9 +330,9 @@ Partial Public Class frmPOSMain1
 
                 SetRowValue(GridView5, Me.colCESS, parkedLine.CESS)
                 SetRowValue(GridView5, Me.colCESSAmt_, parkedLine.CESS_Amt_)
-                ' Every restored row is marked as weighed from the machine, whatever it was when
-                ' parked.
-                SetRowValue(GridView5, Me.colweightfrommachine, True)
+                ' A restored row is marked as weighed from the machine when its item asks for a
+                ' weight, as when the line was added.
+                SetRowValue(GridView5, Me.colweightfrommachine, Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(parkedLine.Item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True))
                 ' Saving holds the rate without GST, so it feeds both colWithoutGSTRate_New and
                 ' stablerate; keep this mapping in step with the fields written in save_Park.
                 SetRowValue(GridView5, stablerate, parkedLine.Saving)

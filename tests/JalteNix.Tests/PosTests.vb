@@ -252,6 +252,12 @@ Public Class PosTests
                                               End Sub)
         Assert.Equal(1, p.GridView5.DataRowCount)
         Assert.Equal(100.0, CDbl(p.GridView5.GetRowCellValue(0, p.colTaxableValues)), 2)
+        ' The tea is not sold by weight, so its weight cell still asks for the quantity.
+        Answer(Of ItemQuantity)(Sub(q)
+                                    q.TextEdit1.Text = "3"
+                                    q.SimpleButton1.PerformClick()
+                                End Sub, Sub() Press(p, "GridView5_RowCellClick", p.GridView5, New DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs(0, p.colposweight, MouseButtons.Left, 1)))
+        Assert.Equal(3.0, CDbl(p.GridView5.GetRowCellValue(0, p.colQuantity)))
         p.FindForm().Hide()
         Using db As New DataClasses1DataContext
             Assert.Equal(0, db.Parks.Count(Function(k) k.Company_Code = c.Company))
