@@ -318,8 +318,14 @@ Partial Public Class frmPOSMain
     Public Sub FinalFrame_NewFrame(sender As Object, eventArgs As NewFrameEventArgs)
         Try
             ' The frame is cloned so the picture box keeps an image of its own that outlives this
-            ' event.
-            pictureBox1.Image = DirectCast(eventArgs.Frame.Clone(), Bitmap)
+            ' event. The box is changed on the screen's thread, which paints it, and the image it
+            ' showed before is disposed there.
+            Dim frame = DirectCast(eventArgs.Frame.Clone(), Bitmap)
+            pictureBox1.BeginInvoke(New MethodInvoker(Sub()
+                                                          Dim previous = pictureBox1.Image
+                                                          pictureBox1.Image = frame
+                                                          If previous IsNot Nothing Then previous.Dispose()
+                                                      End Sub))
             eventArgs.Frame.Dispose()
         Catch ex As OutOfMemoryException
         Catch ex As Exception

@@ -631,6 +631,11 @@ Public Class PosTests
         Dim p = Open(c)
         p.BarButtonItem10.PerformClick()
         Assert.Equal("Generated camera", p.ComboBoxEdit3.Text)
+        Dim box = CType(p.Controls.Find("pictureBox1", True)(0), PictureBox)
+        SalesTests.Pump(500)
+        Dim shown = box.Image
+        SalesTests.Pump(500)
+        Assert.Throws(Of ArgumentException)(Function() shown.Width) ' a frame that was replaced is let go
         p.SimpleButton24.PerformClick()
         p.SimpleButton25.PerformClick()
         p.SimpleButton29.PerformClick()
