@@ -544,18 +544,22 @@ Public Class frmBank
     ''' and "250" shows as "250 Credit". This matches the unbound expression on colCreditDebit1.
     ''' </summary>
     Private Sub AdvBandedGridView2_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles AdvBandedGridView2.CustomDrawCell
-        If e.Column Is Me.BandedGridColumn1 Then
+        Try
+            If e.Column Is Me.BandedGridColumn1 Then
 
-            Dim box As Rectangle = e.Bounds
-            ' The text box is moved 5 pixels up and 5 pixels right of the cell bounds.
-            box.Y = box.Y - 5
-            box.X = box.X + 5
-            ' DisplayText is a string compared with 0 through late binding, so it is converted to
-            ' a number first. An empty text, as a null balance gives, cannot be converted and
-            ' throws here. IIf evaluates both branches, so both Replace calls always run.
-            e.Appearance.DrawString(e.Cache, IIf(e.DisplayText < 0, e.DisplayText.ToString.Replace("-", "") & " Debit", e.DisplayText.ToString.Replace("-", "") & " Credit"), box)
-            ' Handled stops the default text from being drawn over the custom string.
-            e.Handled = True
-        End If
+                Dim box As Rectangle = e.Bounds
+                ' The text box is moved 5 pixels up and 5 pixels right of the cell bounds.
+                box.Y = box.Y - 5
+                box.X = box.X + 5
+                ' DisplayText is a string compared with 0 through late binding, so it is converted to
+                ' a number first. An empty text, as a null balance gives, cannot be converted and
+                ' throws before Handled is set, so the cell keeps its default drawing. IIf
+                ' evaluates both branches, so both Replace calls always run.
+                e.Appearance.DrawString(e.Cache, IIf(e.DisplayText < 0, e.DisplayText.ToString.Replace("-", "") & " Debit", e.DisplayText.ToString.Replace("-", "") & " Credit"), box)
+                ' Handled stops the default text from being drawn over the custom string.
+                e.Handled = True
+            End If
+        Catch ex As Exception
+        End Try
     End Sub
 End Class
