@@ -377,8 +377,8 @@ Public Class FrmFinishProduction
 
     ''' <summary>The item's current stock as purchases and sales keep it: the Available of its latest inventory-ledger
     ''' entry, or the tblInventory figure when the item has no ledger entry yet.</summary>
-    Private Function LedgerStock(con As SqlConnection, item As Integer, creditDebit As Object) As Double
-        Using cmd As New SqlCommand("SELECT TOP 1 Available FROM tblinventoryledger WHERE Item = @Item ORDER BY id DESC", con)
+    Private Function LedgerStock(con As SqlConnection, tr As SqlTransaction, item As Integer, creditDebit As Object) As Double
+        Using cmd As New SqlCommand("SELECT TOP 1 Available FROM tblinventoryledger WHERE Item = @Item ORDER BY id DESC", con, tr)
             cmd.Parameters.AddWithValue("@Item", item)
             Dim v = cmd.ExecuteScalar()
             Return If(v Is Nothing OrElse IsDBNull(v), Val(Convert.ToString(creditDebit)), Convert.ToDouble(v))
@@ -387,16 +387,18 @@ Public Class FrmFinishProduction
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
         Dim Row As Integer
+        Dim tr As SqlTransaction = Nothing
         Try
             If MessageBox.Show("Are you sure to save?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' Saving needs at least one recipe row and a nonzero product id.
                 If GblProRowTable.Rows.Count > 0 AndAlso Convert.ToInt32(cmdPItem.EditValue) <> 0 Then
                     Dim SqlCon As New SqlConnection(con)
                     SqlCon.Open()
+                    tr = SqlCon.BeginTransaction()
                     ' The date goes in as an MM/dd/yyyy string literal, which SQL Server reads
                     ' under its own date format settings. Convert.ToInt32 needs a whole number in
                     ' txtUnititem.
-                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & _CompanyCode & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID); SET @ID = SCOPE_IDENTITY()", SqlCon)
+                    Dim sqlcmdM As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Master] (P_ItemID,Company_ID,Unit,Unit_Measurement,FP_Date,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & "," & _CompanyCode & "," & Convert.ToInt32(txtUnititem.Text) & ",@Unit_Measurement,'" & txtdate.DateTime.Date.ToString("MM/dd/yyyy") & "',@Counter_Name,@User_ID); SET @ID = SCOPE_IDENTITY()", SqlCon, tr)
                     sqlcmdM.Parameters.AddWithValue("@Unit_Measurement", lblpItem.Text.ToString)
                     sqlcmdM.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                     sqlcmdM.Parameters.AddWithValue("@User_ID", _UserName)
@@ -410,18 +412,18 @@ Public Class FrmFinishProduction
                         Try
                             Dim tblinv As New DataTable
                             ' Only the first inventory row for the item is updated. With no row,
-                            ' the finished stock and its ledger entry are skipped. Any error here
-                            ' is swallowed, so the raw materials are still deducted.
-                            Dim sqlcmdinv As SqlCommand = New SqlCommand("Select CreditDebit,id from tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(cmdPItem.EditValue) & " ", SqlCon)
+                            ' the finished stock and its ledger entry are skipped. An error here
+                            ' fails the whole save, like one in the raw materials below.
+                            Dim sqlcmdinv As SqlCommand = New SqlCommand("Select CreditDebit,id from tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(cmdPItem.EditValue) & " ", SqlCon, tr)
                             Using Sqldap As New SqlDataAdapter(sqlcmdinv)
                                 Sqldap.Fill(tblinv)
                             End Using
                             If tblinv.Rows.Count > 0 Then
                                 ' New finished stock is current stock plus the batch, e.g. 40 + 25
                                 ' = 65. The ledger records the batch as Purchased.
-                                Dim invavl As Double = LedgerStock(SqlCon, Convert.ToInt32(cmdPItem.EditValue), tblinv.Rows(0).Item("CreditDebit")) + Convert.ToDouble(txtUnititem.Text.ToString.Trim)
-                                rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
-                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Purchased,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
+                                Dim invavl As Double = LedgerStock(SqlCon, tr, Convert.ToInt32(cmdPItem.EditValue), tblinv.Rows(0).Item("CreditDebit")) + Convert.ToDouble(txtUnititem.Text.ToString.Trim)
+                                rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon, tr).ExecuteNonQuery()
+                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Purchased,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(cmdPItem.EditValue) & ",@Sold," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon, tr)
                                 sqlcmdL.Parameters.AddWithValue("@Sold", Convert.ToInt32(txtUnititem.Text))
                                 sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & txtUnititem.Text & " Item Produced")
                                 sqlcmdL.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
@@ -431,22 +433,22 @@ Public Class FrmFinishProduction
                                 End If
                             End If
                         Catch exx As Exception
-
+                            Throw
                         End Try
 
                         ' The detail rows are linked to the Finished_Production_Master row inserted
                         ' above, by the identity that insert returned in @ID.
                         Dim iDCommand2 As Integer = Convert.ToInt32(sqlcmdM.Parameters("@ID").Value)
 
-                        ' These statements run one at a time, without a transaction and with no
-                        ' inner Try. An exception leaves the earlier writes in place, stops the
-                        ' remaining rows and skips the success message and reset.
+                        ' These statements run in the save's transaction, with no inner Try. An
+                        ' exception rolls back every write of the save, shows the error and skips
+                        ' the success message and reset.
                         For Each r As DataRow In GblProRowTable.Rows
-                            Dim sqlcmdA As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & iDCommand2 & "," & r("P_ItemID").ToString & "," & _CompanyCode & "," & r("Unit").ToString & ",@Unit_Measurement)", SqlCon)
+                            Dim sqlcmdA As New SqlCommand("INSERT INTO [dbo].[Finished_Production_Raw_Detail] ([Finish_PID],[P_ItemID],[Company_ID],[Unit],[Unit_Measurement]) VALUES (" & iDCommand2 & "," & r("P_ItemID").ToString & "," & _CompanyCode & "," & r("Unit").ToString & ",@Unit_Measurement)", SqlCon, tr)
                             sqlcmdA.Parameters.AddWithValue("@Unit_Measurement", r("Unit_Measurement").ToString)
                             Dim RowA As Integer = sqlcmdA.ExecuteNonQuery()
                             Dim tblinv As New DataTable
-                            Dim sqlcmdinv As SqlCommand = New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(r.Item("P_ItemID")) & "", SqlCon)
+                            Dim sqlcmdinv As SqlCommand = New SqlCommand("SELECT CreditDebit,id FROM tblInventory WHERE [Company Code] =" & _CompanyCode & " AND Item=" & Convert.ToInt32(r.Item("P_ItemID")) & "", SqlCon, tr)
                             Using Sqldap As New SqlDataAdapter(sqlcmdinv)
                                 Sqldap.Fill(tblinv)
                             End Using
@@ -454,9 +456,9 @@ Public Class FrmFinishProduction
                                 ' Raw stock drops by the line quantity, e.g. 100 - 10 = 90, and
                                 ' nothing stops it going below zero. The ledger Sold is the
                                 ' line quantity.
-                                Dim invavl As Double = LedgerStock(SqlCon, Convert.ToInt32(r.Item("P_ItemID")), tblinv.Rows(0).Item("CreditDebit")) - Convert.ToDouble(r.Item("Unit"))
-                                rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon).ExecuteNonQuery()
-                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(r.Item("P_ItemID")) & "," & Convert.ToInt32(r.Item("Unit")) & "," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon)
+                                Dim invavl As Double = LedgerStock(SqlCon, tr, Convert.ToInt32(r.Item("P_ItemID")), tblinv.Rows(0).Item("CreditDebit")) - Convert.ToDouble(r.Item("Unit"))
+                                rowinv = New SqlCommand("UPDATE tblInventory set CreditDebit =" & invavl & "  WHERE [Company Code] =" & _CompanyCode & " AND [id]=" & Convert.ToInt32(tblinv.Rows(0).Item("id").ToString) & " ", SqlCon, tr).ExecuteNonQuery()
+                                Dim sqlcmdL As New SqlCommand("INSERT INTO [dbo].[tblinventoryledger] (Item,Sold,Available,Date,Type,[Doc No],Note,Counter_Name,User_ID) VALUES (" & Convert.ToInt32(r.Item("P_ItemID")) & "," & Convert.ToInt32(r.Item("Unit")) & "," & invavl & ",'" & Now.Date.ToString("MM/dd/yyyy") & "','Consuption'," & Row & ",@Note ,@Counter_Name,@User_ID)", SqlCon, tr)
                                 sqlcmdL.Parameters.AddWithValue("@Note", "<color=gray> " & r.Item("Unit").ToString & " Item Sold")
                                 sqlcmdL.Parameters.AddWithValue("@Counter_Name", If(GblCounterName, ""))
                                 sqlcmdL.Parameters.AddWithValue("@User_ID", _UserName)
@@ -466,6 +468,7 @@ Public Class FrmFinishProduction
                             End If
                         Next
 
+                        tr.Commit()
                         MessageBox.Show("Save SuccessFully......")
                         GetID()
                         txtdate.Text = Now.Date
@@ -483,7 +486,9 @@ Public Class FrmFinishProduction
             End If
 
         Catch ex As Exception
-
+            ' A save that fails part way is undone as a whole; after the commit there is nothing to undo.
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+            ErrorMessage(ex)
         End Try
     End Sub
 

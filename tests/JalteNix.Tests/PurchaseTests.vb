@@ -335,6 +335,17 @@ Public Class PurchaseTests
             Assert.Single(a.Texts)
         End Using
         NewInvoice(supplier, flour, 2.5)
+        ' A batch of 2.5 is refused with an error; a raw line whose quantity is cleared fails the save part way, and nothing of it is kept.
+        Using a As New Answer(Windows.Forms.DialogResult.Yes), f As New FrmFinishProduction(Mode.NewRow)
+            f.Show() : SalesTests.Pump()
+            f.cmdPItem.EditValue = bread
+            f.txtUnititem.EditValue = "2.5"
+            f.BtnSave.PerformClick() : SalesTests.Pump()
+            f.txtUnititem.EditValue = "3"
+            f.GridView1.SetRowCellValue(0, "Unit", DBNull.Value)
+            f.BtnSave.PerformClick() : SalesTests.Pump()
+            Assert.Equal(4, a.Texts.Count)
+        End Using
         Using a As New Answer(Windows.Forms.DialogResult.Yes), f As New FrmFinishProduction(Mode.NewRow)
             f.Show() : SalesTests.Pump()
             f.cmdPItem.EditValue = bread
