@@ -287,9 +287,9 @@ Public Class ManageCompany
 
 
     ''' <summary>
-    ''' The grid row is removed before the database delete is submitted. If no Company has this id,
-    ''' query is Nothing and DeleteOnSubmit throws into the Catch. By then the row has already left
-    ''' the grid.
+    ''' The grid row is removed only after the database delete is submitted. If no Company has this
+    ''' id, query is Nothing and DeleteOnSubmit throws into the Catch, which shows the error and
+    ''' leaves the row in the grid.
     ''' </summary>
     Private Sub DelBtn_ItemClick()
         If CBool(GlobalModule.CheckRow(Me.GridView1)) AndAlso Question("Are you sure to delete this record?") Then
@@ -297,15 +297,16 @@ Public Class ManageCompany
                 Try
                     Dim id = Convert.ToInt32(GetRowValue(Me.GridView1, Me.colid))
                     Dim query = (From i In Context.Companies Where i.id = id Select i).FirstOrDefault
-                    Me.GridView1.DeleteSelectedRows()
                     Context.Companies.DeleteOnSubmit(query)
                     Context.SubmitChanges()
+                    Me.GridView1.DeleteSelectedRows()
                     alert(Me.FindForm, "Row Deleted", "We have succesfully deleted the row just you clicked")
                     Me.refresh()
                 Catch ex As Exception
                     ' AppendAllText creates log.txt but not the Setting folder under the startup
-                    ' path. The user sees no message on failure.
+                    ' path.
                     System.IO.File.AppendAllText(Application.StartupPath & "\\Setting\\log.txt", System.Environment.NewLine & "Comapany Delete" & System.Environment.NewLine & ex.Message.ToString & ex.StackTrace.Substring(ex.StackTrace.LastIndexOf("c")))
+                    ErrorMessage(ex)
                 End Try
             End Using
         End If

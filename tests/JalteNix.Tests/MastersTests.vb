@@ -95,6 +95,19 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub DeletingACompanyAnotherCounterRemovedShowsTheError()
+        Dim company = UseCompany()
+        Dim list = SalesTests.Host(New ManageCompany)
+        SalesTests.Focus(list.GridView1, company)
+        Using db As New DataClasses1DataContext
+            db.ExecuteCommand("DELETE FROM Company WHERE id = {0}", company)
+        End Using
+        Dim seen = Answering(DialogResult.Yes, Sub() SalesTests.Press(list, "DelBtn_ItemClick"))
+        list.FindForm().Dispose()
+        Assert.Equal(2, seen.Count)
+    End Sub
+
+    <Fact>
     Public Sub AllowedCompanyLetsTheUserSelectIt()
         Dim company = UseCompany()
         Using f As New frmAllowedCompany
