@@ -91,7 +91,7 @@ Public Class AplUpdate
     ''' <summary>
     ''' Categories and units are matched by name. Existing rows are updated, and missing ones are
     ''' inserted. Each row is committed on its own, so a failing row is skipped without undoing
-    ''' earlier ones.
+    ''' earlier ones or holding up later ones.
     ''' </summary>
     Public Function InsertUpdateCategoryandMeasure()
         Try
@@ -118,7 +118,8 @@ Public Class AplUpdate
                         End If
 
                     Catch ex As Exception
-
+                        ' A new context drops the failed row's pending change, so later rows still save.
+                        db = New DataClasses1DataContext
                     End Try
 
                 Next
@@ -154,7 +155,8 @@ Public Class AplUpdate
                     End If
 
                 Catch ex As Exception
-
+                    ' A new context drops the failed row's pending change, so later rows still save.
+                    db = New DataClasses1DataContext
                 End Try
 
 
@@ -302,7 +304,8 @@ Public Class AplUpdate
                             InventoryInsert(itm.itemcode)
                         End If
                     Catch ex As Exception
-
+                        ' A new context drops the failed row's pending change, so later rows still save.
+                        db = New DataClasses1DataContext
                     End Try
 
                 Next
@@ -442,7 +445,8 @@ Public Class AplUpdate
                             InventoryInsert(itm.itemcode)
                         End If
                     Catch ex As Exception
-
+                        ' A new context drops the failed row's pending change, so later rows still save.
+                        db = New DataClasses1DataContext
                     End Try
 
                 Next
