@@ -170,18 +170,18 @@ Partial Public Class FrmSaleInvoice_Return
             If globamode = Mode.EditRow Then
                .Type = "Sale Item Adjust"
                If OldValue > GetTotal(colTotalAmt_) Then
-                  ' E.g. OldValue 500, new total 350: 150 is credited and the closing balance
-                  ' rises by 150.
+                  ' E.g. OldValue 500, new total 350: 150 is debited and the closing balance falls
+                  ' by 150.
                   Dim difference = OldValue - GetTotal(colTotalAmt_)
                   .Note = difference.ToString & " Ruppes cleared from sale"
-                  .Credit = difference
+                  .Debit = difference
 
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
-                  ' E.g. OldValue 500, new total 650: 150 is debited and the closing balance falls
-                  ' by 150.
+                  ' E.g. OldValue 500, new total 650: 150 is credited and the closing balance
+                  ' rises by 150.
                   Dim difference = GetTotal(colTotalAmt_) - OldValue
                   .Note = difference.ToString & " Ruppes added from sale"
-                  .Debit = difference
+                  .Credit = difference
                End If
 
             End If
@@ -205,10 +205,10 @@ Partial Public Class FrmSaleInvoice_Return
             If globamode = Mode.EditRow Then
                If OldValue > GetTotal(colTotalAmt_) Then
                   Dim difference = OldValue - GetTotal(colTotalAmt_)
-                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + difference
+                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + (-difference)
                ElseIf OldValue < GetTotal(colTotalAmt_) Then
                   Dim difference = GetTotal(colTotalAmt_) - OldValue
-                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + (-difference)
+                  .Closing_Balance = If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance) + difference
                End If
             End If
 

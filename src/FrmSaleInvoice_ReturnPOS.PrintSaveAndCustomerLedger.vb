@@ -215,18 +215,18 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 .Type = "Sale Item Return"
                 .Note = (GetTotal(colTotalAmt_).ToString) & " Ruppes Credit added"
                 ' In edit mode only the change is posted. For example, OldValue 500 and a new
-                ' total of 350 post a Credit of 150; a new total of 650 posts a Debit of 150.
+                ' total of 350 post a Debit of 150; a new total of 650 posts a Credit of 150.
                 ' Equal values never reach this point.
                 If globamode = Mode.EditRow Then
                     .Type = "Sale Item Adjust"
                     If OldValue > GetTotal(colTotalAmt_) Then
                         Dim Difference = OldValue - GetTotal(colTotalAmt_)
                         .Note = (Difference.ToString) & " Ruppes cleared from sale"
-                        .Credit = Difference
+                        .Debit = Difference
                     ElseIf OldValue < GetTotal(colTotalAmt_) Then
                         Dim Difference = GetTotal(colTotalAmt_) - OldValue
                         .Note = (Difference.ToString) & " Ruppes added from sale"
-                        .Debit = Difference
+                        .Credit = Difference
                     End If
                 End If
                 .Doc_No = TextEdit5.Text
@@ -241,7 +241,7 @@ Partial Public Class FrmSaleInvoice_ReturnPOS
                 If lastEntry Is Nothing And globamode <> Mode.EditRow Then
                     .Closing_Balance = Convert.ToDouble(GetTotal(colTotalAmt_))
                 ElseIf globamode = Mode.EditRow Then
-                    .Closing_Balance = Convert.ToDouble(If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance)) + Convert.ToDouble(OldValue) - Convert.ToDouble(GetTotal(colTotalAmt_))
+                    .Closing_Balance = Convert.ToDouble(If(lastEntry Is Nothing, 0, lastEntry.Closing_Balance)) - Convert.ToDouble(OldValue) + Convert.ToDouble(GetTotal(colTotalAmt_))
                 Else
                     .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + Convert.ToDouble(GetTotal(colTotalAmt_))
                 End If

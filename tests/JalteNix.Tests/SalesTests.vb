@@ -599,7 +599,7 @@ Public Class SalesTests
     Public Sub SalesReturnEditedForACustomerWithoutLedgerRowsPostsTheChange()
         Dim s As New Shop()
         Dim inv = NewInvoice(s, 2)
-        Dim edited = Sub(f As Form, fill As Action, save As DevExpress.XtraBars.BarItem)
+        Dim edited = Sub(f As Form, fill As Action, save As DevExpress.XtraBars.BarItem, expected As Double)
                          Using db As New DataClasses1DataContext
                              db.Business_Balance_Ledgers.DeleteAllOnSubmit(db.Business_Balance_Ledgers.Where(Function(l) l.Identy = s.Customer))
                              db.SubmitChanges()
@@ -609,15 +609,23 @@ Public Class SalesTests
                          Pump(200)
                          Answering(DialogResult.OK, Sub() save.PerformClick())
                          f.Dispose()
-                         Assert.Equal(-236.0, s.Balance(), 2)
+                         Assert.Equal(expected, s.Balance(), 2)
                      End Sub
         Dim r As New FrmSaleInvoice_Return(Mode.EditRow)
-        edited(r, Sub() r.TextEdit1.Text = inv.Invoice_ID, r.BarButtonItem1)
+        edited(r, Sub() r.TextEdit1.Text = inv.Invoice_ID, r.BarButtonItem1, 236.0)
         Dim p As New FrmSaleInvoice_ReturnPOS(Mode.EditRow)
         edited(p, Sub()
                       p.TextEdit1.Text = inv.Invoice_ID
                       TypeLine(p.GridView1, s.Item, 2)
-                  End Sub, p.BarButtonItem1)
+                  End Sub, p.BarButtonItem1, 236.0)
+        ' Lines loaded before the form shows are the old total; returning less debits the difference.
+        r = New FrmSaleInvoice_Return(Mode.EditRow)
+        r.TextEdit1.Text = inv.Invoice_ID
+        edited(r, Sub() SetQuantity(r.GridView1, 1), r.BarButtonItem1, -118.0)
+        p = New FrmSaleInvoice_ReturnPOS(Mode.EditRow)
+        p.TextEdit1.Text = inv.Invoice_ID
+        TypeLine(p.GridView1, s.Item, 2)
+        edited(p, Sub() SetQuantity(p.GridView1, 1), p.BarButtonItem1, -118.0)
     End Sub
 
     <Fact>
