@@ -29,15 +29,15 @@ Partial Public Class FrmSaleInvoice_Return1
             Dim itemId = removedRow.ItemID
             Dim qty As Double = removedRow.ItemQuantity
             ' Takes the newest ledger row for the item, by highest id, as its current stock. The
-            ' new row carries that stock forward plus the returned quantity: 10 on hand plus 3
-            ' returned gives 13. An item with no ledger row at all gets no entry.
+            ' new row carries that stock forward less the returned quantity: 13 on hand less 3
+            ' returned gives 10. An item with no ledger row at all gets no entry.
             Dim lastEntry = (From i In db.tblinventoryledgers Where i.Item = Val(itemId) Order By i.id Descending Select i).FirstOrDefault
             If Not lastEntry Is Nothing Then
                 Dim available = lastEntry.Available
-                Dim ledgerEntry As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(itemId), .Available = Convert.ToDouble(available) + (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
+                Dim ledgerEntry As New tblinventoryledger With {.Date = Now, .Doc_No = TextEdit10.Text, .Item = Val(itemId), .Available = Convert.ToDouble(available) - (qty), .Type = "Sale Item Return", .Note = "<color=red>" + qty.ToString + " Return (Delete Sale Invoice)", .Counter_Name = GblCounterName, .User_ID = _UserName}
                 db.tblinventoryledgers.InsertOnSubmit(ledgerEntry)
                 ' Submitting inside the loop means that if one item appears twice, its second
-                ' lookup reads the row just inserted and adds to it, not to the older figure.
+                ' lookup reads the row just inserted and takes from it, not from the older figure.
                 db.SubmitChanges()
             End If
         Next
@@ -61,9 +61,9 @@ Partial Public Class FrmSaleInvoice_Return1
         Dim db As New DataClasses1DataContext
         Dim lastEntry = (From i In db.Business_Balance_Ledgers Where i.Identy = Val(TextEdit2.EditValue) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault
         If Not lastEntry Is Nothing Then
-            ' The new closing balance is the latest closing balance plus the grid total: 500 + 120
-            ' gives 620. Nothing is written if the customer has no ledger row yet.
-            Dim ledgerEntry As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Sale Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString + " Credit added via deleted invoice", .Credit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) + GetTotal(colTotalAmt_)}
+            ' The new closing balance is the latest closing balance less the grid total: 620 - 120
+            ' gives 500. Nothing is written if the customer has no ledger row yet.
+            Dim ledgerEntry As New Business_Balance_Ledger With {.Date = DateEdit1.DateTime, .Type = "Sale Invoice Deleted", .Note = GetTotal(colTotalAmt_).ToString + " Debit added via deleted invoice", .Debit = GetTotal(colTotalAmt_), .Doc_No = TextEdit1.Text, .Company_Code = _CompanyCode, .Identy = Val(TextEdit2.EditValue), .Closing_Balance = Convert.ToDouble(lastEntry.Closing_Balance) - GetTotal(colTotalAmt_)}
             db.Business_Balance_Ledgers.InsertOnSubmit(ledgerEntry)
             db.SubmitChanges()
         End If

@@ -668,6 +668,20 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub DeletedSalesReturnTakesBackItsStockAndCredit()
+        Dim s As New Shop()
+        Dim ret = NewReturn(s, NewInvoice(s, 2))
+        EditRecordID = ret.id
+        Dim e As New FrmSaleInvoice_Return1(Mode.EditRow)
+        e.Show() : Pump(200)
+        e.deletinginventoryoperation()
+        PosTests.Press(e, "deletingbusinessbalance")
+        e.Dispose()
+        Assert.Equal(8.0, s.Available())
+        Assert.Equal(-236.0, s.Balance(), 2)
+    End Sub
+
+    <Fact>
     Public Sub NewSalesReturnOnTheEditFormCreditsTheWholeTotal()
         Dim s As New Shop()
         Dim f As New FrmSaleInvoice_Return1(Mode.NewRow)
