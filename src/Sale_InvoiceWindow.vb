@@ -433,9 +433,9 @@ Public Class Sale_InvoiceWindow
 
 
     ''' <summary>
-    ''' Deletes the focused invoice and puts back the customer balance and stock. Each SubmitChanges
-    ''' commits on its own, so the invoice row is gone before ledgers and items are touched. An
-    ''' exception partway through leaves the earlier steps saved.
+    ''' Deletes the focused invoice and puts back the customer balance and stock. The SubmitChanges
+    ''' calls run in one transaction: an exception partway through rolls back the earlier steps,
+    ''' keeps the invoice and shows the error.
     ''' </summary>
     Private Sub EditDelete()
 
@@ -450,79 +450,90 @@ Public Class Sale_InvoiceWindow
                 ' holds the Business id used by the join, not the display name.
                 Dim BusinessCode As Integer = GetRowValue(GridView1, ColSaleInvoice_BusinessName)
 
-                Dim newsdbmlcontext As New NewsDBMLDataContext
-                Dim invoiceContext = New DataClasses1DataContext
+                ' The three contexts share one connection, so the transaction below stays a
+                ' single local one on it.
+                Dim newsdbmlcontext As New NewsDBMLDataContext(context.Connection)
+                Dim invoiceContext = New DataClasses1DataContext(context.Connection)
 
                 Dim rowid As Integer = Val(GetRowValue(GridView1, colid))
-                Dim invoice As Sale_Invoice = (From i As Sale_Invoice In invoiceContext.Sale_Invoices Where i.id = rowid Select i).FirstOrDefault()
-                invoiceContext.Sale_Invoices.DeleteOnSubmit(invoice)
-                invoiceContext.SubmitChanges()
-
-                ' Items are matched by Invoice_Code equal to the invoice id. AsEnumerable makes
-                ' the filter run in memory over the whole item table, and the query runs here,
-                ' before the loop.
-                Dim items = (From i As Sale_Invoice_Item_List In invoiceContext.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i).ToList()
-
-                ' items holds a list, not Nothing, so this block runs even for an invoice
-                ' without items.
-                If items IsNot Nothing Then
-                    ' The newest ledger row by id for this business and company holds the running
-                    ' closing balance. Without any earlier row, no credit row is written.
-                    Dim lastBalanceEntry = (From i As Business_Balance_Ledger In context.Business_Balance_Ledgers Where i.Identy = Val(BusinessCode) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
-
-                    If lastBalanceEntry IsNot Nothing Then
-                        Dim balanceEntry As New Business_Balance_Ledger
-                        balanceEntry.Date = Now
-                        balanceEntry.Type = "Sale Invoice Delete"
-                        balanceEntry.Note = GetRowValue(GridView1, colGrandTotal).ToString + " Ruppes Credit added"
-                        balanceEntry.Doc_No = documentcode
-                        balanceEntry.Company_Code = _CompanyCode
-                        balanceEntry.Identy = Val(BusinessCode)
-                        balanceEntry.Credit = GetRowValue(GridView1, colGrandTotal).ToString
-                        ' VB adds the Grand Total string as a number: a closing balance of 1500
-                        ' plus a grand total of 400 gives 1900.
-                        balanceEntry.Closing_Balance = Convert.ToDouble(lastBalanceEntry.Closing_Balance) + GetRowValue(GridView1, colGrandTotal).ToString
-
-                        context.Business_Balance_Ledgers.InsertOnSubmit(balanceEntry)
-                        context.SubmitChanges()
-                    End If
-
-
-                    For Each i In items
-
-                        ' The newest inventory row by id for the item holds the running Available
-                        ' count. Items with no such row get no stock row but are still deleted.
-                        Dim lastStockEntry = (From li As tblinventoryledger In newsdbmlcontext.tblinventoryledgers Where li.Item = Val(i.Item) Order By li.id Descending Select li).FirstOrDefault()
-
-                        If lastStockEntry IsNot Nothing Then
-                            Dim lastAvailable As Nullable(Of Double) = lastStockEntry.Available
-
-                            Dim stockEntry As New tblinventoryledger
-                            ' Sold is written negative and Available grows by the quantity:
-                            ' available 8 with quantity 3 gives Sold -3 and Available 11.
-                            stockEntry.Sold = -Convert.ToDouble(i.Quantity)
-                            stockEntry.Available = Convert.ToDouble(lastAvailable) + Convert.ToDouble(i.Quantity)
-                            stockEntry.Date = Now
-                            ' The note shows the quantity through Convert.ToInt32, which rounds
-                            ' halves to even, so 2.5 shows as 2.
-                            stockEntry.Note = "<color=Red>" + Convert.ToInt32(i.Quantity).ToString + " Item Sold"
-                            stockEntry.Type = "Sale Invoice Delete"
-                            stockEntry.Doc_No = documentcode
-                            stockEntry.Item = Val(i.Item)
-                            stockEntry.Counter_Name = GblCounterName
-                            stockEntry.User_ID = _UserName
-                            newsdbmlcontext.tblinventoryledgers.InsertOnSubmit(stockEntry)
-                            newsdbmlcontext.SubmitChanges()
-
-                        End If
-                        invoiceContext.Sale_Invoice_Item_Lists.DeleteOnSubmit(i)
+                Try
+                    Using scope As New Transactions.TransactionScope
+                        Dim invoice As Sale_Invoice = (From i As Sale_Invoice In invoiceContext.Sale_Invoices Where i.id = rowid Select i).FirstOrDefault()
+                        invoiceContext.Sale_Invoices.DeleteOnSubmit(invoice)
                         invoiceContext.SubmitChanges()
 
+                        ' Items are matched by Invoice_Code equal to the invoice id. AsEnumerable
+                        ' makes the filter run in memory over the whole item table, and the query
+                        ' runs here, before the loop.
+                        Dim items = (From i As Sale_Invoice_Item_List In invoiceContext.Sale_Invoice_Item_Lists.AsEnumerable Where i.Invoice_Code = rowid).Select(Function(i) i).ToList()
 
-                    Next
+                        ' items holds a list, not Nothing, so this block runs even for an invoice
+                        ' without items.
+                        If items IsNot Nothing Then
+                            ' The newest ledger row by id for this business and company holds the
+                            ' running closing balance. Without any earlier row, no credit row is
+                            ' written.
+                            Dim lastBalanceEntry = (From i As Business_Balance_Ledger In context.Business_Balance_Ledgers Where i.Identy = Val(BusinessCode) And i.Company_Code = _CompanyCode Order By i.id Descending Select i).FirstOrDefault()
+
+                            If lastBalanceEntry IsNot Nothing Then
+                                Dim balanceEntry As New Business_Balance_Ledger
+                                balanceEntry.Date = Now
+                                balanceEntry.Type = "Sale Invoice Delete"
+                                balanceEntry.Note = GetRowValue(GridView1, colGrandTotal).ToString + " Ruppes Credit added"
+                                balanceEntry.Doc_No = documentcode
+                                balanceEntry.Company_Code = _CompanyCode
+                                balanceEntry.Identy = Val(BusinessCode)
+                                balanceEntry.Credit = GetRowValue(GridView1, colGrandTotal).ToString
+                                ' VB adds the Grand Total string as a number: a closing balance of
+                                ' 1500 plus a grand total of 400 gives 1900.
+                                balanceEntry.Closing_Balance = Convert.ToDouble(lastBalanceEntry.Closing_Balance) + GetRowValue(GridView1, colGrandTotal).ToString
+
+                                context.Business_Balance_Ledgers.InsertOnSubmit(balanceEntry)
+                                context.SubmitChanges()
+                            End If
+
+
+                            For Each i In items
+
+                                ' The newest inventory row by id for the item holds the running
+                                ' Available count. Items with no such row get no stock row but are
+                                ' still deleted.
+                                Dim lastStockEntry = (From li As tblinventoryledger In newsdbmlcontext.tblinventoryledgers Where li.Item = Val(i.Item) Order By li.id Descending Select li).FirstOrDefault()
+
+                                If lastStockEntry IsNot Nothing Then
+                                    Dim lastAvailable As Nullable(Of Double) = lastStockEntry.Available
+
+                                    Dim stockEntry As New tblinventoryledger
+                                    ' Sold is written negative and Available grows by the quantity:
+                                    ' available 8 with quantity 3 gives Sold -3 and Available 11.
+                                    stockEntry.Sold = -Convert.ToDouble(i.Quantity)
+                                    stockEntry.Available = Convert.ToDouble(lastAvailable) + Convert.ToDouble(i.Quantity)
+                                    stockEntry.Date = Now
+                                    ' The note shows the quantity through Convert.ToInt32, which
+                                    ' rounds halves to even, so 2.5 shows as 2.
+                                    stockEntry.Note = "<color=Red>" + Convert.ToInt32(i.Quantity).ToString + " Item Sold"
+                                    stockEntry.Type = "Sale Invoice Delete"
+                                    stockEntry.Doc_No = documentcode
+                                    stockEntry.Item = Val(i.Item)
+                                    stockEntry.Counter_Name = GblCounterName
+                                    stockEntry.User_ID = _UserName
+                                    newsdbmlcontext.tblinventoryledgers.InsertOnSubmit(stockEntry)
+                                    newsdbmlcontext.SubmitChanges()
+
+                                End If
+                                invoiceContext.Sale_Invoice_Item_Lists.DeleteOnSubmit(i)
+                                invoiceContext.SubmitChanges()
+
+
+                            Next
+                            scope.Complete()
+                        End If
+                    End Using
                     MessageBox.Show("Delete record successful.....")
                     refresh()
-                End If
+                Catch ex As Exception
+                    Msg(ex.Message)
+                End Try
             End If
 
 
