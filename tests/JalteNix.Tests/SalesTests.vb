@@ -322,6 +322,29 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub SaleInvoiceIsMailedWithOnlyItsPdf()
+        Dim s As New Shop()
+        Dim inv = NewInvoice(s, 2)
+        _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "Shop"
+        Dim w = Host(New Sale_InvoiceWindow)
+        Focus(w.GridView1, inv.id)
+        Dim sent As frmsaleinvoicenotify = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               sent = If(sent, Application.OpenForms.OfType(Of frmsaleinvoicenotify)().FirstOrDefault())
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x IsNot sent).ToList()
+                                   f.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        Press(w, "MailOnlyReceiptPDF")
+        t.Stop()
+        w.FindForm().Dispose()
+        Assert.NotNull(sent)
+        Assert.Equal(DialogResult.OK, sent.DialogResult)
+    End Sub
+
+    <Fact>
     Public Sub SaleInvoiceBecomesQuotationAndChallan()
         Dim s As New Shop()
         Dim inv = NewInvoice(s, 2)
