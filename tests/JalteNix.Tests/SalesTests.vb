@@ -328,6 +328,14 @@ Public Class SalesTests
         _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "Shop"
         Dim w = Host(New Sale_InvoiceWindow)
         Focus(w.GridView1, inv.id)
+        Dim sent = MailedForm(Sub() Press(w, "MailOnlyReceiptPDF"))
+        w.FindForm().Dispose()
+        Assert.NotNull(sent)
+        Assert.Equal(DialogResult.OK, sent.DialogResult)
+    End Sub
+
+    ''' <summary>Runs a mail command, answering OK to each other dialog, and gives back the sending form it opened.</summary>
+    Private Function MailedForm(mail As Action) As frmsaleinvoicenotify
         Dim sent As frmsaleinvoicenotify = Nothing
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
@@ -337,12 +345,10 @@ Public Class SalesTests
                                Next
                            End Sub
         t.Start()
-        Press(w, "MailOnlyReceiptPDF")
+        mail()
         t.Stop()
-        w.FindForm().Dispose()
-        Assert.NotNull(sent)
-        Assert.Equal(DialogResult.OK, sent.DialogResult)
-    End Sub
+        Return sent
+    End Function
 
     <Fact>
     Public Sub SaleInvoiceBecomesQuotationAndChallan()
@@ -658,17 +664,7 @@ Public Class SalesTests
         _EmailHost = "127.0.0.1" : _From = "shop@mail.test" : _EmailPassword = "secret1" : _EmailDisplayName = "Shop"
         Dim w = Host(New SaleInvoice_Return)
         Focus(w.GridView1, ret.id)
-        Dim sent As frmsaleinvoicenotify = Nothing
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               sent = If(sent, Application.OpenForms.OfType(Of frmsaleinvoicenotify)().FirstOrDefault())
-                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x IsNot sent).ToList()
-                                   f.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        w.Reporting(JalteNix.Reporting.MAIL_RECEIPT)
-        t.Stop()
+        Dim sent = MailedForm(Sub() w.Reporting(JalteNix.Reporting.MAIL_RECEIPT))
         w.FindForm().Dispose()
         Assert.Equal(DialogResult.OK, sent.DialogResult)
     End Sub
