@@ -444,6 +444,13 @@ Module GlobalModule
         panel.Controls.Clear()
     End Sub
 
+    ''' <summary>
+    ''' True when the item asks for a weight, so its line on the counter is weighed from the machine.
+    ''' </summary>
+    Function ItemAsksWeight(item As Object) As Boolean
+        Return Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True)
+    End Function
+
 
     ''' <summary>
     ''' WaitStart shows the wait form. The Shown handler closes it once the dialog is visible. If

@@ -375,7 +375,7 @@ Partial Public Class frmPOSMain
                 SetRowValue(GridView5, colCESSAmt_, parkedLine.CESS_Amt_)
                 ' Unparked rows are marked as weighed when their item asks for a weight, so a
                 ' later click on their weight cell goes down the scale path only for those.
-                SetRowValue(GridView5, colweightfrommachine, Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(parkedLine.Item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True))
+                SetRowValue(GridView5, colweightfrommachine, ItemAsksWeight(parkedLine.Item))
                 SetRowValue(GridView5, stablerate, parkedLine.Saving)
                 SetRowValue(GridView5, colmesure, parkedLine.mesure)
                 SetRowValue(GridView5, ColSalesman_ID, parkedLine.Salesman_ID)

@@ -55,7 +55,7 @@ Partial Public Class frmPOSMain
                 SetRowValue(GridView5, colCESS, i.CESS)
                 SetRowValue(GridView5, colCESSAmt_, i.CESS_Amt_)
                 ' A line counts as weighed when its item asks for a weight, as on the line added.
-                SetRowValue(GridView5, colweightfrommachine, Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(i.Item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True))
+                SetRowValue(GridView5, colweightfrommachine, ItemAsksWeight(i.Item))
                 SetRowValue(GridView5, stablerate, i.Saving)
                 SetRowValue(GridView5, colmesure, i.mesure)
 

@@ -332,7 +332,7 @@ Partial Public Class frmPOSMain1
                 SetRowValue(GridView5, Me.colCESSAmt_, parkedLine.CESS_Amt_)
                 ' A restored row is marked as weighed from the machine when its item asks for a
                 ' weight, as when the line was added.
-                SetRowValue(GridView5, Me.colweightfrommachine, Equals(New DataClasses1DataContext().linqItems.Where(Function(k) k.id = Val(parkedLine.Item)).Select(Function(k) k.AskWeight).FirstOrDefault(), True))
+                SetRowValue(GridView5, Me.colweightfrommachine, ItemAsksWeight(parkedLine.Item))
                 ' Saving holds the rate without GST, so it feeds both colWithoutGSTRate_New and
                 ' stablerate; keep this mapping in step with the fields written in save_Park.
                 SetRowValue(GridView5, stablerate, parkedLine.Saving)
