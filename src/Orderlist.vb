@@ -165,7 +165,6 @@ Public Class Orderlist
                     Dim withoutgst = amount / TotalTax
 
                     GSTDiscount = (ratesales * Val(bto.baseqty)) - withoutgst
-                    Dim TotalSA1 As Double = totalSA
 
                     dr("GSTDiscount") = GSTDiscount
                     dr("WithoutGSTRate_New") = Convert.ToDouble(Itemq.Selling_Price)
